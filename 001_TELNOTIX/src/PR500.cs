@@ -1,0 +1,240 @@
+using System;
+using System.IO.Ports;
+using System.Threading;
+
+namespace TELNOTIX
+{
+    public class PR500
+    {
+        SerialPort comport = new SerialPort();
+        byte Check_Sun = 0;
+        string display = "";
+        int com = 0;
+        public PR500(int comports)
+        {
+            com = comports;
+        }
+
+        public void Openport()
+        {
+            try
+            {
+                if (comport.IsOpen == true)
+                {
+                    comport.Close();
+                }
+                else
+                {
+                    comport.BaudRate = 9600;
+                    comport.DataBits = 8;
+                    comport.StopBits = (StopBits)Enum.Parse(typeof(StopBits), "One");
+                    comport.Parity = (Parity)Enum.Parse(typeof(Parity), "None");
+                    comport.PortName = "COM" + com.ToString();
+                    try
+                    {
+                        comport.Open();
+                    }
+
+                    catch (Exception ex)
+                    { }
+                }
+            }
+            catch (Exception ex)
+            { }
+        }
+
+        public void Close()
+        {
+            if (comport.IsOpen)
+            {
+                comport.Close();
+            }
+        }
+
+        public string ReadCardDetails()
+        {
+            Openport();
+            comport.Write("\x1B" + "01A04005F$");
+            // Only bytes that arrive within this pause are read as the reply.
+            Thread.Sleep(120);
+            string ReadMesage = comport.ReadExisting();
+            Close();
+            // The reply is read as: characters 1-7 the status header, 12-21 the site code, 22-43
+            // the card data. A reply shorter than these offsets makes Substring throw.
+            if (ReadMesage.Substring(1, 7) == "01A0436")
+            {
+                if (ReadMesage.Substring(12, 10) == "0060000001")
+                {
+                    return ReadMesage.Substring(22, 22);
+                }
+                else
+                {
+                    return "SiteCodeError";
+                }
+            }
+            else
+            {
+                return "Failure";
+            }
+        }
+
+        public string WriteCardDetails(string amount)
+        {
+            string IDNo = "";
+            string amount1 = "";
+            string site = "";
+            string SMS = "";
+            Openport();
+            display = "";
+            comport.Write("\x1B" + "01A04005F$");
+            Thread.Sleep(500);
+            string ReadMesage = comport.ReadExisting();
+            if (ReadMesage.Substring(1, 7) == "01A0436")
+            {
+                if (ReadMesage.Substring(12, 10) == "0060000001")
+                {
+                    // The card number is characters 22-31 of the same reply and the site is 38-43.
+                    IDNo = ReadMesage.Substring(22, 10);
+                    site = ReadMesage.Substring(38, 6);
+                    amount1 = caljobamt(amount);
+                    display = ChecksunFunc("\x1B" + "01A060800" + amount1) + "$";
+                    comport.Write(display);
+                    Thread.Sleep(120);
+                    ReadMesage = comport.ReadExisting();
+                    if (ReadMesage.Substring(1, 9) == "01A060200")
+                    {
+                        // Only a reply that starts with the write acknowledgement fills SMS with
+                        // the 10-character card number, the 6-character site and the padded
+                        // amount. Otherwise an empty string is returned.
+                        SMS = (IDNo + site + amount1).ToString();
+                    }
+                    Close();
+                    return SMS;
+                }
+                else
+                {
+                    Close();
+                    return "SiteCodeError";
+                }
+            }
+            else
+            {
+                Close();
+                return "Failure";
+            }
+        }
+
+        /// <summary>
+        /// Turns an amount into six digits, four before the point and two after, with the point
+        /// dropped: "5" gives "000500", "12.5" gives "001250", "1234.56" gives "123456".
+        /// </summary>
+        public string caljobamt(string amount)
+        {
+            string jobAmount = "";
+            string jobAmount1 = "";
+            string jobAmount2 = "";
+            string jobAmt = amount;
+            int i = 0;
+            int j = 0;
+            int Calflg = 0;
+            try
+            {
+                for (int k = 1; k <= jobAmt.Length; k++)
+                {
+                    jobAmount1 = jobAmt.Substring(i, 1);
+
+                    if (jobAmount1 == ".")
+                    {
+                        // k is the 1-based position of the point, so k from 2 to 5 means one to
+                        // four whole digits come before it.
+                        switch (k)
+                        {
+                            case 2:
+                                jobAmount2 = "000" + jobAmount2 + ".";
+                                break;
+                            case 3:
+                                jobAmount2 = "00" + jobAmount2 + ".";
+                                break;
+                            case 4:
+                                jobAmount2 = "0" + jobAmount2 + ".";
+                                break;
+                            case 5:
+                                jobAmount2 = jobAmount2 + ".";
+                                break;
+
+                        }
+                        Calflg = 1;
+                    }
+                    else
+                    {
+                        jobAmount2 = jobAmount2 + jobAmount1;
+                    }
+                    i++;
+                    j = jobAmount2.Length;
+                }
+                // Without a point only one to four digits are padded. Any other length leaves the
+                // input as it was, with no point, so the result is empty. Empty input also gives
+                // an empty string.
+                if (Calflg == 0)
+                {
+
+                    switch (j)
+                    {
+                        case 4:
+                            jobAmt = jobAmount2 + ".00";
+                            break;
+                        case 3:
+                            jobAmt = "0" + jobAmount2 + ".00";
+                            break;
+                        case 2:
+                            jobAmt = "00" + jobAmount2 + ".00";
+                            break;
+                        case 1:
+                            jobAmt = "000" + jobAmount2 + ".00";
+                            break;
+                    }
+                }
+                else
+                {
+                    if (j == 6)
+                    {
+                        jobAmt = jobAmount2 + "0";
+                    }
+                    else
+                    {
+                        if (j == 7)
+                        {
+                            jobAmt = jobAmount2;
+                        }
+                    }
+                }
+                if (jobAmt.IndexOfAny(".".ToCharArray()) != -1)
+                {
+                    jobAmount = jobAmt.Replace(".", "");
+                }
+            }
+            catch (Exception ex)
+            { }
+            return jobAmount;
+        }
+
+        private string ChecksunFunc(string SENDSTR)
+        {
+            // The field keeps its value between calls, so it is cleared before each XOR run.
+            Check_Sun = 0;
+            for (int i = 0; i <= SENDSTR.Length - 1; i++)
+            {
+                // A character above 255 makes ToByte throw an OverflowException.
+                byte b = System.Convert.ToByte(SENDSTR[i]);
+                Check_Sun ^= b;
+            }
+            // "X" writes no leading zero, so a checksum below 0x10 adds one hex character, not
+            // two.
+            SENDSTR = SENDSTR + Check_Sun.ToString("X");
+            return SENDSTR;
+        }
+
+
+        public enum LogMsgType : int { Incoming = 0, Outgoing = 1, Normal = 2, Warning = 3, Error = 4}
+    }
+}

@@ -1,0 +1,57 @@
+Imports System.Runtime.InteropServices.CharSet
+Imports System.Runtime.InteropServices.CallingConvention
+
+Class ACLASDLL
+    ''' <summary>
+    ''' Ansi makes this declaration pass the port name as an ANSI string.
+    ''' </summary>
+    Declare Ansi Function __Open Lib "SensorDll.dll" (ByVal CommName As String, ByVal BaudRate As Integer) As Boolean
+    Declare Function __Close Lib "SensorDll.dll" () As Boolean
+    Declare Function __GetWeight Lib "SensorDll.dll" () As String
+    Declare Function __GetWeightEx Lib "SensorDll.dll" (ByRef ret As Text.StringBuilder) As Boolean
+    Declare Function __Weight Lib "SensorDll.dll" (ByVal Id As String) As Boolean
+    Declare Function __SetUnitValue Lib "SensorDll.dll" (ByVal value As UInt16, ByVal Id As String) As Boolean
+    Declare Function __Zero Lib "SensorDll.dll" (ByVal Id As String) As Boolean
+    Declare Function __Tare Lib "SensorDll.dll" (ByVal Id As String) As Boolean
+    Declare Sub __SetCallBackFunc Lib "SensorDll.dll" (ByVal funcId As String, ByVal funcInfo As [Delegate])
+    Declare Function __ChangeProtocol Lib "SensorDll.dll" (ByVal value As UInt16) As Boolean
+    Declare Function __EnumUsbDeviceStr Lib "SensorDll.dll" (ByRef devs As Text.StringBuilder) As Boolean
+    Declare Function __SetCommMode Lib "SensorDll.dll" (ByVal iMode As UInt16) As Boolean
+    Declare Function __SetUsbDeviceStr Lib "SensorDll.dll" (ByVal sDev As String) As Boolean
+
+    Declare Function GetWeight Lib "SensorDll.dll" () As String
+
+
+    '声明回调函数
+
+    Delegate Sub IS1Info(ByVal status As String, ByVal sign As String, ByVal Weight As String, ByVal fUnit As String, ByVal flag As Integer)
+    Delegate Sub SensorInfo(ByVal NetWeight As Double, ByVal Tare As Double, ByVal Grossweight As Double, ByVal Mode As Integer, ByVal DecimalDigit As Integer, ByVal UnitChar As Integer, ByVal OldAd As Integer, ByVal FilterAd As Integer, ByVal ZeroAd As Integer, ByVal WeightAd As Integer, ByVal flag As Integer)
+
+
+    ''' <summary>
+    ''' Returns the third comma-separated field of a scale reply. For example, "S,+,1.25,kg" gives
+    ''' 1.25. If the reply has fewer than three commas, the result stays 0.
+    ''' </summary>
+    Shared Function ParseQty(ByVal sResult As String) As Decimal
+        Dim sRev As Decimal
+        Dim flag As Integer = 0
+        Dim tmp As String = ""
+        For i As Integer = 0 To sResult.Length - 1
+            If sResult(i) = "," Then
+                flag = flag + 1
+            End If
+            ' Characters are collected only while exactly two commas have been seen, and the
+            ' commas themselves are left out.
+            If flag = 2 And sResult(i) <> "," Then
+                tmp = tmp + sResult(i)
+            End If
+            If flag = 3 Then
+                ' The collected text is converted to Decimal only when the third comma is reached,
+                ' so a trailing field with no closing comma is never read.
+                sRev = tmp
+                Exit For
+            End If
+        Next
+        ParseQty = sRev
+    End Function
+End Class

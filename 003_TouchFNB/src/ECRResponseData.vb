@@ -1,0 +1,32 @@
+Imports Newtonsoft.Json
+
+Public Class ECRResponseData
+    Public Property ReadData As String
+    Public Property StatusCode As Integer
+    Public Property StatusRemark As String
+
+    ''' <summary>
+    ''' Returns JSON with the card number masked. Expects the reply to hold at least 23 characters.
+    ''' </summary>
+    Public Function GetLogMessage() As String
+        Dim readData As String = Me.ReadData
+        If String.IsNullOrEmpty(readData) Then Return String.Empty
+
+        Dim cardno As String = readData.Substring(4, 19)
+        Dim totalCharCount As Integer = cardno.Length
+        ' Pads the 13-character tag to the card field's 19 characters, giving
+        ' "CARDNOREMOVEDXXXXXX".
+        Dim FINAL_CARDNo As String = (("CARDNOREMOVED").PadRight(totalCharCount, "X"c))
+
+        ' Replaces every occurrence of that text, and the masked copy leaves this object
+        ' unchanged.
+        readData = readData.Replace(cardno, FINAL_CARDNo)
+        Dim logResponseData As ECRResponseData = New ECRResponseData With {
+            .ReadData = readData,
+            .StatusCode = Me.StatusCode,
+            .StatusRemark = Me.StatusRemark
+        }
+        Return JsonConvert.SerializeObject(logResponseData)
+
+    End Function
+End Class

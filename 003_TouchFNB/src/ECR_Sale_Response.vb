@@ -1,0 +1,46 @@
+Imports Newtonsoft.Json
+
+Public Class ECR_Sale_Response
+	Implements ISmartPaysysECRResponse
+	Public Property ECRResponseData As ECRResponseData Implements ISmartPaysysECRResponse.ECRResponseData
+	Public Property CardNo As String
+	Public Property ExpiryDate As String
+	Public Property StatusCode As String
+	Public Property ApprovalCode As String
+	Public Property RRN As String
+	Public Property TransactionTrace As String
+	Public Property BatchNumber As String
+	Public Property HostNo As String
+	Public Property TID As String
+	Public Property Mid As String
+	Public Property AID As String
+	Public Property TC As String
+	Public Property CardholderName As String
+	Public Property CardType As String
+	Public Property MAHTrxID As String
+	Public Property AppTrxID As String
+
+	Public ReadOnly Property IsTransactionSuccess As Boolean
+		Get
+			Return Me.StatusCode = "00"
+		End Get
+	End Property
+
+	''' <summary>
+	''' Builds a loggable copy. The clone is shallow, but only its own string and reference
+	''' properties are replaced, so this instance keeps its card data.
+	''' </summary>
+	Public Function GetLogMessage() As String
+
+		Dim CloneECRSale_REsponse = CType(Me.MemberwiseClone, ECR_Sale_Response)
+
+		CloneECRSale_REsponse.CardNo = "REDACTED"
+		CloneECRSale_REsponse.ExpiryDate = "REDACTED"
+		CloneECRSale_REsponse.CardholderName = "REDACTED"
+		' The raw reply is dropped from the log because it holds the unmasked card number and
+		' name.
+		CloneECRSale_REsponse.ECRResponseData = Nothing
+
+		Return JsonConvert.SerializeObject(CloneECRSale_REsponse)
+	End Function
+End Class

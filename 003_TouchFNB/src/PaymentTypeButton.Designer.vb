@@ -1,0 +1,11 @@
+Partial Public Class PaymentTypeButton
+
+    Private Sub InitializeComponent()
+
+        SuspendLayout()
+
+
+        ResumeLayout(False)
+
+    End Sub
+End Class

@@ -1,0 +1,81 @@
+Partial Class SmartGivadoOnlineOrderList
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents colRefHoldSales As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRefundReceiptNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTableSection As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldeposit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTerminalHold As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOrderSeq As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsExportCSV As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDepositCash As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDepositCard As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDepositOther As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDepositNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReSync As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsPDASync As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAcDiscountCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReason As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFBTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsDepositTransaction As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDepositCollectionDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsDepositVoid As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDepositRemark As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsDepositRefund As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardOpenPointBalance As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardPointCollect As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardPointBalance As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardAmountAvailable As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardSaleApprovalNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardRedeemApprovalNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardRedeemAmount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardPointRedeem As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsGSTReg As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfGSTAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfGSTAmtExc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTax1fGSTAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTax1WGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTax1WOGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfGSTAmtDep As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsTax1CompoundTax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTax1AcGstTaxCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfGstRate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsGSTFullTaxInv As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colInCardOpenCreditBalance As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCustomerName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOrderStatus As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSolvaDexOrderID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSolvaDexPaymentStatus As DevExpress.XtraGrid.Columns.GridColumn
+
+    '------------------------------------------ DETAILS GRID --------------------------------------------------
+    Friend WithEvents grdDetail As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvDetail As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colDocumentNo2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemNo1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStockID1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colBarCode1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCost As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrice1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDiscount2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUomQty1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNotes1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCreateBy2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCreateDate2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEditBy2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEditDate2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUOM1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStkPointMethod1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsWeight1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsPwp1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMixID1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsSent1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsStkQty1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIsFreeOne1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFOC1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMinPriceLogin1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemAmount1 As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

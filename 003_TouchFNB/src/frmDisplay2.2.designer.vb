@@ -1,0 +1,77 @@
+Partial Class frmDisplay2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents timerKiosk As System.Windows.Forms.Timer
+
+    Friend WithEvents lstAuto As System.Windows.Forms.ListBox
+    Friend WithEvents lstMovie As System.Windows.Forms.ListBox
+
+    Friend WithEvents BsAccsd As System.Windows.Forms.BindingSource
+    Friend WithEvents FNBDataSet As TouchFNB.FNBDataSet
+    Friend WithEvents TAAcCSD As TouchFNB.FNBDataSetTableAdapters.AcCSDTableAdapter
+    Friend WithEvents Timerscroll As System.Windows.Forms.Timer
+    Friend WithEvents TimerRefreshChange As System.Windows.Forms.Timer
+    Friend WithEvents cmsGrid As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SaveLayoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreDefaultLayoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BsAccsm As System.Windows.Forms.BindingSource
+    Friend WithEvents AcCSMTableAdapter As TouchFNB.FNBDataSetTableAdapters.AcCSMTableAdapter
+    Friend WithEvents plMainLeft As System.Windows.Forms.Panel
+    Friend WithEvents picLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents pnlMainRight As System.Windows.Forms.Panel
+    Friend WithEvents PicAuto As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlInnerLeft As System.Windows.Forms.Panel
+    Friend WithEvents pnlSubTotal As System.Windows.Forms.Panel
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents pnlTotal As System.Windows.Forms.Panel
+    Friend WithEvents lblAmount As System.Windows.Forms.Label
+    Friend WithEvents lblTotal As System.Windows.Forms.Label
+    Friend WithEvents pnlItemsListing As System.Windows.Forms.Panel
+    Friend WithEvents pnlPaymentDetail As System.Windows.Forms.Panel
+    Friend WithEvents lblBalanceOrChange As System.Windows.Forms.Label
+    Friend WithEvents lblBalanceOrChangeValue As System.Windows.Forms.Label
+    Friend WithEvents lblNetAmtWithCentBalance As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents dgDetail As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridMainView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colRecNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStockID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colBarCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDiscount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUomQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemAmount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNotes As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemTotal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCreateBy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCreateDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEditBy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEditDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colUOM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMinimumPrice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSmCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReason As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVoidReason As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkType As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents timerSwitchView As System.Windows.Forms.Timer
+    Friend WithEvents cmsChangeColor As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ChangeBackColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsRestoreBackColour As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents colDiscountWGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemTotalWGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPriceWGST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAcGstTaxCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfGSTAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfGstRate As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,163 @@
+Imports Newtonsoft.Json
+Imports SmartIMSConnection.SmartIMS
+Imports Stimulsoft.Report
+
+Partial Public Class frmInCardUploadSale
+    Inherits System.Windows.Forms.Form
+
+    Private Sub btnReuploadErrorRecord_Click(sender As Object, e As EventArgs) Handles btnReuploadErrorRecord.Click
+        Dim dataRow() As DataRow = Me.LookUpDataSet.IncardErrorUploadRecord.Select("IsUpload = 'Y'")
+
+        Dim iRecCount, iCount As Integer
+        iRecCount = dataRow.Length
+
+        Me.Cursor = Cursors.WaitCursor
+
+        For Each dr As DataRow In dataRow
+            iCount = iCount + 1
+            FuncLib.ShowWaitDialog("Process Upload Record " & iCount.ToString() & " of " & iRecCount.ToString(), False, "")
+
+            IncardSales(dr)
+
+        Next
+        FuncLib.CloseWaitDialog(Me)
+
+        Me.LookUpDataSet.IncardErrorUploadRecord.Clear()
+        IncardErrorUploadRecordTableAdapter.Fill(Me.LookUpDataSet.IncardErrorUploadRecord)
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub DoIncardGetStampTransaction(ByVal nRow As DataRow)
+        Dim sTempStamp As String = ""
+        Dim dtStampCollect As DataTable, dtStampTarget As DataTable
+
+        dtStampCollect = FuncLib.OpenSql("Select * From AcCSMInCardStampTrx where DocumentNo = " + FuncLib.stQuotedStr(nRow("DocumentNo")))
+
+        dtStampTarget = New DataTable
+
+        dtStampTarget.Columns.Add("StampId", GetType(System.String))
+        dtStampTarget.Columns.Add("EarnQuantity", GetType(System.Int32))
+
+        For Each dr As DataRow In dtStampCollect.Rows
+            If dr.RowState <> DataRowState.Deleted Then
+                dtStampTarget.Rows.Add(dr("AcInCardStampId"), dr("InCardStamp"))
+            End If
+        Next
+
+        Dim dtGroup As DataTable = FuncLib.GroupBy("StampID", "EarnQuantity", dtStampTarget)
+
+        For Each dr As DataRow In dtGroup.Rows
+            If dr.RowState <> DataRowState.Deleted Then
+                If sTempStamp <> "" Then
+                    sTempStamp = sTempStamp + ","
+                End If
+
+                sTempStamp = sTempStamp +
+                             "{" + Chr(34) + "ID" + Chr(34) + ":" + Chr(34) + dr("StampID") + Chr(34) + "," +
+                                    Chr(34) + "Q" + Chr(34) + ":" + Chr(34) + dr("Count").ToString + Chr(34) + "}"
+            End If
+        Next
+
+        sTempStamp = "[" + sTempStamp + "]"
+
+        If dtGroup.Rows.Count <> 0 Then
+            IncardGetStamp(sTempStamp, dtGroup, nRow)
+        End If
+
+    End Sub
+
+    Private Sub IncardGetStamp(ByVal sStamp As String, ByVal dtStampCollect As DataTable, ByVal sRow As DataRow)
+        Dim stampAdapter As New FNBDataSetTableAdapters.AcCSMINCardStampTrxTableAdapter
+        Dim tmpLine As DataRow
+
+        Try
+            Dim objStamp = New SmartIncardManager, oStamp = New SmartIncard
+            Dim sReadStampJson As String = ""
+
+            If frmMain.NewSmartInCard.SesCode = "" Then
+                objStamp.DoLogin(frmMain.NewSmartInCard)
+            End If
+
+            If frmMain.NewSmartInCard.SesCode = "" Then
+                Exit Sub
+            Else
+                frmMain.NewSmartInCard.CardNo = sRow("CardID")
+                sReadStampJson = objStamp.GetStamp(frmMain.NewSmartInCard, sRow("documentNO"), sRow("Amount"), sStamp)
+
+            End If
+
+            If sReadStampJson <> "" Then
+                Dim dt As New DataTable
+                dt = objStamp.ReadGetStampJson(sReadStampJson, dtStampCollect, False)
+
+                If dt.Rows(0)("Status") = "BALANCE" Or dt.Rows(0)("Status") = "COMPLETE" Then
+
+                    For Each dr As DataRow In dtStampCollect.Rows
+                        If dr.RowState <> DataRowState.Deleted Then
+                            tmpLine = dt.Rows.Find(dr("StampId"))
+
+                            If tmpLine Is Nothing Then
+                                ShowWaitDialog("Error Get Stamp Balance,Kindly Contact Vendor", True, "")
+                            Else
+                                ExecSQL("update AcCSMINCardStampTrx set InCardOpenStamp = " + stQuotedStr(tmpLine("StampOpening")) + " , InCardStampBalance = " + stQuotedStr(tmpLine("StampBalance")) + " , InCardStampApprovalNo = " + stQuotedStr(tmpLine("ApprovalNo")) + "   Where Documentno= " + stQuotedStr(sRow("documentNO")) + " and AcIncardStampID = " + stQuotedStr(dr("StampId")))
+                            End If
+
+                        End If
+                    Next
+
+                Else
+                    For Each dr As DataRow In dtStampCollect.Rows
+                        ExecSQL("update AcCSMINCardStampTrx set InCardStampFailedUpload = " + stQuotedStr(dt.Rows(0)("statusMsg")) + " Where Documentno= " + stQuotedStr(sRow("documentNO")) + " and AcIncardStampID = " + stQuotedStr(dr("StampId")))
+                    Next
+                    frmIncardProcess.Show()
+                    frmIncardProcess.lblfunction.Text = "INCard Get Stamp"
+                    frmIncardProcess.ProcessJsonResult(sReadStampJson)
+                    Application.DoEvents()
+                End If
+
+            End If
+
+        Catch ex As Exception
+            CatchError(99004, "InCard Process Error", ex.Message)
+        End Try
+
+    End Sub
+
+#Region "Button"
+    Private Sub rdBrowse_CheckedChanged(sender As Object, e As EventArgs) Handles rdComplete.CheckedChanged, rdFailed.CheckedChanged, rdUpload.CheckedChanged, rdSummary.CheckedChanged
+        ResetRBFontColor()
+        ResetSubmitButton()
+        If rdSummary.Checked Then
+            xtcSummary.SelectedTabPageIndex = 0
+            rdSummary.ForeColor = Color.Black
+            btnOK.Visible = True
+        ElseIf rdUpload.Checked Then
+            xtcSummary.SelectedTabPageIndex = 1
+            rdUpload.ForeColor = Color.Black
+            btnOK.Visible = True
+        ElseIf rdFailed.Checked Then
+            xtcSummary.SelectedTabPageIndex = 2
+            rdFailed.ForeColor = Color.Black
+            btnReuploadErrorRecord.Visible = True
+        ElseIf rdComplete.Checked Then
+            xtcSummary.SelectedTabPageIndex = 3
+            rdComplete.ForeColor = Color.Black
+            btnShowAllHistory.Visible = True
+        End If
+    End Sub
+
+    Private Sub ResetRBFontColor()
+        rdSummary.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
+        rdUpload.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
+        rdFailed.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
+        rdComplete.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
+    End Sub
+
+    Private Sub ResetSubmitButton()
+        btnOK.Visible = False
+        btnReuploadErrorRecord.Visible = False
+        btnShowAllHistory.Visible = False
+    End Sub
+#End Region
+
+End Class

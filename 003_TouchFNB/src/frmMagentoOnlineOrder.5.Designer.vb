@@ -1,0 +1,54 @@
+Partial Class frmMagentoOnlineOrder
+    Inherits TouchFNB.frmBase
+
+    Friend WithEvents GridColumn64 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn65 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents pnlW2S As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents bsAcMagentoOrderMW2S As System.Windows.Forms.BindingSource
+    Friend WithEvents btnSetToCancelled As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSetToCompleted As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSetToReadyToCollect As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tileBarMainS2S As DevExpress.XtraBars.Navigation.TileBar
+    Friend WithEvents tbgMainS2S As DevExpress.XtraBars.Navigation.TileBarGroup
+    Friend WithEvents tbiS2SOrderNew As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiS2SOrderProcessing As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiS2SOrderCompleted As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiOrderSyncActivities As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiS2SOrderFunctions As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiS2SOrderReadyToCollect As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiS2SOrderCancelled As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tileBarMainW2S As DevExpress.XtraBars.Navigation.TileBar
+    Friend WithEvents tbgMainW2S As DevExpress.XtraBars.Navigation.TileBarGroup
+    Friend WithEvents tbiW2SOrderNew As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiW2SOrderReadyToCollect As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiW2SOrderCompleted As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents TileBarItem5 As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents tbiW2SOrderCancelled As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents TileBarItem7 As DevExpress.XtraBars.Navigation.TileBarItem
+    Friend WithEvents DataColumn131 As System.Data.DataColumn
+    Friend WithEvents DataColumn132 As System.Data.DataColumn
+    Friend WithEvents DataColumn133 As System.Data.DataColumn
+    Friend WithEvents DataColumn134 As System.Data.DataColumn
+    Friend WithEvents colPOS_Status As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPOS_Status1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DataColumn135 As System.Data.DataColumn
+    Friend WithEvents DataColumn136 As System.Data.DataColumn
+    Friend WithEvents colMG_Entity_ID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMG_Entity_ID1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtScanBarcodeOrderNumber As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents btnPrintOrder As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents popAction As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barHeaderProcessOrder As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents btnOrderSetNew As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnOrderSetProcessing As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnOrderSetReadyToCollect As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents barHeaderPrintPreviewOrder As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents btnOrderDesign As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnOrderPreview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnOrderPrint As DevExpress.XtraBars.BarButtonItem
+End Class

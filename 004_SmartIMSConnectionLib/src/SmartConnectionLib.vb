@@ -1,0 +1,308 @@
+Imports System.Data
+Imports System.IO
+Imports RemObjects.DataAbstract
+Imports RemObjects.DataAbstract.Server
+Imports RemObjects.SDK
+Imports SmartIMSConnectionLib.SmartIMSLibrary
+Imports SmartAccLibrary
+
+Public Class SmartConnectionLib
+
+    Private Shared FInstance As SmartConnectionLib
+    '********** Property: Start ********** 
+    Private FServerURL As String
+    Public Property ServerURL() As String
+        Get
+            Return FServerURL
+        End Get
+        Set(ByVal Value As String)
+            FServerURL = Value
+        End Set
+    End Property
+    Private FServiceName As String
+    Public Property ServiceName() As String
+        Get
+            Return FServiceName
+        End Get
+        Set(ByVal Value As String)
+            FServiceName = Value
+        End Set
+    End Property
+
+    Private FSmartLoginService As ISmartMultiDBLoginService
+    Public Property SmartLoginService() As ISmartMultiDBLoginService
+        Get
+            Return FSmartLoginService
+        End Get
+        Set(ByVal Value As ISmartMultiDBLoginService)
+            FSmartLoginService = Value
+        End Set
+    End Property
+
+    Private FSmartUserInfo As UserInfo
+    Public Property SmartUserInfo() As UserInfo
+        Get
+            Return FSmartUserInfo
+        End Get
+        Set(ByVal Value As UserInfo)
+            FSmartUserInfo = Value
+        End Set
+    End Property
+
+    Private FSmartRemoteService As RemoteService
+    Public Property SmartRemoteService() As RemoteService
+        Get
+            Return FSmartRemoteService
+        End Get
+        Set(ByVal Value As RemoteService)
+            FSmartRemoteService = Value
+        End Set
+    End Property
+
+    Private Shared FSmartClientChannel As IpHttpClientChannel
+    Public Shared Property SmartClientChannel() As IpHttpClientChannel
+        Get
+            Return FSmartClientChannel
+        End Get
+        Set(ByVal Value As IpHttpClientChannel)
+            FSmartClientChannel = Value
+        End Set
+    End Property
+
+    Private FSmartBinDataStreamer As Bin2DataStreamer
+    Public Property SmartBinDataStreamer() As Bin2DataStreamer
+        Get
+            Return FSmartBinDataStreamer
+        End Get
+        Set(ByVal Value As Bin2DataStreamer)
+            FSmartBinDataStreamer = Value
+        End Set
+    End Property
+
+    Private FSmartMessage As BinMessage
+    Public Property SmartMessage() As BinMessage
+        Get
+            Return FSmartMessage
+        End Get
+        Set(ByVal Value As BinMessage)
+            FSmartMessage = Value
+        End Set
+    End Property
+
+    Private FSmartRemoteAdapter As RemoteDataAdapter
+    Public Property SmartRemoteDataAdapter() As RemoteDataAdapter
+        Get
+            Return FSmartRemoteAdapter
+        End Get
+        Set(ByVal Value As RemoteDataAdapter)
+            FSmartRemoteAdapter = Value
+        End Set
+    End Property
+    '********** Property: End ********** 
+    '********** Procedure: Start ********** 
+    ' Smart Connection Library
+    Private FSmartDynamicSQL As ISmartIMSService
+
+    Public Property SmartDynamicSQL() As ISmartIMSService
+        Get
+            Return FSmartDynamicSQL
+        End Get
+        Set(ByVal Value As ISmartIMSService)
+            FSmartDynamicSQL = Value
+        End Set
+    End Property
+#Region "DB Method"
+
+    Public Function DBGetTableFromSQL(sTableName As String, _
+                                      sSQL As String, ByRef eRsc As SmartAccErrMsgList, _
+                                      Optional iMaxRecords As Integer = -1) As DataTable
+        Dim dataTable As New DataTable(sTableName)
+        Try
+            'Header
+            Dim binaryStream As Types.Binary
+
+            'Get binaryStream
+            binaryStream = SmartDynamicSQL.CustomSQLGetData(sSQL, True, iMaxRecords)
+
+            'Read binaryStream to DataTable
+            SmartBinDataStreamer.ReadDataTable(binaryStream, "SQLResult", dataTable, True, True)
+
+        Catch e As Exception
+            eRsc.Add("DBGetTableFromSQL Exception with message: " & e.Message)
+        End Try
+        Return dataTable
+    End Function
+    Public Function DBGetDatasetFromSQL(paramDatasetName As String, _
+                                        sSQL As String, ByRef eRsc As SmartAccErrMsgList) As DataSet
+        Dim dataSet As New DataSet(paramDatasetName)
+        Try
+            'Header
+            Dim binaryStream As Types.Binary
+
+            'Get binaryStream
+            binaryStream = SmartDynamicSQL.CustomSQLGetDataset(sSQL)
+
+            If Not binaryStream Is Nothing Then
+                dataSet.ReadXml(binaryStream, XmlReadMode.ReadSchema)
+            End If
+
+        Catch e As Exception
+            eRsc.Add("DBGetDatasetFromSQL Exception with message: " & e.Message)
+        End Try
+        Return dataSet
+    End Function
+
+    Public Function DBExecuteSQL(sSQL As String, ByRef eRsc As SmartAccErrMsgList) As Integer
+        Dim totalResultRecord As Integer
+        Try
+            'Execute SQL
+            totalResultRecord = SmartDynamicSQL.CustomSQLExecuteCommand(sSQL)
+
+        Catch e As Exception
+            eRsc.Add("DBExecuteSQL Exception with message: " & e.Message)
+        End Try
+        Return totalResultRecord
+    End Function
+#End Region
+#Region "Magento Method"
+    Public Function DoMagentoUpdateOrderStatus(paramAcMagentoStoreID As String, paramAcMagentoStoreDesc As String, paramIsActive As String, _
+                                                    paramMagentoStoreID As String, paramMagentoAPIUrl As String, paramMagentoUserName As String, paramMagentoPassword As String, _
+                                                    paramMG_Entity_ID As Int64, paramMG_Increment_ID As String, paramMG_Status_UpdateTo As String, _
+                                                    paramAcClientSocketID As String, paramAcLocationID As String, paramAcTerminalID As String, paramAcPersonalID As String, _
+                                                    ByRef eRsc As SmartAccErrMsgList, ByRef paramResult As Boolean) As DataSet
+        Dim bResult As Boolean = False
+        Dim dataSet As New DataSet("MagentoOrderStatus")
+        Try
+            Dim BinaryStream As Types.Binary
+            BinaryStream = Me.SmartDynamicSQL.DoMagentoOrderStatusUpdate(paramAcMagentoStoreID, paramAcMagentoStoreDesc, paramIsActive, _
+                                                     paramMagentoStoreID, paramMagentoAPIUrl, paramMagentoUserName, paramMagentoPassword, _
+                                                     paramMG_Entity_ID, paramMG_Increment_ID, paramMG_Status_UpdateTo, _
+                                                     paramAcClientSocketID, paramAcLocationID, paramAcTerminalID, paramAcPersonalID)
+            If Not BinaryStream Is Nothing Then
+                dataSet.ReadXml(BinaryStream, XmlReadMode.ReadSchema)
+
+                Dim dataTable As DataTable = dataSet.Tables(0)
+
+                If dataTable.Rows.Count > 0 Then
+                    If dataTable.Rows(0)("RequestIsSuccess").ToString.Equals("Y") Then
+                        bResult = True
+                    Else
+                        bResult = False
+                    End If
+                Else
+                    bResult = False
+                    eRsc.Add(String.Format("Server socket unable to create record for the request of {0}", paramMG_Increment_ID))
+                End If
+            End If
+
+        Catch e As Exception
+            bResult = False
+            eRsc.Add(String.Format("DoMagentoUpdateOrderStatus Exception with message: {0}", e.Message))
+        End Try
+
+        paramResult = bResult
+        Return dataSet
+    End Function
+#End Region
+    Protected Sub New()
+        '********** Procedure: Start ********** 
+        'Customizing Procedure Start Here
+        If Me.ServerURL = String.Empty Then
+            Me.ServerURL = "http://127.0.0.1:8000/bin"
+        End If
+        If Me.ServiceName = String.Empty Then
+            Me.ServiceName = "SmartIMSService"
+        End If
+
+        SmartRemoteService = New RemoteService()
+        SmartClientChannel() = New IpHttpClientChannel()
+        SmartMessage = New BinMessage()
+        SmartBinDataStreamer = New Bin2DataStreamer()
+        SmartRemoteDataAdapter = New RemoteDataAdapter()
+
+        With SmartClientChannel
+            .TargetURL = ServerURL
+            .UseConnectionPooling = True
+            .Timeout = 300
+        End With
+
+        With SmartMessage
+            .UseCompression = True
+            .EnforceMaxMessageSize = False
+        End With
+
+        With SmartRemoteService
+            .ServiceName = ServiceName
+            .Channel = SmartClientChannel
+            .Message = SmartMessage
+        End With
+
+        With SmartRemoteDataAdapter
+            .RemoteService = SmartRemoteService
+            .DataStreamer = SmartBinDataStreamer
+            .DynamicSelect = True
+        End With
+
+        SmartDynamicSQL = CoSmartIMSService.Create(SmartMessage, SmartClientChannel)
+        SmartLoginService = CoSmartMultiDBLoginService.Create(SmartMessage, SmartClientChannel)
+        'Customizing Procedure End Here
+        '********** Procedure: End ********** 
+    End Sub
+    Protected Sub New(ByVal sTargetURL As String, ByVal sServiceName As String)
+        '********** Procedure: Start ********** 
+        'Customizing Procedure Start Here
+
+        Me.ServerURL = sTargetURL
+        Me.ServiceName = sServiceName
+
+        SmartRemoteService = New RemoteService()
+        SmartClientChannel() = New IpHttpClientChannel()
+        SmartMessage = New BinMessage()
+        SmartBinDataStreamer = New Bin2DataStreamer()
+        SmartRemoteDataAdapter = New RemoteDataAdapter()
+
+        With SmartClientChannel
+            .TargetURL = ServerURL
+        End With
+
+        With SmartMessage
+            .UseCompression = True
+            .EnforceMaxMessageSize = False
+        End With
+
+        With SmartRemoteService
+            .ServiceName = ServiceName
+            .Channel = SmartClientChannel
+            .Message = SmartMessage
+        End With
+
+        With SmartRemoteDataAdapter
+            .RemoteService = SmartRemoteService
+            .DataStreamer = SmartBinDataStreamer
+            .DynamicSelect = True
+        End With
+
+        SmartDynamicSQL = CoSmartIMSService.Create(SmartMessage, SmartClientChannel)
+        SmartLoginService = CoSmartMultiDBLoginService.Create(SmartMessage, SmartClientChannel)
+        'Customizing Procedure End Here
+        '********** Procedure: End ********** 
+    End Sub
+
+
+    Public Shared Function Instance() As SmartConnectionLib
+        If FInstance Is Nothing Then
+            FInstance = New SmartConnectionLib()
+        End If
+        Return FInstance
+    End Function
+    Public Shared Function ResetInstance(ByVal sTargetURL As String, ByVal sServiceName As String) As SmartConnectionLib
+        If FInstance Is Nothing Then
+            FInstance = New SmartConnectionLib(sTargetURL, sServiceName)
+        Else
+            FSmartClientChannel.TargetURL = sTargetURL
+        End If
+        Return FInstance
+    End Function
+    '********** Procedure: End ********** 
+
+End Class
