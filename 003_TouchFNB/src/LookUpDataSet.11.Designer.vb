@@ -92,7 +92,7 @@ Partial Public Class LookUpDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class SysModuleDataTable
+    Partial Public Class SysModuleDataTable
         Inherits Global.System.Data.TypedTableBase(Of SysModuleRow)
         
         Private columnModuleID As Global.System.Data.DataColumn

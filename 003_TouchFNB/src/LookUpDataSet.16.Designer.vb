@@ -345,14 +345,6 @@ Partial Public Class LookUpDataSet
             xs.Add(dsSchema)
             Return type
         End Function
-        
-        Private Sub SalesDetailDataTable_SalesDetailRowChanging(ByVal sender As Object, ByVal e As SalesDetailRowChangeEvent) Handles Me.SalesDetailRowChanging
-        End Sub
-        
-        Private Sub SalesDetailDataTable_ColumnChanging(ByVal sender As Object, ByVal e As Global.System.Data.DataColumnChangeEventArgs) Handles Me.ColumnChanging
-            If (e.Column.ColumnName = Me.StockIDColumn.ColumnName) Then
-            End If
-        End Sub
     End Class
     
     '''<summary>

@@ -6,7 +6,7 @@ Partial Public Class LookUpDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableSupervisor = CType(MyBase.Tables("Supervisor"),SupervisorDataTable)
         If (initTable = true) Then
             If (Not (Me.tableSupervisor) Is Nothing) Then
@@ -289,6 +289,72 @@ Partial Public Class LookUpDataSet
                 Me.tableIncardVoucherList.InitVars
             End If
         End If
+        Me.tableAcGroup = CType(MyBase.Tables("AcGroup"),AcGroupDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcGroup) Is Nothing) Then
+                Me.tableAcGroup.InitVars
+            End If
+        End If
+        Me.tableAcINCardVoucherPlanM = CType(MyBase.Tables("AcINCardVoucherPlanM"),AcINCardVoucherPlanMDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcINCardVoucherPlanM) Is Nothing) Then
+                Me.tableAcINCardVoucherPlanM.InitVars
+            End If
+        End If
+        Me.tableAcINCardVoucherPlanRedeemExcludeStockAs = CType(MyBase.Tables("AcINCardVoucherPlanRedeemExcludeStockAs"),AcINCardVoucherPlanRedeemExcludeStockAsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcINCardVoucherPlanRedeemExcludeStockAs) Is Nothing) Then
+                Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.InitVars
+            End If
+        End If
+        Me.tableAcINCardVoucherPlanRedeemStockAs = CType(MyBase.Tables("AcINCardVoucherPlanRedeemStockAs"),AcINCardVoucherPlanRedeemStockAsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcINCardVoucherPlanRedeemStockAs) Is Nothing) Then
+                Me.tableAcINCardVoucherPlanRedeemStockAs.InitVars
+            End If
+        End If
+        Me.tableAcMIFAREStockAs = CType(MyBase.Tables("AcMIFAREStockAs"),AcMIFAREStockAsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcMIFAREStockAs) Is Nothing) Then
+                Me.tableAcMIFAREStockAs.InitVars
+            End If
+        End If
+        Me.tableAcStkPoisonPrescription = CType(MyBase.Tables("AcStkPoisonPrescription"),AcStkPoisonPrescriptionDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcStkPoisonPrescription) Is Nothing) Then
+                Me.tableAcStkPoisonPrescription.InitVars
+            End If
+        End If
+        Me.tableAcCat = CType(MyBase.Tables("AcCat"),AcCatDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcCat) Is Nothing) Then
+                Me.tableAcCat.InitVars
+            End If
+        End If
+        Me.tableAcStockBatchBalanceLocation = CType(MyBase.Tables("AcStockBatchBalanceLocation"),AcStockBatchBalanceLocationDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcStockBatchBalanceLocation) Is Nothing) Then
+                Me.tableAcStockBatchBalanceLocation.InitVars
+            End If
+        End If
+        Me.tableAcStockPoisonPrescriptionFrequency = CType(MyBase.Tables("AcStockPoisonPrescriptionFrequency"),AcStockPoisonPrescriptionFrequencyDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcStockPoisonPrescriptionFrequency) Is Nothing) Then
+                Me.tableAcStockPoisonPrescriptionFrequency.InitVars
+            End If
+        End If
+        Me.tableAcStockPoisonPrescriptionIndication = CType(MyBase.Tables("AcStockPoisonPrescriptionIndication"),AcStockPoisonPrescriptionIndicationDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcStockPoisonPrescriptionIndication) Is Nothing) Then
+                Me.tableAcStockPoisonPrescriptionIndication.InitVars
+            End If
+        End If
+        Me.tableAcBrand = CType(MyBase.Tables("AcBrand"),AcBrandDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcBrand) Is Nothing) Then
+                Me.tableAcBrand.InitVars
+            End If
+        End If
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -393,6 +459,28 @@ Partial Public Class LookUpDataSet
         MyBase.Tables.Add(Me.tableStampRedeemList)
         Me.tableIncardVoucherList = New IncardVoucherListDataTable()
         MyBase.Tables.Add(Me.tableIncardVoucherList)
+        Me.tableAcGroup = New AcGroupDataTable()
+        MyBase.Tables.Add(Me.tableAcGroup)
+        Me.tableAcINCardVoucherPlanM = New AcINCardVoucherPlanMDataTable()
+        MyBase.Tables.Add(Me.tableAcINCardVoucherPlanM)
+        Me.tableAcINCardVoucherPlanRedeemExcludeStockAs = New AcINCardVoucherPlanRedeemExcludeStockAsDataTable()
+        MyBase.Tables.Add(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs)
+        Me.tableAcINCardVoucherPlanRedeemStockAs = New AcINCardVoucherPlanRedeemStockAsDataTable()
+        MyBase.Tables.Add(Me.tableAcINCardVoucherPlanRedeemStockAs)
+        Me.tableAcMIFAREStockAs = New AcMIFAREStockAsDataTable()
+        MyBase.Tables.Add(Me.tableAcMIFAREStockAs)
+        Me.tableAcStkPoisonPrescription = New AcStkPoisonPrescriptionDataTable()
+        MyBase.Tables.Add(Me.tableAcStkPoisonPrescription)
+        Me.tableAcCat = New AcCatDataTable()
+        MyBase.Tables.Add(Me.tableAcCat)
+        Me.tableAcStockBatchBalanceLocation = New AcStockBatchBalanceLocationDataTable()
+        MyBase.Tables.Add(Me.tableAcStockBatchBalanceLocation)
+        Me.tableAcStockPoisonPrescriptionFrequency = New AcStockPoisonPrescriptionFrequencyDataTable()
+        MyBase.Tables.Add(Me.tableAcStockPoisonPrescriptionFrequency)
+        Me.tableAcStockPoisonPrescriptionIndication = New AcStockPoisonPrescriptionIndicationDataTable()
+        MyBase.Tables.Add(Me.tableAcStockPoisonPrescriptionIndication)
+        Me.tableAcBrand = New AcBrandDataTable()
+        MyBase.Tables.Add(Me.tableAcBrand)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

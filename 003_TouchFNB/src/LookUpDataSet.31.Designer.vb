@@ -103,7 +103,7 @@ Partial Public Class LookUpDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class InCardCreditRedeemPendingDataTable
+    Partial Public Class InCardCreditRedeemPendingDataTable
         Inherits Global.System.Data.TypedTableBase(Of InCardCreditRedeemPendingRow)
         
         Private columnDocumentno As Global.System.Data.DataColumn

@@ -6,7 +6,7 @@ Partial Public Class LookUpDataSet
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class ResubmitEISDataTable
+    Partial Public Class ResubmitEISDataTable
         Inherits Global.System.Data.TypedTableBase(Of ResubmitEISRow)
         
         Private columnDocumentNo As Global.System.Data.DataColumn

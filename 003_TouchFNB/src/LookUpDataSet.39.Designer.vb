@@ -121,7 +121,7 @@ Partial Public Class LookUpDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class AcFAQIMGDataTable
+    Partial Public Class AcFAQIMGDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcFAQIMGRow)
         
         Private columnDocumentNo As Global.System.Data.DataColumn

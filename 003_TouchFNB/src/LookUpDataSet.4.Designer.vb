@@ -65,7 +65,7 @@ Partial Public Class LookUpDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class SupervisorDataTable
+    Partial Public Class SupervisorDataTable
         Inherits Global.System.Data.TypedTableBase(Of SupervisorRow)
         
         Private columnCode As Global.System.Data.DataColumn

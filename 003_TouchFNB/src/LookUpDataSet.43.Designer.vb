@@ -120,7 +120,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class SupervisorRow
+    Partial Public Class SupervisorRow
         Inherits Global.System.Data.DataRow
         
         Private tableSupervisor As SupervisorDataTable
@@ -158,7 +158,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class CashierRow
+    Partial Public Class CashierRow
         Inherits Global.System.Data.DataRow
         
         Private tableCashier As CashierDataTable
@@ -250,7 +250,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class AcStkAllRow
+    Partial Public Class AcStkAllRow
         Inherits Global.System.Data.DataRow
         
         Private tableAcStkAll As AcStkAllDataTable

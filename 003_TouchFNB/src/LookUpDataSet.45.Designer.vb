@@ -344,7 +344,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class AcPersonalRow
+    Partial Public Class AcPersonalRow
         Inherits Global.System.Data.DataRow
         
         Private tableAcPersonal As AcPersonalDataTable

@@ -53,7 +53,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class vwSearchWaitListRow
+    Partial Public Class vwSearchWaitListRow
         Inherits Global.System.Data.DataRow
         
         Private tablevwSearchWaitList As vwSearchWaitListDataTable

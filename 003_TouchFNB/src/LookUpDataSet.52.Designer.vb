@@ -432,7 +432,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class AcTimeAttendListRow
+    Partial Public Class AcTimeAttendListRow
         Inherits Global.System.Data.DataRow
         
         Private tableAcTimeAttendList As AcTimeAttendListDataTable

@@ -159,7 +159,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class AcINCardStampRow
+    Partial Public Class AcINCardStampRow
         Inherits Global.System.Data.DataRow
         
         Private tableAcINCardStamp As AcINCardStampDataTable
@@ -359,7 +359,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class InCardCreditRedeemPendingRow
+    Partial Public Class InCardCreditRedeemPendingRow
         Inherits Global.System.Data.DataRow
         
         Private tableInCardCreditRedeemPending As InCardCreditRedeemPendingDataTable

@@ -134,7 +134,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class LookupStockRow
+    Partial Public Class LookupStockRow
         Inherits Global.System.Data.DataRow
         
         Private tableLookupStock As LookupStockDataTable

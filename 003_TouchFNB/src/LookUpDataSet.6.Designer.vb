@@ -76,7 +76,7 @@ Partial Public Class LookUpDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class AcStkAllDataTable
+    Partial Public Class AcStkAllDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcStkAllRow)
         
         Private columnCode As Global.System.Data.DataColumn

@@ -83,7 +83,7 @@ Partial Public Class LookUpDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public Class AcPersonalDataTable
+    Partial Public Class AcPersonalDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPersonalRow)
         
         Private columnCode As Global.System.Data.DataColumn

@@ -229,7 +229,7 @@ Partial Public Class LookUpDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Public Class AcDiscountReasonRow
+    Partial Public Class AcDiscountReasonRow
         Inherits Global.System.Data.DataRow
         
         Private tableAcDiscountReason As AcDiscountReasonDataTable

@@ -12,7 +12,7 @@ Namespace LookUpDataSetTableAdapters
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>
-    Public Class AcINCardVoucherPlanRedeemExcludeStockAsTableAdapter
+    Partial Public Class AcINCardVoucherPlanRedeemExcludeStockAsTableAdapter
         Inherits Global.System.ComponentModel.Component
 
         ''' <summary>
