@@ -55,6 +55,7 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Public Property CanReorderTabs As Boolean
+        Public ReadOnly Property ColorScheme As New TabColorScheme
         Public Property SelectedTabFont As Font
         Public Property Style As eTabStripStyle
 
@@ -111,6 +112,16 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            For i As Integer = 0 To TabPages.Count - 1
+                If GetTabRect(i).Contains(e.Location) Then
+                    Dim panel = TryCast(TabPages(i), TabControlPanel)
+                    If panel IsNot Nothing AndAlso panel.TabItem IsNot Nothing Then panel.TabItem.PerformClick()
+                End If
+            Next
+        End Sub
+
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
             Dim newTab = SelectedTab
@@ -159,8 +170,21 @@ Namespace DevComponents.DotNetBar
         Private mText As String = ""
         Private mVisible As Boolean = True
 
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
         Public Property Name As String
         Public Property Parent As TabControl
+
+        Public Event Click As EventHandler
+
+        Friend Sub PerformClick()
+            RaiseEvent Click(Me, EventArgs.Empty)
+        End Sub
 
         Public Property AttachedControl As Control
             Get
@@ -207,7 +231,21 @@ Namespace DevComponents.DotNetBar
         Inherits TabPage
 
         Public Property TabItem As TabItem
+        Public Property CanvasColor As Color
+        Public Property UseCustomStyle As Boolean
         Public ReadOnly Property Style As New ElementStyle
+        Public ReadOnly Property StyleMouseOver As New ElementStyle
+        Public ReadOnly Property StyleMouseDown As New ElementStyle
+    End Class
+
+    Public Class TabColorScheme
+        Public Property TabBackground As Color
+        Public Property TabItemHotBackground As Color
+        Public Property TabItemHotBackground2 As Color
+        Public Property TabItemSelectedBackground As Color
+        Public Property TabItemSelectedBackground2 As Color
+        Public Property TabPanelBackground As Color
+        Public Property TabPanelBackground2 As Color
     End Class
 
     Public Class ElementStyle
@@ -217,6 +255,8 @@ Namespace DevComponents.DotNetBar
         Public Property Border As eBorderType
         Public Property BorderSide As eBorderSide
         Public Property GradientAngle As Integer
+        Public Property BorderWidth As Integer
+        Public Property Alignment As StringAlignment
     End Class
 
     Public Class ColorEx
