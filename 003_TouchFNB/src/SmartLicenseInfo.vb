@@ -6,7 +6,7 @@ Imports System
 Public Class SmartLicenseInfo
     Private Shared FInstance As SmartLicenseInfo
     Private FLicenseRockeyNumber As Integer
-    Private FSLRLicenseReader As SmartLicenseReader
+    Private FSLRLicenseReader As SLR.SmartLicenseReader
 
     Public Property LicenseRockeyNumber As Integer
         Get
@@ -89,7 +89,7 @@ Public Class SmartLicenseInfo
     End Function
 
     Public Sub InitLicenseInfo()
-        FSLRLicenseReader = New SmartLicenseReader()
+        FSLRLicenseReader = New SLR.SmartLicenseReader()
         '-- TouchPOS as default
         FSLRLicenseReader.FindLicenseByName("TouchPOS", GetCompanyRemark())
         If FSLRLicenseReader.ProductIsActivate Then
@@ -109,7 +109,7 @@ Public Class SmartLicenseInfo
 
     ' Use for license 'skip' expiry date
     Public Sub DownloadLicenseFile()
-        FSLRLicenseReader = New SmartLicenseReader()
+        FSLRLicenseReader = New SLR.SmartLicenseReader()
         FSLRLicenseReader.FindLicenseByNameSkipDate("TouchPOS", GetCompanyRemark())
         If FSLRLicenseReader.ProductIsActivate Then
             LicenseRockeyNumber = 3
@@ -127,7 +127,7 @@ Public Class SmartLicenseInfo
     End Sub
 
     Public Sub TryInit_TouchPOS_License()
-        FSLRLicenseReader = New SmartLicenseReader()
+        FSLRLicenseReader = New SLR.SmartLicenseReader()
         FSLRLicenseReader.FindLicenseByName("TouchPOS", GetCompanyRemark())
         If FSLRLicenseReader.ProductIsActivate Then
             LicenseRockeyNumber = 3
@@ -138,7 +138,7 @@ Public Class SmartLicenseInfo
     End Sub
 
     Public Sub TryInit_iKiosk_License()
-        FSLRLicenseReader = New SmartLicenseReader()
+        FSLRLicenseReader = New SLR.SmartLicenseReader()
         FSLRLicenseReader.FindLicenseByName("i-Kiosk", GetCompanyRemark())
         If FSLRLicenseReader.ProductIsActivate Then
             LicenseRockeyNumber = 2
