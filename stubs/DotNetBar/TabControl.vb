@@ -179,6 +179,7 @@ Namespace DevComponents.DotNetBar
 
         Public Property Name As String
         Public Property Parent As TabControl
+        Public Property BackColor As Color
 
         Public Event Click As EventHandler
 
