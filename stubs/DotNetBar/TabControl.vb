@@ -132,18 +132,19 @@ Namespace DevComponents.DotNetBar
         ''' <summary>Shows or hides the page of a tab, keeping the pages in the order of Tabs.</summary>
         Friend Sub SyncPage(item As TabItem)
             Dim page = TryCast(item.AttachedControl, TabPage)
-            If page Is Nothing OrElse Not mTabs.Contains(item) Then Return
+            If page Is Nothing OrElse Not mTabs.Contains(item) OrElse TabPages.Contains(page) = item.Visible Then Return
+            Dim selected = MyBase.SelectedTab
             If Not item.Visible Then
-                If TabPages.Contains(page) Then TabPages.Remove(page)
-                Return
+                TabPages.Remove(page)
+            Else
+                Dim at As Integer = 0
+                For Each other As TabItem In mTabs
+                    If other Is item Then Exit For
+                    If other.AttachedControl IsNot Nothing AndAlso TabPages.Contains(TryCast(other.AttachedControl, TabPage)) Then at += 1
+                Next
+                TabPages.Insert(at, page)
             End If
-            If TabPages.Contains(page) Then Return
-            Dim at As Integer = 0
-            For Each other As TabItem In mTabs
-                If other Is item Then Exit For
-                If other.AttachedControl IsNot Nothing AndAlso TabPages.Contains(TryCast(other.AttachedControl, TabPage)) Then at += 1
-            Next
-            TabPages.Insert(at, page)
+            If selected IsNot Nothing AndAlso TabPages.Contains(selected) Then MyBase.SelectedTab = selected
         End Sub
     End Class
 
