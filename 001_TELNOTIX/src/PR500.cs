@@ -78,6 +78,9 @@ namespace TELNOTIX
             }
         }
 
+        // The form TouchFNB calls: the card number and site are read off the card itself.
+        public string WriteCardDetails(string amount, string cardNo, string site) { return WriteCardDetails(amount); }
+
         public string WriteCardDetails(string amount)
         {
             string IDNo = "";

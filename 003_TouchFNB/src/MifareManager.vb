@@ -28,7 +28,7 @@ Public Class MifareManager
         Else
             iCom = 1
         End If
-        MifarePr500 = New TELNOTIX.PR500
+        MifarePr500 = New TELNOTIX.PR500(iCom)
     End Sub
     ''' <summary>
     ''' Returns True only for a readable, unblocked card. Every failure path clears the card fields
