@@ -204,6 +204,69 @@ Public Class SmartConnectionLib
         Return dataSet
     End Function
 #End Region
+#Region "EInvoice Method"
+    ' The e-invoice record of a document is the AcEInvoiceTransactionM row of its type and number.
+    Private Const EInvoiceWhere As String = " Where DocumentType=@DocumentType#s And DocumentNumber=@DocumentNumber#s"
+
+    Private Function EInvoiceCommand(sSQL As String, paramDocumentType As String, paramDocumentNo As String) As SmartCommand
+        Dim cmd As New SmartCommand(sSQL & EInvoiceWhere)
+        cmd.SetParameter("DocumentType", paramDocumentType)
+        cmd.SetParameter("DocumentNumber", paramDocumentNo)
+        Return cmd
+    End Function
+
+    Public Function DoEInvoiceGetEInvoiceReportData(paramDocumentType As String, paramDocumentNo As String, ByRef eRsc As SmartAccErrMsgList) As DataSet
+        Dim cmd = EInvoiceCommand("Select * From AcEInvoiceTransactionM", paramDocumentType, paramDocumentNo)
+        Return DBGetDatasetFromSQL("EInvoiceReportData", cmd.GenerateScript(cmd.SQL), eRsc)
+    End Function
+
+    Public Function DoEInvoiceUpdateBuyerInfo(paramDocumentType As String, paramDocumentNo As String, paramRegName As String, paramRegTIN As String, paramRegNumber As String, _
+                                              paramIsMalaysian As String, paramRegType As String, paramRegNumberNRIC As String, paramRegNumberPassport As String, _
+                                              paramRegNumberBRN As String, paramRegNumberArmy As String, paramRegSSTNumber As String, paramRegEmail As String, _
+                                              paramRegContactNumber As String, paramAddressLine0 As String, paramAddressLine1 As String, paramAddressLine2 As String, _
+                                              paramAddressPostalZone As String, paramAddressCityName As String, paramAddressStateID As String, paramAddressCountryID As String, _
+                                              ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim cmd = EInvoiceCommand("Update AcEInvoiceTransactionM Set EInvoiceRegName_Buyer=@RegName#s, EInvoiceRegTIN_Buyer=@RegTIN#s, EInvoiceRegNumber_Buyer=@RegNumber#s, " &
+            "EInvoiceBuyerIsMalaysian=@IsMalaysian#s, EInvoiceBuyerRegType=@RegType#s, EInvoiceBuyerRegNumber_NRIC=@NRIC#s, EInvoiceBuyerRegNumber_PASSPORT=@Passport#s, " &
+            "EInvoiceBuyerRegNumber_BRN=@BRN#s, EInvoiceBuyerRegNumber_ARMY=@Army#s, EInvoiceRegSSTNumber_Buyer=@SST#s, EInvoiceRegEmail_Buyer=@Email#s, " &
+            "EInvoiceRegContactNumber_Buyer=@Contact#s, EInvoiceAddressLine0_Buyer=@Line0#s, EInvoiceAddressLine1_Buyer=@Line1#s, EInvoiceAddressLine2_Buyer=@Line2#s, " &
+            "EInvoiceAddressPostalZone_Buyer=@Postal#s, EInvoiceAddressCityName_Buyer=@City#s, AcEInvoiceAddressStateID_Buyer=@State#s, AcEInvoiceAddressCountryID_Buyer=@Country#s",
+            paramDocumentType, paramDocumentNo)
+        Dim values = New String() {paramRegName, paramRegTIN, paramRegNumber, paramIsMalaysian, paramRegType, paramRegNumberNRIC, paramRegNumberPassport, paramRegNumberBRN,
+            paramRegNumberArmy, paramRegSSTNumber, paramRegEmail, paramRegContactNumber, paramAddressLine0, paramAddressLine1, paramAddressLine2, paramAddressPostalZone,
+            paramAddressCityName, paramAddressStateID, paramAddressCountryID}
+        Dim names = New String() {"RegName", "RegTIN", "RegNumber", "IsMalaysian", "RegType", "NRIC", "Passport", "BRN", "Army", "SST", "Email", "Contact",
+            "Line0", "Line1", "Line2", "Postal", "City", "State", "Country"}
+        For i As Integer = 0 To names.Length - 1
+            cmd.SetParameter(names(i), values(i))
+        Next
+        Return cmd.ExecuteNonQueryCommand(eRsc) > 0
+    End Function
+
+    Public Function DoEInvoiceTestSetDocumentFlow(paramDocumentType As String, paramDocumentNo As String, paramDocumentFlow As String, ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim cmd = EInvoiceCommand("Update AcEInvoiceTransactionM Set AcEInvoiceDocumentFlowID=@DocumentFlow#s", paramDocumentType, paramDocumentNo)
+        cmd.SetParameter("DocumentFlow", paramDocumentFlow)
+        Return cmd.ExecuteNonQueryCommand(eRsc) > 0
+    End Function
+
+    Public Function DoEInvoiceGetDocumentStatus(paramDocumentType As String, paramDocumentNo As String, ByRef paramDocumentFlow As String, ByRef paramDocumentStatus As String, _
+                                                ByRef paramDocumentOverallStatus As String, ByRef paramDocumentLink As String, ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim cmd = EInvoiceCommand("Select AcEInvoiceDocumentFlowID, AcEInvoiceDocumentStatusID, AcEInvoiceDocumentOverallStatusID, EInvoiceValidationLink From AcEInvoiceTransactionM",
+                                  paramDocumentType, paramDocumentNo)
+        Dim dataTable = cmd.ExecuteDataTable(eRsc)
+        If dataTable.Rows.Count = 0 Then
+            eRsc.Add(String.Format("No e-invoice record of {0} {1}", paramDocumentType, paramDocumentNo))
+            Return False
+        End If
+        With dataTable.Rows(0)
+            paramDocumentFlow = .Item("AcEInvoiceDocumentFlowID").ToString
+            paramDocumentStatus = .Item("AcEInvoiceDocumentStatusID").ToString
+            paramDocumentOverallStatus = .Item("AcEInvoiceDocumentOverallStatusID").ToString
+            paramDocumentLink = .Item("EInvoiceValidationLink").ToString
+        End With
+        Return True
+    End Function
+#End Region
     Protected Sub New()
         '********** Procedure: Start ********** 
         'Customizing Procedure Start Here

@@ -1,7 +1,7 @@
 Imports RemObjects.SDK
  
 Namespace SmartIMSLibrary
-  Public Interface ISmartIMSService 
+  Partial Public Interface ISmartIMSService 
 
     End Interface
   
