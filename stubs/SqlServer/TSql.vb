@@ -267,6 +267,7 @@ Public Module TSql
                         Case "@@ERROR", "@@TRANCOUNT" : o.Add("0")
                         Case "@@VERSION" : o.Add("'SQL Server stand-in on SQLite'")
                         Case "@@SERVERNAME" : o.Add("'127.0.0.1'")
+                        Case "@@SERVICENAME" : o.Add("'MSSQLSERVER'")
                         Case Else : o.Add(k.Text.ToLowerInvariant())
                     End Select
                 Case "P"c

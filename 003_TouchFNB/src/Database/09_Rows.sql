@@ -1,0 +1,11 @@
+-- The rows that the program's first start needs: a company, the system settings row, a terminal
+-- and a user to log in with (password 1234).
+INSERT INTO SysCompanyProfile (CompanyID, CompanyName) VALUES (N'01', N'My Company')
+GO
+INSERT INTO SysSetting (LoginBackgroundPicPath) VALUES (NULL)
+GO
+INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus) VALUES (N'T01', N'1', N'N', N'O')
+GO
+INSERT INTO AcPersonal (Code, Name, FNBPassword, Active, IsSystemUser, isSupervisor, MaxDiscPercD, CreateBy, CreateDate)
+VALUES (N'ADMIN', N'Administrator', dbo.Fn_Encriptar(N'1234'), N'Y', N'Y', N'Y', 100, N'ADMIN', GETDATE())
+GO
