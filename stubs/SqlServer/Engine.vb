@@ -113,14 +113,19 @@ Public Class Engine
                 s.Execute("INSERT INTO databases VALUES ('master', 1)", Nothing)
                 s.Execute("INSERT INTO databases VALUES ('TouchPOS', 5)", Nothing)
                 s.Execute("CREATE VIEW sysdatabases AS SELECT name, database_id AS dbid FROM databases", Nothing)
+                ' sys.objects, sys.procedures, sys.tables and sysobjects over SQLite's catalogue and the routines.
+                s.Execute("CREATE TABLE __routines (name nvarchar(128) PRIMARY KEY, body ntext)", Nothing)
+                s.Execute("CREATE VIEW objects AS SELECT name, tsql('objid', name) AS object_id, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS type FROM sqlite_master WHERE type IN ('table', 'view') UNION ALL SELECT name, tsql('objid', name), 'P' FROM __routines", Nothing)
+                s.Execute("CREATE VIEW procedures AS SELECT name, object_id FROM objects WHERE type = 'P'", Nothing)
+                s.Execute("CREATE VIEW tables AS SELECT name, object_id FROM objects WHERE type = 'U'", Nothing)
+                s.Execute("CREATE VIEW sysobjects AS SELECT name, object_id AS id, type AS xtype, type FROM objects", Nothing)
             End If
             If exists Then
                 For Each r In s.Execute("SELECT body FROM __routines", Nothing)(0).Rows
                     s.Define(CStr(r(0)), False)
                 Next
-            ElseIf Not isMaster Then
-                s.Execute("CREATE TABLE __routines (name nvarchar(128) PRIMARY KEY, body ntext)", Nothing)
-                If isMain Then RunScripts(s)
+            ElseIf isMain Then
+                RunScripts(s)
             End If
             Return db
         End SyncLock

@@ -127,7 +127,7 @@ Public Module TSql
     Private ReadOnly TextTypes As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "char", "varchar", "nchar", "nvarchar", "text", "ntext", "sysname"}
     Private ReadOnly NoArgFunctions As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-        {"GETDATE", "getdate"}, {"GETUTCDATE", "getutcdate"}, {"SYSDATETIME", "getdate"}, {"NEWID", "newid"}}
+        {"GETDATE", "getdate"}, {"GETUTCDATE", "getutcdate"}, {"SYSDATETIME", "getdate"}, {"NEWID", "newid"}, {"HOST_NAME", "host_name"}}
     Private ReadOnly Renamed As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
         {"ISNULL", "IFNULL"}, {"SUBSTRING", "substr"}}
     Private ReadOnly Dispatched As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
@@ -182,7 +182,8 @@ Public Module TSql
                         Exit While
                     End If
                 End While
-                If parts.Count >= 3 OrElse (parts.Count = 2 AndAlso (parts(0).IsWord("dbo") OrElse parts(0).IsWord("sys"))) Then
+                Dim schema = parts(0).Text.ToLowerInvariant()
+                If parts.Count >= 3 OrElse (parts.Count = 2 AndAlso (schema = "dbo" OrElse schema = "sys")) Then
                     o.Add(parts(parts.Count - 1))
                 Else
                     o.AddRange(t.GetRange(i, j - i))
@@ -263,6 +264,7 @@ Public Module TSql
                 Case "V"c
                     Select Case k.Text.ToUpperInvariant()
                         Case "@@IDENTITY" : o.Add("last_insert_rowid()")
+                        Case "@@SPID" : o.Add("1")
                         Case "@@ROWCOUNT" : o.Add("changes()")
                         Case "@@ERROR", "@@TRANCOUNT" : o.Add("0")
                         Case "@@VERSION" : o.Add("'SQL Server stand-in on SQLite'")
@@ -286,6 +288,9 @@ Public Module TSql
                         o.Add(k.Text)
                     End If
                 Case "W"c, "Q"c
+                    If k.Kind = "Q"c AndAlso createTable AndAlso depth = 1 AndAlso i > 0 AndAlso (t(i - 1).Kind = "W"c OrElse t(i - 1).Kind = "Q"c) Then
+                        k = New Tok("W"c, k.Text) : t(i) = k
+                    End If
                     If k.Kind = "Q"c Then o.Add(Name(k)) : i += 1 : Continue While
                     Dim w = k.Text.ToUpperInvariant()
                     If nx.IsP("(") AndAlso funcs.ContainsKey(k.Text) Then
@@ -303,6 +308,19 @@ Public Module TSql
                             End If
                         Next
                         o.Add("(" & Translate(body, funcs, vars) & ")")
+                        i = close + 1 : Continue While
+                    End If
+                    If nx.IsP("(") AndAlso (w = "OBJECT_ID" OrElse w = "OBJECTPROPERTY" OrElse w = "SCOPE_IDENTITY") Then
+                        ' Objects are looked up in the view "objects" (tables, views and routines).
+                        Dim close = CloseOf(t, i + 1)
+                        Dim args = SplitCommas(t.GetRange(i + 2, close - i - 2)).Select(Function(a) Translate(a, funcs, vars)).ToList()
+                        If w = "SCOPE_IDENTITY" Then
+                            o.Add("last_insert_rowid()")
+                        ElseIf w = "OBJECT_ID" Then
+                            o.Add("(SELECT object_id FROM objects WHERE name = tsql('basename', " & args(0) & "))")
+                        Else
+                            o.Add("(SELECT CASE lower(" & args(1) & ") WHEN 'isusertable' THEN type = 'U' WHEN 'isprocedure' THEN type = 'P' WHEN 'isview' THEN type = 'V' END FROM objects WHERE object_id = " & args(0) & ")")
+                        End If
                         i = close + 1 : Continue While
                     End If
                     If nx.IsP("(") AndAlso NoArgFunctions.ContainsKey(w) Then
@@ -391,9 +409,12 @@ Public Class TsqlFunction
             Case "getutcdate" : Return Values.Canon(DateTime.UtcNow)
             Case "newid" : Return Guid.NewGuid().ToString().ToUpperInvariant()
             Case "db_name" : Return CurrentDatabase
+            Case "host_name" : Return Environment.MachineName
         End Select
         If isNull(0) Then Return DBNull.Value
         Select Case CStr(args(0))
+            Case "basename" : Return CStr(a(0)).Split("."c).Last().Trim("["c, "]"c)
+            Case "objid" : Return CLng(CStr(a(0)).ToLowerInvariant().Aggregate(17L, Function(h, ch) (h * 31 + AscW(ch)) Mod 1000000007L))
             Case "len" : Return CStr(a(0)).TrimEnd(" "c).Length
             Case "datalength" : Return If(TypeOf a(0) Is Byte(), DirectCast(a(0), Byte()).Length, CStr(a(0)).Length * 2)
             Case "charindex"

@@ -24,15 +24,22 @@ Public Class TdsSession
             Dim payload = ReadMessage(type, status)
             If payload Is Nothing Then Exit Do
             If (status And &H8) <> 0 AndAlso _session IsNot Nothing Then _session.Reset()
-            Select Case type
-                Case &H12 : PreLogin()
-                Case &H10 : Login(payload)
-                Case &H1 : Batch(payload)
-                Case &H3 : Rpc(payload)
-                Case &H6 : WriteDone(&HFD, &H20, 0, 0) : Flush()
-                Case &HE : WriteDone(&HFD, 0, 0, 0) : Flush()
-                Case Else : Exit Do
-            End Select
+            Try
+                Select Case type
+                    Case &H12 : PreLogin()
+                    Case &H10 : Login(payload)
+                    Case &H1 : Batch(payload)
+                    Case &H3 : Rpc(payload)
+                    Case &H6 : WriteDone(&HFD, &H20, 0, 0) : Flush()
+                    Case &HE : WriteDone(&HFD, 0, 0, 0) : Flush()
+                    Case Else : Exit Do
+                End Select
+            Catch ex As Exception When type = &H1 OrElse type = &H3
+                _out = New MemoryStream
+                WriteError(50000, ex.Message, 16)
+                WriteDone(&HFD, 2, 0, 0)
+                Flush()
+            End Try
         Loop
     End Sub
 
@@ -298,43 +305,50 @@ Public Class TdsSession
         Dim isNull = v Is Nothing OrElse TypeOf v Is DBNull
         Select Case col.Type
             Case ColType.NVarChar, ColType.VarBinary
-                Dim data = RawBytes(col.Type, v)
+                Dim raw = RawBytes(col.Type, v)
                 If big Then
-                    If data Is Nothing Then I64(-1) : Return
-                    I64(data.Length)
-                    If data.Length > 0 Then I32(data.Length) : Bytes(data)
+                    If raw Is Nothing Then I64(-1) : Return
+                    I64(raw.Length)
+                    If raw.Length > 0 Then I32(raw.Length) : Bytes(raw)
                     I32(0)
-                ElseIf data Is Nothing Then
+                ElseIf raw Is Nothing Then
                     U16(&HFFFF)
                 Else
-                    U16(data.Length) : Bytes(data)
+                    U16(raw.Length) : Bytes(raw)
                 End If
                 Return
         End Select
         If isNull Then B(0) : Return
+        Dim data As Byte()
         Try
-            Select Case col.Type
-                Case ColType.Int : B(4) : I32(CInt(Convert.ToInt64(v)))
-                Case ColType.BigInt : B(8) : I64(Convert.ToInt64(v))
-                Case ColType.Bit : B(1) : B(If(Values.ToBool(v), CByte(1), CByte(0)))
-                Case ColType.Float : B(8) : Bytes(BitConverter.GetBytes(Convert.ToDouble(v, Globalization.CultureInfo.InvariantCulture)))
-                Case ColType.Guid : B(16) : Bytes(Values.ToGuid(v).ToByteArray())
-                Case ColType.DateTime
-                    Dim d = Values.ToDate(v)
-                    Dim days = CInt((d.Date - New DateTime(1900, 1, 1)).TotalDays)
-                    Dim ticks = CLng(Math.Round(d.TimeOfDay.TotalMilliseconds * 0.3))
-                    B(8) : I32(days) : I32(CInt(ticks))
-                Case ColType.Decimal
-                    Dim d = Math.Round(Convert.ToDecimal(v, Globalization.CultureInfo.InvariantCulture), col.Scale, MidpointRounding.AwayFromZero)
-                    Dim scaled = Decimal.Truncate(Math.Abs(d) * CDec(Math.Pow(10, col.Scale)))
-                    Dim bits = Decimal.GetBits(scaled)
-                    B(17) : B(If(d < 0, CByte(0), CByte(1))) : I32(bits(0)) : I32(bits(1)) : I32(bits(2)) : I32(0)
-            End Select
+            data = FixedBytes(col, v)
         Catch ex As Exception
             ' A value that does not fit the column's type (such as text in a datetime column) reads as NULL.
-            B(0)
+            data = New Byte() {}
         End Try
+        B(CByte(data.Length)) : Bytes(data)
     End Sub
+
+    Private Shared Function FixedBytes(col As Column, v As Object) As Byte()
+        Select Case col.Type
+            Case ColType.Int : Return BitConverter.GetBytes(CInt(Convert.ToInt64(v)))
+            Case ColType.BigInt : Return BitConverter.GetBytes(Convert.ToInt64(v))
+            Case ColType.Bit : Return {If(Values.ToBool(v), CByte(1), CByte(0))}
+            Case ColType.Float : Return BitConverter.GetBytes(Convert.ToDouble(v, Globalization.CultureInfo.InvariantCulture))
+            Case ColType.Guid : Return Values.ToGuid(v).ToByteArray()
+            Case ColType.DateTime
+                Dim d = Values.ToDate(v)
+                Dim days = CInt((d.Date - New DateTime(1900, 1, 1)).TotalDays)
+                Dim ticks = CInt(Math.Round(d.TimeOfDay.TotalMilliseconds * 0.3))
+                Return BitConverter.GetBytes(days).Concat(BitConverter.GetBytes(ticks)).ToArray()
+        End Select
+        Dim m = Math.Round(Convert.ToDecimal(v, Globalization.CultureInfo.InvariantCulture), col.Scale, MidpointRounding.AwayFromZero)
+        Dim bits = Decimal.GetBits(Decimal.Truncate(Math.Abs(m) * CDec(Math.Pow(10, col.Scale))))
+        Dim r As New List(Of Byte) From {If(m < 0, CByte(0), CByte(1))}
+        For k = 0 To 2 : r.AddRange(BitConverter.GetBytes(bits(k))) : Next
+        r.AddRange(BitConverter.GetBytes(0))
+        Return r.ToArray()
+    End Function
 End Class
 
 ''' <summary>Reads the parts of a request payload: lengths, names and typed RPC parameter values.</summary>

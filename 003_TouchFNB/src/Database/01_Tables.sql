@@ -2851,19 +2851,6 @@ CREATE TABLE AcSm (
     SMName nvarchar(100) NULL
 )
 GO
-CREATE TABLE AcSmartUpdater (
-    ProductName nvarchar(255) NULL,
-    IsScriptRun nvarchar(255) NULL,
-    IsScriptRunHasError nvarchar(255) NULL,
-    ProductVersion nvarchar(255) NULL,
-    ProductBuild nvarchar(255) NULL,
-    ScriptSeq int NULL,
-    ScriptFileName nvarchar(255) NULL,
-    ScriptRunCount int NULL,
-    ScriptRunDate datetime NULL,
-    ErrorLog nvarchar(255) NULL
-)
-GO
 CREATE TABLE AcSolvaDexOnlineOrder (
     PaymentMethod nvarchar(255) NULL,
     DeliveryType nvarchar(255) NULL,
@@ -3651,8 +3638,8 @@ GO
 CREATE TABLE SysLogUserLogin (
     UserCode nvarchar(255) NULL,
     Location nvarchar(255) NULL,
-    DTLogin nvarchar(255) NULL,
-    DTLog nvarchar(255) NULL
+    DTLogin datetime NULL,
+    DTLog datetime NULL
 )
 GO
 CREATE TABLE SysModule (
