@@ -176,7 +176,6 @@ GO
 CREATE TABLE AcCarPromoHeader (
     BonusBuyNumber nvarchar(255) NULL,
     BonusBuyDescription nvarchar(255) NULL,
-    BonusBuy nvarchar(255) NULL,
     BonusBuyProfile nvarchar(255) NULL,
     IsStampPromotion nvarchar(255) NULL,
     AcINCardStampID nvarchar(255) NULL,
@@ -200,8 +199,7 @@ CREATE TABLE AcCat (
     Description nvarchar(max) NULL,
     y nvarchar(255) NULL,
     Printer1 nvarchar(255) NULL,
-    Category nvarchar(255) NULL,
-    iginal_ nvarchar(255) NULL
+    Category nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCID (
@@ -715,10 +713,6 @@ CREATE TABLE AcCSD (
     KitchenProgressTime datetime NULL,
     ItemUndoBy nvarchar(255) NULL,
     ItemUndoDate datetime NULL,
-    MinPriceLog nvarchar(255) NULL,
-    NegativeQtyLog nvarchar(255) NULL,
-    DiscountLog nvarchar(255) NULL,
-    IsTrade nvarchar(255) NULL,
     Qty decimal(18,4) NULL,
     StkPoint1 nvarchar(255) NULL,
     StkPoint2 nvarchar(255) NULL,
@@ -912,14 +906,7 @@ CREATE TABLE AcCSDStaffMeal (
     ItemDiscValue decimal(18,2) NULL,
     CardGroupDiscount decimal(18,2) NULL,
     FreeDiffItemQty decimal(18,4) NULL,
-    IsCookProgress nvarchar(255) NULL,
-    iginal_MinPriceLog nvarchar(255) NULL,
-    iginal_NegativeQtyLog nvarchar(255) NULL,
-    iginal_DiscountLog nvarchar(255) NULL,
-    derTerminal nvarchar(255) NULL,
-    MinPriceLog nvarchar(255) NULL,
-    NegativeQtyLog nvarchar(255) NULL,
-    DiscountLog nvarchar(255) NULL
+    IsCookProgress nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSDStockRemark (
@@ -1014,8 +1001,7 @@ CREATE TABLE AcCshCnt (
     PreviousDeposit decimal(18,2) NULL,
     TotalDeposit decimal(18,2) NULL,
     ShiftNo nvarchar(20) NULL,
-    Cash nvarchar(255) NULL,
-    iginal_Cash nvarchar(255) NULL
+    Cash nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCshCntD (
@@ -1025,8 +1011,7 @@ CREATE TABLE AcCshCntD (
     Description nvarchar(max) NULL,
     Value nvarchar(max) NULL,
     Qty decimal(18,4) NULL,
-    QtyValue decimal(18,4) NULL,
-    iginal_ nvarchar(255) NULL
+    QtyValue decimal(18,4) NULL
 )
 GO
 CREATE TABLE AcCshCntOpenCounterD (
@@ -1245,20 +1230,13 @@ CREATE TABLE AcCSM (
     AcEInvoiceDocumentStatusID nvarchar(255) NULL,
     AcEInvoiceDocumentOverallStatusID nvarchar(255) NULL,
     EInvoiceValidationLink nvarchar(255) NULL,
-    derStatus nvarchar(255) NULL,
     EInvoiceSubmissionUUID nvarchar(255) NULL,
     EInvoiceValidationUUID nvarchar(255) NULL,
     EInvoiceValidationDateTime datetime NULL,
     EInvoiceValidationDate datetime NULL,
     EinvoiceDate datetime NULL,
     EInvoiceDateTime datetime NULL,
-    SupervisorLog nvarchar(255) NULL,
-    DeleteLog nvarchar(255) NULL,
-    VoidLog nvarchar(255) NULL,
-    DiscountLog nvarchar(255) NULL,
-    StaffPurchaseLimitLog nvarchar(255) NULL,
     Log nvarchar(255) NULL,
-    Shoppe2GoOrderID nvarchar(255) NULL,
     RetrieveByTerminal nvarchar(255) NULL
 )
 GO
@@ -1512,8 +1490,7 @@ CREATE TABLE AcCSMPayment (
     PaymentInfoDesc nvarchar(max) NULL,
     Terminal nvarchar(max) NULL,
     CshInOut nvarchar(255) NULL,
-    AcPayment nvarchar(255) NULL,
-    PaymentInfo nvarchar(255) NULL
+    AcPayment nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMPaymentDeposit (
@@ -1542,8 +1519,7 @@ CREATE TABLE AcCSMPaymentLog (
     AcStockUOMIDVoucher nvarchar(255) NULL,
     PaymentInfoDesc nvarchar(255) NULL,
     Terminal nvarchar(255) NULL,
-    AcPayment nvarchar(255) NULL,
-    PaymentInfo nvarchar(255) NULL
+    AcPayment nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMPaymentSettle (
@@ -1591,9 +1567,7 @@ CREATE TABLE AcCSMPaymentVoucher (
     IsAutoAppliedtoPayment nvarchar(max) NULL,
     CreateDate datetime NULL,
     CreateBy nvarchar(max) NULL,
-    IsSync nvarchar(max) NULL,
-    iginal_BonusBuy nvarchar(255) NULL,
-    BonusBuy nvarchar(255) NULL
+    IsSync nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcCSMRazerDirectPaymentLink (
@@ -1646,10 +1620,7 @@ CREATE TABLE AcCSMRazerMerchantServices (
     IsPrinted nvarchar(1) NULL,
     TNGStartPurse decimal(18,2) NULL,
     TNGEndPurse decimal(18,2) NULL,
-    y nvarchar(255) NULL,
-    derID nvarchar(255) NULL,
-    iginal_ReloadEncryptedP nvarchar(255) NULL,
-    ReloadEncryptedP nvarchar(255) NULL
+    y nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMStaffMeal (
@@ -1742,17 +1713,6 @@ CREATE TABLE AcCSMStaffMeal (
     userId nvarchar(10) NULL,
     NetAmtWithCentBalance nvarchar(max) NULL,
     Login nvarchar(255) NULL,
-    iginal_SupervisorLog nvarchar(255) NULL,
-    iginal_DeleteLog nvarchar(255) NULL,
-    iginal_VoidLog nvarchar(255) NULL,
-    iginal_DiscountLog nvarchar(255) NULL,
-    iginal nvarchar(255) NULL,
-    derSeq int NULL,
-    tCSV nvarchar(255) NULL,
-    SupervisorLog nvarchar(255) NULL,
-    DeleteLog nvarchar(255) NULL,
-    VoidLog nvarchar(255) NULL,
-    DiscountLog nvarchar(255) NULL,
     Log nvarchar(255) NULL
 )
 GO
@@ -1833,8 +1793,7 @@ CREATE TABLE AcDeliveryOrderStatusHistory (
     EditBy nvarchar(max) NULL,
     CreateDate datetime NULL,
     CreateBy nvarchar(max) NULL,
-    AcDeliveryOrderStatusHistoryID uniqueidentifier NULL,
-    derStatusHistoryID nvarchar(255) NULL
+    AcDeliveryOrderStatusHistoryID uniqueidentifier NULL
 )
 GO
 CREATE TABLE AcDeposit (
@@ -1880,8 +1839,7 @@ CREATE TABLE AcDiscount (
     DisplayButtonText nvarchar(255) NULL,
     AcDiscount int NULL,
     DisplayType nvarchar(255) NULL,
-    DisplayButtonImage nvarchar(255) NULL,
-    iginal_AcDiscount int NULL
+    DisplayButtonImage nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcDiscountReason (
@@ -1939,8 +1897,7 @@ CREATE TABLE AcFirstPartyDeliveryOrderD (
     StopCountry nvarchar(max) NULL,
     DeliveryInfoToContactName nvarchar(max) NULL,
     DeliveryInfoToContactNumber nvarchar(max) NULL,
-    Remark nvarchar(max) NULL,
-    derGUID uniqueidentifier NULL
+    Remark nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcFirstPartyDeliveryOrderM (
@@ -1956,9 +1913,7 @@ CREATE TABLE AcFirstPartyDeliveryOrderM (
     CreateBy nvarchar(max) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(max) NULL,
-    EditDate datetime NULL,
-    derMID nvarchar(255) NULL,
-    derGUID uniqueidentifier NULL
+    EditDate datetime NULL
 )
 GO
 CREATE TABLE AcFirstPartyDriver (
@@ -1972,17 +1927,12 @@ CREATE TABLE AcFormSetting (
     AcObjectId nvarchar(255) NULL
 )
 GO
-CREATE TABLE AcGHLCardType (
-    GHLCardType nvarchar(255) NULL
-)
-GO
 CREATE TABLE AcGroup (
     Code nvarchar(max) NULL,
     Description nvarchar(max) NULL,
     Points decimal(18,4) NULL,
     PointAmount decimal(18,4) NULL,
-    Grp nvarchar(255) NULL,
-    iginal_ nvarchar(255) NULL
+    Grp nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcGstTax (
@@ -2088,9 +2038,7 @@ CREATE TABLE AcINCardVoucherPlanM (
     MemberOnly int NULL,
     InputRewardTitle nvarchar(255) NULL,
     InputRewardDesc2 nvarchar(255) NULL,
-    iginal_Reward nvarchar(255) NULL,
     InputRewardDesc3 nvarchar(255) NULL,
-    iginal_BonusBuy nvarchar(255) NULL,
     InputVoucherType nvarchar(255) NULL,
     InputVType nvarchar(255) NULL,
     InputVoucherCode nvarchar(255) NULL,
@@ -2098,9 +2046,7 @@ CREATE TABLE AcINCardVoucherPlanM (
     InputVoucherUnit nvarchar(255) NULL,
     InputMaxDisAmount decimal(18,2) NULL,
     InputMemberOnly nvarchar(255) NULL,
-    InputRewardDesc1 nvarchar(255) NULL,
-    InputReward nvarchar(255) NULL,
-    BonusBuy nvarchar(255) NULL
+    InputRewardDesc1 nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcINCardVoucherPlanRedeemExcludeStockAs (
@@ -2171,8 +2117,7 @@ CREATE TABLE AcLalamoveAPISetting (
     AcStockUOMIDShipping nvarchar(max) NULL,
     IsEnableGoogleMapApiKey nvarchar(max) NULL,
     AcTerminalID nvarchar(max) NULL,
-    TradeName nvarchar(max) NULL,
-    eID nvarchar(255) NULL
+    TradeName nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcLalamoveDeliveryOrderD (
@@ -2209,9 +2154,7 @@ CREATE TABLE AcLalamoveDeliveryOrderM (
     ServiceType nvarchar(255) NULL,
     ShareLink nvarchar(255) NULL,
     EditAt nvarchar(255) NULL,
-    EditBy nvarchar(255) NULL,
-    derRef nvarchar(255) NULL,
-    derMID nvarchar(255) NULL
+    EditBy nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcLalamoveDODocumentNo (
@@ -2348,7 +2291,6 @@ CREATE TABLE AcMemberPointRedemptionM (
     EditDate datetime NULL,
     Stamp int NULL,
     DocumentRemark nvarchar(255) NULL,
-    RefDocumentNo nvarchar(255) NULL,
     ExtraRemark1 nvarchar(255) NULL,
     ExtraRemark2 nvarchar(255) NULL,
     ExtraRemark3 nvarchar(255) NULL,
@@ -2394,7 +2336,6 @@ CREATE TABLE AcMIFAREStockAs (
     EditDate datetime NULL,
     Stamp int NULL,
     PrepaidValue decimal(18,2) NULL,
-    iginal_AcMIFAREStockAs nvarchar(255) NULL,
     AcMIFAREStockAs nvarchar(255) NULL
 )
 GO
@@ -2492,7 +2433,6 @@ CREATE TABLE AcPersonal (
     CanFingerPrint nvarchar(max) NULL,
     Password nvarchar(255) NULL,
     d nvarchar(255) NULL,
-    frmLog nvarchar(255) NULL,
     LastSwapDate datetime NULL,
     SwapType nvarchar(255) NULL
 )
@@ -2734,7 +2674,6 @@ CREATE TABLE AcRazerDirectPaymentLinkCallback (
     CreateDate datetime NULL,
     EditBy nvarchar(255) NULL,
     EditDate datetime NULL,
-    derid nvarchar(255) NULL,
     _ nvarchar(255) NULL
 )
 GO
@@ -2895,10 +2834,8 @@ CREATE TABLE AcSPPStore (
     Stamp int NULL,
     SPPGetRHBReflexTokenEndPoint nvarchar(max) NULL,
     SPPGetActiveRHBUsersEndPoint nvarchar(max) NULL,
-    iginal_AcSPPStore nvarchar(255) NULL,
     AcSPPStore nvarchar(255) NULL,
-    e nvarchar(255) NULL,
-    eID nvarchar(255) NULL
+    e nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcStkAdjD (
@@ -3032,11 +2969,7 @@ CREATE TABLE AcStkAll (
     IsEnablePOSScan nvarchar(255) NULL,
     IsPoisonCCategoryItem nvarchar(255) NULL,
     AcStockPoisonCCategoryID nvarchar(255) NULL,
-    iginal_ nvarchar(255) NULL,
-    y nvarchar(255) NULL,
-    iginal_Marg nvarchar(255) NULL,
-    derQty decimal(18,4) NULL,
-    Marg nvarchar(255) NULL
+    y nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcStkAllFirstModGrp (
@@ -3243,12 +3176,10 @@ CREATE TABLE AcTimeAttend (
     EditDate datetime NULL,
     IsForceOut nvarchar(255) NULL,
     d nvarchar(255) NULL,
-    ceOut nvarchar(255) NULL,
     IsSync nvarchar(255) NULL,
     SwapTime datetime NULL,
     FORCEOUTBY nvarchar(255) NULL,
-    FORCEOUTDATE datetime NULL,
-    ceOutby nvarchar(255) NULL
+    FORCEOUTDATE datetime NULL
 )
 GO
 CREATE TABLE AcTimeAttendList (
@@ -3372,7 +3303,6 @@ CREATE TABLE AcXilnexDepositSalesSubmit (
     DocumentNo nvarchar(255) NULL,
     LastSubmittedDate datetime NULL,
     IsToRefundDeposit nvarchar(255) NULL,
-    efundDeposit nvarchar(255) NULL,
     XilnexDepositDocumentno nvarchar(255) NULL,
     IsSubmitUpdate datetime NULL,
     IsCompletedSales nvarchar(255) NULL,
@@ -3398,8 +3328,7 @@ CREATE TABLE AcXilnexDepositSalesSubmitStockList (
     Documentno nvarchar(255) NULL,
     ItemNo nvarchar(255) NULL,
     XilnexOrderID nvarchar(255) NULL,
-    XilnexOrderItemID nvarchar(255) NULL,
-    derID nvarchar(255) NULL
+    XilnexOrderItemID nvarchar(255) NULL
 )
 GO
 CREATE TABLE acxilnexOutlet (
@@ -3528,9 +3457,7 @@ CREATE TABLE SysCompanyProfile (
     CARRegionDescription nvarchar(max) NULL,
     CARStreet4 nvarchar(max) NULL,
     CARStreet5 nvarchar(max) NULL,
-    mrt nvarchar(255) NULL,
-    eName nvarchar(255) NULL,
-    iginal_CARRegion nvarchar(255) NULL
+    mrt nvarchar(255) NULL
 )
 GO
 CREATE TABLE SysDocNo (
@@ -3638,8 +3565,7 @@ GO
 CREATE TABLE SysLogUserLogin (
     UserCode nvarchar(255) NULL,
     Location nvarchar(255) NULL,
-    DTLogin datetime NULL,
-    DTLog datetime NULL
+    DTLogin datetime NULL
 )
 GO
 CREATE TABLE SysModule (
@@ -4012,7 +3938,6 @@ CREATE TABLE Vloy_mt_Member (
     Reason nvarchar(100) NULL,
     CurrentPoint decimal(18,4) NULL,
     PassportNo nvarchar(50) NULL,
-    CountryCode nvarchar(50) NULL,
-    tNo nvarchar(255) NULL
+    CountryCode nvarchar(50) NULL
 )
 GO
