@@ -27,6 +27,10 @@ Namespace DevExpress.XtraEditors
                 Controls.Add(EditorControl)
                 HookEvents(EditorControl)
             End If
+        End Sub
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
             OnPropertiesChanged()
         End Sub
 
