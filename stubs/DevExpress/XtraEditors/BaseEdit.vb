@@ -191,6 +191,14 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property EnterMoveNextControl As Boolean
+        Public Property AutoSizeInLayoutControl As Boolean
+
+        ''' <summary>The size the hosted control would take for its content.</summary>
+        Public Function CalcBestSize() As Size
+            If EditorControl Is Nothing Then Return Size
+            Dim s = EditorControl.GetPreferredSize(Size.Empty)
+            Return New Size(Math.Max(s.Width, 10), Math.Max(s.Height, 10))
+        End Function
         Public ReadOnly Property LookAndFeel As UserLookAndFeel
             Get
                 Return _properties.LookAndFeel
@@ -214,6 +222,12 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Common look of the editors that name it; its appearance is put on each of them.</summary>
     Public Class StyleController
         Inherits Component
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
         End Sub

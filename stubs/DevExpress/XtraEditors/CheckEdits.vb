@@ -240,6 +240,17 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
+        ''' <summary>Loads the image at a path or web address in the background.</summary>
+        Public Sub LoadAsync(url As String)
+            AddHandler Box.LoadCompleted, AddressOf OnLoadCompleted
+            Box.LoadAsync(url)
+        End Sub
+
+        Private Sub OnLoadCompleted(sender As Object, e As AsyncCompletedEventArgs)
+            RemoveHandler Box.LoadCompleted, AddressOf OnLoadCompleted
+            If e.Error Is Nothing Then SetEditValue(Box.Image, False)
+        End Sub
+
         Public Property Image As Image
             Get
                 Return Box.Image

@@ -215,6 +215,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Panel on Panel; Appearance.BackColor gives its colour and ContentImage its background image.</summary>
     Public Class PanelControl
         Inherits Panel
+        Implements ISupportInitialize
         Private _borderStyle As BorderStyles
 
         Public Sub New()
@@ -245,11 +246,17 @@ Namespace DevExpress.XtraEditors
                 BackgroundImage = value
             End Set
         End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     ''' <summary>Captioned group on GroupBox; ShowCaption hides or shows its text.</summary>
     Public Class GroupControl
         Inherits GroupBox
+        Implements ISupportInitialize
         Private _showCaption As Boolean = True
         Private _caption As String = ""
 
@@ -282,6 +289,11 @@ Namespace DevExpress.XtraEditors
                 MyBase.Text = If(_showCaption, _caption, "")
             End Set
         End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     ''' <summary>Form on Form; the look-and-feel settings are kept.</summary>
@@ -311,6 +323,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A line across the control.</summary>
     Public Class SeparatorControl
         Inherits Control
+        Implements ISupportInitialize
         Private _lineColor As Color = SystemColors.ControlDark
         Private _thickness As Integer = 1
         Private _orientation As Orientation = Orientation.Horizontal
@@ -357,6 +370,11 @@ Namespace DevExpress.XtraEditors
                 End If
             End Using
         End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class HtmlTemplate
@@ -376,6 +394,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Shows an HTML template's text, with its tags left out.</summary>
     Public Class HtmlContentControl
         Inherits Control
+        Implements ISupportInitialize
 
         Public Sub New()
             HtmlTemplate = New HtmlTemplate With {.Owner = Me}
@@ -392,6 +411,11 @@ Namespace DevExpress.XtraEditors
             Dim text = Net.WebUtility.HtmlDecode(Regex.Replace(html, "<[^>]*>", ""))
             TextRenderer.DrawText(e.Graphics, text, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak Or TextFormatFlags.Left Or TextFormatFlags.Top)
         End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
 End Namespace
@@ -401,6 +425,7 @@ Namespace DevExpress.XtraEditors.Controls
     ''' <summary>Shows one image of Images at a time; a click steps to the next.</summary>
     Public Class ImageSlider
         Inherits PictureBox
+        Implements ISupportInitialize
         Private _index As Integer
 
         Public Sub New()
@@ -429,6 +454,11 @@ Namespace DevExpress.XtraEditors.Controls
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
             If Images.Count > 0 Then CurrentImageIndex = (_index + 1) Mod Images.Count
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 

@@ -124,6 +124,13 @@ Namespace DevExpress.XtraEditors.Controls
         Never
     End Enum
 
+    Public Enum PictureStoreMode
+        [Default]
+        [Object]
+        ByteArray
+        Image
+    End Enum
+
     Public Enum PopupCloseMode
         Normal
         Cancel

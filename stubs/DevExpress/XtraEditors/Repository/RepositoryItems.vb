@@ -57,6 +57,7 @@ Namespace DevExpress.XtraEditors.Repository
     ''' <summary>Settings shared by all editors.</summary>
     Public Class RepositoryItem
         Inherits Component
+        Implements ISupportInitialize
         Friend OwnerEdit As BaseEdit
         Private _readOnly As Boolean
 
@@ -112,6 +113,25 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overridable Function GetDisplayText(value As Object) As String
             Return DisplayFormat.GetDisplayText(value)
         End Function
+
+        ''' <summary>Copies the settings of another item of the same kind.</summary>
+        Public Overridable Sub Assign(item As RepositoryItem)
+            If item Is Nothing Then Return
+            Name = item.Name : AutoHeight = item.AutoHeight : AllowFocused = item.AllowFocused : Tag = item.Tag
+            _readOnly = item.ReadOnly : BorderStyle = item.BorderStyle
+            DisplayFormat.FormatType = item.DisplayFormat.FormatType : DisplayFormat.FormatString = item.DisplayFormat.FormatString
+            EditFormat.FormatType = item.EditFormat.FormatType : EditFormat.FormatString = item.EditFormat.FormatString
+            If item.Appearance.Font IsNot Nothing Then Appearance.Font = item.Appearance.Font
+            If Not item.Appearance.BackColor.IsEmpty Then Appearance.BackColor = item.Appearance.BackColor
+            If Not item.Appearance.ForeColor.IsEmpty Then Appearance.ForeColor = item.Appearance.ForeColor
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            OwnerEdit?.OnPropertiesChanged()
+        End Sub
     End Class
 
     Public Class RepositoryItemTextEdit
@@ -198,6 +218,20 @@ Namespace DevExpress.XtraEditors.Repository
             RaiseEvent ButtonPressed(sender, e)
             RaiseEvent ButtonClick(sender, e)
         End Sub
+
+        ''' <summary>Copies the settings and, as new buttons, the buttons of another button editor's settings.</summary>
+        Public Overrides Sub Assign(item As RepositoryItem)
+            MyBase.Assign(item)
+            Dim source = TryCast(item, RepositoryItemButtonEdit)
+            If source Is Nothing Then Return
+            TextEditStyle = source.TextEditStyle : ButtonsStyle = source.ButtonsStyle
+            MaxLength = source.MaxLength : CharacterCasing = source.CharacterCasing : NullText = source.NullText
+            Buttons.Clear()
+            For Each b In source.Buttons
+                Buttons.Add(New EditorButton(b.Kind, b.Caption, b.Width, b.Enabled, b.Visible, b.IsLeft, New EditorButtonImageOptions With {.Image = b.ImageOptions.Image},
+                                             b.Shortcut, b.Appearance, Nothing, Nothing, Nothing, b.ToolTip, b.Tag, b.SuperTip, ToolTipAnchor.Default))
+            Next
+        End Sub
     End Class
 
     Public Class RepositoryItemPopupBase
@@ -226,6 +260,7 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemCheckedComboBoxEdit
         Inherits RepositoryItemPopupBase
+        Public ReadOnly Property Items As New ComboBoxItemCollection
         Public Property AllowMultiSelect As Boolean
         Public Property SelectAllItemVisible As Boolean = True
     End Class
@@ -423,6 +458,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
         Public Property CheckStyle As CheckStyles
+        Public Property ContentAlignment As HorzAlignment
         Public Property GlyphAlignment As HorzAlignment
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
@@ -517,13 +553,6 @@ Namespace DevExpress.XtraEditors
         [Default]
         StartsWith
         Contains
-    End Enum
-
-    Public Enum PictureStoreMode
-        [Default]
-        [Object]
-        ByteArray
-        Image
     End Enum
 
     Public Enum ImageLocation
