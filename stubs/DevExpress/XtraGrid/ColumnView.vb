@@ -78,11 +78,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _source As Object
         Private _member As String = ""
         Private _ownContext As BindingContext
+        Private _managerContext As BindingContext
         Private _prevFocused As Integer = GridControl.InvalidRowHandle
         Private _syncing As Boolean
         Private _lastRowCount As Integer
         Private _newItem As Object
-        Private _layout As String
+        Private _adding As Boolean
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
@@ -120,7 +121,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Grid.MultiSelect = False
             Grid.BackgroundColor = Color.White
             Grid.BorderStyle = Windows.Forms.BorderStyle.None
-            Grid.EditMode = DataGridViewEditMode.EditOnEnter
             AddHandler Grid.CellFormatting, AddressOf OnCellFormatting
             AddHandler Grid.CellValueChanged, AddressOf OnGridCellValueChanged
             AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf OnDirtyStateChanged
@@ -164,12 +164,17 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>The list's manager; it gives the rows, their order and the focused position.</summary>
         Protected Friend Function Manager() As CurrencyManager
             If _source Is Nothing Then Return Nothing
+            Dim ctx = Grid.BindingContext
+            If ctx Is Nothing Then
+                If _ownContext Is Nothing Then _ownContext = New BindingContext()
+                ctx = _ownContext
+            End If
+            If _manager IsNot Nothing AndAlso ctx IsNot _managerContext Then
+                RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged
+                _manager = Nothing
+            End If
             If _manager Is Nothing Then
-                Dim ctx = Grid.BindingContext
-                If ctx Is Nothing Then
-                    If _ownContext Is Nothing Then _ownContext = New BindingContext()
-                    ctx = _ownContext
-                End If
+                _managerContext = ctx
                 _manager = TryCast(ctx(_source, _member), CurrencyManager)
                 If _manager IsNot Nothing Then AddHandler _manager.PositionChanged, AddressOf OnPositionChanged
                 _prevFocused = FocusedRowHandle
@@ -196,6 +201,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Sub OnPositionChanged(sender As Object, e As EventArgs)
+            If _adding Then Return
             Dim now = FocusedRowHandle
             If now = _prevFocused Then Return
             Dim prev = _prevFocused
@@ -224,13 +230,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _initCount > 0 OrElse _syncing Then Return
             _syncing = True
             Try
+                Grid.CurrentCell = Nothing
+                Grid.Columns.Clear()
                 If Not Object.Equals(Grid.DataSource, _source) OrElse Grid.DataMember <> _member Then
                     Grid.DataSource = Nothing
                     Grid.DataMember = _member
                     Grid.DataSource = _source
                 End If
                 If Columns.Count = 0 AndAlso Manager() IsNot Nothing Then PopulateColumns()
-                Grid.Columns.Clear()
                 For Each c In ShownColumns().ToList()
                     Grid.Columns.Add(MakeGridColumn(c))
                 Next
@@ -525,9 +532,16 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub AddNewRow()
             Dim cm = Manager()
             If cm Is Nothing Then Return
-            cm.AddNew()
+            Dim prev = _prevFocused
+            _adding = True
+            Try
+                cm.AddNew()
+            Finally
+                _adding = False
+            End Try
             _newItem = cm.Current
             _prevFocused = GridControl.NewItemRowHandle
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, GridControl.NewItemRowHandle))
             RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(GridControl.NewItemRowHandle))
             Grid.Invalidate()
         End Sub
@@ -540,6 +554,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If Not RowIsValid(FocusedRowHandle) Then Return False
             cm.EndCurrentEdit()
             _newItem = Nothing
+            _prevFocused = FocusedRowHandle
             Return True
         End Function
 
@@ -671,7 +686,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Do While line IsNot Nothing
                     Dim p = line.TrimEnd(ChrW(0)).Split(ControlChars.Tab)
                     If p.Length = 5 Then
-                        Dim c = If(Columns.ColumnByName(p(0)), Columns.ColumnByFieldName(p(1)))
+                        Dim c = If(If(p(0) = "", Nothing, Columns.ColumnByName(p(0))), Columns.ColumnByFieldName(p(1)))
                         If c IsNot Nothing Then
                             c.Width = CInt(p(4))
                             c.VisibleIndexQuiet(If(CBool(p(2)), CInt(p(3)), -1))
@@ -689,6 +704,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 #Region "Grid events"
         Private Sub OnCellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             If e.RowIndex < 0 Then Return
+            If Grid.IsCurrentCellInEditMode AndAlso Grid.CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then Return
             Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
             If c Is Nothing Then Return
             Dim value = e.Value
