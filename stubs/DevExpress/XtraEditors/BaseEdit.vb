@@ -10,7 +10,7 @@ Namespace DevExpress.XtraEditors
         Inherits Control
         Private ReadOnly _properties As RepositoryItem
         Private _editValue As Object
-        Private _styleController As StyleController
+        Private _styleController As IStyleController
         ''' <summary>Above zero while the editor itself puts a value into the hosted control.</summary>
         Protected Updating As Integer
 
@@ -153,12 +153,13 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
-        Public Property StyleController As StyleController
+        ''' <summary>A StyleController, or a layout control, whose look the control takes where it is an IStyleController.</summary>
+        Public Property StyleController As Object
             Get
                 Return _styleController
             End Get
-            Set(value As StyleController)
-                _styleController = value
+            Set(value As Object)
+                _styleController = TryCast(value, IStyleController)
                 OnPropertiesChanged()
             End Set
         End Property
@@ -219,10 +220,15 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
+    ''' <summary>What an editor can take its common look from: a style controller or a layout control.</summary>
+    Public Interface IStyleController
+        ReadOnly Property Appearance As DevExpress.Utils.AppearanceObject
+    End Interface
+
     ''' <summary>Common look of the editors that name it; its appearance is put on each of them.</summary>
     Public Class StyleController
         Inherits Component
-        Implements ISupportInitialize
+        Implements ISupportInitialize, IStyleController
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -235,7 +241,7 @@ Namespace DevExpress.XtraEditors
             container?.Add(Me)
         End Sub
 
-        Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
+        Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject Implements IStyleController.Appearance
         Public ReadOnly Property AppearanceDisabled As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceFocused As New DevExpress.Utils.AppearanceObject
         Public ReadOnly Property AppearanceReadOnly As New DevExpress.Utils.AppearanceObject

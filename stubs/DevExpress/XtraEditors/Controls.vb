@@ -80,7 +80,7 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Push button on Button; Appearance gives its colours, font and text alignment.</summary>
     Public Class SimpleButton
         Inherits Button
-        Private _styleController As StyleController
+        Private _styleController As IStyleController
         Private _allowFocus As Boolean = True
 
         Public Sub New()
@@ -124,14 +124,20 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property StyleController As StyleController
+        ''' <summary>A StyleController, or a layout control, whose look the control takes where it is an IStyleController.</summary>
+        Public Property StyleController As Object
             Get
                 Return _styleController
             End Get
-            Set(value As StyleController)
-                _styleController = value : ApplyAppearance()
+            Set(value As Object)
+                _styleController = TryCast(value, IStyleController) : ApplyAppearance()
             End Set
         End Property
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            ApplyAppearance()
+        End Sub
 
         Private Sub ApplyAppearance()
             _styleController?.Appearance.ApplyTo(Me)
@@ -151,7 +157,7 @@ Namespace DevExpress.XtraEditors
     Public Class LabelControl
         Inherits Label
         Private _autoSizeMode As LabelAutoSizeMode
-        Private _styleController As StyleController
+        Private _styleController As IStyleController
 
         Public Sub New()
             ImageOptions = New ImageOptions With {.Owner = Me}
@@ -182,14 +188,20 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property StyleController As StyleController
+        ''' <summary>A StyleController, or a layout control, whose look the control takes where it is an IStyleController.</summary>
+        Public Property StyleController As Object
             Get
                 Return _styleController
             End Get
-            Set(value As StyleController)
-                _styleController = value : ApplyAppearance()
+            Set(value As Object)
+                _styleController = TryCast(value, IStyleController) : ApplyAppearance()
             End Set
         End Property
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            ApplyAppearance()
+        End Sub
 
         Private Sub ApplyAppearance()
             _styleController?.Appearance.ApplyTo(Me)
@@ -434,7 +446,7 @@ Namespace DevExpress.XtraEditors.Controls
 
         Public ReadOnly Property Images As New List(Of Image)
         Public Property LayoutMode As DevExpress.Utils.Drawing.ImageLayoutMode
-        Public Property StyleController As DevExpress.XtraEditors.StyleController
+        Public Property StyleController As Object
 
         Public Property CurrentImageIndex As Integer
             Get
