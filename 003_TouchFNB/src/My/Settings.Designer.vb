@@ -325,6 +325,54 @@ Namespace My
                 Me("Theme") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property isDatabaseServerRestore() As Boolean
+            Get
+                Return CType(Me("isDatabaseServerRestore"),Boolean)
+            End Get
+            Set
+                Me("isDatabaseServerRestore") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property BarcodeSearch() As Integer
+            Get
+                Return CType(Me("BarcodeSearch"),Integer)
+            End Get
+            Set
+                Me("BarcodeSearch") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property BarcodeSearchType() As Integer
+            Get
+                Return CType(Me("BarcodeSearchType"),Integer)
+            End Get
+            Set
+                Me("BarcodeSearchType") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property PrescriptionSearch() As Integer
+            Get
+                Return CType(Me("PrescriptionSearch"),Integer)
+            End Get
+            Set
+                Me("PrescriptionSearch") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
