@@ -116,7 +116,7 @@ Public Class POSCarPromotionZ003VolumnDiscount
         scmd.SetParameter("AcStockID", strStockID, True)
         scmd.SetParameter("AcStockUOMID", strUOMID, True)
         scmd.SetParameter("TargetPromotionDate", dDate)
-        scmd.SetParameter("IsMember", BooleanToStringYN(Me.TargetCustomerIsMember), True)
+        scmd.SetParameter("IsMember", SmartPOSLib.BooleanToStringYN(Me.TargetCustomerIsMember), True)
         Return scmd.ExecuteDataTable
     End Function
 

@@ -60,7 +60,7 @@ Public Class POSCarPromotionZ004QuantityDiscount
     ''' Both must run before FindBarcode, which selects on the cache and check tables.
     ''' </summary>
     Public Sub New()
-        InitPromotionType()
+        IPOSPromotion_InitPromotionType()
         InitPromotionTableCache()
     End Sub
 

@@ -53,7 +53,7 @@ Public Class POSCarPromotionZ004TierPricing
     End Property
 
     Public Sub New()
-        InitPromotionType()
+        IPOSPromotion_InitPromotionType()
         InitPromotionTableCache()
     End Sub
 

@@ -59,7 +59,7 @@ Public Class POSCarPromotionZ006FreeArticle
     ''' columns that merged query results are expected to match.
     ''' </summary>
     Sub New()
-        Me.InitPromotionType()
+        Me.IPOSPromotion_InitPromotionType()
         InitPromotionTableCache()
     End Sub
 

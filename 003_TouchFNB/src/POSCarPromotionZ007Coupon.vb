@@ -136,7 +136,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
         spc.SQL = "Exec pfPOSCarPromotionZ007CouponAllStock @AcLocationID#s, @TargetPromotionDate#d, @IsMember#s"
         spc.SetParameter("AcLocationID", strLocationID, True)
         spc.SetParameter("TargetPromotionDate", dDate)
-        spc.SetParameter("IsMember", BooleanToStringYN(TargetCustomerIsMember), True)
+        spc.SetParameter("IsMember", SmartPOSLib.BooleanToStringYN(TargetCustomerIsMember), True)
 
         Return spc.ExecuteDataTable
     End Function
@@ -202,7 +202,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
         spcTestPromotion.SQL = "Exec pfPOSCarPromotionZ007CouponAllStock @AcLocationID#s, @TargetPromotionDate#d, @IsMember#s, @BillAmount#n"
         spcTestPromotion.SetParameter("AcLocationID", TargetLocation, True)
         spcTestPromotion.SetParameter("TargetPromotionDate", TargetPromotionDate)
-        spcTestPromotion.SetParameter("IsMember", BooleanToStringYN(TargetCustomerIsMember), True)
+        spcTestPromotion.SetParameter("IsMember", SmartPOSLib.BooleanToStringYN(TargetCustomerIsMember), True)
         spcTestPromotion.SetParameter("BillAmount", dclBillNetAmount)
         Dim AllPromotionProfileTable = spcTestPromotion.ExecuteDataTable
 
@@ -570,7 +570,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
         spcSWPromotion.SQL = "Exec pfPOSCarPromotionZ007CouponStoreWide @AcLocationID#s, @TargetPromotionDate#d, @IsMember#s, @BillAmount#n"
         spcSWPromotion.SetParameter("AcLocationID", TargetLocation, True)
         spcSWPromotion.SetParameter("TargetPromotionDate", TargetPromotionDate)
-        spcSWPromotion.SetParameter("IsMember", BooleanToStringYN(TargetCustomerIsMember), True)
+        spcSWPromotion.SetParameter("IsMember", SmartPOSLib.BooleanToStringYN(TargetCustomerIsMember), True)
         spcSWPromotion.SetParameter("BillAmount", dclBillNetAmount)
         Dim SWPromotionProfile As DataTable = spcSWPromotion.ExecuteDataTable
         If Not SWPromotionProfile.Rows.Count > 0 Then Exit Sub

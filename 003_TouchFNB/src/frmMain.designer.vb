@@ -1253,8 +1253,8 @@ Partial Class frmMain
     Friend WithEvents lblSessionID As Label
     Friend WithEvents lblCashier As Label
 
-    Private WithEvents BSAccsm As BindingSource
-    Private WithEvents FNBDataSet As TouchFNB.FNBDataSet
+    Friend WithEvents BSAccsm As BindingSource
+    Friend WithEvents FNBDataSet As TouchFNB.FNBDataSet
     Friend WithEvents Label50 As Label
     Friend WithEvents lblDateTime As Label
     Friend WithEvents PictureBox1 As PictureBox
