@@ -1239,7 +1239,7 @@ Partial Class frmMain
         InitializeComponentPart17()
     End Sub
 
-    Private WithEvents Panel1 As Panel
+    Friend WithEvents Panel1 As Panel
     Friend WithEvents Label5 As Label
     Friend WithEvents FlowLayoutPanel6 As FlowLayoutPanel
     Friend WithEvents btnSaleScreen As DevExpress.XtraEditors.SimpleButton
@@ -1260,7 +1260,7 @@ Partial Class frmMain
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents ToolStrip2 As ToolStrip
     Friend WithEvents btnModifier1 As ToolStripButton
-    Private WithEvents BSAccsD As BindingSource
+    Friend WithEvents BSAccsD As BindingSource
     Friend WithEvents Label24 As Label
     Friend WithEvents TextBox1 As TextBox
     Friend WithEvents Label23 As Label
@@ -1787,8 +1787,8 @@ Partial Class frmMain
     Friend WithEvents Button4 As Button
     Friend WithEvents TimerDisplay As Timer
     Friend WithEvents StartTime As Timer
-    Private WithEvents AcCSMTableAdapter As FNBDataSetTableAdapters.AcCSMTableAdapter
-    Private WithEvents AcCSDTableAdapter As FNBDataSetTableAdapters.AcCSDTableAdapter
+    Friend WithEvents AcCSMTableAdapter As FNBDataSetTableAdapters.AcCSMTableAdapter
+    Friend WithEvents AcCSDTableAdapter As FNBDataSetTableAdapters.AcCSDTableAdapter
     Private WithEvents BSAccsMStaffMeal As BindingSource
     Private WithEvents AcCSMStaffMealTableAdapter As FNBDataSetTableAdapters.AcCSMStaffMealTableAdapter
     Private WithEvents BSAccsDStaffMeal As BindingSource
@@ -1930,9 +1930,9 @@ Partial Class frmMain
     Friend WithEvents TimerDisplayDateTIm As Timer
     Friend WithEvents ScrollingNews1 As ScrollingNews
     Private WithEvents BSAccsMCheck As BindingSource
-    Private WithEvents AcCSMCheckTableAdapter As FNBDataSetTableAdapters.AcCSMCheckTableAdapter
+    Friend WithEvents AcCSMCheckTableAdapter As FNBDataSetTableAdapters.AcCSMCheckTableAdapter
     Private WithEvents BSAccsDCheck As BindingSource
-    Private WithEvents AcCSDCheckTableAdapter As FNBDataSetTableAdapters.AcCSDCheckTableAdapter
+    Friend WithEvents AcCSDCheckTableAdapter As FNBDataSetTableAdapters.AcCSDCheckTableAdapter
     Friend WithEvents TimerClearMemory As Timer
     Private WithEvents AcCIMTableAdapter1 As FNBDataSetTableAdapters.AcCIMTableAdapter
     Private WithEvents AcCIDTableAdapter1 As FNBDataSetTableAdapters.AcCIDTableAdapter
