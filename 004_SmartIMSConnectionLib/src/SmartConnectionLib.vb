@@ -266,6 +266,85 @@ Public Class SmartConnectionLib
         End With
         Return True
     End Function
+
+    ' Writes the values into the AcEInvoiceTransactionM row whose ID is the first of them: dates as
+    ' date and time, numbers as numbers, True and False as Y and N, the rest as text.
+    Private Function EInvoiceUpdateTransaction(names As String(), values As Object(), ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim sets As New List(Of String)
+        For i As Integer = 1 To names.Length - 1
+            Dim sType As String = If(TypeOf values(i) Is Date, "t", If(TypeOf values(i) Is Decimal OrElse TypeOf values(i) Is Integer OrElse TypeOf values(i) Is Long OrElse TypeOf values(i) Is Double, "n", "s"))
+            sets.Add(String.Format("{0}=@{0}#{1}", names(i), sType))
+        Next
+        Dim cmd As New SmartCommand(String.Format("Update AcEInvoiceTransactionM Set {0} Where {1}=@{1}#s", String.Join(", ", sets), names(0)))
+        For i As Integer = 0 To names.Length - 1
+            cmd.SetParameter(names(i), If(TypeOf values(i) Is Boolean, SmartLib.ConvertBooleanToYN(CBool(values(i))), values(i)))
+        Next
+        Return cmd.ExecuteNonQueryCommand(eRsc) > 0
+    End Function
+
+    Public Function DoEInvoiceActions_SubmitDocument_UpdateData(AcEInvoiceTransactionMID As Object, AcEInvoiceDocumentFlowID As Object, AcEInvoiceDocumentStatusID As Object, AcEInvoiceDocumentOverallStatusID As Object,
+        EInvoiceSubmissionUUID As Object, EInvoiceValidationUUID As Object, EInvoiceSubmissionDocumentUUID As Object, EInvoiceSubmissionDocumentInvoiceCodeNumber As Object,
+        EInvoiceSubmissionDocumentIsRejected As Object, EInvoiceSubmissionDocumentRejectedErrorCode As Object, EInvoiceSubmissionDocumentRejectedErrorMessage As Object, EInvoiceSubmissionDocumentRejectedErrorTarget As Object,
+        EInvoiceSubmissionDocumentRejectedErrorDetails As Object, EInvoiceSubmissionRequestDate As Object, EInvoiceSubmissionRequestBy As Object, EInvoiceSubmissionRequestBody As Object,
+        EInvoiceSubmissionResponseDate As Object, EInvoiceSubmissionResponseBy As Object, EInvoiceSubmissionResponseBody As Object, EInvoiceSubmissionResponseIsError As Object,
+        EInvoiceSubmissionResponseErrorHttpStatusCode As Object, EInvoiceSubmissionResponseErrorCode As Object, EInvoiceSubmissionResponseErrorMessage As Object, EInvoiceSubmissionResponseErrorTarget As Object,
+        EInvoiceSubmissionResponseErrorDetails As Object, EInvoiceProcessLog As Object, EInvoiceProcessName As Object, EInvoiceProcessBy As Object,
+        EInvoiceProcessStartDate As Object, EInvoiceProcessEndDate As Object,
+        ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Return EInvoiceUpdateTransaction(New String() {"AcEInvoiceTransactionMID", "AcEInvoiceDocumentFlowID", "AcEInvoiceDocumentStatusID", "AcEInvoiceDocumentOverallStatusID", "EInvoiceSubmissionUUID",
+            "EInvoiceValidationUUID", "EInvoiceSubmissionDocumentUUID", "EInvoiceSubmissionDocumentInvoiceCodeNumber", "EInvoiceSubmissionDocumentIsRejected", "EInvoiceSubmissionDocumentRejectedErrorCode",
+            "EInvoiceSubmissionDocumentRejectedErrorMessage", "EInvoiceSubmissionDocumentRejectedErrorTarget", "EInvoiceSubmissionDocumentRejectedErrorDetails", "EInvoiceSubmissionRequestDate", "EInvoiceSubmissionRequestBy",
+            "EInvoiceSubmissionRequestBody", "EInvoiceSubmissionResponseDate", "EInvoiceSubmissionResponseBy", "EInvoiceSubmissionResponseBody", "EInvoiceSubmissionResponseIsError",
+            "EInvoiceSubmissionResponseErrorHttpStatusCode", "EInvoiceSubmissionResponseErrorCode", "EInvoiceSubmissionResponseErrorMessage", "EInvoiceSubmissionResponseErrorTarget", "EInvoiceSubmissionResponseErrorDetails",
+            "EInvoiceProcessLog", "EInvoiceProcessName", "EInvoiceProcessBy", "EInvoiceProcessStartDate", "EInvoiceProcessEndDate"},
+            New Object() {AcEInvoiceTransactionMID, AcEInvoiceDocumentFlowID, AcEInvoiceDocumentStatusID, AcEInvoiceDocumentOverallStatusID, EInvoiceSubmissionUUID, EInvoiceValidationUUID,
+            EInvoiceSubmissionDocumentUUID, EInvoiceSubmissionDocumentInvoiceCodeNumber, EInvoiceSubmissionDocumentIsRejected, EInvoiceSubmissionDocumentRejectedErrorCode, EInvoiceSubmissionDocumentRejectedErrorMessage, EInvoiceSubmissionDocumentRejectedErrorTarget,
+            EInvoiceSubmissionDocumentRejectedErrorDetails, EInvoiceSubmissionRequestDate, EInvoiceSubmissionRequestBy, EInvoiceSubmissionRequestBody, EInvoiceSubmissionResponseDate, EInvoiceSubmissionResponseBy,
+            EInvoiceSubmissionResponseBody, EInvoiceSubmissionResponseIsError, EInvoiceSubmissionResponseErrorHttpStatusCode, EInvoiceSubmissionResponseErrorCode, EInvoiceSubmissionResponseErrorMessage, EInvoiceSubmissionResponseErrorTarget,
+            EInvoiceSubmissionResponseErrorDetails, EInvoiceProcessLog, EInvoiceProcessName, EInvoiceProcessBy, EInvoiceProcessStartDate, EInvoiceProcessEndDate}, eRsc)
+    End Function
+    Public Function DoEInvoiceActions_GetSubmission_UpdateData(AcEInvoiceTransactionMID As Object, AcEInvoiceDocumentFlowID As Object, AcEInvoiceDocumentStatusID As Object, AcEInvoiceDocumentOverallStatusID As Object,
+        EInvoiceSubmissionUUID As Object, EInvoiceValidationUUID As Object, EInvoiceValidationDateTime As Object, EInvoiceValidationDate As Object,
+        EInvoiceValidationLink As Object, EInvoiceGetSubmissionRequestDate As Object, EInvoiceGetSubmissionRequestBy As Object, EInvoiceGetSubmissionRequestBody As Object,
+        EInvoiceGetSubmissionResponseDate As Object, EInvoiceGetSubmissionResponseBy As Object, EInvoiceGetSubmissionResponseBody As Object, EInvoiceGetSubmissionResponseIsError As Object,
+        EInvoiceGetSubmissionResponseErrorHttpStatusCode As Object, EInvoiceGetSubmissionResponseErrorCode As Object, EInvoiceGetSubmissionResponseErrorMessage As Object, EInvoiceGetSubmissionResponseErrorTarget As Object,
+        EInvoiceGetSubmissionResponseErrorDetails As Object, EInvoiceGetSubmissionOutputSubmissionUUID As Object, EInvoiceGetSubmissionOutputDocumentCount As Object, EInvoiceGetSubmissionOutputDateTimeReceived As Object,
+        EInvoiceGetSubmissionOutputOverallStatus As Object, EInvoiceGetSubmissionOutputDocumentUUID As Object, EInvoiceGetSubmissionOutputDocumentSubmissionUUID As Object, EInvoiceGetSubmissionOutputDocumentLongID As Object,
+        EInvoiceGetSubmissionOutputDocumentInternalID As Object, EInvoiceGetSubmissionOutputDocumentTypeName As Object, EInvoiceGetSubmissionOutputDocumentTypeVersionName As Object, EInvoiceGetSubmissionOutputDocumentIssuerTIN As Object,
+        EInvoiceGetSubmissionOutputDocumentIssuerName As Object, EInvoiceGetSubmissionOutputDocumentReceiverID As Object, EInvoiceGetSubmissionOutputDocumentReceiverName As Object, EInvoiceGetSubmissionOutputDocumentDateTimeIssued As Object,
+        EInvoiceGetSubmissionOutputDocumentDateTimeReceived As Object, EInvoiceGetSubmissionOutputDocumentDateTimeValidated As Object, EInvoiceGetSubmissionOutputDocumentTotalSales As Object, EInvoiceGetSubmissionOutputDocumentTotalDiscount As Object,
+        EInvoiceGetSubmissionOutputDocumentNetAmount As Object, EInvoiceGetSubmissionOutputDocumentTotal As Object, EInvoiceGetSubmissionOutputDocumentStatus As Object, EInvoiceGetSubmissionOutputCancelDateTime As Object,
+        EInvoiceGetSubmissionOutputRejectRequestDateTime As Object, EInvoiceGetSubmissionOutputDocumentStatusReason As Object, EInvoiceGetSubmissionOutputDocumentCreatedByUserID As Object, EInvoiceProcessLog As Object,
+        EInvoiceProcessBy As Object, EInvoiceProcessName As Object, EInvoiceProcessStartDate As Object, EInvoiceProcessEndDate As Object,
+        ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Return EInvoiceUpdateTransaction(New String() {"AcEInvoiceTransactionMID", "AcEInvoiceDocumentFlowID", "AcEInvoiceDocumentStatusID", "AcEInvoiceDocumentOverallStatusID", "EInvoiceSubmissionUUID",
+            "EInvoiceValidationUUID", "EInvoiceValidationDateTime", "EInvoiceValidationDate", "EInvoiceValidationLink", "EInvoiceGetSubmissionRequestDate",
+            "EInvoiceGetSubmissionRequestBy", "EInvoiceGetSubmissionRequestBody", "EInvoiceGetSubmissionResponseDate", "EInvoiceGetSubmissionResponseBy", "EInvoiceGetSubmissionResponseBody",
+            "EInvoiceGetSubmissionResponseIsError", "EInvoiceGetSubmissionResponseErrorHttpStatusCode", "EInvoiceGetSubmissionResponseErrorCode", "EInvoiceGetSubmissionResponseErrorMessage", "EInvoiceGetSubmissionResponseErrorTarget",
+            "EInvoiceGetSubmissionResponseErrorDetails", "EInvoiceGetSubmissionOutputSubmissionUUID", "EInvoiceGetSubmissionOutputDocumentCount", "EInvoiceGetSubmissionOutputDateTimeReceived", "EInvoiceGetSubmissionOutputOverallStatus",
+            "EInvoiceGetSubmissionOutputDocumentUUID", "EInvoiceGetSubmissionOutputDocumentSubmissionUUID", "EInvoiceGetSubmissionOutputDocumentLongID", "EInvoiceGetSubmissionOutputDocumentInternalID", "EInvoiceGetSubmissionOutputDocumentTypeName",
+            "EInvoiceGetSubmissionOutputDocumentTypeVersionName", "EInvoiceGetSubmissionOutputDocumentIssuerTIN", "EInvoiceGetSubmissionOutputDocumentIssuerName", "EInvoiceGetSubmissionOutputDocumentReceiverID", "EInvoiceGetSubmissionOutputDocumentReceiverName",
+            "EInvoiceGetSubmissionOutputDocumentDateTimeIssued", "EInvoiceGetSubmissionOutputDocumentDateTimeReceived", "EInvoiceGetSubmissionOutputDocumentDateTimeValidated", "EInvoiceGetSubmissionOutputDocumentTotalSales", "EInvoiceGetSubmissionOutputDocumentTotalDiscount",
+            "EInvoiceGetSubmissionOutputDocumentNetAmount", "EInvoiceGetSubmissionOutputDocumentTotal", "EInvoiceGetSubmissionOutputDocumentStatus", "EInvoiceGetSubmissionOutputCancelDateTime", "EInvoiceGetSubmissionOutputRejectRequestDateTime",
+            "EInvoiceGetSubmissionOutputDocumentStatusReason", "EInvoiceGetSubmissionOutputDocumentCreatedByUserID", "EInvoiceProcessLog", "EInvoiceProcessBy", "EInvoiceProcessName",
+            "EInvoiceProcessStartDate", "EInvoiceProcessEndDate"},
+            New Object() {AcEInvoiceTransactionMID, AcEInvoiceDocumentFlowID, AcEInvoiceDocumentStatusID, AcEInvoiceDocumentOverallStatusID, EInvoiceSubmissionUUID, EInvoiceValidationUUID,
+            EInvoiceValidationDateTime, EInvoiceValidationDate, EInvoiceValidationLink, EInvoiceGetSubmissionRequestDate, EInvoiceGetSubmissionRequestBy, EInvoiceGetSubmissionRequestBody,
+            EInvoiceGetSubmissionResponseDate, EInvoiceGetSubmissionResponseBy, EInvoiceGetSubmissionResponseBody, EInvoiceGetSubmissionResponseIsError, EInvoiceGetSubmissionResponseErrorHttpStatusCode, EInvoiceGetSubmissionResponseErrorCode,
+            EInvoiceGetSubmissionResponseErrorMessage, EInvoiceGetSubmissionResponseErrorTarget, EInvoiceGetSubmissionResponseErrorDetails, EInvoiceGetSubmissionOutputSubmissionUUID, EInvoiceGetSubmissionOutputDocumentCount, EInvoiceGetSubmissionOutputDateTimeReceived,
+            EInvoiceGetSubmissionOutputOverallStatus, EInvoiceGetSubmissionOutputDocumentUUID, EInvoiceGetSubmissionOutputDocumentSubmissionUUID, EInvoiceGetSubmissionOutputDocumentLongID, EInvoiceGetSubmissionOutputDocumentInternalID, EInvoiceGetSubmissionOutputDocumentTypeName,
+            EInvoiceGetSubmissionOutputDocumentTypeVersionName, EInvoiceGetSubmissionOutputDocumentIssuerTIN, EInvoiceGetSubmissionOutputDocumentIssuerName, EInvoiceGetSubmissionOutputDocumentReceiverID, EInvoiceGetSubmissionOutputDocumentReceiverName, EInvoiceGetSubmissionOutputDocumentDateTimeIssued,
+            EInvoiceGetSubmissionOutputDocumentDateTimeReceived, EInvoiceGetSubmissionOutputDocumentDateTimeValidated, EInvoiceGetSubmissionOutputDocumentTotalSales, EInvoiceGetSubmissionOutputDocumentTotalDiscount, EInvoiceGetSubmissionOutputDocumentNetAmount, EInvoiceGetSubmissionOutputDocumentTotal,
+            EInvoiceGetSubmissionOutputDocumentStatus, EInvoiceGetSubmissionOutputCancelDateTime, EInvoiceGetSubmissionOutputRejectRequestDateTime, EInvoiceGetSubmissionOutputDocumentStatusReason, EInvoiceGetSubmissionOutputDocumentCreatedByUserID, EInvoiceProcessLog,
+            EInvoiceProcessBy, EInvoiceProcessName, EInvoiceProcessStartDate, EInvoiceProcessEndDate}, eRsc)
+    End Function
+    Public Function DoEInvoiceActions_GetDocumentDetails_UpdateData(AcEInvoiceTransactionMID As Object, EInvoiceProcessLog As Object, EInvoiceProcessBy As Object, EInvoiceProcessName As Object,
+        EInvoiceProcessStartDate As Object, EInvoiceProcessEndDate As Object,
+        ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Return EInvoiceUpdateTransaction(New String() {"AcEInvoiceTransactionMID", "EInvoiceProcessLog", "EInvoiceProcessBy", "EInvoiceProcessName", "EInvoiceProcessStartDate",
+            "EInvoiceProcessEndDate"},
+            New Object() {AcEInvoiceTransactionMID, EInvoiceProcessLog, EInvoiceProcessBy, EInvoiceProcessName, EInvoiceProcessStartDate, EInvoiceProcessEndDate}, eRsc)
+    End Function
 #End Region
     Protected Sub New()
         '********** Procedure: Start ********** 

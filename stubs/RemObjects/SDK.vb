@@ -338,9 +338,10 @@ Namespace RemObjects.SDK
 
         Public Function Dispatch(data As Byte()) As Byte()
             Dim request As New BinMessage
-            request.Load(data)
-            Dim response = request.CreateMessage()
+            Dim response As IMessage = Nothing
             Try
+                request.Load(data)
+                response = request.CreateMessage()
                 Dim serviceName = request.ReadWideString("Service")
                 Dim methodName = request.ReadWideString("Method")
                 Dim args(request.ReadInt32("Count") - 1) As Object
