@@ -204,6 +204,148 @@ Public Class SmartConnectionLib
         Return dataSet
     End Function
 #End Region
+#Region "EInvoice Method"
+    ' The e-invoice record of a document is the AcEInvoiceTransactionM row of its type and number.
+    Private Const EInvoiceWhere As String = " Where DocumentType=@DocumentType#s And DocumentNumber=@DocumentNumber#s"
+
+    Private Function EInvoiceCommand(sSQL As String, paramDocumentType As String, paramDocumentNo As String) As SmartCommand
+        Dim cmd As New SmartCommand(sSQL & EInvoiceWhere)
+        cmd.SetParameter("DocumentType", paramDocumentType)
+        cmd.SetParameter("DocumentNumber", paramDocumentNo)
+        Return cmd
+    End Function
+
+    Public Function DoEInvoiceGetEInvoiceReportData(paramDocumentType As String, paramDocumentNo As String, ByRef eRsc As SmartAccErrMsgList) As DataSet
+        Dim cmd = EInvoiceCommand("Select * From AcEInvoiceTransactionM", paramDocumentType, paramDocumentNo)
+        Return DBGetDatasetFromSQL("EInvoiceReportData", cmd.GenerateScript(cmd.SQL), eRsc)
+    End Function
+
+    Public Function DoEInvoiceUpdateBuyerInfo(paramDocumentType As String, paramDocumentNo As String, paramRegName As String, paramRegTIN As String, paramRegNumber As String, _
+                                              paramIsMalaysian As String, paramRegType As String, paramRegNumberNRIC As String, paramRegNumberPassport As String, _
+                                              paramRegNumberBRN As String, paramRegNumberArmy As String, paramRegSSTNumber As String, paramRegEmail As String, _
+                                              paramRegContactNumber As String, paramAddressLine0 As String, paramAddressLine1 As String, paramAddressLine2 As String, _
+                                              paramAddressPostalZone As String, paramAddressCityName As String, paramAddressStateID As String, paramAddressCountryID As String, _
+                                              ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim cmd = EInvoiceCommand("Update AcEInvoiceTransactionM Set EInvoiceRegName_Buyer=@RegName#s, EInvoiceRegTIN_Buyer=@RegTIN#s, EInvoiceRegNumber_Buyer=@RegNumber#s, " &
+            "EInvoiceBuyerIsMalaysian=@IsMalaysian#s, EInvoiceBuyerRegType=@RegType#s, EInvoiceBuyerRegNumber_NRIC=@NRIC#s, EInvoiceBuyerRegNumber_PASSPORT=@Passport#s, " &
+            "EInvoiceBuyerRegNumber_BRN=@BRN#s, EInvoiceBuyerRegNumber_ARMY=@Army#s, EInvoiceRegSSTNumber_Buyer=@SST#s, EInvoiceRegEmail_Buyer=@Email#s, " &
+            "EInvoiceRegContactNumber_Buyer=@Contact#s, EInvoiceAddressLine0_Buyer=@Line0#s, EInvoiceAddressLine1_Buyer=@Line1#s, EInvoiceAddressLine2_Buyer=@Line2#s, " &
+            "EInvoiceAddressPostalZone_Buyer=@Postal#s, EInvoiceAddressCityName_Buyer=@City#s, AcEInvoiceAddressStateID_Buyer=@State#s, AcEInvoiceAddressCountryID_Buyer=@Country#s",
+            paramDocumentType, paramDocumentNo)
+        Dim values = New String() {paramRegName, paramRegTIN, paramRegNumber, paramIsMalaysian, paramRegType, paramRegNumberNRIC, paramRegNumberPassport, paramRegNumberBRN,
+            paramRegNumberArmy, paramRegSSTNumber, paramRegEmail, paramRegContactNumber, paramAddressLine0, paramAddressLine1, paramAddressLine2, paramAddressPostalZone,
+            paramAddressCityName, paramAddressStateID, paramAddressCountryID}
+        Dim names = New String() {"RegName", "RegTIN", "RegNumber", "IsMalaysian", "RegType", "NRIC", "Passport", "BRN", "Army", "SST", "Email", "Contact",
+            "Line0", "Line1", "Line2", "Postal", "City", "State", "Country"}
+        For i As Integer = 0 To names.Length - 1
+            cmd.SetParameter(names(i), values(i))
+        Next
+        Return cmd.ExecuteNonQueryCommand(eRsc) > 0
+    End Function
+
+    Public Function DoEInvoiceTestSetDocumentFlow(paramDocumentType As String, paramDocumentNo As String, paramDocumentFlow As String, ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim cmd = EInvoiceCommand("Update AcEInvoiceTransactionM Set AcEInvoiceDocumentFlowID=@DocumentFlow#s", paramDocumentType, paramDocumentNo)
+        cmd.SetParameter("DocumentFlow", paramDocumentFlow)
+        Return cmd.ExecuteNonQueryCommand(eRsc) > 0
+    End Function
+
+    Public Function DoEInvoiceGetDocumentStatus(paramDocumentType As String, paramDocumentNo As String, ByRef paramDocumentFlow As String, ByRef paramDocumentStatus As String, _
+                                                ByRef paramDocumentOverallStatus As String, ByRef paramDocumentLink As String, ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim cmd = EInvoiceCommand("Select AcEInvoiceDocumentFlowID, AcEInvoiceDocumentStatusID, AcEInvoiceDocumentOverallStatusID, EInvoiceValidationLink From AcEInvoiceTransactionM",
+                                  paramDocumentType, paramDocumentNo)
+        Dim dataTable = cmd.ExecuteDataTable(eRsc)
+        If dataTable.Rows.Count = 0 Then
+            eRsc.Add(String.Format("No e-invoice record of {0} {1}", paramDocumentType, paramDocumentNo))
+            Return False
+        End If
+        With dataTable.Rows(0)
+            paramDocumentFlow = .Item("AcEInvoiceDocumentFlowID").ToString
+            paramDocumentStatus = .Item("AcEInvoiceDocumentStatusID").ToString
+            paramDocumentOverallStatus = .Item("AcEInvoiceDocumentOverallStatusID").ToString
+            paramDocumentLink = .Item("EInvoiceValidationLink").ToString
+        End With
+        Return True
+    End Function
+
+    ' Writes the values into the AcEInvoiceTransactionM row whose ID is the first of them: dates as
+    ' date and time, numbers as numbers, True and False as Y and N, the rest as text.
+    Private Function EInvoiceUpdateTransaction(names As String(), values As Object(), ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Dim sets As New List(Of String)
+        For i As Integer = 1 To names.Length - 1
+            Dim sType As String = If(TypeOf values(i) Is Date, "t", If(TypeOf values(i) Is Decimal OrElse TypeOf values(i) Is Integer OrElse TypeOf values(i) Is Long OrElse TypeOf values(i) Is Double, "n", "s"))
+            sets.Add(String.Format("{0}=@{0}#{1}", names(i), sType))
+        Next
+        Dim cmd As New SmartCommand(String.Format("Update AcEInvoiceTransactionM Set {0} Where {1}=@{1}#s", String.Join(", ", sets), names(0)))
+        For i As Integer = 0 To names.Length - 1
+            cmd.SetParameter(names(i), If(TypeOf values(i) Is Boolean, SmartLib.ConvertBooleanToYN(CBool(values(i))), values(i)))
+        Next
+        Return cmd.ExecuteNonQueryCommand(eRsc) > 0
+    End Function
+
+    Public Function DoEInvoiceActions_SubmitDocument_UpdateData(AcEInvoiceTransactionMID As Object, AcEInvoiceDocumentFlowID As Object, AcEInvoiceDocumentStatusID As Object, AcEInvoiceDocumentOverallStatusID As Object,
+        EInvoiceSubmissionUUID As Object, EInvoiceValidationUUID As Object, EInvoiceSubmissionDocumentUUID As Object, EInvoiceSubmissionDocumentInvoiceCodeNumber As Object,
+        EInvoiceSubmissionDocumentIsRejected As Object, EInvoiceSubmissionDocumentRejectedErrorCode As Object, EInvoiceSubmissionDocumentRejectedErrorMessage As Object, EInvoiceSubmissionDocumentRejectedErrorTarget As Object,
+        EInvoiceSubmissionDocumentRejectedErrorDetails As Object, EInvoiceSubmissionRequestDate As Object, EInvoiceSubmissionRequestBy As Object, EInvoiceSubmissionRequestBody As Object,
+        EInvoiceSubmissionResponseDate As Object, EInvoiceSubmissionResponseBy As Object, EInvoiceSubmissionResponseBody As Object, EInvoiceSubmissionResponseIsError As Object,
+        EInvoiceSubmissionResponseErrorHttpStatusCode As Object, EInvoiceSubmissionResponseErrorCode As Object, EInvoiceSubmissionResponseErrorMessage As Object, EInvoiceSubmissionResponseErrorTarget As Object,
+        EInvoiceSubmissionResponseErrorDetails As Object, EInvoiceProcessLog As Object, EInvoiceProcessName As Object, EInvoiceProcessBy As Object,
+        EInvoiceProcessStartDate As Object, EInvoiceProcessEndDate As Object,
+        ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Return EInvoiceUpdateTransaction(New String() {"AcEInvoiceTransactionMID", "AcEInvoiceDocumentFlowID", "AcEInvoiceDocumentStatusID", "AcEInvoiceDocumentOverallStatusID", "EInvoiceSubmissionUUID",
+            "EInvoiceValidationUUID", "EInvoiceSubmissionDocumentUUID", "EInvoiceSubmissionDocumentInvoiceCodeNumber", "EInvoiceSubmissionDocumentIsRejected", "EInvoiceSubmissionDocumentRejectedErrorCode",
+            "EInvoiceSubmissionDocumentRejectedErrorMessage", "EInvoiceSubmissionDocumentRejectedErrorTarget", "EInvoiceSubmissionDocumentRejectedErrorDetails", "EInvoiceSubmissionRequestDate", "EInvoiceSubmissionRequestBy",
+            "EInvoiceSubmissionRequestBody", "EInvoiceSubmissionResponseDate", "EInvoiceSubmissionResponseBy", "EInvoiceSubmissionResponseBody", "EInvoiceSubmissionResponseIsError",
+            "EInvoiceSubmissionResponseErrorHttpStatusCode", "EInvoiceSubmissionResponseErrorCode", "EInvoiceSubmissionResponseErrorMessage", "EInvoiceSubmissionResponseErrorTarget", "EInvoiceSubmissionResponseErrorDetails",
+            "EInvoiceProcessLog", "EInvoiceProcessName", "EInvoiceProcessBy", "EInvoiceProcessStartDate", "EInvoiceProcessEndDate"},
+            New Object() {AcEInvoiceTransactionMID, AcEInvoiceDocumentFlowID, AcEInvoiceDocumentStatusID, AcEInvoiceDocumentOverallStatusID, EInvoiceSubmissionUUID, EInvoiceValidationUUID,
+            EInvoiceSubmissionDocumentUUID, EInvoiceSubmissionDocumentInvoiceCodeNumber, EInvoiceSubmissionDocumentIsRejected, EInvoiceSubmissionDocumentRejectedErrorCode, EInvoiceSubmissionDocumentRejectedErrorMessage, EInvoiceSubmissionDocumentRejectedErrorTarget,
+            EInvoiceSubmissionDocumentRejectedErrorDetails, EInvoiceSubmissionRequestDate, EInvoiceSubmissionRequestBy, EInvoiceSubmissionRequestBody, EInvoiceSubmissionResponseDate, EInvoiceSubmissionResponseBy,
+            EInvoiceSubmissionResponseBody, EInvoiceSubmissionResponseIsError, EInvoiceSubmissionResponseErrorHttpStatusCode, EInvoiceSubmissionResponseErrorCode, EInvoiceSubmissionResponseErrorMessage, EInvoiceSubmissionResponseErrorTarget,
+            EInvoiceSubmissionResponseErrorDetails, EInvoiceProcessLog, EInvoiceProcessName, EInvoiceProcessBy, EInvoiceProcessStartDate, EInvoiceProcessEndDate}, eRsc)
+    End Function
+    Public Function DoEInvoiceActions_GetSubmission_UpdateData(AcEInvoiceTransactionMID As Object, AcEInvoiceDocumentFlowID As Object, AcEInvoiceDocumentStatusID As Object, AcEInvoiceDocumentOverallStatusID As Object,
+        EInvoiceSubmissionUUID As Object, EInvoiceValidationUUID As Object, EInvoiceValidationDateTime As Object, EInvoiceValidationDate As Object,
+        EInvoiceValidationLink As Object, EInvoiceGetSubmissionRequestDate As Object, EInvoiceGetSubmissionRequestBy As Object, EInvoiceGetSubmissionRequestBody As Object,
+        EInvoiceGetSubmissionResponseDate As Object, EInvoiceGetSubmissionResponseBy As Object, EInvoiceGetSubmissionResponseBody As Object, EInvoiceGetSubmissionResponseIsError As Object,
+        EInvoiceGetSubmissionResponseErrorHttpStatusCode As Object, EInvoiceGetSubmissionResponseErrorCode As Object, EInvoiceGetSubmissionResponseErrorMessage As Object, EInvoiceGetSubmissionResponseErrorTarget As Object,
+        EInvoiceGetSubmissionResponseErrorDetails As Object, EInvoiceGetSubmissionOutputSubmissionUUID As Object, EInvoiceGetSubmissionOutputDocumentCount As Object, EInvoiceGetSubmissionOutputDateTimeReceived As Object,
+        EInvoiceGetSubmissionOutputOverallStatus As Object, EInvoiceGetSubmissionOutputDocumentUUID As Object, EInvoiceGetSubmissionOutputDocumentSubmissionUUID As Object, EInvoiceGetSubmissionOutputDocumentLongID As Object,
+        EInvoiceGetSubmissionOutputDocumentInternalID As Object, EInvoiceGetSubmissionOutputDocumentTypeName As Object, EInvoiceGetSubmissionOutputDocumentTypeVersionName As Object, EInvoiceGetSubmissionOutputDocumentIssuerTIN As Object,
+        EInvoiceGetSubmissionOutputDocumentIssuerName As Object, EInvoiceGetSubmissionOutputDocumentReceiverID As Object, EInvoiceGetSubmissionOutputDocumentReceiverName As Object, EInvoiceGetSubmissionOutputDocumentDateTimeIssued As Object,
+        EInvoiceGetSubmissionOutputDocumentDateTimeReceived As Object, EInvoiceGetSubmissionOutputDocumentDateTimeValidated As Object, EInvoiceGetSubmissionOutputDocumentTotalSales As Object, EInvoiceGetSubmissionOutputDocumentTotalDiscount As Object,
+        EInvoiceGetSubmissionOutputDocumentNetAmount As Object, EInvoiceGetSubmissionOutputDocumentTotal As Object, EInvoiceGetSubmissionOutputDocumentStatus As Object, EInvoiceGetSubmissionOutputCancelDateTime As Object,
+        EInvoiceGetSubmissionOutputRejectRequestDateTime As Object, EInvoiceGetSubmissionOutputDocumentStatusReason As Object, EInvoiceGetSubmissionOutputDocumentCreatedByUserID As Object, EInvoiceProcessLog As Object,
+        EInvoiceProcessBy As Object, EInvoiceProcessName As Object, EInvoiceProcessStartDate As Object, EInvoiceProcessEndDate As Object,
+        ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Return EInvoiceUpdateTransaction(New String() {"AcEInvoiceTransactionMID", "AcEInvoiceDocumentFlowID", "AcEInvoiceDocumentStatusID", "AcEInvoiceDocumentOverallStatusID", "EInvoiceSubmissionUUID",
+            "EInvoiceValidationUUID", "EInvoiceValidationDateTime", "EInvoiceValidationDate", "EInvoiceValidationLink", "EInvoiceGetSubmissionRequestDate",
+            "EInvoiceGetSubmissionRequestBy", "EInvoiceGetSubmissionRequestBody", "EInvoiceGetSubmissionResponseDate", "EInvoiceGetSubmissionResponseBy", "EInvoiceGetSubmissionResponseBody",
+            "EInvoiceGetSubmissionResponseIsError", "EInvoiceGetSubmissionResponseErrorHttpStatusCode", "EInvoiceGetSubmissionResponseErrorCode", "EInvoiceGetSubmissionResponseErrorMessage", "EInvoiceGetSubmissionResponseErrorTarget",
+            "EInvoiceGetSubmissionResponseErrorDetails", "EInvoiceGetSubmissionOutputSubmissionUUID", "EInvoiceGetSubmissionOutputDocumentCount", "EInvoiceGetSubmissionOutputDateTimeReceived", "EInvoiceGetSubmissionOutputOverallStatus",
+            "EInvoiceGetSubmissionOutputDocumentUUID", "EInvoiceGetSubmissionOutputDocumentSubmissionUUID", "EInvoiceGetSubmissionOutputDocumentLongID", "EInvoiceGetSubmissionOutputDocumentInternalID", "EInvoiceGetSubmissionOutputDocumentTypeName",
+            "EInvoiceGetSubmissionOutputDocumentTypeVersionName", "EInvoiceGetSubmissionOutputDocumentIssuerTIN", "EInvoiceGetSubmissionOutputDocumentIssuerName", "EInvoiceGetSubmissionOutputDocumentReceiverID", "EInvoiceGetSubmissionOutputDocumentReceiverName",
+            "EInvoiceGetSubmissionOutputDocumentDateTimeIssued", "EInvoiceGetSubmissionOutputDocumentDateTimeReceived", "EInvoiceGetSubmissionOutputDocumentDateTimeValidated", "EInvoiceGetSubmissionOutputDocumentTotalSales", "EInvoiceGetSubmissionOutputDocumentTotalDiscount",
+            "EInvoiceGetSubmissionOutputDocumentNetAmount", "EInvoiceGetSubmissionOutputDocumentTotal", "EInvoiceGetSubmissionOutputDocumentStatus", "EInvoiceGetSubmissionOutputCancelDateTime", "EInvoiceGetSubmissionOutputRejectRequestDateTime",
+            "EInvoiceGetSubmissionOutputDocumentStatusReason", "EInvoiceGetSubmissionOutputDocumentCreatedByUserID", "EInvoiceProcessLog", "EInvoiceProcessBy", "EInvoiceProcessName",
+            "EInvoiceProcessStartDate", "EInvoiceProcessEndDate"},
+            New Object() {AcEInvoiceTransactionMID, AcEInvoiceDocumentFlowID, AcEInvoiceDocumentStatusID, AcEInvoiceDocumentOverallStatusID, EInvoiceSubmissionUUID, EInvoiceValidationUUID,
+            EInvoiceValidationDateTime, EInvoiceValidationDate, EInvoiceValidationLink, EInvoiceGetSubmissionRequestDate, EInvoiceGetSubmissionRequestBy, EInvoiceGetSubmissionRequestBody,
+            EInvoiceGetSubmissionResponseDate, EInvoiceGetSubmissionResponseBy, EInvoiceGetSubmissionResponseBody, EInvoiceGetSubmissionResponseIsError, EInvoiceGetSubmissionResponseErrorHttpStatusCode, EInvoiceGetSubmissionResponseErrorCode,
+            EInvoiceGetSubmissionResponseErrorMessage, EInvoiceGetSubmissionResponseErrorTarget, EInvoiceGetSubmissionResponseErrorDetails, EInvoiceGetSubmissionOutputSubmissionUUID, EInvoiceGetSubmissionOutputDocumentCount, EInvoiceGetSubmissionOutputDateTimeReceived,
+            EInvoiceGetSubmissionOutputOverallStatus, EInvoiceGetSubmissionOutputDocumentUUID, EInvoiceGetSubmissionOutputDocumentSubmissionUUID, EInvoiceGetSubmissionOutputDocumentLongID, EInvoiceGetSubmissionOutputDocumentInternalID, EInvoiceGetSubmissionOutputDocumentTypeName,
+            EInvoiceGetSubmissionOutputDocumentTypeVersionName, EInvoiceGetSubmissionOutputDocumentIssuerTIN, EInvoiceGetSubmissionOutputDocumentIssuerName, EInvoiceGetSubmissionOutputDocumentReceiverID, EInvoiceGetSubmissionOutputDocumentReceiverName, EInvoiceGetSubmissionOutputDocumentDateTimeIssued,
+            EInvoiceGetSubmissionOutputDocumentDateTimeReceived, EInvoiceGetSubmissionOutputDocumentDateTimeValidated, EInvoiceGetSubmissionOutputDocumentTotalSales, EInvoiceGetSubmissionOutputDocumentTotalDiscount, EInvoiceGetSubmissionOutputDocumentNetAmount, EInvoiceGetSubmissionOutputDocumentTotal,
+            EInvoiceGetSubmissionOutputDocumentStatus, EInvoiceGetSubmissionOutputCancelDateTime, EInvoiceGetSubmissionOutputRejectRequestDateTime, EInvoiceGetSubmissionOutputDocumentStatusReason, EInvoiceGetSubmissionOutputDocumentCreatedByUserID, EInvoiceProcessLog,
+            EInvoiceProcessBy, EInvoiceProcessName, EInvoiceProcessStartDate, EInvoiceProcessEndDate}, eRsc)
+    End Function
+    Public Function DoEInvoiceActions_GetDocumentDetails_UpdateData(AcEInvoiceTransactionMID As Object, EInvoiceProcessLog As Object, EInvoiceProcessBy As Object, EInvoiceProcessName As Object,
+        EInvoiceProcessStartDate As Object, EInvoiceProcessEndDate As Object,
+        ByRef eRsc As SmartAccErrMsgList) As Boolean
+        Return EInvoiceUpdateTransaction(New String() {"AcEInvoiceTransactionMID", "EInvoiceProcessLog", "EInvoiceProcessBy", "EInvoiceProcessName", "EInvoiceProcessStartDate",
+            "EInvoiceProcessEndDate"},
+            New Object() {AcEInvoiceTransactionMID, EInvoiceProcessLog, EInvoiceProcessBy, EInvoiceProcessName, EInvoiceProcessStartDate, EInvoiceProcessEndDate}, eRsc)
+    End Function
+#End Region
     Protected Sub New()
         '********** Procedure: Start ********** 
         'Customizing Procedure Start Here
