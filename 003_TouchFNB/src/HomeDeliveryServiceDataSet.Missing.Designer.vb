@@ -9198,12 +9198,6 @@ Partial Public Class HomeDeliveryServiceDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function FindByAcFirstPartyDeliveryOrderGUID(ByVal AcFirstPartyDeliveryOrderGUID As Global.System.Guid) As AcFirstPartyDeliveryOrderDRow
-            Return CType(Me.Rows.Find(New Object() {AcFirstPartyDeliveryOrderGUID}),AcFirstPartyDeliveryOrderDRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcFirstPartyDeliveryOrderDDataTable = CType(MyBase.Clone,AcFirstPartyDeliveryOrderDDataTable)
             cln.InitVars
@@ -9251,9 +9245,6 @@ Partial Public Class HomeDeliveryServiceDataSet
             MyBase.Columns.Add(Me.columnDeliveryInfoToContactNumber)
             Me.columnRemark = New Global.System.Data.DataColumn("Remark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRemark)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcFirstPartyDeliveryOrderGUID}, true))
-            Me.columnAcFirstPartyDeliveryOrderGUID.AllowDBNull = false
-            Me.columnAcFirstPartyDeliveryOrderGUID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -9402,7 +9393,11 @@ Partial Public Class HomeDeliveryServiceDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property AcFirstPartyDeliveryOrderGUID() As Global.System.Guid
             Get
-                Return CType(Me(Me.tableAcFirstPartyDeliveryOrderD.AcFirstPartyDeliveryOrderGUIDColumn),Global.System.Guid)
+                Try 
+                    Return CType(Me(Me.tableAcFirstPartyDeliveryOrderD.AcFirstPartyDeliveryOrderGUIDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcFirstPartyDeliveryOrderGUID' in table 'AcFirstPartyDeliveryOrderD' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcFirstPartyDeliveryOrderD.AcFirstPartyDeliveryOrderGUIDColumn) = value
@@ -9528,6 +9523,18 @@ Partial Public Class HomeDeliveryServiceDataSet
                 Me(Me.tableAcFirstPartyDeliveryOrderD.RemarkColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsAcFirstPartyDeliveryOrderGUIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcFirstPartyDeliveryOrderD.AcFirstPartyDeliveryOrderGUIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetAcFirstPartyDeliveryOrderGUIDNull()
+            Me(Me.tableAcFirstPartyDeliveryOrderD.AcFirstPartyDeliveryOrderGUIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -9895,12 +9902,6 @@ Partial Public Class HomeDeliveryServiceDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function FindByAcFirstPartyDeliveryOrderGUID(ByVal AcFirstPartyDeliveryOrderGUID As Global.System.Guid) As AcFirstPartyDeliveryOrderMRow
-            Return CType(Me.Rows.Find(New Object() {AcFirstPartyDeliveryOrderGUID}),AcFirstPartyDeliveryOrderMRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcFirstPartyDeliveryOrderMDataTable = CType(MyBase.Clone,AcFirstPartyDeliveryOrderMDataTable)
             cln.InitVars
@@ -9960,9 +9961,6 @@ Partial Public Class HomeDeliveryServiceDataSet
             MyBase.Columns.Add(Me.columnEditBy)
             Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEditDate)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcFirstPartyDeliveryOrderGUID}, true))
-            Me.columnAcFirstPartyDeliveryOrderGUID.AllowDBNull = false
-            Me.columnAcFirstPartyDeliveryOrderGUID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -10111,7 +10109,11 @@ Partial Public Class HomeDeliveryServiceDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property AcFirstPartyDeliveryOrderGUID() As Global.System.Guid
             Get
-                Return CType(Me(Me.tableAcFirstPartyDeliveryOrderM.AcFirstPartyDeliveryOrderGUIDColumn),Global.System.Guid)
+                Try 
+                    Return CType(Me(Me.tableAcFirstPartyDeliveryOrderM.AcFirstPartyDeliveryOrderGUIDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcFirstPartyDeliveryOrderGUID' in table 'AcFirstPartyDeliveryOrderM' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcFirstPartyDeliveryOrderM.AcFirstPartyDeliveryOrderGUIDColumn) = value
@@ -10297,6 +10299,18 @@ Partial Public Class HomeDeliveryServiceDataSet
                 Me(Me.tableAcFirstPartyDeliveryOrderM.EditDateColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsAcFirstPartyDeliveryOrderGUIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcFirstPartyDeliveryOrderM.AcFirstPartyDeliveryOrderGUIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetAcFirstPartyDeliveryOrderGUIDNull()
+            Me(Me.tableAcFirstPartyDeliveryOrderM.AcFirstPartyDeliveryOrderGUIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

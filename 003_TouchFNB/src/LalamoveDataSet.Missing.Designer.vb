@@ -4345,12 +4345,6 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindByAcLalamoveGUIDDeliveryInfoToStopIndex(ByVal AcLalamoveGUID As Global.System.Guid, ByVal DeliveryInfoToStopIndex As Integer) As AcLalamoveDeliveryOrderDRow
-            Return CType(Me.Rows.Find(New Object() {AcLalamoveGUID, DeliveryInfoToStopIndex}),AcLalamoveDeliveryOrderDRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcLalamoveDeliveryOrderDDataTable = CType(MyBase.Clone,AcLalamoveDeliveryOrderDDataTable)
             cln.InitVars
@@ -4404,9 +4398,6 @@ Partial Public Class LalamoveDataSet
             MyBase.Columns.Add(Me.columnAcLalamoveGUID)
             Me.columnStopId = New Global.System.Data.DataColumn("StopId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStopId)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcLalamoveGUID, Me.columnDeliveryInfoToStopIndex}, true))
-            Me.columnDeliveryInfoToStopIndex.AllowDBNull = false
-            Me.columnAcLalamoveGUID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4555,7 +4546,11 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property DeliveryInfoToStopIndex() As Integer
             Get
-                Return CType(Me(Me.tableAcLalamoveDeliveryOrderD.DeliveryInfoToStopIndexColumn),Integer)
+                Try 
+                    Return CType(Me(Me.tableAcLalamoveDeliveryOrderD.DeliveryInfoToStopIndexColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DeliveryInfoToStopIndex' in table 'AcLalamoveDeliveryOrderD' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcLalamoveDeliveryOrderD.DeliveryInfoToStopIndexColumn) = value
@@ -4686,7 +4681,11 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property AcLalamoveGUID() As Global.System.Guid
             Get
-                Return CType(Me(Me.tableAcLalamoveDeliveryOrderD.AcLalamoveGUIDColumn),Global.System.Guid)
+                Try 
+                    Return CType(Me(Me.tableAcLalamoveDeliveryOrderD.AcLalamoveGUIDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcLalamoveGUID' in table 'AcLalamoveDeliveryOrderD' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcLalamoveDeliveryOrderD.AcLalamoveGUIDColumn) = value
@@ -4707,6 +4706,18 @@ Partial Public Class LalamoveDataSet
                 Me(Me.tableAcLalamoveDeliveryOrderD.StopIdColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsDeliveryInfoToStopIndexNull() As Boolean
+            Return Me.IsNull(Me.tableAcLalamoveDeliveryOrderD.DeliveryInfoToStopIndexColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetDeliveryInfoToStopIndexNull()
+            Me(Me.tableAcLalamoveDeliveryOrderD.DeliveryInfoToStopIndexColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
@@ -4802,6 +4813,18 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Sub SetRemarkNull()
             Me(Me.tableAcLalamoveDeliveryOrderD.RemarkColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsAcLalamoveGUIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcLalamoveDeliveryOrderD.AcLalamoveGUIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetAcLalamoveGUIDNull()
+            Me(Me.tableAcLalamoveDeliveryOrderD.AcLalamoveGUIDColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -11777,12 +11800,6 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindByAcDeliveryOrderStatusHistoryID(ByVal AcDeliveryOrderStatusHistoryID As Global.System.Guid) As AcDeliveryOrderStatusHistoryRow
-            Return CType(Me.Rows.Find(New Object() {AcDeliveryOrderStatusHistoryID}),AcDeliveryOrderStatusHistoryRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcDeliveryOrderStatusHistoryDataTable = CType(MyBase.Clone,AcDeliveryOrderStatusHistoryDataTable)
             cln.InitVars
@@ -11830,9 +11847,6 @@ Partial Public Class LalamoveDataSet
             MyBase.Columns.Add(Me.columnCreateBy)
             Me.columnAcDeliveryOrderStatusHistoryID = New Global.System.Data.DataColumn("AcDeliveryOrderStatusHistoryID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAcDeliveryOrderStatusHistoryID)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcDeliveryOrderStatusHistoryID}, true))
-            Me.columnAcDeliveryOrderStatusHistoryID.AllowDBNull = false
-            Me.columnAcDeliveryOrderStatusHistoryID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -12101,7 +12115,11 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property AcDeliveryOrderStatusHistoryID() As Global.System.Guid
             Get
-                Return CType(Me(Me.tableAcDeliveryOrderStatusHistory.AcDeliveryOrderStatusHistoryIDColumn),Global.System.Guid)
+                Try 
+                    Return CType(Me(Me.tableAcDeliveryOrderStatusHistory.AcDeliveryOrderStatusHistoryIDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcDeliveryOrderStatusHistoryID' in table 'AcDeliveryOrderStatusHistory' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcDeliveryOrderStatusHistory.AcDeliveryOrderStatusHistoryIDColumn) = value
@@ -12202,6 +12220,18 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Sub SetCreateByNull()
             Me(Me.tableAcDeliveryOrderStatusHistory.CreateByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsAcDeliveryOrderStatusHistoryIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcDeliveryOrderStatusHistory.AcDeliveryOrderStatusHistoryIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetAcDeliveryOrderStatusHistoryIDNull()
+            Me(Me.tableAcDeliveryOrderStatusHistory.AcDeliveryOrderStatusHistoryIDColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -12494,12 +12524,6 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindByAcLalamoveStoreID(ByVal AcLalamoveStoreID As String) As AcLalamoveAPISettingRow
-            Return CType(Me.Rows.Find(New Object() {AcLalamoveStoreID}),AcLalamoveAPISettingRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcLalamoveAPISettingDataTable = CType(MyBase.Clone,AcLalamoveAPISettingDataTable)
             cln.InitVars
@@ -12565,9 +12589,6 @@ Partial Public Class LalamoveDataSet
             MyBase.Columns.Add(Me.columnAcTerminalID)
             Me.columnTradeName = New Global.System.Data.DataColumn("TradeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTradeName)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcLalamoveStoreID}, true))
-            Me.columnAcLalamoveStoreID.AllowDBNull = false
-            Me.columnAcLalamoveStoreID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -12851,7 +12872,11 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property AcLalamoveStoreID() As String
             Get
-                Return CType(Me(Me.tableAcLalamoveAPISetting.AcLalamoveStoreIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcLalamoveAPISetting.AcLalamoveStoreIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcLalamoveStoreID' in table 'AcLalamoveAPISetting' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcLalamoveAPISetting.AcLalamoveStoreIDColumn) = value
@@ -13039,6 +13064,18 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Sub SetPOSAddressNull()
             Me(Me.tableAcLalamoveAPISetting.POSAddressColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsAcLalamoveStoreIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcLalamoveAPISetting.AcLalamoveStoreIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetAcLalamoveStoreIDNull()
+            Me(Me.tableAcLalamoveAPISetting.AcLalamoveStoreIDColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -13711,12 +13748,6 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindByCompanyID(ByVal CompanyID As Integer) As SysCompanyProfileRow
-            Return CType(Me.Rows.Find(New Object() {CompanyID}),SysCompanyProfileRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As SysCompanyProfileDataTable = CType(MyBase.Clone,SysCompanyProfileDataTable)
             cln.InitVars
@@ -13878,9 +13909,6 @@ Partial Public Class LalamoveDataSet
             MyBase.Columns.Add(Me.columnCARStreet4)
             Me.columnCARStreet5 = New Global.System.Data.DataColumn("CARStreet5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCARStreet5)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCompanyID}, true))
-            Me.columnCompanyID.AllowDBNull = false
-            Me.columnCompanyID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -14029,7 +14057,11 @@ Partial Public Class LalamoveDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property CompanyID() As Integer
             Get
-                Return CType(Me(Me.tableSysCompanyProfile.CompanyIDColumn),Integer)
+                Try 
+                    Return CType(Me(Me.tableSysCompanyProfile.CompanyIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyID' in table 'SysCompanyProfile' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableSysCompanyProfile.CompanyIDColumn) = value
@@ -14725,6 +14757,18 @@ Partial Public Class LalamoveDataSet
                 Me(Me.tableSysCompanyProfile.CARStreet5Column) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsCompanyIDNull() As Boolean
+            Return Me.IsNull(Me.tableSysCompanyProfile.CompanyIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetCompanyIDNull()
+            Me(Me.tableSysCompanyProfile.CompanyIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _

@@ -1578,12 +1578,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByCode(ByVal Code As String) As AcGroupRow
-            Return CType(Me.Rows.Find(New Object() {Code}),AcGroupRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcGroupDataTable = CType(MyBase.Clone,AcGroupDataTable)
             cln.InitVars
@@ -1616,9 +1610,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnPoints)
             Me.columnPointAmount = New Global.System.Data.DataColumn("PointAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPointAmount)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCode}, true))
-            Me.columnCode.AllowDBNull = false
-            Me.columnCode.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1767,7 +1758,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Code() As String
             Get
-                Return CType(Me(Me.tableAcGroup.CodeColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcGroup.CodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Code' in table 'AcGroup' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcGroup.CodeColumn) = value
@@ -1818,6 +1813,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcGroup.PointAmountColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCodeNull() As Boolean
+            Return Me.IsNull(Me.tableAcGroup.CodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCodeNull()
+            Me(Me.tableAcGroup.CodeColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -2235,12 +2242,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcINCardVoucherPlanMID(ByVal AcINCardVoucherPlanMID As String) As AcINCardVoucherPlanMRow
-            Return CType(Me.Rows.Find(New Object() {AcINCardVoucherPlanMID}),AcINCardVoucherPlanMRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcINCardVoucherPlanMDataTable = CType(MyBase.Clone,AcINCardVoucherPlanMDataTable)
             cln.InitVars
@@ -2333,9 +2334,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnMaxDisAmount)
             Me.columnMemberOnly = New Global.System.Data.DataColumn("MemberOnly", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMemberOnly)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcINCardVoucherPlanMID}, true))
-            Me.columnAcINCardVoucherPlanMID.AllowDBNull = false
-            Me.columnAcINCardVoucherPlanMID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2484,7 +2482,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcINCardVoucherPlanMID() As String
             Get
-                Return CType(Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcINCardVoucherPlanMID' in table 'AcINCardVoucherPlanM' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn) = value
@@ -2835,6 +2837,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcINCardVoucherPlanM.MemberOnlyColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcINCardVoucherPlanMIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcINCardVoucherPlanMIDNull()
+            Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -3402,12 +3416,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcINCardVoucherPlanRedeemExcludeStockAsID(ByVal AcINCardVoucherPlanRedeemExcludeStockAsID As String) As AcINCardVoucherPlanRedeemExcludeStockAsRow
-            Return CType(Me.Rows.Find(New Object() {AcINCardVoucherPlanRedeemExcludeStockAsID}),AcINCardVoucherPlanRedeemExcludeStockAsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcINCardVoucherPlanRedeemExcludeStockAsDataTable = CType(MyBase.Clone,AcINCardVoucherPlanRedeemExcludeStockAsDataTable)
             cln.InitVars
@@ -3473,9 +3481,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnEditDate)
             Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStamp)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcINCardVoucherPlanRedeemExcludeStockAsID}, true))
-            Me.columnAcINCardVoucherPlanRedeemExcludeStockAsID.AllowDBNull = false
-            Me.columnAcINCardVoucherPlanRedeemExcludeStockAsID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3624,7 +3629,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcINCardVoucherPlanRedeemExcludeStockAsID() As String
             Get
-                Return CType(Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcINCardVoucherPlanRedeemExcludeStockAsID' in table 'AcINCardVoucherPlanRedeemExcludeStockAs' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn) = value
@@ -3840,6 +3849,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.StampColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcINCardVoucherPlanRedeemExcludeStockAsIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcINCardVoucherPlanRedeemExcludeStockAsIDNull()
+            Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -4299,12 +4320,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcINCardVoucherPlanRedeemStockAsID(ByVal AcINCardVoucherPlanRedeemStockAsID As String) As AcINCardVoucherPlanRedeemStockAsRow
-            Return CType(Me.Rows.Find(New Object() {AcINCardVoucherPlanRedeemStockAsID}),AcINCardVoucherPlanRedeemStockAsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcINCardVoucherPlanRedeemStockAsDataTable = CType(MyBase.Clone,AcINCardVoucherPlanRedeemStockAsDataTable)
             cln.InitVars
@@ -4370,9 +4385,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnEditDate)
             Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStamp)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcINCardVoucherPlanRedeemStockAsID}, true))
-            Me.columnAcINCardVoucherPlanRedeemStockAsID.AllowDBNull = false
-            Me.columnAcINCardVoucherPlanRedeemStockAsID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4521,7 +4533,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcINCardVoucherPlanRedeemStockAsID() As String
             Get
-                Return CType(Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcINCardVoucherPlanRedeemStockAsID' in table 'AcINCardVoucherPlanRedeemStockAs' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn) = value
@@ -4737,6 +4753,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcINCardVoucherPlanRedeemStockAs.StampColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcINCardVoucherPlanRedeemStockAsIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcINCardVoucherPlanRedeemStockAsIDNull()
+            Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -5176,12 +5204,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcMIFAREStockAsID(ByVal AcMIFAREStockAsID As String) As AcMIFAREStockAsRow
-            Return CType(Me.Rows.Find(New Object() {AcMIFAREStockAsID}),AcMIFAREStockAsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcMIFAREStockAsDataTable = CType(MyBase.Clone,AcMIFAREStockAsDataTable)
             cln.InitVars
@@ -5241,9 +5263,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnStamp)
             Me.columnPrepaidValue = New Global.System.Data.DataColumn("PrepaidValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrepaidValue)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcMIFAREStockAsID}, true))
-            Me.columnAcMIFAREStockAsID.AllowDBNull = false
-            Me.columnAcMIFAREStockAsID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5392,7 +5411,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcMIFAREStockAsID() As String
             Get
-                Return CType(Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcMIFAREStockAsID' in table 'AcMIFAREStockAs' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn) = value
@@ -5578,6 +5601,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcMIFAREStockAs.PrepaidValueColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcMIFAREStockAsIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcMIFAREStockAsIDNull()
+            Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -5993,12 +6028,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByArticleCode(ByVal ArticleCode As String) As AcStkPoisonPrescriptionRow
-            Return CType(Me.Rows.Find(New Object() {ArticleCode}),AcStkPoisonPrescriptionRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcStkPoisonPrescriptionDataTable = CType(MyBase.Clone,AcStkPoisonPrescriptionDataTable)
             cln.InitVars
@@ -6058,9 +6087,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnCreateBy)
             Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEditBy)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnArticleCode}, true))
-            Me.columnArticleCode.AllowDBNull = false
-            Me.columnArticleCode.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6209,7 +6235,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property ArticleCode() As String
             Get
-                Return CType(Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArticleCode' in table 'AcStkPoisonPrescription' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn) = value
@@ -6395,6 +6425,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcStkPoisonPrescription.EditByColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsArticleCodeNull() As Boolean
+            Return Me.IsNull(Me.tableAcStkPoisonPrescription.ArticleCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetArticleCodeNull()
+            Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -6700,12 +6742,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByCode(ByVal Code As String) As AcCatRow
-            Return CType(Me.Rows.Find(New Object() {Code}),AcCatRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcCatDataTable = CType(MyBase.Clone,AcCatDataTable)
             cln.InitVars
@@ -6732,9 +6768,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnCode)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCode}, true))
-            Me.columnCode.AllowDBNull = false
-            Me.columnCode.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6883,7 +6916,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Code() As String
             Get
-                Return CType(Me(Me.tableAcCat.CodeColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcCat.CodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Code' in table 'AcCat' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcCat.CodeColumn) = value
@@ -6904,6 +6941,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcCat.DescriptionColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCodeNull() As Boolean
+            Return Me.IsNull(Me.tableAcCat.CodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCodeNull()
+            Me(Me.tableAcCat.CodeColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
