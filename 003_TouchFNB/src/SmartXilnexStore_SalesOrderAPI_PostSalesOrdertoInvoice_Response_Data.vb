@@ -4,6 +4,8 @@
 ''' </summary>
 Public Class SmartXilnexStore_SalesOrderAPI_PostSalesOrdertoInvoice_Response_Data
     Public Property id As String
+    ''' <summary>The sale that the order became.</summary>
+    Public Property salesId As String
     ''' <summary>
     ''' Date and time values here and in the other date fields are kept as text and never parsed in
     ''' this class. Any reader that needs a date must parse and validate it.
