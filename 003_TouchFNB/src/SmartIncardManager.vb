@@ -975,6 +975,7 @@ Public Class SmartIncardManager
         Public Property balance As String
         Public Property creditbalance As String
         Public Property voucher As INCardVoucher
+        Public Property voucher_bdc As INCardVoucher
         Public Property Tiernotify As Tiernotify
     End Class
 
@@ -999,6 +1000,7 @@ Public Class SmartIncardManager
         Public Property voucher As List(Of INCardVoucherList)
         Public Property voucher_complete As List(Of INCardVoucherList)
         Public Property voucher_expired As List(Of INCardVoucherList)
+        Public Property voucher_full_redeem As List(Of INCardVoucherList)
         Public Property voucher_cfg As String
     End Class
 

@@ -160,4 +160,36 @@ Partial Public Class frmInCardUploadSale
     End Sub
 #End Region
 
+    Private Sub frmInCardUploadSale_Load(sender As Object, e As EventArgs) Handles Me.Load
+        IncardErrorUploadRecordTableAdapter.Fill(Me.LookUpDataSet.IncardErrorUploadRecord)
+        rdSummary.Checked = True
+    End Sub
+
+    ''' <summary>Opened for an automatic upload (at open or close counter), it uploads at once.</summary>
+    Private Sub frmInCardUploadSale_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If FIsAutoUpload Then btnOK.PerformClick()
+    End Sub
+
+    ''' <summary>Uploads every pending member sale and stamp collection, then closes.</summary>
+    Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
+        Me.Cursor = Cursors.WaitCursor
+        For Each dr As DataRow In dtSale.Rows
+            IncardSales(dr)
+        Next
+        For Each dr As DataRow In dtStamp.Rows
+            DoIncardGetStampTransaction(dr)
+        Next
+        Me.Cursor = Cursors.Default
+        Me.Dispose()
+    End Sub
+
+    Private Sub xtcSummary_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles xtcSummary.SelectedPageChanged
+        Select Case xtcSummary.SelectedTabPageIndex
+            Case 0 : rdSummary.Checked = True
+            Case 1 : rdUpload.Checked = True
+            Case 2 : rdFailed.Checked = True
+            Case 3 : rdComplete.Checked = True
+        End Select
+    End Sub
+
 End Class

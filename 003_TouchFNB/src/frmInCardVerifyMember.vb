@@ -131,7 +131,7 @@ Public Class frmInCardVerifyMember
         End If
     End Sub
 
-    Private Sub txtOTP_Properties_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtOTP.Properties.KeyPress
+    Private Sub txtOTP_Properties_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtOTP.KeyPress
         ' Digits, control keys such as backspace, and "." pass through. Every other key is
         ' dropped.
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) And CStr(e.KeyChar) <> "." Then
