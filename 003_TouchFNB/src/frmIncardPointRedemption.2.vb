@@ -469,7 +469,7 @@ Partial Public Class frmIncardPointRedemption
         End Try
     End Sub
 
-    Private Sub btnRegisterNow_Click(sender As Object, e As EventArgs)
+    Private Sub btnRegisterNow_Click(sender As Object, e As EventArgs) Handles btnRegisterNow.Click
         OnSave()
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class frmIncardPointRedemption
             btnRegisterNow.Enabled = False
         End If
     End Sub
-    Private Sub btnRedeemOTP_Click(sender As Object, e As EventArgs)
+    Private Sub btnRedeemOTP_Click(sender As Object, e As EventArgs) Handles btnRedeemOTP.Click
         ' Only this button sets the flag, and it is set before saving.
         IsOTPRedeem = True
         OnSave()

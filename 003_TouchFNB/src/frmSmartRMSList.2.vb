@@ -4,7 +4,7 @@ Imports System.IO.Ports
 Partial Public Class frmSmartRMSList
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmSmartRMSList_Load(sender As Object, e As EventArgs)
+    Private Sub frmSmartRMSList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadInitialListing()
         lblListType.Text = "Services"
         pnlFillInfo.Visible = False

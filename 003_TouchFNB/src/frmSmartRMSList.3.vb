@@ -192,7 +192,7 @@ Partial Public Class frmSmartRMSList
         End Try
     End Function
 
-    Private Sub frmSmartRMSList_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmSmartRMSList_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         With Me
             Select Case e.KeyCode
                 Case Keys.F9
