@@ -1,0 +1,243 @@
+' Stand-in for the InCard loyalty web service (members, points, prepaid credit, vouchers). It answers
+' the form-encoded commands that TouchFNB's SmartIncardManager posts (command=..., both the LFS... and
+' IN... command names) on http://127.0.0.1:<port>/, keeps members, sessions and transactions in memory,
+' and replies with JSON (XML for the credit top-up/top-down replies, which the program reads as XML).
+' Start: mono InCardServer.exe [port]   (default 8870); point SysSetting's InCard URLs at it.
+Imports System.Net
+Imports System.Text
+Imports System.Web
+Imports Newtonsoft.Json
+
+Public Class InCardMember
+    Public CardNumber, Name, LastName, Salutation, Mobile, IDType, IDNo, Email, Addr1, Addr2, City, Poskod, State, Country, HomeNo As String
+    Public DOB As String = "1990-01-01", Gender, Race, Remarks As String, Pin As String = ""
+    Public RegDate As String = Date.Today.ToString("yyyy-MM-dd"), Expiry As String = Date.Today.AddYears(1).ToString("yyyy-MM-dd")
+    Public Points As Decimal, Credit As Decimal, Verified As Boolean = True
+    Public Vouchers As New List(Of InCardVoucher)
+    Public History As New List(Of Dictionary(Of String, Object))
+End Class
+
+Public Class InCardVoucher
+    Public VoucherNo As String, Value As Decimal, MinSpend As Decimal, Redeemed As Boolean
+    Public ExpiryDate As String = Date.Today.AddMonths(3).ToString("yyyy-MM-dd")
+End Class
+
+Public Class InCardServer
+    ''' <summary>100 points are worth 1.00 when redeemed.</summary>
+    Public Const PointValue As Decimal = 0.01D
+    Public ReadOnly Members As New Dictionary(Of String, InCardMember)(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly FSessions As New HashSet(Of String)
+    Private ReadOnly FInvoices As New HashSet(Of String)
+    Private ReadOnly FOtps As New Dictionary(Of String, String)
+    Private ReadOnly FListener As New HttpListener
+    Private FApproval As Integer = 1000
+
+    Public Shared Sub Main(args As String())
+        Dim server As New InCardServer
+        server.Start(If(args.Length > 0, CInt(args(0)), 8870))
+        Console.WriteLine("InCardServer listening; Ctrl+C stops it.")
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
+    End Sub
+
+    Public Sub Start(ByVal port As Integer)
+        FListener.Prefixes.Add($"http://127.0.0.1:{port}/")
+        FListener.Start()
+        FListener.BeginGetContext(AddressOf OnRequest, Nothing)
+    End Sub
+
+    Public Sub [Stop]()
+        FListener.Close()
+    End Sub
+
+    Private Sub OnRequest(ar As IAsyncResult)
+        Dim ctx As HttpListenerContext
+        Try
+            ctx = FListener.EndGetContext(ar)
+            FListener.BeginGetContext(AddressOf OnRequest, Nothing)
+        Catch ex As Exception
+            Return
+        End Try
+        Dim body As String
+        Using r As New IO.StreamReader(ctx.Request.InputStream, Encoding.UTF8)
+            body = r.ReadToEnd()
+        End Using
+        Dim p = HttpUtility.ParseQueryString(body)
+        Dim reply As Dictionary(Of String, Object)
+        SyncLock Members
+            reply = Handle(p)
+        End SyncLock
+        Dim asXml As Boolean = p("xml1json0") = "1" OrElse (p("xml1json0") Is Nothing AndAlso p("command").ToLower.StartsWith("incredittop"))
+        Dim text As String = If(asXml, ToXml(reply), JsonConvert.SerializeObject(reply))
+        Dim bytes = Encoding.UTF8.GetBytes(HttpUtility.UrlEncode(text))
+        ctx.Response.ContentType = "text/plain"
+        ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        ctx.Response.Close()
+    End Sub
+
+    Private Shared Function ToXml(ByVal reply As Dictionary(Of String, Object)) As String
+        Dim sb As New StringBuilder("<NewDataSet><Table>")
+        For Each kv In reply
+            sb.Append($"<{kv.Key}>{SecurityElement(kv.Value)}</{kv.Key}>")
+        Next
+        Return sb.Append("</Table></NewDataSet>").ToString
+    End Function
+
+    Private Shared Function SecurityElement(ByVal v As Object) As String
+        Return System.Security.SecurityElement.Escape(Convert.ToString(v, System.Globalization.CultureInfo.InvariantCulture))
+    End Function
+
+    Private Shared Function Fail(ByVal msg As String) As Dictionary(Of String, Object)
+        Return New Dictionary(Of String, Object) From {{"Status", "FAIL"}, {"statusMsg", msg}}
+    End Function
+
+    Private Function Approval() As String
+        FApproval += 1
+        Return "AP" & FApproval
+    End Function
+
+    Private Shared Function Dec(ByVal s As String) As Decimal
+        Dim d As Decimal
+        Decimal.TryParse(s, System.Globalization.NumberStyles.Any, System.Globalization.CultureInfo.InvariantCulture, d)
+        Return d
+    End Function
+
+    Private Function Handle(ByVal p As Specialized.NameValueCollection) As Dictionary(Of String, Object)
+        Dim cmd As String = If(p("command"), "").ToLower
+        If cmd = "lfslogin" Or cmd = "inlogin" Or cmd = "lfsactivate" Or cmd = "inactivate" Then
+            Dim ses = Guid.NewGuid.ToString("N")
+            FSessions.Add(ses)
+            Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"SessionCode", ses}, {"Cardbin", ""}, {"SCode", ses},
+                {"terminalInfo", New Dictionary(Of String, Object) From {{"CardType", "2"}, {"Stamp2", New Dictionary(Of String, Object) From {{"Stamp", New Dictionary(Of String, Object)}}}}}}
+        End If
+        If Not FSessions.Contains(If(p("sesCode"), "")) Then Return Fail("Authorization failed (Please Login Again)")
+
+        Select Case cmd
+            Case "inlogout"
+                FSessions.Remove(p("sesCode"))
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
+            Case "inscrhmember"
+                Dim found = Members.Values.Where(Function(m) (p("ScrhCardNo") <> "" AndAlso (m.CardNumber = p("ScrhCardNo") Or m.Mobile = p("ScrhCardNo"))) Or
+                                                   (p("ScrhIDNo") <> "" AndAlso (m.IDNo = p("ScrhIDNo") Or m.Mobile = p("ScrhIDNo"))) Or
+                                                   (p("ScrhName") <> "" AndAlso (m.Name & " " & m.LastName).IndexOf(p("ScrhName"), StringComparison.OrdinalIgnoreCase) >= 0)).ToList
+                If found.Count = 0 Then Return Fail("Member Not Found")
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"TotalCard", found.Count.ToString}, {"CardMember", found.Select(AddressOf MemberInfo).ToList}}
+            Case "inregister"
+                Dim cardNo = If(p("cardNo") <> "", p("cardNo"), "IC" & (100000 + Members.Count + 1))
+                If Members.ContainsKey(cardNo) Then Return Fail("Card Already Registered")
+                Dim m As New InCardMember With {.CardNumber = cardNo, .Name = p("Name"), .LastName = p("LastName"), .Salutation = p("Salutation"), .Mobile = p("MobileNo"), .IDType = p("IDType"), .IDNo = p("IDNo"),
+                    .Email = p("Email"), .Addr1 = p("Address1"), .Addr2 = p("Address2"), .City = p("City"), .Poskod = p("PostCode"), .State = p("State"), .Country = p("Country"), .HomeNo = p("HomeNo"),
+                    .Gender = p("Gender"), .Race = p("Race"), .Remarks = p("Remarks"), .Pin = If(p("RCardPin"), ""), .Verified = False}
+                If p("DOB") <> "" Then m.DOB = p("DOB")
+                Members(cardNo) = m
+                FOtps(m.Mobile) = New Random().Next(100000, 999999).ToString
+                Console.WriteLine("InCardServer: OTP for {0} is {1}", m.Mobile, FOtps(m.Mobile))
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"CardNo", cardNo}}
+            Case "verifyregistration"
+                Dim mobile = p("MobileNo")
+                If p("Option") = "VERIFY" Then
+                    If Not FOtps.ContainsKey(mobile) OrElse FOtps(mobile) <> p("pin") Then Return Fail("Invalid OTP")
+                    FOtps.Remove(mobile)
+                    For Each m In Members.Values.Where(Function(x) x.Mobile = mobile)
+                        m.Verified = True
+                    Next
+                    Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
+                End If
+                FOtps(mobile) = New Random().Next(100000, 999999).ToString
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"pin", New String() {FOtps(mobile), Date.Now.AddMinutes(10).ToString("yyyy-MM-dd HH:mm:ss"), If(p("staffID"), "")}}}
+        End Select
+
+        Dim member As InCardMember = Nothing
+        If Not Members.TryGetValue(If(p("cardNo"), ""), member) Then Return Fail("Card Not Found")
+        Dim pinOk As Boolean = member.Pin = "" OrElse p("cardPin") = member.Pin
+
+        Select Case cmd
+            Case "lfschkbalance", "inchkbalance"
+                Dim usable = member.Vouchers.Where(Function(v) Not v.Redeemed).ToList
+                Return New Dictionary(Of String, Object) From {{"Status", "BALANCE"}, {"CardNumber", member.CardNumber}, {"CardStatus", "Active"}, {"name", member.Name},
+                    {"balance", member.Points.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"creditbalance", member.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)},
+                    {"CardPinVerified", If(p("cardPin") <> "" And Not pinOk, "0", "1")},
+                    {"voucher", New Dictionary(Of String, Object) From {{"count", usable.Count}, {"voucher", usable.Select(AddressOf VoucherInfo).ToList},
+                        {"voucher_complete", member.Vouchers.Where(Function(v) v.Redeemed).Select(AddressOf VoucherInfo).ToList}, {"voucher_expired", New List(Of Object)}}},
+                    {"Tiernotify", New Dictionary(Of String, Object) From {{"TierNotifyFull", ""}}}}
+            Case "lfssales", "insales", "inrefunds"
+                Dim refund = cmd = "inrefunds"
+                If Not refund AndAlso Not FInvoices.Add(p("invoiceNo")) Then Return Fail("Duplicate Invoice No")
+                Dim opening = member.Points
+                Dim points = If(Dec(p("ppoints")) <> 0, Dec(p("ppoints")), Math.Floor(Dec(p("amount"))))
+                member.Points += If(refund, -points, points)
+                Return Record(member, cmd, p("invoiceNo"), Dec(p("amount")), New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()},
+                    {"OpenPointBalance", opening}, {"PointCollect", If(refund, -points, points)}, {"PointBalance", member.Points}})
+            Case "lfsredeem", "inredeem"
+                If Not pinOk Then Return Fail("Invalid Card Pin")
+                Dim points = Dec(p("ppoints"))
+                If points <= 0 Then points = Dec(p("amount")) / PointValue
+                If points > member.Points Then Return Fail("Insufficient Point Balance")
+                member.Points -= points
+                Return Record(member, cmd, p("invoiceNo"), points * PointValue, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()},
+                    {"Point", points}, {"Amount", points * PointValue}, {"PointBalance", member.Points}})
+            Case "incredittopup", "incredittopdown"
+                Dim amount = Dec(p("amount")) * If(cmd = "incredittopdown", -1, 1)
+                If cmd = "incredittopdown" And Not pinOk Then Return Fail("Invalid Card Pin")
+                If member.Credit + amount < 0 Then Return Fail("Insufficient Credit Balance")
+                member.Credit += amount
+                Return Record(member, cmd, p("invoiceNo"), amount, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()},
+                    {"Credit", Math.Abs(amount)}, {"CreditBalance", member.Credit}})
+            Case "inrvoucherverify", "inrvoucherredeem"
+                Dim v = member.Vouchers.FirstOrDefault(Function(x) x.VoucherNo = p("voucherNo"))
+                If v Is Nothing Then Return Fail("Invalid Voucher No")
+                If v.Redeemed Then Return Fail("Voucher Already Redeemed")
+                If Dec(p("amount")) < v.MinSpend Then Return Fail("Minimum Spend Not Met")
+                If cmd = "inrvoucherredeem" Then
+                    If Not pinOk Then Return Fail("Invalid Card Pin")
+                    v.Redeemed = True
+                    Return Record(member, cmd, p("invoiceNo"), v.Value, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()}, {"voucherNo", v.VoucherNo}, {"voucherValue", v.Value}})
+                End If
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"voucherNo", v.VoucherNo}, {"voucherValue", v.Value}, {"voucherType", "VALUE"}, {"VType", "VOUCHER"},
+                    {"minSpendAmount", v.MinSpend}, {"maxDisAmount", v.Value}, {"voucherUnit", "RM"}, {"title", "Voucher " & v.VoucherNo}, {"BatchID", ""}, {"RedeemLimitPerTrx", "1"},
+                    {"BonusBuyNumber", ""}, {"SkipCardPin", "0"}, {"AcStockID", ""}, {"AcStockUOMID", ""}, {"XilnexVoucherNo", ""}}
+            Case "inupdtemail"
+                member.Email = p("Email")
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
+            Case "inupdtmemprofile"
+                Select Case p("Request")
+                    Case "Address" : member.Addr1 = p("Address1") : member.Addr2 = p("Address2") : member.City = p("City") : member.Poskod = p("PostCode") : member.State = p("State") : member.Country = p("Country")
+                    Case "CustomerName" : member.Salutation = p("Salutation") : member.Name = p("Name") : member.LastName = p("LastName")
+                    Case "IDNo" : member.IDType = p("IDType") : member.IDNo = p("IDNo")
+                End Select
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
+            Case "inreqcardpinsms"
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
+            Case "insearchcardtrxhis"
+                Dim page = Math.Max(1, CInt(Dec(p("page")))), limit = Math.Max(1, CInt(Dec(p("limit"))))
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"CardNo", member.CardNumber}, {"Option", p("Option")}, {"Page", page.ToString}, {"PerPage", limit.ToString},
+                    {"TotalRecords", member.History.Count.ToString}, {"RecordDetails", New Dictionary(Of String, Object) From {{"trx", member.History.Skip((page - 1) * limit).Take(limit).ToList}}}}
+        End Select
+        Return Fail("Unknown command " & p("command"))
+    End Function
+
+    Private Function Record(ByVal m As InCardMember, ByVal cmd As String, ByVal invoiceNo As String, ByVal amount As Decimal, ByVal reply As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        m.History.Insert(0, New Dictionary(Of String, Object) From {{"TrxDate", Date.Now.ToString("yyyy-MM-ddTHH:mm:ss")}, {"TrxType", cmd}, {"TrxDesc", cmd}, {"InvoiceNo", invoiceNo},
+            {"Amount", amount}, {"TotalPoint", If(reply.ContainsKey("PointCollect"), reply("PointCollect"), If(reply.ContainsKey("Point"), -CDec(reply("Point")), 0D))}, {"Balance", m.Points}, {"CreditBalance", m.Credit}})
+        Return reply
+    End Function
+
+    Private Shared Function VoucherInfo(ByVal v As InCardVoucher) As Object
+        Return New Dictionary(Of String, Object) From {{"VoucherNo", v.VoucherNo}, {"ValidDate", Date.Today.ToString("yyyy-MM-dd")}, {"ExpiryDate", v.ExpiryDate}, {"Type", "VALUE"},
+            {"Value", v.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"Unit", "RM"}, {"MinSpdAmt", v.MinSpend.ToString(System.Globalization.CultureInfo.InvariantCulture)},
+            {"MaxDisAmt", v.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"Status", If(v.Redeemed, "Redeemed", "Available")}, {"ThisOutletRedeemable", "1"},
+            {"RewardTitle", "Voucher " & v.VoucherNo}, {"RedeemLimitPerTrx", "1"}, {"VType", "VOUCHER"}}
+    End Function
+
+    Private Shared Function MemberInfo(ByVal m As InCardMember) As Object
+        Return New Dictionary(Of String, Object) From {{"CardNumber", m.CardNumber}, {"CardType", "2"}, {"Name", m.Name}, {"Username", m.Email}, {"CardCustomerName", m.Name},
+            {"IDNo", m.IDNo}, {"IDType", m.IDType}, {"Mobile", m.Mobile}, {"Addr1", m.Addr1}, {"Addr2", m.Addr2}, {"City", m.City}, {"Poskod", m.Poskod}, {"State", m.State}, {"Country", m.Country},
+            {"HomeNo", m.HomeNo}, {"Status", "Active"}, {"DOB", m.DOB}, {"Gender", m.Gender}, {"Race", m.Race}, {"RegDate", m.RegDate}, {"RegOutletID", "HQ"}, {"RegOutlet", "HQ"},
+            {"Expiry", m.Expiry}, {"PtBal", m.Points.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"PtValBal", (m.Points * PointValue).ToString(System.Globalization.CultureInfo.InvariantCulture)},
+            {"PtExp", "0"}, {"PtExpDate", ""}, {"PointExpiry", New List(Of Object)}, {"CreditBal", m.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"DOBPromo", "0"},
+            {"PackageName", "Member"}, {"CardPackageID", "STD"}, {"MemberLvl", "1"}, {"DiscountLvl", "0"}, {"PriceLvl", "1"}, {"OwnerID", ""}, {"PreActiveCard", "1"}, {"SelfRegPin", ""},
+            {"VoucherEn", "1"}, {"CouponEn", "1"}, {"ReferEn", "0"}, {"StampEn", "0"}, {"ReferrerCardNo", ""}, {"Remarks", m.Remarks}, {"Remarks2", ""}, {"EReceipt", "0"},
+            {"CardPinEn", If(m.Pin <> "", "1", "0")}, {"CardExpiryEn", "0"}, {"VoucherCardPinEn", If(m.Pin <> "", "1", "0")}, {"MemberVerifyStatus", If(m.Verified, "3", "2")},
+            {"DefaultEmail", "0"}, {"MXP", 0}, {"OXP", 0}, {"BXP", 0}, {"Email", m.Email}, {"MAPEn", "0"}, {"MAPAmount", "0"}, {"MAPInfo", "[0,0]"}, {"LastName", m.LastName},
+            {"Salutation", m.Salutation}, {"PMRID", ""}, {"PMRLink", ""}}
+    End Function
+End Class
