@@ -46,11 +46,7 @@ Public Class SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID_Response
     Public Property status As String
     Public Property warning As String
     Public Property [error] As String
-    Public Property data As New SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID_Response_Header
-End Class
-
-Public Class SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID_Response_Header
-    Public Property salesOrder As New SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID_Data
+    Public Property data As New SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID
 End Class
 
 Public Class SmartXilnexStore_SalesOrderAPI_PostSalesOrdertoInvoice_Response
