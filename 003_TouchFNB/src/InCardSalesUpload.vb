@@ -2,12 +2,13 @@ Imports Newtonsoft.Json.Linq
 
 ''' <summary>
 ''' Sends one completed member sale (an AcCSM row: DocumentNo, DocumentDate, DocumentTime, InCardNo,
-''' NetAmount, PointCollect, RefundReceiptNo) to InCard, as a sale or, for a refund receipt, as a
-''' refund. The approval and point balances go back on the AcCSM row; a rejected sale is marked
+''' NetAmount, PointCollect, RefundReceiptNo; by default the bill on frmMain) to InCard, as a sale
+''' or, for a refund receipt, as a refund. The approval and point balances go back on the AcCSM row; a rejected sale is marked
 ''' InCardIsUploadFailed with the reply kept in InCardUploadFailedLog.
 ''' </summary>
 Public Module InCardSalesUpload
-    Public Function IncardSales(ByVal dr As DataRow) As Boolean
+    Public Function IncardSales(Optional ByVal dr As DataRow = Nothing) As Boolean
+        If dr Is Nothing Then dr = CType(frmMain.BSAccsm.Current, DataRowView).Row
         Dim sm As New SmartIncardManager
         If frmMain.NewSmartInCard.SesCode = "" Then sm.DoLogin(frmMain.NewSmartInCard)
         If frmMain.NewSmartInCard.SesCode = "" Then Return False
