@@ -1,5 +1,7 @@
 Public Class frmInCardFullInfo
     Dim memberRow As DataRow
+    ''' <summary>Set by the Caring theme; this view edits nothing, so it has nothing to enforce.</summary>
+    Public isCompulsoryLastName As Boolean
 
 #Region "Load Custom Theme"
 

@@ -43,6 +43,7 @@ Partial Class frmInCardVoucherRedeemMultiple
         Me.btnVerify = New System.Windows.Forms.Button()
         Me.txtCardNo = New DevExpress.XtraEditors.TextEdit()
         Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox() With {.Dock = System.Windows.Forms.DockStyle.Right, .Width = 65, .BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom}
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
@@ -245,6 +246,7 @@ Partial Class frmInCardVoucherRedeemMultiple
         Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(11, Byte), Integer), CType(CType(41, Byte), Integer), CType(CType(101, Byte), Integer))
         Me.Panel1.Controls.Add(Me.ToolStrip1)
         Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.PictureBox1)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Margin = New System.Windows.Forms.Padding(0, 3, 3, 3)
@@ -1011,6 +1013,7 @@ Partial Class frmInCardVoucherRedeemMultiple
     Friend WithEvents btnVerify As Button
     Friend WithEvents txtCardNo As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Panel1 As Panel
+    Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents ToolStrip1 As ToolStrip
     Friend WithEvents ToolStripButton2 As ToolStripButton
     Friend WithEvents ToolStripButton3 As ToolStripButton
