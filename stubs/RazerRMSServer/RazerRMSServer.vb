@@ -4,6 +4,7 @@
 ' the merchant's secret key, keeps its wallet, products and orders in memory, and returns reload PINs
 ' triple-DES encrypted with the merchant key and vector key, as the program expects.
 ' Start: mono RazerRMSServer.exe <port> <merchant secret key> <vector key (Base64)> [wallet balance]
+'        [PRODUCTCODE=face value ...] [biller:BILLERCODE ...]   (the reload products and billers it sells)
 Imports System.Net
 Imports System.Security.Cryptography
 Imports System.Text
@@ -29,6 +30,9 @@ Public Class RazerRMSServer
 
     Public Shared Sub Main(args As String())
         Dim server As New RazerRMSServer(args(1), args(2), If(args.Length > 3, CDec(args(3)), 1000D))
+        For Each a In args.Skip(4)
+            If a.StartsWith("biller:") Then server.Billers.Add(a.Substring(7)) Else server.Products(a.Split("="c)(0)) = CDec(a.Split("="c)(1))
+        Next
         server.Start(CInt(args(0)))
         Console.WriteLine("RazerRMSServer listening; Ctrl+C stops it.")
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
