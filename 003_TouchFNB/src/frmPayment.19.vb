@@ -11,7 +11,6 @@ Imports System.Text
 Partial Public Class frmPayment
     Inherits System.Windows.Forms.Form
 
-    Public Property IsEnableDeposit As String
 
     ''' <summary>
     ''' Action "0" stores the flags in the document's restore folder; any other value reads them

@@ -1,8 +1,6 @@
 Partial Public Class frmPayment
     Inherits System.Windows.Forms.Form
 
-    Public Shared Property IsFormOpened As Boolean
-    Public Property IsAllowCreditSales As Boolean
     ''' <summary>
     ''' Loads the current bill row from frmMain.BSAccsm into the payment screen. It also sets up the
     ''' payment buttons and the customer display, and finishes an interrupted stamp redemption or
