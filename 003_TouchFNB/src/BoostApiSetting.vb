@@ -10,7 +10,7 @@ Imports System.Data.SqlClient
 Public Class BoostApiSetting
 
     ReadOnly appPath As String = My.Application.Info.DirectoryPath
-    Public clientSettingValue As New BoostApiSettingPOCO
+    Public clientSettingValue As New BoostClientSettingPOCO
 
     Friend ConnectionString As String = My.Settings.FNBConnectionString
     Friend conn As SqlConnection = New SqlConnection(ConnectionString)
@@ -31,7 +31,7 @@ Public Class BoostApiSetting
         Try
             Dim jsonValue As String = LoadFromJsonFile()
             ' Deserialize Json loaded from File
-            clientSettingValue = JsonConvert.DeserializeObject(Of BoostApiSettingPOCO)(jsonValue)
+            clientSettingValue = JsonConvert.DeserializeObject(Of BoostClientSettingPOCO)(jsonValue)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message + vbNewLine + "Save Setting here for other API usage. (Merchant, Payment, etc...")
@@ -59,7 +59,7 @@ Public Class BoostApiSetting
                 Loop
             Else
                 ' With no rows, clientSettingValue keeps the defaults of a new
-                ' BoostApiSettingPOCO.
+                ' BoostClientSettingPOCO.
                 MsgBox("No Boost Setting available. Please set Boost API setting at Galsaro.")
             End If
             drFetch.Close()

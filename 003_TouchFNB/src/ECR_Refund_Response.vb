@@ -5,7 +5,7 @@
 Public Class ECR_RefundTransaction_Response
     Implements ISmartPaysysECRResponse
 
-    Public Property ECRResponseData As ECRResponseData
+    Public Property ECRResponseData As ECRResponseData Implements ISmartPaysysECRResponse.ECRResponseData
 
     Public Property ResponseMsg As String
     Public Property CardNo As String
@@ -53,7 +53,7 @@ Public Class ECR_RefundTransaction_Response
     ''' </summary>
     Public Property AdditionalData As List(Of Tuple(Of String, Integer, String))
 
-    Public ReadOnly Property IsTransactionSuccess As Boolean Implements ISmartPaysysECRResponse.IsTransactionSuccess
+    Public ReadOnly Property IsTransactionSuccess As Boolean
         Get
             ' Only the exact status "00" counts as success, so a blank or missing status is a
             ' failure.
@@ -61,7 +61,7 @@ Public Class ECR_RefundTransaction_Response
         End Get
     End Property
 
-    Public Function GetLogMessage() As String Implements ISmartPaysysECRResponse.GetLogMessage
+    Public Function GetLogMessage() As String
         'obscure the data
         Dim obscure As ECR_RefundTransaction_Response = CType(Me.MemberwiseClone(), ECR_RefundTransaction_Response)
         obscure.CardNo = "REDACTED"

@@ -125,13 +125,13 @@ Partial Public Class frmPayment
                 ' instead of the bill's DocumentNo.
                 sPaymentDocNo = FuncLib.GetLastDocNo(DefaultSetting.sTerminal, "RN")
             End If
-            Dim objPaySysECRPayment As GHLPaySysECRPayment = frmGHLPaySysECRPaymentFactory.Create_frmGHLPaySysECRPayment_SalesOperation(dSaleAmount, sPaymentDocNo)
+            Dim objPaySysECRPayment As frmGHLPaySysECRPayment = frmGHLPaySysECRPaymentFactory.Create_frmGHLPaySysECRPayment_SalesOperation(dSaleAmount, sPaymentDocNo)
             objPaySysECRPayment.ShowDialog()
             'reset logger, if it is using logger
             PaySysLoggerInfoContainer.Reset()
 
             If objPaySysECRPayment.IsTransactionSuccess = True Then
-                Dim SmartPaysysECRResponse As SmartECRLibrary.ECR_Sale_Response = CType(objPaySysECRPayment.SmartPaysysECRResponse, SmartECRLibrary.ECR_Sale_Response)
+                Dim SmartPaysysECRResponse As ECR_Sale_Response = CType(objPaySysECRPayment.SmartPaysysECRResponse, ECR_Sale_Response)
                 txtCardNo2.Text = SmartPaysysECRResponse.CardNo
                 txtApprovalCode2.Text = SmartPaysysECRResponse.ApprovalCode
                 Dim paymentCode As String = FSelectedPaymentCode

@@ -469,7 +469,7 @@ Partial Public Class frmPayment
     Public Function BoostPaymentRefund(ByVal BoostTransactionId As String, ByVal PosRefId As String, ByVal amount As String) As Boolean
         Try
             Dim settingClient = New BoostApiSetting
-            Dim settingValue As BoostApiSettingPOCO = settingClient.clientSettingValue
+            Dim settingValue As BoostClientSettingPOCO = settingClient.clientSettingValue
 
             Dim apiToken = settingValue.APIToken
             Dim merchantId = settingValue.MerchantId

@@ -235,8 +235,8 @@ Partial Public Class frmPayment
 
     Public Function DoiPay88PaymentRefund(ByVal paymentTypeEnum As PaymentType.PaymentTypesEnum, ByVal paymentTransId As String, ByVal amount As String, ByVal DocumentNo As String) As Boolean
         Try
-            Dim client As New iPay88ClientSetting()
-            Dim iPay88Manager As New iPay88Manager(client.clientSetting101Live.IsSandBoxMode)
+            Dim client As New iPay88SQLClientSetting()
+            Dim iPay88Manager As New iPay88Manager(client.clientSettingValue.sandboxMode)
             Dim clientSettingValue As iPay88SettingPOCO = client.clientSettingValue
 
             Dim request As ApiVoidPaymentData.Envelope = CreateVoidPaymentRequestEnvelope(clientSettingValue, amount, paymentTransId)
@@ -280,6 +280,19 @@ Partial Public Class frmPayment
             FuncLib.CatchError(97100, "IPay88 Refund Failed.", errorMsg)
         End Try
         Return False
+    End Function
+
+    ''' <summary>The void request for an earlier iPay88 payment, signed with the merchant key.</summary>
+    Private Function CreateVoidPaymentRequestEnvelope(ByVal setting As iPay88SettingPOCO, ByVal amount As String, ByVal paymentTransId As String) As ApiVoidPaymentData.Envelope
+        Dim envelope As New ApiVoidPaymentData.Envelope
+        With envelope.Body.VoidTransaction
+            .merchantcode = setting.MerchantId
+            .cctransid = paymentTransId
+            .amount = amount
+            .currency = "MYR"
+            .signature = iPay88Manager.Sign(setting.MerchantKey, .merchantcode, .cctransid, .amount.Replace(".", "").Replace(",", ""), .currency)
+        End With
+        Return envelope
     End Function
 
     Private Sub iPay88ProcessRefund(ByVal iPay88RefundArgs As iPay88RefundProcessArgs)

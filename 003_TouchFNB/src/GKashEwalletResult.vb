@@ -1,0 +1,3 @@
+''' <summary>One GKash payment outcome.</summary>
+Public Class GKashEwalletResult
+End Class
