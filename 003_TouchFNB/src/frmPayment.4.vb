@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports Stimulsoft.Report
 Imports System.Text
-Imports SmartIncardManager
+Imports TouchFNB.SmartIncardManager
 
 Partial Public Class frmPayment
     Inherits System.Windows.Forms.Form

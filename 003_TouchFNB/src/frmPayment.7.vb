@@ -428,7 +428,7 @@ Partial Public Class frmPayment
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPaymentOK2.Click
         btnPaymentOK_Click(sender, e)
     End Sub
 
