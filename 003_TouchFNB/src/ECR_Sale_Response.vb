@@ -19,6 +19,26 @@ Public Class ECR_Sale_Response
 	Public Property CardType As String
 	Public Property MAHTrxID As String
 	Public Property AppTrxID As String
+	Public Property ResponseMsg As String
+	Public Property CustomerID As String
+	Public Property ProductBrand As String
+	Public Property TotalRMB As String
+	Public Property ExhangeRate As String
+	Public Property Currency As String
+	Public Property TotalAmount As String
+	Public Property CashFeeType As String
+	Public Property CashFee As String
+	Public Property OrderNo As String
+	Public Property MBBTransactionID As String
+	Public Property EndTime As String
+	Public Property UserAccount As String
+	Public Property CardTypeDesc As String
+	Public Property WalletType As String
+	Public Property GTXReferenceID As String
+	Public Property GTXTransactionID As String
+	Public Property WalletTransactionID As String
+	Public Property CustomerName As String
+	Public Property AdditionalData As List(Of Tuple(Of String, Integer, String))
 
 	Public ReadOnly Property IsTransactionSuccess As Boolean
 		Get

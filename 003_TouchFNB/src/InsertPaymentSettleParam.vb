@@ -42,7 +42,7 @@ Public Class InsertPaymentSettleParam
     ''' arguments compiles without error and stores each value in the wrong field.
     ''' </summary>
     Public Sub New(ByVal MerchantId As String, ByVal DocNo As String, ByVal PaymentCode As String, ByVal CardNo As String, ByVal PaymentVendor As String, ByVal PaymentVendorType As String, ByVal Amount As Decimal, ByVal CardName As String, ByVal ApprovalCode As String, ByVal VendorReferenceNo As String, ByVal CardType As String, ByVal TransactionNumber As String, ByVal Status As String, ByVal TID As String, ByVal OrderNumber As String, ByVal TranType As String, ByVal MID As String, ByVal ApplID As String, ByVal ApplName As String, ByVal SignatureRequired As String, ByVal TraceNo As String,
-                   ByVal PrintCustomerCopy As String, ByVal QRTransactionID As String, ByVal QRHostRetrievalRefNo As String, ByVal EntryMode As String, ByVal PinRequired As String, ByVal TC As String, ByVal CardExpiry As String)
+                   ByVal PrintCustomerCopy As String, ByVal QRTransactionID As String, ByVal QRHostRetrievalRefNo As String, Optional ByVal EntryMode As String = "", Optional ByVal PinRequired As String = "", Optional ByVal TC As String = "", Optional ByVal CardExpiry As String = "")
         Me.MerchantId = MerchantId
         Me.DocNo = DocNo
         Me.PaymentCode = PaymentCode

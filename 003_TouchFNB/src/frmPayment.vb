@@ -110,6 +110,10 @@ Partial Class frmPayment
     Public FassPayPaymentCode As String         'PaymentTypeBtn Code (FassPayID)
     Public RefundAmount As Decimal              'Refund amount
     Public sRevenueCardType As String
+    Public sPineLabsCardType As String
+    Public bIsPineLabsRequestSuccess As Boolean = False
+    ''' <summary>The DuitNow QR (Base64 image) of the payment that frmSppQRPay shows.</summary>
+    Public tPaymentAmount As String
     Public SRazerPayChannelID As String
     Public SRazerPayCardName As String
 

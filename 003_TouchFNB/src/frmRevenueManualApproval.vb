@@ -8,7 +8,7 @@ Public Class frmRevenueManualApproval
         InitializeComponent()
 
         If DefaultSetting.sSysTheme <> "Default" Then
-            ChangeTheme(DefaultSetting.sSysTheme, Me)
+            ThemeManager.ChangeTheme(DefaultSetting.sSysTheme, Me)
         End If
         ' Add any initialization after the InitializeComponent() call.
 

@@ -1,5 +1,4 @@
 Imports System.IO.Ports
-Imports System.Text.Encoding
 Imports System.Text
 Imports System.Threading
 
