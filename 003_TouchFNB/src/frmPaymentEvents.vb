@@ -52,6 +52,31 @@ Partial Public Class frmPayment
                 ProcessTouchNGO(drAcsm("DocumentNo").ToString, btn.PaymentCode, 0, "", "SALES")
             Case "FASSPAY"
                 FASSPAYPayment(btn.PaymentCode)
+            Case "PINELABS"
+                Using frm As New frmPineLabsTerminal
+                    frm.POSPaymentCode = btn.PaymentCode
+                    frm.TransactionCode = "4001"
+                    frm.AmountTransaction = CDec(txtPaymentAmount.Text)
+                    frm.TransactionID = drAcsm("DocumentNo").ToString
+                    frm.TransactionIDToTerminal = drAcsm("DocumentNo").ToString
+                    frm.ShowDialog()
+                End Using
+                If bIsPineLabsRequestSuccess Then
+                    bIsPineLabsRequestSuccess = False
+                    btnAdd.PerformClick()
+                End If
+            Case "INCARD"
+                Using frm As New frmInCardRedeem
+                    frm.ShowDialog()
+                End Using
+            Case "INCARDCR"
+                Using frm As New frmInCardCRRedeem
+                    frm.ShowDialog()
+                End Using
+            Case "INCARDVC"
+                Using frm As New frmInCardVoucherRedeem
+                    frm.ShowReDeem()
+                End Using
             Case Else
                 IsCardPayment = btn.IsForceCardNo = "Y"
                 If btn.IsForceCardNo = "Y" Or btn.IsForceApprovalCode = "Y" Or btn.IsForceBankName = "Y" Then
