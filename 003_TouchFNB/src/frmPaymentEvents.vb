@@ -255,7 +255,7 @@ Partial Public Class frmPayment
     ''' <summary>The bank charge of a card line, worked out on the amount to pay.</summary>
     Private Sub btnBankCharges2_Click(sender As Object, e As EventArgs) Handles btnBankCharges2.Click
         If txtPaymentAmount.Text = "" Then
-            FuncLib.ShowWaitDialog("Payment Amount Cannot be Blank.")
+            FuncLib.ShowWaitDialog("Payment Amount Cannot be Blank.", True, "")
             txtPaymentAmount.Focus()
             Exit Sub
         End If
