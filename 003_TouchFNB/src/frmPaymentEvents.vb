@@ -103,7 +103,7 @@ Partial Public Class frmPayment
             txtPaymentAmount.Focus()
             Exit Sub
         End If
-        Dim drAcpm As DataRow = CType(BsAcPayment.Current, DataRowView).Row
+        Dim drAcpm As DataRow = LookUpDataSet.AcPayment.Select("AcPaymentCode = " & stQuotedStr(cboPaymentType.SelectedValue.ToString))(0)
         Dim sPaymentCode As String = drAcpm("AcPaymentCode").ToString
         If (FSelectedIsForceCardNo = "Y" And txtCardNo2.Text = "") Or (FSelectedIsForceApprovalCode = "Y" And txtApprovalCode2.Text = "") Or
            (FSelectedIsForceBankName = "Y" And txtBankName.Text = "") Then
