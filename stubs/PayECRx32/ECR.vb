@@ -1,6 +1,8 @@
-Namespace PayECRx32
+' Stand-in for the PaySys ECR card-terminal link (PayECRx32.ECR), written from TouchFNB's calls; it is not the vendor's
+' library. It sits in TouchFNB's namespace because the callers name it TouchFNB.PayECRx32.ECR.
+Namespace TouchFNB.PayECRx32
     ''' <summary>
-    ''' Stand-in for the PaySys ECR card terminal link. No terminal is driven here: every command
+    ''' The terminal link. No terminal is driven here: every command
     ''' ends with status -1 ("no terminal"), which the payment screen shows as a failed
     ''' communication, unless a test sets Terminal to answer the command with the reply packet.
     ''' </summary>
