@@ -26,12 +26,16 @@ Public Class CommManager
     Private WithEvents comPort As New SerialPort()
     Private ReadOnly _display As RichTextBox
 
+    ''' <summary>A setting left blank or unreadable keeps the port's default (COM1, 9600, None, One, 8).</summary>
     Public Sub New(baudRate As String, parity As String, stopBits As String, dataBits As String, portName As String, display As RichTextBox)
-        comPort.BaudRate = CInt(baudRate)
-        comPort.Parity = CType([Enum].Parse(GetType(Parity), parity, True), Parity)
-        comPort.StopBits = CType([Enum].Parse(GetType(StopBits), stopBits, True), StopBits)
-        comPort.DataBits = CInt(dataBits)
-        comPort.PortName = portName
+        Dim iValue As Integer
+        If Integer.TryParse(baudRate, iValue) Then comPort.BaudRate = iValue
+        If Integer.TryParse(dataBits, iValue) Then comPort.DataBits = iValue
+        Dim eParity As Parity
+        If [Enum].TryParse(parity, True, eParity) Then comPort.Parity = eParity
+        Dim eStopBits As StopBits
+        If [Enum].TryParse(stopBits, True, eStopBits) AndAlso eStopBits <> IO.Ports.StopBits.None Then comPort.StopBits = eStopBits
+        If Not String.IsNullOrEmpty(portName) Then comPort.PortName = portName
         _display = display
     End Sub
 
