@@ -461,7 +461,10 @@ Public Module Values
 
     ''' <summary>Dates are stored as text in one form, so that they compare and sort as text.</summary>
     Public Function Canon(d As DateTime) As String
-        Return d.ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
+        ' SQL Server keeps a datetime to 1/300 s. Kept the same way, a value read back and sent
+        ' again (as TableAdapters do for their original values) finds its row.
+        Dim n = Math.Round(d.TimeOfDay.Ticks / (TimeSpan.TicksPerSecond / 300.0))
+        Return d.Date.AddTicks(CLng(Math.Floor(n * TimeSpan.TicksPerSecond / 300.0))).ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
     End Function
 
     Public Function NormalizeDateLiteral(s As String) As String

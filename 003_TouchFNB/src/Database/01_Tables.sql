@@ -83,8 +83,8 @@ CREATE TABLE AcBoostStore (
 )
 GO
 CREATE TABLE AcBrand (
-    Description nvarchar(255) NULL,
-    Code nvarchar(255) NULL,
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL,
     Brand nvarchar(255) NULL
 )
 GO
@@ -197,9 +197,14 @@ GO
 CREATE TABLE AcCat (
     Code nvarchar(max) NULL,
     Description nvarchar(max) NULL,
+    Printer1 nvarchar(max) NULL,
     y nvarchar(255) NULL,
-    Printer1 nvarchar(255) NULL,
     Category nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcCategory (
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcCID (
@@ -498,8 +503,8 @@ CREATE TABLE AcClientSocketSQLCounter (
 )
 GO
 CREATE TABLE AcColour (
-    Description nvarchar(255) NULL,
-    Code nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcCreditController (
@@ -746,7 +751,7 @@ CREATE TABLE AcCSDBatch (
 GO
 CREATE TABLE AcCSDCheck (
     DocumentNo nvarchar(max) NULL,
-    RecNo nvarchar(max) NULL,
+    RecNo int NULL,
     StockID nvarchar(max) NULL,
     Barcode nvarchar(max) NULL,
     Notes nvarchar(max) NULL,
@@ -910,7 +915,11 @@ CREATE TABLE AcCSDStaffMeal (
 )
 GO
 CREATE TABLE AcCSDStockRemark (
-    DocumentNo nvarchar(255) NULL
+    DocumentNo nvarchar(max) NULL,
+    ItemNo int NULL,
+    AcStockRemarkTemplateMID nvarchar(max) NULL,
+    AcStockRemarkTemplateDID nvarchar(max) NULL,
+    ParamValue decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcCSDThemeParkTicketQR (
@@ -1916,6 +1925,12 @@ CREATE TABLE AcFirstPartyDeliveryOrderM (
     EditDate datetime NULL
 )
 GO
+CREATE TABLE AcFirstPartyDODocumentNo (
+    AcFirstPartyDeliveryOrderGUID uniqueidentifier NULL,
+    DocumentNo nvarchar(max) NULL,
+    StopIndex int NULL
+)
+GO
 CREATE TABLE AcFirstPartyDriver (
     DriverID nvarchar(max) NULL,
     DriverName nvarchar(max) NULL,
@@ -1924,7 +1939,8 @@ CREATE TABLE AcFirstPartyDriver (
 )
 GO
 CREATE TABLE AcFormSetting (
-    AcObjectId nvarchar(255) NULL
+    AcObjectID nvarchar(max) NULL,
+    ObjectProperty nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcGroup (
@@ -1940,6 +1956,24 @@ CREATE TABLE AcGstTax (
     AcGstTaxDesc nvarchar(300) NULL,
     GSTTax decimal(18,2) NULL,
     TaxType nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcHomeDeliveryServiceDocNo (
+    AcHomeDeliveryServiceOrderMGUID uniqueidentifier NULL,
+    DocumentNo nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcHomeDeliveryServiceOrderM (
+    AcHomeDeliveryServiceOrderMGUID uniqueidentifier NULL,
+    AcHomeDeliveryServiceOrderMID nvarchar(max) NULL,
+    DeliveryStatus nvarchar(max) NULL,
+    DeliveryVendor nvarchar(max) NULL,
+    ReferenceNo nvarchar(max) NULL,
+    DeliveryRemark nvarchar(max) NULL,
+    CreateBy nvarchar(max) NULL,
+    CreateDate datetime NULL,
+    EditBy nvarchar(max) NULL,
+    EditDate datetime NULL
 )
 GO
 CREATE TABLE AcINCardCompanySystemSetting (
@@ -2120,6 +2154,13 @@ CREATE TABLE AcLalamoveAPISetting (
     TradeName nvarchar(max) NULL
 )
 GO
+CREATE TABLE AcLalamoveCreateDeliveryOrderWithDefaultValue (
+    DocumentNo nvarchar(max) NULL,
+    CreateDate datetime NULL,
+    DefaultVehicleServiceType nvarchar(max) NULL,
+    DefaultDeliveryScheduleTime datetime NULL
+)
+GO
 CREATE TABLE AcLalamoveDeliveryOrderD (
     DeliveryInfoToStopIndex int NULL,
     PODStatus nvarchar(max) NULL,
@@ -2162,6 +2203,26 @@ CREATE TABLE AcLalamoveDODocumentNo (
     DocumentNo nvarchar(255) NULL,
     StopIndex nvarchar(255) NULL,
     CustomerQuotedDeliveryCost decimal(18,4) NULL
+)
+GO
+CREATE TABLE AcLalamoveDoQuotation (
+    AcLalamoveGUID uniqueidentifier NULL,
+    QuotationJSON nvarchar(max) NULL,
+    TotalFee decimal(18,2) NULL,
+    TotalFeeCurrency nvarchar(max) NULL,
+    QuotationID nvarchar(max) NULL,
+    ExpireAt datetime NULL
+)
+GO
+CREATE TABLE AcLalamoveDriver (
+    DriverID nvarchar(max) NULL,
+    DriverName nvarchar(max) NULL,
+    DriverPhone nvarchar(max) NULL,
+    VehiclePlateNo nvarchar(max) NULL,
+    DriverPhotoUrl nvarchar(max) NULL,
+    DriverPhotoBinary varbinary(max) NULL,
+    Latitude decimal(18,2) NULL,
+    Longitude decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcLocation (
@@ -2340,16 +2401,17 @@ CREATE TABLE AcMIFAREStockAs (
 )
 GO
 CREATE TABLE AcModifier (
-    IsStk nvarchar(255) NULL,
-    ModifierGroup nvarchar(255) NULL,
-    Barcode nvarchar(255) NULL,
-    Price decimal(18,2) NULL,
-    Modifier nvarchar(255) NULL
+    ModifierGroup nvarchar(max) NULL,
+    Modifier nvarchar(max) NULL,
+    Barcode nvarchar(max) NULL,
+    IsStk nvarchar(max) NULL,
+    Price decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcModifierGroup (
     Code nvarchar(50) NULL,
-    Printer nvarchar(255) NULL
+    Description nvarchar(max) NULL,
+    Printer int NULL
 )
 GO
 CREATE TABLE AcModifierItem (
@@ -2360,7 +2422,9 @@ CREATE TABLE AcModifierItem (
 )
 GO
 CREATE TABLE AcMultiPrinter (
-    Code nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    PrinterDesc nvarchar(max) NULL,
+    PrinterName nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcMultiReport (
@@ -2438,8 +2502,10 @@ CREATE TABLE AcPersonal (
 )
 GO
 CREATE TABLE AcPersonalFingerPrint (
-    Code nvarchar(255) NULL,
-    FingerID nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    FingerID int NULL,
+    FingerName nvarchar(max) NULL,
+    FingerPrint nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcPointRD (
@@ -2528,15 +2594,18 @@ CREATE TABLE AcPOSCashBankInM (
     AcPersonalIDClosedBy nvarchar(max) NULL
 )
 GO
-CREATE TABLE AcPoscatMenu (
-    Menu nvarchar(255) NULL,
+CREATE TABLE AcPosCatMenu (
+    Menu nvarchar(max) NULL,
+    Category nvarchar(max) NULL,
+    Position int NULL,
     Description nvarchar(255) NULL,
-    Category nvarchar(255) NULL,
     y nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcPosItemMenu (
-    Barcode nvarchar(255) NULL
+    Category nvarchar(max) NULL,
+    Barcode nvarchar(max) NULL,
+    Position int NULL
 )
 GO
 CREATE TABLE AcPOSMallMember (
@@ -2592,7 +2661,7 @@ CREATE TABLE AcPosTable (
     Section nvarchar(20) NULL,
     Code nvarchar(10) NULL,
     Position int NULL,
-    TerminalHold nvarchar(255) NULL,
+    TerminalHold nvarchar(max) NULL,
     IsSplit nvarchar(255) NULL
 )
 GO
@@ -2727,9 +2796,11 @@ CREATE TABLE AcRazerRMSStore (
 )
 GO
 CREATE TABLE AcRazerRMSUploadTNGTrxRecords (
-    SubmitStatus nvarchar(255) NULL,
-    RefereceID nvarchar(255) NULL,
-    MessageCode nvarchar(255) NULL
+    RefereceID nvarchar(max) NULL,
+    DocumentNo nvarchar(max) NULL,
+    MessageCode nvarchar(max) NULL,
+    SubmitStatus nvarchar(max) NULL,
+    TrxDateTime datetime NULL
 )
 GO
 CREATE TABLE AcReferral (
@@ -2773,14 +2844,14 @@ CREATE TABLE AcScanVoucher (
 )
 GO
 CREATE TABLE AcSize (
-    Description nvarchar(255) NULL,
-    Code nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcSm (
     Code nvarchar(max) NULL,
     Name nvarchar(max) NULL,
-    Commission nvarchar(max) NULL,
+    Commission decimal(18,2) NULL,
     CreateBy nvarchar(max) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(max) NULL,
@@ -3159,12 +3230,12 @@ CREATE TABLE AcTaxEffectiveAs (
 )
 GO
 CREATE TABLE AcTimeAttend (
+    Code nvarchar(max) NULL,
     NAME nvarchar(max) NULL,
     SWIPEIN datetime NULL,
     SWIPETYPE nvarchar(max) NULL,
     SWIPEOUT datetime NULL,
     LASTSWIPE datetime NULL,
-    Code nvarchar(20) NULL,
     SwapDate datetime NULL,
     SwapTimeIn datetime NULL,
     SwapTimeOut datetime NULL,
@@ -3199,6 +3270,11 @@ CREATE TABLE AcTnPPromoCardGroup (
     CardGroup nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcUom (
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
+)
+GO
 CREATE TABLE AcVoucherD (
     VoucherUsedCount int NULL,
     VoucherNo nvarchar(255) NULL,
@@ -3226,6 +3302,12 @@ CREATE TABLE acvw_AcLalamoveDODocumentNo (
     CustomerQuotedDeliveryCost decimal(18,4) NULL,
     CustomerName nvarchar(max) NULL,
     FullStatus nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcvwHomeDeliveryServiceDocNo (
+    AcHomeDeliveryServiceOrderMGUID uniqueidentifier NULL,
+    DocumentNo nvarchar(max) NULL,
+    CustomerName nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcvwLalmoveDeliveryOrderM (
@@ -3339,19 +3421,19 @@ GO
 CREATE TABLE AcXilnexSalesSubmit (
     DocumentNo nvarchar(max) NULL,
     LastSubmitedTime datetime NULL,
-    XilnexDocumentNo nvarchar(255) NULL,
-    ResponseStatus nvarchar(255) NULL,
-    IsCreditSalesPaymentSubmitted nvarchar(255) NULL
+    IsCreditSalesPaymentSubmitted nvarchar(max) NULL,
+    ResponseStatus nvarchar(max) NULL,
+    XilnexDocumentNo nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcXilnexSalesSubmitHist (
     DocumentNo nvarchar(max) NULL,
+    AttemptDate datetime NULL,
+    SubmitURL nvarchar(max) NULL,
     SubmitJSONString nvarchar(max) NULL,
     ResponseJSONString nvarchar(max) NULL,
-    SubmitURL nvarchar(max) NULL,
     ResponseStatus nvarchar(max) NULL,
-    ErrorMessage nvarchar(max) NULL,
-    AttemptDate datetime NULL
+    ErrorMessage nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcXilnexSalesSubmitStockList (
@@ -3410,7 +3492,7 @@ CREATE TABLE ROCashSaleMasterLog (
 )
 GO
 CREATE TABLE SysCompanyProfile (
-    CompanyID int NULL,
+    CompanyID int IDENTITY(1,1) NOT NULL,
     CompanyName nvarchar(max) NULL,
     ROCNo nvarchar(max) NULL,
     Address1 nvarchar(max) NULL,
@@ -3465,12 +3547,13 @@ CREATE TABLE SysDocNo (
     DocumentGroup nvarchar(max) NULL,
     DocumentType nvarchar(max) NULL,
     Description nvarchar(max) NULL,
-    LastNumber nvarchar(max) NULL,
+    LastNumber int NULL,
     EditBy nvarchar(max) NULL,
     EditDate datetime NULL
 )
 GO
-CREATE TABLE SysLogAPITrxRow (
+CREATE TABLE SysLogAPITrx (
+    RecordID uniqueidentifier NULL,
     LogLevel int NULL,
     LogModule nvarchar(max) NULL,
     LogInfo nvarchar(max) NULL,
@@ -3500,7 +3583,7 @@ CREATE TABLE SysLogCreditCardTerminalFieldData (
 )
 GO
 CREATE TABLE SysLogEWalletTrx (
-    RecordID int NULL,
+    RecordID uniqueidentifier NULL,
     LogLevel int NULL,
     LogInfo nvarchar(max) NULL,
     TrxDate datetime NULL,
@@ -3508,20 +3591,20 @@ CREATE TABLE SysLogEWalletTrx (
 )
 GO
 CREATE TABLE SysLogGivadoWebAPIRequest (
+    SolvaDexOrderID nvarchar(max) NULL,
     JsonRequestBody nvarchar(max) NULL,
     IsSuccess nvarchar(max) NULL,
     RequestResult nvarchar(max) NULL,
     Usercode nvarchar(max) NULL,
-    TrxDate datetime NULL,
-    SolvaDexOrderID nvarchar(max) NULL
+    TrxDate datetime NULL
 )
 GO
 CREATE TABLE SysLogINCardAPI (
     DocumentNo nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
     RequestData nvarchar(max) NULL,
     ResponseData nvarchar(max) NULL,
     ErrorMessage nvarchar(max) NULL,
-    RequestUrl nvarchar(max) NULL,
     IsSetTimeOut nvarchar(max) NULL,
     RequestTimeOut nvarchar(max) NULL,
     Usercode nvarchar(max) NULL,
@@ -3529,7 +3612,7 @@ CREATE TABLE SysLogINCardAPI (
 )
 GO
 CREATE TABLE SysLogINcardRegistration (
-    RecordID int NULL,
+    RecordID int IDENTITY(1,1) NOT NULL,
     RegistrationDate datetime NULL,
     RegistrationTime datetime NULL,
     LocationID nvarchar(max) NULL,
@@ -3540,8 +3623,18 @@ CREATE TABLE SysLogINcardRegistration (
     IsSync nvarchar(max) NULL
 )
 GO
+CREATE TABLE SysLogNotice2GoAPI (
+    DocumentNo nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
+    RequestData nvarchar(max) NULL,
+    ResponseData nvarchar(max) NULL,
+    ErrorMessage nvarchar(max) NULL,
+    Usercode nvarchar(max) NULL,
+    TrxDate datetime NULL
+)
+GO
 CREATE TABLE SysLogRMSTNGTerminal (
-    RecordID int NULL,
+    RecordID uniqueidentifier NULL,
     DocumentNo nvarchar(max) NULL
 )
 GO

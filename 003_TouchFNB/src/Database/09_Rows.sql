@@ -1,6 +1,6 @@
 -- The rows that the program's first start needs: a company, the system settings row, a terminal
 -- and a user to log in with (password 1234).
-INSERT INTO SysCompanyProfile (CompanyID, CompanyName) VALUES (N'01', N'My Company')
+INSERT INTO SysCompanyProfile (CompanyName) VALUES (N'My Company')
 GO
 INSERT INTO SysSetting (LoginBackgroundPicPath) VALUES (NULL)
 GO
