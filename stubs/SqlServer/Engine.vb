@@ -370,6 +370,7 @@ Public Class Session
                 End If
             Case "INSERT", "UPDATE", "DELETE", "TRUNCATE"
                 If t(0).IsWord("TRUNCATE") Then t = Tokenize("DELETE FROM " & t(t.Count - 1).Text)
+                If t(0).IsWord("UPDATE") Then t = RewriteUpdate(t)
                 Dim n = NonQuery(Translate(t, _db.Funcs, f.Vars), f)
                 If Not _noCount Then f.Results.Add(New Result With {.RowCount = n})
             Case "DECLARE"

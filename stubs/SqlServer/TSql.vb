@@ -164,6 +164,68 @@ Public Module TSql
         Return t
     End Function
 
+    ''' <summary>
+    ''' UPDATE x SET a.c = ... FROM T x JOIN U y ON ... WHERE ...: SQLite names the target table
+    ''' after UPDATE, keeps it out of FROM and takes unqualified columns after SET.
+    ''' </summary>
+    Public Function RewriteUpdate(t As List(Of Tok)) As List(Of Tok)
+        Dim setAt = -1, fromAt = -1, whereAt = -1, d = 0
+        For i = 1 To t.Count - 1
+            If t(i).IsP("(") Then d += 1
+            If t(i).IsP(")") Then d -= 1
+            If d <> 0 Then Continue For
+            If setAt < 0 AndAlso t(i).IsWord("SET") Then setAt = i
+            If setAt > 0 AndAlso fromAt < 0 AndAlso whereAt < 0 AndAlso t(i).IsWord("FROM") Then fromAt = i
+            If setAt > 0 AndAlso whereAt < 0 AndAlso t(i).IsWord("WHERE") Then whereAt = i
+        Next
+        If setAt < 0 Then Return t
+        Dim target = t.GetRange(1, setAt - 1)
+        Dim assigns As New List(Of Tok)
+        For Each part In SplitCommas(t.GetRange(setAt + 1, If(fromAt > 0, fromAt, If(whereAt > 0, whereAt, t.Count)) - setAt - 1))
+            If part.Count > 3 AndAlso part(1).IsP(".") AndAlso part(3).IsP("=") Then part.RemoveRange(0, 2)
+            If assigns.Count > 0 Then assigns.Add(New Tok("P"c, ","))
+            assigns.AddRange(part)
+        Next
+        Dim cond = If(whereAt > 0, t.GetRange(whereAt + 1, t.Count - whereAt - 1), New List(Of Tok))
+        Dim from = If(fromAt > 0, t.GetRange(fromAt + 1, If(whereAt > 0, whereAt, t.Count) - fromAt - 1), New List(Of Tok))
+        If target.Count = 1 AndAlso from.Count > 0 AndAlso (from(0).Kind = "W"c OrElse from(0).Kind = "Q"c) Then
+            ' When the target is the first table of FROM ("T x"), it moves after UPDATE, and the
+            ' ON of the join that follows it joins the WHERE.
+            Dim aliasAt = 0
+            If from.Count > 1 AndAlso (from(1).Kind = "W"c OrElse from(1).Kind = "Q"c) AndAlso Not from(1).IsWord("INNER", "LEFT", "RIGHT", "JOIN", "ON", "WITH", "CROSS", "FULL", "OUTER") Then
+                aliasAt = If(from(1).IsWord("AS"), 2, 1)
+            End If
+            If String.Equals(from(aliasAt).Text, target(0).Text, StringComparison.OrdinalIgnoreCase) Then
+                target = New List(Of Tok) From {from(0), New Tok("W"c, "AS"), from(aliasAt)}
+                from.RemoveRange(0, aliasAt + 1)
+                If from.Count > 0 AndAlso from(0).IsP(",") Then
+                    from.RemoveAt(0)
+                ElseIf from.Count > 0 Then
+                    While from.Count > 0 AndAlso from(0).IsWord("INNER", "LEFT", "OUTER", "JOIN") : from.RemoveAt(0) : End While
+                    Dim onAt = from.FindIndex(Function(x) x.IsWord("ON"))
+                    If onAt > 0 Then
+                        Dim endAt = from.FindIndex(onAt, Function(x) x.IsWord("JOIN", "INNER", "LEFT", "RIGHT", "CROSS"))
+                        If endAt < 0 Then endAt = from.Count
+                        Dim onCond = from.GetRange(onAt + 1, endAt - onAt - 1)
+                        from.RemoveRange(onAt, endAt - onAt)
+                        cond = If(cond.Count = 0, onCond, Wrap(onCond).Concat({New Tok("W"c, "AND")}).Concat(Wrap(cond)).ToList())
+                    End If
+                End If
+            End If
+        End If
+        Dim r As New List(Of Tok) From {t(0)}
+        r.AddRange(target) : r.Add(New Tok("W"c, "SET")) : r.AddRange(assigns)
+        If from.Count > 0 Then r.Add(New Tok("W"c, "FROM")) : r.AddRange(from)
+        If cond.Count > 0 Then r.Add(New Tok("W"c, "WHERE")) : r.AddRange(cond)
+        Return r
+    End Function
+
+    Private Function Wrap(t As List(Of Tok)) As List(Of Tok)
+        Dim r As New List(Of Tok) From {New Tok("P"c, "(")}
+        r.AddRange(t) : r.Add(New Tok("P"c, ")"))
+        Return r
+    End Function
+
     ''' <summary>Drops the database and schema parts of names: TouchPOS.dbo.X, master..X, dbo.X, sys.X.</summary>
     Private Function StripPrefixes(t As List(Of Tok), funcs As Dictionary(Of String, Routine)) As List(Of Tok)
         Dim o As New List(Of Tok)
@@ -457,7 +519,7 @@ Public Module Values
     Private ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Private ReadOnly DateLiteral As New Regex("^\s*\d{4}-\d{1,2}-\d{1,2}(\s+|T)?(\d{1,2}:\d{1,2}(:\d{1,2}(\.\d{1,7})?)?)?\s*$")
     Private ReadOnly CanonDate As New Regex("^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}\.\d{3}$")
-    Private ReadOnly DateFormats As String() = {"yyyy-M-d H:m:s.FFFFFFF", "yyyy-M-d H:m:s", "yyyy-M-d H:m", "yyyy-M-d", "yyyy-M-dTH:m:s.FFFFFFF", "yyyy-M-dTH:m:s", "yyyyMMdd", "yyyyMMdd H:m:s", "d/M/yyyy", "d/M/yyyy H:m:s", "M/d/yyyy H:m:s", "H:m:s"}
+    Private ReadOnly DateFormats As String() = {"yyyy-M-d H:m:s.FFFFFFF", "yyyy-M-d H:m:s", "yyyy-M-d H:m", "yyyy-M-d", "yyyy-M-dTH:m:s.FFFFFFF", "yyyy-M-dTH:m:s", "yyyyMMdd", "yyyyMMdd H:m:s", "M/d/yyyy", "M/d/yyyy H:m:s", "M/d/yyyy h:m:s tt", "MMM d yyyy h:mmtt", "H:m:s"}
 
     ''' <summary>Dates are stored as text in one form, so that they compare and sort as text.</summary>
     Public Function Canon(d As DateTime) As String
@@ -483,7 +545,7 @@ Public Module Values
         If TypeOf v Is Double OrElse TypeOf v Is Long OrElse TypeOf v Is Integer OrElse TypeOf v Is Decimal Then Return New DateTime(1900, 1, 1).AddDays(Convert.ToDouble(v, Inv))
         Dim s = CStr(v).Trim()
         Dim d As DateTime
-        If style = 101 AndAlso DateTime.TryParseExact(s, {"M/d/yyyy", "M/d/yyyy H:m:s"}, Inv, DateTimeStyles.None, d) Then Return d
+        If (style = 103 OrElse style = 104 OrElse style = 105) AndAlso DateTime.TryParseExact(s.Replace("."c, "/"c).Replace("-"c, "/"c), {"d/M/yyyy", "d/M/yyyy H:m:s"}, Inv, DateTimeStyles.None, d) Then Return d
         If DateTime.TryParseExact(s, DateFormats, Inv, DateTimeStyles.AllowInnerWhite, d) Then Return d
         Return DateTime.Parse(s, Inv)
     End Function
