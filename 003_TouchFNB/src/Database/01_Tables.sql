@@ -89,7 +89,7 @@ CREATE TABLE AcBrand (
 )
 GO
 CREATE TABLE AcCard (
-    code nvarchar(20) NULL,
+    Code nvarchar(max) NULL,
     Name nvarchar(max) NULL,
     Address1 nvarchar(max) NULL,
     Address2 nvarchar(max) NULL,
@@ -476,7 +476,12 @@ CREATE TABLE AcClientSocketLog (
 GO
 CREATE TABLE AcClientSocketPOSServer (
     AcLocationID nvarchar(255) NULL,
-    TerminalID nvarchar(255) NULL
+    TerminalID nvarchar(255) NULL,
+    ClientSocketID nvarchar(255) NULL,
+    POSDatabaseInstance nvarchar(255) NULL,
+    POSDatabaseName nvarchar(255) NULL,
+    POSDatabaseUsername nvarchar(255) NULL,
+    POSDatabasePassword nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSUpdateD (
@@ -1790,7 +1795,8 @@ CREATE TABLE AcDefAcc (
     OtherAccount nvarchar(10) NULL,
     DefaultCardGroup nvarchar(20) NULL,
     AcTaxIDServiceChargeSVT nvarchar(20) NULL,
-    AcTaxIDSupplySST nvarchar(20) NULL
+    AcTaxIDSupplySST nvarchar(20) NULL,
+    DefPointMethod nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcDeliveryOrderStatusHistory (
@@ -1852,15 +1858,15 @@ CREATE TABLE AcDiscount (
 )
 GO
 CREATE TABLE AcDiscountReason (
-    AcDiscountReasonCode nvarchar(10) NULL,
     AcDiscountReasonDesc nvarchar(50) NULL,
+    AcDiscountReason nvarchar(255) NULL,
+    AcDiscountReasonCode nvarchar(10) NULL,
     DisplaySeq decimal(18,2) NULL,
     CreateBy nvarchar(20) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(20) NULL,
     EditDate datetime NULL,
-    Stamp int NULL,
-    AcDiscountReason nvarchar(255) NULL
+    Stamp int NULL
 )
 GO
 CREATE TABLE AcEInvoiceTransactionM (
@@ -1952,10 +1958,10 @@ CREATE TABLE AcGroup (
 )
 GO
 CREATE TABLE AcGstTax (
-    AcGstTaxCode nvarchar(10) NULL,
-    AcGstTaxDesc nvarchar(300) NULL,
     GSTTax decimal(18,2) NULL,
-    TaxType nvarchar(255) NULL
+    AcGstTaxCode nvarchar(10) NULL,
+    TaxType nvarchar(255) NULL,
+    AcGstTaxDesc nvarchar(300) NULL
 )
 GO
 CREATE TABLE AcHomeDeliveryServiceDocNo (
@@ -2046,6 +2052,7 @@ CREATE TABLE AcINCardStockAs (
 )
 GO
 CREATE TABLE AcINCardVoucherPlanM (
+    BonusBuyNumber nvarchar(max) NULL,
     AcINCardVoucherPlanMID nvarchar(max) NULL,
     PlanStartDate datetime NULL,
     PlanEndDate datetime NULL,
@@ -2053,26 +2060,13 @@ CREATE TABLE AcINCardVoucherPlanM (
     AwardMethod nvarchar(max) NULL,
     MinAmountRedeem decimal(18,2) NULL,
     QuantityAward int NULL,
-    MaxQuantityRedeem int NULL,
-    RewardTitle nvarchar(max) NULL,
-    RewardDesc1 nvarchar(max) NULL,
-    RewardDesc2 nvarchar(max) NULL,
-    RewardDesc3 nvarchar(max) NULL,
-    AcINCardVoucherAutoApplyGroupID nvarchar(max) NULL,
-    BonusBuyNumber nvarchar(max) NULL,
-    BonusBuyDescription nvarchar(max) NULL,
-    AcStockID nvarchar(max) NULL,
-    AcStockUOMID nvarchar(max) NULL,
-    VoucherType nvarchar(max) NULL,
-    VType nvarchar(max) NULL,
-    VoucherCode nvarchar(max) NULL,
-    VoucherValue decimal(18,2) NULL,
-    VoucherUnit nvarchar(max) NULL,
-    MaxDisAmount decimal(18,2) NULL,
-    MemberOnly int NULL,
     InputRewardTitle nvarchar(255) NULL,
     InputRewardDesc2 nvarchar(255) NULL,
     InputRewardDesc3 nvarchar(255) NULL,
+    AcINCardVoucherAutoApplyGroupID nvarchar(max) NULL,
+    BonusBuyDescription nvarchar(max) NULL,
+    AcStockID nvarchar(max) NULL,
+    AcStockUOMID nvarchar(max) NULL,
     InputVoucherType nvarchar(255) NULL,
     InputVType nvarchar(255) NULL,
     InputVoucherCode nvarchar(255) NULL,
@@ -2080,7 +2074,19 @@ CREATE TABLE AcINCardVoucherPlanM (
     InputVoucherUnit nvarchar(255) NULL,
     InputMaxDisAmount decimal(18,2) NULL,
     InputMemberOnly nvarchar(255) NULL,
-    InputRewardDesc1 nvarchar(255) NULL
+    MaxQuantityRedeem int NULL,
+    InputRewardDesc1 nvarchar(255) NULL,
+    RewardTitle nvarchar(max) NULL,
+    RewardDesc1 nvarchar(max) NULL,
+    RewardDesc2 nvarchar(max) NULL,
+    RewardDesc3 nvarchar(max) NULL,
+    VoucherType nvarchar(max) NULL,
+    VType nvarchar(max) NULL,
+    VoucherCode nvarchar(max) NULL,
+    VoucherValue decimal(18,2) NULL,
+    VoucherUnit nvarchar(max) NULL,
+    MaxDisAmount decimal(18,2) NULL,
+    MemberOnly int NULL
 )
 GO
 CREATE TABLE AcINCardVoucherPlanRedeemExcludeStockAs (
@@ -2409,7 +2415,7 @@ CREATE TABLE AcModifier (
 )
 GO
 CREATE TABLE AcModifierGroup (
-    Code nvarchar(50) NULL,
+    Code nvarchar(max) NULL,
     Description nvarchar(max) NULL,
     Printer int NULL
 )
@@ -2456,30 +2462,30 @@ CREATE TABLE AcOnlineSalesHist (
 )
 GO
 CREATE TABLE AcPayment (
-    AcPaymentCode nvarchar(10) NULL,
-    AcPaymentDesc nvarchar(50) NULL,
+    Active nvarchar(1) NULL,
     PaymentType nvarchar(10) NULL,
+    IsEnableDeposit nvarchar(255) NULL,
+    AcPaymentDesc nvarchar(50) NULL,
+    IsAllowExceedValue nvarchar(255) NULL,
+    AcPaymentCode nvarchar(10) NULL,
+    Visible nvarchar(1) NULL,
     DisplaySeq decimal(18,2) NULL,
     DisplayButtonBgColor bigint NULL,
-    Active nvarchar(1) NULL,
     IsSystem nvarchar(1) NULL,
     CreateBy nvarchar(20) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(20) NULL,
     EditDate datetime NULL,
     PaymentValue decimal(18,2) NULL,
-    Visible nvarchar(1) NULL,
     IsForceBankName nvarchar(1) NULL,
     IsForceCardNo nvarchar(1) NULL,
     IsForceApprovalCode nvarchar(1) NULL,
-    DisplayButtonText nvarchar(20) NULL,
-    IsEnableDeposit nvarchar(255) NULL,
-    IsAllowExceedValue nvarchar(255) NULL
+    DisplayButtonText nvarchar(20) NULL
 )
 GO
 CREATE TABLE AcPersonal (
-    Code nvarchar(10) NULL,
-    Name nvarchar(50) NULL,
+    Code nvarchar(max) NULL,
+    Name nvarchar(max) NULL,
     FNBPassword nvarchar(max) NULL,
     CreateBy nvarchar(max) NULL,
     CreateDate datetime NULL,
@@ -2619,8 +2625,8 @@ CREATE TABLE AcPOSMallMember (
 )
 GO
 CREATE TABLE AcPosMenu (
-    Code nvarchar(50) NULL,
-    Description nvarchar(100) NULL
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcPosReservation (
@@ -2658,8 +2664,8 @@ CREATE TABLE AcPOSSysModuleButtonVisibilityTemplateM (
 )
 GO
 CREATE TABLE AcPosTable (
-    Section nvarchar(20) NULL,
-    Code nvarchar(10) NULL,
+    Section nvarchar(max) NULL,
+    Code nvarchar(max) NULL,
     Position int NULL,
     TerminalHold nvarchar(max) NULL,
     IsSplit nvarchar(255) NULL
@@ -3113,8 +3119,9 @@ CREATE TABLE AcStkUom (
 )
 GO
 CREATE TABLE AcStockBatchBalanceLocation (
-    AcStockID nvarchar(40) NULL,
+    AcStockid nvarchar(40) NULL,
     AcStockUOMID nvarchar(20) NULL,
+    StockBatchExpiryDate datetime NULL,
     AcCompanyID nvarchar(max) NULL,
     StockBatchNumber nvarchar(max) NULL,
     AcLocationID nvarchar(max) NULL,
@@ -3124,7 +3131,6 @@ CREATE TABLE AcStockBatchBalanceLocation (
     CreateDate datetime NULL,
     EditDate datetime NULL,
     StockBatchAdmissionDate datetime NULL,
-    StockBatchExpiryDate datetime NULL,
     StockBatchManufactureDate datetime NULL,
     ItemRemark1 nvarchar(max) NULL,
     ItemRemark2 nvarchar(max) NULL,
@@ -3229,28 +3235,28 @@ CREATE TABLE AcTaxEffectiveAs (
     EffectiveTo nvarchar(255) NULL
 )
 GO
-CREATE TABLE AcTimeAttend (
+CREATE TABLE ActimeAttend (
     Code nvarchar(max) NULL,
-    NAME nvarchar(max) NULL,
-    SWIPEIN datetime NULL,
-    SWIPETYPE nvarchar(max) NULL,
-    SWIPEOUT datetime NULL,
-    LASTSWIPE datetime NULL,
-    SwapDate datetime NULL,
     SwapTimeIn datetime NULL,
     SwapTimeOut datetime NULL,
-    SwapType nvarchar(50) NULL,
+    Swaptype nvarchar(50) NULL,
+    IsForceOut nvarchar(255) NULL,
+    d nvarchar(255) NULL,
+    SwapDate datetime NULL,
     LastSwapDate datetime NULL,
     CreateBy nvarchar(20) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(20) NULL,
     EditDate datetime NULL,
-    IsForceOut nvarchar(255) NULL,
-    d nvarchar(255) NULL,
     IsSync nvarchar(255) NULL,
     SwapTime datetime NULL,
     FORCEOUTBY nvarchar(255) NULL,
-    FORCEOUTDATE datetime NULL
+    FORCEOUTDATE datetime NULL,
+    NAME nvarchar(max) NULL,
+    SWIPEIN datetime NULL,
+    SWIPETYPE nvarchar(max) NULL,
+    SWIPEOUT datetime NULL,
+    LASTSWIPE datetime NULL
 )
 GO
 CREATE TABLE AcTimeAttendList (
@@ -3311,7 +3317,10 @@ CREATE TABLE AcvwHomeDeliveryServiceDocNo (
 )
 GO
 CREATE TABLE AcvwLalmoveDeliveryOrderM (
+    AcLalamoveGUID uniqueidentifier NULL,
     AcLalamoveDeliveryOrderMID nvarchar(100) NULL,
+    LalamoveOrderRef nvarchar(200) NULL,
+    LalamoveCustomerOrderId nvarchar(200) NULL,
     DeliveryStatus nvarchar(50) NULL,
     Price decimal(18,2) NULL,
     DriverId nvarchar(50) NULL,
@@ -3320,24 +3329,21 @@ CREATE TABLE AcvwLalmoveDeliveryOrderM (
     RequesterContact nvarchar(100) NULL,
     AdditionalServices nvarchar(max) NULL,
     IsRequireProofOfDelivery nvarchar(1) NULL,
-    ShareLink nvarchar(max) NULL,
-    CreateAt datetime NULL,
-    ScheduleAt datetime NULL,
-    LalamoveOrderRef nvarchar(200) NULL,
-    LalamoveCustomerOrderId nvarchar(200) NULL,
     IsSMSNotification nvarchar(1) NULL,
     FleetOption nvarchar(100) NULL,
+    ShareLink nvarchar(max) NULL,
+    ScheduleAt datetime NULL,
+    CreateAt datetime NULL,
     CreateBy nvarchar(10) NULL,
+    EditAt datetime NULL,
+    EditBy nvarchar(255) NULL,
     DocumentNoList nvarchar(max) NULL,
+    CustomerNameList nvarchar(max) NULL,
     DriverName nvarchar(200) NULL,
     VehiclePlateNo nvarchar(50) NULL,
     DriverPhone nvarchar(200) NULL,
-    AcLalamoveGUID uniqueidentifier NULL,
-    CustomerNameList nvarchar(max) NULL,
     HoldBillNoList nvarchar(max) NULL,
-    TotalBillAmount decimal(18,2) NULL,
-    EditAt datetime NULL,
-    EditBy nvarchar(255) NULL
+    TotalBillAmount decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcWaitLstProgress (
@@ -3922,7 +3928,13 @@ CREATE TABLE SysSetting (
     SolvaDexVendor nvarchar(20) NULL,
     O2OEcomAPIURL nvarchar(300) NULL,
     O2OEcomAPIKey nvarchar(300) NULL,
-    IsEnforcePasswordComplexityForPOSUser nvarchar(1) NULL
+    IsEnforcePasswordComplexityForPOSUser nvarchar(1) NULL,
+    IsUseInCardPackage nvarchar(1) NULL,
+    PrescriptionIsAbleCloseAfterPrint nvarchar(1) NULL,
+    IsEnableLoadAllStockPrompt nvarchar(255) NULL,
+    IsRetail nvarchar(255) NULL,
+    MifareDepositBarcode nvarchar(255) NULL,
+    MifareRefundBarcode nvarchar(255) NULL
 )
 GO
 CREATE TABLE SysTerminalCounterHist (
@@ -3948,11 +3960,11 @@ CREATE TABLE SysTerminalCounterShiftHist (
 )
 GO
 CREATE TABLE SysTerminalSetting (
-    StartupScreen nvarchar(255) NULL,
+    StartupScreen int NULL,
     terminal nvarchar(255) NULL,
     sIsUseOpenCounter nvarchar(255) NULL,
     sCounterStatus nvarchar(255) NULL,
-    OpeningAmt decimal(18,2) NULL,
+    OpeningAmt decimal(18,4) NULL,
     RMSTouchNGOLastSAMMariesDate datetime NULL,
     RMSTouchNGOLastTransactionDate datetime NULL,
     InCardSecureCode nvarchar(255) NULL,
@@ -3969,7 +3981,75 @@ CREATE TABLE SysTerminalSetting (
     TouchNGoAccessCode nvarchar(255) NULL,
     TouchNGoTerminalID nvarchar(255) NULL,
     Printer nvarchar(255) NULL,
-    Menu nvarchar(255) NULL
+    Menu nvarchar(255) NULL,
+    IsPineLabsTerminalProductionMode nvarchar(1) NULL,
+    CounterOpenTime datetime NULL,
+    CounterOpenAmount decimal(18,4) NULL,
+    GHLBankCharges decimal(18,4) NULL,
+    GHLTransactionResponseTimeOut decimal(18,4) NULL,
+    iDailyDetailOrderBy int NULL,
+    iDailyDetailThenBy int NULL,
+    DisplayLine1 int NULL,
+    DisplayLine2 int NULL,
+    DisplayPosition int NULL,
+    PineLabsTerminalCountDownTimer int NULL,
+    ReceiptPrinting int NULL,
+    ScanPaperFeed int NULL,
+    AutoLockUser nvarchar(255) NULL,
+    CounterOpenBy nvarchar(255) NULL,
+    CounterPrefix nvarchar(255) NULL,
+    CreditCardPrintDuplicate nvarchar(255) NULL,
+    Display1 nvarchar(255) NULL,
+    Display2 nvarchar(255) NULL,
+    sDisplayBaudRate nvarchar(255) NULL,
+    DisplayClose1 nvarchar(255) NULL,
+    DisplayClose2 nvarchar(255) NULL,
+    sDisplayDataBit nvarchar(255) NULL,
+    sDisplayParity nvarchar(255) NULL,
+    DisplayPort nvarchar(255) NULL,
+    sDisplayStopBit nvarchar(255) NULL,
+    DrawerCommand nvarchar(255) NULL,
+    DrawerPort nvarchar(255) NULL,
+    EISIsLink nvarchar(255) NULL,
+    GHLComPortBaudRate nvarchar(255) NULL,
+    GHLComPortDataBits nvarchar(255) NULL,
+    GHLComPortName nvarchar(255) NULL,
+    GHLComPortParity nvarchar(255) NULL,
+    GHLComPortStopBits nvarchar(255) NULL,
+    GHLLinkToBank nvarchar(255) NULL,
+    isDescription1 nvarchar(255) NULL,
+    IsEnableFingerPrintDevice nvarchar(255) NULL,
+    IsForceCashCount nvarchar(255) NULL,
+    IsLinkDisplay nvarchar(255) NULL,
+    IsLinkDrawer nvarchar(255) NULL,
+    IsLinkScreenDisplay nvarchar(255) NULL,
+    sIsOpenDrawerAfterClose nvarchar(255) NULL,
+    sIsOpenDrawerAfterOpen nvarchar(255) NULL,
+    IsPayClose nvarchar(255) NULL,
+    sIsPrintCashCount nvarchar(255) NULL,
+    IsCloseCounterPrint nvarchar(255) NULL,
+    sIsPrintDailycollection nvarchar(255) NULL,
+    sIsPrintDailyDetail nvarchar(255) NULL,
+    sIsPrintDailySummary nvarchar(255) NULL,
+    sIsPrintDepositCollection nvarchar(255) NULL,
+    sIsPrintEOD nvarchar(255) NULL,
+    IsPrinteWalletSlip nvarchar(255) NULL,
+    sIsPrintPointRedemption nvarchar(255) NULL,
+    sIsPrintRefund nvarchar(255) NULL,
+    IsPrintReportInDotMatrix nvarchar(255) NULL,
+    IsScanPrintCut nvarchar(255) NULL,
+    IsUseCashDrawerCommand nvarchar(255) NULL,
+    IsUseScreenDisplay2 nvarchar(255) NULL,
+    sDisplayManualSetting nvarchar(255) NULL,
+    MifareComPortName nvarchar(255) NULL,
+    sPromptMultiReceiptRep nvarchar(255) NULL,
+    RevenueTerminalComPort nvarchar(255) NULL,
+    RMSTouchNGOPortName nvarchar(255) NULL,
+    ShutDownWin nvarchar(255) NULL,
+    TerminalCashLimitAlert nvarchar(255) NULL,
+    TimeAttendLoginPwdType nvarchar(255) NULL,
+    IsAdvTimeAttendType nvarchar(255) NULL,
+    WeighingMachineModel nvarchar(255) NULL
 )
 GO
 CREATE TABLE Vloy_mt_CardType (
