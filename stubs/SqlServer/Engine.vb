@@ -70,6 +70,36 @@ Public Class Database
     Public Conn As SqliteConnection
     Public Procs As New Dictionary(Of String, Routine)(StringComparer.OrdinalIgnoreCase)
     Public Funcs As New Dictionary(Of String, Routine)(StringComparer.OrdinalIgnoreCase)
+    Private _textColumns As HashSet(Of String)
+
+    ''' <summary>Column names declared as text in most of the tables that have them: "+" joins these.</summary>
+    Public Function TextColumns() As HashSet(Of String)
+        If _textColumns IsNot Nothing Then Return _textColumns
+        Dim votes As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
+        Dim tables As New List(Of String)
+        Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table'", Conn)
+            Using r = cmd.ExecuteReader()
+                While r.Read() : tables.Add(r.GetString(0)) : End While
+            End Using
+        End Using
+        For Each tb In tables
+            Using cmd As New SqliteCommand("PRAGMA table_info(""" & tb & """)", Conn)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        Dim n = r.GetString(1)
+                        Dim typ = r.GetString(2).ToLowerInvariant()
+                        votes(n) = If(votes.ContainsKey(n), votes(n), 0) + If(typ.Contains("char") OrElse typ.Contains("text"), 1, -1)
+                    End While
+                End Using
+            End Using
+        Next
+        _textColumns = New HashSet(Of String)(votes.Where(Function(v) v.Value > 0).Select(Function(v) v.Key), StringComparer.OrdinalIgnoreCase)
+        Return _textColumns
+    End Function
+
+    Public Sub SchemaChanged()
+        _textColumns = Nothing
+    End Sub
 End Class
 
 Public Class Engine
@@ -354,7 +384,7 @@ Public Class Session
     End Function
 
     Private Function Eval(expr As List(Of Tok), f As Frame) As Object
-        Dim r = Query("SELECT " & Translate(expr, _db.Funcs, f.Vars), f)
+        Dim r = Query("SELECT " & Translate(expr, _db, f.Vars), f)
         Return If(r.Rows.Count > 0, r.Rows(0)(0), DBNull.Value)
     End Function
 
@@ -365,13 +395,13 @@ Public Class Session
                 If t.Count > 2 AndAlso t(1).Kind = "V"c AndAlso Not t(1).Text.StartsWith("@@") AndAlso t(2).IsP("=") Then
                     AssignSelect(t, f)
                 Else
-                    Dim r = Query(Translate(t, _db.Funcs, f.Vars), f)
+                    Dim r = Query(Translate(t, _db, f.Vars), f)
                     f.Results.Add(r)
                 End If
             Case "INSERT", "UPDATE", "DELETE", "TRUNCATE"
                 If t(0).IsWord("TRUNCATE") Then t = Tokenize("DELETE FROM " & t(t.Count - 1).Text)
                 If t(0).IsWord("UPDATE") Then t = RewriteUpdate(t)
-                Dim n = NonQuery(Translate(t, _db.Funcs, f.Vars), f)
+                Dim n = NonQuery(Translate(t, _db, f.Vars), f)
                 If Not _noCount Then f.Results.Add(New Result With {.RowCount = n})
             Case "DECLARE"
                 For Each part In SplitCommas(t.GetRange(1, t.Count - 1))
@@ -407,11 +437,12 @@ Public Class Session
                     _db.Procs.Remove(name) : _db.Funcs.Remove(name)
                     NonQuery("DELETE FROM __routines WHERE name = @name", New Frame With {.Vars = New Dictionary(Of String, Object) From {{"@name", name}}})
                 Else
-                    NonQuery(Translate(t, _db.Funcs, f.Vars), f)
+                    NonQuery(Translate(t, _db, f.Vars), f)
+                    _db.SchemaChanged()
                 End If
             Case "PRINT", "BEGIN", "COMMIT", "ROLLBACK", "GO"
             Case Else
-                NonQuery(Translate(t, _db.Funcs, f.Vars), f)
+                NonQuery(Translate(t, _db, f.Vars), f)
         End Select
     End Sub
 
@@ -432,7 +463,7 @@ Public Class Session
             End If
             q.Add(k) : i += 1
         End While
-        Dim r = Query(Translate(q, _db.Funcs, f.Vars), f)
+        Dim r = Query(Translate(q, _db, f.Vars), f)
         If r.Rows.Count = 0 Then Return
         Dim last = r.Rows(r.Rows.Count - 1)
         For c = 0 To targets.Count - 1

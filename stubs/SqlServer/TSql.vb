@@ -259,7 +259,7 @@ Public Module TSql
     End Function
 
     ''' <summary>Marks the '+' tokens that join text: every '+' of a chain with a text operand.</summary>
-    Private Function ConcatPluses(t As List(Of Tok), vars As Dictionary(Of String, Object)) As HashSet(Of Integer)
+    Private Function ConcatPluses(t As List(Of Tok), vars As Dictionary(Of String, Object), textCols As HashSet(Of String)) As HashSet(Of Integer)
         Dim result As New HashSet(Of Integer)
         Dim pluses As New Stack(Of List(Of Integer))
         Dim texty As New Stack(Of Boolean)
@@ -276,7 +276,8 @@ Public Module TSql
             Dim operandText = k.Kind = "S"c OrElse
                 (k.Kind = "W"c AndAlso i + 1 < t.Count AndAlso t(i + 1).IsP("(") AndAlso
                  (TextFunctions.Contains(k.Text) OrElse (k.IsWord("CONVERT") AndAlso i + 2 < t.Count AndAlso TextTypes.Contains(t(i + 2).Text)))) OrElse
-                (k.Kind = "V"c AndAlso vars IsNot Nothing AndAlso vars.ContainsKey(k.Text) AndAlso TypeOf vars(k.Text) Is String)
+                (k.Kind = "V"c AndAlso vars IsNot Nothing AndAlso vars.ContainsKey(k.Text) AndAlso TypeOf vars(k.Text) Is String) OrElse
+                ((k.Kind = "W"c OrElse k.Kind = "Q"c) AndAlso Not (i + 1 < t.Count AndAlso (t(i + 1).IsP("(") OrElse t(i + 1).IsP("."))) AndAlso textCols.Contains(k.Text))
             If operandText Then texty.Pop() : texty.Push(True)
             If k.IsP("(") Then
                 pluses.Push(New List(Of Integer)) : texty.Push(False)
@@ -307,9 +308,10 @@ Public Module TSql
     End Function
 
     ''' <summary>Translates T-SQL tokens into SQLite text. funcs: the database's own scalar functions.</summary>
-    Public Function Translate(src As List(Of Tok), funcs As Dictionary(Of String, Routine), vars As Dictionary(Of String, Object)) As String
+    Public Function Translate(src As List(Of Tok), db As Database, vars As Dictionary(Of String, Object)) As String
+        Dim funcs = db.Funcs
         Dim t = StripPrefixes(RewriteCasts(src), funcs)
-        Dim concat = ConcatPluses(t, vars)
+        Dim concat = If(t.Any(Function(x) x.IsP("+")), ConcatPluses(t, vars, db.TextColumns()), New HashSet(Of Integer))
         Dim o As New List(Of String)
         Dim limits As New Dictionary(Of Integer, String)
         Dim depth = 0
@@ -369,13 +371,13 @@ Public Module TSql
                                 body.Add(b)
                             End If
                         Next
-                        o.Add("(" & Translate(body, funcs, vars) & ")")
+                        o.Add("(" & Translate(body, db, vars) & ")")
                         i = close + 1 : Continue While
                     End If
                     If nx.IsP("(") AndAlso (w = "OBJECT_ID" OrElse w = "OBJECTPROPERTY" OrElse w = "SCOPE_IDENTITY") Then
                         ' Objects are looked up in the view "objects" (tables, views and routines).
                         Dim close = CloseOf(t, i + 1)
-                        Dim args = SplitCommas(t.GetRange(i + 2, close - i - 2)).Select(Function(a) Translate(a, funcs, vars)).ToList()
+                        Dim args = SplitCommas(t.GetRange(i + 2, close - i - 2)).Select(Function(a) Translate(a, db, vars)).ToList()
                         If w = "SCOPE_IDENTITY" Then
                             o.Add("last_insert_rowid()")
                         ElseIf w = "OBJECT_ID" Then
@@ -407,7 +409,7 @@ Public Module TSql
                             Dim n As String
                             If t(i).IsP("(") Then
                                 Dim close = CloseOf(t, i)
-                                n = Translate(t.GetRange(i + 1, close - i - 1), funcs, vars) : i = close + 1
+                                n = Translate(t.GetRange(i + 1, close - i - 1), db, vars) : i = close + 1
                             Else
                                 n = t(i).Text.ToLowerInvariant() : i += 1
                             End If

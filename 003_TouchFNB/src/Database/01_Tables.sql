@@ -717,10 +717,10 @@ CREATE TABLE AcCSD (
     ItemTotalWithGST nvarchar(255) NULL,
     ItemGSTAmount decimal(18,2) NULL,
     IsCookProgress nvarchar(255) NULL,
-    KitchenWaitTime datetime NULL,
+    KitchenWaitTime int NULL,
     ItemProgressBy nvarchar(255) NULL,
     ItemProgressDate datetime NULL,
-    KitchenProgressTime datetime NULL,
+    KitchenProgressTime int NULL,
     ItemUndoBy nvarchar(255) NULL,
     ItemUndoDate datetime NULL,
     Qty decimal(18,4) NULL,
@@ -1867,6 +1867,12 @@ CREATE TABLE AcDiscountReason (
     EditBy nvarchar(20) NULL,
     EditDate datetime NULL,
     Stamp int NULL
+)
+GO
+CREATE TABLE AcEInvoiceAddressState (
+    AcEInvoiceAddressStateID nvarchar(max) NULL,
+    AcEInvoiceAddressStateDesc nvarchar(max) NULL,
+    AcEInvoiceAddressCountryID nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcEInvoiceTransactionM (
