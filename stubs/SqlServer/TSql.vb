@@ -132,7 +132,7 @@ Public Module TSql
         {"ISNULL", "IFNULL"}, {"SUBSTRING", "substr"}}
     Private ReadOnly Dispatched As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "LEN", "CHARINDEX", "LEFT", "RIGHT", "REPLICATE", "SPACE", "STR", "FLOOR", "CEILING", "POWER", "SQRT",
-        "ISNUMERIC", "YEAR", "MONTH", "DAY", "DB_NAME", "CONVERT", "DATEADD", "DATEDIFF", "DATEPART", "DATENAME", "DATALENGTH"}
+        "ISNUMERIC", "YEAR", "MONTH", "DAY", "DB_NAME", "SERVERPROPERTY", "CONVERT", "DATEADD", "DATEDIFF", "DATEPART", "DATENAME", "DATALENGTH"}
     Private ReadOnly Hints As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "NOLOCK", "ROWLOCK", "UPDLOCK", "READPAST", "HOLDLOCK", "READUNCOMMITTED", "TABLOCK", "TABLOCKX", "PAGLOCK", "INDEX"}
     Private ReadOnly ChainEnds As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
@@ -474,6 +474,14 @@ Public Class TsqlFunction
             Case "newid" : Return Guid.NewGuid().ToString().ToUpperInvariant()
             Case "db_name" : Return CurrentDatabase
             Case "host_name" : Return Environment.MachineName
+            Case "serverproperty"
+                Select Case CStr(a(0)).ToLowerInvariant()
+                    Case "productversion" : Return "15.0.2000.5"
+                    Case "productlevel" : Return "RTM"
+                    Case "edition" : Return "Express Edition (64-bit)"
+                    Case "machinename", "servername" : Return Environment.MachineName
+                End Select
+                Return DBNull.Value
         End Select
         If isNull(0) Then Return DBNull.Value
         Select Case CStr(args(0))

@@ -191,7 +191,8 @@ CREATE TABLE AcCashCountType (
     Active nvarchar(255) NULL,
     AcCashCountTypeCode nvarchar(255) NULL,
     AcCashCountTypeDesc nvarchar(255) NULL,
-    CashCountValue decimal(18,2) NULL
+    CashCountValue decimal(18,2) NULL,
+    DisplaySeq int NULL
 )
 GO
 CREATE TABLE AcCat (
@@ -471,7 +472,8 @@ CREATE TABLE AcCIM (
 )
 GO
 CREATE TABLE AcClientSocketLog (
-    LogTaskID nvarchar(255) NULL
+    LogTaskID nvarchar(255) NULL,
+    LogDateTime datetime NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSServer (
@@ -1251,7 +1253,8 @@ CREATE TABLE AcCSM (
     EinvoiceDate datetime NULL,
     EInvoiceDateTime datetime NULL,
     Log nvarchar(255) NULL,
-    RetrieveByTerminal nvarchar(255) NULL
+    RetrieveByTerminal nvarchar(255) NULL,
+    Shoppe2GoOrderID nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMCheck (
@@ -1759,6 +1762,11 @@ CREATE TABLE AcCustomer (
     MemberExpireDate datetime NULL
 )
 GO
+CREATE TABLE AcDatabase (
+    DatabaseName nvarchar(max) NULL,
+    BackupPath nvarchar(max) NULL
+)
+GO
 CREATE TABLE AcDefAcc (
     DefaultCardId nvarchar(20) NULL,
     PwpGrp1 nvarchar(10) NULL,
@@ -1955,6 +1963,12 @@ CREATE TABLE AcFormSetting (
     ObjectProperty nvarchar(max) NULL
 )
 GO
+CREATE TABLE AcGHLCardType (
+    GHLCardTypeID nvarchar(255) NULL,
+    GHLCardTypeDesc nvarchar(255) NULL,
+    CardAccount int NULL
+)
+GO
 CREATE TABLE AcGroup (
     Code nvarchar(max) NULL,
     Description nvarchar(max) NULL,
@@ -1996,7 +2010,9 @@ CREATE TABLE AcINCardCompanySystemSetting (
     IsDisableInCardPrepaid nvarchar(255) NULL,
     IsPointExcludeVoucher nvarchar(255) NULL,
     IsEnableSendBarcodeForSalesUpload nvarchar(255) NULL,
-    IsEnableNewMemberChangeDefaultPassword nvarchar(255) NULL
+    IsEnableNewMemberChangeDefaultPassword nvarchar(255) NULL,
+    InCardPointMethod nvarchar(255) NULL,
+    IsUsePOSPointCalc nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcINCardPackageStockAs (
@@ -2040,7 +2056,9 @@ CREATE TABLE AcINCardStamp (
     StampEnable nvarchar(255) NULL,
     GiftConversionQty decimal(18,4) NULL,
     StampDescription nvarchar(255) NULL,
-    Stamp nvarchar(255) NULL
+    Stamp nvarchar(255) NULL,
+    StampStartDate datetime NULL,
+    StampEndDate datetime NULL
 )
 GO
 CREATE TABLE AcInCardStampStockAs (
@@ -2055,6 +2073,11 @@ CREATE TABLE AcINCardStockAs (
     AcStockID nvarchar(255) NULL,
     AcStockUOMID nvarchar(255) NULL,
     Active nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcINCardVoucherPlanLocationRedeemAs (
+    AcINCardVoucherPlanMID nvarchar(255) NULL,
+    AcLocationID nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcINCardVoucherPlanM (
@@ -2614,6 +2637,45 @@ CREATE TABLE AcPosCatMenu (
     y nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcPOSEReceiptEmailMessage (
+    AcPOSEReceiptEmailMessageID nvarchar(255) NULL,
+    AcPOSEReceiptEmailMessageDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    EmailSubject nvarchar(255) NULL,
+    EmailMessageBodyMode nvarchar(255) NULL,
+    EmailMessageBodyPlainText nvarchar(255) NULL,
+    EmailMessageBodyHTML nvarchar(255) NULL,
+    Email_CC nvarchar(255) NULL,
+    Email_BCC nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcPOSEReceiptEmailSetting (
+    LoginPassword nvarchar(255) NULL,
+    AcPOSEReceiptEmailSettingID nvarchar(255) NULL,
+    AcPOSEReceiptEmailSettingDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    CompanyEmailAddress nvarchar(255) NULL,
+    CompanyEmailName nvarchar(255) NULL,
+    OutgoingMailServerSMTP nvarchar(255) NULL,
+    OutgoingMailServerPort nvarchar(255) NULL,
+    MailServerTimeout nvarchar(255) NULL,
+    LoginUserName nvarchar(255) NULL,
+    IsEnableAuthentication nvarchar(255) NULL,
+    IsRememberPassword nvarchar(255) NULL,
+    IsEnableSSL nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcPOSEReceiptWhatsAppTemplate (
+    AcPOSEReceiptWhatsAppTemplateID nvarchar(255) NULL,
+    AcPOSEReceiptWhatsAppTemplateDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    WhatsAppMessageBodyText nvarchar(255) NULL,
+    WhatsApp_CC nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL
+)
+GO
 CREATE TABLE AcPosItemMenu (
     Category nvarchar(max) NULL,
     Barcode nvarchar(max) NULL,
@@ -2633,6 +2695,11 @@ GO
 CREATE TABLE AcPosMenu (
     Code nvarchar(max) NULL,
     Description nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcPosMenuCategory (
+    AcPosMenuCategoryId nvarchar(255) NULL,
+    AcPosMenuCategoryDesc nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcPosReservation (
@@ -2773,6 +2840,18 @@ CREATE TABLE AcRazerEWalletStore (
     ServiceUrlProduction2 nvarchar(255) NULL,
     AcRazerEWalletStore nvarchar(255) NULL,
     IsActive nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcRazerInvoiceStore (
+    MerchantID nvarchar(255) NULL,
+    MerchantKey nvarchar(255) NULL,
+    ServiceUrlProduction nvarchar(255) NULL,
+    IsPaymentLinkNeverExpired nvarchar(255) NULL,
+    PaymentLinkExpiredInDays nvarchar(255) NULL,
+    AcPaymentCode nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL,
+    AcLocationID nvarchar(255) NULL,
+    AcTerminalID nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcRazerMerchantService (
@@ -3220,7 +3299,9 @@ CREATE TABLE AcSurveyAnswer (
 GO
 CREATE TABLE AcSurveyCampaign (
     AcSurveyCampaignID nvarchar(255) NULL,
-    AcSurveyTemplateMID nvarchar(255) NULL
+    AcSurveyTemplateMID nvarchar(255) NULL,
+    SurveystartDate datetime NULL,
+    SurveyEndDate datetime NULL
 )
 GO
 CREATE TABLE AcSurveyQuestion (
