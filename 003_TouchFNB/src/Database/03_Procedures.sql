@@ -274,3 +274,75 @@ AS
 SELECT CAST(NULL AS nvarchar(50)) AS StockBarcode, CAST(NULL AS decimal(18,4)) AS RangeFrom, CAST(NULL AS decimal(18,4)) AS RangeTo, CAST(NULL AS decimal(18,4)) AS RangeDiscValue, CAST(NULL AS nvarchar(50)) AS AcPromotionQtyRangePlanID, CAST(NULL AS nvarchar(50)) AS AcPromotionQtyRangePlanSchPromoMID, CAST(NULL AS nvarchar(50)) AS AcPromotionQtyRangePlanSchPromoMBatchID
 WHERE 1 = 0
 GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionAvailable @AcLocationID nvarchar(50), @IsStaffPurchase nvarchar(1), @AcStockID nvarchar(50), @AcStockUOMID nvarchar(50), @TargetDate datetime, @POSPrice decimal(18,4)
+AS
+SELECT CAST(NULL AS nvarchar(50)) AS AcStockID, CAST(NULL AS nvarchar(50)) AS AcStockUOMID, CAST(NULL AS nvarchar(50)) AS BonusBuyProfile,
+    CAST(NULL AS nvarchar(50)) AS BonusBuyNumber, CAST(NULL AS nvarchar(200)) AS BonusBuyDescription, CAST(NULL AS nvarchar(1)) AS IsMemberOnly,
+    CAST(NULL AS nvarchar(200)) AS PromoTitle, CAST(NULL AS int) AS PromoSequence, CAST(NULL AS nvarchar(1)) AS IsStoreWide
+WHERE 1 = 0
+GO
+
+-- Bonus point and point exemption plans of an item on a date: this schema holds no plans.
+CREATE PROCEDURE dbo.pfGetItemBonusPoint @TargetDate datetime, @StockID nvarchar(50), @Uom nvarchar(50)
+AS
+SELECT CAST(NULL AS nvarchar(20)) AS AcINCardBonusPointPlanMID, CAST(NULL AS decimal(18,4)) AS BonusPointMultiplier
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfGetItemExemptPoint @TargetDate datetime, @StockID nvarchar(50), @Uom nvarchar(50)
+AS
+SELECT CAST(NULL AS nvarchar(20)) AS AcINCardPointExemptID
+WHERE 1 = 0
+GO
+
+-- Serial numbers already sold in other documents; the caller matches them against its own lines.
+CREATE PROCEDURE dbo.pfAcCSDSerialDuplicateCheck @DocumentNo nvarchar(50)
+AS
+SELECT DocumentNo, AcStockID, AcStockUOMID, StockSerialNumber
+FROM AcCSDSerial
+WHERE DocumentNo <> @DocumentNo
+GO
+
+-- The kitchen lists are read from the views vwSearchWaitList and vwSearchProgressList, which
+-- need no refresh, and a sale keeps no modifier state to reset.
+CREATE PROCEDURE dbo.pfChkKitchenProgressLst @Printer nvarchar(50) = NULL
+AS
+RETURN 0
+GO
+
+CREATE PROCEDURE dbo.pfResetStockModifier @DocumentNo nvarchar(50)
+AS
+RETURN 0
+GO
+
+-- Removes the sales documents dated before @Date, details first.
+CREATE PROCEDURE dbo.pfPOSDataCleaning @Date datetime
+AS
+BEGIN
+    DELETE FROM AcCSD WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSDSerial WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSDBatch WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSDPromotionType WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSMPayment WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSM WHERE DocumentDate < @Date
+    DELETE FROM AcCID WHERE DocumentNo IN (SELECT DocumentNo FROM AcCIM WHERE DocumentDate < @Date)
+    DELETE FROM AcCIM WHERE DocumentDate < @Date
+    DELETE FROM AcCSDStaffMeal WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSMStaffMeal WHERE DocumentDate < @Date)
+    DELETE FROM AcCSMStaffMeal WHERE DocumentDate < @Date
+END
+GO
+
+-- Removes the log rows dated before @EndDate from the log tables named in @Tables.
+CREATE PROCEDURE dbo.pfPOSLogCleaning @StartDate datetime, @EndDate datetime, @Tables nvarchar(1000)
+AS
+BEGIN
+    IF CHARINDEX('SysLogCreditCardTerminal', @Tables) > 0 DELETE FROM SysLogCreditCardTerminal WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogEWalletTrx', @Tables) > 0 DELETE FROM SysLogEWalletTrx WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogGivadoWebAPIRequest', @Tables) > 0 DELETE FROM SysLogGivadoWebAPIRequest WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogINCardAPI', @Tables) > 0 DELETE FROM SysLogINCardAPI WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogTrxErr', @Tables) > 0 DELETE FROM SysLogTrxErr WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogUserActivity', @Tables) > 0 DELETE FROM SysLogUserActivity WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogUserLogin', @Tables) > 0 DELETE FROM SysLogUserLogin WHERE DTLogin < @EndDate
+END
+GO
