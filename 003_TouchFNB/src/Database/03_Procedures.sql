@@ -114,14 +114,6 @@ WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = 
 GROUP BY Terminal
 GO
 
-CREATE PROCEDURE dbo.PfRpPosDailyDetail @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
-AS
-SELECT m.*, d.*
-FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
-ORDER BY m.DocumentNo, d.ItemNo
-GO
-
 CREATE PROCEDURE dbo.PfRpPosDailyCollection @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
 AS
 SELECT m.DocumentDate, m.Terminal, p.*
@@ -168,24 +160,6 @@ FROM AcCSM
 WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY DATEPART(hour, CreateDate)
 ORDER BY OrderHour
-GO
-
-CREATE PROCEDURE dbo.pfrpposSalesByHourDetail @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
-AS
-SELECT DATEPART(hour, m.DocumentTime) AS SalesHour, d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
-FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
-GROUP BY DATEPART(hour, m.DocumentTime), d.StockID, d.StockDescription
-ORDER BY SalesHour, d.StockID
-GO
-
-CREATE PROCEDURE dbo.pfRpPOSDailyTopAnalysisDetail @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL, @ByAmount nvarchar(1) = 'Y'
-AS
-SELECT d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
-FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
-GROUP BY d.StockID, d.StockDescription
-ORDER BY CASE WHEN @ByAmount = 'Y' THEN SUM(d.ItemTotal) ELSE SUM(d.UomQty) END DESC
 GO
 
 CREATE PROCEDURE dbo.pfRpPOSTimeAttendance @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
@@ -345,4 +319,123 @@ BEGIN
     IF CHARINDEX('SysLogUserActivity', @Tables) > 0 DELETE FROM SysLogUserActivity WHERE TrxDate < @EndDate
     IF CHARINDEX('SysLogUserLogin', @Tables) > 0 DELETE FROM SysLogUserLogin WHERE DTLogin < @EndDate
 END
+GO
+
+-- Detail reports over a period, each code range left empty meaning "all".
+CREATE PROCEDURE dbo.PfRpPosDailyDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
+    @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
+    @StartDate datetime, @EndDate datetime, @WaiterFrom nvarchar(50) = NULL, @WaiterTo nvarchar(50) = NULL,
+    @ColumnOrder int = 1, @RowOrder int = 1
+AS
+SELECT m.*, d.*
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+ORDER BY m.DocumentNo, d.ItemNo
+GO
+
+CREATE PROCEDURE dbo.pfrpposSalesByHourDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
+    @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
+    @StartDate datetime, @EndDate datetime, @WaiterFrom nvarchar(50) = NULL, @WaiterTo nvarchar(50) = NULL,
+    @ColumnOrder int = 1, @RowOrder int = 1
+AS
+SELECT DATEPART(hour, m.DocumentTime) AS SalesHour, d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+GROUP BY DATEPART(hour, m.DocumentTime), d.StockID, d.StockDescription
+ORDER BY SalesHour, d.StockID
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSDailyTopAnalysisDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
+    @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
+    @StartDate datetime, @EndDate datetime, @WaiterFrom nvarchar(50) = NULL, @WaiterTo nvarchar(50) = NULL,
+    @ColumnOrder int = 1, @RowOrder int = 1, @ByQuantity nvarchar(1) = 'Y'
+AS
+SELECT d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+GROUP BY d.StockID, d.StockDescription
+ORDER BY CASE WHEN @ByQuantity = 'Y' THEN SUM(d.UomQty) ELSE SUM(d.ItemTotal) END DESC
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSDailyDocSalesPerson @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @StartDate datetime, @EndDate datetime
+AS
+SELECT m.* FROM AcCSM m
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+ORDER BY m.SalesPerson, m.DocumentNo
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSDailyItemSalesPerson @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @StartDate datetime, @EndDate datetime
+AS
+SELECT m.DocumentDate, m.Terminal, d.*
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR d.SmCode >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR d.SmCode <= @SalesPersonTo)
+ORDER BY d.SmCode, m.DocumentNo, d.ItemNo
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSOnlineSales @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @StartDate datetime, @EndDate datetime,
+    @CashierFrom nvarchar(50) = NULL, @CashierTo nvarchar(50) = NULL, @SalesPersonFrom nvarchar(50) = NULL, @SalesPersonTo nvarchar(50) = NULL,
+    @CustomerFrom nvarchar(50) = NULL, @CustomerTo nvarchar(50) = NULL
+AS
+SELECT m.* FROM AcCSMOnlineOrder m
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+ORDER BY m.DocumentNo
+GO
+
+-- Stock items to print labels for, each range left empty meaning "all", with the copies wanted.
+CREATE PROCEDURE dbo.pfRpPOSBarcodeLabel @StockFrom nvarchar(50), @StockTo nvarchar(50), @BarcodeFrom nvarchar(50), @BarcodeTo nvarchar(50),
+    @BrandFrom nvarchar(50), @BrandTo nvarchar(50), @GroupFrom nvarchar(50), @GroupTo nvarchar(50),
+    @CategoryFrom nvarchar(50), @CategoryTo nvarchar(50), @ColourFrom nvarchar(50), @ColourTo nvarchar(50),
+    @SizeFrom nvarchar(50), @SizeTo nvarchar(50), @Copies int = 1, @Active nvarchar(1) = NULL
+AS
+SELECT s.*, @Copies AS Copies
+FROM AcStkAll s
+WHERE (ISNULL(@StockFrom, '') = '' OR s.Code >= @StockFrom) AND (ISNULL(@StockTo, '') = '' OR s.Code <= @StockTo)
+    AND (ISNULL(@BarcodeFrom, '') = '' OR s.BarCode >= @BarcodeFrom) AND (ISNULL(@BarcodeTo, '') = '' OR s.BarCode <= @BarcodeTo)
+    AND (ISNULL(@BrandFrom, '') = '' OR s.Brand >= @BrandFrom) AND (ISNULL(@BrandTo, '') = '' OR s.Brand <= @BrandTo)
+    AND (ISNULL(@GroupFrom, '') = '' OR s.Grp >= @GroupFrom) AND (ISNULL(@GroupTo, '') = '' OR s.Grp <= @GroupTo)
+    AND (ISNULL(@CategoryFrom, '') = '' OR s.Category >= @CategoryFrom) AND (ISNULL(@CategoryTo, '') = '' OR s.Category <= @CategoryTo)
+    AND (ISNULL(@ColourFrom, '') = '' OR s.Colour >= @ColourFrom) AND (ISNULL(@ColourTo, '') = '' OR s.Colour <= @ColourTo)
+    AND (ISNULL(@SizeFrom, '') = '' OR s.Sizes >= @SizeFrom) AND (ISNULL(@SizeTo, '') = '' OR s.Sizes <= @SizeTo)
+ORDER BY s.Code, s.Uom
+GO
+
+CREATE PROCEDURE dbo.pfRpNewAcHDSDeliveryOrderSlip @OrderGuid nvarchar(50)
+AS
+SELECT * FROM AcHomeDeliveryServiceOrderM WHERE AcHomeDeliveryServiceOrderMGUID = @OrderGuid
+GO
+
+CREATE PROCEDURE dbo.pfRpSolvadexOrder @DocumentNo nvarchar(50)
+AS
+SELECT m.*, o.* FROM AcCSMOnlineOrder m LEFT JOIN AcSolvaDexOnlineOrder o ON o.AcSolvaDexOnlineOrderID = m.DocumentNo WHERE m.DocumentNo = @DocumentNo
+GO
+
+CREATE PROCEDURE dbo.pfRpSolvadexPickingList @DocumentNo nvarchar(50)
+AS
+SELECT m.*, d.* FROM AcCSMOnlineOrder m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo WHERE m.DocumentNo = @DocumentNo ORDER BY d.ItemNo
+GO
+
+-- @DocumentNos lists the orders, separated by commas.
+CREATE PROCEDURE dbo.pfRpSolvadexPickingListSummary @DocumentNos nvarchar(4000)
+AS
+SELECT d.StockID, d.StockDescription, d.UOM, SUM(d.UomQty) AS Qty
+FROM AcCSD d
+WHERE CHARINDEX(',' + d.DocumentNo + ',', ',' + REPLACE(@DocumentNos, ' ', '') + ',') > 0
+GROUP BY d.StockID, d.StockDescription, d.UOM
+ORDER BY d.StockID
 GO
