@@ -439,3 +439,60 @@ WHERE CHARINDEX(',' + d.DocumentNo + ',', ',' + REPLACE(@DocumentNos, ' ', '') +
 GROUP BY d.StockID, d.StockDescription, d.UOM
 ORDER BY d.StockID
 GO
+
+-- Payments of completed sales that the payment log holds and AcCSMPayment lacks are copied back.
+CREATE PROCEDURE dbo.pfRecoverAcCSMPaymentFromLog
+AS
+INSERT INTO AcCSMPayment (DocumentNo, AcPaymentCode, Amount, CardNo, ApprovalCode, BankCharges, ItemNo, BankName, CardName, PaymentType,
+    AcPaymentDesc, DepositNo, DepositTime, DepositDate, Createby, EwalletPaymentType, AcStockIDVoucher, AcStockUOMIDVoucher, PaymentInfoDesc, Terminal)
+SELECT l.DocumentNo, l.AcPaymentCode, l.Amount, l.CardNo, l.ApprovalCode, l.BankCharges, l.ItemNo, l.BankName, l.CardName, l.PaymentType,
+    l.AcPaymentDesc, l.DepositNo, l.DepositTime, l.DepositDate, l.Createby, l.EwalletPaymentType, l.AcStockIDVoucher, l.AcStockUOMIDVoucher, l.PaymentInfoDesc, l.Terminal
+FROM AcCSMPaymentLog l
+WHERE EXISTS (SELECT 1 FROM AcCSM m WHERE m.DocumentNo = l.DocumentNo AND ISNULL(m.IsHold, 'N') <> 'Y')
+    AND NOT EXISTS (SELECT 1 FROM AcCSMPayment p WHERE p.DocumentNo = l.DocumentNo)
+GO
+
+-- Online orders have no extra data to bring in here.
+CREATE PROCEDURE dbo.pfUpdateDocumentDataSolvaDex
+AS
+RETURN 0
+GO
+
+-- A sale for the Xilnex sales API: the header (ClientID: the sale's customer), the item lines
+-- and the payment lines, as three result sets.
+CREATE PROCEDURE dbo.pfGetXilnexCashSalesByDocNo @DocumentNo nvarchar(50)
+AS
+BEGIN
+    SELECT m.*, m.CardID AS ClientID, m.SalesPerson AS SalesManCodeName FROM AcCSM m WHERE m.DocumentNo = @DocumentNo
+    SELECT * FROM AcCSD WHERE DocumentNo = @DocumentNo ORDER BY ItemNo
+    SELECT * FROM AcCSMPayment WHERE DocumentNo = @DocumentNo ORDER BY ItemNo
+END
+GO
+
+CREATE PROCEDURE dbo.pfGetXilnexCashSalesByReceiptNo @ReceiptNo nvarchar(50)
+AS
+EXEC pfGetXilnexCashSalesByDocNo @ReceiptNo
+GO
+
+CREATE PROCEDURE dbo.pfGetXilnexDepositSalesByDocNo @DocumentNo nvarchar(50)
+AS
+BEGIN
+    SELECT d.*, d.CardID AS ClientID, d.SalesPerson AS SalesManCodeName FROM AcDeposit d WHERE d.DocumentNo = @DocumentNo
+    SELECT * FROM AcCSD WHERE DocumentNo = @DocumentNo ORDER BY ItemNo
+    SELECT * FROM AcCSMPayment WHERE DepositNo = @DocumentNo ORDER BY ItemNo
+END
+GO
+
+CREATE PROCEDURE dbo.pfGetXilnexDepositSalesByReceiptNo @ReceiptNo nvarchar(50)
+AS
+EXEC pfGetXilnexDepositSalesByDocNo @ReceiptNo
+GO
+
+-- Buy-and-free promotions of a barcode: this schema holds no promotion plans.
+CREATE PROCEDURE dbo.pfPromotionBuyAndFree @StockBarcode nvarchar(50), @TargetPromotionDate datetime = NULL, @IsMember nvarchar(1) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(50)) AS StockBarcode, CAST(NULL AS nvarchar(50)) AS StockBarcodeFree, CAST(NULL AS decimal(18,4)) AS BuyQuantity,
+    CAST(NULL AS decimal(18,4)) AS FreeQuantity, CAST(NULL AS nvarchar(50)) AS AcPromotionBuyAndFreePlanID,
+    CAST(NULL AS nvarchar(50)) AS AcPromotionBuyAndFreePlanSchPromoMID, CAST(NULL AS nvarchar(50)) AS AcPromotionBuyAndFreePlanSchPromoMBatchID
+WHERE 1 = 0
+GO
