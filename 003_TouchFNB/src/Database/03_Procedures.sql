@@ -477,7 +477,7 @@ GO
 CREATE PROCEDURE dbo.pfGetXilnexDepositSalesByDocNo @DocumentNo nvarchar(50)
 AS
 BEGIN
-    SELECT d.*, d.CardID AS ClientID, d.SalesPerson AS SalesManCodeName FROM AcDeposit d WHERE d.DocumentNo = @DocumentNo
+    SELECT d.*, d.DocumentNo AS ReceiptNo, d.CardID AS ClientID, d.SalesPerson AS SalesManCodeName FROM AcDeposit d WHERE d.DocumentNo = @DocumentNo
     SELECT * FROM AcCSD WHERE DocumentNo = @DocumentNo ORDER BY ItemNo
     SELECT * FROM AcCSMPayment WHERE DepositNo = @DocumentNo ORDER BY ItemNo
 END
