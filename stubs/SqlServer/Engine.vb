@@ -195,7 +195,7 @@ Public Class Session
 
     Private Shared ReadOnly Starters As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "IF", "ELSE", "DECLARE", "SET", "EXEC", "EXECUTE", "BEGIN", "END",
-        "RETURN", "CREATE", "DROP", "ALTER", "USE", "PRINT", "TRUNCATE", "WHILE", "RAISERROR", "COMMIT", "ROLLBACK", "GO"}
+        "RETURN", "CREATE", "DROP", "ALTER", "USE", "PRINT", "TRUNCATE", "WHILE", "RAISERROR", "COMMIT", "ROLLBACK", "GO", "BACKUP"}
 
     Public Sub New(engine As Engine, db As Database)
         _engine = engine
@@ -440,6 +440,13 @@ Public Class Session
                     NonQuery(Translate(t, _db, f.Vars), f)
                     _db.SchemaChanged()
                 End If
+            Case "BACKUP"
+                ' BACKUP DATABASE x TO DISK = 'file': a copy of the database in that file.
+                Dim disk = t.FindIndex(Function(x) x.IsWord("DISK"))
+                Dim file = CStr(Eval(t.GetRange(disk + 2, 1), f))
+                If Path.DirectorySeparatorChar = "/"c Then file = file.Replace("\"c, "/"c)
+                If IO.File.Exists(file) Then IO.File.Delete(file)
+                NonQuery("VACUUM INTO @file", New Frame With {.Vars = New Dictionary(Of String, Object) From {{"@file", file}}})
             Case "PRINT", "BEGIN", "COMMIT", "ROLLBACK", "GO"
             Case Else
                 NonQuery(Translate(t, _db, f.Vars), f)
