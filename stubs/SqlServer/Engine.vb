@@ -439,6 +439,9 @@ Public Class Session
                 Else
                     NonQuery(Translate(t, _db, f.Vars), f)
                     _db.SchemaChanged()
+                    If t(0).IsWord("CREATE") AndAlso t(1).IsWord("TABLE") Then
+                        AddRoundingTriggers(t.Last(Function(x) (x.Kind = "W"c OrElse x.Kind = "Q"c) AndAlso t.IndexOf(x) < t.FindIndex(Function(y) y.IsP("("))).Text)
+                    End If
                 End If
             Case "BACKUP"
                 ' BACKUP DATABASE x TO DISK = 'file': a copy of the database in that file.
@@ -451,6 +454,34 @@ Public Class Session
             Case Else
                 NonQuery(Translate(t, _db, f.Vars), f)
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' SQL Server keeps decimal and money values to their scale and int values whole; SQLite keeps
+    ''' what it is given. Triggers round what is written, so values read back compare equal.
+    ''' </summary>
+    Private Sub AddRoundingTriggers(table As String)
+        Dim sets As New List(Of String)
+        Using cmd As New SqliteCommand("PRAGMA table_info(""" & table & """)", _db.Conn)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    Dim col = """" & r.GetString(1) & """"
+                    Dim typ = r.GetString(2).ToLowerInvariant()
+                    Dim m = Text.RegularExpressions.Regex.Match(typ, "^(decimal|numeric)\s*\(\s*\d+\s*,\s*(\d+)\s*\)")
+                    If m.Success Then
+                        sets.Add(col & " = ROUND(" & col & ", " & m.Groups(2).Value & ")")
+                    ElseIf typ.Contains("money") Then
+                        sets.Add(col & " = ROUND(" & col & ", 4)")
+                    ElseIf typ = "int" OrElse typ = "bigint" OrElse typ = "smallint" OrElse typ = "tinyint" Then
+                        sets.Add(col & " = CASE WHEN typeof(" & col & ") = 'real' THEN CAST(" & col & " AS INTEGER) ELSE " & col & " END")
+                    End If
+                End While
+            End Using
+        End Using
+        If sets.Count = 0 Then Return
+        Dim body = " BEGIN UPDATE """ & table & """ SET " & String.Join(", ", sets) & " WHERE rowid = NEW.rowid; END"
+        NonQuery("CREATE TRIGGER """ & table & "_round_ins"" AFTER INSERT ON """ & table & """" & body, New Frame)
+        NonQuery("CREATE TRIGGER """ & table & "_round_upd"" AFTER UPDATE ON """ & table & """" & body, New Frame)
     End Sub
 
     ''' <summary>SELECT @a = x, @b = y FROM ...: the variables take the values of the last row.</summary>
