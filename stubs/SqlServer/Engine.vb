@@ -70,12 +70,15 @@ Public Class Database
     Public Conn As SqliteConnection
     Public Procs As New Dictionary(Of String, Routine)(StringComparer.OrdinalIgnoreCase)
     Public Funcs As New Dictionary(Of String, Routine)(StringComparer.OrdinalIgnoreCase)
-    Private _textColumns As HashSet(Of String)
+    Private _columnKinds As Dictionary(Of String, Char)
 
-    ''' <summary>Column names declared as text in most of the tables that have them: "+" joins these.</summary>
-    Public Function TextColumns() As HashSet(Of String)
-        If _textColumns IsNot Nothing Then Return _textColumns
-        Dim votes As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
+    ''' <summary>
+    ''' Each column name's kind by the type most tables declare it with: T text, N number, D date.
+    ''' "+" joins text and adds numbers.
+    ''' </summary>
+    Public Function ColumnKinds() As Dictionary(Of String, Char)
+        If _columnKinds IsNot Nothing Then Return _columnKinds
+        Dim votes As New Dictionary(Of String, Dictionary(Of Char, Integer))(StringComparer.OrdinalIgnoreCase)
         Dim tables As New List(Of String)
         Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table'", Conn)
             Using r = cmd.ExecuteReader()
@@ -88,17 +91,22 @@ Public Class Database
                     While r.Read()
                         Dim n = r.GetString(1)
                         Dim typ = r.GetString(2).ToLowerInvariant()
-                        votes(n) = If(votes.ContainsKey(n), votes(n), 0) + If(typ.Contains("char") OrElse typ.Contains("text"), 1, -1)
+                        Dim kind = If(typ.Contains("char") OrElse typ.Contains("text"), "T"c, If(typ.Contains("date") OrElse typ.Contains("time"), "D"c, If(typ = "" OrElse typ.Contains("binary") OrElse typ = "uniqueidentifier", " "c, "N"c)))
+                        If Not votes.ContainsKey(n) Then votes(n) = New Dictionary(Of Char, Integer)
+                        votes(n)(kind) = If(votes(n).ContainsKey(kind), votes(n)(kind), 0) + 1
                     End While
                 End Using
             End Using
         Next
-        _textColumns = New HashSet(Of String)(votes.Where(Function(v) v.Value > 0).Select(Function(v) v.Key), StringComparer.OrdinalIgnoreCase)
-        Return _textColumns
+        _columnKinds = New Dictionary(Of String, Char)(StringComparer.OrdinalIgnoreCase)
+        For Each v In votes
+            _columnKinds(v.Key) = v.Value.OrderByDescending(Function(x) x.Value).First().Key
+        Next
+        Return _columnKinds
     End Function
 
     Public Sub SchemaChanged()
-        _textColumns = Nothing
+        _columnKinds = Nothing
     End Sub
 End Class
 

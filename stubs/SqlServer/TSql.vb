@@ -258,32 +258,47 @@ Public Module TSql
         Return o
     End Function
 
-    ''' <summary>Marks the '+' tokens that join text: every '+' of a chain with a text operand.</summary>
-    Private Function ConcatPluses(t As List(Of Tok), vars As Dictionary(Of String, Object), textCols As HashSet(Of String)) As HashSet(Of Integer)
+    ''' <summary>
+    ''' Marks the '+' tokens that join text: those of a chain with a text operand (a string, a text
+    ''' column, a text function or variable) and no number operand (a number, a numeric column or
+    ''' variable), since SQL Server adds when a number takes part.
+    ''' </summary>
+    Private Function ConcatPluses(t As List(Of Tok), vars As Dictionary(Of String, Object), kinds As Dictionary(Of String, Char)) As HashSet(Of Integer)
         Dim result As New HashSet(Of Integer)
         Dim pluses As New Stack(Of List(Of Integer))
         Dim texty As New Stack(Of Boolean)
-        pluses.Push(New List(Of Integer)) : texty.Push(False)
+        Dim numeric As New Stack(Of Boolean)
+        Dim open = Sub()
+                       pluses.Push(New List(Of Integer)) : texty.Push(False) : numeric.Push(False)
+                   End Sub
         Dim finish = Sub()
-                         If texty.Peek() Then
+                         If texty.Peek() AndAlso Not numeric.Peek() Then
                              For Each p In pluses.Peek() : result.Add(p) : Next
                          End If
                          pluses.Peek().Clear()
                          texty.Pop() : texty.Push(False)
+                         numeric.Pop() : numeric.Push(False)
                      End Sub
+        open()
         For i = 0 To t.Count - 1
             Dim k = t(i)
-            Dim operandText = k.Kind = "S"c OrElse
-                (k.Kind = "W"c AndAlso i + 1 < t.Count AndAlso t(i + 1).IsP("(") AndAlso
-                 (TextFunctions.Contains(k.Text) OrElse (k.IsWord("CONVERT") AndAlso i + 2 < t.Count AndAlso TextTypes.Contains(t(i + 2).Text)))) OrElse
-                (k.Kind = "V"c AndAlso vars IsNot Nothing AndAlso vars.ContainsKey(k.Text) AndAlso TypeOf vars(k.Text) Is String) OrElse
-                ((k.Kind = "W"c OrElse k.Kind = "Q"c) AndAlso Not (i + 1 < t.Count AndAlso (t(i + 1).IsP("(") OrElse t(i + 1).IsP("."))) AndAlso textCols.Contains(k.Text))
-            If operandText Then texty.Pop() : texty.Push(True)
+            Dim isCall = i + 1 < t.Count AndAlso t(i + 1).IsP("(")
+            Dim isColumn = (k.Kind = "W"c OrElse k.Kind = "Q"c) AndAlso Not isCall AndAlso Not (i + 1 < t.Count AndAlso t(i + 1).IsP("."))
+            Dim kind = If(isColumn AndAlso kinds.ContainsKey(k.Text), kinds(k.Text), " "c)
+            Dim value As Object = Nothing
+            If k.Kind = "V"c AndAlso vars IsNot Nothing Then vars.TryGetValue(k.Text, value)
+            If k.Kind = "S"c OrElse kind = "T"c OrElse TypeOf value Is String OrElse
+                (k.Kind = "W"c AndAlso isCall AndAlso (TextFunctions.Contains(k.Text) OrElse (k.IsWord("CONVERT") AndAlso i + 2 < t.Count AndAlso TextTypes.Contains(t(i + 2).Text)))) Then
+                texty.Pop() : texty.Push(True)
+            End If
+            If k.Kind = "N"c OrElse kind = "N"c OrElse TypeOf value Is Long OrElse TypeOf value Is Double Then
+                numeric.Pop() : numeric.Push(True)
+            End If
             If k.IsP("(") Then
-                pluses.Push(New List(Of Integer)) : texty.Push(False)
+                open()
             ElseIf k.IsP(")") Then
                 finish()
-                If pluses.Count > 1 Then pluses.Pop() : texty.Pop()
+                If pluses.Count > 1 Then pluses.Pop() : texty.Pop() : numeric.Pop()
             ElseIf k.IsP("+") Then
                 pluses.Peek().Add(i)
             ElseIf k.IsP(",") OrElse k.IsP("=") OrElse k.IsP("<") OrElse k.IsP(">") OrElse k.IsP("<>") OrElse k.IsP("!=") OrElse k.IsP("<=") OrElse k.IsP(">=") OrElse (k.Kind = "W"c AndAlso ChainEnds.Contains(k.Text)) Then
@@ -292,7 +307,7 @@ Public Module TSql
         Next
         While pluses.Count > 0
             finish()
-            pluses.Pop() : texty.Pop()
+            pluses.Pop() : texty.Pop() : numeric.Pop()
         End While
         Return result
     End Function
@@ -311,7 +326,7 @@ Public Module TSql
     Public Function Translate(src As List(Of Tok), db As Database, vars As Dictionary(Of String, Object)) As String
         Dim funcs = db.Funcs
         Dim t = StripPrefixes(RewriteCasts(src), funcs)
-        Dim concat = If(t.Any(Function(x) x.IsP("+")), ConcatPluses(t, vars, db.TextColumns()), New HashSet(Of Integer))
+        Dim concat = If(t.Any(Function(x) x.IsP("+")), ConcatPluses(t, vars, db.ColumnKinds()), New HashSet(Of Integer))
         Dim o As New List(Of String)
         Dim limits As New Dictionary(Of Integer, String)
         Dim depth = 0
