@@ -1198,6 +1198,9 @@ CREATE TABLE AcCSM (
     IsExchangeTransaction nvarchar(1) NULL,
     DepositNo nvarchar(20) NULL,
     Tam8NnEvcWdiMewb nvarchar(max) NULL,
+    InCardIsUploadFailed nvarchar(1) NULL,
+    InCardUploadFailedLog nvarchar(100) NULL,
+    IsUpload nvarchar(1) NULL,
     Type nvarchar(50) NULL,
     IsPrinted nvarchar(1) NULL,
     PrintCount int NULL,
@@ -1215,8 +1218,6 @@ CREATE TABLE AcCSM (
     Email nvarchar(100) NULL,
     AcDocumentChannelID nvarchar(20) NULL,
     AcDocumentChannelOrderID nvarchar(50) NULL,
-    InCardIsUploadFailed nvarchar(1) NULL,
-    InCardUploadFailedLog nvarchar(100) NULL,
     ReferralID nvarchar(20) NULL,
     AcVendorChannelID nvarchar(100) NULL,
     AcLocationId nvarchar(255) NULL,
@@ -1254,7 +1255,8 @@ CREATE TABLE AcCSM (
     EInvoiceDateTime datetime NULL,
     Log nvarchar(255) NULL,
     RetrieveByTerminal nvarchar(255) NULL,
-    Shoppe2GoOrderID nvarchar(255) NULL
+    Shoppe2GoOrderID nvarchar(255) NULL,
+    InCardCredit nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMCheck (
@@ -1978,10 +1980,10 @@ CREATE TABLE AcGroup (
 )
 GO
 CREATE TABLE AcGstTax (
-    GSTTax decimal(18,2) NULL,
     AcGstTaxCode nvarchar(10) NULL,
-    TaxType nvarchar(255) NULL,
-    AcGstTaxDesc nvarchar(300) NULL
+    AcGstTaxDesc nvarchar(300) NULL,
+    GSTTax decimal(18,2) NULL,
+    TaxType nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcHomeDeliveryServiceDocNo (
@@ -3204,9 +3206,8 @@ CREATE TABLE AcStkUom (
 )
 GO
 CREATE TABLE AcStockBatchBalanceLocation (
-    AcStockid nvarchar(40) NULL,
+    AcStockID nvarchar(40) NULL,
     AcStockUOMID nvarchar(20) NULL,
-    StockBatchExpiryDate datetime NULL,
     AcCompanyID nvarchar(max) NULL,
     StockBatchNumber nvarchar(max) NULL,
     AcLocationID nvarchar(max) NULL,
@@ -3216,6 +3217,7 @@ CREATE TABLE AcStockBatchBalanceLocation (
     CreateDate datetime NULL,
     EditDate datetime NULL,
     StockBatchAdmissionDate datetime NULL,
+    StockBatchExpiryDate datetime NULL,
     StockBatchManufactureDate datetime NULL,
     ItemRemark1 nvarchar(max) NULL,
     ItemRemark2 nvarchar(max) NULL,
@@ -3322,19 +3324,19 @@ CREATE TABLE AcTaxEffectiveAs (
     EffectiveTo nvarchar(255) NULL
 )
 GO
-CREATE TABLE ActimeAttend (
-    Code nvarchar(max) NULL,
+CREATE TABLE AcTimeAttend (
+    Code nvarchar(20) NULL,
+    SwapDate datetime NULL,
     SwapTimeIn datetime NULL,
     SwapTimeOut datetime NULL,
-    Swaptype nvarchar(50) NULL,
-    IsForceOut nvarchar(255) NULL,
-    d nvarchar(255) NULL,
-    SwapDate datetime NULL,
+    SwapType nvarchar(50) NULL,
     LastSwapDate datetime NULL,
     CreateBy nvarchar(20) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(20) NULL,
     EditDate datetime NULL,
+    IsForceOut nvarchar(255) NULL,
+    d nvarchar(255) NULL,
     IsSync nvarchar(255) NULL,
     SwapTime datetime NULL,
     FORCEOUTBY nvarchar(255) NULL,
@@ -3404,10 +3406,7 @@ CREATE TABLE AcvwHomeDeliveryServiceDocNo (
 )
 GO
 CREATE TABLE AcvwLalmoveDeliveryOrderM (
-    AcLalamoveGUID uniqueidentifier NULL,
     AcLalamoveDeliveryOrderMID nvarchar(100) NULL,
-    LalamoveOrderRef nvarchar(200) NULL,
-    LalamoveCustomerOrderId nvarchar(200) NULL,
     DeliveryStatus nvarchar(50) NULL,
     Price decimal(18,2) NULL,
     DriverId nvarchar(50) NULL,
@@ -3416,21 +3415,24 @@ CREATE TABLE AcvwLalmoveDeliveryOrderM (
     RequesterContact nvarchar(100) NULL,
     AdditionalServices nvarchar(max) NULL,
     IsRequireProofOfDelivery nvarchar(1) NULL,
+    ShareLink nvarchar(max) NULL,
+    CreateAt datetime NULL,
+    ScheduleAt datetime NULL,
+    LalamoveOrderRef nvarchar(200) NULL,
+    LalamoveCustomerOrderId nvarchar(200) NULL,
     IsSMSNotification nvarchar(1) NULL,
     FleetOption nvarchar(100) NULL,
-    ShareLink nvarchar(max) NULL,
-    ScheduleAt datetime NULL,
-    CreateAt datetime NULL,
     CreateBy nvarchar(10) NULL,
-    EditAt datetime NULL,
-    EditBy nvarchar(255) NULL,
     DocumentNoList nvarchar(max) NULL,
-    CustomerNameList nvarchar(max) NULL,
     DriverName nvarchar(200) NULL,
     VehiclePlateNo nvarchar(50) NULL,
     DriverPhone nvarchar(200) NULL,
+    AcLalamoveGUID uniqueidentifier NULL,
+    CustomerNameList nvarchar(max) NULL,
     HoldBillNoList nvarchar(max) NULL,
-    TotalBillAmount decimal(18,2) NULL
+    TotalBillAmount decimal(18,2) NULL,
+    EditAt datetime NULL,
+    EditBy nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcWaitLstProgress (
@@ -3578,10 +3580,87 @@ CREATE TABLE AcXilnexVoucherSubmitHist (
     AttemptDate datetime NULL
 )
 GO
+CREATE TABLE Customize_Topup (
+    ID int NULL,
+    CardNo nvarchar(max) NULL,
+    DateInput datetime NULL,
+    DateUpdate datetime NULL,
+    UpdateStatus nvarchar(max) NULL,
+    FValue decimal(18,2) NULL
+)
+GO
+CREATE TABLE Customize_Transaction (
+    ID int NULL,
+    CardNo nvarchar(max) NULL,
+    DateInput datetime NULL,
+    DateUpdate datetime NULL,
+    UpdateStatus nvarchar(max) NULL,
+    FValue decimal(18,2) NULL
+)
+GO
+CREATE TABLE GoogleMapApiGeoCodeQueryCache (
+    QueryAddress nvarchar(max) NULL,
+    GeocodeResponseJSON nvarchar(max) NULL,
+    CreateDate datetime NULL
+)
+GO
+CREATE TABLE IncardVoucherList (
+    VoucherNo nvarchar(max) NULL,
+    ValidDate nvarchar(max) NULL,
+    ExpiryDate nvarchar(max) NULL,
+    Type nvarchar(max) NULL,
+    Value nvarchar(max) NULL,
+    Unit nvarchar(max) NULL,
+    MinSpdAmt nvarchar(max) NULL,
+    MaxDisAmt nvarchar(max) NULL,
+    Status nvarchar(max) NULL,
+    InvoiceNo nvarchar(max) NULL,
+    TerminalID nvarchar(max) NULL,
+    ThisOutletRedeemable nvarchar(max) NULL,
+    RewardTitle nvarchar(max) NULL
+)
+GO
+CREATE TABLE OutOfStock (
+    Barcode nvarchar(20) NULL,
+    CreateBy nvarchar(50) NULL,
+    CreateDate datetime NULL,
+    Description nvarchar(100) NULL,
+    Description1 nvarchar(100) NULL
+)
+GO
+CREATE TABLE ResubmitEIS (
+    DocumentNo nvarchar(20) NULL,
+    DocumentDate datetime NULL,
+    DocumentTime datetime NULL,
+    Amount decimal(18,2) NULL,
+    Discount decimal(18,2) NULL,
+    CentBalance decimal(18,2) NULL,
+    NetTotal decimal(18,2) NULL
+)
+GO
 CREATE TABLE ROCashSaleMasterLog (
     Remark nvarchar(255) NULL,
     HoldBillNo nvarchar(255) NULL,
     Email nvarchar(255) NULL
+)
+GO
+CREATE TABLE SelectedTable (
+    DocumentNo nvarchar(20) NULL,
+    TableNo nvarchar(20) NULL,
+    Position int NULL,
+    TotalRec int NULL,
+    MasterTableNo nvarchar(20) NULL,
+    Section nvarchar(20) NULL
+)
+GO
+CREATE TABLE StampRedeemList (
+    ItemDescription nvarchar(max) NULL,
+    StampID nvarchar(max) NULL,
+    StampRedeemValue smallint NULL,
+    ID smallint NULL,
+    Barcode nvarchar(max) NULL,
+    Qty int NULL,
+    QtyStampRedeemValue int NULL
 )
 GO
 CREATE TABLE SysCompanyProfile (
@@ -4025,12 +4104,12 @@ CREATE TABLE SysSetting (
 )
 GO
 CREATE TABLE SysTerminalCounterHist (
+    Terminal nvarchar(50) NULL,
     CounterOpenBy nvarchar(10) NULL,
     CounterOpenTime datetime NULL,
     CounterCloseBy nvarchar(10) NULL,
     CounterCloseTime datetime NULL,
     CounterOpenAmount decimal(18,2) NULL,
-    Terminal nvarchar(50) NULL,
     sCounterStatus nvarchar(255) NULL
 )
 GO
