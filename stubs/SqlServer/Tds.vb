@@ -183,7 +183,9 @@ Public Class TdsSession
     Private Sub Batch(p As Byte())
         Dim start = SkipHeaders(p)
         Dim sql = Encoding.Unicode.GetString(p, start, p.Length - start)
+        Dim before = _session.DatabaseName
         Dim results = _session.Execute(sql, Nothing)
+        If _session.DatabaseName <> before Then EnvChange(1, _session.DatabaseName, before)
         WriteResults(results, False)
         WriteDone(&HFD, FinalStatus(results), 0, 0)
         Flush()
