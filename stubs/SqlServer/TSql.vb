@@ -132,11 +132,43 @@ Public Module TSql
         {"ISNULL", "IFNULL"}, {"SUBSTRING", "substr"}}
     Private ReadOnly Dispatched As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "LEN", "CHARINDEX", "LEFT", "RIGHT", "REPLICATE", "SPACE", "STR", "FLOOR", "CEILING", "POWER", "SQRT",
-        "ISNUMERIC", "YEAR", "MONTH", "DAY", "DB_NAME", "SERVERPROPERTY", "CONVERT", "DATEADD", "DATEDIFF", "DATEPART", "DATENAME", "DATALENGTH"}
+        "ISNUMERIC", "YEAR", "MONTH", "DAY", "DB_NAME", "SERVERPROPERTY", "STUFF", "CONVERT", "DATEADD", "DATEDIFF", "DATEPART", "DATENAME", "DATALENGTH"}
     Private ReadOnly Hints As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "NOLOCK", "ROWLOCK", "UPDLOCK", "READPAST", "HOLDLOCK", "READUNCOMMITTED", "TABLOCK", "TABLOCKX", "PAGLOCK", "INDEX"}
     Private ReadOnly ChainEnds As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "FROM", "WHERE", "AS", "AND", "OR", "THEN", "ELSE", "WHEN", "END", "ORDER", "GROUP", "HAVING", "SELECT", "SET", "VALUES", "LIKE", "ON", "IS", "IN", "BETWEEN", "NOT", "UNION"}
+
+    ''' <summary>(SELECT a + b FROM ... FOR XML PATH('')) joins the rows' values: group_concat.</summary>
+    Private Function RewriteForXml(src As List(Of Tok)) As List(Of Tok)
+        Dim t As New List(Of Tok)(src)
+        Dim i = t.FindIndex(Function(x) x.IsWord("FOR"))
+        While i > 0 AndAlso i + 2 < t.Count
+            If t(i + 1).IsWord("XML") AndAlso t(i + 2).IsWord("PATH") Then
+                Dim close = CloseOf(t, i + 3)
+                t.RemoveRange(i, close - i + 1)
+                Dim d = 0, open = i - 1
+                While open >= 0 AndAlso Not (t(open).IsP("(") AndAlso d = 0)
+                    If t(open).IsP(")") Then d += 1
+                    If t(open).IsP("(") Then d -= 1
+                    open -= 1
+                End While
+                Dim sel = open + 1
+                d = 0
+                Dim from = -1
+                For k = sel + 1 To i - 1
+                    If t(k).IsP("(") Then d += 1
+                    If t(k).IsP(")") Then d -= 1
+                    If d = 0 AndAlso t(k).IsWord("FROM") Then from = k : Exit For
+                Next
+                If from > 0 AndAlso t(sel).IsWord("SELECT") Then
+                    t.InsertRange(from, {New Tok("P"c, ","), New Tok("S"c, ""), New Tok("P"c, ")")})
+                    t.InsertRange(sel + 1, {New Tok("W"c, "group_concat"), New Tok("P"c, "(")})
+                End If
+            End If
+            i = t.FindIndex(i + 1, Function(x) x.IsWord("FOR"))
+        End While
+        Return t
+    End Function
 
     ''' <summary>Rewrites CAST(x AS type) as CONVERT(type, x).</summary>
     Private Function RewriteCasts(src As List(Of Tok)) As List(Of Tok)
@@ -325,7 +357,7 @@ Public Module TSql
     ''' <summary>Translates T-SQL tokens into SQLite text. funcs: the database's own scalar functions.</summary>
     Public Function Translate(src As List(Of Tok), db As Database, vars As Dictionary(Of String, Object)) As String
         Dim funcs = db.Funcs
-        Dim t = StripPrefixes(RewriteCasts(src), funcs)
+        Dim t = StripPrefixes(RewriteForXml(RewriteCasts(src)), funcs)
         Dim concat = If(t.Any(Function(x) x.IsP("+")), ConcatPluses(t, vars, db.ColumnKinds()), New HashSet(Of Integer))
         Dim o As New List(Of String)
         Dim limits As New Dictionary(Of Integer, String)
@@ -509,6 +541,11 @@ Public Class TsqlFunction
                 Dim start = If(isNull(2), 0, Math.Max(0, CInt(a(2)) - 1))
                 Dim s = CStr(a(1))
                 Return If(start > s.Length, 0, s.IndexOf(CStr(a(0)), start, StringComparison.OrdinalIgnoreCase) + 1)
+            Case "stuff"
+                Dim s = CStr(a(0))
+                Dim start = CInt(a(1)) - 1
+                If start < 0 OrElse start > s.Length Then Return DBNull.Value
+                Return s.Remove(start, Math.Min(CInt(a(2)), s.Length - start)).Insert(start, If(isNull(3), "", CStr(a(3))))
             Case "left" : Dim s = CStr(a(0)) : Return s.Substring(0, Math.Max(0, Math.Min(s.Length, CInt(a(1)))))
             Case "right" : Dim s = CStr(a(0)) : Dim n = Math.Max(0, Math.Min(s.Length, CInt(a(1)))) : Return s.Substring(s.Length - n)
             Case "replicate" : Return String.Concat(Enumerable.Repeat(CStr(a(0)), Math.Max(0, CInt(a(1)))))

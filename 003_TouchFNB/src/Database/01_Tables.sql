@@ -503,6 +503,13 @@ CREATE TABLE AcClientSocketPOSUpdateM (
     EditDate datetime NULL
 )
 GO
+CREATE TABLE AcClientSocketSQL (
+    LocalConnectionString nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    AcLocationID nvarchar(255) NULL,
+    EditDate datetime NULL
+)
+GO
 CREATE TABLE AcClientSocketSQLCounter (
     AcLocationID nvarchar(255) NULL,
     AcClientSocketSQLID nvarchar(255) NULL,
@@ -1285,7 +1292,8 @@ CREATE TABLE AcCSMCouponAward (
     AwardProcessLog nvarchar(255) NULL,
     AwardBy nvarchar(255) NULL,
     AwardDate datetime NULL,
-    AwardDateTime datetime NULL
+    AwardDateTime datetime NULL,
+    ItemNo nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMDeposit (
@@ -2017,6 +2025,11 @@ CREATE TABLE AcINCardCompanySystemSetting (
     IsUsePOSPointCalc nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcINCardPackage (
+    AcINCardPackageID nvarchar(255) NULL,
+    AcINCardPackageDesc nvarchar(255) NULL
+)
+GO
 CREATE TABLE AcINCardPackageStockAs (
     AcINCardPackageID nvarchar(255) NULL,
     AcStockId nvarchar(255) NULL,
@@ -2397,7 +2410,8 @@ CREATE TABLE AcMemberPointRedemptionM (
     AcCompanyID nvarchar(255) NULL,
     PointBalanceBeforeRedeem nvarchar(255) NULL,
     PointTotalRedeem nvarchar(255) NULL,
-    PointBalanceAfterRedeem nvarchar(255) NULL
+    PointBalanceAfterRedeem nvarchar(255) NULL,
+    RefDocumentNo nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcMemberRedemptionStock (
@@ -3276,7 +3290,8 @@ CREATE TABLE AcStockRemarkTemplateAs (
 )
 GO
 CREATE TABLE AcStockRemarkTemplateD (
-    AcStockRemarkTemplateMID nvarchar(255) NULL
+    AcStockRemarkTemplateMID nvarchar(255) NULL,
+    DisplaySeq int NULL
 )
 GO
 CREATE TABLE AcStockRemarkTemplateM (
