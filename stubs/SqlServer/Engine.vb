@@ -403,7 +403,7 @@ Public Class Session
                 If t.Count > 2 AndAlso t(1).Kind = "V"c AndAlso Not t(1).Text.StartsWith("@@") AndAlso t(2).IsP("=") Then
                     AssignSelect(t, f)
                 Else
-                    Dim r = Query(Translate(t, _db, f.Vars), f)
+                    Dim r = Query(Translate(t, _db, f.Vars), f, SelectListHints(t))
                     f.Results.Add(r)
                 End If
             Case "INSERT", "UPDATE", "DELETE", "TRUNCATE"
@@ -662,7 +662,7 @@ Public Class Session
         End Using
     End Function
 
-    Private Function Query(sql As String, f As Frame) As Result
+    Private Function Query(sql As String, f As Frame, Optional hints As List(Of String) = Nothing) As Result
         Dim r As New Result With {.Columns = New List(Of Column)}
         Dim decl As New List(Of String)
         Using cmd = Command(sql, f)
@@ -691,9 +691,40 @@ Public Class Session
             End Try
         End Using
         For c = 0 To r.Columns.Count - 1
+            If decl(c) = "" AndAlso hints IsNot Nothing AndAlso c < hints.Count Then decl(c) = hints(c)
             SetType(r.Columns(c), decl(c), r.Rows.Select(Function(x) x(c)).Where(Function(x) x IsNot Nothing AndAlso Not TypeOf x Is DBNull).ToList())
         Next
         Return r
+    End Function
+
+    ''' <summary>The types that CAST/CONVERT give the select list's columns, by position ("" for others).</summary>
+    Private Shared Function SelectListHints(t As List(Of Tok)) As List(Of String)
+        Dim hints As New List(Of String)
+        Dim i = 1
+        While i < t.Count AndAlso t(i).IsWord("DISTINCT", "ALL", "TOP")
+            If t(i).IsWord("TOP") Then i += If(i + 1 < t.Count AndAlso t(i + 1).IsP("("), CloseOf(t, i + 1) - i + 1, 2) Else i += 1
+            If i < t.Count AndAlso t(i).IsWord("PERCENT") Then i += 1
+        End While
+        Dim d = 0, j = i
+        While j < t.Count
+            If t(j).IsP("(") Then d += 1
+            If t(j).IsP(")") Then d -= 1
+            If d = 0 AndAlso t(j).IsWord("FROM", "INTO", "WHERE", "UNION", "ORDER", "GROUP") Then Exit While
+            j += 1
+        End While
+        For Each item In SplitCommas(t.GetRange(i, j - i))
+            Dim hint = ""
+            If item.Count > 2 AndAlso item(0).IsWord("CAST") AndAlso item(1).IsP("(") Then
+                Dim close = CloseOf(item, 1)
+                Dim asAt = item.FindLastIndex(close, Function(x) x.IsWord("AS"))
+                If asAt > 1 Then hint = String.Concat(item.GetRange(asAt + 1, close - asAt - 1).Select(Function(x) x.Text))
+            ElseIf item.Count > 2 AndAlso item(0).IsWord("CONVERT") AndAlso item(1).IsP("(") Then
+                Dim comma = item.FindIndex(Function(x) x.IsP(","))
+                If comma > 2 Then hint = String.Concat(item.GetRange(2, comma - 2).Select(Function(x) x.Text))
+            End If
+            hints.Add(hint)
+        Next
+        Return hints
     End Function
 
     ''' <summary>The SQL Server type of a result column: its declared type, else the type of its values.</summary>
