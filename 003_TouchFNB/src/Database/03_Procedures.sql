@@ -829,3 +829,42 @@ SELECT CAST(NULL AS nvarchar(100)) AS ItemNo,
     CAST(NULL AS decimal(18,4)) AS NetAmount
 WHERE 1 = 0
 GO
+
+-- Quantity of an item a member and a location bought, on the day and within the promotion period.
+CREATE PROCEDURE dbo.pfCalculatePromotionTransaction @PromotionSettingID nvarchar(50), @AcLocationID nvarchar(50), @CardID nvarchar(50),
+    @StockID nvarchar(50), @Uom nvarchar(50), @Barcode nvarchar(50), @DocumentDate datetime, @PromoStartDate datetime, @PromoEndDate datetime
+AS
+SELECT
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.CardID = @CardID AND d.StockID = @StockID AND d.UOM = @Uom AND dbo.mxDateTimeToDate(m.DocumentDate) = dbo.mxDateTimeToDate(@DocumentDate)) AS QtySoldByCardIDPromoDate,
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.CardID = @CardID AND d.StockID = @StockID AND d.UOM = @Uom AND m.DocumentDate BETWEEN @PromoStartDate AND @PromoEndDate) AS QtySoldByCardIDPromoDateRange,
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.Counter = @AcLocationID AND d.StockID = @StockID AND d.UOM = @Uom AND dbo.mxDateTimeToDate(m.DocumentDate) = dbo.mxDateTimeToDate(@DocumentDate)) AS QtySoldByLocationPromoDate,
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.Counter = @AcLocationID AND d.StockID = @StockID AND d.UOM = @Uom AND m.DocumentDate BETWEEN @PromoStartDate AND @PromoEndDate) AS QtySoldByLocationPromoDateRange
+GO
+
+-- Coupon awards come from coupon campaigns, which this schema does not hold: none is proposed.
+CREATE PROCEDURE dbo.pfAcCSMCouponAwardByDocumentNo @DocumentNo nvarchar(50), @AcUserID nvarchar(50)
+AS
+RETURN 0
+GO
+
+-- A member's card from the loyalty server: updated when the code exists, added otherwise.
+CREATE PROCEDURE dbo.pfInCardInsertAcCard @Code nvarchar(50), @Name nvarchar(100), @ICNo nvarchar(50), @ExpiryDate datetime, @RegDate datetime,
+    @CardPackageId nvarchar(50), @MemberLv1 nvarchar(50), @PriceLv1 nvarchar(50), @CardType nvarchar(50), @StampEn nvarchar(1),
+    @Addr1 nvarchar(200), @Addr2 nvarchar(200), @PosKod nvarchar(20), @City nvarchar(100), @State nvarchar(100), @MobileNo nvarchar(50),
+    @HomeTelNo nvarchar(50), @MAPEn nvarchar(1) = NULL, @LastName nvarchar(100) = NULL, @Salutation nvarchar(50) = NULL
+AS
+IF EXISTS (SELECT 1 FROM AcCard WHERE Code = @Code)
+    UPDATE AcCard SET Name = @Name, ICNo = @ICNo, ExpireDate = @ExpiryDate, JoinDate = @RegDate, CardGroup = @MemberLv1, PriceCode = @PriceLv1,
+        InCardCardType = @CardType, Address1 = @Addr1, Address2 = @Addr2, Address3 = @PosKod + ' ' + @City, Address4 = @State,
+        HandPhone = @MobileNo, Tel1 = @HomeTelNo, LastName = @LastName, Salutation = @Salutation, IsINCard = 'Y', EditDate = GETDATE()
+    WHERE Code = @Code
+ELSE
+    INSERT INTO AcCard (Code, Name, ICNo, ExpireDate, JoinDate, CardGroup, PriceCode, InCardCardType, Address1, Address2, Address3, Address4,
+        HandPhone, Tel1, LastName, Salutation, IsINCard, IsMember, Active, CreateDate)
+    VALUES (@Code, @Name, @ICNo, @ExpiryDate, @RegDate, @MemberLv1, @PriceLv1, @CardType, @Addr1, @Addr2, @PosKod + ' ' + @City, @State,
+        @MobileNo, @HomeTelNo, @LastName, @Salutation, 'Y', 'Y', 'Y', GETDATE())
+GO
