@@ -497,8 +497,8 @@ SELECT CAST(NULL AS nvarchar(50)) AS StockBarcode, CAST(NULL AS nvarchar(50)) AS
 WHERE 1 = 0
 GO
 
--- Car promotion lookups: the promotion rows the sale screen and stock lookup read; this schema
--- holds no promotion plans, so they return none.
+-- Car promotion lookups: the promotion rows the sale screen reads; this schema holds no
+-- promotion plans, so they return none.
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ001BestBuy @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
 AS
 SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
@@ -507,18 +507,7 @@ SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
     CAST(NULL AS datetime) AS StartDate,
     CAST(NULL AS datetime) AS EndDate,
     CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
-    CAST(NULL AS nvarchar(100)) AS IsRefund,
-    CAST(NULL AS nvarchar(100)) AS ItemPriceDefault,
-    CAST(NULL AS decimal(18,4)) AS POSPrice,
-    CAST(NULL AS nvarchar(100)) AS StockID,
-    CAST(NULL AS nvarchar(100)) AS UOM,
-    CAST(NULL AS nvarchar(100)) AS IsPriceExclusive,
-    CAST(NULL AS nvarchar(100)) AS Z001,
-    CAST(NULL AS decimal(18,4)) AS Z001PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z001DiscPerQty,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
 WHERE 1 = 0
 GO
 
@@ -530,18 +519,7 @@ SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
     CAST(NULL AS datetime) AS StartDate,
     CAST(NULL AS datetime) AS EndDate,
     CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
-    CAST(NULL AS nvarchar(100)) AS IsRefund,
-    CAST(NULL AS nvarchar(100)) AS ItemPriceDefault,
-    CAST(NULL AS decimal(18,4)) AS POSPrice,
-    CAST(NULL AS nvarchar(100)) AS StockID,
-    CAST(NULL AS nvarchar(100)) AS UOM,
-    CAST(NULL AS nvarchar(100)) AS IsPriceExclusive,
-    CAST(NULL AS nvarchar(100)) AS Z002,
-    CAST(NULL AS decimal(18,4)) AS Z002PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z002DiscPerQty,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
 WHERE 1 = 0
 GO
 
@@ -560,70 +538,21 @@ SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
     CAST(NULL AS decimal(18,4)) AS DiscountValue,
     CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
     CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS nvarchar(100)) AS IsRefund,
-    CAST(NULL AS nvarchar(100)) AS StockID,
-    CAST(NULL AS nvarchar(100)) AS UOM,
-    CAST(NULL AS nvarchar(100)) AS IsPriceExclusive,
-    CAST(NULL AS nvarchar(100)) AS Z003BuyID,
-    CAST(NULL AS decimal(18,4)) AS UOMQty,
-    CAST(NULL AS decimal(18,4)) AS ItemPromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS Z003,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoQty,
-    CAST(NULL AS nvarchar(100)) AS AcCSDPromotionTypeID,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS decimal(18,4)) AS Z003DiscPerQty,
-    CAST(NULL AS nvarchar(100)) AS AcPromotionSettingID,
-    CAST(NULL AS nvarchar(100)) AS PromotionPlanID,
-    CAST(NULL AS nvarchar(100)) AS PromotionSchID,
-    CAST(NULL AS nvarchar(100)) AS PromotionBatchID,
-    CAST(NULL AS decimal(18,4)) AS Z004PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z004TierPromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006BuyQty,
-    CAST(NULL AS decimal(18,4)) AS Z003BuyQty
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
 WHERE 1 = 0
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ004QuantityDiscount @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
 AS
 SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS ProfileID,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z004TierPromoPrice,
-    CAST(NULL AS nvarchar(100)) AS AcCSDPromotionTypeID,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS AcPromotionSettingID,
-    CAST(NULL AS nvarchar(100)) AS PromotionPlanID,
-    CAST(NULL AS nvarchar(100)) AS PromotionSchID,
-    CAST(NULL AS nvarchar(100)) AS PromotionBatchID
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber
 WHERE 1 = 0
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ004TierPricing @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
 AS
 SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS ProfileID,
-    CAST(NULL AS nvarchar(100)) AS AcCSDPromotionTypeID,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS AcPromotionSettingID,
-    CAST(NULL AS nvarchar(100)) AS PromotionPlanID,
-    CAST(NULL AS nvarchar(100)) AS PromotionSchID,
-    CAST(NULL AS nvarchar(100)) AS PromotionBatchID
+    CAST(NULL AS decimal(18,4)) AS PromoPrice
 WHERE 1 = 0
 GO
 
@@ -642,68 +571,14 @@ SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
     CAST(NULL AS decimal(18,4)) AS DiscountValue,
     CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
     CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS nvarchar(100)) AS IsRefund,
-    CAST(NULL AS nvarchar(100)) AS StockID,
-    CAST(NULL AS nvarchar(100)) AS UOM,
-    CAST(NULL AS nvarchar(100)) AS IsPriceExclusive,
-    CAST(NULL AS nvarchar(100)) AS Z005BuyID,
-    CAST(NULL AS nvarchar(100)) AS Z005GetID,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS ItemPriceDefault,
-    CAST(NULL AS decimal(18,4)) AS Z005DiscPerQty,
-    CAST(NULL AS decimal(18,4)) AS UOMQty,
-    CAST(NULL AS decimal(18,4)) AS ItemPromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoQty,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS Z005,
-    CAST(NULL AS nvarchar(100)) AS AcCSDPromotionTypeID,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS nvarchar(100)) AS AcPromotionSettingID,
-    CAST(NULL AS nvarchar(100)) AS PromotionPlanID,
-    CAST(NULL AS nvarchar(100)) AS PromotionSchID,
-    CAST(NULL AS nvarchar(100)) AS PromotionBatchID,
-    CAST(NULL AS decimal(18,4)) AS Z003BuyQty,
-    CAST(NULL AS decimal(18,4)) AS Z004PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z004TierPromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006BuyQty
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
 WHERE 1 = 0
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ006FreeArticle @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL
 AS
 SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS nvarchar(100)) AS IsRefund,
-    CAST(NULL AS nvarchar(100)) AS StockID,
-    CAST(NULL AS nvarchar(100)) AS UOM,
-    CAST(NULL AS nvarchar(100)) AS IsPriceExclusive,
-    CAST(NULL AS nvarchar(100)) AS Z006BuyID,
-    CAST(NULL AS decimal(18,4)) AS BuyQty,
-    CAST(NULL AS decimal(18,4)) AS GetQty,
-    CAST(NULL AS nvarchar(100)) AS GetStockID,
-    CAST(NULL AS nvarchar(100)) AS GetUOMID,
-    CAST(NULL AS nvarchar(100)) AS Z006GetID,
-    CAST(NULL AS decimal(18,4)) AS Z006PromoQty,
-    CAST(NULL AS nvarchar(100)) AS Z006,
-    CAST(NULL AS decimal(18,4)) AS UOMQty,
-    CAST(NULL AS decimal(18,4)) AS ItemPromoQty,
-    CAST(NULL AS nvarchar(100)) AS AcCSDPromotionTypeID,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS ItemPriceDefault,
-    CAST(NULL AS nvarchar(100)) AS AcPromotionSettingID,
-    CAST(NULL AS nvarchar(100)) AS PromotionPlanID,
-    CAST(NULL AS nvarchar(100)) AS PromotionSchID,
-    CAST(NULL AS nvarchar(100)) AS PromotionBatchID,
-    CAST(NULL AS decimal(18,4)) AS Z006BuyQty
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber
 WHERE 1 = 0
 GO
 
@@ -714,8 +589,7 @@ SELECT CAST(NULL AS decimal(18,4)) AS DiscountValue,
     CAST(NULL AS decimal(18,4)) AS MinValue,
     CAST(NULL AS nvarchar(100)) AS BuyStockID,
     CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS NetAmount
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
 WHERE 1 = 0
 GO
 
@@ -726,8 +600,7 @@ SELECT CAST(NULL AS decimal(18,4)) AS DiscountValue,
     CAST(NULL AS decimal(18,4)) AS MinValue,
     CAST(NULL AS nvarchar(100)) AS BuyStockID,
     CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS NetAmount
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
 WHERE 1 = 0
 GO
 
@@ -738,40 +611,7 @@ SELECT CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
     CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
     CAST(NULL AS decimal(18,4)) AS MaxLimit,
     CAST(NULL AS decimal(18,4)) AS MinValue,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
-    CAST(NULL AS decimal(18,4)) AS NetAmount,
-    CAST(NULL AS nvarchar(100)) AS StockID,
-    CAST(NULL AS nvarchar(100)) AS UOM,
-    CAST(NULL AS nvarchar(100)) AS IsPriceExclusive,
-    CAST(NULL AS nvarchar(100)) AS IsRefund,
-    CAST(NULL AS nvarchar(100)) AS Z008GetID,
-    CAST(NULL AS decimal(18,4)) AS Z008PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS ItemPriceDefault,
-    CAST(NULL AS decimal(18,4)) AS Z008DiscPerQty,
-    CAST(NULL AS decimal(18,4)) AS UOMQty,
-    CAST(NULL AS decimal(18,4)) AS ItemPromoQty,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS Z008,
-    CAST(NULL AS decimal(18,4)) AS Z008PromoQty,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z003BuyQty,
-    CAST(NULL AS decimal(18,4)) AS Z004PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z004TierPromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006BuyQty,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z004TierPromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z004HighestPromoPrice,
-    CAST(NULL AS nvarchar(100)) AS AcCSDPromotionTypeID,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS AcPromotionSettingID,
-    CAST(NULL AS nvarchar(100)) AS PromotionPlanID,
-    CAST(NULL AS nvarchar(100)) AS PromotionSchID,
-    CAST(NULL AS nvarchar(100)) AS PromotionBatchID
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
 WHERE 1 = 0
 GO
 
@@ -782,51 +622,23 @@ SELECT CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
     CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
     CAST(NULL AS decimal(18,4)) AS MaxLimit,
     CAST(NULL AS decimal(18,4)) AS MinValue,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
-    CAST(NULL AS decimal(18,4)) AS NetAmount,
-    CAST(NULL AS nvarchar(100)) AS StockID,
-    CAST(NULL AS nvarchar(100)) AS UOM,
-    CAST(NULL AS nvarchar(100)) AS IsPriceExclusive,
-    CAST(NULL AS nvarchar(100)) AS IsRefund,
-    CAST(NULL AS nvarchar(100)) AS Z008GetID,
-    CAST(NULL AS decimal(18,4)) AS Z008PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS ItemPriceDefault,
-    CAST(NULL AS decimal(18,4)) AS Z008DiscPerQty,
-    CAST(NULL AS decimal(18,4)) AS UOMQty,
-    CAST(NULL AS decimal(18,4)) AS ItemPromoQty,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS nvarchar(100)) AS Z008,
-    CAST(NULL AS decimal(18,4)) AS Z008PromoQty,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z003BuyQty,
-    CAST(NULL AS decimal(18,4)) AS Z004PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z004TierPromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006PromoQty,
-    CAST(NULL AS decimal(18,4)) AS Z006BuyQty,
-    CAST(NULL AS decimal(18,4)) AS Z003PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z005PromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z004TierPromoPrice,
-    CAST(NULL AS decimal(18,4)) AS Z004HighestPromoPrice,
-    CAST(NULL AS nvarchar(100)) AS AcCSDPromotionTypeID,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS AcPromotionSettingID,
-    CAST(NULL AS nvarchar(100)) AS PromotionPlanID,
-    CAST(NULL AS nvarchar(100)) AS PromotionSchID,
-    CAST(NULL AS nvarchar(100)) AS PromotionBatchID
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
 WHERE 1 = 0
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponRedeem @BonusBuyNumber nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS ItemNo,
-    CAST(NULL AS nvarchar(100)) AS VoucherItemNo,
-    CAST(NULL AS nvarchar(100)) AS InCardNo,
+SELECT CAST(NULL AS nvarchar(100)) AS IsStoreWide,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
+    CAST(NULL AS nvarchar(100)) AS IsNonCoExist,
+    CAST(NULL AS decimal(18,4)) AS MaxLimit,
+    CAST(NULL AS decimal(18,4)) AS MinValue,
+    CAST(NULL AS decimal(18,4)) AS MaxDiscountAmount,
+    CAST(NULL AS nvarchar(100)) AS DiscountType,
     CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS DocumentNo,
-    CAST(NULL AS decimal(18,4)) AS NetAmount
+    CAST(NULL AS nvarchar(100)) AS Brand,
+    CAST(NULL AS nvarchar(100)) AS Category,
+    CAST(NULL AS nvarchar(100)) AS Grp
 WHERE 1 = 0
 GO
 
