@@ -652,12 +652,22 @@ Public Class Session
         Return cmd
     End Function
 
+    ''' <summary>SQLite's error as SQL Server words the common ones, with the statement it ran.</summary>
+    Private Shared Function Failure(ex As SqliteException, sql As String) As SqlFail
+        Dim msg = ex.Message.Replace(vbCr, "").Replace(vbLf, " ").Trim()
+        If msg.StartsWith("SQLite error ") Then msg = msg.Substring(13)
+        Dim m = Text.RegularExpressions.Regex.Match(msg, "^no such (table|column): (.+)$")
+        If m.Success AndAlso m.Groups(1).Value = "table" Then Return New SqlFail("Invalid object name '" & m.Groups(2).Value & "'. [" & sql & "]", 208)
+        If m.Success Then Return New SqlFail("Invalid column name '" & m.Groups(2).Value & "'. [" & sql & "]", 207)
+        Return New SqlFail(msg & " [" & sql & "]")
+    End Function
+
     Private Function NonQuery(sql As String, f As Frame) As Long
         Using cmd = Command(sql, f)
             Try
                 Return cmd.ExecuteNonQuery()
             Catch ex As SqliteException
-                Throw New SqlFail(ex.Message.Replace("SQLite error" & vbLf, "").Replace(vbCr, "").Replace(vbLf, " ") & " [" & sql & "]")
+                Throw Failure(ex, sql)
             End Try
         End Using
     End Function
@@ -687,7 +697,7 @@ Public Class Session
                     End While
                 End Using
             Catch ex As SqliteException
-                Throw New SqlFail(ex.Message.Replace("SQLite error" & vbLf, "").Replace(vbCr, "").Replace(vbLf, " ") & " [" & sql & "]")
+                Throw Failure(ex, sql)
             End Try
         End Using
         For c = 0 To r.Columns.Count - 1
