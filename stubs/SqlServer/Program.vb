@@ -3,12 +3,12 @@
 ' localhost\Smart finds this port.
 '   SqlServer.exe [--port 1433] [--data <folder>] [--schema <folder>] [--browser]
 ' Without --data the databases live in memory. --port 0 takes a free port. The first line written
-' is "listening on 127.0.0.1,<port>".
+' is "listening on 127.0.0.1,<port>". Tests may call Program.Start in their own process instead.
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
 
-Module Program
+Public Module Program
     Sub Main(args As String())
         Dim port = 1433
         Dim data As String = Nothing
@@ -22,29 +22,40 @@ Module Program
                 Case "--browser" : browser = True
             End Select
         Next
+        port = Start(port, data, schema, browser)
+        Console.WriteLine("listening on 127.0.0.1," & port)
+        Thread.Sleep(Timeout.Infinite)
+    End Sub
+
+    ''' <summary>Creates TouchPOS when missing and serves clients on a background thread; returns the port.</summary>
+    Public Function Start(port As Integer, data As String, schema As String, browser As Boolean) As Integer
         Dim engine As New Engine(data, schema)
         engine.GetDatabase("TouchPOS")
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         port = CType(listener.LocalEndpoint, IPEndPoint).Port
         If browser Then StartBrowser(port)
-        Console.WriteLine("listening on 127.0.0.1," & port)
-        Do
-            Dim client = listener.AcceptTcpClient()
-            Dim th As New Thread(Sub()
-                                     Try
-                                         client.NoDelay = True
-                                         Call New TdsSession(client, engine).Run()
-                                     Catch ex As Exception
-                                         Console.Error.WriteLine("session ended: " & ex.Message)
-                                     Finally
-                                         client.Close()
-                                     End Try
+        Dim accept As New Thread(Sub()
+                                     Do
+                                         Dim client = listener.AcceptTcpClient()
+                                         Dim th As New Thread(Sub()
+                                                                  Try
+                                                                      client.NoDelay = True
+                                                                      Call New TdsSession(client, engine).Run()
+                                                                  Catch ex As Exception
+                                                                      Console.Error.WriteLine("session ended: " & ex.Message)
+                                                                  Finally
+                                                                      client.Close()
+                                                                  End Try
+                                                              End Sub)
+                                         th.IsBackground = True
+                                         th.Start()
+                                     Loop
                                  End Sub)
-            th.IsBackground = True
-            th.Start()
-        Loop
-    End Sub
+        accept.IsBackground = True
+        accept.Start()
+        Return port
+    End Function
 
     ''' <summary>SQL Server Browser: every instance name asked for is served on this TCP port.</summary>
     Private Sub StartBrowser(port As Integer)
