@@ -43,7 +43,7 @@ Public Module Program
                                                                       client.NoDelay = True
                                                                       Call New TdsSession(client, engine).Run()
                                                                   Catch ex As Exception
-                                                                      Console.Error.WriteLine("session ended: " & ex.Message)
+                                                                      If Not Environment.HasShutdownStarted Then Console.Error.WriteLine("session ended: " & ex.Message)
                                                                   Finally
                                                                       client.Close()
                                                                   End Try
