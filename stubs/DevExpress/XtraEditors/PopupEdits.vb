@@ -190,8 +190,40 @@ Namespace DevExpress.XtraEditors
                                                    End If
                                                End Sub
             AddHandler c.TextChanged, Sub(s, e) OnTextChanged(e)
+            AddHandler c.Validating, Sub(s, e) CommitTypedText()
+            AddHandler c.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then CommitTypedText()
             Return c
         End Function
+
+        Public Event ProcessNewValue As ProcessNewValueEventHandler
+
+        ''' <summary>Where typing is allowed: picks the row the text names, or offers the text to ProcessNewValue
+        ''' (a handler that adds it to the list sets Handled), or takes it as the value if Properties allow.</summary>
+        Private Sub CommitTypedText()
+            Dim c = ComboBox
+            If c.DropDownStyle = ComboBoxStyle.DropDownList OrElse c.Text = "" Then Return
+            Dim i = c.FindStringExact(c.Text)
+            If i >= 0 Then
+                If c.SelectedIndex <> i Then c.SelectedIndex = i
+                Return
+            End If
+            Dim e As New ProcessNewValueEventArgs(c.Text)
+            RaiseEvent ProcessNewValue(Me, e)
+            If e.Handled Then
+                Updating += 1
+                Try
+                    RefreshItems()
+                Finally
+                    Updating -= 1
+                End Try
+                i = c.FindStringExact(If(e.DisplayValue, "").ToString())
+                If i >= 0 Then
+                    c.SelectedIndex = i
+                    Return
+                End If
+            End If
+            If Properties.AcceptEditorTextAsNewValue = DevExpress.Utils.DefaultBoolean.True Then OnEditorValueChanged(e.DisplayValue)
+        End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEditBase
             Get
@@ -201,7 +233,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
-            ComboBox.DropDownStyle = ComboBoxStyle.DropDownList
+            ComboBox.DropDownStyle = If(Properties.AcceptEditorTextAsNewValue = DevExpress.Utils.DefaultBoolean.True, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
             Dim list = Properties.GetRows()
             If list IsNot _list Then
                 If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged

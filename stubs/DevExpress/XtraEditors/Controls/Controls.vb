@@ -434,6 +434,17 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Delegate Sub ClosedEventHandler(sender As Object, e As ClosedEventArgs)
 
+    Public Class ProcessNewValueEventArgs
+        Inherits EventArgs
+        Public Sub New(displayValue As Object)
+            Me.DisplayValue = displayValue
+        End Sub
+        Public Property DisplayValue As Object
+        Public Property Handled As Boolean
+    End Class
+
+    Public Delegate Sub ProcessNewValueEventHandler(sender As Object, e As ProcessNewValueEventArgs)
+
     Public Class SpinEventArgs
         Inherits System.ComponentModel.HandledEventArgs
         Public Sub New(isSpinUp As Boolean)
