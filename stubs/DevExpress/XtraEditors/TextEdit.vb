@@ -39,8 +39,11 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        Private _advancedLabel As Label
+
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
+            ShowAdvancedLabel()
             Dim t = MaskBox
             If t Is Nothing Then Return
             t.MaxLength = If(Properties.MaxLength > 0, Properties.MaxLength, 32767)
@@ -53,6 +56,26 @@ Namespace DevExpress.XtraEditors
                 Case DevExpress.Utils.HorzAlignment.Near : t.TextAlign = HorizontalAlignment.Left
             End Select
             If Properties.BorderStyle = BorderStyles.NoBorder Then t.BorderStyle = BorderStyle.None
+        End Sub
+
+        ''' <summary>In advanced mode the editor names its field in a small caption above the text.</summary>
+        Private Sub ShowAdvancedLabel()
+            Dim caption = Properties.AdvancedModeOptions.Label
+            Dim show = Properties.UseAdvancedMode = DevExpress.Utils.DefaultBoolean.True AndAlso Not String.IsNullOrEmpty(caption)
+            If Not show Then
+                If _advancedLabel IsNot Nothing Then _advancedLabel.Visible = False
+                Return
+            End If
+            If _advancedLabel Is Nothing Then
+                _advancedLabel = New Label With {.AutoSize = False, .Dock = DockStyle.Top, .ForeColor = Color.Gray}
+                Controls.Add(_advancedLabel)
+                EditorControl.BringToFront()
+            End If
+            Dim f = If(Properties.AdvancedModeOptions.LabelAppearance.Font, EditorControl.Font)
+            _advancedLabel.Font = New Font(f.FontFamily, Math.Max(6.0F, f.Size * 0.7F), f.Style)
+            _advancedLabel.Height = _advancedLabel.Font.Height + 2
+            _advancedLabel.Text = caption
+            _advancedLabel.Visible = True
         End Sub
 
         Public Overridable Sub SelectAll()
