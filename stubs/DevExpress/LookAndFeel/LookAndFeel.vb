@@ -23,10 +23,6 @@ Namespace DevExpress.LookAndFeel
                 Return If(UseDefaultLookAndFeel AndAlso Me IsNot [Default], [Default], Me)
             End Get
         End Property
-
-        Public Sub SetSkinStyle(skinName As String)
-            Me.SkinName = skinName : Style = LookAndFeelStyle.Skin
-        End Sub
     End Class
 
 End Namespace

@@ -61,7 +61,6 @@ Namespace DevExpress.Utils.Layout
         Public ReadOnly Property Rows As New TablePanelEntityCollection(Of TablePanelRow)
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
-        Public Property UseSkinIndents As Boolean
 
         Private Shared Function ToSizeType(style As TablePanelEntityStyle) As SizeType
             Select Case style
@@ -244,7 +243,6 @@ Namespace DevExpress.XtraWaitForm
         Public Property LineAnimationElementHeight As Integer
         Public Property RingAnimationDiameter As Integer
         Public Property ShowCaption As Boolean = True
-        Public Property ShowDescription As Boolean = True
     End Class
 
 End Namespace
@@ -259,11 +257,10 @@ Namespace DevExpress.XtraSplashScreen
         Public Sub New(fadeIn As Boolean, fadeOut As Boolean, backColor As Color, foreColor As Color, opacity As Double, image As Image,
                        customPainter As Object, animationType As Object, animationSpeed As Object, animationElementCount As Object,
                        animationElementSize As Size, rotationParameters As Object, imageSize As Object, skinName As Object, disableInput As Boolean)
-            Me.BackColor = backColor : Me.Opacity = opacity : Me.DisableInput = disableInput
+            Me.BackColor = backColor : Me.Opacity = opacity
         End Sub
         Public Property BackColor As Color
         Public Property Opacity As Double
-        Public Property DisableInput As Boolean
     End Class
 
     ''' <summary>Shows a shaded, borderless window over a form while it waits, and closes it again.</summary>
@@ -376,7 +373,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property ButtonType As NavigatorButtonType
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property Hint As String
     End Class
 
     ''' <summary>The buttons of a record navigator, by kind.</summary>

@@ -15,7 +15,6 @@ Namespace DevExpress.XtraEditors
         Protected Updating As Integer
 
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As DevExpress.XtraEditors.Controls.ChangingEventHandler
 
         Public Sub New()
             _properties = CreateRepositoryItem()
@@ -96,13 +95,7 @@ Namespace DevExpress.XtraEditors
                 If show Then ShowValueInEditor()
                 Return
             End If
-            Dim changing As New DevExpress.XtraEditors.Controls.ChangingEventArgs(_editValue, value)
-            RaiseEvent EditValueChanging(Me, changing)
-            If changing.Cancel Then
-                ShowValueInEditor()
-                Return
-            End If
-            _editValue = changing.NewValue
+            _editValue = value
             If show Then ShowValueInEditor()
             OnEditValueChanged()
         End Sub
@@ -206,7 +199,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Public Property ToolTip As String
-        Public Property ErrorText As String
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)

@@ -101,8 +101,6 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTipTitle As String
         Public Property ToolTipIconType As ToolTipIconType
         Public Property SuperTip As SuperToolTip
-        Public Property AllowHtmlDraw As DefaultBoolean
-        Public Property AutoWidthInLayoutControl As Boolean
 
         Public Shadows Property Image As Image
             Get
@@ -172,11 +170,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property ImageAlignToText As ImageAlignToText
         Public Property LineLocation As LineLocation
-        Public Property LineVisible As Boolean
-        Public Property LineOrientation As LabelLineOrientation
         Public Property ToolTip As String
-        Public Property ShowLineShadow As Boolean
-        Public Property AllowHtmlString As Boolean
 
         Public Shadows Property AutoSizeMode As LabelAutoSizeMode
             Get
@@ -210,12 +204,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Enum LabelLineOrientation
-        [Default]
-        Horizontal
-        Vertical
-    End Enum
-
     Public Class HyperlinkLabelControl
         Inherits LabelControl
         Public Sub New()
@@ -238,7 +226,6 @@ Namespace DevExpress.XtraEditors
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property AllowTouchScroll As Boolean
-        Public Property ContentImageAlignment As ContentAlignment
 
         Public Shadows Property BorderStyle As BorderStyles
             Get
@@ -280,7 +267,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceCaption As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property BorderStyle As BorderStyles
-        Public Property CaptionLocation As Locations
 
         Public Property ShowCaption As Boolean
             Get

@@ -12,7 +12,6 @@ Namespace DevExpress.XtraEditors
         Inherits ButtonEdit
 
         Public Event Popup As EventHandler
-        Public Event QueryPopUp As CancelEventHandler
         Public Event BeforePopup As EventHandler
         Public Event CloseUp As CloseUpEventHandler
         Public Event Closed As ClosedEventHandler
@@ -44,7 +43,6 @@ Namespace DevExpress.XtraEditors
             Dim c As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDown, .IntegralHeight = False}
             AddHandler c.DropDown, Sub(s, e)
                                        RaiseEvent BeforePopup(Me, EventArgs.Empty)
-                                       RaiseEvent QueryPopUp(Me, New CancelEventArgs)
                                        RaiseEvent Popup(Me, EventArgs.Empty)
                                    End Sub
             AddHandler c.DropDownClosed, Sub(s, e) RaiseCloseUp()
@@ -68,20 +66,20 @@ Namespace DevExpress.XtraEditors
             If Properties.AppearanceDropDown.Font IsNot Nothing AndAlso c.DropDownStyle = ComboBoxStyle.DropDownList Then c.Font = If(Properties.Appearance.Font, c.Font)
         End Sub
 
-        Public ReadOnly Property IsPopupOpen As Boolean
+        Public Overridable ReadOnly Property IsPopupOpen As Boolean
             Get
                 Return ComboBox IsNot Nothing AndAlso ComboBox.DroppedDown
             End Get
         End Property
 
-        Public Sub ShowPopup()
+        Public Overridable Sub ShowPopup()
             If ComboBox IsNot Nothing Then
                 ComboBox.Focus()
                 ComboBox.DroppedDown = True
             End If
         End Sub
 
-        Public Sub ClosePopup()
+        Public Overridable Sub ClosePopup()
             If ComboBox IsNot Nothing Then ComboBox.DroppedDown = False
         End Sub
 
@@ -272,31 +270,6 @@ Namespace DevExpress.XtraEditors
             Dim i = Properties.FindRowIndexByValue(value)
             ComboBox.SelectedIndex = If(i < ComboBox.Items.Count, i, -1)
         End Sub
-
-        ''' <summary>Index of the chosen row in the data source, or -1.</summary>
-        Public Property ItemIndex As Integer
-            Get
-                Return ComboBox.SelectedIndex
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < _rows.Count Then
-                    EditValue = RepositoryItemLookUpEditBase.GetField(_rows(value), Properties.ValueMember)
-                Else
-                    EditValue = Nothing
-                End If
-            End Set
-        End Property
-
-        ''' <summary>The chosen row (a DataRowView for a table or view).</summary>
-        Public Function GetSelectedDataRow() As Object
-            Dim i = ComboBox.SelectedIndex
-            Return If(i >= 0 AndAlso i < _rows.Count, _rows(i), Nothing)
-        End Function
-
-        Public Function GetColumnValue(fieldName As String) As Object
-            Dim r = GetSelectedDataRow()
-            Return If(r Is Nothing, Nothing, RepositoryItemLookUpEditBase.GetField(r, fieldName))
-        End Function
     End Class
 
     Public Class LookUpEdit
@@ -398,6 +371,33 @@ Namespace DevExpress.XtraEditors
             Else
                 p.CustomFormat = " "
             End If
+        End Sub
+
+        Private _calendar As ToolStripDropDown
+
+        Public Overrides ReadOnly Property IsPopupOpen As Boolean
+            Get
+                Return _calendar IsNot Nothing AndAlso _calendar.Visible
+            End Get
+        End Property
+
+        ''' <summary>Opens a month calendar below the editor; picking a day sets the value and closes it.</summary>
+        Public Overrides Sub ShowPopup()
+            If IsPopupOpen Then Return
+            Dim cal As New MonthCalendar With {.MaxSelectionCount = 1, .MinDate = Picker.MinDate, .MaxDate = Picker.MaxDate}
+            If TypeOf EditValue Is Date Then cal.SetDate(CDate(EditValue))
+            _calendar = New ToolStripDropDown With {.Padding = Padding.Empty}
+            _calendar.Items.Add(New ToolStripControlHost(cal) With {.Padding = Padding.Empty})
+            AddHandler cal.DateSelected, Sub(s, e)
+                                             EditValue = e.Start.Date
+                                             ClosePopup()
+                                         End Sub
+            AddHandler _calendar.Closed, Sub(s, e) RaiseCloseUp()
+            _calendar.Show(Me, New Point(0, Height))
+        End Sub
+
+        Public Overrides Sub ClosePopup()
+            If IsPopupOpen Then _calendar.Close()
         End Sub
 
         Public Property DateTime As Date

@@ -33,7 +33,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         ''' <summary>The hosted text box, if the editor has one.</summary>
-        Public ReadOnly Property MaskBox As TextBox
+        Protected ReadOnly Property MaskBox As TextBox
             Get
                 Return TryCast(EditorControl, TextBox)
             End Get
@@ -80,10 +80,6 @@ Namespace DevExpress.XtraEditors
 
         Public Overridable Sub SelectAll()
             MaskBox?.SelectAll()
-        End Sub
-
-        Public Sub DeselectAll()
-            MaskBox?.DeselectAll()
         End Sub
 
         Public Overloads Sub [Select](start As Integer, length As Integer)
@@ -139,14 +135,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public Property Lines As String()
-            Get
-                Return MaskBox.Lines
-            End Get
-            Set(value As String())
-                MaskBox.Lines = value
-            End Set
-        End Property
     End Class
 
     Public Class HyperLinkEdit
@@ -176,7 +164,6 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly _buttons As New List(Of Button)
 
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemButtonEdit
@@ -223,7 +210,6 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Raises ButtonClick for a button, as a click on it does.</summary>
         Public Sub PerformClick(button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
-            RaiseEvent ButtonPressed(Me, e)
             RaiseEvent ButtonClick(Me, e)
             Properties.RaiseButtonClick(Me, e)
         End Sub

@@ -29,9 +29,6 @@ Namespace DevExpress.XtraEditors
 
     Public Class TileItemAppearances
         Public ReadOnly Property Normal As New AppearanceObject
-        Public ReadOnly Property Hovered As New AppearanceObject
-        Public ReadOnly Property Pressed As New AppearanceObject
-        Public ReadOnly Property Selected As New AppearanceObject
     End Class
 
     ''' <summary>A text shown on a tile.</summary>

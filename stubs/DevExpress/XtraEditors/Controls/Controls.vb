@@ -455,15 +455,4 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Delegate Sub SpinEventHandler(sender As Object, e As SpinEventArgs)
 
-    Public Class ChangingEventArgs
-        Inherits CancelEventArgs
-        Public Sub New(oldValue As Object, newValue As Object)
-            Me.OldValue = oldValue : Me.NewValue = newValue
-        End Sub
-        Public ReadOnly Property OldValue As Object
-        Public Property NewValue As Object
-    End Class
-
-    Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
-
 End Namespace

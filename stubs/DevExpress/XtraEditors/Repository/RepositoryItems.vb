@@ -212,10 +212,8 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Friend Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
-            RaiseEvent ButtonPressed(sender, e)
             RaiseEvent ButtonClick(sender, e)
         End Sub
 
@@ -462,7 +460,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property GlyphAlignment As HorzAlignment
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
         Public Property DisplayValueChecked As String
         Public Property DisplayValueUnchecked As String
         Public Property NullStyle As StyleIndeterminate
@@ -514,7 +511,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
         Public Property ShowTitle As Boolean
         Public Property EndColor As Color
-        Public Property StartColor As Color
         Public Property ProgressViewStyle As ProgressViewStyle
     End Class
 
