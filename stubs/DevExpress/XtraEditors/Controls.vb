@@ -297,6 +297,11 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Form on Form; the look-and-feel settings are kept.</summary>
     Public Class XtraForm
         Inherits Form
+
+        Public Sub New()
+            AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
+        End Sub
+
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
@@ -304,6 +309,11 @@ Namespace DevExpress.XtraEditors
     ''' <summary>User control on UserControl; the look-and-feel settings are kept.</summary>
     Public Class XtraUserControl
         Inherits UserControl
+
+        Public Sub New()
+            AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
+        End Sub
+
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
@@ -313,6 +323,7 @@ Namespace DevExpress.XtraEditors
         Inherits ScrollableControl
         Public Sub New()
             AutoScroll = True
+            AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
         End Sub
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject

@@ -63,7 +63,6 @@ Namespace DevExpress.XtraEditors
             If c Is Nothing Then Return
             c.DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
             c.Enabled = Not Properties.ReadOnly
-            If Properties.AppearanceDropDown.Font IsNot Nothing AndAlso c.DropDownStyle = ComboBoxStyle.DropDownList Then c.Font = If(Properties.Appearance.Font, c.Font)
         End Sub
 
         Public Overridable ReadOnly Property IsPopupOpen As Boolean
