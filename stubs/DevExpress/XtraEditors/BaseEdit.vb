@@ -200,6 +200,23 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Property ToolTip As String
 
+        ''' <summary>A colour set on the editor is put on the hosted control too.</summary>
+        Public Shadows Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = value
+                If EditorControl IsNot Nothing AndAlso value <> Color.Transparent Then EditorControl.BackColor = value
+            End Set
+        End Property
+
+        ''' <summary>The hosted control takes the editor's context menu.</summary>
+        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
+            MyBase.OnContextMenuStripChanged(e)
+            If EditorControl IsNot Nothing Then EditorControl.ContextMenuStrip = ContextMenuStrip
+        End Sub
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             If EditorControl IsNot Nothing AndAlso EditorControl.CanFocus Then EditorControl.Focus()

@@ -158,6 +158,22 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The chosen item's text, or the selected part of typed text; setting it puts the text in.</summary>
+        Public Shadows Property SelectedText As String
+            Get
+                Dim c = ComboBox
+                Return If(c.DropDownStyle = ComboBoxStyle.DropDownList OrElse c.SelectedIndex >= 0, c.Text, c.SelectedText)
+            End Get
+            Set(value As String)
+                Dim c = ComboBox
+                If c.DropDownStyle = ComboBoxStyle.DropDownList Then
+                    c.SelectedIndex = c.FindStringExact(value)
+                Else
+                    c.SelectedText = value
+                End If
+            End Set
+        End Property
+
         Public Property SelectedItem As Object
             Get
                 Return If(ComboBox.SelectedIndex >= 0, ComboBox.SelectedItem, EditValue)
