@@ -20,6 +20,7 @@ Namespace DevExpress.XtraEditors
             _properties = CreateRepositoryItem()
             _properties.OwnerEdit = Me
             MyBase.TabStop = False
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             EditorControl = CreateEditorControl()
             If EditorControl IsNot Nothing Then
                 EditorControl.Dock = DockStyle.Fill
