@@ -314,6 +314,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             bl.ApplySort(pd, If(info.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
         End Sub
 
+        ''' <summary>Column filters are set only through the list (its RowFilter or BindingSource.Filter), so the view holds none to clear.</summary>
+        Public Sub ClearColumnsFilter()
+        End Sub
+
         Public Sub BestFitColumns()
             Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
             For Each dc As DataGridViewColumn In Grid.Columns

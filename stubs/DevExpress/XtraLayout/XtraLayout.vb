@@ -68,6 +68,13 @@ Namespace DevExpress.XtraLayout
         Public Property TextToControlDistance As Integer = 5
     End Class
 
+    Public Class OptionsTableLayoutItem
+        Public Property ColumnIndex As Integer
+        Public Property RowIndex As Integer
+        Public Property ColumnSpan As Integer = 1
+        Public Property RowSpan As Integer = 1
+    End Class
+
     Public Class CaptionImageOptions
         Public Property Image As Image
     End Class
@@ -146,6 +153,7 @@ Namespace DevExpress.XtraLayout
         Public Property FillControlToClientArea As Boolean = True
         Public Property TrimClientAreaToControl As Boolean = True
         Public Property HighlightFocusedItem As DefaultBoolean = DefaultBoolean.Default
+        Public ReadOnly Property OptionsTableLayoutItem As New OptionsTableLayoutItem
 
         ''' <summary>The control the item places; it is put into the layout control when the item belongs to one.</summary>
         Public Property Control As Control
@@ -219,6 +227,44 @@ Namespace DevExpress.XtraLayout
                 Return If(LayoutOwner, Parent?.Owner)
             End Get
         End Property
+
+        ''' <summary>Adds an item under the group's others; its control comes when it is set.</summary>
+        Public Function AddItem() As LayoutControlItem
+            Dim item As New LayoutControlItem With {.AutoPlaced = True}
+            Items.Add(item)
+            Return item
+        End Function
+
+        ''' <summary>Takes all items out of the group, with their controls and captions; disposing them when asked.</summary>
+        Public Sub Clear(disposeItems As Boolean)
+            Dim lc = Owner
+            For Each item In Items.ToList()
+                Dim lci = TryCast(item, LayoutControlItem)
+                If lci IsNot Nothing Then
+                    For Each c In New Control() {lci.Control, lci.CaptionLabel}
+                        If c Is Nothing Then Continue For
+                        lc?.Controls.Remove(c)
+                        If disposeItems Then c.Dispose()
+                    Next
+                    lci.CaptionLabel = Nothing
+                End If
+                If TypeOf item Is SimpleLabelItem Then lc?.Controls.Remove(CType(item, SimpleLabelItem).CaptionLabel)
+                If disposeItems Then item.Dispose()
+            Next
+            Items.Clear()
+            lc?.PerformLayout()
+        End Sub
+
+        Public Sub BeginUpdate()
+            Owner?.SuspendLayout()
+        End Sub
+
+        Public Sub EndUpdate()
+            Dim lc = Owner
+            If lc Is Nothing Then Return
+            lc.ResumeLayout(False)
+            lc.PerformLayout()
+        End Sub
     End Class
 
     Public Class OptionsCustomizationForm
