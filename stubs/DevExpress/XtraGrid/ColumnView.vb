@@ -73,7 +73,7 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public MustInherit Class ColumnView
         Inherits BaseView
 
-        Friend ReadOnly Grid As New DataGridView
+        Friend ReadOnly Grid As New GridDataView
         Private _manager As CurrencyManager
         Private _source As Object
         Private _member As String = ""

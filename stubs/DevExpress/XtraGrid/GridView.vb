@@ -166,6 +166,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event CustomDrawFooterCell As FooterCellCustomDrawEventHandler
         Public Event ShowCustomizationForm As EventHandler
 
+        Public Sub New()
+            AddHandler Grid.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
+        End Sub
+
         Public Overridable ReadOnly Property Appearance As New GridViewAppearances
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
         Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization
@@ -215,6 +219,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub ApplyOptions()
             Grid.ReadOnly = Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly
             Grid.MultiSelect = OptionsSelection.MultiSelect
+            Grid.ToggleSelection = OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
             Grid.RowHeadersVisible = OptionsView.ShowIndicator
             Grid.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             Grid.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
@@ -313,6 +318,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _CustomizationForm.FormClosed, Sub(s, e) _CustomizationForm = Nothing
             RaiseEvent ShowCustomizationForm(Me, EventArgs.Empty)
             _CustomizationForm.Show(Grid.FindForm())
+        End Sub
+
+        ''' <summary>A right click on a column header offers the column chooser, when the column menu is on.</summary>
+        Private Sub OnColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.Button <> MouseButtons.Right OrElse Not OptionsMenu.EnableColumnMenu Then Return
+            Dim menu As New ContextMenuStrip()
+            AddHandler menu.Items.Add("Column Chooser").Click, Sub() ShowCustomization()
+            menu.Show(Control.MousePosition)
         End Sub
 
 #Region "Master-detail"

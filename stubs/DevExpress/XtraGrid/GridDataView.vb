@@ -1,0 +1,31 @@
+' Stand-in for the DevExpress WinForms library: the DataGridView that shows a view's rows.
+' Written from TouchFNB's calls; it is not the vendor's code.
+
+Namespace DevExpress.XtraGrid.Views.Base
+
+    ''' <summary>Enter and Escape reach the view's KeyDown handlers; with check-box selection a click adds or removes its row.</summary>
+    Friend Class GridDataView
+        Inherits DataGridView
+
+        Friend Property ToggleSelection As Boolean
+
+        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
+            Dim key = keyData And Keys.KeyCode
+            If (key = Keys.Enter OrElse key = Keys.Escape) AndAlso Not IsCurrentCellInEditMode Then Return True
+            Return MyBase.IsInputKey(keyData)
+        End Function
+
+        Protected Overrides Sub OnCellMouseDown(e As DataGridViewCellMouseEventArgs)
+            If Not ToggleSelection OrElse e.RowIndex < 0 OrElse e.Button <> MouseButtons.Left OrElse ModifierKeys <> Keys.None Then
+                MyBase.OnCellMouseDown(e)
+                Return
+            End If
+            Dim before = SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).ToList()
+            MyBase.OnCellMouseDown(e)
+            For Each i In before
+                If i <> e.RowIndex AndAlso i < Rows.Count Then Rows(i).Selected = True
+            Next
+            Rows(e.RowIndex).Selected = Not before.Contains(e.RowIndex)
+        End Sub
+    End Class
+End Namespace
