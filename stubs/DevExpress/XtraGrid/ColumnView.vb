@@ -123,7 +123,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Grid.BorderStyle = Windows.Forms.BorderStyle.None
             AddHandler Grid.CellFormatting, AddressOf OnCellFormatting
             AddHandler Grid.CellValueChanged, AddressOf OnGridCellValueChanged
-            AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf OnDirtyStateChanged
+            AddHandler Grid.CellPainting, AddressOf OnCheckCellPainting
+            AddHandler Grid.CellMouseClick, AddressOf OnCheckCellClick
             AddHandler Grid.CellMouseClick, AddressOf OnCellMouseClick
             AddHandler Grid.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             AddHandler Grid.CellBeginEdit, AddressOf OnCellBeginEdit
@@ -254,16 +255,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Function MakeGridColumn(c As GridColumn) As DataGridViewColumn
-            Dim isCheck = TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit OrElse
-                (c.ColumnEdit Is Nothing AndAlso c.ColumnType Is GetType(Boolean))
-            Dim dc As DataGridViewColumn = If(isCheck, New DataGridViewCheckBoxColumn(), New DataGridViewTextBoxColumn())
+            Dim dc As New DataGridViewTextBoxColumn()
             dc.Name = If(String.IsNullOrEmpty(c.Name), c.FieldName, c.Name)
             dc.Tag = c
             If FieldDescriptor(c.FieldName) IsNot Nothing Then dc.DataPropertyName = c.FieldName
             dc.HeaderText = c.GetCaption()
             dc.MinimumWidth = Math.Max(2, c.MinWidth)
             dc.Width = Math.Max(dc.MinimumWidth, c.Width)
-            dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly
+            dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse IsCheckColumn(c)
             dc.Frozen = c.Fixed = FixedStyle.Left
             dc.SortMode = If(AllowSort(), DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
             Dim f = c.DisplayFormat.FormatString
@@ -714,10 +713,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim value = e.Value
             If String.IsNullOrEmpty(Grid.Columns(e.ColumnIndex).DataPropertyName) Then value = GetRowCellValue(e.RowIndex, c)
             StyleCell(e.RowIndex, c, value, e.CellStyle)
-            If TypeOf Grid.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
-                e.Value = value
-                Return
-            End If
             e.Value = DisplayText(e.RowIndex, c, value)
             e.FormattingApplied = True
         End Sub
@@ -725,9 +720,45 @@ Namespace DevExpress.XtraGrid.Views.Base
         Protected Overridable Sub StyleCell(rowHandle As Integer, column As GridColumn, value As Object, style As DataGridViewCellStyle)
         End Sub
 
-        Private Sub OnDirtyStateChanged(sender As Object, e As EventArgs)
-            If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell AndAlso Grid.IsCurrentCellDirty Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+#Region "Check boxes"
+        ''' <summary>A column shown as a check box: a check editor, or a Boolean field with no editor.</summary>
+        Friend Function IsCheckColumn(c As GridColumn) As Boolean
+            Return TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit OrElse (c.ColumnEdit Is Nothing AndAlso c.ColumnType Is GetType(Boolean))
+        End Function
+
+        Private Shared Function IsChecked(c As GridColumn, value As Object) As Boolean
+            Dim edit = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit)
+            If edit IsNot Nothing AndAlso Not TypeOf edit.ValueChecked Is Boolean Then Return Object.Equals(Convert.ToString(value), Convert.ToString(edit.ValueChecked))
+            Return TypeOf value Is Boolean AndAlso CBool(value)
+        End Function
+
+        ''' <summary>Check cells are drawn here, from the value and the editor's checked value.</summary>
+        Private Sub OnCheckCellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.Handled Then Return
+            Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
+            If c Is Nothing OrElse Not IsCheckColumn(c) Then Return
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim size = 14
+            Dim box As New Rectangle(e.CellBounds.X + (e.CellBounds.Width - size) \ 2, e.CellBounds.Y + (e.CellBounds.Height - size) \ 2, size, size)
+            ControlPaint.DrawCheckBox(e.Graphics, box, If(IsChecked(c, GetRowCellValue(e.RowIndex, c)), ButtonState.Checked, ButtonState.Normal) Or ButtonState.Flat)
+            e.Handled = True
         End Sub
+
+        ''' <summary>A click on an editable check cell writes the other value (checked or unchecked) into the row.</summary>
+        Private Sub OnCheckCellClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.Button <> MouseButtons.Left OrElse Grid.ReadOnly Then Return
+            Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
+            If c Is Nothing OrElse Not IsCheckColumn(c) OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly Then Return
+            Dim ce As New CancelEventArgs()
+            RaiseEvent ShowingEditor(Me, ce)
+            If ce.Cancel Then Return
+            Dim edit = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit)
+            Dim nowChecked = Not IsChecked(c, GetRowCellValue(e.RowIndex, c))
+            Dim value As Object = If(edit IsNot Nothing, If(nowChecked, edit.ValueChecked, edit.ValueUnchecked), CObj(nowChecked))
+            SetRowCellValue(If(GetRow(e.RowIndex) Is _newItem AndAlso _newItem IsNot Nothing, GridControl.NewItemRowHandle, e.RowIndex), c, value)
+            edit?.RaiseCheckedChanged(Me, EventArgs.Empty)
+        End Sub
+#End Region
 
         Private Sub OnGridCellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
             If _syncing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return

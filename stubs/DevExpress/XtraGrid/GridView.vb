@@ -168,6 +168,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Sub New()
             AddHandler Grid.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
+            AddHandler Grid.CellPainting, AddressOf OnCellPainting
         End Sub
 
         Public Overridable ReadOnly Property Appearance As New GridViewAppearances
@@ -277,11 +278,56 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+#Region "Editor buttons in cells"
+        Private Const CellButtonWidth As Integer = 24
+
+        ''' <summary>The button of a cell whose editor is a button editor (not a spin editor), when the cell has one that is shown.</summary>
+        Private Function CellButton(rowHandle As Integer, column As GridColumn) As Tuple(Of DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit, DevExpress.XtraEditors.Controls.EditorButton)
+            Dim item = TryCast(GetRowCellEditor(rowHandle, column), DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+            If item Is Nothing OrElse TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit Then Return Nothing
+            Dim b = item.Buttons.FirstOrDefault(Function(x) x.Visible)
+            If b Is Nothing Then Return Nothing
+            Return Tuple.Create(item, b)
+        End Function
+
+        Private Function ButtonBounds(cell As Rectangle, item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit) As Rectangle
+            If item.TextEditStyle <> DevExpress.XtraEditors.Controls.TextEditStyles.Standard Then Return Rectangle.Inflate(cell, -2, -2)
+            Return New Rectangle(cell.Right - CellButtonWidth - 1, cell.Top + 1, CellButtonWidth, cell.Height - 3)
+        End Function
+
+        ''' <summary>Draws the editor button of a button-editor cell: the whole cell when the text editor is off, else a small button at its right.</summary>
+        Private Sub OnCellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim c = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
+            Dim cb = If(c Is Nothing, Nothing, CellButton(e.RowIndex, c))
+            If cb Is Nothing Then Return
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim r = ButtonBounds(e.CellBounds, cb.Item1)
+            If cb.Item1.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard Then e.Paint(e.CellBounds, DataGridViewPaintParts.ContentForeground)
+            ControlPaint.DrawButton(e.Graphics, r, If(cb.Item2.Enabled, ButtonState.Normal, ButtonState.Inactive))
+            Dim caption = If(String.IsNullOrEmpty(cb.Item2.Caption), If(cb.Item1.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard, "...", CStr(e.FormattedValue)), cb.Item2.Caption)
+            TextRenderer.DrawText(e.Graphics, caption, e.CellStyle.Font, r, If(cb.Item2.Enabled, SystemColors.ControlText, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            e.Handled = True
+        End Sub
+
+        ''' <summary>A click on a cell's editor button raises the editor's ButtonClick, as the in-place editor does.</summary>
+        Private Function ClickCellButton(e As DataGridViewCellMouseEventArgs, column As GridColumn) As Boolean
+            Dim cb = CellButton(e.RowIndex, column)
+            If cb Is Nothing OrElse Not cb.Item2.Enabled Then Return False
+            Dim cell = Grid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+            Dim at As New Point(cell.X + e.X, cell.Y + e.Y)
+            If Not ButtonBounds(cell, cb.Item1).Contains(at) Then Return False
+            cb.Item1.RaiseButtonClick(Me, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(cb.Item2))
+            Return True
+        End Function
+#End Region
+
         Protected Overrides Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 Then Return
             Dim at = Grid.PointToClient(Control.MousePosition)
             Dim me2 As New MouseEventArgs(e.Button, e.Clicks, at.X, at.Y, e.Delta)
             Dim c = If(e.ColumnIndex >= 0, TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn), Nothing)
+            If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso ClickCellButton(e, c) Then Return
             If c IsNot Nothing Then
                 RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
             End If
