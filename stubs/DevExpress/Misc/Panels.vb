@@ -193,23 +193,23 @@ Namespace DevExpress.XtraWaitForm
         Inherits Panel
         Private ReadOnly _caption As New Label With {.AutoSize = False, .Dock = DockStyle.Top, .TextAlign = ContentAlignment.BottomLeft}
         Private ReadOnly _description As New Label With {.AutoSize = False, .Dock = DockStyle.Top, .TextAlign = ContentAlignment.TopLeft}
-        Private ReadOnly _bar As New ProgressBar With {.Style = ProgressBarStyle.Marquee, .Dock = DockStyle.Left, .Width = 40}
+        Private ReadOnly _bar As New ProgressBar With {.Style = ProgressBarStyle.Marquee, .Size = New Size(60, 16)}
 
         Public Sub New()
             _caption.Text = "Please Wait"
             _description.Text = "Loading ..."
-            Dim texts As New Panel With {.Dock = DockStyle.Fill}
+            Dim texts As New Panel With {.Dock = DockStyle.Fill, .Padding = New Padding(_bar.Width + 16, 0, 0, 0), .BackColor = Color.Transparent}
             texts.Controls.Add(_description)
             texts.Controls.Add(_caption)
-            Controls.Add(texts)
             Controls.Add(_bar)
+            Controls.Add(texts)
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
             AddHandler AppearanceCaption.Changed, Sub() AppearanceCaption.ApplyTo(_caption)
             AddHandler AppearanceDescription.Changed, Sub() AppearanceDescription.ApplyTo(_description)
             AddHandler Resize, Sub()
                                    _caption.Height = ClientSize.Height \ 2
                                    _description.Height = ClientSize.Height \ 2
-                                   _bar.Height = 20
+                                   _bar.Location = New Point(8, (ClientSize.Height - _bar.Height) \ 2)
                                End Sub
         End Sub
 
