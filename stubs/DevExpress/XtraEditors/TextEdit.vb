@@ -5,6 +5,11 @@ Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
 
+    ''' <summary>The text box inside a text editor; it is the form's active control while the editor has focus.</summary>
+    Public Class TextBoxMaskBox
+        Inherits TextBox
+    End Class
+
     Public Class TextEdit
         Inherits BaseEdit
 
@@ -13,7 +18,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Function CreateEditorControl() As Control
-            Dim t As New TextBox With {.BorderStyle = BorderStyle.FixedSingle}
+            Dim t As New TextBoxMaskBox With {.BorderStyle = BorderStyle.FixedSingle}
             HookText(t)
             Return t
         End Function
