@@ -375,10 +375,18 @@ Namespace DevExpress.XtraEditors
             ShowValue(EditValue)
         End Sub
 
+        ''' <summary>The value as a date: a Date, or text that reads as one.</summary>
+        Private Shared Function AsDate(value As Object) As Date?
+            Dim d As Date
+            If TypeOf value Is Date Then Return CDate(value)
+            If TypeOf value Is String AndAlso Date.TryParse(CStr(value), d) Then Return d
+            Return Nothing
+        End Function
+
         Protected Overrides Sub ShowValue(value As Object)
             Dim p = Picker
-            If TypeOf value Is Date Then
-                Dim d = CDate(value)
+            If AsDate(value).HasValue Then
+                Dim d = AsDate(value).Value
                 If d < p.MinDate Then d = p.MinDate
                 If d > p.MaxDate Then d = p.MaxDate
                 p.CustomFormat = PickerFormat()
@@ -400,7 +408,7 @@ Namespace DevExpress.XtraEditors
         Public Overrides Sub ShowPopup()
             If IsPopupOpen Then Return
             Dim cal As New MonthCalendar With {.MaxSelectionCount = 1, .MinDate = Picker.MinDate, .MaxDate = Picker.MaxDate}
-            If TypeOf EditValue Is Date Then cal.SetDate(CDate(EditValue))
+            If AsDate(EditValue).HasValue Then cal.SetDate(AsDate(EditValue).Value)
             _calendar = New ToolStripDropDown With {.Padding = Padding.Empty}
             _calendar.Items.Add(New ToolStripControlHost(cal) With {.Padding = Padding.Empty})
             AddHandler cal.DateSelected, Sub(s, e)
@@ -417,7 +425,7 @@ Namespace DevExpress.XtraEditors
 
         Public Property DateTime As Date
             Get
-                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
+                Return AsDate(EditValue).GetValueOrDefault(Date.MinValue)
             End Get
             Set(value As Date)
                 EditValue = value
@@ -426,7 +434,8 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
-                Return If(TypeOf EditValue Is Date, CDate(EditValue).ToString(PickerFormat()), "")
+                Dim d = AsDate(EditValue)
+                Return If(d.HasValue, d.Value.ToString(PickerFormat()), "")
             End Get
             Set(value As String)
                 Dim d As Date
