@@ -434,6 +434,17 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Delegate Sub ClosedEventHandler(sender As Object, e As ClosedEventArgs)
 
+    Public Class ProcessNewValueEventArgs
+        Inherits EventArgs
+        Public Sub New(displayValue As Object)
+            Me.DisplayValue = displayValue
+        End Sub
+        Public Property DisplayValue As Object
+        Public Property Handled As Boolean
+    End Class
+
+    Public Delegate Sub ProcessNewValueEventHandler(sender As Object, e As ProcessNewValueEventArgs)
+
     Public Class SpinEventArgs
         Inherits System.ComponentModel.HandledEventArgs
         Public Sub New(isSpinUp As Boolean)
@@ -443,16 +454,5 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Delegate Sub SpinEventHandler(sender As Object, e As SpinEventArgs)
-
-    Public Class ChangingEventArgs
-        Inherits CancelEventArgs
-        Public Sub New(oldValue As Object, newValue As Object)
-            Me.OldValue = oldValue : Me.NewValue = newValue
-        End Sub
-        Public ReadOnly Property OldValue As Object
-        Public Property NewValue As Object
-    End Class
-
-    Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
 
 End Namespace
