@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: the layout control. It places each item's control at the
-' item's place (or, for items added in code, one under the other) with the item's caption beside or above it.
+' item's place (or, for items added in code, one under the other) and paints the item's caption beside or above it.
 ' Written from TouchFNB's calls; it is not the vendor's code.
 Imports System.Collections.ObjectModel
 Imports DevExpress.Utils
@@ -145,7 +145,6 @@ Namespace DevExpress.XtraLayout
         Inherits BaseLayoutItem
 
         Private _control As Control
-        Friend CaptionLabel As Label
 
         Public Property ControlAlignment As ContentAlignment = ContentAlignment.MiddleCenter
         Public Property ContentHorzAlignment As HorzAlignment
@@ -179,7 +178,6 @@ Namespace DevExpress.XtraLayout
 
     Public Class SimpleLabelItem
         Inherits BaseLayoutItem
-        Friend CaptionLabel As Label
     End Class
 
     Public Class LayoutItemCollection
@@ -240,15 +238,10 @@ Namespace DevExpress.XtraLayout
             Dim lc = Owner
             For Each item In Items.ToList()
                 Dim lci = TryCast(item, LayoutControlItem)
-                If lci IsNot Nothing Then
-                    For Each c In New Control() {lci.Control, lci.CaptionLabel}
-                        If c Is Nothing Then Continue For
-                        lc?.Controls.Remove(c)
-                        If disposeItems Then c.Dispose()
-                    Next
-                    lci.CaptionLabel = Nothing
+                If lci?.Control IsNot Nothing Then
+                    lc?.Controls.Remove(lci.Control)
+                    If disposeItems Then lci.Control.Dispose()
                 End If
-                If TypeOf item Is SimpleLabelItem Then lc?.Controls.Remove(CType(item, SimpleLabelItem).CaptionLabel)
                 If disposeItems Then item.Dispose()
             Next
             Items.Clear()
@@ -280,6 +273,7 @@ Namespace DevExpress.XtraLayout
         Inherits Panel
 
         Private _root As LayoutControlGroup
+        Private ReadOnly _captions As New List(Of Tuple(Of String, Font, Color, Rectangle))
 
         Public Sub New()
             Root = New LayoutControlGroup With {.Name = "Root"}
@@ -328,6 +322,7 @@ Namespace DevExpress.XtraLayout
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             MyBase.OnLayout(levent)
             If _root Is Nothing Then Return
+            _captions.Clear()
             Dim nextTop = AllItems(_root, Point.Empty).Where(Function(x) Not x.Item1.AutoPlaced).Select(Function(x) x.Item2.Bottom).DefaultIfEmpty(0).Max()
             For Each entry In AllItems(_root, Point.Empty)
                 Dim item = entry.Item1
@@ -339,6 +334,7 @@ Namespace DevExpress.XtraLayout
                 End If
                 Place(item, bounds)
             Next
+            Invalidate()
         End Sub
 
         Private Iterator Function AllItems(group As LayoutControlGroup, offset As Point) As IEnumerable(Of Tuple(Of BaseLayoutItem, Rectangle))
@@ -359,7 +355,7 @@ Namespace DevExpress.XtraLayout
 
         Private Function AutoHeight(item As BaseLayoutItem) As Integer
             Dim lci = TryCast(item, LayoutControlItem)
-            Dim h = If(lci?.Control IsNot Nothing, lci.Control.Height, 20)
+            Dim h = If(lci?.Control IsNot Nothing, Math.Max(lci.Control.Height, lci.Control.PreferredSize.Height), 20)
             If item.TextLocation = Locations.Top AndAlso item.TextVisible Then h += CaptionFont(item).Height
             Return Math.Max(h, CaptionFont(item).Height) + item.Padding.Top + item.Padding.Bottom
         End Function
@@ -368,60 +364,41 @@ Namespace DevExpress.XtraLayout
             Return If(item.AppearanceItemCaption.Font, Font)
         End Function
 
-        ''' <summary>Puts the caption label and the control of an item inside its bounds.</summary>
+        ''' <summary>Puts the caption and the control of an item inside its bounds.</summary>
         Private Sub Place(item As BaseLayoutItem, bounds As Rectangle)
             Dim p = item.Padding
             Dim area As New Rectangle(bounds.X + p.Left, bounds.Y + p.Top, Math.Max(0, bounds.Width - p.Left - p.Right), Math.Max(0, bounds.Height - p.Top - p.Bottom))
             Dim lci = TryCast(item, LayoutControlItem)
-            Dim sli = TryCast(item, SimpleLabelItem)
-            Dim label As Label = Nothing
-            Dim hasCaption = item.TextVisible AndAlso Not String.IsNullOrEmpty(item.Text)
-            If lci IsNot Nothing Then
-                If hasCaption AndAlso lci.CaptionLabel Is Nothing Then lci.CaptionLabel = NewCaption()
-                label = lci.CaptionLabel
-            ElseIf sli IsNot Nothing Then
-                If sli.CaptionLabel Is Nothing Then sli.CaptionLabel = NewCaption()
-                label = sli.CaptionLabel
-                hasCaption = Not String.IsNullOrEmpty(item.Text)
-            End If
-            If label IsNot Nothing Then
-                label.Visible = item.Visible AndAlso hasCaption
-                label.Text = item.Text
-                label.Font = CaptionFont(item)
-                If Not item.AppearanceItemCaption.ForeColor.IsEmpty Then label.ForeColor = item.AppearanceItemCaption.ForeColor
-            End If
-            If sli IsNot Nothing Then
-                label.Bounds = area
+            Dim font = CaptionFont(item)
+            Dim color = If(item.AppearanceItemCaption.ForeColor.IsEmpty, ForeColor, item.AppearanceItemCaption.ForeColor)
+            If TypeOf item Is SimpleLabelItem Then
+                If item.Visible AndAlso Not String.IsNullOrEmpty(item.Text) Then _captions.Add(Tuple.Create(item.Text, font, color, area))
                 Return
             End If
             If lci Is Nothing OrElse lci.Control Is Nothing Then Return
             lci.Control.Visible = item.Visible
             If Not item.Visible Then Return
             Dim controlArea = area
-            If hasCaption Then
-                Dim textSize = TextRenderer.MeasureText(item.Text, label.Font)
+            If item.TextVisible AndAlso Not String.IsNullOrEmpty(item.Text) Then
+                Dim textSize = TextRenderer.MeasureText(item.Text, font)
                 If item.TextLocation = Locations.Top Then
-                    label.Bounds = New Rectangle(area.X, area.Y, area.Width, textSize.Height)
+                    _captions.Add(Tuple.Create(item.Text, font, color, New Rectangle(area.X, area.Y, area.Width, textSize.Height)))
                     controlArea = New Rectangle(area.X, area.Y + textSize.Height + 2, area.Width, Math.Max(0, area.Height - textSize.Height - 2))
                 Else
                     Dim w = If(item.TextAlignMode <> TextAlignModeItem.AutoSize AndAlso item.TextSize.Width > 0, item.TextSize.Width, textSize.Width)
-                    label.Bounds = New Rectangle(area.X, area.Y, w, area.Height)
-                    label.TextAlign = ContentAlignment.MiddleLeft
+                    _captions.Add(Tuple.Create(item.Text, font, color, New Rectangle(area.X, area.Y, w, area.Height)))
                     Dim gap = w + item.TextToControlDistance
                     controlArea = New Rectangle(area.X + gap, area.Y, Math.Max(0, area.Width - gap), area.Height)
                 End If
             End If
-            If item.AutoPlaced Then
-                lci.Control.Bounds = New Rectangle(controlArea.X, controlArea.Y, controlArea.Width, lci.Control.Height)
-            Else
-                lci.Control.Bounds = controlArea
-            End If
+            lci.Control.Bounds = controlArea
         End Sub
 
-        Private Function NewCaption() As Label
-            Dim l As New Label With {.AutoSize = False, .BackColor = Color.Transparent}
-            Controls.Add(l)
-            Return l
-        End Function
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            For Each c In _captions
+                TextRenderer.DrawText(e.Graphics, c.Item1, c.Item2, c.Item4, c.Item3, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak)
+            Next
+        End Sub
     End Class
 End Namespace
