@@ -22,22 +22,11 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String = ""
         Public Property Enabled As Boolean = True
-        Public Property Tag As Object
-        Public Property ImageOptions As New BarItemImageOptions
         Public Event ItemClick As ItemClickEventHandler
-
-        Public Sub PerformClick()
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, Nothing))
-        End Sub
 
         Friend Sub RaiseItemClick(link As BarItemLink)
             RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
         End Sub
-    End Class
-
-    Public Class BarItemImageOptions
-        Public Property Image As Image
-        Public Property LargeImage As Image
     End Class
 
     Public Class BarButtonItem

@@ -104,7 +104,6 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property Position As Integer
         Public Property ScrollMode As TileControlScrollMode
         Public Property WideTileWidth As Integer = 150
-        Public Property ItemSize As Integer = 60
 
         Friend Sub Rebuild()
             SuspendLayout()

@@ -13,7 +13,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
         End Sub
         Public Property AutoFillDown As Boolean
         Public Property RowIndex As Integer
-        Public Property ColVIndex As Integer
     End Class
 
     Public Class OptionsBand

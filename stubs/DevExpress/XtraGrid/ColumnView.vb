@@ -87,7 +87,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
-        Public Event CellValueChanging As CellValueChangedEventHandler
         Public Event CustomUnboundColumnData As CustomColumnDataEventHandler
         Public Event CustomColumnDisplayText As CustomColumnDisplayTextEventHandler
         Public Event ValidateRow As ValidateRowEventHandler
@@ -100,11 +99,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event ColumnPositionChanged As EventHandler
         Public Event RowCountChanged As EventHandler
         Public Event DoubleClick As EventHandler
-        Public Event Click As EventHandler
         Public Event KeyDown As KeyEventHandler
-        Public Event KeyPress As KeyPressEventHandler
         Public Event MouseDown As MouseEventHandler
-        Public Event MouseUp As MouseEventHandler
 
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property SortInfo As GridColumnSortInfoCollection
@@ -135,13 +131,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.DataBindingComplete, Sub(s, e) CheckRowCount()
             AddHandler Grid.RowsAdded, Sub(s, e) CheckRowCount()
             AddHandler Grid.RowsRemoved, Sub(s, e) CheckRowCount()
-            AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler Grid.DataError, AddressOf OnDataError
             AddHandler Grid.DoubleClick, AddressOf OnGridDoubleClick
             AddHandler Grid.Click, AddressOf OnGridClick
             AddHandler Grid.KeyDown, AddressOf OnGridKeyDown
-            AddHandler Grid.KeyPress, Sub(s, e) RaiseEvent KeyPress(Me, e)
             AddHandler Grid.MouseDown, AddressOf OnGridMouseDown
-            AddHandler Grid.MouseUp, Sub(s, e) RaiseEvent MouseUp(Me, e)
             AddHandler Grid.MouseDoubleClick, Sub(s, e) GridControl?.RaiseMouseDoubleClick(e)
         End Sub
 
@@ -286,7 +280,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         ''' <summary>Adds a visible column for each field of the list, as a view with no columns shows them all.</summary>
-        Public Sub PopulateColumns()
+        Friend Sub PopulateColumns()
             Dim cm = Manager()
             If cm Is Nothing Then Return
             Dim i = 0
@@ -561,7 +555,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
-        Public Sub CancelUpdateCurrentRow()
+        Friend Sub CancelUpdateCurrentRow()
             Grid.CancelEdit()
             Manager()?.CancelCurrentEdit()
             _newItem = Nothing
@@ -595,7 +589,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If changed AndAlso Not RowIsValid(If(drv Is _newItem, GridControl.NewItemRowHandle, e.RowIndex)) Then e.Cancel = True
         End Sub
 
-        Public Sub DeleteRow(rowHandle As Integer)
+        Friend Sub DeleteRow(rowHandle As Integer)
             Dim i = ListIndex(rowHandle)
             If i >= 0 Then Manager().RemoveAt(i)
         End Sub
@@ -717,6 +711,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             e.FormattingApplied = True
         End Sub
 
+        ''' <summary>A value the cell cannot take is shown as the cell's error instead of a dialog.</summary>
+        Private Sub OnDataError(sender As Object, e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = e.Exception?.Message
+        End Sub
+
         Protected Overridable Sub StyleCell(rowHandle As Integer, column As GridColumn, value As Object, style As DataGridViewCellStyle)
         End Sub
 
@@ -799,7 +799,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub OnGridClick(sender As Object, e As EventArgs)
-            RaiseEvent Click(Me, e)
             GridControl?.RaiseClick(e)
         End Sub
 

@@ -91,15 +91,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        Public Property AbsoluteIndex As Integer
-            Get
-                If _view Is Nothing Then Return -1
-                Return _view.Columns.IndexOf(Me)
-            End Get
-            Set(value As Integer)
-            End Set
-        End Property
-
         Public Function GetCaption() As String
             Return If(String.IsNullOrEmpty(Caption), FieldName, Caption)
         End Function
@@ -141,7 +132,7 @@ Namespace DevExpress.XtraGrid.Columns
             Return Nothing
         End Function
 
-        Public Function ColumnByName(name As String) As GridColumn
+        Friend Function ColumnByName(name As String) As GridColumn
             For Each c In Me
                 If String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase) Then Return c
             Next
@@ -153,12 +144,6 @@ Namespace DevExpress.XtraGrid.Columns
                 Add(c)
             Next
         End Sub
-
-        Public Overloads Function AddField(fieldName As String) As GridColumn
-            Dim c As New GridColumn With {.FieldName = fieldName, .Name = "col" & fieldName}
-            Add(c)
-            Return c
-        End Function
 
         Friend Function VisibleCount() As Integer
             Return Me.Where(Function(c) c.Visible).Count()

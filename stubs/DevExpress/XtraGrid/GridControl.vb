@@ -13,7 +13,6 @@ Namespace DevExpress.XtraGrid
 
         Public Const InvalidRowHandle As Integer = -2147483648
         Public Const NewItemRowHandle As Integer = -2147483647
-        Public Const AutoFilterRowHandle As Integer = -2147483646
 
         Private _mainView As BaseView
         Private _dataSource As Object

@@ -66,7 +66,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property RowSeparator As New AppearanceObject
         Public ReadOnly Property TopNewRow As New AppearanceObject
         Public ReadOnly Property HotTrackedRow As New AppearanceObject
-        Public ReadOnly Property DetailTip As New AppearanceObject
         Public ReadOnly Property BandPanel As New AppearanceObject
         Public ReadOnly Property BandPanelBackground As New AppearanceObject
         Public ReadOnly Property HeaderPanelBackground As New AppearanceObject
@@ -147,7 +146,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowViewCaption As Boolean
         Public Property ShowBands As Boolean = True
         Public Property ShowButtonMode As ShowButtonModeEnum
-        Public Property ShowColumnHeaders As Boolean = True
     End Class
 
     ''' <summary>The grid's table view: rows and columns with a focused row, row and cell styles and clicks.</summary>
@@ -189,7 +187,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property CustomizationFormBounds As Rectangle
         Public Property FocusRectStyle As DrawFocusRectStyle
         Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
-        Public Property HorzScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
 
         ''' <summary>The column chooser, while it is open.</summary>
         Public ReadOnly Property CustomizationForm As Customization.CustomizationForm
@@ -222,7 +219,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Grid.MultiSelect = OptionsSelection.MultiSelect
             Grid.ToggleSelection = OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
             Grid.RowHeadersVisible = OptionsView.ShowIndicator
-            Grid.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             Grid.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
             Grid.AllowUserToResizeColumns = OptionsCustomization.AllowColumnResizing
             Grid.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
@@ -335,7 +331,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>Asks CustomRowCellEdit for the editor of a cell; the column's own editor when no handler changes it.</summary>
-        Public Function GetRowCellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
+        Friend Function GetRowCellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
             Dim e As New CustomRowCellEditEventArgs(rowHandle, column, column?.ColumnEdit)
             RaiseEvent CustomRowCellEdit(Me, e)
             Return e.RepositoryItem
@@ -351,10 +347,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             info.InRow = ht.RowIndex >= 0 AndAlso (info.InRowCell OrElse ht.Type = DataGridViewHitTestType.RowHeader)
             info.InColumn = ht.Type = DataGridViewHitTestType.ColumnHeader
             Return info
-        End Function
-
-        Public Function CalcHitInfo(x As Integer, y As Integer) As GridHitInfo
-            Return CalcHitInfo(New Point(x, y))
         End Function
 
         ''' <summary>Opens the column chooser: a list of the columns, checked when shown.</summary>

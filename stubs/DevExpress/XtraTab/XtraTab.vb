@@ -21,8 +21,6 @@ Namespace DevExpress.XtraTab
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject
         Public ReadOnly Property HeaderActive As New AppearanceObject
-        Public ReadOnly Property HeaderDisabled As New AppearanceObject
-        Public ReadOnly Property HeaderHotTracked As New AppearanceObject
         Public ReadOnly Property PageClient As New AppearanceObject
     End Class
 

@@ -48,7 +48,7 @@ Namespace DevExpress.XtraWizard
 
         Public Event SelectedPageChanged As WizardPageChangedEventHandler
 
-        Public ReadOnly Property Pages As List(Of BaseWizardPage)
+        Private ReadOnly Property Pages As List(Of BaseWizardPage)
             Get
                 Return Controls.OfType(Of BaseWizardPage)().OrderBy(Function(p) Controls.GetChildIndex(p)).ToList()
             End Get
@@ -83,11 +83,6 @@ Namespace DevExpress.XtraWizard
         Public Sub SetNextPage()
             Dim i = SelectedPageIndex
             If i + 1 < Pages.Count Then SelectedPageIndex = i + 1
-        End Sub
-
-        Public Sub SetPreviousPage()
-            Dim i = SelectedPageIndex
-            If i > 0 Then SelectedPageIndex = i - 1
         End Sub
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
