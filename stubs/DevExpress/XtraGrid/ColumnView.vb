@@ -394,6 +394,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return rowHandle
         End Function
 
+        ''' <summary>The handle of the grid's row: the new item row's handle for a row being added, else its position.</summary>
+        Friend Function HandleOfRow(rowIndex As Integer) As Integer
+            If _newItem IsNot Nothing AndAlso GetRow(rowIndex) Is _newItem Then Return GridControl.NewItemRowHandle
+            Return rowIndex
+        End Function
+
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
             Return ListIndex(rowHandle) >= 0
         End Function
@@ -474,6 +480,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim f = c?.DisplayFormat.FormatString
             If value Is Nothing OrElse IsDBNull(value) Then
                 text = ""
+            ElseIf String.IsNullOrEmpty(f) AndAlso c?.ColumnEdit IsNot Nothing Then
+                text = c.ColumnEdit.GetDisplayText(value)
             ElseIf String.IsNullOrEmpty(f) Then
                 text = value.ToString()
             ElseIf f.Contains("{") Then
@@ -545,7 +553,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Validates the focused row (ValidateRow) and posts it to the list when it is valid.</summary>
         Public Function UpdateCurrentRow() As Boolean
-            Grid.EndEdit()
+            CloseEditor()
             Dim cm = Manager()
             If cm Is Nothing OrElse cm.Position < 0 Then Return True
             If Not RowIsValid(FocusedRowHandle) Then Return False
@@ -562,7 +570,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub CloseEditor()
+            CloseInplaceEditor()
             Grid.EndEdit()
+        End Sub
+
+        Protected Overridable Sub CloseInplaceEditor()
         End Sub
 
         Private Function RowIsValid(rowHandle As Integer) As Boolean
@@ -755,7 +767,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim edit = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit)
             Dim nowChecked = Not IsChecked(c, GetRowCellValue(e.RowIndex, c))
             Dim value As Object = If(edit IsNot Nothing, If(nowChecked, edit.ValueChecked, edit.ValueUnchecked), CObj(nowChecked))
-            SetRowCellValue(If(GetRow(e.RowIndex) Is _newItem AndAlso _newItem IsNot Nothing, GridControl.NewItemRowHandle, e.RowIndex), c, value)
+            SetRowCellValue(HandleOfRow(e.RowIndex), c, value)
             edit?.RaiseCheckedChanged(Me, EventArgs.Empty)
         End Sub
 #End Region
@@ -765,7 +777,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
             If c Is Nothing Then Return
             Dim value = Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            Dim handle = If(GetRow(e.RowIndex) Is _newItem AndAlso _newItem IsNot Nothing, GridControl.NewItemRowHandle, e.RowIndex)
+            Dim handle = HandleOfRow(e.RowIndex)
             If String.IsNullOrEmpty(Grid.Columns(e.ColumnIndex).DataPropertyName) Then
                 RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(c, e.RowIndex, value, False))
             End If
@@ -773,9 +785,31 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+            e.Cancel = Not AllowEditor() OrElse OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
+        End Sub
+
+        ''' <summary>Raises ShowingEditor; False when a handler cancels the editor.</summary>
+        Friend Function AllowEditor() As Boolean
             Dim ce As New CancelEventArgs()
             RaiseEvent ShowingEditor(Me, ce)
-            e.Cancel = ce.Cancel
+            Return Not ce.Cancel
+        End Function
+
+        Friend Sub RaiseShownEditor()
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>A grid view opens the column's own editor here for the cells that need one; the grid's text box does the rest.</summary>
+        Protected Overridable Function OpensInplaceEditor(rowIndex As Integer, columnIndex As Integer) As Boolean
+            Return False
+        End Function
+
+        ''' <summary>Puts an in-place editor's value into the row when ValidatingEditor accepts it.</summary>
+        Friend Sub PostEditorValue(rowHandle As Integer, column As GridColumn, value As Object)
+            Dim ve As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(value)
+            RaiseEvent ValidatingEditor(Me, ve)
+            If Not ve.Valid Then Return
+            If Not Object.Equals(GetRowCellValue(rowHandle, column), ve.Value) Then SetRowCellValue(rowHandle, column, ve.Value)
         End Sub
 
         Private Sub OnCellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)

@@ -165,7 +165,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event ShowCustomizationForm As EventHandler
 
         Public Sub New()
+            _inplace = New GridInplaceEditor(Me)
             AddHandler Grid.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
+            AddHandler Grid.Scroll, Sub() _inplace.Close(True)
             AddHandler Grid.CellPainting, AddressOf OnCellPainting
         End Sub
 
@@ -191,12 +193,29 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>The column chooser, while it is open.</summary>
         Public ReadOnly Property CustomizationForm As Customization.CustomizationForm
 
-        ''' <summary>The in-place editor of the grid; cells here are edited by the grid's own text boxes, so there is none.</summary>
+        Private ReadOnly _inplace As GridInplaceEditor
+
+        ''' <summary>The column editor open over the focused cell (spin, look-up, combo box or date cells), else Nothing.</summary>
         Public ReadOnly Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
             Get
-                Return Nothing
+                Return _inplace.Editor
             End Get
         End Property
+
+        Protected Overrides Sub CloseInplaceEditor()
+            _inplace.Close(True)
+        End Sub
+
+        ''' <summary>Opens the column's editor over a cell whose editor the grid's text box cannot stand for.</summary>
+        Protected Overrides Function OpensInplaceEditor(rowIndex As Integer, columnIndex As Integer) As Boolean
+            If rowIndex < 0 OrElse columnIndex < 0 Then Return False
+            Dim c = TryCast(Grid.Columns(columnIndex).Tag, GridColumn)
+            Dim item = If(c Is Nothing, Nothing, GetRowCellEditor(rowIndex, c))
+            If item Is Nothing OrElse Not GridInplaceEditor.Serves(item) Then Return False
+            _inplace.Show(HandleOfRow(rowIndex), c, item, Grid.GetCellDisplayRectangle(columnIndex, rowIndex, False))
+            RaiseShownEditor()
+            Return True
+        End Function
 
         Public Property FocusedColumn As GridColumn
             Get
@@ -328,6 +347,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
             End If
             RaiseEvent RowClick(Me, New RowClickEventArgs(me2, e.RowIndex))
+            If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not Grid.ReadOnly AndAlso Not Grid.Columns(e.ColumnIndex).ReadOnly AndAlso
+                GridInplaceEditor.Serves(GetRowCellEditor(e.RowIndex, c)) AndAlso AllowEditor() Then
+                OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
+            End If
         End Sub
 
         ''' <summary>Asks CustomRowCellEdit for the editor of a cell; the column's own editor when no handler changes it.</summary>
