@@ -60,10 +60,8 @@ Public Class CaringTheme
         '----------------
 
         frm.plMainButton.BackColor = GetThemeColor(Coloring.PanelType1)
-        frm.Panel7.BackColor = GetThemeColor(Coloring.PanelType1)
 
         '----------------
-        frm.PanelControl3.BackColor = GetThemeColor(Coloring.PanelType1)
 
 
         'E-Journal Main

@@ -5,16 +5,16 @@ Imports DPUruNet
 ''' reader, opens it, and hands each capture to the caller's handler. Without a reader the
 ''' callers go on with PIN and card only.
 ''' </summary>
-Public NotInheritable Class FingerPrint
+Public Module FingerPrint
 
-    Private Shared CurrentReader As Reader
+    Private CurrentReader As Reader
 
     ''' <summary>
     ''' Set after a bad capture; the next FingerPrintDeviceInitialise takes the reader afresh.
     ''' </summary>
-    Public Shared Reset As Boolean = False
+    Public Reset As Boolean = False
 
-    Public Shared Function FingerPrintDeviceInitialise() As Boolean
+    Public Function FingerPrintDeviceInitialise() As Boolean
         Try
             If Reset AndAlso CurrentReader IsNot Nothing Then
                 CurrentReader.Dispose()
@@ -30,17 +30,17 @@ Public NotInheritable Class FingerPrint
         End Try
     End Function
 
-    Public Shared Function OpenReader() As Boolean
+    Public Function OpenReader() As Boolean
         Return CurrentReader IsNot Nothing AndAlso CurrentReader.Open(Constants.CapturePriority.DP_PRIORITY_COOPERATIVE) = Constants.ResultCode.DP_SUCCESS
     End Function
 
-    Public Shared Function StartCaptureAsync(ByVal OnCaptured As Reader.CaptureCallback) As Boolean
+    Public Function StartCaptureAsync(ByVal OnCaptured As Reader.CaptureCallback) As Boolean
         If CurrentReader Is Nothing Then Return False
         AddHandler CurrentReader.On_Captured, OnCaptured
         Return CurrentReader.CaptureAsync(Constants.Formats.Fid.ANSI, Constants.CaptureProcessing.DP_IMG_PROC_DEFAULT, CurrentReader.Capabilities.Resolutions(0)) = Constants.ResultCode.DP_SUCCESS
     End Function
 
-    Public Shared Sub CancelCaptureAndCloseReader(ByVal OnCaptured As Reader.CaptureCallback)
+    Public Sub CancelCaptureAndCloseReader(ByVal OnCaptured As Reader.CaptureCallback)
         If CurrentReader Is Nothing Then Exit Sub
         CurrentReader.CancelCapture()
         RemoveHandler CurrentReader.On_Captured, OnCaptured
@@ -52,7 +52,7 @@ Public NotInheritable Class FingerPrint
     ''' A capture is used only when it holds data of good quality; a failed capture also marks the
     ''' reader for Reset.
     ''' </summary>
-    Public Shared Function CheckCaptureResult(ByVal captureResult As CaptureResult) As Boolean
+    Public Function CheckCaptureResult(ByVal captureResult As CaptureResult) As Boolean
         If captureResult.Data Is Nothing OrElse captureResult.ResultCode <> Constants.ResultCode.DP_SUCCESS Then
             Reset = True
             Return False
@@ -63,7 +63,7 @@ Public NotInheritable Class FingerPrint
     ''' <summary>
     ''' Turns an 8-bit grey image into a picture.
     ''' </summary>
-    Public Shared Function CreateBitmap(ByVal bytes As Byte(), ByVal width As Integer, ByVal height As Integer) As Bitmap
+    Public Function CreateBitmap(ByVal bytes As Byte(), ByVal width As Integer, ByVal height As Integer) As Bitmap
         Dim bmp As New Bitmap(width, height)
         For y As Integer = 0 To height - 1
             For x As Integer = 0 To width - 1
@@ -74,4 +74,4 @@ Public NotInheritable Class FingerPrint
         Return bmp
     End Function
 
-End Class
+End Module

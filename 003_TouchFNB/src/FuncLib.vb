@@ -58,7 +58,7 @@ Module FuncLib
                 ' queue named drawer or calls the native OpenDrawer.
                 If sDrawerPort = "By Printer" Then
                     If sIsUseCashDrawerCommand = "Y" Then
-                        PrinterModule.RawPrinter.PrintRaw("drawer", ConvertDrawerCommand(sDrawerCommand))
+                        RawPrinter.SendStringToPrinter("drawer", ConvertDrawerCommand(sDrawerCommand))
                     Else
                         Call OpenDrawer()
                     End If
@@ -590,7 +590,7 @@ Module FuncLib
         frmTrxMemoDialog.Refresh()
     End Sub
 
-    Public Sub ShowWaitDialog(ByVal sText As String, ByVal bShowButton As Boolean, Optional ByVal TitleText As String = "")
+    Public Sub ShowWaitDialog(ByVal sText As String, Optional ByVal bShowButton As Boolean = False, Optional ByVal TitleText As String = "")
         ' Disposing a created dialog makes the default instance be built afresh on next use. This
         ' also resets a title label left visible by an earlier call.
         If frmDialog.Created Then frmDialog.Dispose()

@@ -99,7 +99,7 @@ Partial Public Class frmMain
                     If btnDelAll.Enabled = False Then
                         Exit Sub
                     End If
-                    btnDelAll_Click(sender, e)
+                    btnUndoAll_Click(sender, e)
                 End If
             Case Keys.B
                 If (ModifierKeys = Keys.Control) Then

@@ -213,7 +213,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btnSalesScreen_Click(sender As Object, e As EventArgs)
+    Private Sub btnSalesScreen_Click(sender As Object, e As EventArgs) Handles btnSaleScreen.Click
         ' Here startup values 3 and 4 only return to the fast tab, and 5 selects the barcode tab
         ' like 1.
         Select Case DefaultSetting.iStartupScreen

@@ -513,7 +513,7 @@ Partial Public Class frmMain
 
     Private Sub btnTouchNGO_Click(sender As Object, e As EventArgs) Handles btnTouchNGO.Click
         'Process the TouchNgo Payment
-        frmTouchNGO.ShowDialog()
+        frmTouchNGoCheckBalance.ShowDialog()
     End Sub
 
     Private Sub btnBIR_Click(sender As Object, e As EventArgs) Handles btnBIR.Click

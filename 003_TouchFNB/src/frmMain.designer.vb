@@ -1239,7 +1239,7 @@ Partial Class frmMain
         InitializeComponentPart17()
     End Sub
 
-    Private WithEvents Panel1 As Panel
+    Friend WithEvents Panel1 As Panel
     Friend WithEvents Label5 As Label
     Friend WithEvents FlowLayoutPanel6 As FlowLayoutPanel
     Friend WithEvents btnSaleScreen As DevExpress.XtraEditors.SimpleButton

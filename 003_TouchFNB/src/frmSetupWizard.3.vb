@@ -47,7 +47,7 @@ Partial Public Class frmSetupWizard
             Try
                 If cboDrawerPort.Text = "By Printer" Then
                     If chkUseCashDrawerCommand.Checked = True Then
-                        Call PrinterModule.RawPrinter.PrintRaw("drawer", ConvertDrawerCommand(cboDrawerCommand.Text))
+                        Call RawPrinter.SendStringToPrinter("drawer", ConvertDrawerCommand(cboDrawerCommand.Text))
                     Else
                         OpenDrawer()
                     End If
