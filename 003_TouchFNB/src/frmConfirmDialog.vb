@@ -1,26 +1,19 @@
 ''' <summary>
-''' The Yes/No question that ShowConfirmDialog asks: frmDialog's layout with a Yes and a No button.
+''' Asks the cashier a yes/no question (FuncLib.ShowConfirmDialog); the answer is the form's DialogResult.
 ''' </summary>
 Public Class frmConfirmDialog
-    Inherits frmDialog
-
-    Friend WithEvents btnNo As New Button
 
     Sub New()
-        Me.Name = "frmConfirmDialog"
-        btnOK.Text = "Yes"
-        btnOK.DialogResult = DialogResult.Yes
-        btnOK.Left = 113
-        btnNo.Text = "No"
-        btnNo.DialogResult = DialogResult.No
-        btnNo.Font = btnOK.Font
-        btnNo.FlatStyle = btnOK.FlatStyle
-        btnNo.BackColor = btnOK.BackColor
-        btnNo.ForeColor = btnOK.ForeColor
-        btnNo.Size = btnOK.Size
-        btnNo.Location = New Point(233, btnOK.Top)
-        Panel5.Controls.Add(btnNo)
-        Me.CancelButton = btnNo
+        InitializeComponent()
+        If DefaultSetting.sSysTheme <> "Default" Then
+            Me.BackColor = ThemeLibrary.GetThemeColor(ThemeLibrary.Coloring.TopMainPanel)
+            PanelControl1.BackColor = ThemeLibrary.GetThemeColor(ThemeLibrary.Coloring.TopMainPanel)
+            PanelControl2.BackColor = ThemeLibrary.GetThemeColor(ThemeLibrary.Coloring.PanelType1)
+            Panel5.BackColor = ThemeLibrary.GetThemeColor(ThemeLibrary.Coloring.PanelType1)
+        End If
     End Sub
 
+    Private Sub frmConfirmDialog_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        btnYes.Focus()
+    End Sub
 End Class
