@@ -31,13 +31,13 @@ Public Module FingerPrint
     End Function
 
     Public Function OpenReader() As Boolean
-        Return CurrentReader IsNot Nothing AndAlso CurrentReader.Open(Constants.CapturePriority.DP_PRIORITY_COOPERATIVE) = Constants.ResultCode.DP_SUCCESS
+        Return CurrentReader IsNot Nothing AndAlso CurrentReader.Open() = Constants.ResultCode.DP_SUCCESS
     End Function
 
     Public Function StartCaptureAsync(ByVal OnCaptured As Reader.CaptureCallback) As Boolean
         If CurrentReader Is Nothing Then Return False
         AddHandler CurrentReader.On_Captured, OnCaptured
-        Return CurrentReader.CaptureAsync(Constants.Formats.Fid.ANSI, Constants.CaptureProcessing.DP_IMG_PROC_DEFAULT, CurrentReader.Capabilities.Resolutions(0)) = Constants.ResultCode.DP_SUCCESS
+        Return CurrentReader.CaptureAsync() = Constants.ResultCode.DP_SUCCESS
     End Function
 
     Public Sub CancelCaptureAndCloseReader(ByVal OnCaptured As Reader.CaptureCallback)
