@@ -70,6 +70,44 @@ Public Class Database
     Public Conn As SqliteConnection
     Public Procs As New Dictionary(Of String, Routine)(StringComparer.OrdinalIgnoreCase)
     Public Funcs As New Dictionary(Of String, Routine)(StringComparer.OrdinalIgnoreCase)
+    Private _columnKinds As Dictionary(Of String, Char)
+
+    ''' <summary>
+    ''' Each column name's kind by the type most tables declare it with: T text, N number, D date.
+    ''' "+" joins text and adds numbers.
+    ''' </summary>
+    Public Function ColumnKinds() As Dictionary(Of String, Char)
+        If _columnKinds IsNot Nothing Then Return _columnKinds
+        Dim votes As New Dictionary(Of String, Dictionary(Of Char, Integer))(StringComparer.OrdinalIgnoreCase)
+        Dim tables As New List(Of String)
+        Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table'", Conn)
+            Using r = cmd.ExecuteReader()
+                While r.Read() : tables.Add(r.GetString(0)) : End While
+            End Using
+        End Using
+        For Each tb In tables
+            Using cmd As New SqliteCommand("PRAGMA table_info(""" & tb & """)", Conn)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        Dim n = r.GetString(1)
+                        Dim typ = r.GetString(2).ToLowerInvariant()
+                        Dim kind = If(typ.Contains("char") OrElse typ.Contains("text"), "T"c, If(typ.Contains("date") OrElse typ.Contains("time"), "D"c, If(typ = "" OrElse typ.Contains("binary") OrElse typ = "uniqueidentifier", " "c, "N"c)))
+                        If Not votes.ContainsKey(n) Then votes(n) = New Dictionary(Of Char, Integer)
+                        votes(n)(kind) = If(votes(n).ContainsKey(kind), votes(n)(kind), 0) + 1
+                    End While
+                End Using
+            End Using
+        Next
+        _columnKinds = New Dictionary(Of String, Char)(StringComparer.OrdinalIgnoreCase)
+        For Each v In votes
+            _columnKinds(v.Key) = v.Value.OrderByDescending(Function(x) x.Value).First().Key
+        Next
+        Return _columnKinds
+    End Function
+
+    Public Sub SchemaChanged()
+        _columnKinds = Nothing
+    End Sub
 End Class
 
 Public Class Engine
@@ -165,7 +203,7 @@ Public Class Session
 
     Private Shared ReadOnly Starters As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "IF", "ELSE", "DECLARE", "SET", "EXEC", "EXECUTE", "BEGIN", "END",
-        "RETURN", "CREATE", "DROP", "ALTER", "USE", "PRINT", "TRUNCATE", "WHILE", "RAISERROR", "COMMIT", "ROLLBACK", "GO"}
+        "RETURN", "CREATE", "DROP", "ALTER", "USE", "PRINT", "TRUNCATE", "WHILE", "RAISERROR", "COMMIT", "ROLLBACK", "GO", "BACKUP"}
 
     Public Sub New(engine As Engine, db As Database)
         _engine = engine
@@ -354,7 +392,7 @@ Public Class Session
     End Function
 
     Private Function Eval(expr As List(Of Tok), f As Frame) As Object
-        Dim r = Query("SELECT " & Translate(expr, _db.Funcs, f.Vars), f)
+        Dim r = Query("SELECT " & Translate(expr, _db, f.Vars), f)
         Return If(r.Rows.Count > 0, r.Rows(0)(0), DBNull.Value)
     End Function
 
@@ -365,12 +403,13 @@ Public Class Session
                 If t.Count > 2 AndAlso t(1).Kind = "V"c AndAlso Not t(1).Text.StartsWith("@@") AndAlso t(2).IsP("=") Then
                     AssignSelect(t, f)
                 Else
-                    Dim r = Query(Translate(t, _db.Funcs, f.Vars), f)
+                    Dim r = Query(Translate(t, _db, f.Vars), f, SelectListHints(t))
                     f.Results.Add(r)
                 End If
             Case "INSERT", "UPDATE", "DELETE", "TRUNCATE"
                 If t(0).IsWord("TRUNCATE") Then t = Tokenize("DELETE FROM " & t(t.Count - 1).Text)
-                Dim n = NonQuery(Translate(t, _db.Funcs, f.Vars), f)
+                If t(0).IsWord("UPDATE") Then t = RewriteUpdate(t)
+                Dim n = NonQuery(Translate(t, _db, f.Vars), f)
                 If Not _noCount Then f.Results.Add(New Result With {.RowCount = n})
             Case "DECLARE"
                 For Each part In SplitCommas(t.GetRange(1, t.Count - 1))
@@ -406,12 +445,51 @@ Public Class Session
                     _db.Procs.Remove(name) : _db.Funcs.Remove(name)
                     NonQuery("DELETE FROM __routines WHERE name = @name", New Frame With {.Vars = New Dictionary(Of String, Object) From {{"@name", name}}})
                 Else
-                    NonQuery(Translate(t, _db.Funcs, f.Vars), f)
+                    NonQuery(Translate(t, _db, f.Vars), f)
+                    _db.SchemaChanged()
+                    If t(0).IsWord("CREATE") AndAlso t(1).IsWord("TABLE") Then
+                        AddRoundingTriggers(t.Last(Function(x) (x.Kind = "W"c OrElse x.Kind = "Q"c) AndAlso t.IndexOf(x) < t.FindIndex(Function(y) y.IsP("("))).Text)
+                    End If
                 End If
+            Case "BACKUP"
+                ' BACKUP DATABASE x TO DISK = 'file': a copy of the database in that file.
+                Dim disk = t.FindIndex(Function(x) x.IsWord("DISK"))
+                Dim file = CStr(Eval(t.GetRange(disk + 2, 1), f))
+                If Path.DirectorySeparatorChar = "/"c Then file = file.Replace("\"c, "/"c)
+                If IO.File.Exists(file) Then IO.File.Delete(file)
+                NonQuery("VACUUM INTO @file", New Frame With {.Vars = New Dictionary(Of String, Object) From {{"@file", file}}})
             Case "PRINT", "BEGIN", "COMMIT", "ROLLBACK", "GO"
             Case Else
-                NonQuery(Translate(t, _db.Funcs, f.Vars), f)
+                NonQuery(Translate(t, _db, f.Vars), f)
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' SQL Server keeps decimal and money values to their scale and int values whole; SQLite keeps
+    ''' what it is given. Triggers round what is written, so values read back compare equal.
+    ''' </summary>
+    Private Sub AddRoundingTriggers(table As String)
+        Dim sets As New List(Of String)
+        Using cmd As New SqliteCommand("PRAGMA table_info(""" & table & """)", _db.Conn)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    Dim col = """" & r.GetString(1) & """"
+                    Dim typ = r.GetString(2).ToLowerInvariant()
+                    Dim m = Text.RegularExpressions.Regex.Match(typ, "^(decimal|numeric)\s*\(\s*\d+\s*,\s*(\d+)\s*\)")
+                    If m.Success Then
+                        sets.Add(col & " = ROUND(" & col & ", " & m.Groups(2).Value & ")")
+                    ElseIf typ.Contains("money") Then
+                        sets.Add(col & " = ROUND(" & col & ", 4)")
+                    ElseIf typ = "int" OrElse typ = "bigint" OrElse typ = "smallint" OrElse typ = "tinyint" Then
+                        sets.Add(col & " = CASE WHEN typeof(" & col & ") = 'real' THEN CAST(" & col & " AS INTEGER) ELSE " & col & " END")
+                    End If
+                End While
+            End Using
+        End Using
+        If sets.Count = 0 Then Return
+        Dim body = " BEGIN UPDATE """ & table & """ SET " & String.Join(", ", sets) & " WHERE rowid = NEW.rowid; END"
+        NonQuery("CREATE TRIGGER """ & table & "_round_ins"" AFTER INSERT ON """ & table & """" & body, New Frame)
+        NonQuery("CREATE TRIGGER """ & table & "_round_upd"" AFTER UPDATE ON """ & table & """" & body, New Frame)
     End Sub
 
     ''' <summary>SELECT @a = x, @b = y FROM ...: the variables take the values of the last row.</summary>
@@ -431,7 +509,7 @@ Public Class Session
             End If
             q.Add(k) : i += 1
         End While
-        Dim r = Query(Translate(q, _db.Funcs, f.Vars), f)
+        Dim r = Query(Translate(q, _db, f.Vars), f)
         If r.Rows.Count = 0 Then Return
         Dim last = r.Rows(r.Rows.Count - 1)
         For c = 0 To targets.Count - 1
@@ -574,17 +652,27 @@ Public Class Session
         Return cmd
     End Function
 
+    ''' <summary>SQLite's error as SQL Server words the common ones, with the statement it ran.</summary>
+    Private Shared Function Failure(ex As SqliteException, sql As String) As SqlFail
+        Dim msg = ex.Message.Replace(vbCr, "").Replace(vbLf, " ").Trim()
+        If msg.StartsWith("SQLite error ") Then msg = msg.Substring(13)
+        Dim m = Text.RegularExpressions.Regex.Match(msg, "^no such (table|column): (.+)$")
+        If m.Success AndAlso m.Groups(1).Value = "table" Then Return New SqlFail("Invalid object name '" & m.Groups(2).Value & "'. [" & sql & "]", 208)
+        If m.Success Then Return New SqlFail("Invalid column name '" & m.Groups(2).Value & "'. [" & sql & "]", 207)
+        Return New SqlFail(msg & " [" & sql & "]")
+    End Function
+
     Private Function NonQuery(sql As String, f As Frame) As Long
         Using cmd = Command(sql, f)
             Try
                 Return cmd.ExecuteNonQuery()
             Catch ex As SqliteException
-                Throw New SqlFail(ex.Message.Replace("SQLite error" & vbLf, "").Replace(vbCr, "").Replace(vbLf, " ") & " [" & sql & "]")
+                Throw Failure(ex, sql)
             End Try
         End Using
     End Function
 
-    Private Function Query(sql As String, f As Frame) As Result
+    Private Function Query(sql As String, f As Frame, Optional hints As List(Of String) = Nothing) As Result
         Dim r As New Result With {.Columns = New List(Of Column)}
         Dim decl As New List(Of String)
         Using cmd = Command(sql, f)
@@ -609,13 +697,44 @@ Public Class Session
                     End While
                 End Using
             Catch ex As SqliteException
-                Throw New SqlFail(ex.Message.Replace("SQLite error" & vbLf, "").Replace(vbCr, "").Replace(vbLf, " ") & " [" & sql & "]")
+                Throw Failure(ex, sql)
             End Try
         End Using
         For c = 0 To r.Columns.Count - 1
+            If decl(c) = "" AndAlso hints IsNot Nothing AndAlso c < hints.Count Then decl(c) = hints(c)
             SetType(r.Columns(c), decl(c), r.Rows.Select(Function(x) x(c)).Where(Function(x) x IsNot Nothing AndAlso Not TypeOf x Is DBNull).ToList())
         Next
         Return r
+    End Function
+
+    ''' <summary>The types that CAST/CONVERT give the select list's columns, by position ("" for others).</summary>
+    Private Shared Function SelectListHints(t As List(Of Tok)) As List(Of String)
+        Dim hints As New List(Of String)
+        Dim i = 1
+        While i < t.Count AndAlso t(i).IsWord("DISTINCT", "ALL", "TOP")
+            If t(i).IsWord("TOP") Then i += If(i + 1 < t.Count AndAlso t(i + 1).IsP("("), CloseOf(t, i + 1) - i + 1, 2) Else i += 1
+            If i < t.Count AndAlso t(i).IsWord("PERCENT") Then i += 1
+        End While
+        Dim d = 0, j = i
+        While j < t.Count
+            If t(j).IsP("(") Then d += 1
+            If t(j).IsP(")") Then d -= 1
+            If d = 0 AndAlso t(j).IsWord("FROM", "INTO", "WHERE", "UNION", "ORDER", "GROUP") Then Exit While
+            j += 1
+        End While
+        For Each item In SplitCommas(t.GetRange(i, j - i))
+            Dim hint = ""
+            If item.Count > 2 AndAlso item(0).IsWord("CAST") AndAlso item(1).IsP("(") Then
+                Dim close = CloseOf(item, 1)
+                Dim asAt = item.FindLastIndex(close, Function(x) x.IsWord("AS"))
+                If asAt > 1 Then hint = String.Concat(item.GetRange(asAt + 1, close - asAt - 1).Select(Function(x) x.Text))
+            ElseIf item.Count > 2 AndAlso item(0).IsWord("CONVERT") AndAlso item(1).IsP("(") Then
+                Dim comma = item.FindIndex(Function(x) x.IsP(","))
+                If comma > 2 Then hint = String.Concat(item.GetRange(2, comma - 2).Select(Function(x) x.Text))
+            End If
+            hints.Add(hint)
+        Next
+        Return hints
     End Function
 
     ''' <summary>The SQL Server type of a result column: its declared type, else the type of its values.</summary>

@@ -132,11 +132,43 @@ Public Module TSql
         {"ISNULL", "IFNULL"}, {"SUBSTRING", "substr"}}
     Private ReadOnly Dispatched As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "LEN", "CHARINDEX", "LEFT", "RIGHT", "REPLICATE", "SPACE", "STR", "FLOOR", "CEILING", "POWER", "SQRT",
-        "ISNUMERIC", "YEAR", "MONTH", "DAY", "DB_NAME", "CONVERT", "DATEADD", "DATEDIFF", "DATEPART", "DATENAME", "DATALENGTH"}
+        "ISNUMERIC", "YEAR", "MONTH", "DAY", "DB_NAME", "SERVERPROPERTY", "STUFF", "CONVERT", "DATEADD", "DATEDIFF", "DATEPART", "DATENAME", "DATALENGTH"}
     Private ReadOnly Hints As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "NOLOCK", "ROWLOCK", "UPDLOCK", "READPAST", "HOLDLOCK", "READUNCOMMITTED", "TABLOCK", "TABLOCKX", "PAGLOCK", "INDEX"}
     Private ReadOnly ChainEnds As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "FROM", "WHERE", "AS", "AND", "OR", "THEN", "ELSE", "WHEN", "END", "ORDER", "GROUP", "HAVING", "SELECT", "SET", "VALUES", "LIKE", "ON", "IS", "IN", "BETWEEN", "NOT", "UNION"}
+
+    ''' <summary>(SELECT a + b FROM ... FOR XML PATH('')) joins the rows' values: group_concat.</summary>
+    Private Function RewriteForXml(src As List(Of Tok)) As List(Of Tok)
+        Dim t As New List(Of Tok)(src)
+        Dim i = t.FindIndex(Function(x) x.IsWord("FOR"))
+        While i > 0 AndAlso i + 2 < t.Count
+            If t(i + 1).IsWord("XML") AndAlso t(i + 2).IsWord("PATH") Then
+                Dim close = CloseOf(t, i + 3)
+                t.RemoveRange(i, close - i + 1)
+                Dim d = 0, open = i - 1
+                While open >= 0 AndAlso Not (t(open).IsP("(") AndAlso d = 0)
+                    If t(open).IsP(")") Then d += 1
+                    If t(open).IsP("(") Then d -= 1
+                    open -= 1
+                End While
+                Dim sel = open + 1
+                d = 0
+                Dim from = -1
+                For k = sel + 1 To i - 1
+                    If t(k).IsP("(") Then d += 1
+                    If t(k).IsP(")") Then d -= 1
+                    If d = 0 AndAlso t(k).IsWord("FROM") Then from = k : Exit For
+                Next
+                If from > 0 AndAlso t(sel).IsWord("SELECT") Then
+                    t.InsertRange(from, {New Tok("P"c, ","), New Tok("S"c, ""), New Tok("P"c, ")")})
+                    t.InsertRange(sel + 1, {New Tok("W"c, "group_concat"), New Tok("P"c, "(")})
+                End If
+            End If
+            i = t.FindIndex(i + 1, Function(x) x.IsWord("FOR"))
+        End While
+        Return t
+    End Function
 
     ''' <summary>Rewrites CAST(x AS type) as CONVERT(type, x).</summary>
     Private Function RewriteCasts(src As List(Of Tok)) As List(Of Tok)
@@ -162,6 +194,68 @@ Public Module TSql
             End If
         Next
         Return t
+    End Function
+
+    ''' <summary>
+    ''' UPDATE x SET a.c = ... FROM T x JOIN U y ON ... WHERE ...: SQLite names the target table
+    ''' after UPDATE, keeps it out of FROM and takes unqualified columns after SET.
+    ''' </summary>
+    Public Function RewriteUpdate(t As List(Of Tok)) As List(Of Tok)
+        Dim setAt = -1, fromAt = -1, whereAt = -1, d = 0
+        For i = 1 To t.Count - 1
+            If t(i).IsP("(") Then d += 1
+            If t(i).IsP(")") Then d -= 1
+            If d <> 0 Then Continue For
+            If setAt < 0 AndAlso t(i).IsWord("SET") Then setAt = i
+            If setAt > 0 AndAlso fromAt < 0 AndAlso whereAt < 0 AndAlso t(i).IsWord("FROM") Then fromAt = i
+            If setAt > 0 AndAlso whereAt < 0 AndAlso t(i).IsWord("WHERE") Then whereAt = i
+        Next
+        If setAt < 0 Then Return t
+        Dim target = t.GetRange(1, setAt - 1)
+        Dim assigns As New List(Of Tok)
+        For Each part In SplitCommas(t.GetRange(setAt + 1, If(fromAt > 0, fromAt, If(whereAt > 0, whereAt, t.Count)) - setAt - 1))
+            If part.Count > 3 AndAlso part(1).IsP(".") AndAlso part(3).IsP("=") Then part.RemoveRange(0, 2)
+            If assigns.Count > 0 Then assigns.Add(New Tok("P"c, ","))
+            assigns.AddRange(part)
+        Next
+        Dim cond = If(whereAt > 0, t.GetRange(whereAt + 1, t.Count - whereAt - 1), New List(Of Tok))
+        Dim from = If(fromAt > 0, t.GetRange(fromAt + 1, If(whereAt > 0, whereAt, t.Count) - fromAt - 1), New List(Of Tok))
+        If target.Count = 1 AndAlso from.Count > 0 AndAlso (from(0).Kind = "W"c OrElse from(0).Kind = "Q"c) Then
+            ' When the target is the first table of FROM ("T x"), it moves after UPDATE, and the
+            ' ON of the join that follows it joins the WHERE.
+            Dim aliasAt = 0
+            If from.Count > 1 AndAlso (from(1).Kind = "W"c OrElse from(1).Kind = "Q"c) AndAlso Not from(1).IsWord("INNER", "LEFT", "RIGHT", "JOIN", "ON", "WITH", "CROSS", "FULL", "OUTER") Then
+                aliasAt = If(from(1).IsWord("AS"), 2, 1)
+            End If
+            If String.Equals(from(aliasAt).Text, target(0).Text, StringComparison.OrdinalIgnoreCase) Then
+                target = New List(Of Tok) From {from(0), New Tok("W"c, "AS"), from(aliasAt)}
+                from.RemoveRange(0, aliasAt + 1)
+                If from.Count > 0 AndAlso from(0).IsP(",") Then
+                    from.RemoveAt(0)
+                ElseIf from.Count > 0 Then
+                    While from.Count > 0 AndAlso from(0).IsWord("INNER", "LEFT", "OUTER", "JOIN") : from.RemoveAt(0) : End While
+                    Dim onAt = from.FindIndex(Function(x) x.IsWord("ON"))
+                    If onAt > 0 Then
+                        Dim endAt = from.FindIndex(onAt, Function(x) x.IsWord("JOIN", "INNER", "LEFT", "RIGHT", "CROSS"))
+                        If endAt < 0 Then endAt = from.Count
+                        Dim onCond = from.GetRange(onAt + 1, endAt - onAt - 1)
+                        from.RemoveRange(onAt, endAt - onAt)
+                        cond = If(cond.Count = 0, onCond, Wrap(onCond).Concat({New Tok("W"c, "AND")}).Concat(Wrap(cond)).ToList())
+                    End If
+                End If
+            End If
+        End If
+        Dim r As New List(Of Tok) From {t(0)}
+        r.AddRange(target) : r.Add(New Tok("W"c, "SET")) : r.AddRange(assigns)
+        If from.Count > 0 Then r.Add(New Tok("W"c, "FROM")) : r.AddRange(from)
+        If cond.Count > 0 Then r.Add(New Tok("W"c, "WHERE")) : r.AddRange(cond)
+        Return r
+    End Function
+
+    Private Function Wrap(t As List(Of Tok)) As List(Of Tok)
+        Dim r As New List(Of Tok) From {New Tok("P"c, "(")}
+        r.AddRange(t) : r.Add(New Tok("P"c, ")"))
+        Return r
     End Function
 
     ''' <summary>Drops the database and schema parts of names: TouchPOS.dbo.X, master..X, dbo.X, sys.X.</summary>
@@ -196,31 +290,47 @@ Public Module TSql
         Return o
     End Function
 
-    ''' <summary>Marks the '+' tokens that join text: every '+' of a chain with a text operand.</summary>
-    Private Function ConcatPluses(t As List(Of Tok), vars As Dictionary(Of String, Object)) As HashSet(Of Integer)
+    ''' <summary>
+    ''' Marks the '+' tokens that join text: those of a chain with a text operand (a string, a text
+    ''' column, a text function or variable) and no number operand (a number, a numeric column or
+    ''' variable), since SQL Server adds when a number takes part.
+    ''' </summary>
+    Private Function ConcatPluses(t As List(Of Tok), vars As Dictionary(Of String, Object), kinds As Dictionary(Of String, Char)) As HashSet(Of Integer)
         Dim result As New HashSet(Of Integer)
         Dim pluses As New Stack(Of List(Of Integer))
         Dim texty As New Stack(Of Boolean)
-        pluses.Push(New List(Of Integer)) : texty.Push(False)
+        Dim numeric As New Stack(Of Boolean)
+        Dim open = Sub()
+                       pluses.Push(New List(Of Integer)) : texty.Push(False) : numeric.Push(False)
+                   End Sub
         Dim finish = Sub()
-                         If texty.Peek() Then
+                         If texty.Peek() AndAlso Not numeric.Peek() Then
                              For Each p In pluses.Peek() : result.Add(p) : Next
                          End If
                          pluses.Peek().Clear()
                          texty.Pop() : texty.Push(False)
+                         numeric.Pop() : numeric.Push(False)
                      End Sub
+        open()
         For i = 0 To t.Count - 1
             Dim k = t(i)
-            Dim operandText = k.Kind = "S"c OrElse
-                (k.Kind = "W"c AndAlso i + 1 < t.Count AndAlso t(i + 1).IsP("(") AndAlso
-                 (TextFunctions.Contains(k.Text) OrElse (k.IsWord("CONVERT") AndAlso i + 2 < t.Count AndAlso TextTypes.Contains(t(i + 2).Text)))) OrElse
-                (k.Kind = "V"c AndAlso vars IsNot Nothing AndAlso vars.ContainsKey(k.Text) AndAlso TypeOf vars(k.Text) Is String)
-            If operandText Then texty.Pop() : texty.Push(True)
+            Dim isCall = i + 1 < t.Count AndAlso t(i + 1).IsP("(")
+            Dim isColumn = (k.Kind = "W"c OrElse k.Kind = "Q"c) AndAlso Not isCall AndAlso Not (i + 1 < t.Count AndAlso t(i + 1).IsP("."))
+            Dim kind = If(isColumn AndAlso kinds.ContainsKey(k.Text), kinds(k.Text), " "c)
+            Dim value As Object = Nothing
+            If k.Kind = "V"c AndAlso vars IsNot Nothing Then vars.TryGetValue(k.Text, value)
+            If k.Kind = "S"c OrElse kind = "T"c OrElse TypeOf value Is String OrElse
+                (k.Kind = "W"c AndAlso isCall AndAlso (TextFunctions.Contains(k.Text) OrElse (k.IsWord("CONVERT") AndAlso i + 2 < t.Count AndAlso TextTypes.Contains(t(i + 2).Text)))) Then
+                texty.Pop() : texty.Push(True)
+            End If
+            If k.Kind = "N"c OrElse kind = "N"c OrElse TypeOf value Is Long OrElse TypeOf value Is Double Then
+                numeric.Pop() : numeric.Push(True)
+            End If
             If k.IsP("(") Then
-                pluses.Push(New List(Of Integer)) : texty.Push(False)
+                open()
             ElseIf k.IsP(")") Then
                 finish()
-                If pluses.Count > 1 Then pluses.Pop() : texty.Pop()
+                If pluses.Count > 1 Then pluses.Pop() : texty.Pop() : numeric.Pop()
             ElseIf k.IsP("+") Then
                 pluses.Peek().Add(i)
             ElseIf k.IsP(",") OrElse k.IsP("=") OrElse k.IsP("<") OrElse k.IsP(">") OrElse k.IsP("<>") OrElse k.IsP("!=") OrElse k.IsP("<=") OrElse k.IsP(">=") OrElse (k.Kind = "W"c AndAlso ChainEnds.Contains(k.Text)) Then
@@ -229,7 +339,7 @@ Public Module TSql
         Next
         While pluses.Count > 0
             finish()
-            pluses.Pop() : texty.Pop()
+            pluses.Pop() : texty.Pop() : numeric.Pop()
         End While
         Return result
     End Function
@@ -245,9 +355,10 @@ Public Module TSql
     End Function
 
     ''' <summary>Translates T-SQL tokens into SQLite text. funcs: the database's own scalar functions.</summary>
-    Public Function Translate(src As List(Of Tok), funcs As Dictionary(Of String, Routine), vars As Dictionary(Of String, Object)) As String
-        Dim t = StripPrefixes(RewriteCasts(src), funcs)
-        Dim concat = ConcatPluses(t, vars)
+    Public Function Translate(src As List(Of Tok), db As Database, vars As Dictionary(Of String, Object)) As String
+        Dim funcs = db.Funcs
+        Dim t = StripPrefixes(RewriteForXml(RewriteCasts(src)), funcs)
+        Dim concat = If(t.Any(Function(x) x.IsP("+")), ConcatPluses(t, vars, db.ColumnKinds()), New HashSet(Of Integer))
         Dim o As New List(Of String)
         Dim limits As New Dictionary(Of Integer, String)
         Dim depth = 0
@@ -307,13 +418,13 @@ Public Module TSql
                                 body.Add(b)
                             End If
                         Next
-                        o.Add("(" & Translate(body, funcs, vars) & ")")
+                        o.Add("(" & Translate(body, db, vars) & ")")
                         i = close + 1 : Continue While
                     End If
                     If nx.IsP("(") AndAlso (w = "OBJECT_ID" OrElse w = "OBJECTPROPERTY" OrElse w = "SCOPE_IDENTITY") Then
                         ' Objects are looked up in the view "objects" (tables, views and routines).
                         Dim close = CloseOf(t, i + 1)
-                        Dim args = SplitCommas(t.GetRange(i + 2, close - i - 2)).Select(Function(a) Translate(a, funcs, vars)).ToList()
+                        Dim args = SplitCommas(t.GetRange(i + 2, close - i - 2)).Select(Function(a) Translate(a, db, vars)).ToList()
                         If w = "SCOPE_IDENTITY" Then
                             o.Add("last_insert_rowid()")
                         ElseIf w = "OBJECT_ID" Then
@@ -345,7 +456,7 @@ Public Module TSql
                             Dim n As String
                             If t(i).IsP("(") Then
                                 Dim close = CloseOf(t, i)
-                                n = Translate(t.GetRange(i + 1, close - i - 1), funcs, vars) : i = close + 1
+                                n = Translate(t.GetRange(i + 1, close - i - 1), db, vars) : i = close + 1
                             Else
                                 n = t(i).Text.ToLowerInvariant() : i += 1
                             End If
@@ -410,6 +521,14 @@ Public Class TsqlFunction
             Case "newid" : Return Guid.NewGuid().ToString().ToUpperInvariant()
             Case "db_name" : Return CurrentDatabase
             Case "host_name" : Return Environment.MachineName
+            Case "serverproperty"
+                Select Case CStr(a(0)).ToLowerInvariant()
+                    Case "productversion" : Return "15.0.2000.5"
+                    Case "productlevel" : Return "RTM"
+                    Case "edition" : Return "Express Edition (64-bit)"
+                    Case "machinename", "servername" : Return Environment.MachineName
+                End Select
+                Return DBNull.Value
         End Select
         If isNull(0) Then Return DBNull.Value
         Select Case CStr(args(0))
@@ -422,6 +541,11 @@ Public Class TsqlFunction
                 Dim start = If(isNull(2), 0, Math.Max(0, CInt(a(2)) - 1))
                 Dim s = CStr(a(1))
                 Return If(start > s.Length, 0, s.IndexOf(CStr(a(0)), start, StringComparison.OrdinalIgnoreCase) + 1)
+            Case "stuff"
+                Dim s = CStr(a(0))
+                Dim start = CInt(a(1)) - 1
+                If start < 0 OrElse start > s.Length Then Return DBNull.Value
+                Return s.Remove(start, Math.Min(CInt(a(2)), s.Length - start)).Insert(start, If(isNull(3), "", CStr(a(3))))
             Case "left" : Dim s = CStr(a(0)) : Return s.Substring(0, Math.Max(0, Math.Min(s.Length, CInt(a(1)))))
             Case "right" : Dim s = CStr(a(0)) : Dim n = Math.Max(0, Math.Min(s.Length, CInt(a(1)))) : Return s.Substring(s.Length - n)
             Case "replicate" : Return String.Concat(Enumerable.Repeat(CStr(a(0)), Math.Max(0, CInt(a(1)))))
@@ -457,11 +581,14 @@ Public Module Values
     Private ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Private ReadOnly DateLiteral As New Regex("^\s*\d{4}-\d{1,2}-\d{1,2}(\s+|T)?(\d{1,2}:\d{1,2}(:\d{1,2}(\.\d{1,7})?)?)?\s*$")
     Private ReadOnly CanonDate As New Regex("^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}\.\d{3}$")
-    Private ReadOnly DateFormats As String() = {"yyyy-M-d H:m:s.FFFFFFF", "yyyy-M-d H:m:s", "yyyy-M-d H:m", "yyyy-M-d", "yyyy-M-dTH:m:s.FFFFFFF", "yyyy-M-dTH:m:s", "yyyyMMdd", "yyyyMMdd H:m:s", "d/M/yyyy", "d/M/yyyy H:m:s", "M/d/yyyy H:m:s", "H:m:s"}
+    Private ReadOnly DateFormats As String() = {"yyyy-M-d H:m:s.FFFFFFF", "yyyy-M-d H:m:s", "yyyy-M-d H:m", "yyyy-M-d", "yyyy-M-dTH:m:s.FFFFFFF", "yyyy-M-dTH:m:s", "yyyyMMdd", "yyyyMMdd H:m:s", "M/d/yyyy", "M/d/yyyy H:m:s", "M/d/yyyy h:m:s tt", "MMM d yyyy h:mmtt", "H:m:s"}
 
     ''' <summary>Dates are stored as text in one form, so that they compare and sort as text.</summary>
     Public Function Canon(d As DateTime) As String
-        Return d.ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
+        ' SQL Server keeps a datetime to 1/300 s. Kept the same way, a value read back and sent
+        ' again (as TableAdapters do for their original values) finds its row.
+        Dim n = Math.Round(d.TimeOfDay.Ticks / (TimeSpan.TicksPerSecond / 300.0))
+        Return d.Date.AddTicks(CLng(Math.Floor(n * TimeSpan.TicksPerSecond / 300.0))).ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
     End Function
 
     Public Function NormalizeDateLiteral(s As String) As String
@@ -480,7 +607,7 @@ Public Module Values
         If TypeOf v Is Double OrElse TypeOf v Is Long OrElse TypeOf v Is Integer OrElse TypeOf v Is Decimal Then Return New DateTime(1900, 1, 1).AddDays(Convert.ToDouble(v, Inv))
         Dim s = CStr(v).Trim()
         Dim d As DateTime
-        If style = 101 AndAlso DateTime.TryParseExact(s, {"M/d/yyyy", "M/d/yyyy H:m:s"}, Inv, DateTimeStyles.None, d) Then Return d
+        If (style = 103 OrElse style = 104 OrElse style = 105) AndAlso DateTime.TryParseExact(s.Replace("."c, "/"c).Replace("-"c, "/"c), {"d/M/yyyy", "d/M/yyyy H:m:s"}, Inv, DateTimeStyles.None, d) Then Return d
         If DateTime.TryParseExact(s, DateFormats, Inv, DateTimeStyles.AllowInnerWhite, d) Then Return d
         Return DateTime.Parse(s, Inv)
     End Function

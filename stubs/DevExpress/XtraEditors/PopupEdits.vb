@@ -12,7 +12,6 @@ Namespace DevExpress.XtraEditors
         Inherits ButtonEdit
 
         Public Event Popup As EventHandler
-        Public Event QueryPopUp As CancelEventHandler
         Public Event BeforePopup As EventHandler
         Public Event CloseUp As CloseUpEventHandler
         Public Event Closed As ClosedEventHandler
@@ -44,7 +43,6 @@ Namespace DevExpress.XtraEditors
             Dim c As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDown, .IntegralHeight = False}
             AddHandler c.DropDown, Sub(s, e)
                                        RaiseEvent BeforePopup(Me, EventArgs.Empty)
-                                       RaiseEvent QueryPopUp(Me, New CancelEventArgs)
                                        RaiseEvent Popup(Me, EventArgs.Empty)
                                    End Sub
             AddHandler c.DropDownClosed, Sub(s, e) RaiseCloseUp()
@@ -65,23 +63,22 @@ Namespace DevExpress.XtraEditors
             If c Is Nothing Then Return
             c.DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
             c.Enabled = Not Properties.ReadOnly
-            If Properties.AppearanceDropDown.Font IsNot Nothing AndAlso c.DropDownStyle = ComboBoxStyle.DropDownList Then c.Font = If(Properties.Appearance.Font, c.Font)
         End Sub
 
-        Public ReadOnly Property IsPopupOpen As Boolean
+        Public Overridable ReadOnly Property IsPopupOpen As Boolean
             Get
                 Return ComboBox IsNot Nothing AndAlso ComboBox.DroppedDown
             End Get
         End Property
 
-        Public Sub ShowPopup()
+        Public Overridable Sub ShowPopup()
             If ComboBox IsNot Nothing Then
                 ComboBox.Focus()
                 ComboBox.DroppedDown = True
             End If
         End Sub
 
-        Public Sub ClosePopup()
+        Public Overridable Sub ClosePopup()
             If ComboBox IsNot Nothing Then ComboBox.DroppedDown = False
         End Sub
 
@@ -161,6 +158,22 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The chosen item's text, or the selected part of typed text; setting it puts the text in.</summary>
+        Public Shadows Property SelectedText As String
+            Get
+                Dim c = ComboBox
+                Return If(c.DropDownStyle = ComboBoxStyle.DropDownList OrElse c.SelectedIndex >= 0, c.Text, c.SelectedText)
+            End Get
+            Set(value As String)
+                Dim c = ComboBox
+                If c.DropDownStyle = ComboBoxStyle.DropDownList Then
+                    c.SelectedIndex = c.FindStringExact(value)
+                Else
+                    c.SelectedText = value
+                End If
+            End Set
+        End Property
+
         Public Property SelectedItem As Object
             Get
                 Return If(ComboBox.SelectedIndex >= 0, ComboBox.SelectedItem, EditValue)
@@ -190,8 +203,40 @@ Namespace DevExpress.XtraEditors
                                                    End If
                                                End Sub
             AddHandler c.TextChanged, Sub(s, e) OnTextChanged(e)
+            AddHandler c.Validating, Sub(s, e) CommitTypedText()
+            AddHandler c.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then CommitTypedText()
             Return c
         End Function
+
+        Public Event ProcessNewValue As ProcessNewValueEventHandler
+
+        ''' <summary>Where typing is allowed: picks the row the text names, or offers the text to ProcessNewValue
+        ''' (a handler that adds it to the list sets Handled), or takes it as the value if Properties allow.</summary>
+        Private Sub CommitTypedText()
+            Dim c = ComboBox
+            If c.DropDownStyle = ComboBoxStyle.DropDownList OrElse c.Text = "" Then Return
+            Dim i = c.FindStringExact(c.Text)
+            If i >= 0 Then
+                If c.SelectedIndex <> i Then c.SelectedIndex = i
+                Return
+            End If
+            Dim e As New ProcessNewValueEventArgs(c.Text)
+            RaiseEvent ProcessNewValue(Me, e)
+            If e.Handled Then
+                Updating += 1
+                Try
+                    RefreshItems()
+                Finally
+                    Updating -= 1
+                End Try
+                i = c.FindStringExact(If(e.DisplayValue, "").ToString())
+                If i >= 0 Then
+                    c.SelectedIndex = i
+                    Return
+                End If
+            End If
+            If Properties.AcceptEditorTextAsNewValue = DevExpress.Utils.DefaultBoolean.True Then OnEditorValueChanged(e.DisplayValue)
+        End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEditBase
             Get
@@ -201,7 +246,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
-            ComboBox.DropDownStyle = ComboBoxStyle.DropDownList
+            ComboBox.DropDownStyle = If(Properties.AcceptEditorTextAsNewValue = DevExpress.Utils.DefaultBoolean.True, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
             Dim list = Properties.GetRows()
             If list IsNot _list Then
                 If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
@@ -240,31 +285,6 @@ Namespace DevExpress.XtraEditors
             Dim i = Properties.FindRowIndexByValue(value)
             ComboBox.SelectedIndex = If(i < ComboBox.Items.Count, i, -1)
         End Sub
-
-        ''' <summary>Index of the chosen row in the data source, or -1.</summary>
-        Public Property ItemIndex As Integer
-            Get
-                Return ComboBox.SelectedIndex
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < _rows.Count Then
-                    EditValue = RepositoryItemLookUpEditBase.GetField(_rows(value), Properties.ValueMember)
-                Else
-                    EditValue = Nothing
-                End If
-            End Set
-        End Property
-
-        ''' <summary>The chosen row (a DataRowView for a table or view).</summary>
-        Public Function GetSelectedDataRow() As Object
-            Dim i = ComboBox.SelectedIndex
-            Return If(i >= 0 AndAlso i < _rows.Count, _rows(i), Nothing)
-        End Function
-
-        Public Function GetColumnValue(fieldName As String) As Object
-            Dim r = GetSelectedDataRow()
-            Return If(r Is Nothing, Nothing, RepositoryItemLookUpEditBase.GetField(r, fieldName))
-        End Function
     End Class
 
     Public Class LookUpEdit
@@ -355,10 +375,18 @@ Namespace DevExpress.XtraEditors
             ShowValue(EditValue)
         End Sub
 
+        ''' <summary>The value as a date: a Date, or text that reads as one.</summary>
+        Private Shared Function AsDate(value As Object) As Date?
+            Dim d As Date
+            If TypeOf value Is Date Then Return CDate(value)
+            If TypeOf value Is String AndAlso Date.TryParse(CStr(value), d) Then Return d
+            Return Nothing
+        End Function
+
         Protected Overrides Sub ShowValue(value As Object)
             Dim p = Picker
-            If TypeOf value Is Date Then
-                Dim d = CDate(value)
+            If AsDate(value).HasValue Then
+                Dim d = AsDate(value).Value
                 If d < p.MinDate Then d = p.MinDate
                 If d > p.MaxDate Then d = p.MaxDate
                 p.CustomFormat = PickerFormat()
@@ -368,9 +396,36 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
+        Private _calendar As ToolStripDropDown
+
+        Public Overrides ReadOnly Property IsPopupOpen As Boolean
+            Get
+                Return _calendar IsNot Nothing AndAlso _calendar.Visible
+            End Get
+        End Property
+
+        ''' <summary>Opens a month calendar below the editor; picking a day sets the value and closes it.</summary>
+        Public Overrides Sub ShowPopup()
+            If IsPopupOpen Then Return
+            Dim cal As New MonthCalendar With {.MaxSelectionCount = 1, .MinDate = Picker.MinDate, .MaxDate = Picker.MaxDate}
+            If AsDate(EditValue).HasValue Then cal.SetDate(AsDate(EditValue).Value)
+            _calendar = New ToolStripDropDown With {.Padding = Padding.Empty}
+            _calendar.Items.Add(New ToolStripControlHost(cal) With {.Padding = Padding.Empty})
+            AddHandler cal.DateSelected, Sub(s, e)
+                                             EditValue = e.Start.Date
+                                             ClosePopup()
+                                         End Sub
+            AddHandler _calendar.Closed, Sub(s, e) RaiseCloseUp()
+            _calendar.Show(Me, New Point(0, Height))
+        End Sub
+
+        Public Overrides Sub ClosePopup()
+            If IsPopupOpen Then _calendar.Close()
+        End Sub
+
         Public Property DateTime As Date
             Get
-                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
+                Return AsDate(EditValue).GetValueOrDefault(Date.MinValue)
             End Get
             Set(value As Date)
                 EditValue = value
@@ -379,7 +434,8 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
-                Return If(TypeOf EditValue Is Date, CDate(EditValue).ToString(PickerFormat()), "")
+                Dim d = AsDate(EditValue)
+                Return If(d.HasValue, d.Value.ToString(PickerFormat()), "")
             End Get
             Set(value As String)
                 Dim d As Date

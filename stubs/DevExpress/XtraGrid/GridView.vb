@@ -66,7 +66,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property RowSeparator As New AppearanceObject
         Public ReadOnly Property TopNewRow As New AppearanceObject
         Public ReadOnly Property HotTrackedRow As New AppearanceObject
-        Public ReadOnly Property DetailTip As New AppearanceObject
         Public ReadOnly Property BandPanel As New AppearanceObject
         Public ReadOnly Property BandPanelBackground As New AppearanceObject
         Public ReadOnly Property HeaderPanelBackground As New AppearanceObject
@@ -147,7 +146,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowViewCaption As Boolean
         Public Property ShowBands As Boolean = True
         Public Property ShowButtonMode As ShowButtonModeEnum
-        Public Property ShowColumnHeaders As Boolean = True
     End Class
 
     ''' <summary>The grid's table view: rows and columns with a focused row, row and cell styles and clicks.</summary>
@@ -165,6 +163,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event CustomRowCellEdit As CustomRowCellEditEventHandler
         Public Event CustomDrawFooterCell As FooterCellCustomDrawEventHandler
         Public Event ShowCustomizationForm As EventHandler
+
+        Public Sub New()
+            _inplace = New GridInplaceEditor(Me)
+            AddHandler Grid.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
+            AddHandler Grid.Scroll, Sub() _inplace.Close(True)
+            AddHandler Grid.CellPainting, AddressOf OnCellPainting
+        End Sub
 
         Public Overridable ReadOnly Property Appearance As New GridViewAppearances
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
@@ -184,17 +189,33 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property CustomizationFormBounds As Rectangle
         Public Property FocusRectStyle As DrawFocusRectStyle
         Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
-        Public Property HorzScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
 
         ''' <summary>The column chooser, while it is open.</summary>
         Public ReadOnly Property CustomizationForm As Customization.CustomizationForm
 
-        ''' <summary>The in-place editor of the grid; cells here are edited by the grid's own text boxes, so there is none.</summary>
+        Private ReadOnly _inplace As GridInplaceEditor
+
+        ''' <summary>The column editor open over the focused cell (spin, look-up, combo box or date cells), else Nothing.</summary>
         Public ReadOnly Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
             Get
-                Return Nothing
+                Return _inplace.Editor
             End Get
         End Property
+
+        Protected Overrides Sub CloseInplaceEditor()
+            _inplace.Close(True)
+        End Sub
+
+        ''' <summary>Opens the column's editor over a cell whose editor the grid's text box cannot stand for.</summary>
+        Protected Overrides Function OpensInplaceEditor(rowIndex As Integer, columnIndex As Integer) As Boolean
+            If rowIndex < 0 OrElse columnIndex < 0 Then Return False
+            Dim c = TryCast(Grid.Columns(columnIndex).Tag, GridColumn)
+            Dim item = If(c Is Nothing, Nothing, GetRowCellEditor(rowIndex, c))
+            If item Is Nothing OrElse Not GridInplaceEditor.Serves(item) Then Return False
+            _inplace.Show(HandleOfRow(rowIndex), c, item, Grid.GetCellDisplayRectangle(columnIndex, rowIndex, False))
+            RaiseShownEditor()
+            Return True
+        End Function
 
         Public Property FocusedColumn As GridColumn
             Get
@@ -215,8 +236,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub ApplyOptions()
             Grid.ReadOnly = Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly
             Grid.MultiSelect = OptionsSelection.MultiSelect
+            Grid.ToggleSelection = OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
             Grid.RowHeadersVisible = OptionsView.ShowIndicator
-            Grid.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             Grid.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
             Grid.AllowUserToResizeColumns = OptionsCustomization.AllowColumnResizing
             Grid.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
@@ -272,19 +293,68 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+#Region "Editor buttons in cells"
+        Private Const CellButtonWidth As Integer = 24
+
+        ''' <summary>The button of a cell whose editor is a button editor (not a spin editor), when the cell has one that is shown.</summary>
+        Private Function CellButton(rowHandle As Integer, column As GridColumn) As Tuple(Of DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit, DevExpress.XtraEditors.Controls.EditorButton)
+            Dim item = TryCast(GetRowCellEditor(rowHandle, column), DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+            If item Is Nothing OrElse TypeOf item Is DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit Then Return Nothing
+            Dim b = item.Buttons.FirstOrDefault(Function(x) x.Visible)
+            If b Is Nothing Then Return Nothing
+            Return Tuple.Create(item, b)
+        End Function
+
+        Private Function ButtonBounds(cell As Rectangle, item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit) As Rectangle
+            If item.TextEditStyle <> DevExpress.XtraEditors.Controls.TextEditStyles.Standard Then Return Rectangle.Inflate(cell, -2, -2)
+            Return New Rectangle(cell.Right - CellButtonWidth - 1, cell.Top + 1, CellButtonWidth, cell.Height - 3)
+        End Function
+
+        ''' <summary>Draws the editor button of a button-editor cell: the whole cell when the text editor is off, else a small button at its right.</summary>
+        Private Sub OnCellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim c = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
+            Dim cb = If(c Is Nothing, Nothing, CellButton(e.RowIndex, c))
+            If cb Is Nothing Then Return
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim r = ButtonBounds(e.CellBounds, cb.Item1)
+            If cb.Item1.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard Then e.Paint(e.CellBounds, DataGridViewPaintParts.ContentForeground)
+            ControlPaint.DrawButton(e.Graphics, r, If(cb.Item2.Enabled, ButtonState.Normal, ButtonState.Inactive))
+            Dim caption = If(String.IsNullOrEmpty(cb.Item2.Caption), If(cb.Item1.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard, "...", CStr(e.FormattedValue)), cb.Item2.Caption)
+            TextRenderer.DrawText(e.Graphics, caption, e.CellStyle.Font, r, If(cb.Item2.Enabled, SystemColors.ControlText, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            e.Handled = True
+        End Sub
+
+        ''' <summary>A click on a cell's editor button raises the editor's ButtonClick, as the in-place editor does.</summary>
+        Private Function ClickCellButton(e As DataGridViewCellMouseEventArgs, column As GridColumn) As Boolean
+            Dim cb = CellButton(e.RowIndex, column)
+            If cb Is Nothing OrElse Not cb.Item2.Enabled Then Return False
+            Dim cell = Grid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+            Dim at As New Point(cell.X + e.X, cell.Y + e.Y)
+            If Not ButtonBounds(cell, cb.Item1).Contains(at) Then Return False
+            cb.Item1.RaiseButtonClick(Me, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(cb.Item2))
+            Return True
+        End Function
+#End Region
+
         Protected Overrides Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 Then Return
             Dim at = Grid.PointToClient(Control.MousePosition)
             Dim me2 As New MouseEventArgs(e.Button, e.Clicks, at.X, at.Y, e.Delta)
             Dim c = If(e.ColumnIndex >= 0, TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn), Nothing)
+            If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso ClickCellButton(e, c) Then Return
             If c IsNot Nothing Then
                 RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
             End If
             RaiseEvent RowClick(Me, New RowClickEventArgs(me2, e.RowIndex))
+            If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not Grid.ReadOnly AndAlso Not Grid.Columns(e.ColumnIndex).ReadOnly AndAlso
+                GridInplaceEditor.Serves(GetRowCellEditor(e.RowIndex, c)) AndAlso AllowEditor() Then
+                OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
+            End If
         End Sub
 
         ''' <summary>Asks CustomRowCellEdit for the editor of a cell; the column's own editor when no handler changes it.</summary>
-        Public Function GetRowCellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
+        Friend Function GetRowCellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
             Dim e As New CustomRowCellEditEventArgs(rowHandle, column, column?.ColumnEdit)
             RaiseEvent CustomRowCellEdit(Me, e)
             Return e.RepositoryItem
@@ -302,10 +372,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return info
         End Function
 
-        Public Function CalcHitInfo(x As Integer, y As Integer) As GridHitInfo
-            Return CalcHitInfo(New Point(x, y))
-        End Function
-
         ''' <summary>Opens the column chooser: a list of the columns, checked when shown.</summary>
         Public Sub ShowCustomization()
             If _CustomizationForm IsNot Nothing Then Return
@@ -313,6 +379,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler _CustomizationForm.FormClosed, Sub(s, e) _CustomizationForm = Nothing
             RaiseEvent ShowCustomizationForm(Me, EventArgs.Empty)
             _CustomizationForm.Show(Grid.FindForm())
+        End Sub
+
+        ''' <summary>A right click on a column header offers the column chooser, when the column menu is on.</summary>
+        Private Sub OnColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.Button <> MouseButtons.Right OrElse Not OptionsMenu.EnableColumnMenu Then Return
+            Dim menu As New ContextMenuStrip()
+            AddHandler menu.Items.Add("Column Chooser").Click, Sub() ShowCustomization()
+            menu.Show(Control.MousePosition)
         End Sub
 
 #Region "Master-detail"
