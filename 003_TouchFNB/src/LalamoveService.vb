@@ -1,4 +1,5 @@
-Imports TouchFNB.LalamoveAPI
+Imports LalamoveAPI
+Imports TouchFNB.SmartLalamoveAPI.V3.LalamoveEnum
 
 ''' <summary>
 ''' Responsible to format and output message. Not responsible for any verification of call result

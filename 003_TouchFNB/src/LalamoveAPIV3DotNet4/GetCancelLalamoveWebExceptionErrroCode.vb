@@ -1,4 +1,5 @@
-Imports TouchFNB.LalamoveAPIV3DotNet4.POCO
+Imports TouchFNB.SmartLalamoveAPI.V3
+Imports TouchFNB.SmartLalamoveAPI.V3.POCO
 Imports System.Net
 Namespace LalamoveAPIV3DotNet4
 Public Module HandleCancelRequestWebException

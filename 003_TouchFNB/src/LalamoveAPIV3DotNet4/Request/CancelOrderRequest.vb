@@ -1,4 +1,5 @@
-Imports TouchFNB.LalamoveAPIV3DotNet4.POCO
+Imports TouchFNB.SmartLalamoveAPI.V3
+Imports TouchFNB.SmartLalamoveAPI.V3.POCO
 Imports System.Net
 
 Namespace LalamoveAPIV3DotNet4.Request
@@ -12,9 +13,9 @@ Public Class CancelOrderRequest
     Private Const _requestUrlPath As String = "orders/{id}"
     Private _requestFullPath As String = String.Empty
 
-    Private _CountryMarket As LalamoveEnum.LalamoveCountryMarketEnum
+    Private _CountryMarket As LalamoveEnum.CountryUNLocodeEnum
 
-    Public Sub New(ByVal baseUrl As String, ByVal apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal countryMarket As LalamoveEnum.LalamoveCountryMarketEnum)
+    Public Sub New(ByVal baseUrl As String, ByVal apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal countryMarket As LalamoveEnum.CountryUNLocodeEnum)
         MyBase.New(baseUrl, apiVersion, apiKey, apiSecret)
 
         _requestFullPath = GetRequestFullPath(_requestUrlPath)

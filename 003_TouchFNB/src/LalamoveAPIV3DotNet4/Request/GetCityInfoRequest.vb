@@ -1,4 +1,5 @@
-Imports TouchFNB.LalamoveAPIV3DotNet4.POCO
+Imports TouchFNB.SmartLalamoveAPI.V3
+Imports TouchFNB.SmartLalamoveAPI.V3.POCO
 Imports System.Net
 Imports System.IO
 
@@ -12,9 +13,9 @@ Public Class GetCityInfoRequest
     Private Const _requestUrlPath As String = "cities"
     Private _requestFullPath As String = String.Empty
 
-    Private _CountryMarket As LalamoveEnum.LalamoveCountryMarketEnum
+    Private _CountryMarket As LalamoveEnum.CountryUNLocodeEnum
 
-    Public Sub New(ByVal baseUrl As String, ByVal _apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal CountryMarket As LalamoveEnum.LalamoveCountryMarketEnum)
+    Public Sub New(ByVal baseUrl As String, ByVal _apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal CountryMarket As LalamoveEnum.CountryUNLocodeEnum)
         MyBase.New(baseUrl, _apiVersion, apiKey, apiSecret)
         'hardcoded
         'format must be "/v3/cities"

@@ -1,4 +1,5 @@
-Imports TouchFNB.LalamoveAPIV3DotNet4.POCO
+Imports TouchFNB.SmartLalamoveAPI.V3
+Imports TouchFNB.SmartLalamoveAPI.V3.POCO
 Imports System.IO
 Imports System.Net
 
@@ -9,9 +10,9 @@ Public Class GetOrderDetailsRequest
     Private Const _requestUrlPath As String = "orders"
     Private _requestFullPath As String = String.Empty
 
-    Private _CountryMarket As LalamoveEnum.LalamoveCountryMarketEnum
+    Private _CountryMarket As LalamoveEnum.CountryUNLocodeEnum
 
-    Public Sub New(ByVal baseUrl As String, ByVal _apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal CountryMarket As LalamoveEnum.LalamoveCountryMarketEnum)
+    Public Sub New(ByVal baseUrl As String, ByVal _apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal CountryMarket As LalamoveEnum.CountryUNLocodeEnum)
         MyBase.New(baseUrl, _apiVersion, apiKey, apiSecret)
         'hardcoded
         'format must be "/v3/orders"

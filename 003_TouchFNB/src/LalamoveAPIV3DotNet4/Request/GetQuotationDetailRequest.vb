@@ -1,5 +1,6 @@
 Imports Newtonsoft.Json
-Imports TouchFNB.LalamoveAPIV3DotNet4.POCO
+Imports TouchFNB.SmartLalamoveAPI.V3
+Imports TouchFNB.SmartLalamoveAPI.V3.POCO
 Imports System.Net
 Imports System.IO
 
@@ -13,9 +14,9 @@ Public Class GetQuotationDetailRequest
     Private Const _requestUrlPath As String = "quotations"
     Private _requestFullPath As String = String.Empty
 
-    Private _CountryMarket As LalamoveEnum.LalamoveCountryMarketEnum
+    Private _CountryMarket As LalamoveEnum.CountryUNLocodeEnum
 
-    Public Sub New(ByVal baseUrl As String, ByVal apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal UN_LocodeEnum As LalamoveEnum.LalamoveCountryMarketEnum)
+    Public Sub New(ByVal baseUrl As String, ByVal apiVersion As String, ByVal apiKey As String, ByVal apiSecret As String, ByVal UN_LocodeEnum As LalamoveEnum.CountryUNLocodeEnum)
         MyBase.New(baseUrl, apiVersion, apiKey, apiSecret)
         'hardcoded
         'format must be "/v3/quotations"
