@@ -5,16 +5,8 @@ Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.Data
 
 
-Partial Public Class SmartObteriaOnlineOrderList
+Partial Public Class SmartGivadoOnlineOrderList
     Inherits System.Windows.Forms.UserControl
-
-    Friend WithEvents colPreferredSlot As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents colNextDayDelivery As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents TileBarItemD6UnDelivered As DevExpress.XtraBars.Navigation.TileBarItem
-    Friend WithEvents TileBarItemD7Cancelled As DevExpress.XtraBars.Navigation.TileBarItem
-    Friend WithEvents TileBarItemS5Cancelled As DevExpress.XtraBars.Navigation.TileBarItem
-
-    Public Event SelectedItemChanged As SelectedItemChangedEventHandler
 
     ''' <summary>
     ''' Setting OrderType, OrderStatus or PaymentStatus only stores the value. Call
@@ -47,7 +39,7 @@ Partial Public Class SmartObteriaOnlineOrderList
         End Set
     End Property
 
-    Private Sub SmartObteriaOnlineOrderList_Load(sender As Object, e As EventArgs)
+    Private Sub SmartGivadoOnlineOrderList_Load(sender As Object, e As EventArgs) Handles Me.Load
         With New TouchFNB.FNBDataSetTableAdapters.AcFormSettingTableAdapter
             Try
                 ' Both grid views load their layout through the same AcFormSetting table under the

@@ -1,4 +1,4 @@
-Partial Class SmartObteriaOnlineOrderList
+Partial Class SmartGivadoOnlineOrderList
     Inherits System.Windows.Forms.UserControl
 
     <System.Diagnostics.DebuggerStepThrough()>

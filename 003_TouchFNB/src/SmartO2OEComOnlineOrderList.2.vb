@@ -71,7 +71,7 @@ Partial Public Class SmartO2OEComOnlineOrderList
         End Get
     End Property
 
-    Private Sub SmartO2OEComOnlineOrderList_Load(sender As Object, e As EventArgs)
+    Private Sub SmartO2OEComOnlineOrderList_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim adap As New FNBDataSetTableAdapters.AcFormSettingTableAdapter
         Try
             ' Both grids share one settings table keyed by "ControlName.GridName", so each grid's

@@ -1,7 +1,6 @@
-Partial Public Class frmObteriaOnlineOrder
+Partial Public Class frmGivadoOnlineOrder
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents SmartObteriaOnlineOrderList As SmartObteriaOnlineOrderList
 
 #Region " Enum "
 
@@ -17,24 +16,24 @@ Partial Public Class frmObteriaOnlineOrder
 
     Private Sub btnAdjustItem_Click(sender As Object, e As EventArgs) Handles btnAdjustItem.Click
         ' Exactly one row must be selected, because both actions read only GetSelectedRows(0).
-        If SmartObteriaOnlineOrderList.gvMaster.SelectedRowsCount = 0 Then
+        If SmartGivadoOnlineOrderList.gvMaster.SelectedRowsCount = 0 Then
             ShowTrxDialog("No document is selected to proceed adjust item.", True)
-        ElseIf SmartObteriaOnlineOrderList.gvMaster.SelectedRowsCount > 1 Then
+        ElseIf SmartGivadoOnlineOrderList.gvMaster.SelectedRowsCount > 1 Then
             ShowTrxDialog("Please select one document only to proceed adjust item.", True)
         Else
-            Dim i As Integer = SmartObteriaOnlineOrderList.gvMaster.GetSelectedRows(0)
+            Dim i As Integer = SmartGivadoOnlineOrderList.gvMaster.GetSelectedRows(0)
 
             ' Payment methods other than COD or ONLINEPAYMENT do nothing.
-            If SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(i, "PaymentMethod").ToString.ToUpper = "COD" Then
+            If SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(i, "PaymentMethod").ToString.ToUpper = "COD" Then
                 AdjustItemQuantity()
-            ElseIf SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(i, "PaymentMethod").ToString.ToUpper = "ONLINEPAYMENT" Then
+            ElseIf SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(i, "PaymentMethod").ToString.ToUpper = "ONLINEPAYMENT" Then
                 ' The SOLVADEX vendor refunds without a card check; other vendors need an INCard
                 ' member only for express delivery.
                 If DefaultSetting.sSolvaDexVendor = "SOLVADEX" Then
                     RefundByItem()
                 Else
-                    If SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(i, "DeliveryType").ToString.ToUpper = TouchFNB.SmartObteriaOnlineOrderList.OrderTypeOption.ExpressDelivery.ToString.ToUpper Then
-                        Dim ds1 As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(i, "CardID").ToString))
+                    If SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(i, "DeliveryType").ToString.ToUpper = TouchFNB.SmartGivadoOnlineOrderList.OrderTypeOption.ExpressDelivery.ToString.ToUpper Then
+                        Dim ds1 As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(i, "CardID").ToString))
 
                         If ds1.Rows.Count > 0 Then
                             RefundByItem()
@@ -55,11 +54,11 @@ Partial Public Class frmObteriaOnlineOrder
 #Region " Functiona "
 
     Private Sub AdjustItemQuantity()
-        Dim intHandle As Integer = SmartObteriaOnlineOrderList.gvMaster.GetSelectedRows(0)
+        Dim intHandle As Integer = SmartGivadoOnlineOrderList.gvMaster.GetSelectedRows(0)
 
-        Dim frm As New frmObteriaOnlineOrderAdjustItem
-        frm.sReceiptNo = SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "DocumentNo").ToString
-        frm.sOnlineOrderID = SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "SolvaDexOrderID").ToString
+        Dim frm As New frmGivadoOnlineOrderAdjustItem
+        frm.sReceiptNo = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "DocumentNo").ToString
+        frm.sOnlineOrderID = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "SolvaDexOrderID").ToString
         frm.ShowDialog()
 
         ' The list is refreshed whatever the dialog result, so adjusted quantities show.
@@ -78,9 +77,9 @@ Partial Public Class frmObteriaOnlineOrder
             Exit Sub
         End If
         'END GET RO TO CHECK FLAG
-        Dim intHandle As Integer = SmartObteriaOnlineOrderList.gvMaster.GetSelectedRows(0)
+        Dim intHandle As Integer = SmartGivadoOnlineOrderList.gvMaster.GetSelectedRows(0)
 
-        sDocNo = SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "ReceiptNo").ToString
+        sDocNo = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "ReceiptNo").ToString
 
 
         If Not CheckUserAccess("10060") Then Exit Sub
@@ -92,8 +91,8 @@ Partial Public Class frmObteriaOnlineOrder
 
         ' An InCard sale without a sale approval number, on card types 2, 3, 6 or 8, may only be
         ' refunded once a prepaid credit or stamp approval exists for this document.
-        If (SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "InCardNo").ToString <> "" And SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "InCardSaleApprovalNo").ToString = "") Then
-            If OpenSql("Select InCardCardType from AcCard where Code = " & stQuotedStr(SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "CardID").ToString) & " and InCardCardType in ('2','3','6','8')").Rows.Count > 0 Then
+        If (SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "InCardNo").ToString <> "" And SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "InCardSaleApprovalNo").ToString = "") Then
+            If OpenSql("Select InCardCardType from AcCard where Code = " & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "CardID").ToString) & " and InCardCardType in ('2','3','6','8')").Rows.Count > 0 Then
                 If OpenSql("select documentNo from AcCSMInCardPrepaidTrx Where documentno =" & stQuotedStr(sDocNo) & " and IsNull(InCardCreditApprovalNo,'') <> '' Union select documentNo from AcCSMInCardStampTrx Where documentno =" & stQuotedStr(sDocNo) & " and IsNull(InCardStampApprovalNo,'') <> ''").Rows.Count = 0 Then
                     ShowWaitDialog("This InCard Transaction Haven't Submit to InCard Server. Cannot Refund by Item for This Bill", True, "")
                     Exit Sub
@@ -119,7 +118,7 @@ Partial Public Class frmObteriaOnlineOrder
 
             End If
 
-            Dim ds3 As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "CardID").ToString))
+            Dim ds3 As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "CardID").ToString))
 
             ' Without a matching IsINCard='Y' card the InCard state is cleared, so a card from an
             ' earlier refund is not carried into this one.
@@ -153,13 +152,13 @@ Partial Public Class frmObteriaOnlineOrder
                 frmMain.bIsOnlineOrderRefundComplete = False
                 frmMain.bIsOnlineOrderDocument_RefundByItemAsInCardPrepaidTopUp = False
                 frmRefund.bIsRefundExcludeShippingItem = False
-                ShowTrxWarningDialog($"REFUND as INCard Prepaid is NOT COMPLETED for {SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "SolvaDexOrderID").ToString}. {vbCrLf}Refund by Item is NOT ALLOWED!", True)
+                ShowTrxWarningDialog($"REFUND as INCard Prepaid is NOT COMPLETED for {SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "SolvaDexOrderID").ToString}. {vbCrLf}Refund by Item is NOT ALLOWED!", True)
 
             Else
                 frmMain.bIsOnlineOrderRefundComplete = False
                 frmMain.bIsOnlineOrderDocument_RefundByItemAsInCardPrepaidTopUp = False
                 frmRefund.bIsRefundExcludeShippingItem = False
-                ShowTrxDialog($"Refund By Item as INCard Prepaid is done for {SmartObteriaOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "SolvaDexOrderID").ToString}. {vbCrLf}* Please attach Refund Receipt with Order List for reference.", True)
+                ShowTrxDialog($"Refund By Item as INCard Prepaid is done for {SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "SolvaDexOrderID").ToString}. {vbCrLf}* Please attach Refund Receipt with Order List for reference.", True)
             End If
         End If
     End Sub

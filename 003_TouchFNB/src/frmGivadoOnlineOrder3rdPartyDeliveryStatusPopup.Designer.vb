@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
+Partial Class frmGivadoOnlineOrder3rdPartyDeliveryStatusPopup
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -233,7 +233,7 @@ Partial Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
         Me.btnShippedOut.TabIndex = 17
         Me.btnShippedOut.Text = "Shipped Out"
         '
-        'frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
+        'frmGivadoOnlineOrder3rdPartyDeliveryStatusPopup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -243,7 +243,7 @@ Partial Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
         Me.ClientSize = New System.Drawing.Size(235, 562)
         Me.Controls.Add(Me.PanelControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.Name = "frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup"
+        Me.Name = "frmGivadoOnlineOrder3rdPartyDeliveryStatusPopup"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "frmOnlineOrderPopup"
         CType(Me.ButtonStyleController, System.ComponentModel.ISupportInitialize).EndInit()

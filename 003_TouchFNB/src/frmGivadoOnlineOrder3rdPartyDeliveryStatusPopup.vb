@@ -1,4 +1,4 @@
-Public Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
+Public Class frmGivadoOnlineOrder3rdPartyDeliveryStatusPopup
 
     ''' <summary>
     ''' Stays Nothing until a status button is clicked or the property is set.
@@ -31,13 +31,13 @@ Public Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
     ''' open, so the handler must read FinalOrderStatus and close the form.
     ''' </summary>
     Private Sub btnProcessing_Click(sender As Object, e As EventArgs) Handles btnProcessing.Click
-        sFinalOrderStatus = SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Processing.ToString
+        sFinalOrderStatus = SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Processing.ToString
 
         RaiseEvent ButtonClick()
     End Sub
 
     Private Sub btnReadyToShip_Click(sender As Object, e As EventArgs) Handles btnReadyToShip.Click
-        sFinalOrderStatus = SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.ReadyToShip.ToString
+        sFinalOrderStatus = SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.ReadyToShip.ToString
         RaiseEvent ButtonClick()
     End Sub
 
@@ -45,12 +45,12 @@ Public Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
     ''' The Shipped Out button reports Shipping.
     ''' </summary>
     Private Sub btnShippedOut_Click(sender As Object, e As EventArgs) Handles btnShippedOut.Click
-        sFinalOrderStatus = SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Shipping.ToString
+        sFinalOrderStatus = SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Shipping.ToString
         RaiseEvent ButtonClick()
     End Sub
 
     Private Sub btnCancelOrder_Click(sender As Object, e As EventArgs) Handles btnCancelOrder.Click
-        sFinalOrderStatus = SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Cancelled.ToString
+        sFinalOrderStatus = SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Cancelled.ToString
         RaiseEvent ButtonClick()
     End Sub
 
@@ -58,7 +58,7 @@ Public Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
     ''' The Completed button reports Delivered.
     ''' </summary>
     Private Sub btnCompleted_Click(sender As Object, e As EventArgs) Handles btnCompleted.Click
-        sFinalOrderStatus = SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Delivered.ToString
+        sFinalOrderStatus = SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Delivered.ToString
         RaiseEvent ButtonClick()
     End Sub
 
@@ -80,21 +80,21 @@ Public Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
     ''' </summary>
     Private Sub frmOnlineOrderPopup_Load(sender As Object, e As EventArgs) Handles Me.Load
         Select Case sOrderStatus
-            Case SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Processing.ToString
+            Case SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Processing.ToString
                 btnProcessing.Enabled = False
                 btnReadyToShip.Enabled = True
                 btnShippedOut.Enabled = True
                 btnCancelOrder.Enabled = True
                 btnCompleted.Enabled = True
 
-            Case SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.ReadyToShip.ToString
+            Case SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.ReadyToShip.ToString
                 btnProcessing.Enabled = False
                 btnReadyToShip.Enabled = False
                 btnShippedOut.Enabled = True
                 btnCancelOrder.Enabled = True
                 btnCompleted.Enabled = True
 
-            Case SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Shipping.ToString
+            Case SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Shipping.ToString
                 btnProcessing.Enabled = False
                 btnReadyToShip.Enabled = False
                 btnShippedOut.Enabled = False
@@ -103,14 +103,14 @@ Public Class frmObteriaOnlineOrder3rdPartyDeliveryStatusPopup
 
             ' Delivered and Cancelled disable all five status buttons, leaving only Back or
             ' Escape.
-            Case SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Delivered.ToString
+            Case SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Delivered.ToString
                 btnProcessing.Enabled = False
                 btnReadyToShip.Enabled = False
                 btnShippedOut.Enabled = False
                 btnCancelOrder.Enabled = False
                 btnCompleted.Enabled = False
 
-            Case SmartObteriaOnlineOrderList.TileBarItemOption_Delivery.Cancelled.ToString
+            Case SmartGivadoOnlineOrderList.TileBarItemOption_Delivery.Cancelled.ToString
                 btnProcessing.Enabled = False
                 btnReadyToShip.Enabled = False
                 btnShippedOut.Enabled = False
