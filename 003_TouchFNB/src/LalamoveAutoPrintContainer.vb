@@ -240,7 +240,7 @@ Public Class LalamoveAutoPrintContainer
             ' An anonymous type carries both values as task state, and is read back later by late
             ' binding.
             Dim creditParam = New With {OrderRef, LalamoveGuid}
-            Dim task As Task(Of SmartLalamoveAPI.V3.POCO.GetOrderDetail_Response) = Task.Factory.StartNew(Of SmartLalamoveAPI.V3.POCO.GetOrderDetail_Response)(AddressOf GetLalamoveAssigningDriverDetailResponse, creditParam)
+            Dim task As Task(Of SmartLalamoveAPI.V3.POCO.GetOrderDetail_Response) = Threading.Tasks.Task.Factory.StartNew(Of SmartLalamoveAPI.V3.POCO.GetOrderDetail_Response)(AddressOf GetLalamoveAssigningDriverDetailResponse, creditParam)
             creditTaskList.Add(task)
         Next
         Dim allCreditTasks As Task(Of SmartLalamoveAPI.V3.POCO.GetOrderDetail_Response)() = creditTaskList.ToArray()

@@ -25,7 +25,7 @@ Public Class RazerDirectPaymentLinkContainer_frmPayment
     End Property
 
     Public Property IsCheckRazerDirectPaymentLink As Boolean = False
-    Public Property PaymentLinkCallbackInfo As Ac.AcRazerDirectPaymentLinkCallback
+    Public Property PaymentLinkCallbackInfo As AcRazerDirectPaymentLinkCallback
 
     Public Function GetRazerPaymentCode() As String
 

@@ -55,3 +55,15 @@ Public Class SolvaDexUpdateOrderResult
     Public Property cmd As String
     Public Property version As String
 End Class
+
+''' <summary>
+''' Reply to a PIN check: status "fail" means the PIN does not belong to the order.
+''' </summary>
+Public Class SolvaDexPreValidatePinNoResult
+    Public Property status As String
+    Public Property statusMsg As String
+    Public Property statuscode As String
+    Public Property orderid As String
+    Public Property cmd As String
+    Public Property version As String
+End Class

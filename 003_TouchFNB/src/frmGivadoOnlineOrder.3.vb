@@ -249,7 +249,7 @@ Partial Public Class frmGivadoOnlineOrder
             Dim jsonHttpPostValuse As String = JsonConvert.SerializeObject(updateOrder)
 
             Dim givadoAPIAccessToken As String = Me.GivadoAPIAccessToken
-            Dim givadoAPI_Direct As New SmartGOLibrary.GivadoAPIManager(SmartGOLibrary.GivadoApiUrl.BASE_API_URL, givadoAPIAccessToken)
+            Dim givadoAPI_Direct As New GivadoAPIManager(GivadoApiUrl.BASE_API_URL, givadoAPIAccessToken)
             Dim punchCardAPIResult As GivadoUpdateOrderStatusResult = Nothing
             Dim resultBuilder As New System.Text.StringBuilder
 
@@ -403,7 +403,7 @@ Partial Public Class frmGivadoOnlineOrder
                 Dim jsonHttpPostValuse As String = JsonConvert.SerializeObject(updateOrder)
 
                 Dim givadoAPIAccessToken As String = Me.GivadoAPIAccessToken
-                Dim givadoAPI_Direct As New SmartGOLibrary.GivadoAPIManager(SmartGOLibrary.GivadoApiUrl.BASE_API_URL, givadoAPIAccessToken)
+                Dim givadoAPI_Direct As New GivadoAPIManager(GivadoApiUrl.BASE_API_URL, givadoAPIAccessToken)
                 Dim punchCardAPIResult As GivadoUpdateOrderStatusResult = Nothing
                 Dim resultBuilder As New System.Text.StringBuilder
 

@@ -165,4 +165,43 @@ Partial Public Class frmGivadoOnlineOrder
 
 #End Region
 
+#Region " Update Order Status - Delivery "
+
+    ''' <summary>
+    ''' Moves every selected delivery order to destinateStatus: on the Givado API first (SOLVADEX
+    ''' vendor, with the driver's delivery order number), then locally when the API accepts it.
+    ''' </summary>
+    Private Sub UpdateOrderStatus_Delivery(destinateStatus As String)
+        Dim rows = SmartGivadoOnlineOrderList.gvMaster.GetSelectedRows
+        Dim isAPISuccessful As Boolean = True
+        If DefaultSetting.sSolvaDexVendor = "SOLVADEX" Then
+            Dim updateOrder As New GivadoUpdateOrderStatus With {
+                .deliveryOrderNumber = If(rows.Length > 0, SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(rows(0), "DeliveryOrderNo")?.ToString, ""),
+                .status = destinateStatus, .vehicle_type = "",
+                .orderList = rows.Select(Function(r) New GivadoOrder With {
+                    .eCommOrderNumber = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(r, "SolvaDexOrderID").ToString,
+                    .smartOrderNumber = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(r, "DocumentNo").ToString}).ToList()}
+            Dim requestJson As String = Newtonsoft.Json.JsonConvert.SerializeObject(updateOrder)
+            Try
+                Dim result = New GivadoAPIManager(GivadoApiUrl.BASE_API_URL, GivadoAPIAccessToken).UpdateOrderStatus(updateOrder)
+                isAPISuccessful = result.success = 1
+                FuncLib.InsertGivadoWebAPIRequestLog(requestJson, "Y", Newtonsoft.Json.JsonConvert.SerializeObject(result))
+            Catch ex As Exception
+                isAPISuccessful = False
+                FuncLib.CatchError(80010, "Error Update Order Status", ex.Message)
+                FuncLib.InsertGivadoWebAPIRequestLog(requestJson, "N", ex.Message)
+            End Try
+        End If
+
+        If isAPISuccessful Then
+            For Each r As Integer In rows
+                UpdateLocalOrderStatus(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(r, "DocumentNo").ToString,
+                                       SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(r, "SolvaDexOrderID").ToString, destinateStatus)
+            Next
+        End If
+        DoRefreshData()
+    End Sub
+
+#End Region
+
 End Class

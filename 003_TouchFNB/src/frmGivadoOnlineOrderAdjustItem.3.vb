@@ -6,8 +6,6 @@ Imports TouchFNB.FNBDataSetTableAdapters
 Partial Public Class frmGivadoOnlineOrderAdjustItem
     Inherits System.Windows.Forms.Form
 
-    Public Property sReceiptNo As String
-    Public Property sOnlineOrderID As String
 
     Private Sub frmGivadoOnlineOrderAdjustItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim AcFormSettingTableAdapter As New AcFormSettingTableAdapter

@@ -86,6 +86,4 @@ Partial Class frmGivadoOnlineOrderAdjustItem
     ''' Auto-implemented and Public by default, so the caller sets both this and sOnlineOrderID.
     ''' Each is Nothing until set, and assigning one runs no check or formatting.
     ''' </summary>
-    Property sReceiptNo As String
-    Property sOnlineOrderID As String
 End Class

@@ -246,7 +246,7 @@ Public Class frmLalamoveDeliveryOrderDetail
 
             ' This range depends on the numeric order of the enum members. Reordering
             ' LalamoveDeliveryStatusEnum changes which statuses show Reorder.
-            Case LalamoveDeliveryStatusEnum.CANCELLED To LalamoveDeliveryStatusEnum.EXPIRED
+            Case LalamoveDeliveryStatusEnum.CANCELED To LalamoveDeliveryStatusEnum.EXPIRED
                 btn_ReorderDelivery.Visible = True
                 btn_ReorderDelivery.Enabled = True
 

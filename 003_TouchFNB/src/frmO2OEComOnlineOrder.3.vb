@@ -10,7 +10,6 @@ Imports Newtonsoft.Json
 Partial Public Class frmO2OEComOnlineOrder
     Inherits System.Windows.Forms.Form
 
-    Private Property formOnlineOrderPinPopup As frmOnlineOrderPopupPin
 
 #Region "Function Control"
     Private Sub UpdateOrderStatus_SelfPickup(destinateStatus As String)
@@ -228,21 +227,21 @@ Partial Public Class frmO2OEComOnlineOrder
 
                 ' "Y" records that the call returned, even when success was false. Exceptions are
                 ' logged with "N" below.
-                InsertObteriaWebAPIRequestLog(requestJson, "Y", logger.ToString, sO2OEComOnlineOrderList)
+                InsertGivadoWebAPIRequestLog(requestJson, "Y", logger.ToString, sO2OEComOnlineOrderList)
 
             Catch ex As WebException
                 isUpdated = False
                 logger.AppendLine(ex.Message)
 
                 CatchError(80010, "Error Update Order Status", logger.ToString)
-                InsertObteriaWebAPIRequestLog(requestJson, "N", logger.ToString, sO2OEComOnlineOrderList)
+                InsertGivadoWebAPIRequestLog(requestJson, "N", logger.ToString, sO2OEComOnlineOrderList)
 
             Catch ex As Exception
                 isUpdated = False
                 logger.AppendLine(ex.Message)
 
                 CatchError(80020, "Error Update Order Status", logger.ToString)
-                InsertObteriaWebAPIRequestLog(requestJson, "N", logger.ToString, sO2OEComOnlineOrderList)
+                InsertGivadoWebAPIRequestLog(requestJson, "N", logger.ToString, sO2OEComOnlineOrderList)
 
             End Try
 

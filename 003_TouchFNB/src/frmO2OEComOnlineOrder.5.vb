@@ -204,7 +204,7 @@ Partial Public Class frmO2OEComOnlineOrder
             LogsInfo.AppendLine(strLogsResult)
 
             ' Insert Sync Log
-            FuncLib.InsertObteriaWebAPIRequestLog(strJSONString, "Y", LogsInfo.ToString, strOrderID)
+            FuncLib.InsertGivadoWebAPIRequestLog(strJSONString, "Y", LogsInfo.ToString, strOrderID)
 
         Catch ex As Net.WebException
             ' A WebException is logged with code 80010 and any other error with 80020. Both record
@@ -214,7 +214,7 @@ Partial Public Class frmO2OEComOnlineOrder
             FuncLib.CatchError(80010, "Error Update Order Status", LogsInfo.ToString)
 
             ' Insert Sync Log
-            FuncLib.InsertObteriaWebAPIRequestLog(strJSONString, "N", LogsInfo.ToString, strOrderID)
+            FuncLib.InsertGivadoWebAPIRequestLog(strJSONString, "N", LogsInfo.ToString, strOrderID)
 
         Catch ex As Exception
             bSuccess = False
@@ -222,7 +222,7 @@ Partial Public Class frmO2OEComOnlineOrder
             FuncLib.CatchError(80020, "Error Update Order Status", LogsInfo.ToString)
 
             ' Insert Sync Log
-            FuncLib.InsertObteriaWebAPIRequestLog(strJSONString, "N", LogsInfo.ToString, strOrderID)
+            FuncLib.InsertGivadoWebAPIRequestLog(strJSONString, "N", LogsInfo.ToString, strOrderID)
 
         End Try
 
@@ -269,26 +269,62 @@ Partial Public Class frmO2OEComOnlineOrder
             LogsInfo.AppendLine(strLogsResult)
 
             ' Insert Sync Log
-            FuncLib.InsertObteriaWebAPIRequestLog("", "Y", LogsInfo.ToString, "")
+            FuncLib.InsertGivadoWebAPIRequestLog("", "Y", LogsInfo.ToString, "")
 
         Catch ex As Net.WebException
             LogsInfo.AppendLine(ex.Message)
             FuncLib.CatchError(80010, "Error Get Order Status Master", LogsInfo.ToString)
 
             ' Insert Sync Log
-            FuncLib.InsertObteriaWebAPIRequestLog("", "N", LogsInfo.ToString, "")
+            FuncLib.InsertGivadoWebAPIRequestLog("", "N", LogsInfo.ToString, "")
 
         Catch ex As Exception
             LogsInfo.AppendLine(ex.Message)
             FuncLib.CatchError(80020, "Error Get Order Status Master", LogsInfo.ToString)
 
             ' Insert Sync Log
-            FuncLib.InsertObteriaWebAPIRequestLog("", "N", LogsInfo.ToString, "")
+            FuncLib.InsertGivadoWebAPIRequestLog("", "N", LogsInfo.ToString, "")
 
         End Try
 
         Return strOrderStatusID
     End Function
 #End Region
+
+    ''' <summary>How S2GoOrder hands a report to GenerateReport.</summary>
+    Public Enum PrintType
+        Preview = 0
+        Design = 1
+        Print = 2
+    End Enum
+
+    ''' <summary>
+    ''' Moves every selected delivery order to destinateStatus: at the web store when the status
+    ''' has a web counterpart (stopping on a refusal), then locally.
+    ''' </summary>
+    Private Sub UpdateOrderStatus_Delivery(destinateStatus As String)
+        Dim webStatus As String = SmartO2OEComOnlineOrderList(destinateStatus)
+        For Each r As Integer In SmartO2OEComOnlineOrderList.gvMaster.GetSelectedRows
+            Dim orderId As String = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(r, "SolvaDexOrderID").ToString
+            If Not String.IsNullOrEmpty(webStatus) Then
+                Dim request As New O2OEComUpdateOrderHistory With {.order_status_id = GetO2OEComOrderStatusID(webStatus), .notify = "1", .comment = ""}
+                Dim requestJson As String = JsonConvert.SerializeObject(request)
+                Try
+                    Dim result = New O2OEComAPIManager(O2OEComApiUrl.O2OECom_BASE_API_URL, WebAPIAccessToken).UpdateOrderHistory(request, orderId)
+                    InsertGivadoWebAPIRequestLog(requestJson, "Y", JsonConvert.SerializeObject(result), orderId)
+                    If result.success.ToUpper <> "TRUE" Then
+                        ShowTrxWarningDialog($"Failed to update Web Order Status ! " & vbCrLf & $"NOT ALLOWED to Proceed !", True)
+                        Exit For
+                    End If
+                Catch ex As Exception
+                    CatchError(80010, "Error Update Order Status", ex.Message)
+                    InsertGivadoWebAPIRequestLog(requestJson, "N", ex.Message, orderId)
+                    Exit For
+                End Try
+            End If
+            UpdateLocalOrderStatus(SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(r, "DocumentNo").ToString, orderId, destinateStatus)
+        Next
+        DoRefreshData()
+    End Sub
 
 End Class
