@@ -327,4 +327,26 @@ Partial Public Class frmO2OEComOnlineOrder
         DoRefreshData()
     End Sub
 
+    ''' <summary>
+    ''' One selected order: a cash-on-delivery order has its quantities adjusted, an order paid
+    ''' online is refunded by item.
+    ''' </summary>
+    Private Sub btnAdjustItem_Click(sender As Object, e As EventArgs) Handles btnAdjustItem.Click
+        If SmartO2OEComOnlineOrderList.gvMaster.SelectedRowsCount <> 1 Then
+            ShowTrxDialog("Please select one document only to proceed adjust item.", True)
+            Exit Sub
+        End If
+        Dim i As Integer = SmartO2OEComOnlineOrderList.gvMaster.GetSelectedRows(0)
+        Select Case SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(i, "PaymentMethod").ToString.ToUpper
+            Case "COD"
+                Dim frm As New frmGivadoOnlineOrderAdjustItem With {
+                    .sReceiptNo = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(i, "DocumentNo").ToString,
+                    .sOnlineOrderID = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(i, "SolvaDexOrderID").ToString}
+                frm.ShowDialog()
+                DoRefreshData()
+            Case "ONLINEPAYMENT"
+                RefundByItem()
+        End Select
+    End Sub
+
 End Class
