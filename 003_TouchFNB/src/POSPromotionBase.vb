@@ -34,6 +34,7 @@ Public MustInherit Class POSPromotionBase
     Public Property AcCsdPromotionType As DataTable
     Public Property AcPromotionTransaction As DataTable
     Public Property PromoRecalculateList As DataTable
+    Public Property Enabled As Boolean
 
     Public Overridable Sub InitTargetLocationAndDate(tarLocation As String, tarDate As Date)
         TargetLocation = tarLocation
