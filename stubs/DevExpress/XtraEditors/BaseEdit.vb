@@ -49,6 +49,7 @@ Namespace DevExpress.XtraEditors
         Protected Sub HookEvents(c As Control)
             AddHandler c.KeyDown, Sub(s, e)
                                       OnKeyDown(e)
+                                      If Not e.Handled Then _properties.RaiseKeyDown(Me, e)
                                       If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso Parent IsNot Nothing Then
                                           Parent.SelectNextControl(Me, True, True, True, True)
                                           e.Handled = True
@@ -63,7 +64,10 @@ Namespace DevExpress.XtraEditors
                                     OnClick(e)
                                     _properties.RaiseClick(Me, e)
                                 End Sub
-            AddHandler c.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler c.DoubleClick, Sub(s, e)
+                                          OnDoubleClick(e)
+                                          _properties.RaiseDoubleClick(Me, e)
+                                      End Sub
             AddHandler c.MouseDown, Sub(s, e) OnMouseDown(e)
             AddHandler c.MouseUp, Sub(s, e) OnMouseUp(e)
             AddHandler c.MouseEnter, Sub(s, e) OnMouseEnter(e)
@@ -108,6 +112,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            _properties.RaiseEditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>Called by a subclass when the user changed the value in the hosted control.</summary>

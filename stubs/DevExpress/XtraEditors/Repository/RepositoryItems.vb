@@ -88,13 +88,25 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public Event Click As EventHandler
+        Public Event DoubleClick As EventHandler
+        Public Event KeyDown As KeyEventHandler
         Public Event KeyPress As KeyPressEventHandler
+        Public Event EditValueChanged As EventHandler
 
         Friend Sub RaiseClick(sender As Object, e As EventArgs)
             RaiseEvent Click(sender, e)
         End Sub
+        Friend Sub RaiseDoubleClick(sender As Object, e As EventArgs)
+            RaiseEvent DoubleClick(sender, e)
+        End Sub
+        Friend Sub RaiseKeyDown(sender As Object, e As KeyEventArgs)
+            RaiseEvent KeyDown(sender, e)
+        End Sub
         Friend Sub RaiseKeyPress(sender As Object, e As KeyPressEventArgs)
             RaiseEvent KeyPress(sender, e)
+        End Sub
+        Friend Sub RaiseEditValueChanged(sender As Object, e As EventArgs)
+            RaiseEvent EditValueChanged(sender, e)
         End Sub
 
         ''' <summary>The text this editor shows for a value.</summary>
