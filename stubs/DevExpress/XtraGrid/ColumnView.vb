@@ -307,9 +307,37 @@ Namespace DevExpress.XtraGrid.Views.Base
             bl.ApplySort(pd, If(info.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
         End Sub
 
-        ''' <summary>Column filters are set only through the list (its RowFilter or BindingSource.Filter), so the view holds none to clear.</summary>
-        Public Sub ClearColumnsFilter()
+#Region "Find text"
+        Private _findText As String = ""
+        Private _baseFilter As String
+        Private _findFilter As String
+
+        ''' <summary>Shows only the rows where a shown column's text contains the find text; the list's own filter
+        ''' (RowFilter or BindingSource.Filter, as the code sets it) still applies.</summary>
+        Friend Sub ApplyFindText(text As String)
+            Dim list = TryCast(Manager()?.List, IBindingListView)
+            If list Is Nothing OrElse Not list.SupportsFiltering Then Return
+            _findText = If(text, "").Trim()
+            Dim current = If(list.Filter, "")
+            If _findFilter Is Nothing OrElse current <> _findFilter Then _baseFilter = current
+            Dim fields = Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.DataPropertyName <> "").Select(Function(c) c.DataPropertyName).ToList()
+            Dim find As String = Nothing
+            If _findText <> "" AndAlso fields.Count > 0 Then
+                Dim pattern = String.Concat(_findText.Select(Function(ch) If("[]*%".Contains(ch), "[" & ch & "]", If(ch = "'"c, "''", CStr(ch)))))
+                find = String.Join(" OR ", fields.Select(Function(f) $"CONVERT([{f}], 'System.String') LIKE '%{pattern}%'"))
+            End If
+            Dim combined = If(find Is Nothing, _baseFilter, If(_baseFilter = "", find, $"({_baseFilter}) AND ({find})"))
+            _findFilter = If(find Is Nothing, Nothing, combined)
+            list.Filter = combined
+            CheckRowCount()
         End Sub
+
+        ''' <summary>Takes away the rows filter typed into the grid's find box; the list's own filter stays.</summary>
+        Public Sub ClearColumnsFilter()
+            If _findText <> "" Then ApplyFindText("")
+            GridControl?.ClearFindBox()
+        End Sub
+#End Region
 
         Public Sub BestFitColumns()
             Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)

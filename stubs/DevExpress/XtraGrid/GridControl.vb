@@ -21,6 +21,7 @@ Namespace DevExpress.XtraGrid
         Private ReadOnly _navigatorActions As GridNavigatorActions
         Private ReadOnly _footer As New Label With {.Dock = DockStyle.Bottom, .Height = 22, .Visible = False, .TextAlign = ContentAlignment.MiddleRight, .BorderStyle = BorderStyle.FixedSingle}
         Private ReadOnly _detailPane As New Panel With {.Dock = DockStyle.Bottom, .Visible = False}
+        Private ReadOnly _findBox As New TextBox With {.Dock = DockStyle.Top, .Visible = False}
 
         Public Event ButtonClick As DevExpress.XtraEditors.NavigatorButtonClickEventHandler
 
@@ -36,6 +37,8 @@ Namespace DevExpress.XtraGrid
             Controls.Add(_detailPane)
             Controls.Add(_footer)
             Controls.Add(EmbeddedNavigator)
+            Controls.Add(_findBox)
+            AddHandler _findBox.TextChanged, Sub() TryCast(_mainView, ColumnView)?.ApplyFindText(_findBox.Text)
             Size = New Size(400, 200)
         End Sub
 
@@ -134,6 +137,16 @@ Namespace DevExpress.XtraGrid
             End If
             _footer.Text = String.Join("    ", parts)
             _footer.Visible = parts.Count > 0
+        End Sub
+
+        ''' <summary>The find box above the rows, shown when the main view has its find panel or filter row on.</summary>
+        Friend Sub UpdateFindBox()
+            Dim gv = TryCast(_mainView, GridView)
+            _findBox.Visible = gv IsNot Nothing AndAlso (gv.OptionsFind.AlwaysVisible OrElse gv.OptionsView.ShowAutoFilterRow)
+        End Sub
+
+        Friend Sub ClearFindBox()
+            _findBox.Text = ""
         End Sub
 
         Friend Sub ShowDetail(view As ColumnView, height As Integer)

@@ -257,7 +257,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If OptionsView.EnableAppearanceOddRow Then ApplyAppearance(Appearance.OddRow, Grid.AlternatingRowsDefaultCellStyle)
             If Appearance.Empty.Options.UseBackColor Then Grid.BackgroundColor = Appearance.Empty.BackColor
             Grid.EnableHeadersVisualStyles = Not Appearance.HeaderPanel.Options.UseBackColor
-            If GridControl IsNot Nothing Then GridControl.UpdateFooter()
+            If GridControl IsNot Nothing Then
+                GridControl.UpdateFooter()
+                GridControl.UpdateFindBox()
+            End If
         End Sub
 
         Friend Shared Sub ApplyAppearance(a As AppearanceObject, style As DataGridViewCellStyle)
