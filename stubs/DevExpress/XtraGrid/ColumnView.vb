@@ -124,7 +124,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.CellMouseClick, AddressOf OnCellMouseClick
             AddHandler Grid.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             AddHandler Grid.CellBeginEdit, AddressOf OnCellBeginEdit
-            AddHandler Grid.EditingControlShowing, Sub(s, e) RaiseEvent ShownEditor(Me, EventArgs.Empty)
+            AddHandler Grid.EditingControlShowing, AddressOf OnEditingControlShowing
             AddHandler Grid.CellValidating, AddressOf OnCellValidating
             AddHandler Grid.RowValidating, AddressOf OnRowValidating
             AddHandler Grid.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
@@ -815,6 +815,24 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             e.Cancel = Not AllowEditor() OrElse OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
         End Sub
+
+        Private _editingControl As Control
+
+        ''' <summary>The grid's text box edits the cell; its key and click events are raised on the column's editor, as an in-place editor's are.</summary>
+        Private Sub OnEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+            If _editingControl IsNot e.Control Then
+                _editingControl = e.Control
+                AddHandler e.Control.KeyDown, Sub(s, k) CurrentColumnEdit()?.RaiseKeyDown(s, k)
+                AddHandler e.Control.KeyPress, Sub(s, k) CurrentColumnEdit()?.RaiseKeyPress(s, k)
+                AddHandler e.Control.Click, Sub(s, k) CurrentColumnEdit()?.RaiseClick(s, k)
+            End If
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+
+        Private Function CurrentColumnEdit() As DevExpress.XtraEditors.Repository.RepositoryItem
+            If Grid.CurrentCell Is Nothing Then Return Nothing
+            Return GridColumnOf(Grid.Columns(Grid.CurrentCell.ColumnIndex))?.ColumnEdit
+        End Function
 
         ''' <summary>Raises ShowingEditor; False when a handler cancels the editor.</summary>
         Friend Function AllowEditor() As Boolean
