@@ -87,7 +87,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
-        Public Event CellValueChanging As CellValueChangedEventHandler
         Public Event CustomUnboundColumnData As CustomColumnDataEventHandler
         Public Event CustomColumnDisplayText As CustomColumnDisplayTextEventHandler
         Public Event ValidateRow As ValidateRowEventHandler
@@ -100,11 +99,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event ColumnPositionChanged As EventHandler
         Public Event RowCountChanged As EventHandler
         Public Event DoubleClick As EventHandler
-        Public Event Click As EventHandler
         Public Event KeyDown As KeyEventHandler
-        Public Event KeyPress As KeyPressEventHandler
         Public Event MouseDown As MouseEventHandler
-        Public Event MouseUp As MouseEventHandler
 
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property SortInfo As GridColumnSortInfoCollection
@@ -128,20 +124,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.CellMouseClick, AddressOf OnCellMouseClick
             AddHandler Grid.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             AddHandler Grid.CellBeginEdit, AddressOf OnCellBeginEdit
-            AddHandler Grid.EditingControlShowing, Sub(s, e) RaiseEvent ShownEditor(Me, EventArgs.Empty)
+            AddHandler Grid.EditingControlShowing, AddressOf OnEditingControlShowing
             AddHandler Grid.CellValidating, AddressOf OnCellValidating
             AddHandler Grid.RowValidating, AddressOf OnRowValidating
             AddHandler Grid.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
             AddHandler Grid.DataBindingComplete, Sub(s, e) CheckRowCount()
             AddHandler Grid.RowsAdded, Sub(s, e) CheckRowCount()
             AddHandler Grid.RowsRemoved, Sub(s, e) CheckRowCount()
-            AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler Grid.DataError, AddressOf OnDataError
             AddHandler Grid.DoubleClick, AddressOf OnGridDoubleClick
             AddHandler Grid.Click, AddressOf OnGridClick
             AddHandler Grid.KeyDown, AddressOf OnGridKeyDown
-            AddHandler Grid.KeyPress, Sub(s, e) RaiseEvent KeyPress(Me, e)
             AddHandler Grid.MouseDown, AddressOf OnGridMouseDown
-            AddHandler Grid.MouseUp, Sub(s, e) RaiseEvent MouseUp(Me, e)
             AddHandler Grid.MouseDoubleClick, Sub(s, e) GridControl?.RaiseMouseDoubleClick(e)
         End Sub
 
@@ -286,7 +280,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         ''' <summary>Adds a visible column for each field of the list, as a view with no columns shows them all.</summary>
-        Public Sub PopulateColumns()
+        Friend Sub PopulateColumns()
             Dim cm = Manager()
             If cm Is Nothing Then Return
             Dim i = 0
@@ -313,9 +307,37 @@ Namespace DevExpress.XtraGrid.Views.Base
             bl.ApplySort(pd, If(info.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
         End Sub
 
-        ''' <summary>Column filters are set only through the list (its RowFilter or BindingSource.Filter), so the view holds none to clear.</summary>
-        Public Sub ClearColumnsFilter()
+#Region "Find text"
+        Private _findText As String = ""
+        Private _baseFilter As String
+        Private _findFilter As String
+
+        ''' <summary>Shows only the rows where a shown column's text contains the find text; the list's own filter
+        ''' (RowFilter or BindingSource.Filter, as the code sets it) still applies.</summary>
+        Friend Sub ApplyFindText(text As String)
+            Dim list = TryCast(Manager()?.List, IBindingListView)
+            If list Is Nothing OrElse Not list.SupportsFiltering Then Return
+            _findText = If(text, "").Trim()
+            Dim current = If(list.Filter, "")
+            If _findFilter Is Nothing OrElse current <> _findFilter Then _baseFilter = current
+            Dim fields = Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.DataPropertyName <> "").Select(Function(c) c.DataPropertyName).ToList()
+            Dim find As String = Nothing
+            If _findText <> "" AndAlso fields.Count > 0 Then
+                Dim pattern = String.Concat(_findText.Select(Function(ch) If("[]*%".Contains(ch), "[" & ch & "]", If(ch = "'"c, "''", CStr(ch)))))
+                find = String.Join(" OR ", fields.Select(Function(f) $"CONVERT([{f}], 'System.String') LIKE '%{pattern}%'"))
+            End If
+            Dim combined = If(find Is Nothing, _baseFilter, If(_baseFilter = "", find, $"({_baseFilter}) AND ({find})"))
+            _findFilter = If(find Is Nothing, Nothing, combined)
+            list.Filter = combined
+            CheckRowCount()
         End Sub
+
+        ''' <summary>Takes away the rows filter typed into the grid's find box; the list's own filter stays.</summary>
+        Public Sub ClearColumnsFilter()
+            If _findText <> "" Then ApplyFindText("")
+            GridControl?.ClearFindBox()
+        End Sub
+#End Region
 
         Public Sub BestFitColumns()
             Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
@@ -400,6 +422,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return rowHandle
         End Function
 
+        ''' <summary>The handle of the grid's row: the new item row's handle for a row being added, else its position.</summary>
+        Friend Function HandleOfRow(rowIndex As Integer) As Integer
+            If _newItem IsNot Nothing AndAlso GetRow(rowIndex) Is _newItem Then Return GridControl.NewItemRowHandle
+            Return rowIndex
+        End Function
+
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
             Return ListIndex(rowHandle) >= 0
         End Function
@@ -480,6 +508,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim f = c?.DisplayFormat.FormatString
             If value Is Nothing OrElse IsDBNull(value) Then
                 text = ""
+            ElseIf String.IsNullOrEmpty(f) AndAlso c?.ColumnEdit IsNot Nothing Then
+                text = c.ColumnEdit.GetDisplayText(value)
             ElseIf String.IsNullOrEmpty(f) Then
                 text = value.ToString()
             ElseIf f.Contains("{") Then
@@ -551,7 +581,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Validates the focused row (ValidateRow) and posts it to the list when it is valid.</summary>
         Public Function UpdateCurrentRow() As Boolean
-            Grid.EndEdit()
+            CloseEditor()
             Dim cm = Manager()
             If cm Is Nothing OrElse cm.Position < 0 Then Return True
             If Not RowIsValid(FocusedRowHandle) Then Return False
@@ -561,14 +591,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
-        Public Sub CancelUpdateCurrentRow()
+        Friend Sub CancelUpdateCurrentRow()
             Grid.CancelEdit()
             Manager()?.CancelCurrentEdit()
             _newItem = Nothing
         End Sub
 
         Public Sub CloseEditor()
+            CloseInplaceEditor()
             Grid.EndEdit()
+        End Sub
+
+        Protected Overridable Sub CloseInplaceEditor()
         End Sub
 
         Private Function RowIsValid(rowHandle As Integer) As Boolean
@@ -595,7 +629,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If changed AndAlso Not RowIsValid(If(drv Is _newItem, GridControl.NewItemRowHandle, e.RowIndex)) Then e.Cancel = True
         End Sub
 
-        Public Sub DeleteRow(rowHandle As Integer)
+        Friend Sub DeleteRow(rowHandle As Integer)
             Dim i = ListIndex(rowHandle)
             If i >= 0 Then Manager().RemoveAt(i)
         End Sub
@@ -717,6 +751,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             e.FormattingApplied = True
         End Sub
 
+        ''' <summary>A value the cell cannot take is shown as the cell's error instead of a dialog.</summary>
+        Private Sub OnDataError(sender As Object, e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = e.Exception?.Message
+        End Sub
+
         Protected Overridable Sub StyleCell(rowHandle As Integer, column As GridColumn, value As Object, style As DataGridViewCellStyle)
         End Sub
 
@@ -755,7 +795,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim edit = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit)
             Dim nowChecked = Not IsChecked(c, GetRowCellValue(e.RowIndex, c))
             Dim value As Object = If(edit IsNot Nothing, If(nowChecked, edit.ValueChecked, edit.ValueUnchecked), CObj(nowChecked))
-            SetRowCellValue(If(GetRow(e.RowIndex) Is _newItem AndAlso _newItem IsNot Nothing, GridControl.NewItemRowHandle, e.RowIndex), c, value)
+            SetRowCellValue(HandleOfRow(e.RowIndex), c, value)
             edit?.RaiseCheckedChanged(Me, EventArgs.Empty)
         End Sub
 #End Region
@@ -765,7 +805,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
             If c Is Nothing Then Return
             Dim value = Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            Dim handle = If(GetRow(e.RowIndex) Is _newItem AndAlso _newItem IsNot Nothing, GridControl.NewItemRowHandle, e.RowIndex)
+            Dim handle = HandleOfRow(e.RowIndex)
             If String.IsNullOrEmpty(Grid.Columns(e.ColumnIndex).DataPropertyName) Then
                 RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(c, e.RowIndex, value, False))
             End If
@@ -773,9 +813,49 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+            e.Cancel = Not AllowEditor() OrElse OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
+        End Sub
+
+        Private _editingControl As Control
+
+        ''' <summary>The grid's text box edits the cell; its key and click events are raised on the column's editor, as an in-place editor's are.</summary>
+        Private Sub OnEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+            If _editingControl IsNot e.Control Then
+                _editingControl = e.Control
+                AddHandler e.Control.KeyDown, Sub(s, k) CurrentColumnEdit()?.RaiseKeyDown(s, k)
+                AddHandler e.Control.KeyPress, Sub(s, k) CurrentColumnEdit()?.RaiseKeyPress(s, k)
+                AddHandler e.Control.Click, Sub(s, k) CurrentColumnEdit()?.RaiseClick(s, k)
+            End If
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+
+        Private Function CurrentColumnEdit() As DevExpress.XtraEditors.Repository.RepositoryItem
+            If Grid.CurrentCell Is Nothing Then Return Nothing
+            Return GridColumnOf(Grid.Columns(Grid.CurrentCell.ColumnIndex))?.ColumnEdit
+        End Function
+
+        ''' <summary>Raises ShowingEditor; False when a handler cancels the editor.</summary>
+        Friend Function AllowEditor() As Boolean
             Dim ce As New CancelEventArgs()
             RaiseEvent ShowingEditor(Me, ce)
-            e.Cancel = ce.Cancel
+            Return Not ce.Cancel
+        End Function
+
+        Friend Sub RaiseShownEditor()
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>A grid view opens the column's own editor here for the cells that need one; the grid's text box does the rest.</summary>
+        Protected Overridable Function OpensInplaceEditor(rowIndex As Integer, columnIndex As Integer) As Boolean
+            Return False
+        End Function
+
+        ''' <summary>Puts an in-place editor's value into the row when ValidatingEditor accepts it.</summary>
+        Friend Sub PostEditorValue(rowHandle As Integer, column As GridColumn, value As Object)
+            Dim ve As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(value)
+            RaiseEvent ValidatingEditor(Me, ve)
+            If Not ve.Valid Then Return
+            If Not Object.Equals(GetRowCellValue(rowHandle, column), ve.Value) Then SetRowCellValue(rowHandle, column, ve.Value)
         End Sub
 
         Private Sub OnCellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
@@ -799,7 +879,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub OnGridClick(sender As Object, e As EventArgs)
-            RaiseEvent Click(Me, e)
             GridControl?.RaiseClick(e)
         End Sub
 

@@ -66,7 +66,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property RowSeparator As New AppearanceObject
         Public ReadOnly Property TopNewRow As New AppearanceObject
         Public ReadOnly Property HotTrackedRow As New AppearanceObject
-        Public ReadOnly Property DetailTip As New AppearanceObject
         Public ReadOnly Property BandPanel As New AppearanceObject
         Public ReadOnly Property BandPanelBackground As New AppearanceObject
         Public ReadOnly Property HeaderPanelBackground As New AppearanceObject
@@ -147,7 +146,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowViewCaption As Boolean
         Public Property ShowBands As Boolean = True
         Public Property ShowButtonMode As ShowButtonModeEnum
-        Public Property ShowColumnHeaders As Boolean = True
     End Class
 
     ''' <summary>The grid's table view: rows and columns with a focused row, row and cell styles and clicks.</summary>
@@ -167,7 +165,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event ShowCustomizationForm As EventHandler
 
         Public Sub New()
+            _inplace = New GridInplaceEditor(Me)
             AddHandler Grid.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
+            AddHandler Grid.Scroll, Sub() _inplace.Close(True)
             AddHandler Grid.CellPainting, AddressOf OnCellPainting
         End Sub
 
@@ -189,17 +189,33 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property CustomizationFormBounds As Rectangle
         Public Property FocusRectStyle As DrawFocusRectStyle
         Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
-        Public Property HorzScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
 
         ''' <summary>The column chooser, while it is open.</summary>
         Public ReadOnly Property CustomizationForm As Customization.CustomizationForm
 
-        ''' <summary>The in-place editor of the grid; cells here are edited by the grid's own text boxes, so there is none.</summary>
+        Private ReadOnly _inplace As GridInplaceEditor
+
+        ''' <summary>The column editor open over the focused cell (spin, look-up, combo box or date cells), else Nothing.</summary>
         Public ReadOnly Property ActiveEditor As DevExpress.XtraEditors.BaseEdit
             Get
-                Return Nothing
+                Return _inplace.Editor
             End Get
         End Property
+
+        Protected Overrides Sub CloseInplaceEditor()
+            _inplace.Close(True)
+        End Sub
+
+        ''' <summary>Opens the column's editor over a cell whose editor the grid's text box cannot stand for.</summary>
+        Protected Overrides Function OpensInplaceEditor(rowIndex As Integer, columnIndex As Integer) As Boolean
+            If rowIndex < 0 OrElse columnIndex < 0 Then Return False
+            Dim c = TryCast(Grid.Columns(columnIndex).Tag, GridColumn)
+            Dim item = If(c Is Nothing, Nothing, GetRowCellEditor(rowIndex, c))
+            If item Is Nothing OrElse Not GridInplaceEditor.Serves(item) Then Return False
+            _inplace.Show(HandleOfRow(rowIndex), c, item, Grid.GetCellDisplayRectangle(columnIndex, rowIndex, False))
+            RaiseShownEditor()
+            Return True
+        End Function
 
         Public Property FocusedColumn As GridColumn
             Get
@@ -222,7 +238,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Grid.MultiSelect = OptionsSelection.MultiSelect
             Grid.ToggleSelection = OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CheckBoxRowSelect
             Grid.RowHeadersVisible = OptionsView.ShowIndicator
-            Grid.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             Grid.AllowUserToOrderColumns = OptionsCustomization.AllowColumnMoving
             Grid.AllowUserToResizeColumns = OptionsCustomization.AllowColumnResizing
             Grid.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
@@ -242,7 +257,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If OptionsView.EnableAppearanceOddRow Then ApplyAppearance(Appearance.OddRow, Grid.AlternatingRowsDefaultCellStyle)
             If Appearance.Empty.Options.UseBackColor Then Grid.BackgroundColor = Appearance.Empty.BackColor
             Grid.EnableHeadersVisualStyles = Not Appearance.HeaderPanel.Options.UseBackColor
-            If GridControl IsNot Nothing Then GridControl.UpdateFooter()
+            If GridControl IsNot Nothing Then
+                GridControl.UpdateFooter()
+                GridControl.UpdateFindBox()
+            End If
         End Sub
 
         Friend Shared Sub ApplyAppearance(a As AppearanceObject, style As DataGridViewCellStyle)
@@ -332,10 +350,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
             End If
             RaiseEvent RowClick(Me, New RowClickEventArgs(me2, e.RowIndex))
+            If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not Grid.ReadOnly AndAlso Not Grid.Columns(e.ColumnIndex).ReadOnly AndAlso
+                GridInplaceEditor.Serves(GetRowCellEditor(e.RowIndex, c)) AndAlso AllowEditor() Then
+                OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
+            End If
         End Sub
 
         ''' <summary>Asks CustomRowCellEdit for the editor of a cell; the column's own editor when no handler changes it.</summary>
-        Public Function GetRowCellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
+        Friend Function GetRowCellEditor(rowHandle As Integer, column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
             Dim e As New CustomRowCellEditEventArgs(rowHandle, column, column?.ColumnEdit)
             RaiseEvent CustomRowCellEdit(Me, e)
             Return e.RepositoryItem
@@ -351,10 +373,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             info.InRow = ht.RowIndex >= 0 AndAlso (info.InRowCell OrElse ht.Type = DataGridViewHitTestType.RowHeader)
             info.InColumn = ht.Type = DataGridViewHitTestType.ColumnHeader
             Return info
-        End Function
-
-        Public Function CalcHitInfo(x As Integer, y As Integer) As GridHitInfo
-            Return CalcHitInfo(New Point(x, y))
         End Function
 
         ''' <summary>Opens the column chooser: a list of the columns, checked when shown.</summary>
