@@ -50,8 +50,8 @@ Namespace DevExpress.XtraEditors
             AddHandler c.KeyDown, Sub(s, e)
                                       OnKeyDown(e)
                                       If Not e.Handled Then _properties.RaiseKeyDown(Me, e)
-                                      If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso Parent IsNot Nothing Then
-                                          Parent.SelectNextControl(Me, True, True, True, True)
+                                      If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso FindForm() IsNot Nothing Then
+                                          FindForm().SelectNextControl(DirectCast(s, Control), True, True, True, True)
                                           e.Handled = True
                                       End If
                                   End Sub
