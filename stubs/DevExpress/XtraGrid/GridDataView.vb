@@ -3,17 +3,39 @@
 
 Namespace DevExpress.XtraGrid.Views.Base
 
-    ''' <summary>Enter and Escape reach the view's KeyDown handlers; with check-box selection a click adds or removes its row.</summary>
+    ''' <summary>Enter and Escape reach the view's KeyDown handlers (Escape then still reaches the form's cancel
+    ''' button); with check-box selection a click adds or removes its row.</summary>
     Friend Class GridDataView
         Inherits DataGridView
+
+        Private _keyDownDone As Boolean
 
         Friend Property ToggleSelection As Boolean
 
         Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
-            Dim key = keyData And Keys.KeyCode
-            If (key = Keys.Enter OrElse key = Keys.Escape) AndAlso Not IsCurrentCellInEditMode Then Return True
+            If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode Then Return True
             Return MyBase.IsInputKey(keyData)
         End Function
+
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If (keyData And Keys.KeyCode) <> Keys.Escape OrElse IsCurrentCellInEditMode Then Return MyBase.ProcessDialogKey(keyData)
+            Dim e As New KeyEventArgs(keyData)
+            OnKeyDown(e)
+            Dim form = FindForm()
+            If e.Handled OrElse IsDisposed OrElse form Is Nothing OrElse form.IsDisposed Then Return True
+            _keyDownDone = True
+            Dim done = MyBase.ProcessDialogKey(keyData)
+            If done Then _keyDownDone = False
+            Return done
+        End Function
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If _keyDownDone Then
+                _keyDownDone = False
+                Return
+            End If
+            MyBase.OnKeyDown(e)
+        End Sub
 
         Protected Overrides Sub OnCellMouseDown(e As DataGridViewCellMouseEventArgs)
             If Not ToggleSelection OrElse e.RowIndex < 0 OrElse e.Button <> MouseButtons.Left OrElse ModifierKeys <> Keys.None Then
