@@ -616,13 +616,15 @@ Module FuncLib
         frmDialog.Refresh()
     End Sub
 
-    Public Sub CloseWaitDialog(ByVal frm As Form)
+    Public Sub CloseWaitDialog(Optional ByVal frm As Form = Nothing)
         ' The argument is not used; the shared frmDialog is always the one closed.
         frmDialog.Close()
     End Sub
 
-    Public Function ShowConfirmDialog(ByVal sText As String) As DialogResult
+    Public Function ShowConfirmDialog(ByVal sText As String, Optional ByVal bIsWarning As Boolean = False) As DialogResult
         frmConfirmDialog.lblText.Text = sText
+        ' A warning question is shown in red.
+        frmConfirmDialog.lblText.ForeColor = If(bIsWarning, Color.Red, Color.FromArgb(92, 93, 95))
         ShowDialogWithSplash(frmMain, frmConfirmDialog)
         Return frmConfirmDialog.DialogResult
     End Function
@@ -968,7 +970,7 @@ terr:
     ''' <param name="sSummary"></param>
     ''' <param name="sDetail"></param>
     ''' <remarks></remarks>
-    Public Sub CatchError(ByVal iTranID As Integer, ByVal sSummary As String, ByVal sDetail As String)
+    Public Sub CatchError(ByVal iTranID As Integer, ByVal sSummary As String, ByVal sDetail As String, Optional ByVal sReference As String = "")
         frmErrorDialog.sErrorID = iTranID.ToString
         frmErrorDialog.lblTransactionID.Text = "Transaction ID :" + iTranID.ToString
         frmErrorDialog.lblSummary.Text = sSummary
@@ -986,7 +988,7 @@ terr:
         dr.Item("Usercode") = frmLogin.sCashier
         ' TrxDate is stored as text with milliseconds.
         dr.Item("TrxDate") = Now().ToString("yyyy-MM-dd HH:mm:ss.fff")
-        dr.Item("ErrorMessage") = sDetail
+        dr.Item("ErrorMessage") = If(sReference = "", sDetail, sReference & ": " & sDetail)
 
         dr.EndEdit()
         dt.SysLogTrxErr.Rows.Add(dr)
@@ -1158,6 +1160,41 @@ terr:
         End If
     End Sub
 
+    ''' <summary>
+    ''' The online-order platform's web API requests go to the same request log as the other order
+    ''' platforms, with the platform's order ID.
+    ''' </summary>
+    Public Sub InsertObteriaWebAPIRequestLog(ByVal sRequestBody As String, ByVal sIsSuccess As String, ByVal sRequestResult As String, ByVal sOrderID As String)
+        InsertGivadoWebAPIRequestLog(sRequestBody, sIsSuccess, sRequestResult, sOrderID)
+    End Sub
+
+    ''' <summary>
+    ''' Logs one call to an outside integration API (SysLogIntegrationAPI). A failure to log is
+    ''' swallowed, so it never stops the call being logged.
+    ''' </summary>
+    Public Sub InsertIntegrationAPILog(ByVal sAPIProvider As String, ByVal sDocumentNo As String, ByVal sRequestMethod As String, ByVal sRequestData As String, ByVal sResponseData As String, ByVal sErrorMessage As String, ByVal sUrl As String, ByVal bIsSetTimeOut As Boolean, ByVal sRequestTimeOut As String)
+        Try
+            Using conn As New SqlConnection(frmLogin.ConnectionString)
+                Dim cmd As New SqlCommand("Insert Into SysLogIntegrationAPI (APIProvider, DocumentNo, RequestMethod, RequestData, ResponseData, ErrorMessage, RequestUrl, IsSetTimeOut, RequestTimeOut, Usercode, TrxDate) " &
+                    "Values (@APIProvider, @DocumentNo, @RequestMethod, @RequestData, @ResponseData, @ErrorMessage, @RequestUrl, @IsSetTimeOut, @RequestTimeOut, @Usercode, @TrxDate)", conn)
+                cmd.Parameters.AddWithValue("@APIProvider", If(sAPIProvider, ""))
+                cmd.Parameters.AddWithValue("@DocumentNo", If(sDocumentNo, ""))
+                cmd.Parameters.AddWithValue("@RequestMethod", If(sRequestMethod, ""))
+                cmd.Parameters.AddWithValue("@RequestData", If(sRequestData, ""))
+                cmd.Parameters.AddWithValue("@ResponseData", If(sResponseData, ""))
+                cmd.Parameters.AddWithValue("@ErrorMessage", If(sErrorMessage, ""))
+                cmd.Parameters.AddWithValue("@RequestUrl", If(sUrl, ""))
+                cmd.Parameters.AddWithValue("@IsSetTimeOut", If(bIsSetTimeOut, "Y", "N"))
+                cmd.Parameters.AddWithValue("@RequestTimeOut", If(sRequestTimeOut, ""))
+                cmd.Parameters.AddWithValue("@Usercode", If(frmLogin.sCashier, ""))
+                cmd.Parameters.AddWithValue("@TrxDate", Date.Now)
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Public Sub CatchWarning(ByVal iTranID As Integer, ByVal sSummary As String, ByVal sDetail As String)
         With frmWarningDialog
             .sErrorID = iTranID.ToString
@@ -1173,13 +1210,13 @@ terr:
     ''' match shows Invalid Password and more than one shows Duplicate Password Found. Both return
     ''' an empty string.
     ''' </summary>
-    Public Function GetUserCode(ByVal sFNBPassword As String) As String
+    Public Function GetUserCode(ByVal sFNBPassword As String, Optional ByVal sConnectionString As String = Nothing) As String
         If DefaultSetting.sIsEnforcePasswordComplexityForPOSUser = "Y" Then
             Dim sSql As String
             ' With complexity enforced, every active system user's password is decrypted in SQL
             ' and compared here.
             sSql = "select Code,dbo.fn_DesEncriptar(FNBPassword) as FNBPasswordUser from AcPersonal Where Active = 'Y' AND IsSystemUser ='Y'"
-            Dim da As New SqlDataAdapter(sSql, frmLogin.ConnectionString)
+            Dim da As New SqlDataAdapter(sSql, If(sConnectionString, frmLogin.ConnectionString))
             Dim dt As New DataTable
             Try
                 da.Fill(dt)
@@ -1210,7 +1247,7 @@ terr:
             ' Otherwise the typed password is encrypted by the database function and matched
             ' against the stored value. A Nothing password is sent as an empty string.
             sSql = "select Code from AcPersonal Where Active = 'Y' AND IsSystemUser ='Y' AND FNBPassword = (Select dbo.Fn_Encriptar(@FNBPassword) as FNBPassword)"
-            Dim da As New SqlDataAdapter(sSql, frmLogin.ConnectionString)
+            Dim da As New SqlDataAdapter(sSql, If(sConnectionString, frmLogin.ConnectionString))
             da.SelectCommand.Parameters.Add("@FNBPassword", SqlDbType.VarChar).Value = If(sFNBPassword, String.Empty)
             Dim dt As New DataTable
             Try
@@ -1250,7 +1287,7 @@ terr:
     End Function
 #Region "Keyin"
 
-    Public Sub ShowKeyboard(ByVal sInputText As String, ByVal bPassChar As Boolean)
+    Public Sub ShowKeyboard(ByVal sInputText As String, Optional ByVal bPassChar As Boolean = False)
         Dim ctrlCurrent As Control
         Try
             ' The target control is captured before the keyboard opens, because the modal keyboard
@@ -2820,7 +2857,7 @@ terr:
     ''' <param name="gdView">Gridview name</param>
     ''' <param name="ObjectId">ObjectID of the current form</param>
     ''' <remarks></remarks>
-    Public Sub SaveGridSetting(ByVal gdView As Views.Grid.GridView, ByVal dtAcFormSetting As DataTable, ByVal ObjectId As String)
+    Public Sub SaveGridSetting(ByVal gdView As Views.Grid.GridView, ByVal dtAcFormSetting As DataTable, ByVal ObjectId As String, Optional ByVal bShowMessage As Boolean = True)
         Try
             Dim oSerializeEnquiryForm As New SerializeEnquiryForm
             Dim oAcFormSettingTA As New FNBDataSetTableAdapters.AcFormSettingTableAdapter
@@ -2846,7 +2883,7 @@ terr:
             End If
 
             oAcFormSettingTA.Update(CType(dtAcFormSetting, FNBDataSet.AcFormSettingDataTable))
-            MsgBox("Grid Setting Saved", MsgBoxStyle.Information, "Save Grid Setting")
+            If bShowMessage Then MsgBox("Grid Setting Saved", MsgBoxStyle.Information, "Save Grid Setting")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -2888,6 +2925,33 @@ terr:
             End Try
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Restores each grid's layout from the setting row saved under the form name and the grid's
+    ''' name, as SaveGridSetting stores it.
+    ''' </summary>
+    Public Sub LoadMultiGridSetting(ByVal gdViews As Views.Grid.GridView(), ByVal dtAcFormSetting As DataTable, ByVal sFormName As String)
+        For Each gdView As Views.Grid.GridView In gdViews
+            Try
+                Dim rows() As DataRow = dtAcFormSetting.Select("AcObjectID = '" & (sFormName & "." & gdView.Name).Replace("'", "''") & "'")
+                If rows.Length > 0 Then
+                    Dim oSerializeEnquiryForm As SerializeEnquiryForm = GenericXmlSerializer.DeserializeObject(Of SerializeEnquiryForm)(rows(0)("ObjectProperty").ToString())
+                    SetGridViewLayoutData(gdView, oSerializeEnquiryForm.GridViewLayout)
+                End If
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads a response stream to its end as text.
+    ''' </summary>
+    Public Function CopyAndReadStream(ByVal stream As IO.Stream) As String
+        Using reader As New IO.StreamReader(stream)
+            Return reader.ReadToEnd()
+        End Using
+    End Function
 
     Public Sub UpdateVersionInfo()
         ' There is no WHERE clause, so every Sysparam row gets this text, which is fixed in code.

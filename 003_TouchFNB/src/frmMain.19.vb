@@ -146,7 +146,7 @@ Partial Public Class frmMain
     ''' ItemBonusPointMultiplier becomes the sum of its plan multipliers. The exemption check always
     ''' runs afterwards.
     ''' </summary>
-    Sub GetItemBonusPoint(bIsCalculateAll As Boolean, sStockID As String, sUom As String)
+    Sub GetItemBonusPoint(bIsCalculateAll As Boolean, Optional sStockID As String = "", Optional sUom As String = "")
         Dim bPoint As Decimal = 0
         Dim iMaxItemNo As Integer = 0
         Dim cur As DataRow = CType(BSAccsm.Current, DataRowView).Row

@@ -16,6 +16,24 @@ Partial Public Class frmMain
     ''' <summary>The item page shown for the current category.</summary>
     Private iItemPage As Integer = 1
 
+    ''' <summary>State of a Mifare theme park sale that frmMifareThemePark works through.</summary>
+    Public bIsMifareThemeParkActivation As Boolean
+    Public bIsMifareThemeParkTopUp As Boolean
+    Public bIsMifareThemeParkRedeem As Boolean
+    Public bIsMifareThemeParkRefundCredit As Boolean
+    Public bIsMifareThemeParkRefundCreditItem As Boolean
+    Public dMifareThemeParkTopUpValue As Decimal
+    Public dMifareThemeParkRedeemCreditValue As Decimal
+    Public dMifareThemeParkRefundCredit As Decimal
+    Public iMifareThemeParkCardTotalNo As Integer
+    Public iMifareThemeParkActivationDay As Integer
+
+    ''' <summary>Set once the current sale is paid and saved; a new sale clears it.</summary>
+    Public bIsPaymentCompleted As Boolean
+
+    ''' <summary>The sale a refund is taken against.</summary>
+    Public sSalesDocumentNo_ForRefund As String = ""
+
 #Region "New sale and save"
 
     ''' <summary>
@@ -51,6 +69,7 @@ Partial Public Class frmMain
             dr("PointExcludeDiscount") = DefaultSetting.sPointExcludeDiscount
             FNBDataSet.AcCSM.Rows.Add(dr)
             BSAccsm.Position = BSAccsm.Count - 1
+            bIsPaymentCompleted = False
 
             txtMemberNo.Text = DefaultSetting.sDefaultCardId
             sIsMember = "N"
@@ -90,6 +109,91 @@ Partial Public Class frmMain
 
         If bUpdateDocNo Then UpdateLastDocNo(DefaultSetting.sTerminal, sDocType)
         If bIsPayment And sDocumentNo <> "" Then GenTriggerInstantSync("CashSales", sDocumentNo)
+        If bIsPayment Then bIsPaymentCompleted = True
+    End Sub
+
+    ''' <summary>
+    ''' A staff purchase is kept as a staff meal: the sale and its lines go to AcCSMStaffMeal and
+    ''' AcCSDStaffMeal under the STF number.
+    ''' </summary>
+    Public Sub saveRecordStaff(ByVal sDocType As String, ByVal bUpdateDocNo As Boolean)
+        Try
+            CopySale(FNBDataSet.AcCSMStaffMeal, FNBDataSet.AcCSDStaffMeal)
+            AcCSMStaffMealTableAdapter.Update(FNBDataSet.AcCSMStaffMeal)
+            AcCSDStaffMealTableAdapter.Update(FNBDataSet.AcCSDStaffMeal)
+        Catch ex As Exception
+            CatchError(50018, "Error Saving Record.", ex.Message)
+            Exit Sub
+        End Try
+        If bUpdateDocNo Then UpdateLastDocNo(DefaultSetting.sTerminal, sDocType)
+        bIsPaymentCompleted = True
+    End Sub
+
+    ''' <summary>
+    ''' Numbers a credit sale in the invoice series: with iType 1 the sale and its lines take the
+    ''' next number of sDocType, with iType 0 they keep theirs. sLastDocNo reports the number.
+    ''' </summary>
+    Public Sub SetDocumentNoCreditSales(ByVal sDocType As String, ByVal iType As Integer)
+        Try
+            Dim drDoc As DataRow = CType(BSAccsm.Current, DataRowView).Row
+            sHoldDocNo = drDoc("DocumentNo").ToString
+            If iType <> 1 Then
+                sLastDocNo = sHoldDocNo
+                Exit Sub
+            End If
+            sLastDocNo = GetLastDocNo(DefaultSetting.sTerminal, sDocType)
+            drDoc.BeginEdit()
+            drDoc("DocumentNo") = sLastDocNo
+            drDoc.EndEdit()
+            For Each dr As DataRow In FNBDataSet.AcCSD.Select("DocumentNo <> ''")
+                dr("DocumentNo") = sLastDocNo
+            Next
+            Using conn As New SqlConnection(frmLogin.ConnectionString)
+                Dim cmd As New SqlCommand("Update AcAuditTrack Set DocumentNo = @NewDocNo Where DocumentNo = @OldDocNo", conn)
+                cmd.Parameters.AddWithValue("@NewDocNo", sLastDocNo)
+                cmd.Parameters.AddWithValue("@OldDocNo", sHoldDocNo)
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            CatchError(50017, "Error Setting Document No", ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A credit sale is kept as an invoice: the sale and its lines go to AcCIM and AcCID.
+    ''' </summary>
+    Public Sub SaveRecordCreditSales(ByVal sDocType As String, ByVal bUpdateDocNo As Boolean)
+        Try
+            CopySale(FNBDataSet.AcCIM, FNBDataSet.AcCID)
+            AcCIMTableAdapter1.Update(FNBDataSet.AcCIM)
+            AcCIDTableAdapter1.Update(FNBDataSet.AcCID)
+        Catch ex As Exception
+            CatchError(50018, "Error Saving Record.", ex.Message)
+            Exit Sub
+        End Try
+        If bUpdateDocNo Then UpdateLastDocNo(DefaultSetting.sTerminal, sDocType)
+        bIsPaymentCompleted = True
+    End Sub
+
+    ''' <summary>
+    ''' Adds the current sale and its lines to another pair of tables, column by column name.
+    ''' </summary>
+    Private Sub CopySale(ByVal dtMaster As DataTable, ByVal dtDetail As DataTable)
+        BSAccsm.EndEdit()
+        BSAccsD.EndEdit()
+        CopyRow(CType(BSAccsm.Current, DataRowView).Row, dtMaster)
+        For Each drD As DataRow In FNBDataSet.AcCSD.Rows
+            If drD.RowState <> DataRowState.Deleted Then CopyRow(drD, dtDetail)
+        Next
+    End Sub
+
+    Private Sub CopyRow(ByVal drSource As DataRow, ByVal dtTarget As DataTable)
+        Dim drNew As DataRow = dtTarget.NewRow()
+        For Each col As DataColumn In dtTarget.Columns
+            If drSource.Table.Columns.Contains(col.ColumnName) AndAlso Not col.ReadOnly Then drNew(col.ColumnName) = drSource(col.ColumnName)
+        Next
+        dtTarget.Rows.Add(drNew)
     End Sub
 
     ''' <summary>
