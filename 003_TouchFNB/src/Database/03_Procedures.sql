@@ -114,14 +114,6 @@ WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = 
 GROUP BY Terminal
 GO
 
-CREATE PROCEDURE dbo.PfRpPosDailyDetail @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
-AS
-SELECT m.*, d.*
-FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
-ORDER BY m.DocumentNo, d.ItemNo
-GO
-
 CREATE PROCEDURE dbo.PfRpPosDailyCollection @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
 AS
 SELECT m.DocumentDate, m.Terminal, p.*
@@ -168,24 +160,6 @@ FROM AcCSM
 WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY DATEPART(hour, CreateDate)
 ORDER BY OrderHour
-GO
-
-CREATE PROCEDURE dbo.pfrpposSalesByHourDetail @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
-AS
-SELECT DATEPART(hour, m.DocumentTime) AS SalesHour, d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
-FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
-GROUP BY DATEPART(hour, m.DocumentTime), d.StockID, d.StockDescription
-ORDER BY SalesHour, d.StockID
-GO
-
-CREATE PROCEDURE dbo.pfRpPOSDailyTopAnalysisDetail @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL, @ByAmount nvarchar(1) = 'Y'
-AS
-SELECT d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
-FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
-GROUP BY d.StockID, d.StockDescription
-ORDER BY CASE WHEN @ByAmount = 'Y' THEN SUM(d.ItemTotal) ELSE SUM(d.UomQty) END DESC
 GO
 
 CREATE PROCEDURE dbo.pfRpPOSTimeAttendance @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
@@ -273,4 +247,436 @@ CREATE PROCEDURE dbo.pfPromotionQuantityRangeDiscount @StockBarcode nvarchar(50)
 AS
 SELECT CAST(NULL AS nvarchar(50)) AS StockBarcode, CAST(NULL AS decimal(18,4)) AS RangeFrom, CAST(NULL AS decimal(18,4)) AS RangeTo, CAST(NULL AS decimal(18,4)) AS RangeDiscValue, CAST(NULL AS nvarchar(50)) AS AcPromotionQtyRangePlanID, CAST(NULL AS nvarchar(50)) AS AcPromotionQtyRangePlanSchPromoMID, CAST(NULL AS nvarchar(50)) AS AcPromotionQtyRangePlanSchPromoMBatchID
 WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionAvailable @AcLocationID nvarchar(50), @IsStaffPurchase nvarchar(1), @AcStockID nvarchar(50), @AcStockUOMID nvarchar(50), @TargetDate datetime, @POSPrice decimal(18,4)
+AS
+SELECT CAST(NULL AS nvarchar(50)) AS AcStockID, CAST(NULL AS nvarchar(50)) AS AcStockUOMID, CAST(NULL AS nvarchar(50)) AS BonusBuyProfile,
+    CAST(NULL AS nvarchar(50)) AS BonusBuyNumber, CAST(NULL AS nvarchar(200)) AS BonusBuyDescription, CAST(NULL AS nvarchar(1)) AS IsMemberOnly,
+    CAST(NULL AS nvarchar(200)) AS PromoTitle, CAST(NULL AS int) AS PromoSequence, CAST(NULL AS nvarchar(1)) AS IsStoreWide
+WHERE 1 = 0
+GO
+
+-- Bonus point and point exemption plans of an item on a date: this schema holds no plans.
+CREATE PROCEDURE dbo.pfGetItemBonusPoint @TargetDate datetime, @StockID nvarchar(50), @Uom nvarchar(50)
+AS
+SELECT CAST(NULL AS nvarchar(20)) AS AcINCardBonusPointPlanMID, CAST(NULL AS decimal(18,4)) AS BonusPointMultiplier
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfGetItemExemptPoint @TargetDate datetime, @StockID nvarchar(50), @Uom nvarchar(50)
+AS
+SELECT CAST(NULL AS nvarchar(20)) AS AcINCardPointExemptID
+WHERE 1 = 0
+GO
+
+-- Serial numbers already sold in other documents; the caller matches them against its own lines.
+CREATE PROCEDURE dbo.pfAcCSDSerialDuplicateCheck @DocumentNo nvarchar(50)
+AS
+SELECT DocumentNo, AcStockID, AcStockUOMID, StockSerialNumber
+FROM AcCSDSerial
+WHERE DocumentNo <> @DocumentNo
+GO
+
+-- The kitchen lists are read from the views vwSearchWaitList and vwSearchProgressList, which
+-- need no refresh, and a sale keeps no modifier state to reset.
+CREATE PROCEDURE dbo.pfChkKitchenProgressLst @Printer nvarchar(50) = NULL
+AS
+RETURN 0
+GO
+
+CREATE PROCEDURE dbo.pfResetStockModifier @DocumentNo nvarchar(50)
+AS
+RETURN 0
+GO
+
+-- Removes the sales documents dated before @Date, details first.
+CREATE PROCEDURE dbo.pfPOSDataCleaning @Date datetime
+AS
+BEGIN
+    DELETE FROM AcCSD WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSDSerial WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSDBatch WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSDPromotionType WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSMPayment WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSM WHERE DocumentDate < @Date)
+    DELETE FROM AcCSM WHERE DocumentDate < @Date
+    DELETE FROM AcCID WHERE DocumentNo IN (SELECT DocumentNo FROM AcCIM WHERE DocumentDate < @Date)
+    DELETE FROM AcCIM WHERE DocumentDate < @Date
+    DELETE FROM AcCSDStaffMeal WHERE DocumentNo IN (SELECT DocumentNo FROM AcCSMStaffMeal WHERE DocumentDate < @Date)
+    DELETE FROM AcCSMStaffMeal WHERE DocumentDate < @Date
+END
+GO
+
+-- Removes the log rows dated before @EndDate from the log tables named in @Tables.
+CREATE PROCEDURE dbo.pfPOSLogCleaning @StartDate datetime, @EndDate datetime, @Tables nvarchar(1000)
+AS
+BEGIN
+    IF CHARINDEX('SysLogCreditCardTerminal', @Tables) > 0 DELETE FROM SysLogCreditCardTerminal WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogEWalletTrx', @Tables) > 0 DELETE FROM SysLogEWalletTrx WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogGivadoWebAPIRequest', @Tables) > 0 DELETE FROM SysLogGivadoWebAPIRequest WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogINCardAPI', @Tables) > 0 DELETE FROM SysLogINCardAPI WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogTrxErr', @Tables) > 0 DELETE FROM SysLogTrxErr WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogUserActivity', @Tables) > 0 DELETE FROM SysLogUserActivity WHERE TrxDate < @EndDate
+    IF CHARINDEX('SysLogUserLogin', @Tables) > 0 DELETE FROM SysLogUserLogin WHERE DTLogin < @EndDate
+END
+GO
+
+-- Detail reports over a period, each code range left empty meaning "all".
+CREATE PROCEDURE dbo.PfRpPosDailyDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
+    @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
+    @StartDate datetime, @EndDate datetime, @WaiterFrom nvarchar(50) = NULL, @WaiterTo nvarchar(50) = NULL,
+    @ColumnOrder int = 1, @RowOrder int = 1
+AS
+SELECT m.*, d.*
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+ORDER BY m.DocumentNo, d.ItemNo
+GO
+
+CREATE PROCEDURE dbo.pfrpposSalesByHourDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
+    @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
+    @StartDate datetime, @EndDate datetime, @WaiterFrom nvarchar(50) = NULL, @WaiterTo nvarchar(50) = NULL,
+    @ColumnOrder int = 1, @RowOrder int = 1
+AS
+SELECT DATEPART(hour, m.DocumentTime) AS SalesHour, d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+GROUP BY DATEPART(hour, m.DocumentTime), d.StockID, d.StockDescription
+ORDER BY SalesHour, d.StockID
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSDailyTopAnalysisDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
+    @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
+    @StartDate datetime, @EndDate datetime, @WaiterFrom nvarchar(50) = NULL, @WaiterTo nvarchar(50) = NULL,
+    @ColumnOrder int = 1, @RowOrder int = 1, @ByQuantity nvarchar(1) = 'Y'
+AS
+SELECT d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+GROUP BY d.StockID, d.StockDescription
+ORDER BY CASE WHEN @ByQuantity = 'Y' THEN SUM(d.UomQty) ELSE SUM(d.ItemTotal) END DESC
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSDailyDocSalesPerson @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @StartDate datetime, @EndDate datetime
+AS
+SELECT m.* FROM AcCSM m
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
+ORDER BY m.SalesPerson, m.DocumentNo
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSDailyItemSalesPerson @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @StartDate datetime, @EndDate datetime
+AS
+SELECT m.DocumentDate, m.Terminal, d.*
+FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@SalesPersonFrom, '') = '' OR d.SmCode >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR d.SmCode <= @SalesPersonTo)
+ORDER BY d.SmCode, m.DocumentNo, d.ItemNo
+GO
+
+CREATE PROCEDURE dbo.pfRpPOSOnlineSales @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @StartDate datetime, @EndDate datetime,
+    @CashierFrom nvarchar(50) = NULL, @CashierTo nvarchar(50) = NULL, @SalesPersonFrom nvarchar(50) = NULL, @SalesPersonTo nvarchar(50) = NULL,
+    @CustomerFrom nvarchar(50) = NULL, @CustomerTo nvarchar(50) = NULL
+AS
+SELECT m.* FROM AcCSMOnlineOrder m
+WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+    AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
+    AND (ISNULL(@CustomerFrom, '') = '' OR m.CardID >= @CustomerFrom) AND (ISNULL(@CustomerTo, '') = '' OR m.CardID <= @CustomerTo)
+ORDER BY m.DocumentNo
+GO
+
+-- Stock items to print labels for, each range left empty meaning "all", with the copies wanted.
+CREATE PROCEDURE dbo.pfRpPOSBarcodeLabel @StockFrom nvarchar(50), @StockTo nvarchar(50), @BarcodeFrom nvarchar(50), @BarcodeTo nvarchar(50),
+    @BrandFrom nvarchar(50), @BrandTo nvarchar(50), @GroupFrom nvarchar(50), @GroupTo nvarchar(50),
+    @CategoryFrom nvarchar(50), @CategoryTo nvarchar(50), @ColourFrom nvarchar(50), @ColourTo nvarchar(50),
+    @SizeFrom nvarchar(50), @SizeTo nvarchar(50), @Copies int = 1, @Active nvarchar(1) = NULL
+AS
+SELECT s.*, @Copies AS Copies
+FROM AcStkAll s
+WHERE (ISNULL(@StockFrom, '') = '' OR s.Code >= @StockFrom) AND (ISNULL(@StockTo, '') = '' OR s.Code <= @StockTo)
+    AND (ISNULL(@BarcodeFrom, '') = '' OR s.BarCode >= @BarcodeFrom) AND (ISNULL(@BarcodeTo, '') = '' OR s.BarCode <= @BarcodeTo)
+    AND (ISNULL(@BrandFrom, '') = '' OR s.Brand >= @BrandFrom) AND (ISNULL(@BrandTo, '') = '' OR s.Brand <= @BrandTo)
+    AND (ISNULL(@GroupFrom, '') = '' OR s.Grp >= @GroupFrom) AND (ISNULL(@GroupTo, '') = '' OR s.Grp <= @GroupTo)
+    AND (ISNULL(@CategoryFrom, '') = '' OR s.Category >= @CategoryFrom) AND (ISNULL(@CategoryTo, '') = '' OR s.Category <= @CategoryTo)
+    AND (ISNULL(@ColourFrom, '') = '' OR s.Colour >= @ColourFrom) AND (ISNULL(@ColourTo, '') = '' OR s.Colour <= @ColourTo)
+    AND (ISNULL(@SizeFrom, '') = '' OR s.Sizes >= @SizeFrom) AND (ISNULL(@SizeTo, '') = '' OR s.Sizes <= @SizeTo)
+ORDER BY s.Code, s.Uom
+GO
+
+CREATE PROCEDURE dbo.pfRpNewAcHDSDeliveryOrderSlip @OrderGuid nvarchar(50)
+AS
+SELECT * FROM AcHomeDeliveryServiceOrderM WHERE AcHomeDeliveryServiceOrderMGUID = @OrderGuid
+GO
+
+CREATE PROCEDURE dbo.pfRpSolvadexOrder @DocumentNo nvarchar(50)
+AS
+SELECT m.*, o.* FROM AcCSMOnlineOrder m LEFT JOIN AcSolvaDexOnlineOrder o ON o.AcSolvaDexOnlineOrderID = m.DocumentNo WHERE m.DocumentNo = @DocumentNo
+GO
+
+CREATE PROCEDURE dbo.pfRpSolvadexPickingList @DocumentNo nvarchar(50)
+AS
+SELECT m.*, d.* FROM AcCSMOnlineOrder m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo WHERE m.DocumentNo = @DocumentNo ORDER BY d.ItemNo
+GO
+
+-- @DocumentNos lists the orders, separated by commas.
+CREATE PROCEDURE dbo.pfRpSolvadexPickingListSummary @DocumentNos nvarchar(4000)
+AS
+SELECT d.StockID, d.StockDescription, d.UOM, SUM(d.UomQty) AS Qty
+FROM AcCSD d
+WHERE CHARINDEX(',' + d.DocumentNo + ',', ',' + REPLACE(@DocumentNos, ' ', '') + ',') > 0
+GROUP BY d.StockID, d.StockDescription, d.UOM
+ORDER BY d.StockID
+GO
+
+-- Payments of completed sales that the payment log holds and AcCSMPayment lacks are copied back.
+CREATE PROCEDURE dbo.pfRecoverAcCSMPaymentFromLog
+AS
+INSERT INTO AcCSMPayment (DocumentNo, AcPaymentCode, Amount, CardNo, ApprovalCode, BankCharges, ItemNo, BankName, CardName, PaymentType,
+    AcPaymentDesc, DepositNo, DepositTime, DepositDate, Createby, EwalletPaymentType, AcStockIDVoucher, AcStockUOMIDVoucher, PaymentInfoDesc, Terminal)
+SELECT l.DocumentNo, l.AcPaymentCode, l.Amount, l.CardNo, l.ApprovalCode, l.BankCharges, l.ItemNo, l.BankName, l.CardName, l.PaymentType,
+    l.AcPaymentDesc, l.DepositNo, l.DepositTime, l.DepositDate, l.Createby, l.EwalletPaymentType, l.AcStockIDVoucher, l.AcStockUOMIDVoucher, l.PaymentInfoDesc, l.Terminal
+FROM AcCSMPaymentLog l
+WHERE EXISTS (SELECT 1 FROM AcCSM m WHERE m.DocumentNo = l.DocumentNo AND ISNULL(m.IsHold, 'N') <> 'Y')
+    AND NOT EXISTS (SELECT 1 FROM AcCSMPayment p WHERE p.DocumentNo = l.DocumentNo)
+GO
+
+-- Online orders have no extra data to bring in here.
+CREATE PROCEDURE dbo.pfUpdateDocumentDataSolvaDex
+AS
+RETURN 0
+GO
+
+-- A sale for the Xilnex sales API: the header (ClientID: the sale's customer), the item lines
+-- and the payment lines, as three result sets.
+CREATE PROCEDURE dbo.pfGetXilnexCashSalesByDocNo @DocumentNo nvarchar(50)
+AS
+BEGIN
+    SELECT m.*, m.CardID AS ClientID, m.SalesPerson AS SalesManCodeName FROM AcCSM m WHERE m.DocumentNo = @DocumentNo
+    SELECT * FROM AcCSD WHERE DocumentNo = @DocumentNo ORDER BY ItemNo
+    SELECT * FROM AcCSMPayment WHERE DocumentNo = @DocumentNo ORDER BY ItemNo
+END
+GO
+
+CREATE PROCEDURE dbo.pfGetXilnexCashSalesByReceiptNo @ReceiptNo nvarchar(50)
+AS
+EXEC pfGetXilnexCashSalesByDocNo @ReceiptNo
+GO
+
+CREATE PROCEDURE dbo.pfGetXilnexDepositSalesByDocNo @DocumentNo nvarchar(50)
+AS
+BEGIN
+    SELECT d.*, d.DocumentNo AS ReceiptNo, d.CardID AS ClientID, d.SalesPerson AS SalesManCodeName FROM AcDeposit d WHERE d.DocumentNo = @DocumentNo
+    SELECT * FROM AcCSD WHERE DocumentNo = @DocumentNo ORDER BY ItemNo
+    SELECT * FROM AcCSMPayment WHERE DepositNo = @DocumentNo ORDER BY ItemNo
+END
+GO
+
+CREATE PROCEDURE dbo.pfGetXilnexDepositSalesByReceiptNo @ReceiptNo nvarchar(50)
+AS
+EXEC pfGetXilnexDepositSalesByDocNo @ReceiptNo
+GO
+
+-- Buy-and-free promotions of a barcode: this schema holds no promotion plans.
+CREATE PROCEDURE dbo.pfPromotionBuyAndFree @StockBarcode nvarchar(50), @TargetPromotionDate datetime = NULL, @IsMember nvarchar(1) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(50)) AS StockBarcode, CAST(NULL AS nvarchar(50)) AS StockBarcodeFree, CAST(NULL AS decimal(18,4)) AS BuyQuantity,
+    CAST(NULL AS decimal(18,4)) AS FreeQuantity, CAST(NULL AS nvarchar(50)) AS AcPromotionBuyAndFreePlanID,
+    CAST(NULL AS nvarchar(50)) AS AcPromotionBuyAndFreePlanSchPromoMID, CAST(NULL AS nvarchar(50)) AS AcPromotionBuyAndFreePlanSchPromoMBatchID
+WHERE 1 = 0
+GO
+
+-- Car promotion lookups: the promotion rows the sale screen reads; this schema holds no
+-- promotion plans, so they return none.
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ001BestBuy @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
+    CAST(NULL AS decimal(18,4)) AS PromoPrice,
+    CAST(NULL AS datetime) AS StartDate,
+    CAST(NULL AS datetime) AS EndDate,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ002DiscountByPercent @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
+    CAST(NULL AS decimal(18,4)) AS PromoPrice,
+    CAST(NULL AS datetime) AS StartDate,
+    CAST(NULL AS datetime) AS EndDate,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ003VolumnDiscount @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
+    CAST(NULL AS nvarchar(100)) AS BuyUOMID,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
+    CAST(NULL AS nvarchar(100)) AS BuyGroup,
+    CAST(NULL AS int) AS BuyQty,
+    CAST(NULL AS nvarchar(100)) AS GetStockID,
+    CAST(NULL AS nvarchar(100)) AS GetUOMID,
+    CAST(NULL AS nvarchar(100)) AS GetGroup,
+    CAST(NULL AS int) AS GetQty,
+    CAST(NULL AS nvarchar(100)) AS DiscountType,
+    CAST(NULL AS decimal(18,4)) AS DiscountValue,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
+    CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ004QuantityDiscount @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ004TierPricing @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS decimal(18,4)) AS PromoPrice
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ005MixAndMatch @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
+    CAST(NULL AS nvarchar(100)) AS BuyUOMID,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
+    CAST(NULL AS nvarchar(100)) AS BuyGroup,
+    CAST(NULL AS int) AS BuyQty,
+    CAST(NULL AS nvarchar(100)) AS GetStockID,
+    CAST(NULL AS nvarchar(100)) AS GetUOMID,
+    CAST(NULL AS nvarchar(100)) AS GetGroup,
+    CAST(NULL AS int) AS GetQty,
+    CAST(NULL AS nvarchar(100)) AS DiscountType,
+    CAST(NULL AS decimal(18,4)) AS DiscountValue,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
+    CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ006FreeArticle @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponAllStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS decimal(18,4)) AS DiscountValue,
+    CAST(NULL AS decimal(18,4)) AS MaxLimit,
+    CAST(NULL AS decimal(18,4)) AS MinValue,
+    CAST(NULL AS nvarchar(100)) AS BuyStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponStoreWide @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL, @BillAmount decimal(18,4) = NULL
+AS
+SELECT CAST(NULL AS decimal(18,4)) AS DiscountValue,
+    CAST(NULL AS decimal(18,4)) AS MaxLimit,
+    CAST(NULL AS decimal(18,4)) AS MinValue,
+    CAST(NULL AS nvarchar(100)) AS BuyStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ008PurchaseWithPurchaseBuyStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL, @BillAmount decimal(18,4) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
+    CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
+    CAST(NULL AS decimal(18,4)) AS MaxLimit,
+    CAST(NULL AS decimal(18,4)) AS MinValue,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ008PurchaseWithPurchaseAllStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL, @BillAmount decimal(18,4) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
+    CAST(NULL AS nvarchar(100)) AS AcStockID,
+    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
+    CAST(NULL AS decimal(18,4)) AS MaxLimit,
+    CAST(NULL AS decimal(18,4)) AS MinValue,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
+WHERE 1 = 0
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponRedeem @BonusBuyNumber nvarchar(100) = NULL
+AS
+SELECT CAST(NULL AS nvarchar(100)) AS IsStoreWide,
+    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
+    CAST(NULL AS nvarchar(100)) AS IsNonCoExist,
+    CAST(NULL AS decimal(18,4)) AS MaxLimit,
+    CAST(NULL AS decimal(18,4)) AS MinValue,
+    CAST(NULL AS decimal(18,4)) AS MaxDiscountAmount,
+    CAST(NULL AS nvarchar(100)) AS DiscountType,
+    CAST(NULL AS decimal(18,4)) AS DiscountValue,
+    CAST(NULL AS nvarchar(100)) AS Brand,
+    CAST(NULL AS nvarchar(100)) AS Category,
+    CAST(NULL AS nvarchar(100)) AS Grp
+WHERE 1 = 0
+GO
+
+-- Quantity of an item a member and a location bought, on the day and within the promotion period.
+CREATE PROCEDURE dbo.pfCalculatePromotionTransaction @PromotionSettingID nvarchar(50), @AcLocationID nvarchar(50), @CardID nvarchar(50),
+    @StockID nvarchar(50), @Uom nvarchar(50), @Barcode nvarchar(50), @DocumentDate datetime, @PromoStartDate datetime, @PromoEndDate datetime
+AS
+SELECT
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.CardID = @CardID AND d.StockID = @StockID AND d.UOM = @Uom AND dbo.mxDateTimeToDate(m.DocumentDate) = dbo.mxDateTimeToDate(@DocumentDate)) AS QtySoldByCardIDPromoDate,
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.CardID = @CardID AND d.StockID = @StockID AND d.UOM = @Uom AND m.DocumentDate BETWEEN @PromoStartDate AND @PromoEndDate) AS QtySoldByCardIDPromoDateRange,
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.Counter = @AcLocationID AND d.StockID = @StockID AND d.UOM = @Uom AND dbo.mxDateTimeToDate(m.DocumentDate) = dbo.mxDateTimeToDate(@DocumentDate)) AS QtySoldByLocationPromoDate,
+    (SELECT ISNULL(SUM(d.UomQty), 0) FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
+        WHERE m.Counter = @AcLocationID AND d.StockID = @StockID AND d.UOM = @Uom AND m.DocumentDate BETWEEN @PromoStartDate AND @PromoEndDate) AS QtySoldByLocationPromoDateRange
+GO
+
+-- Coupon awards come from coupon campaigns, which this schema does not hold: none is proposed.
+CREATE PROCEDURE dbo.pfAcCSMCouponAwardByDocumentNo @DocumentNo nvarchar(50), @AcUserID nvarchar(50)
+AS
+RETURN 0
+GO
+
+-- A member's card from the loyalty server: updated when the code exists, added otherwise.
+CREATE PROCEDURE dbo.pfInCardInsertAcCard @Code nvarchar(50), @Name nvarchar(100), @ICNo nvarchar(50), @ExpiryDate datetime, @RegDate datetime,
+    @CardPackageId nvarchar(50), @MemberLv1 nvarchar(50), @PriceLv1 nvarchar(50), @CardType nvarchar(50), @StampEn nvarchar(1),
+    @Addr1 nvarchar(200), @Addr2 nvarchar(200), @PosKod nvarchar(20), @City nvarchar(100), @State nvarchar(100), @MobileNo nvarchar(50),
+    @HomeTelNo nvarchar(50), @MAPEn nvarchar(1) = NULL, @LastName nvarchar(100) = NULL, @Salutation nvarchar(50) = NULL
+AS
+IF EXISTS (SELECT 1 FROM AcCard WHERE Code = @Code)
+    UPDATE AcCard SET Name = @Name, ICNo = @ICNo, ExpireDate = @ExpiryDate, JoinDate = @RegDate, CardGroup = @MemberLv1, PriceCode = @PriceLv1,
+        InCardCardType = @CardType, Address1 = @Addr1, Address2 = @Addr2, Address3 = @PosKod + ' ' + @City, Address4 = @State,
+        HandPhone = @MobileNo, Tel1 = @HomeTelNo, LastName = @LastName, Salutation = @Salutation, IsINCard = 'Y', EditDate = GETDATE()
+    WHERE Code = @Code
+ELSE
+    INSERT INTO AcCard (Code, Name, ICNo, ExpireDate, JoinDate, CardGroup, PriceCode, InCardCardType, Address1, Address2, Address3, Address4,
+        HandPhone, Tel1, LastName, Salutation, IsINCard, IsMember, Active, CreateDate)
+    VALUES (@Code, @Name, @ICNo, @ExpiryDate, @RegDate, @MemberLv1, @PriceLv1, @CardType, @Addr1, @Addr2, @PosKod + ' ' + @City, @State,
+        @MobileNo, @HomeTelNo, @LastName, @Salutation, 'Y', 'Y', 'Y', GETDATE())
 GO

@@ -73,7 +73,7 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public MustInherit Class ColumnView
         Inherits BaseView
 
-        Friend ReadOnly Grid As New DataGridView
+        Friend ReadOnly Grid As New GridDataView
         Private _manager As CurrencyManager
         Private _source As Object
         Private _member As String = ""
@@ -87,7 +87,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
-        Public Event CellValueChanging As CellValueChangedEventHandler
         Public Event CustomUnboundColumnData As CustomColumnDataEventHandler
         Public Event CustomColumnDisplayText As CustomColumnDisplayTextEventHandler
         Public Event ValidateRow As ValidateRowEventHandler
@@ -100,11 +99,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event ColumnPositionChanged As EventHandler
         Public Event RowCountChanged As EventHandler
         Public Event DoubleClick As EventHandler
-        Public Event Click As EventHandler
         Public Event KeyDown As KeyEventHandler
-        Public Event KeyPress As KeyPressEventHandler
         Public Event MouseDown As MouseEventHandler
-        Public Event MouseUp As MouseEventHandler
 
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property SortInfo As GridColumnSortInfoCollection
@@ -123,7 +119,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Grid.BorderStyle = Windows.Forms.BorderStyle.None
             AddHandler Grid.CellFormatting, AddressOf OnCellFormatting
             AddHandler Grid.CellValueChanged, AddressOf OnGridCellValueChanged
-            AddHandler Grid.CurrentCellDirtyStateChanged, AddressOf OnDirtyStateChanged
+            AddHandler Grid.CellPainting, AddressOf OnCheckCellPainting
+            AddHandler Grid.CellMouseClick, AddressOf OnCheckCellClick
             AddHandler Grid.CellMouseClick, AddressOf OnCellMouseClick
             AddHandler Grid.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             AddHandler Grid.CellBeginEdit, AddressOf OnCellBeginEdit
@@ -134,13 +131,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.DataBindingComplete, Sub(s, e) CheckRowCount()
             AddHandler Grid.RowsAdded, Sub(s, e) CheckRowCount()
             AddHandler Grid.RowsRemoved, Sub(s, e) CheckRowCount()
-            AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler Grid.DataError, AddressOf OnDataError
             AddHandler Grid.DoubleClick, AddressOf OnGridDoubleClick
             AddHandler Grid.Click, AddressOf OnGridClick
             AddHandler Grid.KeyDown, AddressOf OnGridKeyDown
-            AddHandler Grid.KeyPress, Sub(s, e) RaiseEvent KeyPress(Me, e)
             AddHandler Grid.MouseDown, AddressOf OnGridMouseDown
-            AddHandler Grid.MouseUp, Sub(s, e) RaiseEvent MouseUp(Me, e)
             AddHandler Grid.MouseDoubleClick, Sub(s, e) GridControl?.RaiseMouseDoubleClick(e)
         End Sub
 
@@ -254,16 +249,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Function MakeGridColumn(c As GridColumn) As DataGridViewColumn
-            Dim isCheck = TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit OrElse
-                (c.ColumnEdit Is Nothing AndAlso c.ColumnType Is GetType(Boolean))
-            Dim dc As DataGridViewColumn = If(isCheck, New DataGridViewCheckBoxColumn(), New DataGridViewTextBoxColumn())
+            Dim dc As New DataGridViewTextBoxColumn()
             dc.Name = If(String.IsNullOrEmpty(c.Name), c.FieldName, c.Name)
             dc.Tag = c
             If FieldDescriptor(c.FieldName) IsNot Nothing Then dc.DataPropertyName = c.FieldName
             dc.HeaderText = c.GetCaption()
             dc.MinimumWidth = Math.Max(2, c.MinWidth)
             dc.Width = Math.Max(dc.MinimumWidth, c.Width)
-            dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly
+            dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse IsCheckColumn(c)
             dc.Frozen = c.Fixed = FixedStyle.Left
             dc.SortMode = If(AllowSort(), DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
             Dim f = c.DisplayFormat.FormatString
@@ -287,7 +280,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         ''' <summary>Adds a visible column for each field of the list, as a view with no columns shows them all.</summary>
-        Public Sub PopulateColumns()
+        Friend Sub PopulateColumns()
             Dim cm = Manager()
             If cm Is Nothing Then Return
             Dim i = 0
@@ -312,6 +305,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim pd = FieldDescriptor(info.Column.FieldName)
             If bl Is Nothing OrElse pd Is Nothing OrElse Not bl.SupportsSorting Then Return
             bl.ApplySort(pd, If(info.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
+        End Sub
+
+        ''' <summary>Column filters are set only through the list (its RowFilter or BindingSource.Filter), so the view holds none to clear.</summary>
+        Public Sub ClearColumnsFilter()
         End Sub
 
         Public Sub BestFitColumns()
@@ -397,6 +394,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return rowHandle
         End Function
 
+        ''' <summary>The handle of the grid's row: the new item row's handle for a row being added, else its position.</summary>
+        Friend Function HandleOfRow(rowIndex As Integer) As Integer
+            If _newItem IsNot Nothing AndAlso GetRow(rowIndex) Is _newItem Then Return GridControl.NewItemRowHandle
+            Return rowIndex
+        End Function
+
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
             Return ListIndex(rowHandle) >= 0
         End Function
@@ -477,6 +480,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim f = c?.DisplayFormat.FormatString
             If value Is Nothing OrElse IsDBNull(value) Then
                 text = ""
+            ElseIf String.IsNullOrEmpty(f) AndAlso c?.ColumnEdit IsNot Nothing Then
+                text = c.ColumnEdit.GetDisplayText(value)
             ElseIf String.IsNullOrEmpty(f) Then
                 text = value.ToString()
             ElseIf f.Contains("{") Then
@@ -548,7 +553,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Validates the focused row (ValidateRow) and posts it to the list when it is valid.</summary>
         Public Function UpdateCurrentRow() As Boolean
-            Grid.EndEdit()
+            CloseEditor()
             Dim cm = Manager()
             If cm Is Nothing OrElse cm.Position < 0 Then Return True
             If Not RowIsValid(FocusedRowHandle) Then Return False
@@ -558,14 +563,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
-        Public Sub CancelUpdateCurrentRow()
+        Friend Sub CancelUpdateCurrentRow()
             Grid.CancelEdit()
             Manager()?.CancelCurrentEdit()
             _newItem = Nothing
         End Sub
 
         Public Sub CloseEditor()
+            CloseInplaceEditor()
             Grid.EndEdit()
+        End Sub
+
+        Protected Overridable Sub CloseInplaceEditor()
         End Sub
 
         Private Function RowIsValid(rowHandle As Integer) As Boolean
@@ -592,7 +601,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If changed AndAlso Not RowIsValid(If(drv Is _newItem, GridControl.NewItemRowHandle, e.RowIndex)) Then e.Cancel = True
         End Sub
 
-        Public Sub DeleteRow(rowHandle As Integer)
+        Friend Sub DeleteRow(rowHandle As Integer)
             Dim i = ListIndex(rowHandle)
             If i >= 0 Then Manager().RemoveAt(i)
         End Sub
@@ -710,27 +719,65 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim value = e.Value
             If String.IsNullOrEmpty(Grid.Columns(e.ColumnIndex).DataPropertyName) Then value = GetRowCellValue(e.RowIndex, c)
             StyleCell(e.RowIndex, c, value, e.CellStyle)
-            If TypeOf Grid.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
-                e.Value = value
-                Return
-            End If
             e.Value = DisplayText(e.RowIndex, c, value)
             e.FormattingApplied = True
+        End Sub
+
+        ''' <summary>A value the cell cannot take is shown as the cell's error instead of a dialog.</summary>
+        Private Sub OnDataError(sender As Object, e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).ErrorText = e.Exception?.Message
         End Sub
 
         Protected Overridable Sub StyleCell(rowHandle As Integer, column As GridColumn, value As Object, style As DataGridViewCellStyle)
         End Sub
 
-        Private Sub OnDirtyStateChanged(sender As Object, e As EventArgs)
-            If TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell AndAlso Grid.IsCurrentCellDirty Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+#Region "Check boxes"
+        ''' <summary>A column shown as a check box: a check editor, or a Boolean field with no editor.</summary>
+        Friend Function IsCheckColumn(c As GridColumn) As Boolean
+            Return TypeOf c.ColumnEdit Is DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit OrElse (c.ColumnEdit Is Nothing AndAlso c.ColumnType Is GetType(Boolean))
+        End Function
+
+        Private Shared Function IsChecked(c As GridColumn, value As Object) As Boolean
+            Dim edit = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit)
+            If edit IsNot Nothing AndAlso Not TypeOf edit.ValueChecked Is Boolean Then Return Object.Equals(Convert.ToString(value), Convert.ToString(edit.ValueChecked))
+            Return TypeOf value Is Boolean AndAlso CBool(value)
+        End Function
+
+        ''' <summary>Check cells are drawn here, from the value and the editor's checked value.</summary>
+        Private Sub OnCheckCellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.Handled Then Return
+            Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
+            If c Is Nothing OrElse Not IsCheckColumn(c) Then Return
+            e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim size = 14
+            Dim box As New Rectangle(e.CellBounds.X + (e.CellBounds.Width - size) \ 2, e.CellBounds.Y + (e.CellBounds.Height - size) \ 2, size, size)
+            ControlPaint.DrawCheckBox(e.Graphics, box, If(IsChecked(c, GetRowCellValue(e.RowIndex, c)), ButtonState.Checked, ButtonState.Normal) Or ButtonState.Flat)
+            e.Handled = True
         End Sub
+
+        ''' <summary>A click on an editable check cell writes the other value (checked or unchecked) into the row.</summary>
+        Private Sub OnCheckCellClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.Button <> MouseButtons.Left OrElse Grid.ReadOnly Then Return
+            Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
+            If c Is Nothing OrElse Not IsCheckColumn(c) OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly Then Return
+            Dim ce As New CancelEventArgs()
+            RaiseEvent ShowingEditor(Me, ce)
+            If ce.Cancel Then Return
+            Dim edit = TryCast(c.ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit)
+            Dim nowChecked = Not IsChecked(c, GetRowCellValue(e.RowIndex, c))
+            Dim value As Object = If(edit IsNot Nothing, If(nowChecked, edit.ValueChecked, edit.ValueUnchecked), CObj(nowChecked))
+            SetRowCellValue(HandleOfRow(e.RowIndex), c, value)
+            edit?.RaiseCheckedChanged(Me, EventArgs.Empty)
+        End Sub
+#End Region
 
         Private Sub OnGridCellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
             If _syncing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim c = GridColumnOf(Grid.Columns(e.ColumnIndex))
             If c Is Nothing Then Return
             Dim value = Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            Dim handle = If(GetRow(e.RowIndex) Is _newItem AndAlso _newItem IsNot Nothing, GridControl.NewItemRowHandle, e.RowIndex)
+            Dim handle = HandleOfRow(e.RowIndex)
             If String.IsNullOrEmpty(Grid.Columns(e.ColumnIndex).DataPropertyName) Then
                 RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(c, e.RowIndex, value, False))
             End If
@@ -738,9 +785,31 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
+            e.Cancel = Not AllowEditor() OrElse OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
+        End Sub
+
+        ''' <summary>Raises ShowingEditor; False when a handler cancels the editor.</summary>
+        Friend Function AllowEditor() As Boolean
             Dim ce As New CancelEventArgs()
             RaiseEvent ShowingEditor(Me, ce)
-            e.Cancel = ce.Cancel
+            Return Not ce.Cancel
+        End Function
+
+        Friend Sub RaiseShownEditor()
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>A grid view opens the column's own editor here for the cells that need one; the grid's text box does the rest.</summary>
+        Protected Overridable Function OpensInplaceEditor(rowIndex As Integer, columnIndex As Integer) As Boolean
+            Return False
+        End Function
+
+        ''' <summary>Puts an in-place editor's value into the row when ValidatingEditor accepts it.</summary>
+        Friend Sub PostEditorValue(rowHandle As Integer, column As GridColumn, value As Object)
+            Dim ve As New DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(value)
+            RaiseEvent ValidatingEditor(Me, ve)
+            If Not ve.Valid Then Return
+            If Not Object.Equals(GetRowCellValue(rowHandle, column), ve.Value) Then SetRowCellValue(rowHandle, column, ve.Value)
         End Sub
 
         Private Sub OnCellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs)
@@ -764,7 +833,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub OnGridClick(sender As Object, e As EventArgs)
-            RaiseEvent Click(Me, e)
             GridControl?.RaiseClick(e)
         End Sub
 
