@@ -1,9 +1,7 @@
-''' <summary>
-''' Payment state of a pay-by-link document as the callback on the back office reports it.
-''' </summary>
+''' <summary>Payment state of a direct payment link, from its callback status on the back office.</summary>
 Public Enum GalsaroDirectPaymentLinkStatusEnum
-    NONE = 0
-    PENDING = 1
-    PAID = 2
-    CANCELED_FAILED = 3
+    NONE
+    PENDING
+    PAID
+    CANCELED_FAILED
 End Enum

@@ -61,7 +61,6 @@ Namespace DevExpress.Utils.Layout
         Public ReadOnly Property Rows As New TablePanelEntityCollection(Of TablePanelRow)
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
-        Public Property UseSkinIndents As Boolean
 
         Private Shared Function ToSizeType(style As TablePanelEntityStyle) As SizeType
             Select Case style
@@ -194,23 +193,23 @@ Namespace DevExpress.XtraWaitForm
         Inherits Panel
         Private ReadOnly _caption As New Label With {.AutoSize = False, .Dock = DockStyle.Top, .TextAlign = ContentAlignment.BottomLeft}
         Private ReadOnly _description As New Label With {.AutoSize = False, .Dock = DockStyle.Top, .TextAlign = ContentAlignment.TopLeft}
-        Private ReadOnly _bar As New ProgressBar With {.Style = ProgressBarStyle.Marquee, .Dock = DockStyle.Left, .Width = 40}
+        Private ReadOnly _bar As New ProgressBar With {.Style = ProgressBarStyle.Marquee, .Size = New Size(60, 16)}
 
         Public Sub New()
             _caption.Text = "Please Wait"
             _description.Text = "Loading ..."
-            Dim texts As New Panel With {.Dock = DockStyle.Fill}
+            Dim texts As New Panel With {.Dock = DockStyle.Fill, .Padding = New Padding(_bar.Width + 16, 0, 0, 0), .BackColor = Color.Transparent}
             texts.Controls.Add(_description)
             texts.Controls.Add(_caption)
-            Controls.Add(texts)
             Controls.Add(_bar)
+            Controls.Add(texts)
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
             AddHandler AppearanceCaption.Changed, Sub() AppearanceCaption.ApplyTo(_caption)
             AddHandler AppearanceDescription.Changed, Sub() AppearanceDescription.ApplyTo(_description)
             AddHandler Resize, Sub()
                                    _caption.Height = ClientSize.Height \ 2
                                    _description.Height = ClientSize.Height \ 2
-                                   _bar.Height = 20
+                                   _bar.Location = New Point(8, (ClientSize.Height - _bar.Height) \ 2)
                                End Sub
         End Sub
 
@@ -244,7 +243,6 @@ Namespace DevExpress.XtraWaitForm
         Public Property LineAnimationElementHeight As Integer
         Public Property RingAnimationDiameter As Integer
         Public Property ShowCaption As Boolean = True
-        Public Property ShowDescription As Boolean = True
     End Class
 
 End Namespace
@@ -259,11 +257,10 @@ Namespace DevExpress.XtraSplashScreen
         Public Sub New(fadeIn As Boolean, fadeOut As Boolean, backColor As Color, foreColor As Color, opacity As Double, image As Image,
                        customPainter As Object, animationType As Object, animationSpeed As Object, animationElementCount As Object,
                        animationElementSize As Size, rotationParameters As Object, imageSize As Object, skinName As Object, disableInput As Boolean)
-            Me.BackColor = backColor : Me.Opacity = opacity : Me.DisableInput = disableInput
+            Me.BackColor = backColor : Me.Opacity = opacity
         End Sub
         Public Property BackColor As Color
         Public Property Opacity As Double
-        Public Property DisableInput As Boolean
     End Class
 
     ''' <summary>Shows a shaded, borderless window over a form while it waits, and closes it again.</summary>
@@ -376,7 +373,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property ButtonType As NavigatorButtonType
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property Hint As String
     End Class
 
     ''' <summary>The buttons of a record navigator, by kind.</summary>
