@@ -15,12 +15,12 @@ Namespace DevExpress.XtraEditors
         Protected Updating As Integer
 
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As DevExpress.XtraEditors.Controls.ChangingEventHandler
 
         Public Sub New()
             _properties = CreateRepositoryItem()
             _properties.OwnerEdit = Me
             MyBase.TabStop = False
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             EditorControl = CreateEditorControl()
             If EditorControl IsNot Nothing Then
                 EditorControl.Dock = DockStyle.Fill
@@ -50,8 +50,8 @@ Namespace DevExpress.XtraEditors
             AddHandler c.KeyDown, Sub(s, e)
                                       OnKeyDown(e)
                                       If Not e.Handled Then _properties.RaiseKeyDown(Me, e)
-                                      If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso Parent IsNot Nothing Then
-                                          Parent.SelectNextControl(Me, True, True, True, True)
+                                      If Not e.Handled AndAlso e.KeyCode = Keys.Enter AndAlso EnterMoveNextControl AndAlso FindForm() IsNot Nothing Then
+                                          FindForm().SelectNextControl(DirectCast(s, Control), True, True, True, True)
                                           e.Handled = True
                                       End If
                                   End Sub
@@ -96,13 +96,7 @@ Namespace DevExpress.XtraEditors
                 If show Then ShowValueInEditor()
                 Return
             End If
-            Dim changing As New DevExpress.XtraEditors.Controls.ChangingEventArgs(_editValue, value)
-            RaiseEvent EditValueChanging(Me, changing)
-            If changing.Cancel Then
-                ShowValueInEditor()
-                Return
-            End If
-            _editValue = changing.NewValue
+            _editValue = value
             If show Then ShowValueInEditor()
             OnEditValueChanged()
         End Sub
@@ -206,7 +200,23 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Public Property ToolTip As String
-        Public Property ErrorText As String
+
+        ''' <summary>A colour set on the editor is put on the hosted control too.</summary>
+        Public Shadows Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = value
+                If EditorControl IsNot Nothing AndAlso value <> Color.Transparent Then EditorControl.BackColor = value
+            End Set
+        End Property
+
+        ''' <summary>The hosted control takes the editor's context menu.</summary>
+        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
+            MyBase.OnContextMenuStripChanged(e)
+            If EditorControl IsNot Nothing Then EditorControl.ContextMenuStrip = ContextMenuStrip
+        End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)

@@ -5,6 +5,11 @@ Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
 
+    ''' <summary>The text box inside a text editor; it is the form's active control while the editor has focus.</summary>
+    Public Class TextBoxMaskBox
+        Inherits TextBox
+    End Class
+
     Public Class TextEdit
         Inherits BaseEdit
 
@@ -13,7 +18,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Function CreateEditorControl() As Control
-            Dim t As New TextBox With {.BorderStyle = BorderStyle.FixedSingle}
+            Dim t As New TextBoxMaskBox With {.BorderStyle = BorderStyle.FixedSingle}
             HookText(t)
             Return t
         End Function
@@ -33,14 +38,17 @@ Namespace DevExpress.XtraEditors
         End Property
 
         ''' <summary>The hosted text box, if the editor has one.</summary>
-        Public ReadOnly Property MaskBox As TextBox
+        Protected ReadOnly Property MaskBox As TextBox
             Get
                 Return TryCast(EditorControl, TextBox)
             End Get
         End Property
 
+        Private _advancedLabel As Label
+
         Protected Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
+            ShowAdvancedLabel()
             Dim t = MaskBox
             If t Is Nothing Then Return
             t.MaxLength = If(Properties.MaxLength > 0, Properties.MaxLength, 32767)
@@ -55,12 +63,28 @@ Namespace DevExpress.XtraEditors
             If Properties.BorderStyle = BorderStyles.NoBorder Then t.BorderStyle = BorderStyle.None
         End Sub
 
-        Public Overridable Sub SelectAll()
-            MaskBox?.SelectAll()
+        ''' <summary>In advanced mode the editor names its field in a small caption above the text.</summary>
+        Private Sub ShowAdvancedLabel()
+            Dim caption = Properties.AdvancedModeOptions.Label
+            Dim show = Properties.UseAdvancedMode = DevExpress.Utils.DefaultBoolean.True AndAlso Not String.IsNullOrEmpty(caption)
+            If Not show Then
+                If _advancedLabel IsNot Nothing Then _advancedLabel.Visible = False
+                Return
+            End If
+            If _advancedLabel Is Nothing Then
+                _advancedLabel = New Label With {.AutoSize = False, .Dock = DockStyle.Top, .ForeColor = Color.Gray}
+                Controls.Add(_advancedLabel)
+                EditorControl.BringToFront()
+            End If
+            Dim f = If(Properties.AdvancedModeOptions.LabelAppearance.Font, EditorControl.Font)
+            _advancedLabel.Font = New Font(f.FontFamily, Math.Max(6.0F, f.Size * 0.7F), f.Style)
+            _advancedLabel.Height = _advancedLabel.Font.Height + 2
+            _advancedLabel.Text = caption
+            _advancedLabel.Visible = True
         End Sub
 
-        Public Sub DeselectAll()
-            MaskBox?.DeselectAll()
+        Public Overridable Sub SelectAll()
+            MaskBox?.SelectAll()
         End Sub
 
         Public Overloads Sub [Select](start As Integer, length As Integer)
@@ -116,14 +140,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public Property Lines As String()
-            Get
-                Return MaskBox.Lines
-            End Get
-            Set(value As String())
-                MaskBox.Lines = value
-            End Set
-        End Property
     End Class
 
     Public Class HyperLinkEdit
@@ -153,7 +169,6 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly _buttons As New List(Of Button)
 
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemButtonEdit
@@ -200,7 +215,6 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Raises ButtonClick for a button, as a click on it does.</summary>
         Public Sub PerformClick(button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
-            RaiseEvent ButtonPressed(Me, e)
             RaiseEvent ButtonClick(Me, e)
             Properties.RaiseButtonClick(Me, e)
         End Sub
