@@ -64,6 +64,11 @@ Public Class SmartPOSCommand
 
     ''Define the properties of command object
 
+    ''' <summary>An empty command; its SQL is set afterwards.</summary>
+    Public Sub New()
+        Me.New("")
+    End Sub
+
     Public Sub New(ByVal sSql As String)
         StartChar = "@"c
         EndChar = "#"c
