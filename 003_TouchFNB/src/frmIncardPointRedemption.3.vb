@@ -53,7 +53,7 @@ Partial Public Class frmIncardPointRedemption
     ''' <summary>This terminal's redemptions, from today or the period that cboRecord picks.</summary>
     Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
         Dim ShowDate As Date = Today.AddDays(If(cboRecord.SelectedIndex = 0, 0, If(cboRecord.SelectedIndex = 1, -7, If(cboRecord.SelectedIndex = 2, -30, -10000))))
-        Dim cmd As New SmartPOSCommand("Select a.AcMemberPointRedemptionMDocNo As DocumentNo, a.DocumentDate, a.AcCustomerID As MemberCode, a.AcSalesmanID As Salesperson, a.Remark, a.BalancePoint, a.TotalPoint, a.CreateBy, a.CreateDate From AcMemberPointRedemptionM a Where a.DocumentDate >= @ShowDate#d And a.AcLocationID = @AcLocationID#s")
+        Dim cmd As New SmartPOSCommand("Select a.AcMemberPointRedemptionMDocNo As DocumentNo, a.DocumentDate, a.AcCustomerID As MemberCode, a.AcSalesmanID As Salesperson, a.Remark, a.PointBalanceAfterRedeem As BalancePoint, -(a.PointTotalRedeem) As TotalPoint, a.CreateBy, a.CreateDate From AcMemberPointRedemptionM a Where a.DocumentDate >= @ShowDate#d And a.AcLocationID = @AcLocationID#s")
         cmd.SetParameter("ShowDate", ShowDate)
         cmd.SetParameter("AcLocationID", DefaultSetting.sUpCounter, True)
         bsHistory.DataSource = OpenSql(cmd.GenerateScript(cmd.SQL))
