@@ -42,6 +42,7 @@ Partial Public Class frmBarcodeLabelMulti
     Friend WithEvents colNumOfCopy As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents RepositoryItemSpinEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
     Friend WithEvents BehaviorManager1 As DevExpress.Utils.Behaviors.BehaviorManager
+    Public bmSearch As BindingManagerBase
 
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
         Get
@@ -62,14 +63,14 @@ Partial Public Class frmBarcodeLabelMulti
 
     End Sub
 
-    Private Sub frmBarcodeLabelMulti_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frmBarcodeLabelMulti_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Saved here and restored in Load so the search field and match type persist between
         ' sessions.
         My.Settings.BarcodeSearch = cboSearch.SelectedIndex
         My.Settings.BarcodeSearchType = cboType.SelectedIndex
     End Sub
 
-    Private Sub frmBarcodeLabelMulti_Load(sender As Object, e As EventArgs)
+    Private Sub frmBarcodeLabelMulti_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Dim da1 As New FNBDataSetTableAdapters.AcFormSettingTableAdapter
         Try
@@ -107,7 +108,7 @@ Partial Public Class frmBarcodeLabelMulti
 
     End Sub
 
-    Private Sub frmBarcodeLabelMulti_Shown(sender As Object, e As EventArgs)
+    Private Sub frmBarcodeLabelMulti_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Focus set during Load does not hold before the form is visible, so it is set again once
         ' the form is shown.
         txtValue.Focus()

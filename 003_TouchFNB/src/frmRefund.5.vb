@@ -87,7 +87,7 @@ Partial Public Class frmRefund
 #End Region
 
     Private Sub btnKeyboard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnKeyboard.Click
-        ShowKeyboard("Refund")
+        ShowKeyboard("Refund", False)
     End Sub
 
     ''' <summary>

@@ -133,10 +133,6 @@ Partial Public Class frmRefund
 
     End Sub
 
-    Private Sub txtQty_KeyPress(sender As Object, e As KeyEventArgs) Handles txtQty.KeyPress
-
-    End Sub
-
     ''' <summary>
     ''' A single handler serves both radio buttons, and it keeps the hidden tab page in step with
     ''' the choice.
