@@ -29,7 +29,7 @@ Public Class frmPopupHDSInsertDeliveryFee
 
             '   PUT THEM INTO DATASET
             '   => AcCSM Dataset
-            Dim fAcCSMTableAdapter As New AcCSMTableAdapter
+            Dim fAcCSMTableAdapter As New LalamoveDataSetTableAdapters.AcCSMTableAdapter
             Dim ACCSM = fAcCSMTableAdapter.GetDataByDocNo(documentNo)
 
             '   => AcCSD Dataset
