@@ -1,49 +1,41 @@
-Imports System.Data.SqlClient
+Imports Newtonsoft.Json.Linq
 
 ''' <summary>
-''' Uploads a saved member sale (or refund) to the InCard host. An approved upload stores the
-''' approval number on the bill; a failed one marks the bill for the upload screen to send again.
+''' Sends one completed member sale (an AcCSM row: DocumentNo, DocumentDate, DocumentTime, InCardNo,
+''' NetAmount, PointCollect, RefundReceiptNo) to InCard, as a sale or, for a refund receipt, as a
+''' refund. The approval and point balances go back on the AcCSM row; a rejected sale is marked
+''' InCardIsUploadFailed with the reply kept in InCardUploadFailedLog.
 ''' </summary>
 Public Module InCardSalesUpload
+    Public Function IncardSales(ByVal dr As DataRow) As Boolean
+        Dim sm As New SmartIncardManager
+        If frmMain.NewSmartInCard.SesCode = "" Then sm.DoLogin(frmMain.NewSmartInCard)
+        If frmMain.NewSmartInCard.SesCode = "" Then Return False
 
-    ''' <summary>dr holds DocumentNo, DocumentTime, InCardNo, NetAmount, RefundReceiptNo and PointCollect of the bill.</summary>
-    Public Sub IncardSales(ByVal dr As DataRow)
-        Dim sDocumentNo As String = dr("DocumentNo").ToString
-        Dim result As String = ""
-        Try
-            Dim mngr As New SmartIncardManager
-            If frmMain.NewSmartInCard.SesCode = "" Then mngr.DoLogin(frmMain.NewSmartInCard)
-            frmMain.NewSmartInCard.CardNo = dr("InCardNo").ToString
-            Dim dtDetail As DataTable = FuncLib.OpenSql("Select * from AcCSD where DocumentNo = " & FuncLib.stQuotedStr(sDocumentNo))
-            Dim sProductList As String = frmMain.NewSmartInCard.BuildProductList(dtDetail)
-            Dim dAmount As Double = Math.Abs(CDbl(dr("NetAmount")))
-            Dim dPoint As Decimal = If(IsDBNull(dr("PointCollect")), 0D, CDec(dr("PointCollect")))
-            Dim dTime As DateTime = If(IsDBNull(dr("DocumentTime")), Now, CDate(dr("DocumentTime")))
-            If dr("RefundReceiptNo").ToString = "" Then
-                result = mngr.DoSales_With_TrxDateTime(frmMain.NewSmartInCard, sDocumentNo, dAmount, "2", 0, dPoint, "", dTime, sProductList, "")
-            Else
-                result = mngr.DoRefunds_With_TrxDateTime(frmMain.NewSmartInCard, sDocumentNo, dAmount, "2", 0, dPoint, dTime, sProductList, "")
-            End If
-            Dim ds As New DataSet()
-            ds.ReadXml(New IO.StringReader(result))
-            Dim answer As DataRow = ds.Tables(0).Rows(0)
-            If answer("Status").ToString = "BALANCE" Or answer("Status").ToString = "COMPLETE" Then
-                SaveUploadResult(sDocumentNo, "Update AcCSM Set InCardSaleApprovalNo = @Result, InCardIsUploadFailed = 'N' Where DocumentNo = @DocumentNo",
-                                 answer("ApprovalNo").ToString)
-                Exit Sub
-            End If
-        Catch ex As Exception
-            result = result & " " & ex.Message
-        End Try
-        SaveUploadResult(sDocumentNo, "Update AcCSM Set InCardIsUploadFailed = 'Y', InCardUploadFailedLog = @Result Where DocumentNo = @DocumentNo", result)
-    End Sub
+        frmMain.NewSmartInCard.CardNo = dr("InCardNo").ToString
+        Dim dTrxTime As DateTime = CDate(dr("DocumentDate")).Date.Add(CDate(dr("DocumentTime")).TimeOfDay)
+        Dim sResult As String
+        If dr("RefundReceiptNo").ToString = "" Then
+            sResult = sm.DoSales_With_TrxDateTime(frmMain.NewSmartInCard, dr("DocumentNo").ToString, CDbl(dr("NetAmount")), "2", 0, CDec(dr("PointCollect")), "", dTrxTime, "", "")
+        Else
+            sResult = sm.DoRefunds_With_TrxDateTime(frmMain.NewSmartInCard, dr("DocumentNo").ToString, Math.Abs(CDbl(dr("NetAmount"))), "2", 0, Math.Abs(CDec(dr("PointCollect"))), dTrxTime, "", "")
+        End If
+        If sResult = "" Then Return False
 
-    Private Sub SaveUploadResult(ByVal sDocumentNo As String, ByVal sSql As String, ByVal sResult As String)
-        Using conn As New SqlConnection(frmLogin.ConnectionString), cmd As New SqlCommand(sSql, conn)
-            cmd.Parameters.AddWithValue("@Result", sResult)
-            cmd.Parameters.AddWithValue("@DocumentNo", sDocumentNo)
-            conn.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
+        Dim reply As JObject = JObject.Parse(sResult)
+        Dim cmd As SmartPOSCommand
+        If reply("Status").ToString = "COMPLETE" Then
+            cmd = New SmartPOSCommand("Update AcCSM Set InCardSaleApprovalNo = @ApprovalNo#s, InCardOpenPointBalance = @OpenPoint#n, InCardPointCollect = @PointCollect#n, InCardPointBalance = @PointBalance#n, InCardIsUploadFailed = 'N' Where DocumentNo = @DocumentNo#s")
+            cmd.SetParameter("ApprovalNo", reply("ApprovalNo").ToString, True)
+            cmd.SetParameter("OpenPoint", CDec(reply("OpenPointBalance")))
+            cmd.SetParameter("PointCollect", CDec(reply("PointCollect")))
+            cmd.SetParameter("PointBalance", CDec(reply("PointBalance")))
+        Else
+            cmd = New SmartPOSCommand("Update AcCSM Set InCardIsUploadFailed = 'Y', InCardUploadFailedLog = @Log#s Where DocumentNo = @DocumentNo#s")
+            cmd.SetParameter("Log", sResult, True)
+        End If
+        cmd.SetParameter("DocumentNo", dr("DocumentNo").ToString, True)
+        cmd.ExecuteNonQueryCommand()
+        Return reply("Status").ToString = "COMPLETE"
+    End Function
 End Module
