@@ -103,9 +103,9 @@ Namespace LalamoveApi
                     Driver(ctx, req.HttpMethod, _orders(id), parts(4))
                 Case resource = "orders" AndAlso req.HttpMethod = "POST" AndAlso parts.Length = 4 AndAlso parts(3) = "priority-fee"
                     Dim price = _orders(id)("priceBreakdown")
-                    Dim fee = CDec(JObject.Parse(body)("data")("priorityFee"))
-                    price("priorityFee") = fee
-                    price("total") = CDec(price("totalExcludePriorityFee")) + fee
+                    Dim fee = Decimal.Parse(CStr(JObject.Parse(body)("data")("priorityFee")), Globalization.CultureInfo.InvariantCulture)
+                    price("priorityFee") = fee.ToString(Globalization.CultureInfo.InvariantCulture)
+                    price("total") = (Decimal.Parse(CStr(price("totalExcludePriorityFee")), Globalization.CultureInfo.InvariantCulture) + fee).ToString(Globalization.CultureInfo.InvariantCulture)
                     Reply(ctx, 200, New JObject From {{"data", _orders(id)}})
                 Case Else
                     Reply(ctx, 404, ErrorBody("ERR_NOT_FOUND", req.HttpMethod & " " & path))
@@ -130,7 +130,8 @@ Namespace LalamoveApi
             For i = 0 To stops.Count - 1
                 q("stops")(i)("stopId") = "S" & _next & "-" & i
             Next
-            q("priceBreakdown") = New JObject From {{"base", total}, {"totalExcludePriorityFee", total}, {"total", total}, {"currency", "MYR"}}
+            Dim amount = total.ToString(Globalization.CultureInfo.InvariantCulture)
+            q("priceBreakdown") = New JObject From {{"base", amount}, {"totalExcludePriorityFee", amount}, {"total", amount}, {"currency", "MYR"}}
             _quotations(CStr(q("quotationId"))) = q
             Reply(ctx, 201, New JObject From {{"data", q}})
         End Sub
