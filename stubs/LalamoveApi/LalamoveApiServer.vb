@@ -29,18 +29,29 @@ Namespace LalamoveApi
 
         Public Sub Start()
             _listener.Start()
-            Task.Run(Sub()
-                         While _listener.IsListening
-                             Try
-                                 Dim ctx = _listener.GetContext()
-                                 SyncLock _orders
-                                     Handle(ctx)
-                                 End SyncLock
-                             Catch ex As HttpListenerException
-                             Catch ex As ObjectDisposedException
-                             End Try
-                         End While
-                     End Sub)
+            Dim t As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
+            t.Start()
+        End Sub
+
+        Private Sub Serve()
+            While _listener.IsListening
+                Dim ctx As HttpListenerContext
+                Try
+                    ctx = _listener.GetContext()
+                Catch ex As Exception
+                    Return
+                End Try
+                Try
+                    SyncLock _orders
+                        Handle(ctx)
+                    End SyncLock
+                Catch ex As Exception
+                    ' A request the stand-in cannot read gets 400 with the reason.
+                    Console.WriteLine(ex.Message)
+                    ctx.Response.StatusCode = 400
+                    ctx.Response.Close()
+                End Try
+            End While
         End Sub
 
         Public Sub [Stop]()
