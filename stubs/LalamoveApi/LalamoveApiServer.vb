@@ -29,18 +29,29 @@ Namespace LalamoveApi
 
         Public Sub Start()
             _listener.Start()
-            Task.Run(Sub()
-                         While _listener.IsListening
-                             Try
-                                 Dim ctx = _listener.GetContext()
-                                 SyncLock _orders
-                                     Handle(ctx)
-                                 End SyncLock
-                             Catch ex As HttpListenerException
-                             Catch ex As ObjectDisposedException
-                             End Try
-                         End While
-                     End Sub)
+            Dim t As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
+            t.Start()
+        End Sub
+
+        Private Sub Serve()
+            While _listener.IsListening
+                Dim ctx As HttpListenerContext
+                Try
+                    ctx = _listener.GetContext()
+                Catch ex As Exception
+                    Return
+                End Try
+                Try
+                    SyncLock _orders
+                        Handle(ctx)
+                    End SyncLock
+                Catch ex As Exception
+                    ' A request the stand-in cannot read gets 400 with the reason.
+                    Console.WriteLine(ex.Message)
+                    ctx.Response.StatusCode = 400
+                    ctx.Response.Close()
+                End Try
+            End While
         End Sub
 
         Public Sub [Stop]()
@@ -103,9 +114,9 @@ Namespace LalamoveApi
                     Driver(ctx, req.HttpMethod, _orders(id), parts(4))
                 Case resource = "orders" AndAlso req.HttpMethod = "POST" AndAlso parts.Length = 4 AndAlso parts(3) = "priority-fee"
                     Dim price = _orders(id)("priceBreakdown")
-                    Dim fee = CDec(JObject.Parse(body)("data")("priorityFee"))
-                    price("priorityFee") = fee
-                    price("total") = CDec(price("totalExcludePriorityFee")) + fee
+                    Dim fee = Decimal.Parse(CStr(JObject.Parse(body)("data")("priorityFee")), Globalization.CultureInfo.InvariantCulture)
+                    price("priorityFee") = fee.ToString(Globalization.CultureInfo.InvariantCulture)
+                    price("total") = (Decimal.Parse(CStr(price("totalExcludePriorityFee")), Globalization.CultureInfo.InvariantCulture) + fee).ToString(Globalization.CultureInfo.InvariantCulture)
                     Reply(ctx, 200, New JObject From {{"data", _orders(id)}})
                 Case Else
                     Reply(ctx, 404, ErrorBody("ERR_NOT_FOUND", req.HttpMethod & " " & path))
@@ -130,7 +141,8 @@ Namespace LalamoveApi
             For i = 0 To stops.Count - 1
                 q("stops")(i)("stopId") = "S" & _next & "-" & i
             Next
-            q("priceBreakdown") = New JObject From {{"base", total}, {"totalExcludePriorityFee", total}, {"total", total}, {"currency", "MYR"}}
+            Dim amount = total.ToString(Globalization.CultureInfo.InvariantCulture)
+            q("priceBreakdown") = New JObject From {{"base", amount}, {"totalExcludePriorityFee", amount}, {"total", amount}, {"currency", "MYR"}}
             _quotations(CStr(q("quotationId"))) = q
             Reply(ctx, 201, New JObject From {{"data", q}})
         End Sub
