@@ -1,4 +1,3 @@
-<<<<<<< HEAD
 ''' <summary>
 ''' Shows a saved bill: its header and its lines, read only. Callers fill FNBDataSet through
 ''' TAAcCSM and TAAcCSD (the refund screens borrow the two adapters to load a bill into their own
@@ -6,21 +5,10 @@
 ''' </summary>
 Public Class frmBillViewer
     Inherits DevExpress.XtraEditors.XtraForm
-=======
-Imports DevExpress.XtraEditors
-
-''' <summary>
-''' Shows one bill: its header and its lines, filled by the caller through TAAcCSM and TAAcCSD
-''' (which also serve other screens to load a bill by document number).
-''' </summary>
-Public Class frmBillViewer
-    Inherits XtraForm
->>>>>>> h-online
 
     Friend WithEvents FNBDataSet As New FNBDataSet
     Friend WithEvents TAAcCSM As New FNBDataSetTableAdapters.AcCSMTableAdapter With {.ClearBeforeFill = True}
     Friend WithEvents TAAcCSD As New FNBDataSetTableAdapters.AcCSDTableAdapter With {.ClearBeforeFill = True}
-<<<<<<< HEAD
     Friend WithEvents lblBill As New DevExpress.XtraEditors.LabelControl
     Friend WithEvents grdDetail As New DevExpress.XtraGrid.GridControl
     Friend WithEvents gvDetail As New DevExpress.XtraGrid.Views.Grid.GridView
@@ -58,21 +46,6 @@ Public Class frmBillViewer
 
     Private Sub frmBillViewer_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Close()
-=======
-    Friend WithEvents grdAcCSM As New DevExpress.XtraGrid.GridControl With {.Dock = DockStyle.Top, .Height = 120}
-    Friend WithEvents grdAcCSD As New DevExpress.XtraGrid.GridControl With {.Dock = DockStyle.Fill}
-    Friend WithEvents btnClose As New SimpleButton With {.Text = "Close", .Dock = DockStyle.Bottom, .Height = 50}
-
-    Public Sub New()
-        Text = "Bill"
-        ClientSize = New Size(800, 600)
-        StartPosition = FormStartPosition.CenterParent
-        grdAcCSM.MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        grdAcCSD.MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        grdAcCSM.DataSource = FNBDataSet.AcCSM
-        grdAcCSD.DataSource = FNBDataSet.AcCSD
-        Controls.AddRange({grdAcCSD, grdAcCSM, btnClose})
->>>>>>> h-online
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
