@@ -274,6 +274,8 @@ Namespace DevExpress.XtraLayout
 
         Private _root As LayoutControlGroup
         Private ReadOnly _captions As New List(Of Tuple(Of String, Font, Color, Rectangle))
+        Private ReadOnly _frames As New List(Of Tuple(Of String, Rectangle))
+        Private Const GroupMargin As Integer = 12
 
         Public Sub New()
             Root = New LayoutControlGroup With {.Name = "Root"}
@@ -323,8 +325,10 @@ Namespace DevExpress.XtraLayout
             MyBase.OnLayout(levent)
             If _root Is Nothing Then Return
             _captions.Clear()
-            Dim nextTop = AllItems(_root, Point.Empty).Where(Function(x) Not x.Item1.AutoPlaced).Select(Function(x) x.Item2.Bottom).DefaultIfEmpty(0).Max()
-            For Each entry In AllItems(_root, Point.Empty)
+            _frames.Clear()
+            Dim entries = AllItems(_root, Point.Empty).ToList()
+            Dim nextTop = entries.Where(Function(x) Not x.Item1.AutoPlaced).Select(Function(x) x.Item2.Bottom).Concat(_frames.Select(Function(f) f.Item2.Bottom)).DefaultIfEmpty(0).Max()
+            For Each entry In entries
                 Dim item = entry.Item1
                 Dim bounds = entry.Item2
                 If item.AutoPlaced Then
@@ -343,8 +347,14 @@ Namespace DevExpress.XtraLayout
                 Dim g = TryCast(item, LayoutControlGroup)
                 If g IsNot Nothing Then
                     If g.Visible Then
-                        For Each inner In AllItems(g, r.Location)
-                            Yield inner
+                        Dim inner = r.Location
+                        If g.GroupBordersVisible Then
+                            ' A framed group keeps a margin and a caption band above its items.
+                            _frames.Add(Tuple.Create(If(g.TextVisible, g.Text, ""), r))
+                            inner.Offset(GroupMargin, Font.Height + 2 * GroupMargin - 4)
+                        End If
+                        For Each x In AllItems(g, inner)
+                            Yield x
                         Next
                     End If
                 Else
@@ -396,6 +406,11 @@ Namespace DevExpress.XtraLayout
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
+            For Each f In _frames
+                Dim r = f.Item2
+                e.Graphics.DrawRectangle(SystemPens.ControlDark, r.X + 1, r.Y + 1, r.Width - 3, r.Height - 3)
+                TextRenderer.DrawText(e.Graphics, f.Item1, Font, New Rectangle(r.X + GroupMargin \ 2, r.Y + 4, r.Width - GroupMargin, Font.Height + 4), ForeColor, TextFormatFlags.Left)
+            Next
             For Each c In _captions
                 TextRenderer.DrawText(e.Graphics, c.Item1, c.Item2, c.Item4, c.Item3, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak)
             Next
