@@ -142,6 +142,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 #Region "Data binding"
         ''' <summary>Binds the view to a list (the control's DataSource for the main view, a relation's rows for a detail).</summary>
         Friend Sub SetSource(source As Object, member As String)
+            If source Is _source AndAlso If(member, "") = _member AndAlso source IsNot Nothing Then Return
             _source = source
             _member = If(member, "")
             If _manager IsNot Nothing Then RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged
@@ -225,7 +226,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _initCount > 0 OrElse _syncing Then Return
             _syncing = True
             Try
-                Grid.CurrentCell = Nothing
+                Try
+                    Grid.CurrentCell = Nothing
+                Catch ex As InvalidOperationException
+                    Grid.CancelEdit()
+                End Try
                 Grid.Columns.Clear()
                 If Not Object.Equals(Grid.DataSource, _source) OrElse Grid.DataMember <> _member Then
                     Grid.DataSource = Nothing
