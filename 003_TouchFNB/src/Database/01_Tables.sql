@@ -83,13 +83,13 @@ CREATE TABLE AcBoostStore (
 )
 GO
 CREATE TABLE AcBrand (
-    Description nvarchar(255) NULL,
-    Code nvarchar(255) NULL,
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL,
     Brand nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCard (
-    code nvarchar(20) NULL,
+    Code nvarchar(max) NULL,
     Name nvarchar(max) NULL,
     Address1 nvarchar(max) NULL,
     Address2 nvarchar(max) NULL,
@@ -191,15 +191,21 @@ CREATE TABLE AcCashCountType (
     Active nvarchar(255) NULL,
     AcCashCountTypeCode nvarchar(255) NULL,
     AcCashCountTypeDesc nvarchar(255) NULL,
-    CashCountValue decimal(18,2) NULL
+    CashCountValue decimal(18,2) NULL,
+    DisplaySeq int NULL
 )
 GO
 CREATE TABLE AcCat (
     Code nvarchar(max) NULL,
     Description nvarchar(max) NULL,
+    Printer1 nvarchar(max) NULL,
     y nvarchar(255) NULL,
-    Printer1 nvarchar(255) NULL,
     Category nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcCategory (
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcCID (
@@ -466,12 +472,18 @@ CREATE TABLE AcCIM (
 )
 GO
 CREATE TABLE AcClientSocketLog (
-    LogTaskID nvarchar(255) NULL
+    LogTaskID nvarchar(255) NULL,
+    LogDateTime datetime NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSServer (
     AcLocationID nvarchar(255) NULL,
-    TerminalID nvarchar(255) NULL
+    TerminalID nvarchar(255) NULL,
+    ClientSocketID nvarchar(255) NULL,
+    POSDatabaseInstance nvarchar(255) NULL,
+    POSDatabaseName nvarchar(255) NULL,
+    POSDatabaseUsername nvarchar(255) NULL,
+    POSDatabasePassword nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSUpdateD (
@@ -491,6 +503,13 @@ CREATE TABLE AcClientSocketPOSUpdateM (
     EditDate datetime NULL
 )
 GO
+CREATE TABLE AcClientSocketSQL (
+    LocalConnectionString nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    AcLocationID nvarchar(255) NULL,
+    EditDate datetime NULL
+)
+GO
 CREATE TABLE AcClientSocketSQLCounter (
     AcLocationID nvarchar(255) NULL,
     AcClientSocketSQLID nvarchar(255) NULL,
@@ -498,8 +517,8 @@ CREATE TABLE AcClientSocketSQLCounter (
 )
 GO
 CREATE TABLE AcColour (
-    Description nvarchar(255) NULL,
-    Code nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcCreditController (
@@ -707,10 +726,10 @@ CREATE TABLE AcCSD (
     ItemTotalWithGST nvarchar(255) NULL,
     ItemGSTAmount decimal(18,2) NULL,
     IsCookProgress nvarchar(255) NULL,
-    KitchenWaitTime datetime NULL,
+    KitchenWaitTime int NULL,
     ItemProgressBy nvarchar(255) NULL,
     ItemProgressDate datetime NULL,
-    KitchenProgressTime datetime NULL,
+    KitchenProgressTime int NULL,
     ItemUndoBy nvarchar(255) NULL,
     ItemUndoDate datetime NULL,
     Qty decimal(18,4) NULL,
@@ -746,7 +765,7 @@ CREATE TABLE AcCSDBatch (
 GO
 CREATE TABLE AcCSDCheck (
     DocumentNo nvarchar(max) NULL,
-    RecNo nvarchar(max) NULL,
+    RecNo int NULL,
     StockID nvarchar(max) NULL,
     Barcode nvarchar(max) NULL,
     Notes nvarchar(max) NULL,
@@ -910,7 +929,11 @@ CREATE TABLE AcCSDStaffMeal (
 )
 GO
 CREATE TABLE AcCSDStockRemark (
-    DocumentNo nvarchar(255) NULL
+    DocumentNo nvarchar(max) NULL,
+    ItemNo int NULL,
+    AcStockRemarkTemplateMID nvarchar(max) NULL,
+    AcStockRemarkTemplateDID nvarchar(max) NULL,
+    ParamValue decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcCSDThemeParkTicketQR (
@@ -1182,6 +1205,9 @@ CREATE TABLE AcCSM (
     IsExchangeTransaction nvarchar(1) NULL,
     DepositNo nvarchar(20) NULL,
     Tam8NnEvcWdiMewb nvarchar(max) NULL,
+    InCardIsUploadFailed nvarchar(1) NULL,
+    InCardUploadFailedLog nvarchar(100) NULL,
+    IsUpload nvarchar(1) NULL,
     Type nvarchar(50) NULL,
     IsPrinted nvarchar(1) NULL,
     PrintCount int NULL,
@@ -1199,8 +1225,6 @@ CREATE TABLE AcCSM (
     Email nvarchar(100) NULL,
     AcDocumentChannelID nvarchar(20) NULL,
     AcDocumentChannelOrderID nvarchar(50) NULL,
-    InCardIsUploadFailed nvarchar(1) NULL,
-    InCardUploadFailedLog nvarchar(100) NULL,
     ReferralID nvarchar(20) NULL,
     AcVendorChannelID nvarchar(100) NULL,
     AcLocationId nvarchar(255) NULL,
@@ -1237,7 +1261,9 @@ CREATE TABLE AcCSM (
     EinvoiceDate datetime NULL,
     EInvoiceDateTime datetime NULL,
     Log nvarchar(255) NULL,
-    RetrieveByTerminal nvarchar(255) NULL
+    RetrieveByTerminal nvarchar(255) NULL,
+    Shoppe2GoOrderID nvarchar(255) NULL,
+    InCardCredit nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMCheck (
@@ -1266,7 +1292,8 @@ CREATE TABLE AcCSMCouponAward (
     AwardProcessLog nvarchar(255) NULL,
     AwardBy nvarchar(255) NULL,
     AwardDate datetime NULL,
-    AwardDateTime datetime NULL
+    AwardDateTime datetime NULL,
+    ItemNo nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcCSMDeposit (
@@ -1745,6 +1772,11 @@ CREATE TABLE AcCustomer (
     MemberExpireDate datetime NULL
 )
 GO
+CREATE TABLE AcDatabase (
+    DatabaseName nvarchar(max) NULL,
+    BackupPath nvarchar(max) NULL
+)
+GO
 CREATE TABLE AcDefAcc (
     DefaultCardId nvarchar(20) NULL,
     PwpGrp1 nvarchar(10) NULL,
@@ -1781,7 +1813,8 @@ CREATE TABLE AcDefAcc (
     OtherAccount nvarchar(10) NULL,
     DefaultCardGroup nvarchar(20) NULL,
     AcTaxIDServiceChargeSVT nvarchar(20) NULL,
-    AcTaxIDSupplySST nvarchar(20) NULL
+    AcTaxIDSupplySST nvarchar(20) NULL,
+    DefPointMethod nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcDeliveryOrderStatusHistory (
@@ -1843,15 +1876,21 @@ CREATE TABLE AcDiscount (
 )
 GO
 CREATE TABLE AcDiscountReason (
-    AcDiscountReasonCode nvarchar(10) NULL,
     AcDiscountReasonDesc nvarchar(50) NULL,
+    AcDiscountReason nvarchar(255) NULL,
+    AcDiscountReasonCode nvarchar(10) NULL,
     DisplaySeq decimal(18,2) NULL,
     CreateBy nvarchar(20) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(20) NULL,
     EditDate datetime NULL,
-    Stamp int NULL,
-    AcDiscountReason nvarchar(255) NULL
+    Stamp int NULL
+)
+GO
+CREATE TABLE AcEInvoiceAddressState (
+    AcEInvoiceAddressStateID nvarchar(max) NULL,
+    AcEInvoiceAddressStateDesc nvarchar(max) NULL,
+    AcEInvoiceAddressCountryID nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcEInvoiceTransactionM (
@@ -1916,6 +1955,12 @@ CREATE TABLE AcFirstPartyDeliveryOrderM (
     EditDate datetime NULL
 )
 GO
+CREATE TABLE AcFirstPartyDODocumentNo (
+    AcFirstPartyDeliveryOrderGUID uniqueidentifier NULL,
+    DocumentNo nvarchar(max) NULL,
+    StopIndex int NULL
+)
+GO
 CREATE TABLE AcFirstPartyDriver (
     DriverID nvarchar(max) NULL,
     DriverName nvarchar(max) NULL,
@@ -1924,7 +1969,14 @@ CREATE TABLE AcFirstPartyDriver (
 )
 GO
 CREATE TABLE AcFormSetting (
-    AcObjectId nvarchar(255) NULL
+    AcObjectID nvarchar(max) NULL,
+    ObjectProperty nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcGHLCardType (
+    GHLCardTypeID nvarchar(255) NULL,
+    GHLCardTypeDesc nvarchar(255) NULL,
+    CardAccount int NULL
 )
 GO
 CREATE TABLE AcGroup (
@@ -1942,6 +1994,24 @@ CREATE TABLE AcGstTax (
     TaxType nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcHomeDeliveryServiceDocNo (
+    AcHomeDeliveryServiceOrderMGUID uniqueidentifier NULL,
+    DocumentNo nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcHomeDeliveryServiceOrderM (
+    AcHomeDeliveryServiceOrderMGUID uniqueidentifier NULL,
+    AcHomeDeliveryServiceOrderMID nvarchar(max) NULL,
+    DeliveryStatus nvarchar(max) NULL,
+    DeliveryVendor nvarchar(max) NULL,
+    ReferenceNo nvarchar(max) NULL,
+    DeliveryRemark nvarchar(max) NULL,
+    CreateBy nvarchar(max) NULL,
+    CreateDate datetime NULL,
+    EditBy nvarchar(max) NULL,
+    EditDate datetime NULL
+)
+GO
 CREATE TABLE AcINCardCompanySystemSetting (
     MaxUseCountPerDay nvarchar(255) NULL,
     IsEnableMaxUseCountPerDay nvarchar(255) NULL,
@@ -1950,7 +2020,14 @@ CREATE TABLE AcINCardCompanySystemSetting (
     IsDisableInCardPrepaid nvarchar(255) NULL,
     IsPointExcludeVoucher nvarchar(255) NULL,
     IsEnableSendBarcodeForSalesUpload nvarchar(255) NULL,
-    IsEnableNewMemberChangeDefaultPassword nvarchar(255) NULL
+    IsEnableNewMemberChangeDefaultPassword nvarchar(255) NULL,
+    InCardPointMethod nvarchar(255) NULL,
+    IsUsePOSPointCalc nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcINCardPackage (
+    AcINCardPackageID nvarchar(255) NULL,
+    AcINCardPackageDesc nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcINCardPackageStockAs (
@@ -1994,7 +2071,9 @@ CREATE TABLE AcINCardStamp (
     StampEnable nvarchar(255) NULL,
     GiftConversionQty decimal(18,4) NULL,
     StampDescription nvarchar(255) NULL,
-    Stamp nvarchar(255) NULL
+    Stamp nvarchar(255) NULL,
+    StampStartDate datetime NULL,
+    StampEndDate datetime NULL
 )
 GO
 CREATE TABLE AcInCardStampStockAs (
@@ -2011,7 +2090,13 @@ CREATE TABLE AcINCardStockAs (
     Active nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcINCardVoucherPlanLocationRedeemAs (
+    AcINCardVoucherPlanMID nvarchar(255) NULL,
+    AcLocationID nvarchar(255) NULL
+)
+GO
 CREATE TABLE AcINCardVoucherPlanM (
+    BonusBuyNumber nvarchar(max) NULL,
     AcINCardVoucherPlanMID nvarchar(max) NULL,
     PlanStartDate datetime NULL,
     PlanEndDate datetime NULL,
@@ -2019,26 +2104,13 @@ CREATE TABLE AcINCardVoucherPlanM (
     AwardMethod nvarchar(max) NULL,
     MinAmountRedeem decimal(18,2) NULL,
     QuantityAward int NULL,
-    MaxQuantityRedeem int NULL,
-    RewardTitle nvarchar(max) NULL,
-    RewardDesc1 nvarchar(max) NULL,
-    RewardDesc2 nvarchar(max) NULL,
-    RewardDesc3 nvarchar(max) NULL,
-    AcINCardVoucherAutoApplyGroupID nvarchar(max) NULL,
-    BonusBuyNumber nvarchar(max) NULL,
-    BonusBuyDescription nvarchar(max) NULL,
-    AcStockID nvarchar(max) NULL,
-    AcStockUOMID nvarchar(max) NULL,
-    VoucherType nvarchar(max) NULL,
-    VType nvarchar(max) NULL,
-    VoucherCode nvarchar(max) NULL,
-    VoucherValue decimal(18,2) NULL,
-    VoucherUnit nvarchar(max) NULL,
-    MaxDisAmount decimal(18,2) NULL,
-    MemberOnly int NULL,
     InputRewardTitle nvarchar(255) NULL,
     InputRewardDesc2 nvarchar(255) NULL,
     InputRewardDesc3 nvarchar(255) NULL,
+    AcINCardVoucherAutoApplyGroupID nvarchar(max) NULL,
+    BonusBuyDescription nvarchar(max) NULL,
+    AcStockID nvarchar(max) NULL,
+    AcStockUOMID nvarchar(max) NULL,
     InputVoucherType nvarchar(255) NULL,
     InputVType nvarchar(255) NULL,
     InputVoucherCode nvarchar(255) NULL,
@@ -2046,7 +2118,19 @@ CREATE TABLE AcINCardVoucherPlanM (
     InputVoucherUnit nvarchar(255) NULL,
     InputMaxDisAmount decimal(18,2) NULL,
     InputMemberOnly nvarchar(255) NULL,
-    InputRewardDesc1 nvarchar(255) NULL
+    MaxQuantityRedeem int NULL,
+    InputRewardDesc1 nvarchar(255) NULL,
+    RewardTitle nvarchar(max) NULL,
+    RewardDesc1 nvarchar(max) NULL,
+    RewardDesc2 nvarchar(max) NULL,
+    RewardDesc3 nvarchar(max) NULL,
+    VoucherType nvarchar(max) NULL,
+    VType nvarchar(max) NULL,
+    VoucherCode nvarchar(max) NULL,
+    VoucherValue decimal(18,2) NULL,
+    VoucherUnit nvarchar(max) NULL,
+    MaxDisAmount decimal(18,2) NULL,
+    MemberOnly int NULL
 )
 GO
 CREATE TABLE AcINCardVoucherPlanRedeemExcludeStockAs (
@@ -2120,6 +2204,13 @@ CREATE TABLE AcLalamoveAPISetting (
     TradeName nvarchar(max) NULL
 )
 GO
+CREATE TABLE AcLalamoveCreateDeliveryOrderWithDefaultValue (
+    DocumentNo nvarchar(max) NULL,
+    CreateDate datetime NULL,
+    DefaultVehicleServiceType nvarchar(max) NULL,
+    DefaultDeliveryScheduleTime datetime NULL
+)
+GO
 CREATE TABLE AcLalamoveDeliveryOrderD (
     DeliveryInfoToStopIndex int NULL,
     PODStatus nvarchar(max) NULL,
@@ -2162,6 +2253,26 @@ CREATE TABLE AcLalamoveDODocumentNo (
     DocumentNo nvarchar(255) NULL,
     StopIndex nvarchar(255) NULL,
     CustomerQuotedDeliveryCost decimal(18,4) NULL
+)
+GO
+CREATE TABLE AcLalamoveDoQuotation (
+    AcLalamoveGUID uniqueidentifier NULL,
+    QuotationJSON nvarchar(max) NULL,
+    TotalFee decimal(18,2) NULL,
+    TotalFeeCurrency nvarchar(max) NULL,
+    QuotationID nvarchar(max) NULL,
+    ExpireAt datetime NULL
+)
+GO
+CREATE TABLE AcLalamoveDriver (
+    DriverID nvarchar(max) NULL,
+    DriverName nvarchar(max) NULL,
+    DriverPhone nvarchar(max) NULL,
+    VehiclePlateNo nvarchar(max) NULL,
+    DriverPhotoUrl nvarchar(max) NULL,
+    DriverPhotoBinary varbinary(max) NULL,
+    Latitude decimal(18,2) NULL,
+    Longitude decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcLocation (
@@ -2299,7 +2410,8 @@ CREATE TABLE AcMemberPointRedemptionM (
     AcCompanyID nvarchar(255) NULL,
     PointBalanceBeforeRedeem nvarchar(255) NULL,
     PointTotalRedeem nvarchar(255) NULL,
-    PointBalanceAfterRedeem nvarchar(255) NULL
+    PointBalanceAfterRedeem nvarchar(255) NULL,
+    RefDocumentNo nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcMemberRedemptionStock (
@@ -2340,16 +2452,17 @@ CREATE TABLE AcMIFAREStockAs (
 )
 GO
 CREATE TABLE AcModifier (
-    IsStk nvarchar(255) NULL,
-    ModifierGroup nvarchar(255) NULL,
-    Barcode nvarchar(255) NULL,
-    Price decimal(18,2) NULL,
-    Modifier nvarchar(255) NULL
+    ModifierGroup nvarchar(max) NULL,
+    Modifier nvarchar(max) NULL,
+    Barcode nvarchar(max) NULL,
+    IsStk nvarchar(max) NULL,
+    Price decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcModifierGroup (
-    Code nvarchar(50) NULL,
-    Printer nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL,
+    Printer int NULL
 )
 GO
 CREATE TABLE AcModifierItem (
@@ -2360,7 +2473,9 @@ CREATE TABLE AcModifierItem (
 )
 GO
 CREATE TABLE AcMultiPrinter (
-    Code nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    PrinterDesc nvarchar(max) NULL,
+    PrinterName nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcMultiReport (
@@ -2392,30 +2507,30 @@ CREATE TABLE AcOnlineSalesHist (
 )
 GO
 CREATE TABLE AcPayment (
-    AcPaymentCode nvarchar(10) NULL,
-    AcPaymentDesc nvarchar(50) NULL,
+    Active nvarchar(1) NULL,
     PaymentType nvarchar(10) NULL,
+    IsEnableDeposit nvarchar(255) NULL,
+    AcPaymentDesc nvarchar(50) NULL,
+    IsAllowExceedValue nvarchar(255) NULL,
+    AcPaymentCode nvarchar(10) NULL,
+    Visible nvarchar(1) NULL,
     DisplaySeq decimal(18,2) NULL,
     DisplayButtonBgColor bigint NULL,
-    Active nvarchar(1) NULL,
     IsSystem nvarchar(1) NULL,
     CreateBy nvarchar(20) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(20) NULL,
     EditDate datetime NULL,
     PaymentValue decimal(18,2) NULL,
-    Visible nvarchar(1) NULL,
     IsForceBankName nvarchar(1) NULL,
     IsForceCardNo nvarchar(1) NULL,
     IsForceApprovalCode nvarchar(1) NULL,
-    DisplayButtonText nvarchar(20) NULL,
-    IsEnableDeposit nvarchar(255) NULL,
-    IsAllowExceedValue nvarchar(255) NULL
+    DisplayButtonText nvarchar(20) NULL
 )
 GO
 CREATE TABLE AcPersonal (
-    Code nvarchar(10) NULL,
-    Name nvarchar(50) NULL,
+    Code nvarchar(max) NULL,
+    Name nvarchar(max) NULL,
     FNBPassword nvarchar(max) NULL,
     CreateBy nvarchar(max) NULL,
     CreateDate datetime NULL,
@@ -2438,8 +2553,10 @@ CREATE TABLE AcPersonal (
 )
 GO
 CREATE TABLE AcPersonalFingerPrint (
-    Code nvarchar(255) NULL,
-    FingerID nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    FingerID int NULL,
+    FingerName nvarchar(max) NULL,
+    FingerPrint nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcPointRD (
@@ -2528,15 +2645,57 @@ CREATE TABLE AcPOSCashBankInM (
     AcPersonalIDClosedBy nvarchar(max) NULL
 )
 GO
-CREATE TABLE AcPoscatMenu (
-    Menu nvarchar(255) NULL,
+CREATE TABLE AcPosCatMenu (
+    Menu nvarchar(max) NULL,
+    Category nvarchar(max) NULL,
+    Position int NULL,
     Description nvarchar(255) NULL,
-    Category nvarchar(255) NULL,
     y nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcPOSEReceiptEmailMessage (
+    AcPOSEReceiptEmailMessageID nvarchar(255) NULL,
+    AcPOSEReceiptEmailMessageDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    EmailSubject nvarchar(255) NULL,
+    EmailMessageBodyMode nvarchar(255) NULL,
+    EmailMessageBodyPlainText nvarchar(255) NULL,
+    EmailMessageBodyHTML nvarchar(255) NULL,
+    Email_CC nvarchar(255) NULL,
+    Email_BCC nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcPOSEReceiptEmailSetting (
+    LoginPassword nvarchar(255) NULL,
+    AcPOSEReceiptEmailSettingID nvarchar(255) NULL,
+    AcPOSEReceiptEmailSettingDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    CompanyEmailAddress nvarchar(255) NULL,
+    CompanyEmailName nvarchar(255) NULL,
+    OutgoingMailServerSMTP nvarchar(255) NULL,
+    OutgoingMailServerPort nvarchar(255) NULL,
+    MailServerTimeout nvarchar(255) NULL,
+    LoginUserName nvarchar(255) NULL,
+    IsEnableAuthentication nvarchar(255) NULL,
+    IsRememberPassword nvarchar(255) NULL,
+    IsEnableSSL nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcPOSEReceiptWhatsAppTemplate (
+    AcPOSEReceiptWhatsAppTemplateID nvarchar(255) NULL,
+    AcPOSEReceiptWhatsAppTemplateDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    WhatsAppMessageBodyText nvarchar(255) NULL,
+    WhatsApp_CC nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL
+)
+GO
 CREATE TABLE AcPosItemMenu (
-    Barcode nvarchar(255) NULL
+    Category nvarchar(max) NULL,
+    Barcode nvarchar(max) NULL,
+    Position int NULL
 )
 GO
 CREATE TABLE AcPOSMallMember (
@@ -2550,8 +2709,13 @@ CREATE TABLE AcPOSMallMember (
 )
 GO
 CREATE TABLE AcPosMenu (
-    Code nvarchar(50) NULL,
-    Description nvarchar(100) NULL
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcPosMenuCategory (
+    AcPosMenuCategoryId nvarchar(255) NULL,
+    AcPosMenuCategoryDesc nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcPosReservation (
@@ -2589,10 +2753,10 @@ CREATE TABLE AcPOSSysModuleButtonVisibilityTemplateM (
 )
 GO
 CREATE TABLE AcPosTable (
-    Section nvarchar(20) NULL,
-    Code nvarchar(10) NULL,
+    Section nvarchar(max) NULL,
+    Code nvarchar(max) NULL,
     Position int NULL,
-    TerminalHold nvarchar(255) NULL,
+    TerminalHold nvarchar(max) NULL,
     IsSplit nvarchar(255) NULL
 )
 GO
@@ -2694,6 +2858,18 @@ CREATE TABLE AcRazerEWalletStore (
     IsActive nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcRazerInvoiceStore (
+    MerchantID nvarchar(255) NULL,
+    MerchantKey nvarchar(255) NULL,
+    ServiceUrlProduction nvarchar(255) NULL,
+    IsPaymentLinkNeverExpired nvarchar(255) NULL,
+    PaymentLinkExpiredInDays nvarchar(255) NULL,
+    AcPaymentCode nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL,
+    AcLocationID nvarchar(255) NULL,
+    AcTerminalID nvarchar(255) NULL
+)
+GO
 CREATE TABLE AcRazerMerchantService (
     RMSCategory nvarchar(255) NULL
 )
@@ -2727,9 +2903,11 @@ CREATE TABLE AcRazerRMSStore (
 )
 GO
 CREATE TABLE AcRazerRMSUploadTNGTrxRecords (
-    SubmitStatus nvarchar(255) NULL,
-    RefereceID nvarchar(255) NULL,
-    MessageCode nvarchar(255) NULL
+    RefereceID nvarchar(max) NULL,
+    DocumentNo nvarchar(max) NULL,
+    MessageCode nvarchar(max) NULL,
+    SubmitStatus nvarchar(max) NULL,
+    TrxDateTime datetime NULL
 )
 GO
 CREATE TABLE AcReferral (
@@ -2773,14 +2951,14 @@ CREATE TABLE AcScanVoucher (
 )
 GO
 CREATE TABLE AcSize (
-    Description nvarchar(255) NULL,
-    Code nvarchar(255) NULL
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcSm (
     Code nvarchar(max) NULL,
     Name nvarchar(max) NULL,
-    Commission nvarchar(max) NULL,
+    Commission decimal(18,2) NULL,
     CreateBy nvarchar(max) NULL,
     CreateDate datetime NULL,
     EditBy nvarchar(max) NULL,
@@ -3112,7 +3290,8 @@ CREATE TABLE AcStockRemarkTemplateAs (
 )
 GO
 CREATE TABLE AcStockRemarkTemplateD (
-    AcStockRemarkTemplateMID nvarchar(255) NULL
+    AcStockRemarkTemplateMID nvarchar(255) NULL,
+    DisplaySeq int NULL
 )
 GO
 CREATE TABLE AcStockRemarkTemplateM (
@@ -3137,7 +3316,9 @@ CREATE TABLE AcSurveyAnswer (
 GO
 CREATE TABLE AcSurveyCampaign (
     AcSurveyCampaignID nvarchar(255) NULL,
-    AcSurveyTemplateMID nvarchar(255) NULL
+    AcSurveyTemplateMID nvarchar(255) NULL,
+    SurveystartDate datetime NULL,
+    SurveyEndDate datetime NULL
 )
 GO
 CREATE TABLE AcSurveyQuestion (
@@ -3159,11 +3340,6 @@ CREATE TABLE AcTaxEffectiveAs (
 )
 GO
 CREATE TABLE AcTimeAttend (
-    NAME nvarchar(max) NULL,
-    SWIPEIN datetime NULL,
-    SWIPETYPE nvarchar(max) NULL,
-    SWIPEOUT datetime NULL,
-    LASTSWIPE datetime NULL,
     Code nvarchar(20) NULL,
     SwapDate datetime NULL,
     SwapTimeIn datetime NULL,
@@ -3179,7 +3355,12 @@ CREATE TABLE AcTimeAttend (
     IsSync nvarchar(255) NULL,
     SwapTime datetime NULL,
     FORCEOUTBY nvarchar(255) NULL,
-    FORCEOUTDATE datetime NULL
+    FORCEOUTDATE datetime NULL,
+    NAME nvarchar(max) NULL,
+    SWIPEIN datetime NULL,
+    SWIPETYPE nvarchar(max) NULL,
+    SWIPEOUT datetime NULL,
+    LASTSWIPE datetime NULL
 )
 GO
 CREATE TABLE AcTimeAttendList (
@@ -3197,6 +3378,11 @@ CREATE TABLE AcTNPNews (
 GO
 CREATE TABLE AcTnPPromoCardGroup (
     CardGroup nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcUom (
+    Code nvarchar(max) NULL,
+    Description nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcVoucherD (
@@ -3226,6 +3412,12 @@ CREATE TABLE acvw_AcLalamoveDODocumentNo (
     CustomerQuotedDeliveryCost decimal(18,4) NULL,
     CustomerName nvarchar(max) NULL,
     FullStatus nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcvwHomeDeliveryServiceDocNo (
+    AcHomeDeliveryServiceOrderMGUID uniqueidentifier NULL,
+    DocumentNo nvarchar(max) NULL,
+    CustomerName nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcvwLalmoveDeliveryOrderM (
@@ -3339,19 +3531,19 @@ GO
 CREATE TABLE AcXilnexSalesSubmit (
     DocumentNo nvarchar(max) NULL,
     LastSubmitedTime datetime NULL,
-    XilnexDocumentNo nvarchar(255) NULL,
-    ResponseStatus nvarchar(255) NULL,
-    IsCreditSalesPaymentSubmitted nvarchar(255) NULL
+    IsCreditSalesPaymentSubmitted nvarchar(max) NULL,
+    ResponseStatus nvarchar(max) NULL,
+    XilnexDocumentNo nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcXilnexSalesSubmitHist (
     DocumentNo nvarchar(max) NULL,
+    AttemptDate datetime NULL,
+    SubmitURL nvarchar(max) NULL,
     SubmitJSONString nvarchar(max) NULL,
     ResponseJSONString nvarchar(max) NULL,
-    SubmitURL nvarchar(max) NULL,
     ResponseStatus nvarchar(max) NULL,
-    ErrorMessage nvarchar(max) NULL,
-    AttemptDate datetime NULL
+    ErrorMessage nvarchar(max) NULL
 )
 GO
 CREATE TABLE AcXilnexSalesSubmitStockList (
@@ -3403,14 +3595,91 @@ CREATE TABLE AcXilnexVoucherSubmitHist (
     AttemptDate datetime NULL
 )
 GO
+CREATE TABLE Customize_Topup (
+    ID int NULL,
+    CardNo nvarchar(max) NULL,
+    DateInput datetime NULL,
+    DateUpdate datetime NULL,
+    UpdateStatus nvarchar(max) NULL,
+    FValue decimal(18,2) NULL
+)
+GO
+CREATE TABLE Customize_Transaction (
+    ID int NULL,
+    CardNo nvarchar(max) NULL,
+    DateInput datetime NULL,
+    DateUpdate datetime NULL,
+    UpdateStatus nvarchar(max) NULL,
+    FValue decimal(18,2) NULL
+)
+GO
+CREATE TABLE GoogleMapApiGeoCodeQueryCache (
+    QueryAddress nvarchar(max) NULL,
+    GeocodeResponseJSON nvarchar(max) NULL,
+    CreateDate datetime NULL
+)
+GO
+CREATE TABLE IncardVoucherList (
+    VoucherNo nvarchar(max) NULL,
+    ValidDate nvarchar(max) NULL,
+    ExpiryDate nvarchar(max) NULL,
+    Type nvarchar(max) NULL,
+    Value nvarchar(max) NULL,
+    Unit nvarchar(max) NULL,
+    MinSpdAmt nvarchar(max) NULL,
+    MaxDisAmt nvarchar(max) NULL,
+    Status nvarchar(max) NULL,
+    InvoiceNo nvarchar(max) NULL,
+    TerminalID nvarchar(max) NULL,
+    ThisOutletRedeemable nvarchar(max) NULL,
+    RewardTitle nvarchar(max) NULL
+)
+GO
+CREATE TABLE OutOfStock (
+    Barcode nvarchar(20) NULL,
+    CreateBy nvarchar(50) NULL,
+    CreateDate datetime NULL,
+    Description nvarchar(100) NULL,
+    Description1 nvarchar(100) NULL
+)
+GO
+CREATE TABLE ResubmitEIS (
+    DocumentNo nvarchar(20) NULL,
+    DocumentDate datetime NULL,
+    DocumentTime datetime NULL,
+    Amount decimal(18,2) NULL,
+    Discount decimal(18,2) NULL,
+    CentBalance decimal(18,2) NULL,
+    NetTotal decimal(18,2) NULL
+)
+GO
 CREATE TABLE ROCashSaleMasterLog (
     Remark nvarchar(255) NULL,
     HoldBillNo nvarchar(255) NULL,
     Email nvarchar(255) NULL
 )
 GO
+CREATE TABLE SelectedTable (
+    DocumentNo nvarchar(20) NULL,
+    TableNo nvarchar(20) NULL,
+    Position int NULL,
+    TotalRec int NULL,
+    MasterTableNo nvarchar(20) NULL,
+    Section nvarchar(20) NULL
+)
+GO
+CREATE TABLE StampRedeemList (
+    ItemDescription nvarchar(max) NULL,
+    StampID nvarchar(max) NULL,
+    StampRedeemValue smallint NULL,
+    ID smallint NULL,
+    Barcode nvarchar(max) NULL,
+    Qty int NULL,
+    QtyStampRedeemValue int NULL
+)
+GO
 CREATE TABLE SysCompanyProfile (
-    CompanyID int NULL,
+    CompanyID int IDENTITY(1,1) NOT NULL,
     CompanyName nvarchar(max) NULL,
     ROCNo nvarchar(max) NULL,
     Address1 nvarchar(max) NULL,
@@ -3465,12 +3734,13 @@ CREATE TABLE SysDocNo (
     DocumentGroup nvarchar(max) NULL,
     DocumentType nvarchar(max) NULL,
     Description nvarchar(max) NULL,
-    LastNumber nvarchar(max) NULL,
+    LastNumber int NULL,
     EditBy nvarchar(max) NULL,
     EditDate datetime NULL
 )
 GO
-CREATE TABLE SysLogAPITrxRow (
+CREATE TABLE SysLogAPITrx (
+    RecordID uniqueidentifier NULL,
     LogLevel int NULL,
     LogModule nvarchar(max) NULL,
     LogInfo nvarchar(max) NULL,
@@ -3500,7 +3770,7 @@ CREATE TABLE SysLogCreditCardTerminalFieldData (
 )
 GO
 CREATE TABLE SysLogEWalletTrx (
-    RecordID int NULL,
+    RecordID uniqueidentifier NULL,
     LogLevel int NULL,
     LogInfo nvarchar(max) NULL,
     TrxDate datetime NULL,
@@ -3508,20 +3778,20 @@ CREATE TABLE SysLogEWalletTrx (
 )
 GO
 CREATE TABLE SysLogGivadoWebAPIRequest (
+    SolvaDexOrderID nvarchar(max) NULL,
     JsonRequestBody nvarchar(max) NULL,
     IsSuccess nvarchar(max) NULL,
     RequestResult nvarchar(max) NULL,
     Usercode nvarchar(max) NULL,
-    TrxDate datetime NULL,
-    SolvaDexOrderID nvarchar(max) NULL
+    TrxDate datetime NULL
 )
 GO
 CREATE TABLE SysLogINCardAPI (
     DocumentNo nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
     RequestData nvarchar(max) NULL,
     ResponseData nvarchar(max) NULL,
     ErrorMessage nvarchar(max) NULL,
-    RequestUrl nvarchar(max) NULL,
     IsSetTimeOut nvarchar(max) NULL,
     RequestTimeOut nvarchar(max) NULL,
     Usercode nvarchar(max) NULL,
@@ -3529,7 +3799,7 @@ CREATE TABLE SysLogINCardAPI (
 )
 GO
 CREATE TABLE SysLogINcardRegistration (
-    RecordID int NULL,
+    RecordID int IDENTITY(1,1) NOT NULL,
     RegistrationDate datetime NULL,
     RegistrationTime datetime NULL,
     LocationID nvarchar(max) NULL,
@@ -3540,8 +3810,18 @@ CREATE TABLE SysLogINcardRegistration (
     IsSync nvarchar(max) NULL
 )
 GO
+CREATE TABLE SysLogNotice2GoAPI (
+    DocumentNo nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
+    RequestData nvarchar(max) NULL,
+    ResponseData nvarchar(max) NULL,
+    ErrorMessage nvarchar(max) NULL,
+    Usercode nvarchar(max) NULL,
+    TrxDate datetime NULL
+)
+GO
 CREATE TABLE SysLogRMSTNGTerminal (
-    RecordID int NULL,
+    RecordID uniqueidentifier NULL,
     DocumentNo nvarchar(max) NULL
 )
 GO
@@ -3829,16 +4109,22 @@ CREATE TABLE SysSetting (
     SolvaDexVendor nvarchar(20) NULL,
     O2OEcomAPIURL nvarchar(300) NULL,
     O2OEcomAPIKey nvarchar(300) NULL,
-    IsEnforcePasswordComplexityForPOSUser nvarchar(1) NULL
+    IsEnforcePasswordComplexityForPOSUser nvarchar(1) NULL,
+    IsUseInCardPackage nvarchar(1) NULL,
+    PrescriptionIsAbleCloseAfterPrint nvarchar(1) NULL,
+    IsEnableLoadAllStockPrompt nvarchar(255) NULL,
+    IsRetail nvarchar(255) NULL,
+    MifareDepositBarcode nvarchar(255) NULL,
+    MifareRefundBarcode nvarchar(255) NULL
 )
 GO
 CREATE TABLE SysTerminalCounterHist (
+    Terminal nvarchar(50) NULL,
     CounterOpenBy nvarchar(10) NULL,
     CounterOpenTime datetime NULL,
     CounterCloseBy nvarchar(10) NULL,
     CounterCloseTime datetime NULL,
     CounterOpenAmount decimal(18,2) NULL,
-    Terminal nvarchar(50) NULL,
     sCounterStatus nvarchar(255) NULL
 )
 GO
@@ -3855,11 +4141,11 @@ CREATE TABLE SysTerminalCounterShiftHist (
 )
 GO
 CREATE TABLE SysTerminalSetting (
-    StartupScreen nvarchar(255) NULL,
+    StartupScreen int NULL,
     terminal nvarchar(255) NULL,
     sIsUseOpenCounter nvarchar(255) NULL,
     sCounterStatus nvarchar(255) NULL,
-    OpeningAmt decimal(18,2) NULL,
+    OpeningAmt decimal(18,4) NULL,
     RMSTouchNGOLastSAMMariesDate datetime NULL,
     RMSTouchNGOLastTransactionDate datetime NULL,
     InCardSecureCode nvarchar(255) NULL,
@@ -3876,7 +4162,75 @@ CREATE TABLE SysTerminalSetting (
     TouchNGoAccessCode nvarchar(255) NULL,
     TouchNGoTerminalID nvarchar(255) NULL,
     Printer nvarchar(255) NULL,
-    Menu nvarchar(255) NULL
+    Menu nvarchar(255) NULL,
+    IsPineLabsTerminalProductionMode nvarchar(1) NULL,
+    CounterOpenTime datetime NULL,
+    CounterOpenAmount decimal(18,4) NULL,
+    GHLBankCharges decimal(18,4) NULL,
+    GHLTransactionResponseTimeOut decimal(18,4) NULL,
+    iDailyDetailOrderBy int NULL,
+    iDailyDetailThenBy int NULL,
+    DisplayLine1 int NULL,
+    DisplayLine2 int NULL,
+    DisplayPosition int NULL,
+    PineLabsTerminalCountDownTimer int NULL,
+    ReceiptPrinting int NULL,
+    ScanPaperFeed int NULL,
+    AutoLockUser nvarchar(255) NULL,
+    CounterOpenBy nvarchar(255) NULL,
+    CounterPrefix nvarchar(255) NULL,
+    CreditCardPrintDuplicate nvarchar(255) NULL,
+    Display1 nvarchar(255) NULL,
+    Display2 nvarchar(255) NULL,
+    sDisplayBaudRate nvarchar(255) NULL,
+    DisplayClose1 nvarchar(255) NULL,
+    DisplayClose2 nvarchar(255) NULL,
+    sDisplayDataBit nvarchar(255) NULL,
+    sDisplayParity nvarchar(255) NULL,
+    DisplayPort nvarchar(255) NULL,
+    sDisplayStopBit nvarchar(255) NULL,
+    DrawerCommand nvarchar(255) NULL,
+    DrawerPort nvarchar(255) NULL,
+    EISIsLink nvarchar(255) NULL,
+    GHLComPortBaudRate nvarchar(255) NULL,
+    GHLComPortDataBits nvarchar(255) NULL,
+    GHLComPortName nvarchar(255) NULL,
+    GHLComPortParity nvarchar(255) NULL,
+    GHLComPortStopBits nvarchar(255) NULL,
+    GHLLinkToBank nvarchar(255) NULL,
+    isDescription1 nvarchar(255) NULL,
+    IsEnableFingerPrintDevice nvarchar(255) NULL,
+    IsForceCashCount nvarchar(255) NULL,
+    IsLinkDisplay nvarchar(255) NULL,
+    IsLinkDrawer nvarchar(255) NULL,
+    IsLinkScreenDisplay nvarchar(255) NULL,
+    sIsOpenDrawerAfterClose nvarchar(255) NULL,
+    sIsOpenDrawerAfterOpen nvarchar(255) NULL,
+    IsPayClose nvarchar(255) NULL,
+    sIsPrintCashCount nvarchar(255) NULL,
+    IsCloseCounterPrint nvarchar(255) NULL,
+    sIsPrintDailycollection nvarchar(255) NULL,
+    sIsPrintDailyDetail nvarchar(255) NULL,
+    sIsPrintDailySummary nvarchar(255) NULL,
+    sIsPrintDepositCollection nvarchar(255) NULL,
+    sIsPrintEOD nvarchar(255) NULL,
+    IsPrinteWalletSlip nvarchar(255) NULL,
+    sIsPrintPointRedemption nvarchar(255) NULL,
+    sIsPrintRefund nvarchar(255) NULL,
+    IsPrintReportInDotMatrix nvarchar(255) NULL,
+    IsScanPrintCut nvarchar(255) NULL,
+    IsUseCashDrawerCommand nvarchar(255) NULL,
+    IsUseScreenDisplay2 nvarchar(255) NULL,
+    sDisplayManualSetting nvarchar(255) NULL,
+    MifareComPortName nvarchar(255) NULL,
+    sPromptMultiReceiptRep nvarchar(255) NULL,
+    RevenueTerminalComPort nvarchar(255) NULL,
+    RMSTouchNGOPortName nvarchar(255) NULL,
+    ShutDownWin nvarchar(255) NULL,
+    TerminalCashLimitAlert nvarchar(255) NULL,
+    TimeAttendLoginPwdType nvarchar(255) NULL,
+    IsAdvTimeAttendType nvarchar(255) NULL,
+    WeighingMachineModel nvarchar(255) NULL
 )
 GO
 CREATE TABLE Vloy_mt_CardType (

@@ -101,8 +101,6 @@ Namespace DevExpress.XtraEditors
         Public Property ToolTipTitle As String
         Public Property ToolTipIconType As ToolTipIconType
         Public Property SuperTip As SuperToolTip
-        Public Property AllowHtmlDraw As DefaultBoolean
-        Public Property AutoWidthInLayoutControl As Boolean
 
         Public Shadows Property Image As Image
             Get
@@ -172,11 +170,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property ImageAlignToText As ImageAlignToText
         Public Property LineLocation As LineLocation
-        Public Property LineVisible As Boolean
-        Public Property LineOrientation As LabelLineOrientation
         Public Property ToolTip As String
-        Public Property ShowLineShadow As Boolean
-        Public Property AllowHtmlString As Boolean
 
         Public Shadows Property AutoSizeMode As LabelAutoSizeMode
             Get
@@ -210,12 +204,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Enum LabelLineOrientation
-        [Default]
-        Horizontal
-        Vertical
-    End Enum
-
     Public Class HyperlinkLabelControl
         Inherits LabelControl
         Public Sub New()
@@ -238,7 +226,6 @@ Namespace DevExpress.XtraEditors
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property AllowTouchScroll As Boolean
-        Public Property ContentImageAlignment As ContentAlignment
 
         Public Shadows Property BorderStyle As BorderStyles
             Get
@@ -280,7 +267,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceCaption As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property BorderStyle As BorderStyles
-        Public Property CaptionLocation As Locations
 
         Public Property ShowCaption As Boolean
             Get
@@ -311,6 +297,11 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Form on Form; the look-and-feel settings are kept.</summary>
     Public Class XtraForm
         Inherits Form
+
+        Public Sub New()
+            AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
+        End Sub
+
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
@@ -318,6 +309,11 @@ Namespace DevExpress.XtraEditors
     ''' <summary>User control on UserControl; the look-and-feel settings are kept.</summary>
     Public Class XtraUserControl
         Inherits UserControl
+
+        Public Sub New()
+            AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
+        End Sub
+
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
@@ -327,6 +323,7 @@ Namespace DevExpress.XtraEditors
         Inherits ScrollableControl
         Public Sub New()
             AutoScroll = True
+            AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
         End Sub
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
