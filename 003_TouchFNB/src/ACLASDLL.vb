@@ -5,10 +5,10 @@ Class ACLASDLL
     ''' <summary>
     ''' Ansi makes this declaration pass the port name as an ANSI string.
     ''' </summary>
-    Declare Ansi Function __Open Lib "SensorDll.dll" (ByVal CommName As String, ByVal BaudRate As Integer) As Boolean
-    Declare Function __Close Lib "SensorDll.dll" () As Boolean
+    Private Declare Ansi Function NativeOpen Lib "SensorDll.dll" Alias "__Open" (ByVal CommName As String, ByVal BaudRate As Integer) As Boolean
+    Private Declare Function NativeClose Lib "SensorDll.dll" Alias "__Close" () As Boolean
     Declare Function __GetWeight Lib "SensorDll.dll" () As String
-    Declare Function __GetWeightEx Lib "SensorDll.dll" (ByRef ret As Text.StringBuilder) As Boolean
+    Private Declare Function NativeGetWeightEx Lib "SensorDll.dll" Alias "__GetWeightEx" (ByRef ret As Text.StringBuilder) As Boolean
     Declare Function __Weight Lib "SensorDll.dll" (ByVal Id As String) As Boolean
     Declare Function __SetUnitValue Lib "SensorDll.dll" (ByVal value As UInt16, ByVal Id As String) As Boolean
     Declare Function __Zero Lib "SensorDll.dll" (ByVal Id As String) As Boolean
@@ -20,6 +20,32 @@ Class ACLASDLL
     Declare Function __SetUsbDeviceStr Lib "SensorDll.dll" (ByVal sDev As String) As Boolean
 
     Declare Function GetWeight Lib "SensorDll.dll" () As String
+
+    ' The scale calls the program makes answer False when the scale library is missing (Mono on
+    ' Linux), as for a scale that does not answer.
+    Shared Function __Open(ByVal CommName As String, ByVal BaudRate As Integer) As Boolean
+        Try
+            Return NativeOpen(CommName, BaudRate)
+        Catch ex As DllNotFoundException
+            Return False
+        End Try
+    End Function
+
+    Shared Function __Close() As Boolean
+        Try
+            Return NativeClose()
+        Catch ex As DllNotFoundException
+            Return False
+        End Try
+    End Function
+
+    Shared Function __GetWeightEx(ByRef ret As Text.StringBuilder) As Boolean
+        Try
+            Return NativeGetWeightEx(ret)
+        Catch ex As DllNotFoundException
+            Return False
+        End Try
+    End Function
 
 
     '声明回调函数

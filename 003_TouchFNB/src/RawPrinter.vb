@@ -75,7 +75,15 @@ Public Class RawPrinter
         'Assume failure unless you specifically succeed.
 
         ' Open the printer.
-        If OpenPrinter(szPrinterName.Normalize(), hPrinter, IntPtr.Zero) Then
+        Dim bOpened As Boolean
+        Try
+            bOpened = OpenPrinter(szPrinterName.Normalize(), hPrinter, IntPtr.Zero)
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+            ' No Windows print spooler (Mono on Linux): the bytes go where the report stand-in
+            ' writes its documents, and without such a folder no printer is reported.
+            Return WriteToReportOutput(szPrinterName, pBytes, dwCount)
+        End Try
+        If bOpened Then
             ' Start a document.
             If StartDocPrinter(hPrinter, 1, di) Then
                 ' Start a page.
@@ -99,6 +107,19 @@ Public Class RawPrinter
         Return dwRet
     End Function
     ' SendBytesToPrinter()
+
+    ''' <summary>Appends the bytes to {printer}.raw in the report output folder; False when none is set.</summary>
+    Private Shared Function WriteToReportOutput(ByVal szPrinterName As String, ByVal pBytes As IntPtr, ByVal dwCount As Int32) As Boolean
+        Dim sFolder As String = Stimulsoft.Report.StiReport.OutputFolder
+        If String.IsNullOrEmpty(sFolder) Then Return False
+        Dim bytes(dwCount - 1) As Byte
+        Marshal.Copy(pBytes, bytes, 0, dwCount)
+        Directory.CreateDirectory(sFolder)
+        Using fs As New FileStream(Path.Combine(sFolder, szPrinterName & ".raw"), FileMode.Append)
+            fs.Write(bytes, 0, dwCount)
+        End Using
+        Return True
+    End Function
 
     ' When the function is given a file name, it opens the file, 
     ' reads its binary contents into a new BYTE array, 

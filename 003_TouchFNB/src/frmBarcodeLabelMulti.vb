@@ -273,7 +273,7 @@ Partial Public Class frmBarcodeLabelMulti
 
     End Sub
 
-    Private Sub frmBarcodeLabelMulti_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmBarcodeLabelMulti_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Escape Then
 
             btnClose_Click(sender, e)
