@@ -124,7 +124,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.CellMouseClick, AddressOf OnCellMouseClick
             AddHandler Grid.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             AddHandler Grid.CellBeginEdit, AddressOf OnCellBeginEdit
-            AddHandler Grid.EditingControlShowing, Sub(s, e) RaiseEvent ShownEditor(Me, EventArgs.Empty)
+            AddHandler Grid.EditingControlShowing, AddressOf OnEditingControlShowing
             AddHandler Grid.CellValidating, AddressOf OnCellValidating
             AddHandler Grid.RowValidating, AddressOf OnRowValidating
             AddHandler Grid.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
@@ -142,6 +142,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 #Region "Data binding"
         ''' <summary>Binds the view to a list (the control's DataSource for the main view, a relation's rows for a detail).</summary>
         Friend Sub SetSource(source As Object, member As String)
+            If source Is _source AndAlso If(member, "") = _member AndAlso source IsNot Nothing Then Return
             _source = source
             _member = If(member, "")
             If _manager IsNot Nothing Then RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged
@@ -225,7 +226,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _initCount > 0 OrElse _syncing Then Return
             _syncing = True
             Try
-                Grid.CurrentCell = Nothing
+                Try
+                    Grid.CurrentCell = Nothing
+                Catch ex As InvalidOperationException
+                    Grid.CancelEdit()
+                End Try
                 Grid.Columns.Clear()
                 If Not Object.Equals(Grid.DataSource, _source) OrElse Grid.DataMember <> _member Then
                     Grid.DataSource = Nothing
@@ -307,9 +312,37 @@ Namespace DevExpress.XtraGrid.Views.Base
             bl.ApplySort(pd, If(info.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, ListSortDirection.Descending, ListSortDirection.Ascending))
         End Sub
 
-        ''' <summary>Column filters are set only through the list (its RowFilter or BindingSource.Filter), so the view holds none to clear.</summary>
-        Public Sub ClearColumnsFilter()
+#Region "Find text"
+        Private _findText As String = ""
+        Private _baseFilter As String
+        Private _findFilter As String
+
+        ''' <summary>Shows only the rows where a shown column's text contains the find text; the list's own filter
+        ''' (RowFilter or BindingSource.Filter, as the code sets it) still applies.</summary>
+        Friend Sub ApplyFindText(text As String)
+            Dim list = TryCast(Manager()?.List, IBindingListView)
+            If list Is Nothing OrElse Not list.SupportsFiltering Then Return
+            _findText = If(text, "").Trim()
+            Dim current = If(list.Filter, "")
+            If _findFilter Is Nothing OrElse current <> _findFilter Then _baseFilter = current
+            Dim fields = Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.DataPropertyName <> "").Select(Function(c) c.DataPropertyName).ToList()
+            Dim find As String = Nothing
+            If _findText <> "" AndAlso fields.Count > 0 Then
+                Dim pattern = String.Concat(_findText.Select(Function(ch) If("[]*%".Contains(ch), "[" & ch & "]", If(ch = "'"c, "''", CStr(ch)))))
+                find = String.Join(" OR ", fields.Select(Function(f) $"CONVERT([{f}], 'System.String') LIKE '%{pattern}%'"))
+            End If
+            Dim combined = If(find Is Nothing, _baseFilter, If(_baseFilter = "", find, $"({_baseFilter}) AND ({find})"))
+            _findFilter = If(find Is Nothing, Nothing, combined)
+            list.Filter = combined
+            CheckRowCount()
         End Sub
+
+        ''' <summary>Takes away the rows filter typed into the grid's find box; the list's own filter stays.</summary>
+        Public Sub ClearColumnsFilter()
+            If _findText <> "" Then ApplyFindText("")
+            GridControl?.ClearFindBox()
+        End Sub
+#End Region
 
         Public Sub BestFitColumns()
             Grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
@@ -787,6 +820,24 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub OnCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             e.Cancel = Not AllowEditor() OrElse OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
         End Sub
+
+        Private _editingControl As Control
+
+        ''' <summary>The grid's text box edits the cell; its key and click events are raised on the column's editor, as an in-place editor's are.</summary>
+        Private Sub OnEditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+            If _editingControl IsNot e.Control Then
+                _editingControl = e.Control
+                AddHandler e.Control.KeyDown, Sub(s, k) CurrentColumnEdit()?.RaiseKeyDown(s, k)
+                AddHandler e.Control.KeyPress, Sub(s, k) CurrentColumnEdit()?.RaiseKeyPress(s, k)
+                AddHandler e.Control.Click, Sub(s, k) CurrentColumnEdit()?.RaiseClick(s, k)
+            End If
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+
+        Private Function CurrentColumnEdit() As DevExpress.XtraEditors.Repository.RepositoryItem
+            If Grid.CurrentCell Is Nothing Then Return Nothing
+            Return GridColumnOf(Grid.Columns(Grid.CurrentCell.ColumnIndex))?.ColumnEdit
+        End Function
 
         ''' <summary>Raises ShowingEditor; False when a handler cancels the editor.</summary>
         Friend Function AllowEditor() As Boolean
