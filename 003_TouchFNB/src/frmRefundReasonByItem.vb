@@ -1,0 +1,31 @@
+''' <summary>
+''' Takes the reason for refunding one line; Update Item closes with OK and the reason in
+''' sReason. The theme colours PanelControl1, PanelControl2 and btnUpdateItemRefundReason.
+''' </summary>
+Public Class frmRefundReasonByItem
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Public sReason As String = ""
+
+    Friend WithEvents PanelControl1 As New DevExpress.XtraEditors.PanelControl With {.Dock = DockStyle.Top, .Height = 40}
+    Friend WithEvents PanelControl2 As New DevExpress.XtraEditors.PanelControl With {.Dock = DockStyle.Fill}
+    Friend WithEvents txtReason As New DevExpress.XtraEditors.MemoEdit With {.Dock = DockStyle.Fill}
+    Friend WithEvents btnUpdateItemRefundReason As New DevExpress.XtraEditors.SimpleButton With {.Text = "&Update Item", .Dock = DockStyle.Bottom, .Height = 45}
+
+    Public Sub New()
+        Name = "frmRefundReasonByItem"
+        Text = "Item Refund Reason"
+        StartPosition = FormStartPosition.CenterScreen
+        Size = New Size(480, 300)
+        PanelControl1.Controls.Add(New Label With {.Text = "Item Refund Reason", .Dock = DockStyle.Fill, .Font = New Font("Tahoma", 12.0!, FontStyle.Bold)})
+        PanelControl2.Controls.Add(txtReason)
+        PanelControl2.Controls.Add(btnUpdateItemRefundReason)
+        Controls.Add(PanelControl2)
+        Controls.Add(PanelControl1)
+    End Sub
+
+    Private Sub btnUpdateItemRefundReason_Click(sender As Object, e As EventArgs) Handles btnUpdateItemRefundReason.Click
+        sReason = txtReason.Text.Trim
+        DialogResult = DialogResult.OK
+    End Sub
+End Class
