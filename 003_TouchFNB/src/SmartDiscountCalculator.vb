@@ -83,7 +83,7 @@ Public Class SmartDiscountCalculator
         ' "+" and "/" both chain discounts. A percentage applies to the amount left after the
         ' earlier parts. Example: input 100 with "10%+5" gives discount 15; with "10%/10%" it
         ' gives 10 + 9 = 19.
-        Dim myDiscountSource() As String = FDiscountType.Split("+", "/")
+        Dim myDiscountSource() As String = FDiscountType.Split("+"c, "/"c)
 
         ' Reset FAmountDiscount
         FAmountDiscount = 0.0

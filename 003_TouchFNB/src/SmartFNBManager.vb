@@ -109,7 +109,7 @@ Public Class SmartFNBManager
                 Dim vNextModifierGroup As String = String.Empty
                 ' If several rows match the group, each overwrites the level-01 columns, and the
                 ' next group comes from the last row.
-                For Each dr As DataRow In vModifierGroupDT.Select(vCurrentModifierGroup.GenerateScript(vCurrentModifierGroup.SQL, False))
+                For Each dr As DataRow In vModifierGroupDT.Select(vCurrentModifierGroup.GenerateScript(vCurrentModifierGroup.SQL))
                     vNextModifierGroup = dr("NextModifierGroup").ToString
                     Dim vCurrentModifierGroupQty As Decimal = Convert.ToDecimal(dr("ModifierGroupQty"))
                     itm("ModifierGroup01") = vFirstModifierGrp
@@ -121,7 +121,7 @@ Public Class SmartFNBManager
                     V_Query_SUM.SetParameter("PositionNo", vPositionNo, True)
                     ' The sum covers rows in the same position and group. When no row matches,
                     ' Compute returns DBNull, which is counted as 0 below.
-                    Dim V_Value_SUM As Object = vModifierGroupSalesData.Compute("SUM(UomQty)", V_Query_SUM.GenerateScript(V_Query_SUM.SQL, False))
+                    Dim V_Value_SUM As Object = vModifierGroupSalesData.Compute("SUM(UomQty)", V_Query_SUM.GenerateScript(V_Query_SUM.SQL))
                     If Not IsNothing(V_Value_SUM) Then
                         Dim vTotalSalesQty As Decimal = 0
                         If Not IsDBNull(V_Value_SUM) Then
@@ -133,8 +133,8 @@ Public Class SmartFNBManager
                         Dim V_Query_SUM_TOPPING As New SmartPOSCommand("ModifierGroup = @ModifierGroup#s AND PositionNo = @PositionNo#s and IsNull(Barcode,'')='' ")
                         V_Query_SUM_TOPPING.SetParameter("ModifierGroup", vFirstModifierGrp, True)
                         V_Query_SUM_TOPPING.SetParameter("PositionNo", vPositionNo, True)
-                        V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL, False)
-                        Dim vToppingCount As Integer = vModifierGroupSalesData.Select(V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL, False)).Length
+                        V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL)
+                        Dim vToppingCount As Integer = vModifierGroupSalesData.Select(V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL)).Length
                         vTotalSalesQty += vToppingCount
                         itm("ModifierGroup01TotalQty") = vTotalSalesQty
 
@@ -157,7 +157,7 @@ Public Class SmartFNBManager
                 Dim vModGroupFlowCounter As Integer = 2
                 While vNextModifierGroup <> String.Empty And vModGroupFlowCounter <= 10
                     vCurrentModifierGroup.SetParameter("ModifierGroup", vNextModifierGroup, True)
-                    For Each dr As DataRow In vModifierGroupDT.Select(vCurrentModifierGroup.GenerateScript(vCurrentModifierGroup.SQL, False))
+                    For Each dr As DataRow In vModifierGroupDT.Select(vCurrentModifierGroup.GenerateScript(vCurrentModifierGroup.SQL))
                         ' Unlike level 01, the quantity here is already scaled: a group quantity
                         ' of 1 with UomQty 2 gives 2.
                         Dim vCurrentModifierGroupQty As Decimal = Convert.ToDecimal(dr("ModifierGroupQty")) * vQty
@@ -169,7 +169,7 @@ Public Class SmartFNBManager
                         Dim V_Query_SUM As New SmartPOSCommand("ModifierGroup = @ModifierGroup#s AND PositionNo = @PositionNo#s")
                         V_Query_SUM.SetParameter("ModifierGroup", vNextModifierGroup, True)
                         V_Query_SUM.SetParameter("PositionNo", vPositionNo, True)
-                        Dim V_Value_SUM As Object = vModifierGroupSalesData.Compute("SUM(UomQty)", V_Query_SUM.GenerateScript(V_Query_SUM.SQL, False))
+                        Dim V_Value_SUM As Object = vModifierGroupSalesData.Compute("SUM(UomQty)", V_Query_SUM.GenerateScript(V_Query_SUM.SQL))
                         If Not IsNothing(V_Value_SUM) Then
                             Dim vTotalSalesQty As Decimal = 0
                             If Not IsDBNull(V_Value_SUM) Then
@@ -178,8 +178,8 @@ Public Class SmartFNBManager
                             Dim V_Query_SUM_TOPPING As New SmartPOSCommand("ModifierGroup = @ModifierGroup#s AND PositionNo = @PositionNo#s and IsNull(Barcode,'')='' ")
                             V_Query_SUM_TOPPING.SetParameter("ModifierGroup", vNextModifierGroup, True)
                             V_Query_SUM_TOPPING.SetParameter("PositionNo", vPositionNo, True)
-                            V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL, False)
-                            Dim vToppingCount As Integer = vModifierGroupSalesData.Select(V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL, False)).Length
+                            V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL)
+                            Dim vToppingCount As Integer = vModifierGroupSalesData.Select(V_Query_SUM_TOPPING.GenerateScript(V_Query_SUM_TOPPING.SQL)).Length
                             vTotalSalesQty += vToppingCount
 
                             itm(String.Format("ModifierGroup{0}TotalQty", vModGroupFlowCounter.ToString.PadLeft(2, "0"))) = vTotalSalesQty

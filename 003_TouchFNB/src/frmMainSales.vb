@@ -231,7 +231,7 @@ Partial Public Class frmMain
         showOnHold()
     End Sub
 
-    Private Sub btnReprint_Click(sender As Object, e As EventArgs) Handles btnReprint.Click
+    Public Sub btnReprint_Click(sender As Object, e As EventArgs) Handles btnReprint.Click
         If CheckUserAccess("10008") = False Then Exit Sub
         Timer1.Enabled = False
         ShowDialogWithSplash(Me, frmReprintReceipt)
@@ -313,6 +313,14 @@ Partial Public Class frmMain
         ElseIf e.KeyCode = Keys.Down Then
             btnDown_Click(sender, e)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The keypad types its button's text (0-9, 00) into the barcode box.
+    ''' </summary>
+    Private Sub btn0_Click(sender As Object, e As EventArgs) Handles btn0.Click, btn1.Click, btn2.Click, btn3.Click, btn4.Click, btn5.Click, btn6.Click, btn7.Click, btn8.Click, btn9.Click, btnDot.Click
+        txtBarcode.Text &= CType(sender, SimpleButton).Text
+        txtBarcode.Focus()
     End Sub
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click

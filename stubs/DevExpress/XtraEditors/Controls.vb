@@ -304,6 +304,24 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public ReadOnly Property Appearance As New AppearanceObject
+
+        ''' <summary>The designer's stored background image and layout: the form's own.</summary>
+        Public Property BackgroundImageStore As Image
+            Get
+                Return BackgroundImage
+            End Get
+            Set(value As Image)
+                BackgroundImage = value
+            End Set
+        End Property
+        Public Property BackgroundImageLayoutStore As ImageLayout
+            Get
+                Return BackgroundImageLayout
+            End Get
+            Set(value As ImageLayout)
+                BackgroundImageLayout = value
+            End Set
+        End Property
     End Class
 
     ''' <summary>User control on UserControl; the look-and-feel settings are kept.</summary>
