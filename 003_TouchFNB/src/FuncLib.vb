@@ -3342,7 +3342,15 @@ terr:
         End Try
     End Sub
 
-    Public Function InsertPaymentSettle(ByVal MerchantId As String, ByVal DocNo As String, ByVal PaymentCode As String, ByVal CardNo As String, ByVal PaymentVendor As String, ByVal PaymentVendorType As String, ByVal Amount As Decimal, ByVal CardName As String, ByVal ApprovalCode As String, ByVal VendorReferenceNo As String, ByVal CardType As String, ByVal TransactionNumber As String, ByVal Status As String, ByVal TID As String, ByVal OrderNumber As String, ByVal TranType As String, ByVal MID As String, ByVal ApplID As String, ByVal ApplName As String, ByVal SignatureRequired As String, ByVal TraceNo As String, ByVal PrintCustomerCopy As String, ByVal QRTransactionID As String, ByVal QRHostRetrievalRefNo As String)
+    ''' <summary>
+    ''' The form with four more values that the DuitNow and Pine Labs screens pass (outlet, manager or card
+    ''' expiry); AcCSMPaymentSettle keeps none of them, so the settlement is written as above.
+    ''' </summary>
+    Public Function InsertPaymentSettle(ByVal MerchantId As String, ByVal DocNo As String, ByVal PaymentCode As String, ByVal CardNo As String, ByVal PaymentVendor As String, ByVal PaymentVendorType As String, ByVal Amount As Decimal, ByVal CardName As String, ByVal ApprovalCode As String, ByVal VendorReferenceNo As String, ByVal CardType As String, ByVal TransactionNumber As String, ByVal Status As String, ByVal TID As String, ByVal OrderNumber As String, ByVal TranType As String, ByVal MID As String, ByVal ApplID As String, ByVal ApplName As String, ByVal SignatureRequired As String, ByVal TraceNo As String, ByVal PrintCustomerCopy As String, ByVal QRTransactionID As String, ByVal QRHostRetrievalRefNo As String, ByVal AdditionalInfo1 As String, ByVal AdditionalInfo2 As String, ByVal AdditionalInfo3 As String, ByVal AdditionalInfo4 As String)
+        Return InsertPaymentSettle(MerchantId, DocNo, PaymentCode, CardNo, PaymentVendor, PaymentVendorType, Amount, CardName, ApprovalCode, VendorReferenceNo, CardType, TransactionNumber, Status, TID, OrderNumber, TranType, MID, ApplID, ApplName, SignatureRequired, TraceNo, PrintCustomerCopy, QRTransactionID, QRHostRetrievalRefNo)
+    End Function
+
+    Public Function InsertPaymentSettle(ByVal MerchantId As String, ByVal DocNo As String, ByVal PaymentCode As String, ByVal CardNo As String, ByVal PaymentVendor As String, ByVal PaymentVendorType As String, ByVal Amount As Decimal, ByVal CardName As String, ByVal ApprovalCode As String, ByVal VendorReferenceNo As String, ByVal CardType As String, ByVal TransactionNumber As String, ByVal Status As String, ByVal TID As String, ByVal OrderNumber As String, ByVal TranType As String, ByVal MID As String, ByVal ApplID As String, ByVal ApplName As String, ByVal SignatureRequired As String, ByVal TraceNo As String, ByVal PrintCustomerCopy As String, Optional ByVal QRTransactionID As String = "", Optional ByVal QRHostRetrievalRefNo As String = "")
         Try
             Dim sGuid As String = ""
             sGuid = Guid.NewGuid().ToString()

@@ -224,7 +224,7 @@ Partial Public Class frmInCardVoucherRedeemList
                             frmPayment.BSAcCSMPayment.Position = frmPayment.BSAcCSMPayment.Count - 1
 
                             frmPayment.CalAcCSMPaymentAmount()
-                            frmPayment.RefreshDisplayPaymentDetails()
+                            frmPayment.RefreshDisplay()
                             frmPayment.bINCardVoucherVerify = True
                             ' Passes the PIN on, together with the verified flag, to frmPayment.
                             frmPayment.sInCardPassword = sInCardPassword

@@ -238,7 +238,7 @@ Partial Public Class frmInCardVoucherRedeemList
                         ' Selects the new line before the totals and display are recalculated.
                         My.Forms.frmPayment.BSAcCSMPayment.Position = My.Forms.frmPayment.BSAcCSMPayment.Count - 1
                         My.Forms.frmPayment.CalAcCSMPaymentAmount()
-                        My.Forms.frmPayment.RefreshDisplayPaymentDetails()
+                        My.Forms.frmPayment.RefreshDisplay()
                         My.Forms.frmPayment.bINCardVoucherVerify = True
                         My.Forms.frmPayment.sInCardPassword = sInCardPassword
                     Next
