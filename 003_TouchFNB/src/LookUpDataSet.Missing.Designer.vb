@@ -4,16 +4,27 @@ Option Explicit On
 'Typed DataSet members that no other part of LookUpDataSet holds, written in the pattern of the generated parts.
 Partial Public Class LookUpDataSet
     Private tableAcGroup As AcGroupDataTable
+    
     Private tableAcINCardVoucherPlanM As AcINCardVoucherPlanMDataTable
+    
     Private tableAcINCardVoucherPlanRedeemExcludeStockAs As AcINCardVoucherPlanRedeemExcludeStockAsDataTable
+    
     Private tableAcINCardVoucherPlanRedeemStockAs As AcINCardVoucherPlanRedeemStockAsDataTable
+    
     Private tableAcMIFAREStockAs As AcMIFAREStockAsDataTable
+    
     Private tableAcStkPoisonPrescription As AcStkPoisonPrescriptionDataTable
+    
     Private tableAcCat As AcCatDataTable
+    
     Private tableAcStockBatchBalanceLocation As AcStockBatchBalanceLocationDataTable
+    
     Private tableAcStockPoisonPrescriptionFrequency As AcStockPoisonPrescriptionFrequencyDataTable
+    
     Private tableAcStockPoisonPrescriptionIndication As AcStockPoisonPrescriptionIndicationDataTable
+    
     Private tableAcBrand As AcBrandDataTable
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -23,6 +34,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcGroup
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -32,6 +44,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcINCardVoucherPlanM
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -41,6 +54,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcINCardVoucherPlanRedeemExcludeStockAs
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -50,6 +64,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcINCardVoucherPlanRedeemStockAs
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -59,6 +74,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcMIFAREStockAs
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -68,6 +84,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStkPoisonPrescription
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -77,6 +94,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcCat
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -86,6 +104,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStockBatchBalanceLocation
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -95,6 +114,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStockPoisonPrescriptionFrequency
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -104,6 +124,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStockPoisonPrescriptionIndication
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -113,56 +134,67 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcBrand
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcGroup() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcINCardVoucherPlanM() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcINCardVoucherPlanRedeemExcludeStockAs() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcINCardVoucherPlanRedeemStockAs() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcMIFAREStockAs() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStkPoisonPrescription() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcCat() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStockBatchBalanceLocation() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStockPoisonPrescriptionFrequency() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStockPoisonPrescriptionIndication() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcBrand() As Boolean

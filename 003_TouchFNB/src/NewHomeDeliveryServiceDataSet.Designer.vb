@@ -15,6 +15,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
     Inherits Global.System.Data.DataSet
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Public Sub New()
@@ -26,6 +27,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
         AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
         Me.EndInit
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
@@ -66,6 +68,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
         AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
         AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.BrowsableAttribute(true),  _
@@ -78,6 +81,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Me._schemaSerializationMode = value
         End Set
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
@@ -86,6 +90,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Return MyBase.Tables
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
@@ -94,6 +99,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Return MyBase.Relations
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Overrides Sub InitializeDerivedDataSet()
@@ -101,6 +107,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
         Me.InitClass
         Me.EndInit
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Public Overrides Function Clone() As Global.System.Data.DataSet
@@ -109,16 +116,19 @@ Partial Public Class NewHomeDeliveryServiceDataSet
         cln.SchemaSerializationMode = Me.SchemaSerializationMode
         Return cln
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Overrides Function ShouldSerializeTables() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Overrides Function ShouldSerializeRelations() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
@@ -148,6 +158,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Me.InitVars
         End If
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
@@ -156,10 +167,15 @@ Partial Public Class NewHomeDeliveryServiceDataSet
         stream.Position = 0
         Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
     End Function
+    
     Private tableAcHomeDeliveryServiceOrderM As AcHomeDeliveryServiceOrderMDataTable
+    
     Private tableAcHomeDeliveryServiceDocNo As AcHomeDeliveryServiceDocNoDataTable
+    
     Private tableAcvwHomeDeliveryServiceDocNo As AcvwHomeDeliveryServiceDocNoDataTable
+    
     Private relationAcHomeDeliveryServiceOrderM_AcvwHomeDeliveryServiceDocNo As Global.System.Data.DataRelation
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -169,6 +185,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Return Me.tableAcHomeDeliveryServiceOrderM
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -178,6 +195,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Return Me.tableAcHomeDeliveryServiceDocNo
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -187,21 +205,25 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Return Me.tableAcvwHomeDeliveryServiceDocNo
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Private Function ShouldSerializeAcHomeDeliveryServiceOrderM() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Private Function ShouldSerializeAcHomeDeliveryServiceDocNo() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Private Function ShouldSerializeAcvwHomeDeliveryServiceDocNo() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Private Sub InitClass()
@@ -219,15 +241,18 @@ Partial Public Class NewHomeDeliveryServiceDataSet
         Me.relationAcHomeDeliveryServiceOrderM_AcvwHomeDeliveryServiceDocNo = New Global.System.Data.DataRelation("AcHomeDeliveryServiceOrderM_AcvwHomeDeliveryServiceDocNo", New Global.System.Data.DataColumn() {Me.tableAcHomeDeliveryServiceOrderM.AcHomeDeliveryServiceOrderMGUIDColumn}, New Global.System.Data.DataColumn() {Me.tableAcvwHomeDeliveryServiceDocNo.AcHomeDeliveryServiceOrderMGUIDColumn}, false)
         Me.Relations.Add(Me.relationAcHomeDeliveryServiceOrderM_AcvwHomeDeliveryServiceDocNo)
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Private Sub InitExpressions()
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Overloads Sub InitVars()
         Me.InitVars(true)
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
@@ -251,6 +276,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
         End If
         Me.relationAcHomeDeliveryServiceOrderM_AcvwHomeDeliveryServiceDocNo = Me.Relations("AcHomeDeliveryServiceOrderM_AcvwHomeDeliveryServiceDocNo")
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -258,6 +284,7 @@ Partial Public Class NewHomeDeliveryServiceDataSet
             Me.InitVars
         End If
     End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
