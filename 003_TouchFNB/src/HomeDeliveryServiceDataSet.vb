@@ -4,7 +4,7 @@ Partial Class HomeDeliveryServiceDataSet
     ''' Sets the delivery status of one first-party delivery order; the status is stored by its
     ''' enum name. Returns the number of rows changed.
     ''' </summary>
-    Public Function UpdateMasterDeliveryStatus(ByVal orderGuid As Guid, ByVal status As HDSDeliveryStatusEnum) As Integer
+    Public Function UpdateMasterDeliveryStatus(ByVal orderGuid As Guid, ByVal status As TouchPOSDatabaseModule.HDSDeliveryStatusEnum) As Integer
         Using adapter As New HomeDeliveryServiceDataSetTableAdapters.AcFirstPartyDeliveryOrderMTableAdapter
             Return adapter.UpdateDeliveryStatusByGuid(status.ToString, orderGuid)
         End Using
