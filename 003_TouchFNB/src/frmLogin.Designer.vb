@@ -930,8 +930,6 @@ Partial Class frmLogin
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "Touch n Pos.jpeg")
-        Me.ImageList1.Images.SetKeyName(1, "flash_screen07a.jpg")
         '
         'Timer1
         '

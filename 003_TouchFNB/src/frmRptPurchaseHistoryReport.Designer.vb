@@ -178,8 +178,6 @@ Partial Class frmRptPurchaseHistoryReport
         '
         Me.ImageList1.ImageStream = CType(resources.GetObject("ImageList1.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.ImageList1.TransparentColor = System.Drawing.Color.Transparent
-        Me.ImageList1.Images.SetKeyName(0, "Spreadsheet2.png")
-        Me.ImageList1.Images.SetKeyName(1, "DocumentText.png")
         '
         'FnbDataSet
         '
