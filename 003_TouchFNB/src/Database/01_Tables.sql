@@ -3868,7 +3868,7 @@ CREATE TABLE SysModuleUser (
 )
 GO
 CREATE TABLE sysParam (
-    ParamValue decimal(18,2) NULL,
+    ParamValue nvarchar(50) NULL,
     CurrentVersion nvarchar(255) NULL
 )
 GO
@@ -4293,5 +4293,19 @@ CREATE TABLE Vloy_mt_Member (
     CurrentPoint decimal(18,4) NULL,
     PassportNo nvarchar(50) NULL,
     CountryCode nvarchar(50) NULL
+)
+GO
+CREATE TABLE AcSmartUpdater (
+    ProductName nvarchar(50) NOT NULL,
+    ProductVersion nvarchar(20) NOT NULL,
+    ProductBuild nvarchar(10) NOT NULL,
+    ScriptSeq int NOT NULL DEFAULT 1,
+    ScriptFileName nvarchar(50) NOT NULL,
+    IsScriptRun nvarchar(1) NOT NULL DEFAULT N'N',
+    ScriptRunCount int NOT NULL DEFAULT 0,
+    IsScriptRunHasError nvarchar(1) NOT NULL DEFAULT N'N',
+    ScriptRunDate datetime NULL,
+    ErrorLog nvarchar(4000) NULL,
+    PRIMARY KEY (ProductName, ProductVersion, ProductBuild, ScriptSeq)
 )
 GO

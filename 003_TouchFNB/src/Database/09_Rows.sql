@@ -10,3 +10,13 @@ GO
 INSERT INTO AcPersonal (Code, Name, FNBPassword, Active, IsSystemUser, isSupervisor, MaxDiscPercD, CreateBy, CreateDate)
 VALUES (N'ADMIN', N'Administrator', dbo.Fn_Encriptar(N'1234'), N'Y', N'Y', N'Y', 100, N'ADMIN', GETDATE())
 GO
+-- The schema is that of the program's own version (SmartUpdaterInfo: 2023.2 Build 0009), so the
+-- database says so and its upgrade scripts count as run.
+INSERT INTO SysParam (ParamValue) VALUES (N'2023.2 Build 0009')
+GO
+INSERT INTO AcSmartUpdater (ProductName, ProductVersion, ProductBuild, ScriptSeq, ScriptFileName, IsScriptRun, ScriptRunCount, IsScriptRunHasError, ScriptRunDate)
+VALUES (N'TouchPOS_Caring', N'2023.2', N'0000', 1, N'TouchPOS_Upgrade_2023_2_Build0000.sql', N'Y', 1, N'N', GETDATE())
+GO
+INSERT INTO AcSmartUpdater (ProductName, ProductVersion, ProductBuild, ScriptSeq, ScriptFileName, IsScriptRun, ScriptRunCount, IsScriptRunHasError, ScriptRunDate)
+VALUES (N'TouchPOS_Caring', N'2023.2', N'0009', 1, N'TouchPOS_Upgrade_2023_2_Build0009.sql', N'Y', 1, N'N', GETDATE())
+GO
