@@ -27,4 +27,21 @@ Public Class frmSaveReport
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Replaces the layout of the report of this type and name with the one being designed.
+    ''' </summary>
+    Private Sub SaveReport()
+        SmartReport.ReportName = Me.txtNewReportName.Text
+        Using cn As New SqlClient.SqlConnection(frmLogin.ConnectionString)
+            Using cmd As New SqlClient.SqlCommand("UPDATE SysReportFormat SET Layout = @Layout, EditBy = @EditBy, EditDate = GETDATE() WHERE Type = @Type AND Title = @Title", cn)
+                cmd.Parameters.AddWithValue("@Layout", SmartReport.SaveToString)
+                cmd.Parameters.AddWithValue("@EditBy", frmLogin.sCashier)
+                cmd.Parameters.AddWithValue("@Type", sReportType)
+                cmd.Parameters.AddWithValue("@Title", SmartReport.ReportName)
+                cn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
 End Class
