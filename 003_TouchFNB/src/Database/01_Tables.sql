@@ -148,7 +148,8 @@ CREATE TABLE AcCard (
     IsINCard nvarchar(255) NULL,
     InCardCardType nvarchar(255) NULL,
     Phone nvarchar(255) NULL,
-    POS nvarchar(255) NULL
+    POS nvarchar(255) NULL,
+    INCardStampEnable int NULL
 )
 GO
 CREATE TABLE AcCardGroup (
@@ -483,7 +484,8 @@ CREATE TABLE AcClientSocketPOSServer (
     POSDatabaseInstance nvarchar(255) NULL,
     POSDatabaseName nvarchar(255) NULL,
     POSDatabaseUsername nvarchar(255) NULL,
-    POSDatabasePassword nvarchar(255) NULL
+    POSDatabasePassword nvarchar(255) NULL,
+    IsPOSServer nvarchar(1) NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSUpdateD (
@@ -2536,7 +2538,9 @@ CREATE TABLE AcPayment (
     IsForceBankName nvarchar(1) NULL,
     IsForceCardNo nvarchar(1) NULL,
     IsForceApprovalCode nvarchar(1) NULL,
-    DisplayButtonText nvarchar(20) NULL
+    DisplayButtonText nvarchar(20) NULL,
+    DisplayButtonImage varbinary(max) NULL,
+    POSShortCutKey nvarchar(20) NULL
 )
 GO
 CREATE TABLE AcPersonal (
@@ -2769,6 +2773,10 @@ CREATE TABLE AcPosTable (
     Position int NULL,
     TerminalHold nvarchar(max) NULL,
     IsSplit nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcPromotionCashRebatePlanSchPromoRange (
+    AcPromotionCashRebatePlanSchPromoRangeID nvarchar(20) NULL
 )
 GO
 CREATE TABLE AcPromotionMemberGroupPlanAdhStock (

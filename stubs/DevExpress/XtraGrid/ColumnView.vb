@@ -263,6 +263,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             dc.Width = Math.Max(dc.MinimumWidth, c.Width)
             dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse IsCheckColumn(c)
             dc.Frozen = c.Fixed = FixedStyle.Left
+            ' A fixed column keeps its width when the others fill the view (the grid refuses Fill for a frozen column that follows it).
+            If dc.Frozen Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
             dc.SortMode = If(AllowSort(), DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
             Dim f = c.DisplayFormat.FormatString
             If Not String.IsNullOrEmpty(f) AndAlso Not f.Contains("{") Then dc.DefaultCellStyle.Format = f

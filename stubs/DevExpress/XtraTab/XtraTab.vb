@@ -38,6 +38,7 @@ Namespace DevExpress.XtraTab
     ''' <summary>A tab control whose page change raises SelectedPageChanged; its header strip can be hidden.</summary>
     Public Class XtraTabControl
         Inherits TabControl
+        Implements System.ComponentModel.ISupportInitialize
 
         Private _prev As XtraTabPage
         Private _showTabHeader As DefaultBoolean = DefaultBoolean.Default
@@ -53,6 +54,11 @@ Namespace DevExpress.XtraTab
         Public Property HeaderLocation As TabHeaderLocation
         Public Property ShowHeaderFocus As DefaultBoolean = DefaultBoolean.Default
         Public Property PaintStyleName As String = ""
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Property SelectedTabPage As XtraTabPage
             Get
