@@ -16,6 +16,7 @@ Public Class PaymentTests
         IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/Database")), False)
     Private ReadOnly mOutput As String = IO.Path.Combine(IO.Path.GetTempPath(), "paytest-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly mDialogs As New List(Of String)
+    Private ReadOnly mScanned As New HashSet(Of Form)
     Private WithEvents mCloser As New Timer With {.Interval = 100}
 
     Public Sub New()
@@ -50,6 +51,16 @@ Public Class PaymentTests
     ''' <summary>Answers the screen's message boxes (OK, or Yes to a question) and keeps their text.</summary>
     Private Sub mCloser_Tick(sender As Object, e As EventArgs) Handles mCloser.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
+            ' The e-wallet screen: the customer's code is scanned once; a declined payment is cancelled.
+            Dim wallet = TryCast(f, frmiPay88Pay)
+            If wallet IsNot Nothing AndAlso wallet.Modal AndAlso mScanned.Add(wallet) Then
+                wallet.txtCustomerCode.Text = "112233445566"
+                wallet.btn_PaymentAsync_Click()
+                If Not wallet.TransactionSuccess Then
+                    mDialogs.Add(wallet.lblStatus.Text)
+                    wallet.btnCancel.PerformClick()
+                End If
+            End If
             If TypeOf f Is frmDialog OrElse TypeOf f Is frmConfirmDialog OrElse TypeOf f Is frmErrorDialog Then
                 If f.Modal Then
                     mDialogs.Add(String.Join(" / ", f.Controls.Find(If(TypeOf f Is frmErrorDialog, "txtErrorDetail", "lblText"), True).Select(Function(c) c.Text)))
@@ -156,5 +167,30 @@ Public Class PaymentTests
         Assert.Equal(0D, CDec(s.Sale.Rows(0)("Change")))
         Assert.Equal({"VISA", "CASH"}, s.Lines.Rows.Cast(Of DataRow).Select(Function(r) r("AcPaymentCode").ToString()).ToArray())
         Assert.DoesNotContain(mDialogs, Function(d) d.Contains("Payment"))
+    End Sub
+
+    <Fact>
+    Public Sub EWalletPaymentAddsItsLineAndSettlementOnlyWhenTheWalletApproves()
+        AddPaymentType("BOOST", "BOOST", 1)
+        Exec("INSERT INTO AcBoostPaymentSetting (APIToken, MerchantID, OutletID, IsSandBox, EntryDate) VALUES ('token', 'M100', 'O1', 'N', @p0)", Date.Now)
+        NewSale(18.5D)
+        Dim screen = Pay("BOOST", "")
+        Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment not successful"))
+        Assert.Equal(0, screen.FNBDataSet.AcCSMPayment.Rows.Count)
+        Assert.Equal(0, Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count)
+        Assert.Equal(0, Saved().Sale.Rows.Count)
+
+        BoostApiSDK.BoostAPIManager.Approve = True
+        Try
+            Pay("BOOST", "")
+        Finally
+            BoostApiSDK.BoostAPIManager.Approve = False
+        End Try
+        Dim s = Saved()
+        Assert.Equal(1, s.Sale.Rows.Count)
+        Assert.Equal("C", s.Sale.Rows(0)("Status"))
+        Assert.Equal(18.5D, CDec(s.Sale.Rows(0)("Other")))
+        Assert.Equal("BOOST", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+        Assert.Equal(1, Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count)
     End Sub
 End Class
