@@ -331,6 +331,7 @@ Partial Public Class frmPayment
 
                 If frmMain.isMifareTopup Then
                     Dim clsMifare As New MifareManager
+                    MifareManager.Instance.InitMifare()
                     ' Unlike the other failures, this path does not clear Status. It resets the
                     ' payment type to the first entry and clears the amount. A blocked card exits
                     ' without a message here.

@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
 Imports TouchFNB
 Imports Xunit
@@ -19,6 +20,15 @@ Public Class PaymentTests
     Private ReadOnly mScanned As New HashSet(Of Form)
     Private WithEvents mCloser As New Timer With {.Interval = 100}
 
+    <DllImport("__Internal")>
+    Private Shared Sub mono_config_parse_memory(config As String)
+    End Sub
+
+    Shared Sub New()
+        ' The reader stand-in's port is a pseudo-terminal; these lines let Mono's SerialPort open it.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then mono_config_parse_memory(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mono-pty.config")))
+    End Sub
+
     Public Sub New()
         Dim cs = "Data Source=127.0.0.1," & Port & ";Initial Catalog=TouchPOS;User ID=sa;Password=sa"
         frmLogin.ConnectionString = cs
@@ -38,7 +48,7 @@ Public Class PaymentTests
         DefaultSetting.GetCompanyName()
         DefaultSetting.DefaultValue()
         Stimulsoft.Report.StiReport.OutputFolder = mOutput
-        Exec("DELETE FROM AcPayment; DELETE FROM AcCSM; DELETE FROM AcCSD; DELETE FROM AcCSMPayment; DELETE FROM AcCSMPaymentSettle; DELETE FROM SysDocNo")
+        Exec("DELETE FROM AcPayment; DELETE FROM AcCSM; DELETE FROM AcCSD; DELETE FROM AcCSMPayment; DELETE FROM AcCSMPaymentSettle; DELETE FROM AcCSMMifareTrx; DELETE FROM SysDocNo")
         Exec("INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'CS', 'ARCSH', 100)", DefaultSetting.sTerminal)
         mCloser.Start()
     End Sub
@@ -192,5 +202,39 @@ Public Class PaymentTests
         Assert.Equal(18.5D, CDec(s.Sale.Rows(0)("Other")))
         Assert.Equal("BOOST", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
         Assert.Equal(1, Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count)
+    End Sub
+    <Fact>
+    Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSale()
+        Const site = "0060000001"
+        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
+            IO.Path.Combine(Environment.CurrentDirectory, "COM7") & """ " & site & " 1234567890 0001 50") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Try
+            Assert.StartsWith("ready", device.StandardOutput.ReadLine())
+            Exec("UPDATE SysSetting SET MifareSiteCode = @p0", site)
+            Exec("UPDATE SysTerminalSetting SET MifareComPortName = 'COM7' WHERE Terminal = @p0", DefaultSetting.sTerminal)
+            DefaultSetting.DefaultValue()
+            AddPaymentType("CASH", "CASH", 1)
+            NewSale(30D)
+            Dim main = TouchFNB.My.MyProject.Forms.frmMain
+            ' As the sales screen does when a top-up item is sold: the flags hold while payment is open.
+            main.isMifareTopup = True
+            main.dMifareTopupValue = 30D
+            Try
+                Pay("CASH", "30")
+            Finally
+                main.isMifareTopup = False
+                main.dMifareTopupValue = 0D
+            End Try
+            Assert.Equal(1, Saved().Sale.Rows.Count)
+            Dim trx = Query("SELECT MifareTrxType, MifareCardNo, MifareOpenValue, MifareValue, MifareBalanceValue FROM AcCSMMifareTrx")
+            Assert.Equal(1, trx.Rows.Count)
+            Assert.Equal("1234567890", trx.Rows(0)("MifareCardNo"))
+            Assert.Equal(80D, CDec(trx.Rows(0)("MifareBalanceValue")))
+            Assert.True(MifareManager.Instance.ReadCard())
+            Assert.Equal(80D, MifareManager.Instance.MifareCardValue)
+        Finally
+            device.StandardInput.Close()
+            If Not device.WaitForExit(3000) Then device.Kill()
+        End Try
     End Sub
 End Class
