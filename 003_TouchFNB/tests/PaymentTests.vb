@@ -15,7 +15,6 @@ Public Class PaymentTests
 
     Private Shared ReadOnly Port As Integer = SqlServer.Program.Start(0, Nothing,
         IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/Database")), False)
-    Private ReadOnly mOutput As String = IO.Path.Combine(IO.Path.GetTempPath(), "paytest-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly mDialogs As New List(Of String)
     Private ReadOnly mScanned As New HashSet(Of Form)
     Private WithEvents mCloser As New Timer With {.Interval = 100}
@@ -47,7 +46,6 @@ Public Class PaymentTests
         End If
         DefaultSetting.GetCompanyName()
         DefaultSetting.DefaultValue()
-        Stimulsoft.Report.StiReport.OutputFolder = mOutput
         Exec("DELETE FROM AcPayment; DELETE FROM AcCSM; DELETE FROM AcCSD; DELETE FROM AcCSMPayment; DELETE FROM AcCSMPaymentSettle; DELETE FROM AcCSMMifareTrx; DELETE FROM SysDocNo")
         Exec("INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'CS', 'ARCSH', 100)", DefaultSetting.sTerminal)
         mCloser.Start()
