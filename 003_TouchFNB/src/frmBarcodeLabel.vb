@@ -12,6 +12,9 @@ Public Class frmBarcodeLabel
 
         ' This call is required by the designer.
         InitializeComponent()
+        ' Mono's BindingSource drops a DataMember that the form's own DataSet only holds once its
+        ' initialisation ends, so the binding is named again here.
+        bsSearchItem.DataMember = dtSearchItem.TableName
 
         ' Add any initialization after the InitializeComponent() call.
         If DefaultSetting.sSysTheme <> "Default" Then

@@ -6,6 +6,9 @@ Public Class frmCashCountOpenCounter
 
     Friend ctrCurr As Control
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's BindingSource drops a DataMember that the form's own DataSet only holds once its
+        ' initialisation ends, so the binding is named again here.
+        BSCashCountOpenCounter.DataMember = AcCshCntOpenCounterD.TableName
         ' The table is cleared first so that loading the form again does not add the rows a second
         ' time.
         dsCashCountOpenCounter.Tables("AcCshCntOpenCounterD").Clear()

@@ -16,6 +16,9 @@ Partial Public Class frmReprintReceipt
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Mono's BindingSource drops a DataMember that the form's own DataSet only holds once its
+        ' initialisation ends, so the binding is named again here.
+        bsSearchItem.DataMember = dtSearchItem.TableName
 
         ' The custom theme colours are applied only when the system theme is not "Default".
         If DefaultSetting.sSysTheme <> "Default" Then
