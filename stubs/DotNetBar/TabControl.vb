@@ -40,6 +40,13 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A tab control whose tabs are TabItems, each showing its attached TabControlPanel as a page.</summary>
     Public Class TabControl
         Inherits System.Windows.Forms.TabControl
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private ReadOnly mTabs As New TabsCollection(Me)
         Private mLayout As eTabLayoutType

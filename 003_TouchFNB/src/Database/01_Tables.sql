@@ -3798,6 +3798,20 @@ CREATE TABLE SysLogINCardAPI (
     TrxDate datetime NULL
 )
 GO
+CREATE TABLE SysLogIntegrationAPI (
+    APIProvider nvarchar(max) NULL,
+    DocumentNo nvarchar(max) NULL,
+    RequestMethod nvarchar(max) NULL,
+    RequestData nvarchar(max) NULL,
+    ResponseData nvarchar(max) NULL,
+    ErrorMessage nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
+    IsSetTimeOut nvarchar(max) NULL,
+    RequestTimeOut nvarchar(max) NULL,
+    Usercode nvarchar(max) NULL,
+    TrxDate datetime NULL
+)
+GO
 CREATE TABLE SysLogINcardRegistration (
     RecordID int IDENTITY(1,1) NOT NULL,
     RegistrationDate datetime NULL,
@@ -4148,6 +4162,7 @@ CREATE TABLE SysTerminalSetting (
     OpeningAmt decimal(18,4) NULL,
     RMSTouchNGOLastSAMMariesDate datetime NULL,
     RMSTouchNGOLastTransactionDate datetime NULL,
+    InCardTerminalId nvarchar(255) NULL,
     InCardSecureCode nvarchar(255) NULL,
     InCardMacAddress nvarchar(255) NULL,
     sShiftStatus nvarchar(255) NULL,

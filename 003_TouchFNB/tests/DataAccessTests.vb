@@ -1,0 +1,89 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports TouchFNB
+Imports Xunit
+
+''' <summary>One in-memory TouchPOS (stubs/SqlServer, started in this process) for the database tests,
+''' and the program pointed at it as its start points it: frmLogin's connection and the TableAdapters' setting.</summary>
+Friend Module TouchPosDatabase
+    Private ReadOnly Port As New Lazy(Of Integer)(Function() SqlServer.Program.Start(0, Nothing, IO.Path.GetFullPath(IO.Path.Combine(
+        AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Database")), False))
+
+    Public Function Use() As String
+        Dim cs = $"Data Source=127.0.0.1,{Port.Value};Initial Catalog=TouchPOS;User ID=sa;Password=sa"
+        frmLogin.ConnectionString = cs
+        TouchFNB.My.MyProject.Forms.frmLogin.conn = New SqlConnection(cs)
+        TouchFNB.My.MySettings.Default("FNBConnectionString") = cs
+        Return cs
+    End Function
+
+    ''' <summary>Runs the action while closing each error dialog the program shows, and returns what those dialogs said.</summary>
+    Public Function ClosingErrorDialogs(action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Using t As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of frmErrorDialog)().ToList()
+                                       shown.Add(f.lblSummary.Text)
+                                       f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+End Module
+
+''' <summary>FuncLib's data access as the screens use it: OpenSql/ExecSQL with the program's own SQL text, its
+''' parameterised log insert, a report procedure, and what a failing statement does.</summary>
+<Collection("TouchPOS database")>
+Public Class DataAccessTests
+
+    Public Sub New()
+        TouchPosDatabase.Use()
+    End Sub
+
+    <Fact>
+    Public Sub ExecSqlWritesAndUpdatesWhatOpenSqlReads()
+        FuncLib.ExecSQL("Insert Into AcCSM (DocumentNo, Terminal, NetAmount) Values (" & FuncLib.stQuotedStr("DA-1") & ", 'T1', 12.50)")
+        FuncLib.ExecSQL("Update AcCSM Set NetAmount = NetAmount + 1 Where DocumentNo = " & FuncLib.stQuotedStr("DA-1"))
+        Dim dt = FuncLib.OpenSql("Select NetAmount, Terminal From AcCSM Where DocumentNo = 'DA-1'")
+        Assert.Equal(13.5D, CDec(dt.Rows(0)("NetAmount")))
+        Assert.Equal(1, FuncLib.ExecSQLNonQuery("Delete From AcCSM Where DocumentNo = 'DA-1'"))
+    End Sub
+
+    <Fact>
+    Public Sub IntegrationCallIsLoggedWithItsParameters()
+        FuncLib.InsertIntegrationAPILog("SPP", "DA-2", "POST", "{""bill"":""it's""}", "", "timeout", "http://127.0.0.1/bill", True, "30")
+        Dim dt = FuncLib.OpenSql("Select RequestData, IsSetTimeOut, ErrorMessage From SysLogIntegrationAPI Where DocumentNo = 'DA-2'")
+        Dim row = dt.Rows.Cast(Of DataRow).Single()
+        Assert.Equal("{""bill"":""it's""}", row("RequestData"))
+        Assert.Equal("Y", row("IsSetTimeOut"))
+        Assert.Equal("timeout", row("ErrorMessage"))
+    End Sub
+
+    <Fact>
+    Public Sub CashSalesReportProcedureReturnsTheDocumentLines()
+        FuncLib.ExecSQL("Insert Into AcCSM (DocumentNo, NetAmount) Values ('DA-3', 9)")
+        FuncLib.ExecSQL("Insert Into AcCSD (DocumentNo, ItemNo, StockID, ItemAmount) Values ('DA-3', 2, 'TEA', 4)")
+        FuncLib.ExecSQL("Insert Into AcCSD (DocumentNo, ItemNo, StockID, ItemAmount) Values ('DA-3', 1, 'RICE', 5)")
+        Dim dt = FuncLib.OpenSql("Exec pfRpPosCashSales " & FuncLib.stQuotedStr("DA-3"))
+        Assert.Equal({"RICE", "TEA"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("StockID").ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub FailingStatementIsShownLoggedAndLeavesAnEmptyTable()
+        Dim dt As DataTable = Nothing
+        Dim shown = TouchPosDatabase.ClosingErrorDialogs(Sub() dt = FuncLib.OpenSql("Select * From NoSuchTable"))
+        Assert.Equal({"Error Fill Data Table. Process Abort."}, shown)
+        Assert.Equal(0, dt.Rows.Count)
+        Dim logged = FuncLib.OpenSql("Select ErrorMessage From SysLogTrxErr Where ModuleCode = '50075'")
+        Assert.Contains(logged.Rows.Cast(Of DataRow), Function(r) r("ErrorMessage").ToString().Contains("Select * From NoSuchTable"))
+
+        Assert.StartsWith("Error on: Update NoSuchTable", FuncLib.ExecSQLCmd("Update NoSuchTable Set A = 1"))
+        Using cmd As New SqlCommand("Select * From NoSuchTable", New SqlConnection(frmLogin.ConnectionString))
+            cmd.Connection.Open()
+            Assert.Throws(Of SqlException)(Function() cmd.ExecuteReader())
+        End Using
+    End Sub
+End Class
