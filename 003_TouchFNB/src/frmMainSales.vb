@@ -67,6 +67,7 @@ Partial Public Class frmMain
             dr("AllowPoint") = DefaultSetting.sAllowPoint
             dr("PointMethod") = If(DefaultSetting.cDefPointMethod = "", "1", DefaultSetting.cDefPointMethod)
             dr("PointExcludeDiscount") = DefaultSetting.sPointExcludeDiscount
+            dr("IsStaffPurchase") = "N" : dr("MAPPercent") = 0
             FNBDataSet.AcCSM.Rows.Add(dr)
             BSAccsm.Position = BSAccsm.Count - 1
             bIsPaymentCompleted = False

@@ -521,6 +521,13 @@ CREATE TABLE AcColour (
     Description nvarchar(max) NULL
 )
 GO
+CREATE TABLE AcCompanySystemSetting (
+    EnableNews nvarchar(1) NULL,
+    NewsScrollSpeed nvarchar(20) NULL,
+    NewsRefreshRate nvarchar(20) NULL,
+    NewsSeparator nvarchar(50) NULL
+)
+GO
 CREATE TABLE AcCreditController (
     Code nvarchar(max) NULL,
     Type nvarchar(max) NULL,

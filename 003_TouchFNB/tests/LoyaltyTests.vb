@@ -1,0 +1,165 @@
+Imports System.Data.SqlClient
+Imports System.Net
+Imports System.Net.Sockets
+Imports Newtonsoft.Json
+Imports Newtonsoft.Json.Linq
+Imports TouchFNB
+Imports Xunit
+
+''' <summary>The TouchPOS database (SQL Server stand-in, from the schema) and the InCard and Razer Merchant
+''' Services stand-ins, with the settings that point the program at them; the bill on frmMain is the
+''' program's own new bill (frmMain.AddNew).</summary>
+Public Class LoyaltyFixture
+    Implements IDisposable
+
+    Public ReadOnly InCard As New Global.InCardServer
+    Public ReadOnly Rms As Global.RazerRMSServer
+    Public Const RmsKey As String = "MDEyMzQ1Njc4OWFi", RmsVector As String = "dmVjdG9yMTI="
+
+    Public Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return port
+    End Function
+
+    Public Sub New()
+        TouchPosDatabase.Use()
+        DefaultSetting.sTerminal = FuncLib.OpenSql("Select Terminal From SysTerminalSetting").Rows(0)(0).ToString
+
+        Dim inCardPort = FreePort(), rmsPort = FreePort()
+        InCard.Start(inCardPort)
+        Rms = New Global.RazerRMSServer(RmsKey, RmsVector, 15D)
+        Rms.Products("DIGI10") = 10D
+        Rms.Start(rmsPort)
+        Sql("Update SysSetting Set InCardServer = 0, InCardAPIEndPointUrl = @Url", "@Url", $"http://127.0.0.1:{inCardPort}/")
+        Sql("Insert Into AcRazerRMSStore (AcRazerRMSStoreID, AcTerminalID, MerchantID, MerchantTerminalID, MerchantKey, MerchantVectorKey, IsSandBox, ServiceUrlSandbox, IsActive) " &
+            "Values ('S1', @Terminal, 'M1', 'T1', @Key, @Vector, 'Y', @Url, 'Y')",
+            "@Terminal", DefaultSetting.sTerminal, "@Key", FuncLib.EncryptData(RmsKey), "@Vector", FuncLib.EncryptData(RmsVector), "@Url", $"http://127.0.0.1:{rmsPort}")
+        Sql("Insert Into SysDocNo (Terminal, DocumentType, DocumentGroup, LastNumber) Values (@Terminal, 'ARCSH', 'CS', 7000)", "@Terminal", DefaultSetting.sTerminal)
+        TouchFNB.My.MyProject.Forms.frmLogin.sCashier = "ADMIN"
+        Dim shown = TouchPosDatabase.ClosingErrorDialogs(Sub()
+                                                             DefaultSetting.DefaultValue()
+                                                             TouchFNB.My.MyProject.Forms.frmMain.AddNew()
+                                                         End Sub)
+        Assert.True(shown.Count = 0, String.Join(";", FuncLib.OpenSql("Select ErrorMessage From SysLogTrxErr").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
+    End Sub
+
+    Public Shared Sub Sql(text As String, ParamArray nameValues As Object())
+        Using cn As New SqlConnection(frmLogin.ConnectionString), cmd As New SqlCommand(text, cn)
+            For i = 0 To nameValues.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(nameValues(i)), nameValues(i + 1))
+            Next
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        InCard.Stop()
+        Rms.Stop()
+    End Sub
+End Class
+
+''' <summary>The loyalty jobs through the program's own managers (SmartIncardManager, InCardSalesUpload,
+''' SmartRMSManager) against the InCard and Razer Merchant Services stand-ins.</summary>
+<Collection("TouchPOS database")>
+Public Class LoyaltyTests
+    Implements IClassFixture(Of LoyaltyFixture)
+
+    Private ReadOnly F As LoyaltyFixture
+
+    Public Sub New(fixture As LoyaltyFixture)
+        F = fixture
+    End Sub
+
+    ''' <summary>A member on the InCard server with points and one voucher.</summary>
+    Private Function Member(cardNo As String, points As Decimal) As Global.InCardMember
+        Dim m As New Global.InCardMember With {.CardNumber = cardNo, .Name = "Ali", .Mobile = "01" & cardNo, .Points = points}
+        m.Vouchers.Add(New Global.InCardVoucher With {.VoucherNo = "V" & cardNo, .Value = 5D, .MinSpend = 20D})
+        F.InCard.Members(cardNo) = m
+        Return m
+    End Function
+
+    ''' <summary>The program's frmMain (its default instance), which holds the InCard session and the bill.</summary>
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return TouchFNB.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Private Shared Function LoggedIn() As SmartIncardManager
+        Dim sm As New SmartIncardManager
+        sm.DoLogin(Main.NewSmartInCard)
+        Assert.NotEqual("", Main.NewSmartInCard.SesCode)
+        Return sm
+    End Function
+
+    <Fact>
+    Public Sub MemberIsFoundWithItsPointsAndAnUnknownCardIsReportedNotFound()
+        Member("IC7001", 250D)
+        Dim sm = LoggedIn()
+        Dim found = JsonConvert.DeserializeObject(Of SmartIncardManager.INCardMember)(sm.MemberSearch("IC7001", "", "", 0, Date.MinValue))
+        Assert.Equal("COMPLETE", found.Status)
+        Assert.Equal(1D, CDec(found.TotalCard))
+        Assert.Equal("250", found.CardMember(0).PtBal)
+        Assert.Equal("250", CStr(JObject.Parse(sm.CheckBalance("IC7001", "", "2", 0))("balance")))
+
+        Dim unknown = sm.CheckBalance("IC0000", "", "2", 0)
+        Using p As New frmIncardProcess
+            p.ProcessJsonResult(unknown)
+            Assert.Equal("FAIL", p.lblStatus.Text)
+            Assert.Contains("Card Not Found", p.rtbMessage.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VoucherIsVerifiedRedeemedOnceAndPointsBeyondTheBalanceAreRefused()
+        Dim m = Member("IC7002", 100D)
+        Dim sm = LoggedIn()
+        Main.NewSmartInCard.CardNo = "IC7002"
+        Assert.Equal("Minimum Spend Not Met", CStr(JObject.Parse(sm.VerifyVoucher(Main.NewSmartInCard, "VIC7002", "INV-7002", 10D))("statusMsg")))
+        Assert.Equal(5D, CDec(JObject.Parse(sm.VerifyVoucher(Main.NewSmartInCard, "VIC7002", "INV-7002", 30D))("voucherValue")))
+        Assert.Equal("COMPLETE", CStr(JObject.Parse(sm.RedeemVoucher(Main.NewSmartInCard, "VIC7002", "INV-7002", 30D, ""))("Status")))
+        Assert.True(m.Vouchers(0).Redeemed)
+        Assert.Equal("Voucher Already Redeemed", CStr(JObject.Parse(sm.RedeemVoucher(Main.NewSmartInCard, "VIC7002", "INV-7003", 30D, ""))("statusMsg")))
+
+        Assert.Equal("Insufficient Point Balance", CStr(JObject.Parse(sm.RedeemPoint(Main.NewSmartInCard, "INV-7004", "", 101D))("statusMsg")))
+        Assert.Equal(40D, CDec(JObject.Parse(sm.RedeemPoint(Main.NewSmartInCard, "INV-7004", "", 60D))("PointBalance")))
+    End Sub
+
+    <Fact>
+    Public Sub PendingMemberSaleIsUploadedOnceAndADuplicateIsMarkedFailed()
+        Member("IC7003", 10D)
+        LoyaltyFixture.Sql("Insert Into AcCSM (DocumentNo, DocumentDate, DocumentTime, InCardNo, NetAmount, PointCollect, RefundReceiptNo) Values (@Doc, @Date, @Time, 'IC7003', 42.5, 42, '')",
+                           "@Doc", "ARCSH-7003", "@Date", Date.Today, "@Time", Date.Now)
+        Dim sale = Function() FuncLib.OpenSql("Select * From AcCSM Where DocumentNo = 'ARCSH-7003'").Rows(0)
+        Assert.True(InCardSalesUpload.IncardSales(sale()))
+        Dim row = sale()
+        Assert.StartsWith("AP", row("InCardSaleApprovalNo").ToString)
+        Assert.Equal(52D, CDec(row("InCardPointBalance")))
+        Assert.Equal(52D, F.InCard.Members("IC7003").Points)
+
+        Assert.False(InCardSalesUpload.IncardSales(row))
+        row = sale()
+        Assert.Equal("Y", row("InCardIsUploadFailed").ToString)
+        Assert.Contains("Duplicate Invoice No", row("InCardUploadFailedLog").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub ReloadPinIsReservedConfirmedAndDecryptedAndAReloadBeyondTheWalletIsRefused()
+        Dim rms As New SmartRMSManager
+        Dim init = JObject.Parse(rms.DoInitStockRequest("R-1", "DIGI10", "1"))
+        Assert.Equal("00", CStr(init("respCode")))
+        Dim confirmed = JsonConvert.DeserializeObject(Of SmartRMS.StockRequestResponse)(rms.DoConfirmStockRequest("R-1", CStr(init("authorizationToken")), Date.Now))
+        Assert.Equal("00", confirmed.respCode)
+        Dim keys As New SmartRMS
+        Dim sec As New SmartAccLibrary.SmartAcc.Security.SmartAccSecurity(Convert.FromBase64String(keys.TripleDESSecretKey), Convert.FromBase64String(keys.TripleDESVectorKey))
+        Dim pin = Text.Encoding.UTF8.GetString(sec.Decrypt(Convert.FromBase64String(confirmed.stocks(0).pin1.ToString)))
+        Assert.Matches("^\d{13}$", pin)
+        Assert.Equal(5D, F.Rms.WalletBalance)
+
+        Assert.Equal("14", CStr(JObject.Parse(rms.DoInitStockRequest("R-2", "DIGI10", "1"))("respCode")))
+    End Sub
+End Class
