@@ -3843,7 +3843,13 @@ CREATE TABLE SysLogNotice2GoAPI (
 GO
 CREATE TABLE SysLogRMSTNGTerminal (
     RecordID uniqueidentifier NULL,
-    DocumentNo nvarchar(max) NULL
+    DocumentNo nvarchar(max) NULL,
+    MessageType nvarchar(20) NULL,
+    RequestHexString nvarchar(max) NULL,
+    UserCode nvarchar(20) NULL,
+    RequestTime datetime NULL,
+    ServiceType nvarchar(50) NULL,
+    IsSync nvarchar(1) NULL
 )
 GO
 CREATE TABLE SysLogTrxErr (
