@@ -106,11 +106,11 @@ Public Class LoyaltyTests
         Assert.Equal("250", found.CardMember(0).PtBal)
         Assert.Equal("250", CStr(JObject.Parse(sm.CheckBalance("IC7001", "", "2", 0))("balance")))
 
-        Dim unknown = sm.CheckBalance("IC0000", "", "2", 0)
+        Dim unknown = sm.MemberSearch("IC0000", "", "", 0, Date.MinValue)
         Using p As New frmIncardProcess
             p.ProcessJsonResult(unknown)
             Assert.Equal("FAIL", p.lblStatus.Text)
-            Assert.Contains("Card Not Found", p.rtbMessage.Text)
+            Assert.Contains("Member Not Found", p.rtbMessage.Text)
         End Using
     End Sub
 
