@@ -159,6 +159,7 @@ Public Class LoyaltyTests
         Dim pin = Text.Encoding.UTF8.GetString(sec.Decrypt(Convert.FromBase64String(confirmed.stocks(0).pin1.ToString)))
         Assert.Matches("^\d{13}$", pin)
         Assert.Equal(5D, F.Rms.WalletBalance)
+        Assert.Equal({"RMS_PINREQ_CONFIRM", "RMS_PINREQ_VERIFY"}, FuncLib.OpenSql("Select ServiceType From SysLogRMSTNGTerminal Where DocumentNo = 'R-1' And MessageType = 'SEND' Order By ServiceType").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
 
         Assert.Equal("14", CStr(JObject.Parse(rms.DoInitStockRequest("R-2", "DIGI10", "1"))("respCode")))
     End Sub
