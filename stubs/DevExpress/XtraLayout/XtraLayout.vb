@@ -83,6 +83,14 @@ Namespace DevExpress.XtraLayout
     Public MustInherit Class BaseLayoutItem
         Inherits Component
 
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
         Private _text As String = ""
         Private _visibility As LayoutVisibility = LayoutVisibility.Always
         Friend Parent As LayoutControlGroup
@@ -271,6 +279,14 @@ Namespace DevExpress.XtraLayout
     ''' <summary>A panel that places its items' controls and captions.</summary>
     Public Class LayoutControl
         Inherits Panel
+
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private _root As LayoutControlGroup
         Private ReadOnly _captions As New List(Of Tuple(Of String, Font, Color, Rectangle))

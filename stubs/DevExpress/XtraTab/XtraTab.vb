@@ -39,6 +39,14 @@ Namespace DevExpress.XtraTab
     Public Class XtraTabControl
         Inherits TabControl
 
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
         Private _prev As XtraTabPage
         Private _showTabHeader As DefaultBoolean = DefaultBoolean.Default
 
