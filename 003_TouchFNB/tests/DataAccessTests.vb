@@ -3,11 +3,16 @@ Imports System.Windows.Forms
 Imports TouchFNB
 Imports Xunit
 
+' The program's connection (frmLogin.ConnectionString, My.Settings) and its default forms are process-wide, as in
+' TouchPOS.exe: test classes that point them at a database take turns.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>One in-memory TouchPOS (stubs/SqlServer, started in this process) for the database tests,
 ''' and the program pointed at it as its start points it: frmLogin's connection and the TableAdapters' setting.</summary>
 Friend Module TouchPosDatabase
-    Private ReadOnly Port As New Lazy(Of Integer)(Function() SqlServer.Program.Start(0, Nothing, IO.Path.GetFullPath(IO.Path.Combine(
-        AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Database")), False))
+    ''' <summary>003_TouchFNB/src, where the schema and the report layouts ship.</summary>
+    Public ReadOnly SourceFolder As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src"))
+    Private ReadOnly Port As New Lazy(Of Integer)(Function() SqlServer.Program.Start(0, Nothing, IO.Path.Combine(SourceFolder, "Database"), False))
 
     Public Function Use() As String
         Dim cs = $"Data Source=127.0.0.1,{Port.Value};Initial Catalog=TouchPOS;User ID=sa;Password=sa"
@@ -36,7 +41,6 @@ End Module
 
 ''' <summary>FuncLib's data access as the screens use it: OpenSql/ExecSQL with the program's own SQL text, its
 ''' parameterised log insert, a report procedure, and what a failing statement does.</summary>
-<Collection("TouchPOS database")>
 Public Class DataAccessTests
 
     Public Sub New()

@@ -3,7 +3,6 @@ Imports Xunit
 
 ''' <summary>Each typed DataSet through a TableAdapter the program fills and updates, on the connection that
 ''' My.Settings.FNBConnectionString names (the in-process TouchPOS of TouchPosDatabase).</summary>
-<Collection("TouchPOS database")>
 Public Class DataSetTests
 
     Public Sub New()
