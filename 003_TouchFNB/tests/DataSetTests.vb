@@ -9,6 +9,15 @@ Public Class DataSetTests
         TouchPosDatabase.Use()
     End Sub
 
+    ''' <summary>The TableAdapters connect to the server that the config's connectionStrings name (as
+    ''' frmConnectionSetup writes it), also under Mono, whose settings provider leaves that section unread.</summary>
+    <Fact>
+    Public Sub TableAdaptersConnectWhereTheConfigSays()
+        TouchFNB.My.MySettings.Default.Reload()
+        Assert.Equal("Data Source=127.0.0.1,1;Initial Catalog=TouchPOS;User ID=sa;Password=sa", New FNBDataSetTableAdapters.AcCshInOutTableAdapter().Connection.ConnectionString)
+        TouchPosDatabase.Use()
+    End Sub
+
     ''' <summary>frmCshInOut's save: a new cash-out row goes in through Update, a later edit of it too.</summary>
     <Fact>
     Public Sub CashInOutIsWrittenAndEditedThroughItsTableAdapter()
