@@ -9,15 +9,16 @@ Namespace Global.SmartAccLibrary
     ''' <summary>
     ''' The triple-DES key and IV that the back office uses for the secrets it stores (e-mail and
     ''' SPP passwords). They are site settings: appSettings SmartTripleDesKey and SmartTripleDesIV,
-    ''' each in Base64.
+    ''' each in Base64, read from the config file itself: under Mono, ConfigurationManager.AppSettings
+    ''' reads empty once System.Web's HttpUtility has run, as the InCard and payment calls run it.
     ''' </summary>
     Public NotInheritable Class SmartAccSecureKey
         Public Shared Function SmartTripleDesKey() As Byte()
-            Return Convert.FromBase64String(ConfigurationManager.AppSettings("SmartTripleDesKey"))
+            Return Convert.FromBase64String(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).AppSettings.Settings("SmartTripleDesKey")?.Value)
         End Function
 
         Public Shared Function SmartTripleDesIV() As Byte()
-            Return Convert.FromBase64String(ConfigurationManager.AppSettings("SmartTripleDesIV"))
+            Return Convert.FromBase64String(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).AppSettings.Settings("SmartTripleDesIV")?.Value)
         End Function
     End Class
 
