@@ -3,10 +3,6 @@ Imports System.Windows.Forms
 Imports TouchFNB
 Imports Xunit
 
-' The program's connection (frmLogin.ConnectionString, My.Settings) and its default forms are process-wide, as in
-' TouchPOS.exe: test classes that point them at a database take turns.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>One in-memory TouchPOS (stubs/SqlServer, started in this process) for the database tests,
 ''' and the program pointed at it as its start points it: frmLogin's connection and the TableAdapters' setting.</summary>
 Friend Module TouchPosDatabase
