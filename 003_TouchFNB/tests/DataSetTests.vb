@@ -3,10 +3,18 @@ Imports Xunit
 
 ''' <summary>Each typed DataSet through a TableAdapter the program fills and updates, on the connection that
 ''' My.Settings.FNBConnectionString names (the in-process TouchPOS of TouchPosDatabase).</summary>
-<Collection("TouchPOS database")>
 Public Class DataSetTests
 
     Public Sub New()
+        TouchPosDatabase.Use()
+    End Sub
+
+    ''' <summary>The TableAdapters connect to the server that the config's connectionStrings name (as
+    ''' frmConnectionSetup writes it), also under Mono, whose settings provider leaves that section unread.</summary>
+    <Fact>
+    Public Sub TableAdaptersConnectWhereTheConfigSays()
+        TouchFNB.My.MySettings.Default.Reload()
+        Assert.Equal("Data Source=127.0.0.1,1;Initial Catalog=TouchPOS;User ID=sa;Password=sa", New FNBDataSetTableAdapters.AcCshInOutTableAdapter().Connection.ConnectionString)
         TouchPosDatabase.Use()
     End Sub
 
