@@ -208,6 +208,13 @@ CREATE TABLE AcCategory (
     Description nvarchar(max) NULL
 )
 GO
+CREATE TABLE AcCompanySystemSetting (
+    EnableNews nvarchar(1) NULL,
+    NewsScrollSpeed int NULL,
+    NewsRefreshRate int NULL,
+    NewsSeparator nvarchar(255) NULL
+)
+GO
 CREATE TABLE AcCID (
     MinimumPrice decimal(18,2) NULL,
     PromoPrice decimal(18,2) NULL,
@@ -483,7 +490,8 @@ CREATE TABLE AcClientSocketPOSServer (
     POSDatabaseInstance nvarchar(255) NULL,
     POSDatabaseName nvarchar(255) NULL,
     POSDatabaseUsername nvarchar(255) NULL,
-    POSDatabasePassword nvarchar(255) NULL
+    POSDatabasePassword nvarchar(255) NULL,
+    IsPOSServer nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSUpdateD (
@@ -4230,7 +4238,8 @@ CREATE TABLE SysTerminalSetting (
     TerminalCashLimitAlert nvarchar(255) NULL,
     TimeAttendLoginPwdType nvarchar(255) NULL,
     IsAdvTimeAttendType nvarchar(255) NULL,
-    WeighingMachineModel nvarchar(255) NULL
+    WeighingMachineModel nvarchar(255) NULL,
+    InCardTerminalId nvarchar(255) NULL
 )
 GO
 CREATE TABLE Vloy_mt_CardType (

@@ -7,8 +7,8 @@ INSERT INTO SysSetting (LoginBackgroundPicPath) VALUES (NULL)
 GO
 INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus) VALUES (HOST_NAME(), N'1', N'N', N'O')
 GO
-INSERT INTO AcPersonal (Code, Name, FNBPassword, Active, IsSystemUser, isSupervisor, MaxDiscPercD, CreateBy, CreateDate)
-VALUES (N'ADMIN', N'Administrator', dbo.Fn_Encriptar(N'1234'), N'Y', N'Y', N'Y', 100, N'ADMIN', GETDATE())
+INSERT INTO AcPersonal (Code, Name, FNBPassword, Active, IsSystemUser, isSupervisor, CanPassword, MaxDiscPercD, CreateBy, CreateDate)
+VALUES (N'ADMIN', N'Administrator', dbo.Fn_Encriptar(N'1234'), N'Y', N'Y', N'Y', N'Y', 100, N'ADMIN', GETDATE())
 GO
 -- The schema is that of the program's own version (SmartUpdaterInfo: 2023.2 Build 0009), so the
 -- database says so and its upgrade scripts count as run.
