@@ -4253,8 +4253,7 @@ CREATE TABLE SysTerminalSetting (
     TerminalCashLimitAlert nvarchar(255) NULL,
     TimeAttendLoginPwdType nvarchar(255) NULL,
     IsAdvTimeAttendType nvarchar(255) NULL,
-    WeighingMachineModel nvarchar(255) NULL,
-    InCardTerminalId nvarchar(255) NULL
+    WeighingMachineModel nvarchar(255) NULL
 )
 GO
 CREATE TABLE Vloy_mt_CardType (
