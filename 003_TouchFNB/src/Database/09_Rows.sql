@@ -3,7 +3,8 @@
 -- and a user to log in with (password 1234).
 INSERT INTO SysCompanyProfile (CompanyName) VALUES (N'My Company')
 GO
-INSERT INTO SysSetting (LoginBackgroundPicPath) VALUES (NULL)
+INSERT INTO SysSetting (LoginBackgroundPicPath, DownHost, WeighingIsLinked, WeighingComPortName, WeighingDigitPositionFrom, WeighingDigitPositionTo, IsEnableSolvaDexDeliveryApp, iTnPVersion, MenuFontSize)
+VALUES (NULL, N'', N'N', N'', 0, 0, N'N', 0, 8)
 GO
 INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus) VALUES (HOST_NAME(), N'1', N'N', N'O')
 GO
