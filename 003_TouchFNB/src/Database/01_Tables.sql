@@ -2657,8 +2657,8 @@ CREATE TABLE AcPosCatMenu (
     Menu nvarchar(max) NULL,
     Category nvarchar(max) NULL,
     Position int NULL,
-    Description nvarchar(255) NULL,
-    y nvarchar(255) NULL
+    y nvarchar(255) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSEReceiptEmailMessage (
@@ -2703,7 +2703,9 @@ GO
 CREATE TABLE AcPosItemMenu (
     Category nvarchar(max) NULL,
     Barcode nvarchar(max) NULL,
-    Position int NULL
+    Position int NULL,
+    Menu nvarchar(max) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSMallMember (
