@@ -2514,6 +2514,12 @@ CREATE TABLE AcOnlineSalesHist (
     DocumentNo nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcOutOfStock (
+    Barcode nvarchar(255) NULL,
+    CreateBy nvarchar(255) NULL,
+    CreateDate datetime NULL
+)
+GO
 CREATE TABLE AcPayment (
     Active nvarchar(1) NULL,
     PaymentType nvarchar(10) NULL,
