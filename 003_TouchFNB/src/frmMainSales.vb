@@ -58,6 +58,8 @@ Partial Public Class frmMain
             dr("TableNo") = Label33.Text
             dr("SalesPerson") = ""
             dr("IsSync") = "N"
+            dr("IsStaffPurchase") = "N"
+            dr("MAPPercent") = 0
             dr("Void") = "N"
             dr("Tax") = 0
             dr("Tax1") = 0

@@ -332,7 +332,7 @@ Public Module TSql
                 finish()
                 If pluses.Count > 1 Then pluses.Pop() : texty.Pop() : numeric.Pop()
             ElseIf k.IsP("+") Then
-                ' A unary plus (first, or after an operator, a comma or an opening bracket) joins nothing.
+                ' A unary plus (after an operator, a comma or an opening bracket) joins nothing.
                 If i > 0 AndAlso Not (t(i - 1).Kind = "P"c AndAlso Not t(i - 1).IsP(")")) Then pluses.Peek().Add(i)
             ElseIf k.IsP(",") OrElse k.IsP("=") OrElse k.IsP("<") OrElse k.IsP(">") OrElse k.IsP("<>") OrElse k.IsP("!=") OrElse k.IsP("<=") OrElse k.IsP(">=") OrElse (k.Kind = "W"c AndAlso ChainEnds.Contains(k.Text)) Then
                 finish()

@@ -208,13 +208,6 @@ CREATE TABLE AcCategory (
     Description nvarchar(max) NULL
 )
 GO
-CREATE TABLE AcCompanySystemSetting (
-    EnableNews nvarchar(1) NULL,
-    NewsScrollSpeed int NULL,
-    NewsRefreshRate int NULL,
-    NewsSeparator nvarchar(255) NULL
-)
-GO
 CREATE TABLE AcCID (
     MinimumPrice decimal(18,2) NULL,
     PromoPrice decimal(18,2) NULL,
@@ -1081,6 +1074,17 @@ CREATE TABLE AcCshInOut (
     Counter nvarchar(max) NULL,
     IsSync nvarchar(max) NULL,
     Id nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcCompanySystemSetting (
+    EnableNews nvarchar(1) NULL,
+    NewsScrollSpeed nvarchar(20) NULL,
+    NewsRefreshRate nvarchar(20) NULL,
+    NewsSeparator nvarchar(20) NULL
+)
+GO
+CREATE TABLE AcOutOfStock (
+    BarCode nvarchar(20) NULL
 )
 GO
 CREATE TABLE AcCSM (
@@ -2512,12 +2516,6 @@ CREATE TABLE AcOnlineSalesHist (
     SolvaDexOrderID nvarchar(255) NULL,
     OrderStatus nvarchar(255) NULL,
     DocumentNo nvarchar(255) NULL
-)
-GO
-CREATE TABLE AcOutOfStock (
-    Barcode nvarchar(255) NULL,
-    CreateBy nvarchar(255) NULL,
-    CreateDate datetime NULL
 )
 GO
 CREATE TABLE AcPayment (
