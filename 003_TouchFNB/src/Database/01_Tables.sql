@@ -483,7 +483,8 @@ CREATE TABLE AcClientSocketPOSServer (
     POSDatabaseInstance nvarchar(255) NULL,
     POSDatabaseName nvarchar(255) NULL,
     POSDatabaseUsername nvarchar(255) NULL,
-    POSDatabasePassword nvarchar(255) NULL
+    POSDatabasePassword nvarchar(255) NULL,
+    IsPOSServer nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSUpdateD (
@@ -1080,6 +1081,17 @@ CREATE TABLE AcCshInOut (
     Counter nvarchar(max) NULL,
     IsSync nvarchar(max) NULL,
     Id nvarchar(255) NULL
+)
+GO
+CREATE TABLE AcCompanySystemSetting (
+    EnableNews nvarchar(1) NULL,
+    NewsScrollSpeed nvarchar(20) NULL,
+    NewsRefreshRate nvarchar(20) NULL,
+    NewsSeparator nvarchar(20) NULL
+)
+GO
+CREATE TABLE AcOutOfStock (
+    BarCode nvarchar(20) NULL
 )
 GO
 CREATE TABLE AcCSM (
@@ -2656,8 +2668,8 @@ CREATE TABLE AcPosCatMenu (
     Menu nvarchar(max) NULL,
     Category nvarchar(max) NULL,
     Position int NULL,
-    Description nvarchar(255) NULL,
-    y nvarchar(255) NULL
+    y nvarchar(255) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSEReceiptEmailMessage (
@@ -2702,7 +2714,9 @@ GO
 CREATE TABLE AcPosItemMenu (
     Category nvarchar(max) NULL,
     Barcode nvarchar(max) NULL,
-    Position int NULL
+    Position int NULL,
+    Menu nvarchar(max) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSMallMember (
