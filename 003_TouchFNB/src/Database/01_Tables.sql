@@ -4182,6 +4182,7 @@ CREATE TABLE SysTerminalCounterShiftHist (
 )
 GO
 CREATE TABLE SysTerminalSetting (
+    InCardTerminalId nvarchar(max) NULL,
     StartupScreen int NULL,
     terminal nvarchar(255) NULL,
     sIsUseOpenCounter nvarchar(255) NULL,
