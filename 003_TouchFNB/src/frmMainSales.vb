@@ -60,6 +60,7 @@ Partial Public Class frmMain
             dr("IsSync") = "N"
             dr("IsStaffPurchase") = "N"
             dr("MAPPercent") = 0
+            dr("IsQuotation") = "N"
             dr("Void") = "N"
             dr("Tax") = 0
             dr("Tax1") = 0

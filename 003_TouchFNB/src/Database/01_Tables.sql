@@ -1113,7 +1113,7 @@ CREATE TABLE AcCSM (
     Entertainment decimal(18,2) NULL,
     RefHoldSales nvarchar(20) NULL,
     RefundReceiptNo nvarchar(20) NULL,
-    deposit decimal(18,2) NULL,
+    deposit decimal(18,2) NULL DEFAULT 0,
     DepositCash decimal(18,2) NULL,
     DepositCard decimal(18,2) NULL,
     DepositOther decimal(18,2) NULL,

@@ -1,0 +1,197 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Windows.Forms
+Imports TouchFNB
+Imports Xunit
+
+''' <summary>
+''' The SQL Server stand-in with the program's schema, a terminal T1, two items and a user with the
+''' selling rights, and the sales screen itself (frmMain's default instance, as the program and its
+''' other screens use it) on a new sale.
+''' </summary>
+Public Class SalesScreen
+    Implements IDisposable
+
+    Public ReadOnly ConnectionString As String
+    Public ReadOnly Culture As Globalization.CultureInfo
+    ''' <summary>Text of every dialog the screen raised; each is closed as if OK was pressed.</summary>
+    Public ReadOnly Dialogs As New List(Of String)
+    Private ReadOnly FSeen As New HashSet(Of Form)
+
+    Public Sub New()
+        Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until Directory.Exists(Path.Combine(dir.FullName, "003_TouchFNB", "src", "Database"))
+            dir = dir.Parent
+        Loop
+        Dim port = SqlServer.Program.Start(0, Nothing, Path.Combine(dir.FullName, "003_TouchFNB", "src", "Database"), False)
+        ConnectionString = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=TouchPOS;User ID=sa;Password=stand-in", port)
+        ' Sales and service tax (SST) off, its codes at 0 %.
+        Execute("Update SysSetting Set IsGSTEnable = 'N', GSTEffectiveDate = '2015-04-01', IsEnableSLT = 'N', IsEnableSVT = 'N', SSTManualActivation = 'N', " &
+                "SLTEffectiveFromDate = '2018-09-01', SLTEffectiveToDate = '2099-12-31', SVTEffectiveFromDate = '2018-09-01', SVTEffectiveToDate = '2099-12-31'")
+        Execute("Insert Into AcDefAcc (DefaultCardId, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) Values ('CASH', 'ST0', 'SV0')")
+        Execute("Insert Into AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) Values ('ST0', 'Sales tax', 0), ('SV0', 'Service tax', 0)")
+        frmLogin.ConnectionString = ConnectionString
+        TouchFNB.My.MySettings.Default("FNBConnectionString") = ConnectionString
+        Execute("Insert Into AcCard (Code, Name) Values ('CASH', 'Cash Customer')")
+        Execute("Insert Into SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) Values ('T1', 'CS', 'ARCSH', 1), ('T1', 'RN', 'RN', 1)")
+        Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, " &
+                "IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcGSTTaxCodeSupply, AcTaxIDSupplySST) Values " &
+                "('NASI', '1001', 'Nasi Lemak', 'UNIT', 'Y', 'Y', 10, 10, 4, 4, 0, 0, 'Y', 'N', 'N', 'N', 'N', 'ST0', 'ST0'), " &
+                "('TEH', '1002', 'Teh Tarik', 'UNIT', 'Y', 'Y', 2.5, 2.5, 1, 1, 0, 0, 'Y', 'N', 'N', 'N', 'N', 'ST0', 'ST0')")
+
+        TouchFNB.My.MyProject.Forms.frmLogin.sCashier = "ADMIN"
+        ' The login screen sets the program's day-first date format on the thread that makes it.
+        Culture = Threading.Thread.CurrentThread.CurrentCulture
+        DefaultSetting.sTerminal = "T1"
+        DefaultSetting.sDefaultCardId = "CASH"
+        DefaultSetting.sBusinessCutOffDate = Today
+        DefaultSetting.fTax1 = 10
+        DefaultSetting.fPoints = 1
+        DefaultSetting.fPointAmount = 1
+        DefaultSetting.iRefreshRetrive = 30
+        DefaultSetting.sDepositType = "0"
+        Dim f = Screen
+        f.lblBusinessDate.Text = Today.ToShortDateString()
+        f.dtSysModule = New DataTable
+        f.dtSysModule.Columns.Add("TranID", GetType(Integer))
+        f.dtSysModule.Columns.Add("TranCode", GetType(String))
+        f.dtUserAccess = f.dtSysModule.Clone()
+        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}}
+            f.dtSysModule.Rows.Add(acc.Id, acc.Code)
+            f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
+        Next
+    End Sub
+
+    Public ReadOnly Property Screen As frmMain
+        Get
+            Return TouchFNB.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Sub Execute(sql As String)
+        Using cn As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, cn)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Function Query(sql As String) As DataTable
+        Dim dt As New DataTable
+        Using da As New SqlDataAdapter(sql, ConnectionString)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    ''' <summary>A new sale on the screen, with no lines.</summary>
+    Public Sub NewSale()
+        If Screen.BSAccsm.Count = 0 Then Screen.AddNew() Else Screen.UndoNewSales()
+        Dialogs.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Closes each dialog the screen raises, from the idle time of the dialog's message loop on the
+    ''' calling thread; the text of its labels goes to Dialogs.
+    ''' </summary>
+    Public Sub CloseDialogs(sender As Object, e As EventArgs)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not frm.Modal OrElse Not frm.Visible Then Continue For
+            If FSeen.Add(frm) Then
+                Dialogs.Add(String.Join(" ", AllControls(frm).OfType(Of Label).Select(Function(l) l.Text).Concat(
+                            AllControls(frm).OfType(Of DevExpress.XtraEditors.LabelControl).Select(Function(l) l.Text))))
+            End If
+            frm.DialogResult = DialogResult.OK
+            frm.Close()
+        Next
+    End Sub
+
+    Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each child In AllControls(c)
+                Yield child
+            Next
+        Next
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
+End Class
+
+''' <summary>
+''' Selling on frmMain against the SQL Server stand-in: items scanned with their total and service tax,
+''' a quantity change, a barcode of no item, and a bill put on hold.
+''' </summary>
+Public Class SellingTests
+    Implements IClassFixture(Of SalesScreen), IDisposable
+
+    Private ReadOnly S As SalesScreen
+    Private ReadOnly F As frmMain
+
+    Public Sub New(screen As SalesScreen)
+        S = screen
+        F = screen.Screen
+        Threading.Thread.CurrentThread.CurrentCulture = S.Culture
+        AddHandler Application.Idle, AddressOf S.CloseDialogs
+        S.NewSale()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.Idle, AddressOf S.CloseDialogs
+    End Sub
+
+    ''' <summary>Runs one of the screen's event handlers as its control would (the screen is not shown).</summary>
+    Private Sub Raise(handler As String, sender As Object, e As EventArgs)
+        GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(F, {sender, e})
+    End Sub
+
+    ''' <summary>A barcode keyed into the scan box and Enter pressed.</summary>
+    Private Sub Scan(barcode As String)
+        F.txtBarcode.Text = barcode
+        Raise("txtBarcode_KeyDown", F.txtBarcode, New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    Private ReadOnly Property Sale As DataRow
+        Get
+            Return CType(F.BSAccsm.Current, DataRowView).Row
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub TwoItemsAndAQuantityChangeGiveTheTotalAndServiceTax()
+        Scan("1001")
+        Scan("1002")
+        Assert.Equal(2, F.BSAccsD.Count)
+        Assert.Equal(12.5D, CDec(Sale("Amount")))
+        ' The quick quantity button 3 sets the current line, the last one scanned.
+        Raise("btnQty1_Click", F.Button8, EventArgs.Empty)
+        Assert.Equal(3D, CDec(CType(F.BSAccsD.Current, DataRowView).Row("UomQty")))
+        Assert.Equal(17.5D, CDec(Sale("Amount")))
+        Assert.Equal(1.75D, CDec(Sale("Tax1")))
+        Assert.Empty(S.Dialogs)
+    End Sub
+
+    <Fact>
+    Public Sub BarcodeOfNoItemAddsNoLineAndSaysSo()
+        Scan("1001")
+        Scan("9999")
+        Assert.Equal(1, F.BSAccsD.Count)
+        Assert.Contains(S.Dialogs, Function(d) d.Contains("No Record Found."))
+        Assert.Equal(10D, CDec(Sale("Amount")))
+    End Sub
+
+    <Fact>
+    Public Sub HeldBillIsSavedUnderItsHoldNumberAndANewSaleStarts()
+        Scan("1001")
+        Scan("1002")
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim held = S.Query("Select DocumentNo, Status, Amount From AcCSM Where DocumentNo = 'RN1'")
+        Assert.Equal(1, held.Rows.Count)
+        Assert.Equal("O", held.Rows(0)("Status"))
+        Assert.Equal(12.5D, CDec(held.Rows(0)("Amount")))
+        Assert.Equal({"1001", "1002"}, S.Query("Select BarCode From AcCSD Where DocumentNo = 'RN1' Order By ItemNo").Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Assert.Equal(0, F.BSAccsD.Count)
+        Assert.Equal("CS1", Sale("DocumentNo"))
+    End Sub
+
+End Class
