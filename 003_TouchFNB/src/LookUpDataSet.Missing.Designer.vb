@@ -4,16 +4,27 @@ Option Explicit On
 'Typed DataSet members that no other part of LookUpDataSet holds, written in the pattern of the generated parts.
 Partial Public Class LookUpDataSet
     Private tableAcGroup As AcGroupDataTable
+    
     Private tableAcINCardVoucherPlanM As AcINCardVoucherPlanMDataTable
+    
     Private tableAcINCardVoucherPlanRedeemExcludeStockAs As AcINCardVoucherPlanRedeemExcludeStockAsDataTable
+    
     Private tableAcINCardVoucherPlanRedeemStockAs As AcINCardVoucherPlanRedeemStockAsDataTable
+    
     Private tableAcMIFAREStockAs As AcMIFAREStockAsDataTable
+    
     Private tableAcStkPoisonPrescription As AcStkPoisonPrescriptionDataTable
+    
     Private tableAcCat As AcCatDataTable
+    
     Private tableAcStockBatchBalanceLocation As AcStockBatchBalanceLocationDataTable
+    
     Private tableAcStockPoisonPrescriptionFrequency As AcStockPoisonPrescriptionFrequencyDataTable
+    
     Private tableAcStockPoisonPrescriptionIndication As AcStockPoisonPrescriptionIndicationDataTable
+    
     Private tableAcBrand As AcBrandDataTable
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -23,6 +34,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcGroup
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -32,6 +44,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcINCardVoucherPlanM
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -41,6 +54,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcINCardVoucherPlanRedeemExcludeStockAs
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -50,6 +64,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcINCardVoucherPlanRedeemStockAs
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -59,6 +74,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcMIFAREStockAs
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -68,6 +84,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStkPoisonPrescription
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -77,6 +94,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcCat
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -86,6 +104,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStockBatchBalanceLocation
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -95,6 +114,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStockPoisonPrescriptionFrequency
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -104,6 +124,7 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcStockPoisonPrescriptionIndication
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
@@ -113,56 +134,67 @@ Partial Public Class LookUpDataSet
             Return Me.tableAcBrand
         End Get
     End Property
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcGroup() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcINCardVoucherPlanM() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcINCardVoucherPlanRedeemExcludeStockAs() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcINCardVoucherPlanRedeemStockAs() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcMIFAREStockAs() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStkPoisonPrescription() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcCat() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStockBatchBalanceLocation() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStockPoisonPrescriptionFrequency() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcStockPoisonPrescriptionIndication() As Boolean
         Return false
     End Function
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Function ShouldSerializeAcBrand() As Boolean
@@ -1578,12 +1610,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByCode(ByVal Code As String) As AcGroupRow
-            Return CType(Me.Rows.Find(New Object() {Code}),AcGroupRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcGroupDataTable = CType(MyBase.Clone,AcGroupDataTable)
             cln.InitVars
@@ -1616,9 +1642,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnPoints)
             Me.columnPointAmount = New Global.System.Data.DataColumn("PointAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPointAmount)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCode}, true))
-            Me.columnCode.AllowDBNull = false
-            Me.columnCode.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1767,7 +1790,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Code() As String
             Get
-                Return CType(Me(Me.tableAcGroup.CodeColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcGroup.CodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Code' in table 'AcGroup' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcGroup.CodeColumn) = value
@@ -1818,6 +1845,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcGroup.PointAmountColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCodeNull() As Boolean
+            Return Me.IsNull(Me.tableAcGroup.CodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCodeNull()
+            Me(Me.tableAcGroup.CodeColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -2235,12 +2274,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcINCardVoucherPlanMID(ByVal AcINCardVoucherPlanMID As String) As AcINCardVoucherPlanMRow
-            Return CType(Me.Rows.Find(New Object() {AcINCardVoucherPlanMID}),AcINCardVoucherPlanMRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcINCardVoucherPlanMDataTable = CType(MyBase.Clone,AcINCardVoucherPlanMDataTable)
             cln.InitVars
@@ -2333,9 +2366,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnMaxDisAmount)
             Me.columnMemberOnly = New Global.System.Data.DataColumn("MemberOnly", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMemberOnly)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcINCardVoucherPlanMID}, true))
-            Me.columnAcINCardVoucherPlanMID.AllowDBNull = false
-            Me.columnAcINCardVoucherPlanMID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2484,7 +2514,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcINCardVoucherPlanMID() As String
             Get
-                Return CType(Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcINCardVoucherPlanMID' in table 'AcINCardVoucherPlanM' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn) = value
@@ -2835,6 +2869,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcINCardVoucherPlanM.MemberOnlyColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcINCardVoucherPlanMIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcINCardVoucherPlanMIDNull()
+            Me(Me.tableAcINCardVoucherPlanM.AcINCardVoucherPlanMIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -3402,12 +3448,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcINCardVoucherPlanRedeemExcludeStockAsID(ByVal AcINCardVoucherPlanRedeemExcludeStockAsID As String) As AcINCardVoucherPlanRedeemExcludeStockAsRow
-            Return CType(Me.Rows.Find(New Object() {AcINCardVoucherPlanRedeemExcludeStockAsID}),AcINCardVoucherPlanRedeemExcludeStockAsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcINCardVoucherPlanRedeemExcludeStockAsDataTable = CType(MyBase.Clone,AcINCardVoucherPlanRedeemExcludeStockAsDataTable)
             cln.InitVars
@@ -3473,9 +3513,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnEditDate)
             Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStamp)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcINCardVoucherPlanRedeemExcludeStockAsID}, true))
-            Me.columnAcINCardVoucherPlanRedeemExcludeStockAsID.AllowDBNull = false
-            Me.columnAcINCardVoucherPlanRedeemExcludeStockAsID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3624,7 +3661,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcINCardVoucherPlanRedeemExcludeStockAsID() As String
             Get
-                Return CType(Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcINCardVoucherPlanRedeemExcludeStockAsID' in table 'AcINCardVoucherPlanRedeemExcludeStockAs' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn) = value
@@ -3840,6 +3881,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.StampColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcINCardVoucherPlanRedeemExcludeStockAsIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcINCardVoucherPlanRedeemExcludeStockAsIDNull()
+            Me(Me.tableAcINCardVoucherPlanRedeemExcludeStockAs.AcINCardVoucherPlanRedeemExcludeStockAsIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -4299,12 +4352,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcINCardVoucherPlanRedeemStockAsID(ByVal AcINCardVoucherPlanRedeemStockAsID As String) As AcINCardVoucherPlanRedeemStockAsRow
-            Return CType(Me.Rows.Find(New Object() {AcINCardVoucherPlanRedeemStockAsID}),AcINCardVoucherPlanRedeemStockAsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcINCardVoucherPlanRedeemStockAsDataTable = CType(MyBase.Clone,AcINCardVoucherPlanRedeemStockAsDataTable)
             cln.InitVars
@@ -4370,9 +4417,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnEditDate)
             Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStamp)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcINCardVoucherPlanRedeemStockAsID}, true))
-            Me.columnAcINCardVoucherPlanRedeemStockAsID.AllowDBNull = false
-            Me.columnAcINCardVoucherPlanRedeemStockAsID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4521,7 +4565,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcINCardVoucherPlanRedeemStockAsID() As String
             Get
-                Return CType(Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcINCardVoucherPlanRedeemStockAsID' in table 'AcINCardVoucherPlanRedeemStockAs' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn) = value
@@ -4737,6 +4785,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcINCardVoucherPlanRedeemStockAs.StampColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcINCardVoucherPlanRedeemStockAsIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcINCardVoucherPlanRedeemStockAsIDNull()
+            Me(Me.tableAcINCardVoucherPlanRedeemStockAs.AcINCardVoucherPlanRedeemStockAsIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -5176,12 +5236,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByAcMIFAREStockAsID(ByVal AcMIFAREStockAsID As String) As AcMIFAREStockAsRow
-            Return CType(Me.Rows.Find(New Object() {AcMIFAREStockAsID}),AcMIFAREStockAsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcMIFAREStockAsDataTable = CType(MyBase.Clone,AcMIFAREStockAsDataTable)
             cln.InitVars
@@ -5241,9 +5295,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnStamp)
             Me.columnPrepaidValue = New Global.System.Data.DataColumn("PrepaidValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrepaidValue)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcMIFAREStockAsID}, true))
-            Me.columnAcMIFAREStockAsID.AllowDBNull = false
-            Me.columnAcMIFAREStockAsID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5392,7 +5443,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcMIFAREStockAsID() As String
             Get
-                Return CType(Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcMIFAREStockAsID' in table 'AcMIFAREStockAs' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn) = value
@@ -5578,6 +5633,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcMIFAREStockAs.PrepaidValueColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcMIFAREStockAsIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcMIFAREStockAsIDNull()
+            Me(Me.tableAcMIFAREStockAs.AcMIFAREStockAsIDColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -5993,12 +6060,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByArticleCode(ByVal ArticleCode As String) As AcStkPoisonPrescriptionRow
-            Return CType(Me.Rows.Find(New Object() {ArticleCode}),AcStkPoisonPrescriptionRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcStkPoisonPrescriptionDataTable = CType(MyBase.Clone,AcStkPoisonPrescriptionDataTable)
             cln.InitVars
@@ -6058,9 +6119,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnCreateBy)
             Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEditBy)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnArticleCode}, true))
-            Me.columnArticleCode.AllowDBNull = false
-            Me.columnArticleCode.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6209,7 +6267,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property ArticleCode() As String
             Get
-                Return CType(Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArticleCode' in table 'AcStkPoisonPrescription' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn) = value
@@ -6395,6 +6457,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcStkPoisonPrescription.EditByColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsArticleCodeNull() As Boolean
+            Return Me.IsNull(Me.tableAcStkPoisonPrescription.ArticleCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetArticleCodeNull()
+            Me(Me.tableAcStkPoisonPrescription.ArticleCodeColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -6700,12 +6774,6 @@ Partial Public Class LookUpDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindByCode(ByVal Code As String) As AcCatRow
-            Return CType(Me.Rows.Find(New Object() {Code}),AcCatRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AcCatDataTable = CType(MyBase.Clone,AcCatDataTable)
             cln.InitVars
@@ -6732,9 +6800,6 @@ Partial Public Class LookUpDataSet
             MyBase.Columns.Add(Me.columnCode)
             Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescription)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCode}, true))
-            Me.columnCode.AllowDBNull = false
-            Me.columnCode.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6883,7 +6948,11 @@ Partial Public Class LookUpDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Code() As String
             Get
-                Return CType(Me(Me.tableAcCat.CodeColumn),String)
+                Try 
+                    Return CType(Me(Me.tableAcCat.CodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Code' in table 'AcCat' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableAcCat.CodeColumn) = value
@@ -6904,6 +6973,18 @@ Partial Public Class LookUpDataSet
                 Me(Me.tableAcCat.DescriptionColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCodeNull() As Boolean
+            Return Me.IsNull(Me.tableAcCat.CodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCodeNull()
+            Me(Me.tableAcCat.CodeColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

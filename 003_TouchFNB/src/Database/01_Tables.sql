@@ -483,7 +483,8 @@ CREATE TABLE AcClientSocketPOSServer (
     POSDatabaseInstance nvarchar(255) NULL,
     POSDatabaseName nvarchar(255) NULL,
     POSDatabaseUsername nvarchar(255) NULL,
-    POSDatabasePassword nvarchar(255) NULL
+    POSDatabasePassword nvarchar(255) NULL,
+    IsPOSServer nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSUpdateD (
@@ -519,6 +520,13 @@ GO
 CREATE TABLE AcColour (
     Code nvarchar(max) NULL,
     Description nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcCompanySystemSetting (
+    EnableNews nvarchar(1) NULL,
+    NewsScrollSpeed nvarchar(20) NULL,
+    NewsRefreshRate nvarchar(20) NULL,
+    NewsSeparator nvarchar(50) NULL
 )
 GO
 CREATE TABLE AcCreditController (
@@ -2203,8 +2211,8 @@ CREATE TABLE AcLalamoveAPISetting (
     GoogleMapApiKey nvarchar(max) NULL,
     ApiVersion nvarchar(max) NULL,
     ApiBaseUrl nvarchar(max) NULL,
-    POSLatitude decimal(18,2) NULL,
-    POSLongitude decimal(18,2) NULL,
+    POSLatitude decimal(18,9) NULL,
+    POSLongitude decimal(18,9) NULL,
     UN_Locode nvarchar(max) NULL,
     POSAddress nvarchar(max) NULL,
     AcLalamoveStoreID nvarchar(max) NULL,
@@ -2660,8 +2668,8 @@ CREATE TABLE AcPosCatMenu (
     Menu nvarchar(max) NULL,
     Category nvarchar(max) NULL,
     Position int NULL,
-    Description nvarchar(255) NULL,
-    y nvarchar(255) NULL
+    y nvarchar(255) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSEReceiptEmailMessage (
@@ -2706,7 +2714,9 @@ GO
 CREATE TABLE AcPosItemMenu (
     Category nvarchar(max) NULL,
     Barcode nvarchar(max) NULL,
-    Position int NULL
+    Position int NULL,
+    Menu nvarchar(max) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSMallMember (
@@ -3809,6 +3819,20 @@ CREATE TABLE SysLogINCardAPI (
     TrxDate datetime NULL
 )
 GO
+CREATE TABLE SysLogIntegrationAPI (
+    APIProvider nvarchar(max) NULL,
+    DocumentNo nvarchar(max) NULL,
+    RequestMethod nvarchar(max) NULL,
+    RequestData nvarchar(max) NULL,
+    ResponseData nvarchar(max) NULL,
+    ErrorMessage nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
+    IsSetTimeOut nvarchar(max) NULL,
+    RequestTimeOut nvarchar(max) NULL,
+    Usercode nvarchar(max) NULL,
+    TrxDate datetime NULL
+)
+GO
 CREATE TABLE SysLogINcardRegistration (
     RecordID int IDENTITY(1,1) NOT NULL,
     RegistrationDate datetime NULL,
@@ -3833,7 +3857,13 @@ CREATE TABLE SysLogNotice2GoAPI (
 GO
 CREATE TABLE SysLogRMSTNGTerminal (
     RecordID uniqueidentifier NULL,
-    DocumentNo nvarchar(max) NULL
+    DocumentNo nvarchar(max) NULL,
+    MessageType nvarchar(20) NULL,
+    RequestHexString nvarchar(max) NULL,
+    UserCode nvarchar(20) NULL,
+    RequestTime datetime NULL,
+    ServiceType nvarchar(50) NULL,
+    IsSync nvarchar(1) NULL
 )
 GO
 CREATE TABLE SysLogTrxErr (
@@ -3879,7 +3909,7 @@ CREATE TABLE SysModuleUser (
 )
 GO
 CREATE TABLE sysParam (
-    ParamValue decimal(18,2) NULL,
+    ParamValue nvarchar(50) NULL,
     CurrentVersion nvarchar(255) NULL
 )
 GO
@@ -4160,6 +4190,7 @@ CREATE TABLE SysTerminalSetting (
     OpeningAmt decimal(18,4) NULL,
     RMSTouchNGOLastSAMMariesDate datetime NULL,
     RMSTouchNGOLastTransactionDate datetime NULL,
+    InCardTerminalId nvarchar(255) NULL,
     InCardSecureCode nvarchar(255) NULL,
     InCardMacAddress nvarchar(255) NULL,
     sShiftStatus nvarchar(255) NULL,
@@ -4305,5 +4336,19 @@ CREATE TABLE Vloy_mt_Member (
     CurrentPoint decimal(18,4) NULL,
     PassportNo nvarchar(50) NULL,
     CountryCode nvarchar(50) NULL
+)
+GO
+CREATE TABLE AcSmartUpdater (
+    ProductName nvarchar(50) NOT NULL,
+    ProductVersion nvarchar(20) NOT NULL,
+    ProductBuild nvarchar(10) NOT NULL,
+    ScriptSeq int NOT NULL DEFAULT 1,
+    ScriptFileName nvarchar(50) NOT NULL,
+    IsScriptRun nvarchar(1) NOT NULL DEFAULT N'N',
+    ScriptRunCount int NOT NULL DEFAULT 0,
+    IsScriptRunHasError nvarchar(1) NOT NULL DEFAULT N'N',
+    ScriptRunDate datetime NULL,
+    ErrorLog nvarchar(4000) NULL,
+    PRIMARY KEY (ProductName, ProductVersion, ProductBuild, ScriptSeq)
 )
 GO
