@@ -1083,13 +1083,6 @@ CREATE TABLE AcCshInOut (
     Id nvarchar(255) NULL
 )
 GO
-CREATE TABLE AcCompanySystemSetting (
-    EnableNews nvarchar(1) NULL,
-    NewsScrollSpeed nvarchar(20) NULL,
-    NewsRefreshRate nvarchar(20) NULL,
-    NewsSeparator nvarchar(20) NULL
-)
-GO
 CREATE TABLE AcOutOfStock (
     BarCode nvarchar(20) NULL
 )
@@ -4182,7 +4175,6 @@ CREATE TABLE SysTerminalCounterShiftHist (
 )
 GO
 CREATE TABLE SysTerminalSetting (
-    InCardTerminalId nvarchar(max) NULL,
     StartupScreen int NULL,
     terminal nvarchar(255) NULL,
     sIsUseOpenCounter nvarchar(255) NULL,
