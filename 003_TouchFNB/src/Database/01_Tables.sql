@@ -485,7 +485,7 @@ CREATE TABLE AcClientSocketPOSServer (
     POSDatabaseName nvarchar(255) NULL,
     POSDatabaseUsername nvarchar(255) NULL,
     POSDatabasePassword nvarchar(255) NULL,
-    IsPOSServer nvarchar(1) NULL
+    IsPOSServer nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcClientSocketPOSUpdateD (
@@ -521,6 +521,13 @@ GO
 CREATE TABLE AcColour (
     Code nvarchar(max) NULL,
     Description nvarchar(max) NULL
+)
+GO
+CREATE TABLE AcCompanySystemSetting (
+    EnableNews nvarchar(1) NULL,
+    NewsScrollSpeed nvarchar(20) NULL,
+    NewsRefreshRate nvarchar(20) NULL,
+    NewsSeparator nvarchar(50) NULL
 )
 GO
 CREATE TABLE AcCreditController (
@@ -1077,13 +1084,6 @@ CREATE TABLE AcCshInOut (
     Id nvarchar(255) NULL
 )
 GO
-CREATE TABLE AcCompanySystemSetting (
-    EnableNews nvarchar(1) NULL,
-    NewsScrollSpeed nvarchar(20) NULL,
-    NewsRefreshRate nvarchar(20) NULL,
-    NewsSeparator nvarchar(20) NULL
-)
-GO
 CREATE TABLE AcOutOfStock (
     BarCode nvarchar(20) NULL
 )
@@ -1115,7 +1115,7 @@ CREATE TABLE AcCSM (
     Entertainment decimal(18,2) NULL,
     RefHoldSales nvarchar(20) NULL,
     RefundReceiptNo nvarchar(20) NULL,
-    deposit decimal(18,2) NULL,
+    deposit decimal(18,2) NULL DEFAULT 0,
     DepositCash decimal(18,2) NULL,
     DepositCard decimal(18,2) NULL,
     DepositOther decimal(18,2) NULL,
@@ -2205,8 +2205,8 @@ CREATE TABLE AcLalamoveAPISetting (
     GoogleMapApiKey nvarchar(max) NULL,
     ApiVersion nvarchar(max) NULL,
     ApiBaseUrl nvarchar(max) NULL,
-    POSLatitude decimal(18,2) NULL,
-    POSLongitude decimal(18,2) NULL,
+    POSLatitude decimal(18,9) NULL,
+    POSLongitude decimal(18,9) NULL,
     UN_Locode nvarchar(max) NULL,
     POSAddress nvarchar(max) NULL,
     AcLalamoveStoreID nvarchar(max) NULL,
@@ -2664,8 +2664,8 @@ CREATE TABLE AcPosCatMenu (
     Menu nvarchar(max) NULL,
     Category nvarchar(max) NULL,
     Position int NULL,
-    Description nvarchar(255) NULL,
-    y nvarchar(255) NULL
+    y nvarchar(255) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSEReceiptEmailMessage (
@@ -2710,7 +2710,9 @@ GO
 CREATE TABLE AcPosItemMenu (
     Category nvarchar(max) NULL,
     Barcode nvarchar(max) NULL,
-    Position int NULL
+    Position int NULL,
+    Menu nvarchar(max) NULL,
+    Page int NULL
 )
 GO
 CREATE TABLE AcPOSMallMember (
@@ -3817,6 +3819,20 @@ CREATE TABLE SysLogINCardAPI (
     TrxDate datetime NULL
 )
 GO
+CREATE TABLE SysLogIntegrationAPI (
+    APIProvider nvarchar(max) NULL,
+    DocumentNo nvarchar(max) NULL,
+    RequestMethod nvarchar(max) NULL,
+    RequestData nvarchar(max) NULL,
+    ResponseData nvarchar(max) NULL,
+    ErrorMessage nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
+    IsSetTimeOut nvarchar(max) NULL,
+    RequestTimeOut nvarchar(max) NULL,
+    Usercode nvarchar(max) NULL,
+    TrxDate datetime NULL
+)
+GO
 CREATE TABLE SysLogINcardRegistration (
     RecordID int IDENTITY(1,1) NOT NULL,
     RegistrationDate datetime NULL,
@@ -3841,7 +3857,13 @@ CREATE TABLE SysLogNotice2GoAPI (
 GO
 CREATE TABLE SysLogRMSTNGTerminal (
     RecordID uniqueidentifier NULL,
-    DocumentNo nvarchar(max) NULL
+    DocumentNo nvarchar(max) NULL,
+    MessageType nvarchar(20) NULL,
+    RequestHexString nvarchar(max) NULL,
+    UserCode nvarchar(20) NULL,
+    RequestTime datetime NULL,
+    ServiceType nvarchar(50) NULL,
+    IsSync nvarchar(1) NULL
 )
 GO
 CREATE TABLE SysLogTrxErr (
@@ -4160,7 +4182,6 @@ CREATE TABLE SysTerminalCounterShiftHist (
 )
 GO
 CREATE TABLE SysTerminalSetting (
-    InCardTerminalId nvarchar(max) NULL,
     StartupScreen int NULL,
     terminal nvarchar(255) NULL,
     sIsUseOpenCounter nvarchar(255) NULL,
@@ -4168,6 +4189,7 @@ CREATE TABLE SysTerminalSetting (
     OpeningAmt decimal(18,4) NULL,
     RMSTouchNGOLastSAMMariesDate datetime NULL,
     RMSTouchNGOLastTransactionDate datetime NULL,
+    InCardTerminalId nvarchar(255) NULL,
     InCardSecureCode nvarchar(255) NULL,
     InCardMacAddress nvarchar(255) NULL,
     sShiftStatus nvarchar(255) NULL,

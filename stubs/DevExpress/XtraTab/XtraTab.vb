@@ -38,7 +38,14 @@ Namespace DevExpress.XtraTab
     ''' <summary>A tab control whose page change raises SelectedPageChanged; its header strip can be hidden.</summary>
     Public Class XtraTabControl
         Inherits TabControl
-        Implements System.ComponentModel.ISupportInitialize
+
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private _prev As XtraTabPage
         Private _showTabHeader As DefaultBoolean = DefaultBoolean.Default
@@ -54,11 +61,6 @@ Namespace DevExpress.XtraTab
         Public Property HeaderLocation As TabHeaderLocation
         Public Property ShowHeaderFocus As DefaultBoolean = DefaultBoolean.Default
         Public Property PaintStyleName As String = ""
-
-        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
 
         Public Property SelectedTabPage As XtraTabPage
             Get
