@@ -49,7 +49,7 @@ Public Class StandInUseTests
         Assert.False(SmartLicenseReader.Instance().ProductIsActivate)
     End Sub
 
-    <Fact(Skip:="The report path answers "Error Generating Report" since the sale-screen and payment work landed; to mend next.")>
+    <Fact(Skip:="The report path answers with its error dialog since the sale-screen and payment work landed; to mend next.")>
     Public Sub PrintedCashSalesReportHoldsTheSaleAndTheCompany()
         SaveSale("RP-1")
         WithLayout("CashSales.mrt", Sub() FuncLib.GenerateReport("Exec pfRpPosCashSales " & FuncLib.stQuotedStr("RP-1"), "CashSales", "CashSales.mrt", 2, ""))
@@ -96,7 +96,7 @@ Public Class StandInUseTests
                         End Function)
     End Function
 
-    <Fact(Skip:="The report path answers "Error Generating Report" since the sale-screen and payment work landed; to mend next.")>
+    <Fact(Skip:="The report path answers with its error dialog since the sale-screen and payment work landed; to mend next.")>
     Public Sub EReceiptMailReachesTheShopsSmtpServerWithTheReceiptAttached()
         Dim port As Integer
         Dim smtp = SmtpListener(port)
