@@ -3,8 +3,16 @@
 -- and a user to log in with (password 1234).
 INSERT INTO SysCompanyProfile (CompanyName) VALUES (N'My Company')
 GO
-INSERT INTO SysSetting (LoginBackgroundPicPath, DownHost, WeighingIsLinked, WeighingComPortName, WeighingDigitPositionFrom, WeighingDigitPositionTo, IsEnableSolvaDexDeliveryApp, iTnPVersion, MenuFontSize)
-VALUES (NULL, N'', N'N', N'', 0, 0, N'N', 0, 8)
+INSERT INTO SysSetting (LoginBackgroundPicPath, DownHost, WeighingIsLinked, WeighingComPortName, WeighingDigitPositionFrom, WeighingDigitPositionTo, IsEnableSolvaDexDeliveryApp, iTnPVersion, MenuFontSize,
+    IsGSTEnable, IsEnableSLT, SLTEffectiveFromDate, SLTEffectiveToDate, IsEnableSVT, SVTEffectiveFromDate, SVTEffectiveToDate,
+    HomeDeliveryIsAutoRefresh, HomeDeliveryAutoRefreshIn, HomeDeliveryAutoRefreshTimeFormat)
+VALUES (NULL, N'', N'N', N'', 0, 0, N'N', 0, 8, N'N', N'N', '2018-09-01', '2099-12-31', N'N', '2018-09-01', '2099-12-31',
+    N'N', 5, N'Minutes')
+GO
+-- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates).
+INSERT INTO AcDefAcc (AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'N', N'SR', N'SV')
+GO
+INSERT INTO AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) VALUES (N'SR', N'Sales Tax', 10), (N'SV', N'Service Tax', 6)
 GO
 INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus, Menu) VALUES (HOST_NAME(), N'1', N'N', N'O', N'MAIN')
 GO
