@@ -14,7 +14,7 @@ INSERT INTO AcDefAcc (AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VAL
 GO
 INSERT INTO AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) VALUES (N'SR', N'Sales Tax', 10), (N'SV', N'Service Tax', 6)
 GO
-INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus, Menu) VALUES (HOST_NAME(), N'1', N'N', N'O', N'MAIN')
+INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus, Menu) VALUES (HOST_NAME(), N'1', N'N', N'C', N'MAIN')
 GO
 -- The terminal's cash sale numbers (CS1, CS2, ...): AddNew reads the next one.
 INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, Description, LastNumber) VALUES (HOST_NAME(), N'CS', N'ARCSH', N'Cash Sales', 1)
