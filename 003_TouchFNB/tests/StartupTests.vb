@@ -1,0 +1,65 @@
+Imports System.Reflection
+Imports TouchFNB
+Imports Xunit
+
+' The program's screens are default instances shared by the whole process, so no two tests drive them at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The start: a cashier keys a password into frmLogin and presses its OK button, as in TouchPOS.exe,
+''' against a fresh TouchPOS database (the schema's own first-start rows) on the SQL Server stand-in.
+''' This copy is unlicensed, so it runs as the evaluation copy.
+''' </summary>
+Public Class StartupTests
+
+    Private Shared Sub LogIn(pos As PosProgram, password As String)
+        pos.Run(Sub()
+                    Dim login = CType(pos.DefaultForm("frmLogin"), frmLogin)
+                    login.txtUserName.Text = password
+                    GetType(frmLogin).GetMethod("btnOK_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(login, {login.btnOK, EventArgs.Empty})
+                End Sub)
+    End Sub
+
+    Private Shared Function Logins(pos As PosProgram) As Integer
+        Return pos.Query("Select UserCode From SysLogUserLogin").Rows.Count
+    End Function
+
+    <Fact>
+    Public Sub SeedUserLogsInAndTheSalesScreenShowsTheMenusCategoriesAndItems()
+        Using pos As New PosProgram()
+            LogIn(pos, "1234")
+            Assert.Equal("ADMIN", pos.Query("Select UserCode From SysLogUserLogin").Rows(0)("UserCode"))
+            pos.Run(Sub()
+                        Dim main = CType(pos.DefaultForm("frmMain"), frmMain)
+                        Assert.True(main.Visible)
+                        Assert.Equal({"Food", "Drinks"}, {main.btnCat1.Text, main.btnCat2.Text})
+                        Assert.Equal({"Fried Rice", "Fried Noodles"}, {main.btnItem1.Text, main.btnItem2.Text})
+                        main.Hide()
+                    End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsRefused()
+        Using pos As New PosProgram()
+            LogIn(pos, "9999")
+            Assert.Equal(0, Logins(pos))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EvaluationCopyRefusesLoginOnceItHoldsAHundredSales()
+        Using pos As New PosProgram()
+            For i = 1 To 99
+                pos.Execute("Insert Into AcCSM (DocumentNo) Values ('E" & i & "')")
+            Next
+            LogIn(pos, "1234")
+            Assert.Equal(1, Logins(pos))
+            pos.Execute("Insert Into AcCSM (DocumentNo) Values ('E100')")
+            LogIn(pos, "1234")
+            Assert.Equal(1, Logins(pos))
+            Assert.Contains(pos.Messages, Function(m) m.Contains("Evaluation Copy, Transaction more than 100. Login Abort"))
+            pos.Run(Sub() pos.DefaultForm("frmMain").Hide())
+        End Using
+    End Sub
+End Class
