@@ -343,6 +343,7 @@ Partial Public Class frmPayment
                         Me.cboPaymentType.SelectedIndex = 0
                         FSelectedPaymentType = Me.cboPaymentType.Text
                         Me.txtPaymentAmount.Text = ""
+                        SetEnable()
                         Exit Sub
                     End If
                     MifareManager.Instance.WriteCardValue(frmMain.dMifareTopupValue, "Topup", sdocumentNo)

@@ -38,10 +38,12 @@ Partial Public Class frmPayment
 
         ' Deposit payments skip all amount checks below.
         If bPayDeposit = False Then
-            Dim total As Decimal = CDec(lblTotal.Text), change As Decimal = CDec(lblChange.Text)
+            ' The change label shows a balance due without its sign, so the sign is worked out
+            ' again here.
+            Dim total As Decimal = CDec(lblTotal.Text), change As Decimal = CalChange()
             ' An underpayment is rejected only when the total is positive, so zero and negative
             ' totals get through here.
-            If total > 0 And CDec(lblChange.Text) < 0 Then
+            If total > 0 And change < 0 Then
                 ShowWaitDialog("Payment less than the Total Amount.", True, "")
                 SetEnable()
                 ' ctrCurr is Nothing until a tracked input has lost focus. The Catch then falls

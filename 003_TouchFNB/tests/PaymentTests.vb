@@ -18,6 +18,9 @@ Public Class PaymentTests
     Private ReadOnly mDialogs As New List(Of String)
     Private ReadOnly mScanned As New HashSet(Of Form)
     Private WithEvents mCloser As New Timer With {.Interval = 100}
+    Private mSteps As New Queue(Of Action(Of frmPayment))
+    Private mStepping As Boolean
+    Private mStepError As Exception
 
     <DllImport("__Internal")>
     Private Shared Sub mono_config_parse_memory(config As String)
@@ -46,18 +49,52 @@ Public Class PaymentTests
         End If
         DefaultSetting.GetCompanyName()
         DefaultSetting.DefaultValue()
+        ' The bill's customer, whose credit-sale setting the pay button reads.
+        If Query("SELECT 1 FROM AcCard WHERE Code = @p0", DefaultSetting.sDefaultCardId).Rows.Count = 0 Then Exec("INSERT INTO AcCard (Code, Name) VALUES (@p0, 'Cash Customer')", DefaultSetting.sDefaultCardId)
         Exec("DELETE FROM AcPayment; DELETE FROM AcCSM; DELETE FROM AcCSD; DELETE FROM AcCSMPayment; DELETE FROM AcCSMPaymentSettle; DELETE FROM AcCSMMifareTrx; DELETE FROM SysDocNo")
         Exec("INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'CS', 'ARCSH', 100)", DefaultSetting.sTerminal)
+        ' The cashier holds the payment right (10013) that the pay button checks.
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        main.dtSysModule = New DataTable
+        main.dtSysModule.Columns.Add("TranID", GetType(Integer))
+        main.dtSysModule.Columns.Add("TranCode", GetType(String))
+        main.dtSysModule.Rows.Add(10013, "Payment")
+        main.dtUserAccess = main.dtSysModule.Copy()
         mCloser.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         mCloser.Stop()
-        If TouchFNB.My.MyProject.Forms.frmPayment IsNot Nothing AndAlso TouchFNB.My.MyProject.Forms.frmPayment.Created Then TouchFNB.My.MyProject.Forms.frmPayment.Close()
     End Sub
 
-    ''' <summary>Answers the screen's message boxes (OK, or Yes to a question) and keeps their text.</summary>
+    ''' <summary>
+    ''' Takes the test's next step on the payment screen once it is up (Cancel when none is left), and answers the
+    ''' screen's message boxes (OK, or Yes to a question), keeping their text.
+    ''' </summary>
     Private Sub mCloser_Tick(sender As Object, e As EventArgs) Handles mCloser.Tick
+        Dim screen = Application.OpenForms.OfType(Of frmPayment)().FirstOrDefault()
+        ' Its Load pumps messages; it is done once the payment-type buttons are laid out.
+        If screen IsNot Nothing AndAlso screen.Modal AndAlso screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Any() AndAlso Not mStepping Then
+            ' Taken from the screen's message queue, not in this tick, so that this timer still answers the
+            ' dialogs the step opens (Mono fires no tick of a timer within its own).
+            mStepping = True
+            screen.BeginInvoke(New Action(
+                Sub()
+                    Try
+                        If mSteps.Count > 0 Then
+                            mSteps.Dequeue()(screen)
+                        Else
+                            screen.btnCancel.PerformClick()
+                            If Not screen.IsDisposed Then screen.Close()
+                        End If
+                    Catch ex As Exception
+                        mStepError = ex
+                        screen.Close()
+                    Finally
+                        mStepping = False
+                    End Try
+                End Sub))
+        End If
         For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
             ' The e-wallet screen: the customer's code is scanned once; a declined payment is cancelled.
             Dim wallet = TryCast(f, frmiPay88Pay)
@@ -127,35 +164,50 @@ Public Class PaymentTests
         Return sale
     End Function
 
-    ''' <summary>Opens the payment screen on the current sale and clicks the payment-type button of code with the amount keyed in.</summary>
-    Private Function Pay(code As String, amount As String) As frmPayment
-        Dim screen = TouchFNB.My.MyProject.Forms.frmPayment
-        If Not screen.Visible Then screen.Show()
-        screen.txtPaymentAmount.Text = amount
-        Dim btn = screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Single(Function(b) b.PaymentCode = code)
-        btn.PerformClick()
-        Application.DoEvents()
-        Return screen
+    ''' <summary>
+    ''' Presses the sales screen's pay button (F9) on the current sale and, on the payment screen it opens, takes each
+    ''' step as the cashier would.
+    ''' </summary>
+    Private Sub Pay(ParamArray steps As Action(Of frmPayment)())
+        mSteps = New Queue(Of Action(Of frmPayment))(steps)
+        mStepError = Nothing
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        main.btnPayment_Click(main.btnPayment, EventArgs.Empty)
+        If mStepError IsNot Nothing Then Throw New Exception("A step on the payment screen failed", mStepError)
+    End Sub
+
+    ''' <summary>A step: the amount keyed in, then the payment-type button of code pressed.</summary>
+    Private Shared Function Tender(code As String, amount As String) As Action(Of frmPayment)
+        Return Sub(screen)
+                   screen.txtPaymentAmount.Text = amount
+                   screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Single(Function(b) b.PaymentCode = code).PerformClick()
+               End Sub
     End Function
 
     ''' <summary>The saved sale and its payment lines.</summary>
     Private Shared Function Saved() As (Sale As DataTable, Lines As DataTable)
-        Return (Query("SELECT Status, Cash, Card, Other, Change FROM AcCSM"), Query("SELECT AcPaymentCode, PaymentType, Amount FROM AcCSMPayment ORDER BY Amount"))
+        Return (Query("SELECT DocumentNo, Status, Cash, Card, Other, Change FROM AcCSM"), Query("SELECT AcPaymentCode, PaymentType, Amount FROM AcCSMPayment ORDER BY Amount"))
     End Function
 
     <Fact>
-    Public Sub CashSaleWithChangeIsSavedWithItsCashLine()
+    Public Sub CashSaleWithChangeIsSavedWithItsLinesAndTheChange()
         AddPaymentType("CASH", "CASH", 1)
         NewSale(12.3D)
-        Pay("CASH", "20")
+        Pay(Tender("CASH", "20"))
         Dim s = Saved()
         Assert.Equal(1, s.Sale.Rows.Count)
+        Dim docNo = s.Sale.Rows(0)("DocumentNo").ToString()
+        Assert.Equal("CS100", docNo)
         Assert.Equal("C", s.Sale.Rows(0)("Status"))
         Assert.Equal(20D, CDec(s.Sale.Rows(0)("Cash")))
         Assert.Equal(7.7D, CDec(s.Sale.Rows(0)("Change")))
+        Dim items = Query("SELECT StockID, ItemTotal FROM AcCSD WHERE DocumentNo = @p0", docNo)
+        Assert.Equal("RICE", items.Rows.Cast(Of DataRow).Single()("StockID"))
         Assert.Equal(1, s.Lines.Rows.Count)
         Assert.Equal("CASH", s.Lines.Rows(0)("PaymentType"))
         Assert.Equal(20D, CDec(s.Lines.Rows(0)("Amount")))
+        Assert.Equal(1, Query("SELECT 1 FROM AcCSMPayment WHERE DocumentNo = @p0", docNo).Rows.Count)
+        Assert.Equal(101, CInt(Query("SELECT LastNumber FROM SysDocNo").Rows(0)(0)))
         Assert.DoesNotContain(mDialogs, Function(d) d.Contains("Payment"))
     End Sub
 
@@ -164,9 +216,9 @@ Public Class PaymentTests
         AddPaymentType("CASH", "CASH", 1)
         AddPaymentType("VISA", "CARD", 2)
         NewSale(30D)
-        Pay("VISA", "10")
-        Assert.Equal(0, Saved().Sale.Rows.Count)
-        Pay("CASH", "")
+        Dim savedAfterCard = -1
+        Pay(Tender("VISA", "10"), Sub(screen) savedAfterCard = Saved().Sale.Rows.Count, Tender("CASH", ""))
+        Assert.Equal(0, savedAfterCard)
         Dim s = Saved()
         Assert.Equal(1, s.Sale.Rows.Count)
         Assert.Equal("C", s.Sale.Rows(0)("Status"))
@@ -178,59 +230,83 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
+    Public Sub PaymentShortOfTheTotalOrACardOverItIsRefused()
+        AddPaymentType("CASH", "CASH", 1)
+        AddPaymentType("VISA", "CARD", 2)
+        NewSale(12.3D)
+        Pay(Tender("CASH", "5"), Sub(screen) screen.btnPaymentOK2.PerformClick())
+        Assert.Contains(mDialogs, Function(d) d.Contains("Payment less than the Total Amount."))
+        NewSale(30D)
+        Pay(Tender("VISA", "50"))
+        Assert.Contains(mDialogs, Function(d) d.Contains("Payment is more than the Total Amount without change."))
+        Assert.Equal(0, Saved().Sale.Rows.Count)
+        Assert.Equal(0, Saved().Lines.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub EWalletPaymentAddsItsLineAndSettlementOnlyWhenTheWalletApproves()
         AddPaymentType("BOOST", "BOOST", 1)
         Exec("INSERT INTO AcBoostPaymentSetting (APIToken, MerchantID, OutletID, IsSandBox, EntryDate) VALUES ('token', 'M100', 'O1', 'N', @p0)", Date.Now)
         NewSale(18.5D)
-        Dim screen = Pay("BOOST", "")
+        Dim linesAfterDecline = -1, settledAfterDecline = -1
+        Pay(Tender("BOOST", ""),
+            Sub(screen)
+                linesAfterDecline = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                settledAfterDecline = Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count
+                BoostApiSDK.BoostAPIManager.Approve = True
+            End Sub,
+            Tender("BOOST", ""),
+            Sub(screen) BoostApiSDK.BoostAPIManager.Approve = False)
+        BoostApiSDK.BoostAPIManager.Approve = False
         Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment not successful"))
-        Assert.Equal(0, screen.FNBDataSet.AcCSMPayment.Rows.Count)
-        Assert.Equal(0, Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count)
-        Assert.Equal(0, Saved().Sale.Rows.Count)
-
-        BoostApiSDK.BoostAPIManager.Approve = True
-        Try
-            Pay("BOOST", "")
-        Finally
-            BoostApiSDK.BoostAPIManager.Approve = False
-        End Try
+        Assert.Equal(0, linesAfterDecline)
+        Assert.Equal(0, settledAfterDecline)
         Dim s = Saved()
         Assert.Equal(1, s.Sale.Rows.Count)
         Assert.Equal("C", s.Sale.Rows(0)("Status"))
         Assert.Equal(18.5D, CDec(s.Sale.Rows(0)("Other")))
         Assert.Equal("BOOST", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
-        Assert.Equal(1, Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count)
+        Assert.Equal(1, Query("SELECT 1 FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Count)
     End Sub
+
     <Fact>
-    Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSale()
+    Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSaleButNotOnABlockedCard()
         Const site = "0060000001"
         Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
             IO.Path.Combine(Environment.CurrentDirectory, "COM7") & """ " & site & " 1234567890 0001 50") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
         Try
             Assert.StartsWith("ready", device.StandardOutput.ReadLine())
             Exec("UPDATE SysSetting SET MifareSiteCode = @p0", site)
             Exec("UPDATE SysTerminalSetting SET MifareComPortName = 'COM7' WHERE Terminal = @p0", DefaultSetting.sTerminal)
+            Exec("DELETE FROM AcMIFARECardBlockAs; INSERT INTO AcMIFARECardBlockAs (CardNo, IsBlock) VALUES ('1234567890', 'Y')")
             DefaultSetting.DefaultValue()
             AddPaymentType("CASH", "CASH", 1)
-            NewSale(30D)
-            Dim main = TouchFNB.My.MyProject.Forms.frmMain
             ' As the sales screen does when a top-up item is sold: the flags hold while payment is open.
             main.isMifareTopup = True
             main.dMifareTopupValue = 30D
-            Try
-                Pay("CASH", "30")
-            Finally
-                main.isMifareTopup = False
-                main.dMifareTopupValue = 0D
-            End Try
+            NewSale(30D)
+            ' The blocked card is refused and the sale waits on the screen; once it is unblocked the cashier retries.
+            Dim savedWhileBlocked = -1
+            Pay(Tender("CASH", "30"),
+                Sub(screen)
+                    savedWhileBlocked = Saved().Sale.Rows.Count
+                    Exec("UPDATE AcMIFARECardBlockAs SET IsBlock = 'N'")
+                End Sub,
+                Tender("CASH", "30"))
+            Assert.Contains(mDialogs, Function(d) d.Contains("1234567890 Already Blocked"))
+            Assert.Equal(0, savedWhileBlocked)
             Assert.Equal(1, Saved().Sale.Rows.Count)
             Dim trx = Query("SELECT MifareTrxType, MifareCardNo, MifareOpenValue, MifareValue, MifareBalanceValue FROM AcCSMMifareTrx")
             Assert.Equal(1, trx.Rows.Count)
             Assert.Equal("1234567890", trx.Rows(0)("MifareCardNo"))
+            Assert.Equal(50D, CDec(trx.Rows(0)("MifareOpenValue")))
             Assert.Equal(80D, CDec(trx.Rows(0)("MifareBalanceValue")))
             Assert.True(MifareManager.Instance.ReadCard())
             Assert.Equal(80D, MifareManager.Instance.MifareCardValue)
         Finally
+            main.isMifareTopup = False
+            main.dMifareTopupValue = 0D
             device.StandardInput.Close()
             If Not device.WaitForExit(3000) Then device.Kill()
         End Try
