@@ -53,6 +53,14 @@ Public Class DataAccessTests
     End Sub
 
     <Fact>
+    Public Sub SaleSavedWithoutNamingItsDepositLoadsWithTheColumnDefault()
+        FuncLib.ExecSQL("Insert Into AcCSM (DocumentNo, Terminal, NetAmount) Values ('DA-4', 'T1', 5)")
+        Dim ds As New FNBDataSet With {.EnforceConstraints = False}
+        Call New FNBDataSetTableAdapters.AcCSMTableAdapter().Fill(ds.AcCSM, "DA-4")
+        Assert.Equal(0D, ds.AcCSM(0).deposit)
+    End Sub
+
+    <Fact>
     Public Sub IntegrationCallIsLoggedWithItsParameters()
         FuncLib.InsertIntegrationAPILog("SPP", "DA-2", "POST", "{""bill"":""it's""}", "", "timeout", "http://127.0.0.1/bill", True, "30")
         Dim dt = FuncLib.OpenSql("Select RequestData, IsSetTimeOut, ErrorMessage From SysLogIntegrationAPI Where DocumentNo = 'DA-2'")

@@ -451,6 +451,12 @@ Public Module TSql
                         End If
                         Continue While
                     End If
+                    If createTable AndAlso w = "DEFAULT" AndAlso (nx.IsWord("CURRENT_TIMESTAMP") OrElse (nx.Kind = "W"c AndAlso i + 2 < t.Count AndAlso t(i + 2).IsP("("))) Then
+                        ' SQLite takes a function as a column's default only in parentheses: DEFAULT GETDATE().
+                        Dim last = If(nx.IsWord("CURRENT_TIMESTAMP"), i + 1, CloseOf(t, i + 2))
+                        o.Add("DEFAULT (" & Translate(t.GetRange(i + 1, last - i), db, vars) & ")")
+                        i = last + 1 : Continue While
+                    End If
                     Select Case w
                         Case "TOP"
                             i += 1
