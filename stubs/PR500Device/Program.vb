@@ -88,7 +88,7 @@ Module Program
         Dim frame As New StringBuilder
         Do
             Dim n As Integer = CInt(read(master, buf, New IntPtr(buf.Length)))
-            If n <= 0 Then Thread.Sleep(20) : Continue Do
+            If n <= 0 Then Thread.Sleep(5) : Continue Do
             For i = 0 To n - 1
                 Dim c As Char = ChrW(buf(i))
                 If c = ESC Then frame.Clear()
