@@ -60,6 +60,20 @@ Public Class DataAccessTests
         Assert.Equal(0D, ds.AcCSM(0).deposit)
     End Sub
 
+    ''' <summary>A redemption is saved as frmPointRedemption saves it: header and lines in one batch under BEGIN TRAN with XACT_ABORT.</summary>
+    <Fact>
+    Public Sub RedemptionBatchIsSavedWholeOrNotAtAll()
+        Dim save = Function(doc As String, line As String) New SmartPOSCommand("SET NOCOUNT ON" & vbCrLf & "SET XACT_ABORT ON" & vbCrLf & "BEGIN TRAN" & vbCrLf &
+            "Insert into AcPointRM (DocumentNo, TotalPoint) Values ('" & doc & "', 10)" & vbCrLf & line & vbCrLf & "COMMIT").ExecuteNonQueryCommand()
+        Dim shown = TouchPosDatabase.ClosingErrorDialogs(Sub()
+                                                             save("DA-5", "Insert into AcPointRD (DocumentNo, ItemNo) Values ('DA-5', 1)")
+                                                             save("DA-6", "Insert into AcPointRD (DocumentNo, NoSuchColumn) Values ('DA-6', 1)")
+                                                         End Sub)
+        Assert.Equal({"Error Executing Sql Command.Process Abort."}, shown)
+        Dim saved = FuncLib.OpenSql("Select DocumentNo From AcPointRM Where DocumentNo Like 'DA-%' Union All Select DocumentNo From AcPointRD Where DocumentNo Like 'DA-%'")
+        Assert.Equal({"DA-5", "DA-5"}, saved.Rows.Cast(Of DataRow).Select(Function(r) r("DocumentNo").ToString()))
+    End Sub
+
     <Fact>
     Public Sub IntegrationCallIsLoggedWithItsParameters()
         FuncLib.InsertIntegrationAPILog("SPP", "DA-2", "POST", "{""bill"":""it's""}", "", "timeout", "http://127.0.0.1/bill", True, "30")

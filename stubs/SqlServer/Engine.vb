@@ -200,6 +200,10 @@ Public Class Session
     Private ReadOnly _loginDb As Database
     Private _db As Database
     Private _noCount As Boolean
+    Private _tranCount As Integer
+    Private _tranDb As Database
+    ''' <summary>True when SqlTransaction began the transaction: its client, not an error, ends it.</summary>
+    Public TranByClient As Boolean
 
     Private Shared ReadOnly Starters As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "IF", "ELSE", "DECLARE", "SET", "EXEC", "EXECUTE", "BEGIN", "END",
@@ -217,10 +221,50 @@ Public Class Session
         End Get
     End Property
 
-    ''' <summary>What a pooled connection's reset asks for.</summary>
+    ''' <summary>What a pooled connection's reset asks for, and what the end of a connection does.</summary>
     Public Sub Reset()
+        If _tranCount > 0 Then RollbackTran()
         _db = _loginDb
         _noCount = False
+    End Sub
+
+    ''' <summary>
+    ''' BEGIN TRAN: the databases share one SQLite connection each, so the session keeps the engine's
+    ''' lock until its transaction ends, and other sessions wait for it as they would for its locks.
+    ''' </summary>
+    Public Sub BeginTran()
+        If _tranCount = 0 Then
+            If Not Threading.Monitor.TryEnter(_engine.Lock, 30000) Then Throw New SqlFail("Lock request time out period exceeded.", 1222)
+            _tranDb = _db
+            TranCommand("BEGIN")
+        End If
+        _tranCount += 1
+    End Sub
+
+    Public Sub CommitTran()
+        If _tranCount = 0 Then Throw New SqlFail("The COMMIT TRANSACTION request has no corresponding BEGIN TRANSACTION.", 3902)
+        _tranCount -= 1
+        If _tranCount = 0 Then TranByClient = False : TranCommand("COMMIT") : Threading.Monitor.Exit(_engine.Lock)
+    End Sub
+
+    Public ReadOnly Property InTran As Boolean
+        Get
+            Return _tranCount > 0
+        End Get
+    End Property
+
+    Public Sub RollbackTran()
+        If _tranCount = 0 Then Throw New SqlFail("The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.", 3903)
+        _tranCount = 0
+        TranByClient = False
+        TranCommand("ROLLBACK")
+        Threading.Monitor.Exit(_engine.Lock)
+    End Sub
+
+    Private Sub TranCommand(sql As String)
+        Using cmd As New SqliteCommand(sql, _tranDb.Conn)
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     Public Function Execute(sql As String, vars As Dictionary(Of String, Object)) As List(Of Result)
@@ -248,7 +292,12 @@ Public Class Session
     End Function
 
     Private Sub Guarded(f As Frame, body As Action)
-        SyncLock _engine.Lock
+        ' Another session's open transaction holds the lock; after 30 s this one gives up as SQL Server's lock timeout does.
+        If Not Threading.Monitor.TryEnter(_engine.Lock, 30000) Then
+            f.Results.Add(New Result With {.ErrorMessage = "Lock request time out period exceeded.", .ErrorNumber = 1222})
+            Return
+        End If
+        Try
             TsqlFunction.CurrentDatabase = _db.Name
             Try
                 body()
@@ -257,7 +306,11 @@ Public Class Session
             Catch ex As Exception
                 f.Results.Add(New Result With {.ErrorMessage = ex.Message, .ErrorNumber = 50000})
             End Try
-        End SyncLock
+            ' An error ends the batch here, and with it a transaction that the SQL text began, as SET XACT_ABORT ON has it.
+            If _tranCount > 0 AndAlso Not TranByClient AndAlso f.Results.Any(Function(r) r.ErrorMessage IsNot Nothing) Then RollbackTran()
+        Finally
+            Threading.Monitor.Exit(_engine.Lock)
+        End Try
     End Sub
 
     Private Shared Function BaseName(name As String) As String
@@ -458,7 +511,10 @@ Public Class Session
                 If Path.DirectorySeparatorChar = "/"c Then file = file.Replace("\"c, "/"c)
                 If IO.File.Exists(file) Then IO.File.Delete(file)
                 NonQuery("VACUUM INTO @file", New Frame With {.Vars = New Dictionary(Of String, Object) From {{"@file", file}}})
-            Case "PRINT", "BEGIN", "COMMIT", "ROLLBACK", "GO"
+            Case "BEGIN" : BeginTran()
+            Case "COMMIT" : CommitTran()
+            Case "ROLLBACK" : RollbackTran()
+            Case "PRINT", "GO"
             Case Else
                 NonQuery(Translate(t, _db, f.Vars), f)
         End Select

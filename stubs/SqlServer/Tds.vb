@@ -10,6 +10,7 @@ Public Class TdsSession
     Private _session As Session
     Private _out As New MemoryStream
     Private _outType As Byte = 4
+    Private _tranId As Long
     Private Const PacketSize As Integer = 4096
 
     Public Sub New(client As TcpClient, server As Engine)
@@ -18,29 +19,34 @@ Public Class TdsSession
     End Sub
 
     Public Sub Run()
-        Do
-            Dim status As Byte
-            Dim type As Byte
-            Dim payload = ReadMessage(type, status)
-            If payload Is Nothing Then Exit Do
-            If (status And &H8) <> 0 AndAlso _session IsNot Nothing Then _session.Reset()
-            Try
-                Select Case type
-                    Case &H12 : PreLogin()
-                    Case &H10 : Login(payload)
-                    Case &H1 : Batch(payload)
-                    Case &H3 : Rpc(payload)
-                    Case &H6 : WriteDone(&HFD, &H20, 0, 0) : Flush()
-                    Case &HE : WriteDone(&HFD, 0, 0, 0) : Flush()
-                    Case Else : Exit Do
-                End Select
-            Catch ex As Exception When type = &H1 OrElse type = &H3
-                _out = New MemoryStream
-                WriteError(50000, ex.Message, 16)
-                WriteDone(&HFD, 2, 0, 0)
-                Flush()
-            End Try
-        Loop
+        Try
+            Do
+                Dim status As Byte
+                Dim type As Byte
+                Dim payload = ReadMessage(type, status)
+                If payload Is Nothing Then Exit Do
+                If (status And &H8) <> 0 AndAlso _session IsNot Nothing Then _session.Reset()
+                Try
+                    Select Case type
+                        Case &H12 : PreLogin()
+                        Case &H10 : Login(payload)
+                        Case &H1 : Batch(payload)
+                        Case &H3 : Rpc(payload)
+                        Case &H6 : WriteDone(&HFD, &H20, 0, 0) : Flush()
+                        Case &HE : TransactionRequest(payload)
+                        Case Else : Exit Do
+                    End Select
+                Catch ex As Exception When type = &H1 OrElse type = &H3 OrElse type = &HE
+                    _out = New MemoryStream
+                    WriteError(If(TypeOf ex Is SqlFail, DirectCast(ex, SqlFail).Number, 50000), ex.Message, 16)
+                    WriteDone(&HFD, 2, 0, 0)
+                    Flush()
+                End Try
+            Loop
+        Finally
+            ' The connection has closed: its open transaction is rolled back.
+            If _session IsNot Nothing Then _session.Reset()
+        End Try
     End Sub
 
     ' ---------- packets ----------
@@ -223,6 +229,37 @@ Public Class TdsSession
         B(&H79) : I32(returnStatus)
         WriteDone(&HFE, FinalStatus(results), 0, 0)
         Flush()
+    End Sub
+
+    ''' <summary>
+    ''' SqlTransaction's requests: begin (5), commit (7) and rollback (8), each answered with the
+    ''' ENVCHANGE that gives or ends the transaction's descriptor.
+    ''' </summary>
+    Private Sub TransactionRequest(p As Byte())
+        Dim request = BitConverter.ToUInt16(p, SkipHeaders(p))
+        Select Case request
+            Case 5
+                _session.BeginTran()
+                _session.TranByClient = True
+                _tranId += 1
+                TranChange(8, BitConverter.GetBytes(_tranId), New Byte() {})
+            Case 7, 8
+                If request = 7 Then
+                    _session.CommitTran()
+                    TranChange(9, New Byte() {}, BitConverter.GetBytes(_tranId))
+                Else
+                    ' A transaction that an error has already rolled back ends quietly.
+                    If _session.InTran Then _session.RollbackTran()
+                    TranChange(10, New Byte() {}, BitConverter.GetBytes(_tranId))
+                End If
+        End Select
+        WriteDone(&HFD, 0, 0, 0)
+        Flush()
+    End Sub
+
+    Private Sub TranChange(type As Byte, newValue As Byte(), oldValue As Byte())
+        B(&HE3) : U16(3 + newValue.Length + oldValue.Length) : B(type)
+        B(CByte(newValue.Length)) : Bytes(newValue) : B(CByte(oldValue.Length)) : Bytes(oldValue)
     End Sub
 
     Private Shared Function FinalStatus(results As List(Of Result)) As Integer
