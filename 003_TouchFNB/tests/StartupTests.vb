@@ -33,6 +33,7 @@ Public Class StartupTests
                         Assert.True(main.Visible)
                         Assert.Equal({"Food", "Drinks"}, {main.btnCat1.Text, main.btnCat2.Text})
                         Assert.Equal({"Fried Rice", "Fried Noodles"}, {main.btnItem1.Text, main.btnItem2.Text})
+                        Assert.Equal(Today.ToShortDateString(), main.lblBusinessDate.Text)
                         main.Hide()
                     End Sub)
         End Using
