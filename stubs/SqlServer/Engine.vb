@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft SQL Server: the databases and a small T-SQL interpreter. Each database is
 ' a SQLite database (a file in the data folder, or in memory). Batches and stored procedures run
 ' statement by statement: SELECT/INSERT/UPDATE/DELETE go to SQLite after translation (TSql.vb);
-' DECLARE, SET, IF/ELSE, WHILE, BEGIN/END, EXEC, RETURN, RAISERROR and USE are run here.
+' DECLARE, SET, IF/ELSE, WHILE, BEGIN/END, EXEC, RETURN, RAISERROR and USE are run here;
+' BEGIN TRAN, COMMIT and ROLLBACK become SQLite transactions.
 ' CREATE PROCEDURE and CREATE FUNCTION (one RETURN expression) are kept by the stand-in.
 
 Public Enum ColType

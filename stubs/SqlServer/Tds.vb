@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft SQL Server: the TDS side. It speaks the part of TDS 7.4 that the SqlClient of
 ' Mono (the managed SqlClient of .NET Core) uses: PRELOGIN with "encryption not supported", LOGIN7,
-' SQL batches, RPC calls (sp_executesql and stored procedures) and attention, and answers with
-' COLMETADATA/ROW, DONE, RETURNSTATUS and ERROR tokens. The statements run on Engine.vb.
+' SQL batches, RPC calls (sp_executesql and stored procedures), attention and transaction manager
+' requests, and answers with COLMETADATA/ROW, DONE, RETURNSTATUS, ENVCHANGE and ERROR tokens. The
+' statements run on Engine.vb.
 Imports System.Net.Sockets
 
 Public Class TdsSession
