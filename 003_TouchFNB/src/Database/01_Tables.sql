@@ -1031,7 +1031,6 @@ CREATE TABLE AcCshCnt (
     DepositCard decimal(18,2) NULL,
     DepositOther decimal(18,2) NULL,
     PreviousDeposit decimal(18,2) NULL,
-    TotalDeposit decimal(18,2) NULL,
     ShiftNo nvarchar(20) NULL,
     Cash nvarchar(255) NULL
 )

@@ -14,7 +14,12 @@ INSERT INTO AcDefAcc (AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VAL
 GO
 INSERT INTO AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) VALUES (N'SR', N'Sales Tax', 10), (N'SV', N'Service Tax', 6)
 GO
-INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus, Menu) VALUES (HOST_NAME(), N'1', N'N', N'C', N'MAIN')
+-- No cash limit alert (0 turns it off).
+INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus, Menu, TerminalCashLimitAlert) VALUES (HOST_NAME(), N'1', N'N', N'C', N'MAIN', N'0')
+GO
+-- The business date the sales screen shows and dates sales with, as opening a counter stores it
+-- (day first); the next counter opens from it.
+UPDATE SysSetting SET BusinessCutOffDate = CONVERT(nvarchar(11), GETDATE(), 103)
 GO
 -- The terminal's cash sale numbers (CS1, CS2, ...): AddNew reads the next one.
 INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, Description, LastNumber) VALUES (HOST_NAME(), N'CS', N'ARCSH', N'Cash Sales', 1)
