@@ -9,10 +9,6 @@ INSERT INTO SysSetting (LoginBackgroundPicPath, DownHost, WeighingIsLinked, Weig
 VALUES (NULL, N'', N'N', N'', 0, 0, N'N', 0, 8, N'N', N'N', '2018-09-01', '2099-12-31', N'N', '2018-09-01', '2099-12-31',
     N'N', 5, N'Minutes', 0)
 GO
--- The business date that the sales screen shows (opening a counter moves it on): the day of the first
--- start, written year first, which the program reads back whatever its date format.
-UPDATE SysSetting SET BusinessCutOffDate = CONVERT(nvarchar(11), GETDATE(), 23)
-GO
 -- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates).
 INSERT INTO AcDefAcc (AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'N', N'SR', N'SV')
 GO
