@@ -2514,9 +2514,14 @@ CREATE TABLE AcOccupation (
 )
 GO
 CREATE TABLE AcOnlineSalesHist (
+    AcOnlineSalesHistMID nvarchar(50) NULL,
     SolvaDexOrderID nvarchar(255) NULL,
     OrderStatus nvarchar(255) NULL,
-    DocumentNo nvarchar(255) NULL
+    DocumentNo nvarchar(255) NULL,
+    EditDate datetime NULL,
+    EditBy nvarchar(50) NULL,
+    CreateBy nvarchar(50) NULL,
+    CreateDate datetime NULL
 )
 GO
 CREATE TABLE AcPayment (
@@ -2996,7 +3001,7 @@ CREATE TABLE AcSolvaDexOnlineOrder (
     VerificationCode nvarchar(255) NULL,
     DeliveryOrderNo nvarchar(255) NULL,
     PreferredSlot nvarchar(255) NULL,
-    NextDayDelivery nvarchar(255) NULL,
+    NextDayDelivery bit NULL,
     MemberCardNumber nvarchar(255) NULL,
     ShippingAddress1 nvarchar(255) NULL,
     ShippingAddress2 nvarchar(255) NULL,
