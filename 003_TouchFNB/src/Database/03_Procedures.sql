@@ -415,6 +415,27 @@ WHERE (ISNULL(@StockFrom, '') = '' OR s.Code >= @StockFrom) AND (ISNULL(@StockTo
 ORDER BY s.Code, s.Uom
 GO
 
+-- Sales that a delivery order may take, by document number pattern (% for all), with the columns and
+-- status names of the delivery screens' sale list (an open sale is left out by the screen).
+CREATE PROCEDURE dbo.pfDeliveryGetDocumentNoDeliverySelection @DocumentNoQuery nvarchar(200)
+AS
+SELECT AcDiscountCode, AllowPoint, Amount, ApprovalCode, Area, BankCharges, BankChargesType, Card,
+    CardAccount, CardID, CardNo, CardType, Cash, Cashier, CentBalance, Change, Counter, CreateBy, CreateDate,
+    CustomerName, DeleteLogin, DepositCard, DepositCash, DepositCollectionDate, DepositOther, DepositRemark,
+    Discount, DiscountLogin, DocumentDate, DocumentNo, DocumentTime, EditBy, EditDate, Entertainment,
+    InCardAmountAvailable, InCardName, InCardNo, InCardOpenCreditBalance, InCardOpenPointBalance,
+    InCardPointBalance, InCardPointCollect, InCardPointRedeem, InCardRedeemAmount, InCardRedeemApprovalNo,
+    InCardSaleApprovalNo, IncardRemark1, IncardRemark2, IsDepositRefund, IsDepositTransaction, IsDepositVoid,
+    IsEnableSLT, IsEnableSVT, IsGSTReg, IsHold, IsSync, IsTax1CompoundTax, IsVoidSync, ItemDiscount, JobNo,
+    NetAmount, Other, ParcelHandlingMethod, Pax, Point4, PointAmount, PointCollect, PointExcludeDiscount,
+    PointMethod, Points, Reason, ReceiptNo, RefHoldSales, RefundReceiptNo, Remark, SalesPerson, ShipAddress1,
+    ShipAddress2, ShipAddress3, ShipAddress4, ShipAttention, ShipTel1, ShipTel2, ShipVia, CASE WHEN status =
+    'C' THEN 'Complete' WHEN status = 'O' THEN 'Open' END AS Status, SupervisorLogin, TableNo, TableOriginal,
+    Tax, Tax1, Tam8NnEvcWdiMewb, Tax1WGST, Tax1WOGST, Tax1fGSTAmt, TermID, Terminal, TotalQty, UploadDate,
+    Void, VoidLogin, deposit, fGSTAmt, fGSTAmtDep, fGSTAmtExc, fGstRate
+FROM AcCSM WHERE DocumentNo LIKE @DocumentNoQuery ORDER BY DocumentNo
+GO
+
 CREATE PROCEDURE dbo.pfRpNewAcHDSDeliveryOrderSlip @OrderGuid nvarchar(50)
 AS
 SELECT * FROM AcHomeDeliveryServiceOrderM WHERE AcHomeDeliveryServiceOrderMGUID = @OrderGuid
