@@ -40,6 +40,9 @@ Partial Public Class SmartGivadoOnlineOrderList
     End Property
 
     Private Sub SmartGivadoOnlineOrderList_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' AcCSD only ever holds the focused order's lines. Mono's BindingSource, bound through the
+        ' order relation, puts its own empty filter on the orders' view each time the focus moves.
+        bsDetail.DataSource = FNBDataSet : bsDetail.DataMember = FNBDataSet.AcCSD.TableName
         With New TouchFNB.FNBDataSetTableAdapters.AcFormSettingTableAdapter
             Try
                 ' Both grid views load their layout through the same AcFormSetting table under the

@@ -72,6 +72,9 @@ Partial Public Class SmartO2OEComOnlineOrderList
     End Property
 
     Private Sub SmartO2OEComOnlineOrderList_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' AcCSD only ever holds the focused order's lines. Mono's BindingSource, bound through the
+        ' order relation, puts its own empty filter on the orders' view each time the focus moves.
+        bsDetail.DataSource = FNBDataSet : bsDetail.DataMember = FNBDataSet.AcCSD.TableName
         Dim adap As New FNBDataSetTableAdapters.AcFormSettingTableAdapter
         Try
             ' Both grids share one settings table keyed by "ControlName.GridName", so each grid's
