@@ -259,6 +259,14 @@ Partial Class SmartOnlineOrderList
         Me.gvDetail = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.gvMaster = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SuspendLayout()
+        Me.bsMaster.DataMember = "AcCSMOnlineOrder"
+        Me.bsMaster.DataSource = Me.FnbDataSet
+        Me.grdMaster.DataSource = Me.bsMaster
+        Me.grdMaster.MainView = Me.gvMaster
+        Me.grdMaster.Name = "grdMaster"
+        Me.grdMaster.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gvMaster})
+        Me.gvMaster.GridControl = Me.grdMaster
+        Me.gvMaster.Name = "gvMaster"
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()

@@ -1,5 +1,6 @@
 ' Stand-in for the online-order platform's POS API on 127.0.0.1: a client-credentials token for the
-' licence key given at start, and order status updates that move each order forward or refuse the move.
+' licence key given at start, and order status updates that move each order forward or refuse the move;
+' also its older command API for PIN pickup orders (login, updateorder), posted to the base address.
 Imports System.IO
 Imports System.Net
 Imports System.Text
@@ -22,6 +23,12 @@ Namespace GivadoApi
             {"Shipping", {"Delivered", "UnDelivered", "Cancelled"}},
             {"ToSelfPickup", {"ReadyToPickUp", "Cancelled"}},
             {"ReadyToPickUp", {"Delivered", "Cancelled"}}}
+
+        ''' <summary>The moves of a PIN pickup order; COLLECTED, REJECTED and NOTCOLLECT are final.</summary>
+        Private Shared ReadOnly PinMoves As New Dictionary(Of String, String()) From {
+            {"NEW", {"PROCESSING", "REJECTED"}},
+            {"PROCESSING", {"READYCOLLECT", "REJECTED"}},
+            {"READYCOLLECT", {"COLLECTED", "NOTCOLLECT", "REJECTED"}}}
 
         Public Sub New(port As Integer, apiKey As String)
             _apiKey = apiKey
@@ -91,6 +98,30 @@ Namespace GivadoApi
                         Orders(n) = status
                     Next
                     Reply(ctx, 200, New JObject From {{"success", 1}, {"status", status}, {"data", New JArray(numbers)}})
+                Case ""
+                    Dim req = JObject.Parse(body)
+                    Dim fail = Function(code As String, message As String) New JObject From {{"status", "fail"}, {"statuscode", code}, {"statusMsg", message}}
+                    Select Case CStr(req("cmd"))
+                        Case "login"
+                            If CStr(req("pwd")) <> _apiKey Then
+                                Reply(ctx, 200, fail("401", "Invalid user or password")) : Return
+                            End If
+                            Dim session = Guid.NewGuid().ToString("N")
+                            _tokens.Add(session)
+                            Reply(ctx, 200, New JObject From {{"status", "pass"}, {"statuscode", "200"}, {"userid", req("userid")}, {"sessioncode", session}})
+                        Case "updateorder"
+                            Dim id = CStr(req("orderid")), status = CStr(req("orderstatus"))
+                            If Not _tokens.Contains(CStr(req("sessioncode"))) Then
+                                Reply(ctx, 200, fail("401", "Session expired"))
+                            ElseIf Not PinMoves.ContainsKey(Current(id)) OrElse Not PinMoves(Current(id)).Contains(status) Then
+                                Reply(ctx, 200, fail("409", $"Order {id} cannot move from {Current(id)} to {status}"))
+                            Else
+                                Orders(id) = status
+                                Reply(ctx, 200, New JObject From {{"status", "pass"}, {"statuscode", "200"}, {"orderid", id}, {"orderstatus", status}, {"cmd", "updateorder"}})
+                            End If
+                        Case Else
+                            Reply(ctx, 200, fail("400", "Unknown command"))
+                    End Select
                 Case Else
                     Reply(ctx, 404, New JObject From {{"success", 0}, {"error", "not found"}})
             End Select
