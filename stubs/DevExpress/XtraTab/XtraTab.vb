@@ -48,6 +48,7 @@ Namespace DevExpress.XtraTab
         End Sub
 
         Private _prev As XtraTabPage
+        Private ReadOnly _pages As New List(Of XtraTabPage)
         Private _showTabHeader As DefaultBoolean = DefaultBoolean.Default
 
         Public Event SelectedPageChanged As TabPageChangedEventHandler
@@ -71,12 +72,13 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
+        ''' <summary>A page's number counts the hidden pages before it too.</summary>
         Public Property SelectedTabPageIndex As Integer
             Get
-                Return SelectedIndex
+                Return If(SelectedTabPage Is Nothing, SelectedIndex, _pages.IndexOf(SelectedTabPage))
             End Get
             Set(value As Integer)
-                SelectedIndex = value
+                If value >= 0 AndAlso value < _pages.Count Then SelectedTab = _pages(value) Else SelectedIndex = value
             End Set
         End Property
 
@@ -117,6 +119,7 @@ Namespace DevExpress.XtraTab
             Dim page = TryCast(e.Control, XtraTabPage)
             If page Is Nothing Then Return
             page.Owner = Me
+            If Not _pages.Contains(page) Then _pages.Add(page)
             If Not page.PageVisible Then TabPages.Remove(page)
             If _prev Is Nothing Then _prev = SelectedTabPage
         End Sub
