@@ -523,7 +523,8 @@ Public Class Session
 
     ''' <summary>
     ''' SQL Server keeps decimal and money values to their scale and int values whole; SQLite keeps
-    ''' what it is given. Triggers round what is written, so values read back compare equal.
+    ''' what it is given. Triggers round what is written, so values read back compare equal. A text
+    ''' longer than its column only by trailing blanks is cut to the column, as SQL Server does.
     ''' </summary>
     Private Sub AddRoundingTriggers(table As String)
         Dim sets As New List(Of String)
@@ -539,6 +540,11 @@ Public Class Session
                         sets.Add(col & " = ROUND(" & col & ", 4)")
                     ElseIf typ = "int" OrElse typ = "bigint" OrElse typ = "smallint" OrElse typ = "tinyint" Then
                         sets.Add(col & " = CASE WHEN typeof(" & col & ") = 'real' THEN CAST(" & col & " AS INTEGER) ELSE " & col & " END")
+                    End If
+                    Dim w = Text.RegularExpressions.Regex.Match(typ, "^n?(var)?char\s*\(\s*(\d+)\s*\)")
+                    If w.Success Then
+                        Dim n = w.Groups(2).Value
+                        sets.Add(col & " = CASE WHEN length(" & col & ") > " & n & " AND length(rtrim(" & col & ")) <= " & n & " THEN substr(" & col & ", 1, " & n & ") ELSE " & col & " END")
                     End If
                 End While
             End Using
