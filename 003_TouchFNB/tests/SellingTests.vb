@@ -28,7 +28,7 @@ Public Class SalesScreen
         ' Sales and service tax (SST) off, its codes at 0 %.
         Execute("Update SysSetting Set IsGSTEnable = 'N', GSTEffectiveDate = '2015-04-01', IsEnableSLT = 'N', IsEnableSVT = 'N', SSTManualActivation = 'N', " &
                 "SLTEffectiveFromDate = '2018-09-01', SLTEffectiveToDate = '2099-12-31', SVTEffectiveFromDate = '2018-09-01', SVTEffectiveToDate = '2099-12-31'")
-        Execute("Insert Into AcDefAcc (DefaultCardId, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) Values ('CASH', 'ST0', 'SV0')")
+        Execute("Update AcDefAcc Set DefaultCardId = 'CASH', AcTaxIDSupplySST = 'ST0', AcTaxIDServiceChargeSVT = 'SV0'")
         Execute("Insert Into AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) Values ('ST0', 'Sales tax', 0), ('SV0', 'Service tax', 0)")
         frmLogin.ConnectionString = ConnectionString
         TouchFNB.My.MySettings.Default("FNBConnectionString") = ConnectionString
@@ -178,6 +178,24 @@ Public Class SellingTests
         Assert.Equal(1, F.BSAccsD.Count)
         Assert.Contains(S.Dialogs, Function(d) d.Contains("No Record Found."))
         Assert.Equal(10D, CDec(Sale("Amount")))
+    End Sub
+
+    <Fact>
+    Public Sub PromotionRunningTodayPricesItsItemAndAMemberOnlyOneLeavesACashCustomerAlone()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate, IsMemberOnly, IsStoreWide) Values " &
+                  "('BB1', 'Nasi 10% off', 'Z002', '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "', 'N', 'N'), " &
+                  "('BB2', 'Teh for members', 'Z001', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.AddDays(1).ToString("yyyy-MM-dd") & "', 'Y', 'N')")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values " &
+                  "('BB1', 'NASI', 'UNIT', 1, '%', 10), ('BB2', 'TEH', 'UNIT', 1, 'P', 1)")
+        Try
+            Scan("1001")
+            Scan("1002")
+            Assert.Equal(11.5D, CDec(Sale("Amount")))
+            Assert.Equal({"Z002 BB1 1"}, F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1} {2}", p("AcPromotionSettingID"), p("PromotionPlanID"), p("ItemNo"))))
+        Finally
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
     End Sub
 
     <Fact>

@@ -184,7 +184,13 @@ CREATE TABLE AcCarPromoHeader (
     IsStoreWide nvarchar(255) NULL,
     IsAutoApply nvarchar(255) NULL,
     IsMemberOnly nvarchar(255) NULL,
-    AcCARPromoHeaderID nvarchar(255) NULL
+    AcCARPromoHeaderID nvarchar(255) NULL,
+    StartDate datetime NULL,
+    EndDate datetime NULL,
+    AcLocationID nvarchar(255) NULL,
+    PromoTitle nvarchar(255) NULL,
+    PromoSequence int NULL,
+    MaxLimit decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcCashCountType (

@@ -1,7 +1,7 @@
 -- TouchPOS stored procedures, each in its plainest working form, computed from its callers.
 -- Report procedures return the rows of the document or period that the report prints; the
 -- report layout picks the columns it shows. Promotion procedures return the promotion rows that
--- the sale screen reads; this schema holds no promotion plans, so they return none.
+-- the sale screen reads.
 
 CREATE PROCEDURE dbo.pfRpPosCashSales @DocumentNo nvarchar(50), @Option nvarchar(50) = NULL
 AS
@@ -249,12 +249,18 @@ SELECT CAST(NULL AS nvarchar(50)) AS StockBarcode, CAST(NULL AS decimal(18,4)) A
 WHERE 1 = 0
 GO
 
+-- Car promotions running on the date at the location that name the item (to buy or to get),
+-- and the store-wide ones.
 CREATE PROCEDURE dbo.pfPOSCarPromotionAvailable @AcLocationID nvarchar(50), @IsStaffPurchase nvarchar(1), @AcStockID nvarchar(50), @AcStockUOMID nvarchar(50), @TargetDate datetime, @POSPrice decimal(18,4)
 AS
-SELECT CAST(NULL AS nvarchar(50)) AS AcStockID, CAST(NULL AS nvarchar(50)) AS AcStockUOMID, CAST(NULL AS nvarchar(50)) AS BonusBuyProfile,
-    CAST(NULL AS nvarchar(50)) AS BonusBuyNumber, CAST(NULL AS nvarchar(200)) AS BonusBuyDescription, CAST(NULL AS nvarchar(1)) AS IsMemberOnly,
-    CAST(NULL AS nvarchar(200)) AS PromoTitle, CAST(NULL AS int) AS PromoSequence, CAST(NULL AS nvarchar(1)) AS IsStoreWide
-WHERE 1 = 0
+SELECT @AcStockID AS AcStockID, @AcStockUOMID AS AcStockUOMID, h.BonusBuyProfile, h.BonusBuyNumber, h.BonusBuyDescription,
+    ISNULL(h.IsMemberOnly, 'N') AS IsMemberOnly, h.PromoTitle, h.PromoSequence, ISNULL(h.IsStoreWide, 'N') AS IsStoreWide
+FROM AcCarPromoHeader h
+WHERE dbo.mxDateTimeToDate(@TargetDate) BETWEEN h.StartDate AND h.EndDate AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID)
+    AND (h.IsStoreWide = 'Y'
+        OR EXISTS (SELECT 1 FROM AcCARPromoBuyItems b WHERE b.BonusBuyNumber = h.BonusBuyNumber AND b.AcStockID = @AcStockID AND b.AcStockUOMID = @AcStockUOMID)
+        OR EXISTS (SELECT 1 FROM AcCARPromoGetItems g WHERE g.BonusBuyNumber = h.BonusBuyNumber AND g.AcStockID = @AcStockID AND g.AcStockUOMID = @AcStockUOMID))
+ORDER BY h.PromoSequence
 GO
 
 -- Bonus point and point exemption plans of an item on a date: this schema holds no plans.
@@ -497,89 +503,80 @@ SELECT CAST(NULL AS nvarchar(50)) AS StockBarcode, CAST(NULL AS nvarchar(50)) AS
 WHERE 1 = 0
 GO
 
--- Car promotion lookups: the promotion rows the sale screen reads; this schema holds no
--- promotion plans, so they return none.
+-- Car promotion lookups. A promotion is a row of AcCarPromoHeader (its profile Z001-Z008, the
+-- days it runs, a location or none for all, member only or not), the items that trigger it
+-- (AcCARPromoBuyItems, with the quantity to buy) and the items it discounts (AcCARPromoGetItems,
+-- with the quantity and a discount: P a special price, % a percentage, R an amount off).
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ001BestBuy @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS datetime) AS StartDate,
-    CAST(NULL AS datetime) AS EndDate,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
-WHERE 1 = 0
+SELECT g.AcStockID, g.AcStockUOMID,
+    CAST(CASE g.DiscountType WHEN 'P' THEN g.DiscountValue WHEN '%' THEN @TargetPOSPrice - @TargetPOSPrice * g.DiscountValue / 100
+        ELSE @TargetPOSPrice - g.DiscountValue END AS decimal(18,4)) AS PromoPrice,
+    h.StartDate, h.EndDate, h.BonusBuyNumber, h.BonusBuyDescription
+FROM AcCarPromoHeader h JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE g.AcStockID = @AcStockID AND g.AcStockUOMID = @AcStockUOMID AND h.BonusBuyProfile = 'Z001' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ002DiscountByPercent @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice,
-    CAST(NULL AS datetime) AS StartDate,
-    CAST(NULL AS datetime) AS EndDate,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
-WHERE 1 = 0
+SELECT g.AcStockID, g.AcStockUOMID,
+    CAST(CASE g.DiscountType WHEN 'P' THEN g.DiscountValue WHEN '%' THEN @TargetPOSPrice - @TargetPOSPrice * g.DiscountValue / 100
+        ELSE @TargetPOSPrice - g.DiscountValue END AS decimal(18,4)) AS PromoPrice,
+    h.StartDate, h.EndDate, h.BonusBuyNumber, h.BonusBuyDescription
+FROM AcCarPromoHeader h JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE g.AcStockID = @AcStockID AND g.AcStockUOMID = @AcStockUOMID AND h.BonusBuyProfile = 'Z002' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ003VolumnDiscount @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
-    CAST(NULL AS nvarchar(100)) AS BuyUOMID,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS BuyGroup,
-    CAST(NULL AS int) AS BuyQty,
-    CAST(NULL AS nvarchar(100)) AS GetStockID,
-    CAST(NULL AS nvarchar(100)) AS GetUOMID,
-    CAST(NULL AS nvarchar(100)) AS GetGroup,
-    CAST(NULL AS int) AS GetQty,
-    CAST(NULL AS nvarchar(100)) AS DiscountType,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
-    CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
-WHERE 1 = 0
-GO
-
-CREATE PROCEDURE dbo.pfPOSCarPromotionZ004QuantityDiscount @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
-AS
-SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber
-WHERE 1 = 0
-GO
-
-CREATE PROCEDURE dbo.pfPOSCarPromotionZ004TierPricing @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
-AS
-SELECT CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS decimal(18,4)) AS PromoPrice
-WHERE 1 = 0
+SELECT b.AcStockID AS BuyStockID, b.AcStockUOMID AS BuyUOMID, h.BonusBuyNumber, h.BonusBuyNumber AS BuyGroup, CAST(b.Quantity AS int) AS BuyQty,
+    g.AcStockID AS GetStockID, g.AcStockUOMID AS GetUOMID, h.BonusBuyNumber AS GetGroup, CAST(g.Quantity AS int) AS GetQty, g.DiscountType, g.DiscountValue,
+    h.BonusBuyDescription, b.AcStockID, b.AcStockUOMID
+FROM AcCarPromoHeader h JOIN AcCARPromoBuyItems b ON b.BonusBuyNumber = h.BonusBuyNumber JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE b.AcStockID = @AcStockID AND b.AcStockUOMID = @AcStockUOMID AND h.BonusBuyProfile = 'Z003' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ005MixAndMatch @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
-    CAST(NULL AS nvarchar(100)) AS BuyUOMID,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS BuyGroup,
-    CAST(NULL AS int) AS BuyQty,
-    CAST(NULL AS nvarchar(100)) AS GetStockID,
-    CAST(NULL AS nvarchar(100)) AS GetUOMID,
-    CAST(NULL AS nvarchar(100)) AS GetGroup,
-    CAST(NULL AS int) AS GetQty,
-    CAST(NULL AS nvarchar(100)) AS DiscountType,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
-    CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
-WHERE 1 = 0
+SELECT b.AcStockID AS BuyStockID, b.AcStockUOMID AS BuyUOMID, h.BonusBuyNumber, h.BonusBuyNumber AS BuyGroup, CAST(b.Quantity AS int) AS BuyQty,
+    g.AcStockID AS GetStockID, g.AcStockUOMID AS GetUOMID, h.BonusBuyNumber AS GetGroup, CAST(g.Quantity AS int) AS GetQty, g.DiscountType, g.DiscountValue,
+    h.BonusBuyDescription, b.AcStockID, b.AcStockUOMID
+FROM AcCarPromoHeader h JOIN AcCARPromoBuyItems b ON b.BonusBuyNumber = h.BonusBuyNumber JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE b.AcStockID = @AcStockID AND b.AcStockUOMID = @AcStockUOMID AND h.BonusBuyProfile = 'Z005' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
-CREATE PROCEDURE dbo.pfPOSCarPromotionZ006FreeArticle @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL
+-- Quantity discount and tier pricing: the item's price once the line holds its quantity.
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ004QuantityDiscount @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS BuyStockID,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyNumber
-WHERE 1 = 0
+SELECT g.AcStockID, g.AcStockUOMID, CAST(CASE g.DiscountType WHEN 'P' THEN g.DiscountValue WHEN '%' THEN @TargetPOSPrice - @TargetPOSPrice * g.DiscountValue / 100
+        ELSE @TargetPOSPrice - g.DiscountValue END AS decimal(18,4)) AS PromoPrice,
+    CAST(g.Quantity AS int) AS Quantity, h.BonusBuyNumber, h.BonusBuyDescription
+FROM AcCarPromoHeader h JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE g.AcStockID = @AcStockID AND g.AcStockUOMID = @AcStockUOMID AND h.BonusBuyProfile = 'Z004' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ004TierPricing @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @TargetPOSPrice decimal(18,4) = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT g.AcStockID, g.AcStockUOMID, CAST(CASE g.DiscountType WHEN 'P' THEN g.DiscountValue WHEN '%' THEN @TargetPOSPrice - @TargetPOSPrice * g.DiscountValue / 100
+        ELSE @TargetPOSPrice - g.DiscountValue END AS decimal(18,4)) AS PromoPrice,
+    CAST(g.Quantity AS int) AS Quantity, h.BonusBuyNumber, h.BonusBuyDescription
+FROM AcCarPromoHeader h JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE g.AcStockID = @AcStockID AND g.AcStockUOMID = @AcStockUOMID AND h.BonusBuyProfile = 'Z004Tier' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
+GO
+
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ006FreeArticle @AcLocationID nvarchar(100) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
+AS
+SELECT b.AcStockID AS BuyStockID, b.AcStockUOMID AS BuyUOMID, h.BonusBuyNumber, h.BonusBuyNumber AS BuyGroup, CAST(b.Quantity AS int) AS BuyQty,
+    g.AcStockID AS GetStockID, g.AcStockUOMID AS GetUOMID, h.BonusBuyNumber AS GetGroup, CAST(g.Quantity AS int) AS GetQty, h.BonusBuyDescription
+FROM AcCarPromoHeader h JOIN AcCARPromoBuyItems b ON b.BonusBuyNumber = h.BonusBuyNumber JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE b.AcStockID = @AcStockID AND b.AcStockUOMID = @AcStockUOMID AND h.BonusBuyProfile = 'Z006' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponAllStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
@@ -604,26 +601,21 @@ SELECT CAST(NULL AS decimal(18,4)) AS DiscountValue,
 WHERE 1 = 0
 GO
 
+-- Purchase with purchase: the buy items of the promotions a bill of this amount reaches.
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ008PurchaseWithPurchaseBuyStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL, @BillAmount decimal(18,4) = NULL, @AcStockID nvarchar(100) = NULL, @AcStockUOMID nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS MaxLimit,
-    CAST(NULL AS decimal(18,4)) AS MinValue,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
-WHERE 1 = 0
+SELECT h.BonusBuyNumber, b.AcStockID, b.AcStockUOMID, h.MaxLimit, h.MinValue, h.BonusBuyDescription
+FROM AcCarPromoHeader h JOIN AcCARPromoBuyItems b ON b.BonusBuyNumber = h.BonusBuyNumber
+WHERE b.AcStockID = @AcStockID AND b.AcStockUOMID = @AcStockUOMID AND ISNULL(h.MinValue, 0) <= @BillAmount AND h.BonusBuyProfile = 'Z008' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ008PurchaseWithPurchaseAllStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL, @BillAmount decimal(18,4) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS BonusBuyNumber,
-    CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID,
-    CAST(NULL AS decimal(18,4)) AS MaxLimit,
-    CAST(NULL AS decimal(18,4)) AS MinValue,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription
-WHERE 1 = 0
+SELECT h.BonusBuyNumber, b.AcStockID, b.AcStockUOMID, h.MaxLimit, h.MinValue, h.BonusBuyDescription
+FROM AcCarPromoHeader h JOIN AcCARPromoBuyItems b ON b.BonusBuyNumber = h.BonusBuyNumber
+WHERE ISNULL(h.MinValue, 0) <= @BillAmount AND h.BonusBuyProfile = 'Z008' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponRedeem @BonusBuyNumber nvarchar(100) = NULL
