@@ -61,6 +61,7 @@ Partial Public Class frmMain
             dr("IsStaffPurchase") = "N"
             dr("MAPPercent") = 0
             dr("IsQuotation") = "N"
+            dr("deposit") = 0
             dr("Void") = "N"
             dr("Tax") = 0
             dr("Tax1") = 0
@@ -217,10 +218,18 @@ Partial Public Class frmMain
         Timer1.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Puts the sale on hold under the next hold number, as a held sale or, when frmHoldSaleOption
+    ''' answers Yes, as a quotation; closing the option screen keeps the sale.
+    ''' </summary>
     Private Sub btnHold_Click(sender As Object, e As EventArgs) Handles btnHold.Click
         If BSAccsD.Count = 0 Then Exit Sub
         If CheckUserAccess("10006") = False Then Exit Sub
         If CheckModGroupAllItem() Then Exit Sub
+        Dim frmOption As New frmHoldSaleOption
+        ShowDialogWithSplash(Me, frmOption)
+        If frmOption.DialogResult = DialogResult.Cancel Then Exit Sub
+        CType(BSAccsm.Current, DataRowView).Row("IsQuotation") = If(frmOption.DialogResult = DialogResult.Yes, "Y", "N")
         Timer1.Enabled = False
         Dim sCurrentDocumentNo As String = CType(BSAccsm.Current, DataRowView).Row("DocumentNo").ToString
         RemoveRestoreFile(sCurrentDocumentNo)

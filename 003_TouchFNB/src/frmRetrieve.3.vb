@@ -75,6 +75,9 @@ Partial Public Class frmRetrieve
                 frmMain.TAAccsdStockRemark.Fill(frmMain.FNBDataSet.AcCSDStockRemark, dr("DocumentNO").ToString)
                 frmMain.TAAccsdSerial.Fill(frmMain.FNBDataSet.AcCSDSerial, dr("DocumentNO").ToString)
                 frmMain.TAAccsdPromotionType.Fill(frmMain.FNBDataSet.AcCSDPromotionType, dr("DocumentNO").ToString)
+                ' Mono leaves no line current after the refill of the lines, and the member steps below
+                ' read the current line.
+                frmMain.BSAccsD.MoveFirst()
 
                 'Refill the stock descriptions
                 Dim dtItem As DataTable

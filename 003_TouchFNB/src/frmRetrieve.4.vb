@@ -2,7 +2,9 @@ Partial Public Class frmRetrieve
     Inherits System.Windows.Forms.Form
 
     Private Sub BSOpenSales_PositionChanged(sender As Object, e As EventArgs) Handles BSOpenSales.PositionChanged
-        If BSOpenSales.Count > 0 Then
+        ' Mono raises this while the form's data set ends its initialisation with rows already in
+        ' the list and no row current yet, so a current row is asked for, not just rows.
+        If BSOpenSales.Position >= 0 Then
             Dim _TmpDs As New DataSet
             Dim _TmpDr As DataRow
             Dim _TmpBMBase As BindingManagerBase

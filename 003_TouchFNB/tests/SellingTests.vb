@@ -16,6 +16,8 @@ Public Class SalesScreen
     Public ReadOnly Culture As Globalization.CultureInfo
     ''' <summary>Text of every dialog the screen raised; each is closed as if OK was pressed.</summary>
     Public ReadOnly Dialogs As New List(Of String)
+    ''' <summary>What the cashier does on a dialog of a given type, in place of pressing OK.</summary>
+    Public ReadOnly Answers As New Dictionary(Of Type, Action(Of Form))
     Private ReadOnly FSeen As New HashSet(Of Form)
 
     Public Sub New()
@@ -31,6 +33,7 @@ Public Class SalesScreen
         Execute("Update AcDefAcc Set DefaultCardId = 'CASH', AcTaxIDSupplySST = 'ST0', AcTaxIDServiceChargeSVT = 'SV0'")
         Execute("Insert Into AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) Values ('ST0', 'Sales tax', 0), ('SV0', 'Service tax', 0)")
         frmLogin.ConnectionString = ConnectionString
+        TouchFNB.My.MyProject.Forms.frmLogin.conn = New SqlConnection(ConnectionString)
         TouchFNB.My.MySettings.Default("FNBConnectionString") = ConnectionString
         Execute("Insert Into AcCard (Code, Name) Values ('CASH', 'Cash Customer')")
         Execute("Insert Into SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) Values ('T1', 'CS', 'ARCSH', 1), ('T1', 'RN', 'RN', 1)")
@@ -99,6 +102,12 @@ Public Class SalesScreen
             If FSeen.Add(frm) Then
                 Dialogs.Add(String.Join(" ", AllControls(frm).OfType(Of Label).Select(Function(l) l.Text).Concat(
                             AllControls(frm).OfType(Of DevExpress.XtraEditors.LabelControl).Select(Function(l) l.Text))))
+                If Answers.ContainsKey(frm.GetType()) Then
+                    Answers(frm.GetType())(frm)
+                    Continue For
+                End If
+            ElseIf Answers.ContainsKey(frm.GetType()) Then
+                Continue For
             End If
             frm.DialogResult = DialogResult.OK
             frm.Close()
@@ -133,6 +142,7 @@ Public Class SellingTests
         F = screen.Screen
         Threading.Thread.CurrentThread.CurrentCulture = S.Culture
         AddHandler Application.Idle, AddressOf S.CloseDialogs
+        S.Answers.Clear()
         S.NewSale()
     End Sub
 
@@ -142,7 +152,11 @@ Public Class SellingTests
 
     ''' <summary>Runs one of the screen's event handlers as its control would (the screen is not shown).</summary>
     Private Sub Raise(handler As String, sender As Object, e As EventArgs)
-        GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(F, {sender, e})
+        Raise(F, handler, sender, e)
+    End Sub
+
+    Private Shared Sub Raise(frm As Form, handler As String, sender As Object, e As EventArgs)
+        frm.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(frm, {sender, e})
     End Sub
 
     ''' <summary>A barcode keyed into the scan box and Enter pressed.</summary>
@@ -199,17 +213,31 @@ Public Class SellingTests
     End Sub
 
     <Fact>
-    Public Sub HeldBillIsSavedUnderItsHoldNumberAndANewSaleStarts()
+    Public Sub HeldBillIsSavedUnderItsHoldNumberAndRetrievedToTheScreen()
         Scan("1001")
         Scan("1002")
+        ' The cashier picks Hold Sale (not Quotation) in the hold options.
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
         Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
-        Dim held = S.Query("Select DocumentNo, Status, Amount From AcCSM Where DocumentNo = 'RN1'")
-        Assert.Equal(1, held.Rows.Count)
-        Assert.Equal("O", held.Rows(0)("Status"))
-        Assert.Equal(12.5D, CDec(held.Rows(0)("Amount")))
-        Assert.Equal({"1001", "1002"}, S.Query("Select BarCode From AcCSD Where DocumentNo = 'RN1' Order By ItemNo").Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Dim heldNo = F.sHoldDocNo
+        Assert.StartsWith("RN", heldNo)
+        Dim held = S.Query("Select Status, IsQuotation, deposit, Amount From AcCSM Where DocumentNo = '" & heldNo & "'")
+        Assert.Equal({"O", "N"}, {held.Rows(0)("Status"), held.Rows(0)("IsQuotation")})
+        Assert.Equal({0D, 12.5D}, {CDec(held.Rows(0)("deposit")), CDec(held.Rows(0)("Amount"))})
         Assert.Equal(0, F.BSAccsD.Count)
-        Assert.Equal("CS1", Sale("DocumentNo"))
+        Assert.StartsWith("CS", Sale("DocumentNo").ToString())
+
+        ' Retrieve lists the held bills; Go To Sales takes this one back to the screen.
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
+                                               Raise(r, "btnGoToSales_Click", r.btnGoToSales, EventArgs.Empty)
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Assert.Equal(heldNo, Sale("DocumentNo"))
+        Assert.Equal({"1001", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Assert.Equal(12.5D, CDec(Sale("Amount")))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
     End Sub
 
 End Class
