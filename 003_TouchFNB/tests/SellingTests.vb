@@ -129,7 +129,8 @@ End Class
 
 ''' <summary>
 ''' Selling on frmMain against the SQL Server stand-in: items scanned with their total and service tax,
-''' a quantity change, a barcode of no item, and a bill put on hold.
+''' a quantity change, a barcode of no item, promotions, a serial item, and a bill put on hold and
+''' taken back.
 ''' </summary>
 Public Class SellingTests
     Implements IClassFixture(Of SalesScreen), IDisposable
@@ -238,6 +239,23 @@ Public Class SellingTests
         Assert.Equal({"1001", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
         Assert.Equal(12.5D, CDec(Sale("Amount")))
         Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
+    End Sub
+
+    <Fact>
+    Public Sub SerialItemTakesTheSerialKeyedInItsSerialScreen()
+        S.Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, " &
+                  "IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcGSTTaxCodeSupply, AcTaxIDSupplySST) Values " &
+                  "('PHONE', '2001', 'Phone', 'UNIT', 'Y', 'Y', 100, 100, 40, 40, 0, 0, 'Y', 'N', 'N', 'Y', 'N', 'ST0', 'ST0')")
+        S.Execute("Insert Into AcStockSerialBalanceLocation (AcStockID, AcStockUOMID, StockSerialNumber, BalanceQuantity) Values ('PHONE', 'UNIT', 'SN1', 1)")
+        S.Answers(GetType(frmSerialNumberInput)) = Sub(frm)
+                                                       Dim sn = CType(frm, frmSerialNumberInput)
+                                                       sn.txtSerialNumber.Text = "SN1"
+                                                       Raise(sn, "btnAddToList_Click", sn.btnAddToList, EventArgs.Empty)
+                                                       Raise(sn, "btnOK_Click", sn.btnOK, EventArgs.Empty)
+                                                   End Sub
+        Scan("2001")
+        Assert.Equal({"PHONE 1 SN1"}, F.FNBDataSet.AcCSDSerial.Rows.Cast(Of DataRow).Select(Function(r) String.Format("{0} {1} {2}", r("AcStockID"), r("ItemNo"), r("StockSerialNumber"))))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID") OrElse d.Contains("serial number"))
     End Sub
 
 End Class
