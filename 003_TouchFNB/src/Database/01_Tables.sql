@@ -190,7 +190,11 @@ CREATE TABLE AcCarPromoHeader (
     AcLocationID nvarchar(255) NULL,
     PromoTitle nvarchar(255) NULL,
     PromoSequence int NULL,
-    MaxLimit decimal(18,2) NULL
+    MaxLimit decimal(18,2) NULL,
+    IsNonCoExist nvarchar(255) NULL,
+    MaxDiscountAmount decimal(18,2) NULL,
+    DiscountType nvarchar(255) NULL,
+    DiscountValue decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcCashCountType (

@@ -579,26 +579,23 @@ WHERE b.AcStockID = @AcStockID AND b.AcStockUOMID = @AcStockUOMID AND h.BonusBuy
     AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
-CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponAllStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL
+-- Coupons (Z007): those applied by themselves, on the items they name or store-wide for a bill
+-- of at least their minimum, and the one a voucher redeems with the items it covers.
+CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponAllStock @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL, @BillAmount decimal(18,4) = NULL
 AS
-SELECT CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS decimal(18,4)) AS MaxLimit,
-    CAST(NULL AS decimal(18,4)) AS MinValue,
-    CAST(NULL AS nvarchar(100)) AS BuyStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
-WHERE 1 = 0
+SELECT h.BonusBuyNumber, g.AcStockID AS GetStockID, g.AcStockUOMID AS GetUOMID, h.BonusBuyNumber AS GetGroup, h.DiscountType, h.DiscountValue,
+    h.MaxLimit, h.MinValue, h.BonusBuyDescription, ISNULL(h.IsNonCoExist, 'N') AS IsNonCoExist
+FROM AcCarPromoHeader h JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE h.BonusBuyProfile = 'Z007' AND h.IsAutoApply = 'Y' AND ISNULL(h.IsStoreWide, 'N') <> 'Y' AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponStoreWide @AcLocationID nvarchar(100) = NULL, @TargetPromotionDate datetime = NULL, @IsMember nvarchar(100) = NULL, @BillAmount decimal(18,4) = NULL
 AS
-SELECT CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS decimal(18,4)) AS MaxLimit,
-    CAST(NULL AS decimal(18,4)) AS MinValue,
-    CAST(NULL AS nvarchar(100)) AS BuyStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockID,
-    CAST(NULL AS nvarchar(100)) AS AcStockUOMID
-WHERE 1 = 0
+SELECT h.BonusBuyNumber, h.DiscountType, h.DiscountValue, h.MaxLimit, h.MinValue, h.BonusBuyDescription, ISNULL(h.IsNonCoExist, 'N') AS IsNonCoExist
+FROM AcCarPromoHeader h
+WHERE h.BonusBuyProfile = 'Z007' AND h.IsAutoApply = 'Y' AND h.IsStoreWide = 'Y' AND ISNULL(h.MinValue, 0) <= @BillAmount AND dbo.mxDateTimeToDate(@TargetPromotionDate) BETWEEN h.StartDate AND h.EndDate
+    AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID) AND (ISNULL(h.IsMemberOnly, 'N') <> 'Y' OR @IsMember = 'Y')
 GO
 
 -- Purchase with purchase: the buy items of the promotions a bill of this amount reaches.
@@ -620,18 +617,10 @@ GO
 
 CREATE PROCEDURE dbo.pfPOSCarPromotionZ007CouponRedeem @BonusBuyNumber nvarchar(100) = NULL
 AS
-SELECT CAST(NULL AS nvarchar(100)) AS IsStoreWide,
-    CAST(NULL AS nvarchar(100)) AS BonusBuyDescription,
-    CAST(NULL AS nvarchar(100)) AS IsNonCoExist,
-    CAST(NULL AS decimal(18,4)) AS MaxLimit,
-    CAST(NULL AS decimal(18,4)) AS MinValue,
-    CAST(NULL AS decimal(18,4)) AS MaxDiscountAmount,
-    CAST(NULL AS nvarchar(100)) AS DiscountType,
-    CAST(NULL AS decimal(18,4)) AS DiscountValue,
-    CAST(NULL AS nvarchar(100)) AS Brand,
-    CAST(NULL AS nvarchar(100)) AS Category,
-    CAST(NULL AS nvarchar(100)) AS Grp
-WHERE 1 = 0
+SELECT ISNULL(h.IsStoreWide, 'N') AS IsStoreWide, h.BonusBuyDescription, ISNULL(h.IsNonCoExist, 'N') AS IsNonCoExist, h.MaxLimit, h.MinValue,
+    h.MaxDiscountAmount, h.DiscountType, h.DiscountValue, g.AcStockID, g.AcStockUOMID
+FROM AcCarPromoHeader h LEFT JOIN AcCARPromoGetItems g ON g.BonusBuyNumber = h.BonusBuyNumber
+WHERE h.BonusBuyNumber = @BonusBuyNumber
 GO
 
 -- Quantity of an item a member and a location bought, on the day and within the promotion period.
