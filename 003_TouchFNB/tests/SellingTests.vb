@@ -19,6 +19,7 @@ Public Class SalesScreen
     ''' <summary>What the cashier does on a dialog of a given type, in place of pressing OK.</summary>
     Public ReadOnly Answers As New Dictionary(Of Type, Action(Of Form))
     Private ReadOnly FSeen As New HashSet(Of Form)
+    Private ReadOnly FAnswered As New HashSet(Of Form)
 
     Public Sub New()
         Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
@@ -59,7 +60,7 @@ Public Class SalesScreen
         f.dtSysModule.Columns.Add("TranID", GetType(Integer))
         f.dtSysModule.Columns.Add("TranCode", GetType(String))
         f.dtUserAccess = f.dtSysModule.Clone()
-        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}}
+        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -104,9 +105,11 @@ Public Class SalesScreen
                             AllControls(frm).OfType(Of DevExpress.XtraEditors.LabelControl).Select(Function(l) l.Text))))
                 If Answers.ContainsKey(frm.GetType()) Then
                     Answers(frm.GetType())(frm)
+                    FAnswered.Add(frm)
                     Continue For
                 End If
-            ElseIf Answers.ContainsKey(frm.GetType()) Then
+            ElseIf Answers.ContainsKey(frm.GetType()) AndAlso Not FAnswered.Contains(frm) Then
+                ' The answer is still running (a dialog of its own is open).
                 Continue For
             End If
             frm.DialogResult = DialogResult.OK
@@ -129,8 +132,8 @@ End Class
 
 ''' <summary>
 ''' Selling on frmMain against the SQL Server stand-in: items scanned with their total and service tax,
-''' a quantity change, a barcode of no item, promotions, a serial item, and a bill put on hold and
-''' taken back.
+''' a quantity change, a barcode of no item, a line discount, promotions, a serial item, and a bill
+''' put on hold and taken back.
 ''' </summary>
 Public Class SellingTests
     Implements IClassFixture(Of SalesScreen), IDisposable
@@ -256,6 +259,30 @@ Public Class SellingTests
         Scan("2001")
         Assert.Equal({"PHONE 1 SN1"}, F.FNBDataSet.AcCSDSerial.Rows.Cast(Of DataRow).Select(Function(r) String.Format("{0} {1} {2}", r("AcStockID"), r("ItemNo"), r("StockSerialNumber"))))
         Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID") OrElse d.Contains("serial number"))
+    End Sub
+
+    ''' <summary>The cashier keys a percentage off the current line in the discount screen (F7).</summary>
+    Private Sub DiscountLine(percent As String)
+        S.Answers(GetType(frmDiscount)) = Sub(frm)
+                                              Dim d = CType(frm, frmDiscount)
+                                              d.cboType.SelectedIndex = 1
+                                              d.txtInput.Text = percent
+                                              Raise(d, "btnOK_Click", d.btnOK, EventArgs.Empty)
+                                          End Sub
+        Raise("btnDiscount_Click", F.btnDiscount, EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub LineDiscountIsTakenOffAndOneBelowCostIsRefusedUnlessConfirmed()
+        Scan("1001")
+        DiscountLine("10")
+        Assert.Equal(9D, CDec(Sale("Amount")))
+        Scan("1002")
+        ' 70 % off Teh Tarik (2.50, cost 1.00) would sell it at 0.75, below its cost: the cashier
+        ' does not confirm, and the line keeps its price.
+        DiscountLine("70")
+        Assert.Equal(11.5D, CDec(Sale("Amount")))
+        Assert.Contains(S.Dialogs, Function(d) d.Contains("Price below MAP Price"))
     End Sub
 
 End Class
