@@ -210,7 +210,29 @@ Public Class SellingTests
             Scan("1002")
             Assert.Equal(11.5D, CDec(Sale("Amount")))
             Assert.Equal({"Z002 BB1 1"}, F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1} {2}", p("AcPromotionSettingID"), p("PromotionPlanID"), p("ItemNo"))))
+            Assert.Empty(S.Dialogs)
         Finally
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BuyTwoGetOnePromotionGivesTheThirdItemFree()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate) Values " &
+                  "('BB3', 'Teh buy 2 get 1', 'Z003', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "')")
+        S.Execute("Insert Into AcCARPromoBuyItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity) Values ('BB3', 'TEH', 'UNIT', 2)")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values ('BB3', 'TEH', 'UNIT', 1, '%', 100)")
+        Try
+            Scan("1002")
+            Scan("1002")
+            Assert.Equal(5D, CDec(Sale("Amount")))
+            Scan("1002")
+            Assert.Equal(5D, CDec(Sale("Amount")))
+            Assert.Equal({"Z003 3 2.50"}, F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1} {2:0.00}", p("AcPromotionSettingID"), p("ItemNo"), p("DiscountValue"))))
+            Assert.Empty(S.Dialogs)
+        Finally
+            S.Execute("Delete From AcCARPromoBuyItems")
             S.Execute("Delete From AcCARPromoGetItems")
             S.Execute("Delete From AcCarPromoHeader")
         End Try

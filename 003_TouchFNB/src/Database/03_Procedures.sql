@@ -254,7 +254,7 @@ GO
 CREATE PROCEDURE dbo.pfPOSCarPromotionAvailable @AcLocationID nvarchar(50), @IsStaffPurchase nvarchar(1), @AcStockID nvarchar(50), @AcStockUOMID nvarchar(50), @TargetDate datetime, @POSPrice decimal(18,4)
 AS
 SELECT @AcStockID AS AcStockID, @AcStockUOMID AS AcStockUOMID, h.BonusBuyProfile, h.BonusBuyNumber, h.BonusBuyDescription,
-    ISNULL(h.IsMemberOnly, 'N') AS IsMemberOnly, h.PromoTitle, h.PromoSequence, ISNULL(h.IsStoreWide, 'N') AS IsStoreWide
+    ISNULL(h.IsMemberOnly, 'N') AS IsMemberOnly, h.PromoTitle, ISNULL(h.PromoSequence, 0) AS PromoSequence, ISNULL(h.IsStoreWide, 'N') AS IsStoreWide
 FROM AcCarPromoHeader h
 WHERE dbo.mxDateTimeToDate(@TargetDate) BETWEEN h.StartDate AND h.EndDate AND (ISNULL(h.AcLocationID, '') = '' OR h.AcLocationID = @AcLocationID)
     AND (h.IsStoreWide = 'Y'
