@@ -1041,7 +1041,6 @@ CREATE TABLE AcCshCnt (
     DepositCard decimal(18,2) NULL,
     DepositOther decimal(18,2) NULL,
     PreviousDeposit decimal(18,2) NULL,
-    TotalDeposit decimal(18,2) NULL,
     ShiftNo nvarchar(20) NULL,
     Cash nvarchar(255) NULL
 )
