@@ -16,7 +16,10 @@ Public Class SalesScreen
     Public ReadOnly Culture As Globalization.CultureInfo
     ''' <summary>Text of every dialog the screen raised; each is closed as if OK was pressed.</summary>
     Public ReadOnly Dialogs As New List(Of String)
+    ''' <summary>What the cashier does on a dialog of a given type, in place of pressing OK.</summary>
+    Public ReadOnly Answers As New Dictionary(Of Type, Action(Of Form))
     Private ReadOnly FSeen As New HashSet(Of Form)
+    Private ReadOnly FAnswered As New HashSet(Of Form)
 
     Public Sub New()
         Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
@@ -28,9 +31,10 @@ Public Class SalesScreen
         ' Sales and service tax (SST) off, its codes at 0 %.
         Execute("Update SysSetting Set IsGSTEnable = 'N', GSTEffectiveDate = '2015-04-01', IsEnableSLT = 'N', IsEnableSVT = 'N', SSTManualActivation = 'N', " &
                 "SLTEffectiveFromDate = '2018-09-01', SLTEffectiveToDate = '2099-12-31', SVTEffectiveFromDate = '2018-09-01', SVTEffectiveToDate = '2099-12-31'")
-        Execute("Insert Into AcDefAcc (DefaultCardId, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) Values ('CASH', 'ST0', 'SV0')")
+        Execute("Update AcDefAcc Set DefaultCardId = 'CASH', AcTaxIDSupplySST = 'ST0', AcTaxIDServiceChargeSVT = 'SV0'")
         Execute("Insert Into AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) Values ('ST0', 'Sales tax', 0), ('SV0', 'Service tax', 0)")
         frmLogin.ConnectionString = ConnectionString
+        TouchFNB.My.MyProject.Forms.frmLogin.conn = New SqlConnection(ConnectionString)
         TouchFNB.My.MySettings.Default("FNBConnectionString") = ConnectionString
         Execute("Insert Into AcCard (Code, Name) Values ('CASH', 'Cash Customer')")
         Execute("Insert Into SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) Values ('T1', 'CS', 'ARCSH', 1), ('T1', 'RN', 'RN', 1)")
@@ -56,7 +60,7 @@ Public Class SalesScreen
         f.dtSysModule.Columns.Add("TranID", GetType(Integer))
         f.dtSysModule.Columns.Add("TranCode", GetType(String))
         f.dtUserAccess = f.dtSysModule.Clone()
-        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}}
+        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -99,6 +103,14 @@ Public Class SalesScreen
             If FSeen.Add(frm) Then
                 Dialogs.Add(String.Join(" ", AllControls(frm).OfType(Of Label).Select(Function(l) l.Text).Concat(
                             AllControls(frm).OfType(Of DevExpress.XtraEditors.LabelControl).Select(Function(l) l.Text))))
+                If Answers.ContainsKey(frm.GetType()) Then
+                    Answers(frm.GetType())(frm)
+                    FAnswered.Add(frm)
+                    Continue For
+                End If
+            ElseIf Answers.ContainsKey(frm.GetType()) AndAlso Not FAnswered.Contains(frm) Then
+                ' The answer is still running (a dialog of its own is open).
+                Continue For
             End If
             frm.DialogResult = DialogResult.OK
             frm.Close()
@@ -120,7 +132,8 @@ End Class
 
 ''' <summary>
 ''' Selling on frmMain against the SQL Server stand-in: items scanned with their total and service tax,
-''' a quantity change, a barcode of no item, and a bill put on hold.
+''' a quantity change, a barcode of no item, a line discount, promotions, a serial item, and a bill
+''' put on hold and taken back.
 ''' </summary>
 Public Class SellingTests
     Implements IClassFixture(Of SalesScreen), IDisposable
@@ -133,6 +146,7 @@ Public Class SellingTests
         F = screen.Screen
         Threading.Thread.CurrentThread.CurrentCulture = S.Culture
         AddHandler Application.Idle, AddressOf S.CloseDialogs
+        S.Answers.Clear()
         S.NewSale()
     End Sub
 
@@ -142,7 +156,11 @@ Public Class SellingTests
 
     ''' <summary>Runs one of the screen's event handlers as its control would (the screen is not shown).</summary>
     Private Sub Raise(handler As String, sender As Object, e As EventArgs)
-        GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(F, {sender, e})
+        Raise(F, handler, sender, e)
+    End Sub
+
+    Private Shared Sub Raise(frm As Form, handler As String, sender As Object, e As EventArgs)
+        frm.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).Invoke(frm, {sender, e})
     End Sub
 
     ''' <summary>A barcode keyed into the scan box and Enter pressed.</summary>
@@ -181,17 +199,112 @@ Public Class SellingTests
     End Sub
 
     <Fact>
-    Public Sub HeldBillIsSavedUnderItsHoldNumberAndANewSaleStarts()
+    Public Sub PromotionRunningTodayPricesItsItemAndAMemberOnlyOneLeavesACashCustomerAlone()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate, IsMemberOnly, IsStoreWide) Values " &
+                  "('BB1', 'Nasi 10% off', 'Z002', '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "', 'N', 'N'), " &
+                  "('BB2', 'Teh for members', 'Z001', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.AddDays(1).ToString("yyyy-MM-dd") & "', 'Y', 'N')")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values " &
+                  "('BB1', 'NASI', 'UNIT', 1, '%', 10), ('BB2', 'TEH', 'UNIT', 1, 'P', 1)")
+        Try
+            Scan("1001")
+            Scan("1002")
+            Assert.Equal(11.5D, CDec(Sale("Amount")))
+            Assert.Equal({"Z002 BB1 1"}, F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1} {2}", p("AcPromotionSettingID"), p("PromotionPlanID"), p("ItemNo"))))
+            Assert.Empty(S.Dialogs)
+        Finally
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BuyTwoGetOnePromotionGivesTheThirdItemFree()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate) Values " &
+                  "('BB3', 'Teh buy 2 get 1', 'Z003', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "')")
+        S.Execute("Insert Into AcCARPromoBuyItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity) Values ('BB3', 'TEH', 'UNIT', 2)")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values ('BB3', 'TEH', 'UNIT', 1, '%', 100)")
+        Try
+            Scan("1002")
+            Scan("1002")
+            Assert.Equal(5D, CDec(Sale("Amount")))
+            Scan("1002")
+            Assert.Equal(5D, CDec(Sale("Amount")))
+            Assert.Equal({"Z003 3 2.50"}, F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1} {2:0.00}", p("AcPromotionSettingID"), p("ItemNo"), p("DiscountValue"))))
+            Assert.Empty(S.Dialogs)
+        Finally
+            S.Execute("Delete From AcCARPromoBuyItems")
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HeldBillIsSavedUnderItsHoldNumberAndRetrievedToTheScreen()
         Scan("1001")
         Scan("1002")
+        ' The cashier picks Hold Sale (not Quotation) in the hold options.
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
         Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
-        Dim held = S.Query("Select DocumentNo, Status, Amount From AcCSM Where DocumentNo = 'RN1'")
-        Assert.Equal(1, held.Rows.Count)
-        Assert.Equal("O", held.Rows(0)("Status"))
-        Assert.Equal(12.5D, CDec(held.Rows(0)("Amount")))
-        Assert.Equal({"1001", "1002"}, S.Query("Select BarCode From AcCSD Where DocumentNo = 'RN1' Order By ItemNo").Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Dim heldNo = F.sHoldDocNo
+        Assert.StartsWith("RN", heldNo)
+        Dim held = S.Query("Select Status, IsQuotation, deposit, Amount From AcCSM Where DocumentNo = '" & heldNo & "'")
+        Assert.Equal({"O", "N"}, {held.Rows(0)("Status"), held.Rows(0)("IsQuotation")})
+        Assert.Equal({0D, 12.5D}, {CDec(held.Rows(0)("deposit")), CDec(held.Rows(0)("Amount"))})
         Assert.Equal(0, F.BSAccsD.Count)
-        Assert.Equal("CS1", Sale("DocumentNo"))
+        Assert.StartsWith("CS", Sale("DocumentNo").ToString())
+
+        ' Retrieve lists the held bills; Go To Sales takes this one back to the screen.
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
+                                               Raise(r, "btnGoToSales_Click", r.btnGoToSales, EventArgs.Empty)
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Assert.Equal(heldNo, Sale("DocumentNo"))
+        Assert.Equal({"1001", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Assert.Equal(12.5D, CDec(Sale("Amount")))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
+    End Sub
+
+    <Fact>
+    Public Sub SerialItemTakesTheSerialKeyedInItsSerialScreen()
+        S.Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, " &
+                  "IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcGSTTaxCodeSupply, AcTaxIDSupplySST) Values " &
+                  "('PHONE', '2001', 'Phone', 'UNIT', 'Y', 'Y', 100, 100, 40, 40, 0, 0, 'Y', 'N', 'N', 'Y', 'N', 'ST0', 'ST0')")
+        S.Execute("Insert Into AcStockSerialBalanceLocation (AcStockID, AcStockUOMID, StockSerialNumber, BalanceQuantity) Values ('PHONE', 'UNIT', 'SN1', 1)")
+        S.Answers(GetType(frmSerialNumberInput)) = Sub(frm)
+                                                       Dim sn = CType(frm, frmSerialNumberInput)
+                                                       sn.txtSerialNumber.Text = "SN1"
+                                                       Raise(sn, "btnAddToList_Click", sn.btnAddToList, EventArgs.Empty)
+                                                       Raise(sn, "btnOK_Click", sn.btnOK, EventArgs.Empty)
+                                                   End Sub
+        Scan("2001")
+        Assert.Equal({"PHONE 1 SN1"}, F.FNBDataSet.AcCSDSerial.Rows.Cast(Of DataRow).Select(Function(r) String.Format("{0} {1} {2}", r("AcStockID"), r("ItemNo"), r("StockSerialNumber"))))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID") OrElse d.Contains("serial number"))
+    End Sub
+
+    ''' <summary>The cashier keys a percentage off the current line in the discount screen (F7).</summary>
+    Private Sub DiscountLine(percent As String)
+        S.Answers(GetType(frmDiscount)) = Sub(frm)
+                                              Dim d = CType(frm, frmDiscount)
+                                              d.cboType.SelectedIndex = 1
+                                              d.txtInput.Text = percent
+                                              Raise(d, "btnOK_Click", d.btnOK, EventArgs.Empty)
+                                          End Sub
+        Raise("btnDiscount_Click", F.btnDiscount, EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub LineDiscountIsTakenOffAndOneBelowCostIsRefusedUnlessConfirmed()
+        Scan("1001")
+        DiscountLine("10")
+        Assert.Equal(9D, CDec(Sale("Amount")))
+        Scan("1002")
+        ' 70 % off Teh Tarik (2.50, cost 1.00) would sell it at 0.75, below its cost: the cashier
+        ' does not confirm, and the line keeps its price.
+        DiscountLine("70")
+        Assert.Equal(11.5D, CDec(Sale("Amount")))
+        Assert.Contains(S.Dialogs, Function(d) d.Contains("Price below MAP Price"))
     End Sub
 
 End Class
