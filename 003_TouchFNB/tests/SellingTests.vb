@@ -36,7 +36,6 @@ Public Class SalesScreen
         frmLogin.ConnectionString = ConnectionString
         TouchFNB.My.MyProject.Forms.frmLogin.conn = New SqlConnection(ConnectionString)
         TouchFNB.My.MySettings.Default("FNBConnectionString") = ConnectionString
-        Execute("Insert Into AcCard (Code, Name) Values ('CASH', 'Cash Customer')")
         Execute("Insert Into SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) Values ('T1', 'CS', 'ARCSH', 1), ('T1', 'RN', 'RN', 1)")
         Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, " &
                 "IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcGSTTaxCodeSupply, AcTaxIDSupplySST) Values " &

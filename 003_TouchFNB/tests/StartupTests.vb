@@ -40,6 +40,18 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub SeedUserHoldsThePayRightWithNoPasswordPrompt()
+        Using pos As New PosProgram()
+            LogIn(pos, "1234")
+            pos.Run(Sub()
+                        ' A missing right asks frmPassword for another user, which the fixture cancels.
+                        Assert.True(FuncLib.CheckUserAccess("10013"))
+                        pos.DefaultForm("frmMain").Hide()
+                    End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordIsRefused()
         Using pos As New PosProgram()
             LogIn(pos, "9999")
