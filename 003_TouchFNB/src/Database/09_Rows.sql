@@ -10,10 +10,16 @@ VALUES (NULL, N'', N'N', N'', 0, 0, N'N', 0, 8, N'N', N'N', '2018-09-01', '2099-
     N'N', 5, N'Minutes', 0)
 GO
 -- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates).
--- A new sale's customer is AcDefAcc.DefaultCardId: the walk-in customer CASH.
-INSERT INTO AcDefAcc (DefaultCardId, AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'N', N'SR', N'SV')
+-- A new sale's customer is AcDefAcc.DefaultCardId: the walk-in customer CASH. A sale line's points are
+-- its total x Points / PointAmount (none are given while AllowPoint is N).
+INSERT INTO AcDefAcc (DefaultCardId, AllowPoint, Points, PointAmount, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'N', 1, 1, N'SR', N'SV')
 GO
 INSERT INTO AcCard (Code, Name, Active, IsMember) VALUES (N'CASH', N'Cash Customer', N'Y', N'N')
+GO
+-- The payment screen's one payment type: cash, which may exceed the bill (the rest is change).
+INSERT INTO AcPayment (AcPaymentCode, AcPaymentDesc, PaymentType, Active, Visible, DisplaySeq, DisplayButtonText, DisplayButtonBgColor, IsSystem,
+    PaymentValue, IsForceBankName, IsForceCardNo, IsForceApprovalCode, IsAllowExceedValue, IsEnableDeposit)
+VALUES (N'CASH', N'Cash', N'CASH', N'Y', N'Y', 1, N'Cash', -1, N'N', 0, N'N', N'N', N'N', N'Y', N'N')
 GO
 INSERT INTO AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) VALUES (N'SR', N'Sales Tax', 10), (N'SV', N'Service Tax', 6)
 GO
@@ -99,11 +105,13 @@ INSERT INTO AcPosMenuCategory (AcPosMenuCategoryId, AcPosMenuCategoryDesc) VALUE
 GO
 INSERT INTO AcPosCatMenu (Menu, Category, Position, Page) VALUES (N'MAIN', N'FOOD', 1, 1), (N'MAIN', N'DRINK', 2, 1)
 GO
-INSERT INTO AcStkAll (Code, Uom, IsBaseUom, BaseUom, Operator, Conversion_Rate, BarCode, Description, Category, POSPrice, Price1, Cost, Active)
-VALUES (N'F001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F001', N'Fried Rice', N'FOOD', 8.50, 8.50, 3, N'Y'),
-       (N'F002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F002', N'Fried Noodles', N'FOOD', 8.00, 8.00, 3, N'Y'),
-       (N'D001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D001', N'Iced Tea', N'DRINK', 3.00, 3.00, 1, N'Y'),
-       (N'D002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D002', N'Coffee', N'DRINK', 3.50, 3.50, 1, N'Y')
+-- Plain items: sold at the counter (POS scan on), no minimum price, no serial numbers, no gift or poison flags.
+INSERT INTO AcStkAll (Code, Uom, IsBaseUom, BaseUom, Operator, Conversion_Rate, BarCode, Description, Category, POSPrice, Price1, Cost, Active,
+    PriceGlobal, PosCost, MinimumPrice, Tax, IsEnablePOSScan, IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcTaxIDSupplySST)
+VALUES (N'F001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F001', N'Fried Rice', N'FOOD', 8.50, 8.50, 3, N'Y', 8.50, 3, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR'),
+       (N'F002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F002', N'Fried Noodles', N'FOOD', 8.00, 8.00, 3, N'Y', 8.00, 3, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR'),
+       (N'D001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D001', N'Iced Tea', N'DRINK', 3.00, 3.00, 1, N'Y', 3.00, 1, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR'),
+       (N'D002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D002', N'Coffee', N'DRINK', 3.50, 3.50, 1, N'Y', 3.50, 1, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR')
 GO
 INSERT INTO AcPosItemMenu (Menu, Page, Category, Barcode, Position)
 VALUES (N'MAIN', 1, N'FOOD', N'F001', 1), (N'MAIN', 1, N'FOOD', N'F002', 2), (N'MAIN', 1, N'DRINK', N'D001', 1), (N'MAIN', 1, N'DRINK', N'D002', 2)
