@@ -40,13 +40,15 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub SeedUserHoldsThePayRightWithNoPasswordPrompt()
+    Public Sub SeedUserMayPayWithNoPasswordPromptAndTheSaleIsTheWalkInCustomers()
         Using pos As New PosProgram()
             LogIn(pos, "1234")
             pos.Run(Sub()
+                        Dim main = CType(pos.DefaultForm("frmMain"), frmMain)
                         ' A missing right asks frmPassword for another user, which the fixture cancels.
                         Assert.True(FuncLib.CheckUserAccess("10013"))
-                        pos.DefaultForm("frmMain").Hide()
+                        Assert.Equal("CASH", CType(main.BSAccsm.Current, DataRowView).Row("CardID"))
+                        main.Hide()
                     End Sub)
         End Using
     End Sub
