@@ -16,20 +16,19 @@ Public Class StandInUseTests
         Stimulsoft.Report.StiReport.OutputFolder = ReportOutput
     End Sub
 
-    ''' <summary>The program reads its layouts from Report beside the running executable, the test host's here:
-    ''' the layout is put there for the call and taken away after.</summary>
+    ''' <summary>The program reads its layouts from Report beside the running executable, the test host's here, a
+    ''' folder that every test run on this machine shares: the layout is put there when missing and left there for the
+    ''' other runs that may be reading it.</summary>
     Private Shared Sub WithLayout(name As String, action As Action)
         Dim target = Path.Combine(Application.StartupPath, "Report", name)
-        Dim placed = Not File.Exists(target)
-        If placed Then
+        If Not File.Exists(target) Then
             Directory.CreateDirectory(Path.GetDirectoryName(target))
-            File.Copy(Path.Combine(TouchPosDatabase.SourceFolder, "Report", name), target)
+            Try
+                File.Copy(Path.Combine(TouchPosDatabase.SourceFolder, "Report", name), target)
+            Catch ex As IOException When File.Exists(target)
+            End Try
         End If
-        Try
-            Assert.Empty(TouchPosDatabase.ClosingErrorDialogs(action))
-        Finally
-            If placed Then File.Delete(target)
-        End Try
+        Assert.Empty(TouchPosDatabase.ClosingErrorDialogs(action))
     End Sub
 
     Private Shared Sub SaveSale(documentNo As String)
@@ -49,13 +48,38 @@ Public Class StandInUseTests
         Assert.False(SmartLicenseReader.Instance().ProductIsActivate)
     End Sub
 
-    <Fact(Skip:="The report path answers with its error dialog since the sale-screen and payment work landed; to mend next.")>
+    <Fact>
     Public Sub PrintedCashSalesReportHoldsTheSaleAndTheCompany()
         SaveSale("RP-1")
         WithLayout("CashSales.mrt", Sub() FuncLib.GenerateReport("Exec pfRpPosCashSales " & FuncLib.stQuotedStr("RP-1"), "CashSales", "CashSales.mrt", 2, ""))
         Dim printed = File.ReadAllLines(Directory.GetFiles(ReportOutput).Single())
         Assert.Equal("CashSales", printed(0))
         Assert.Contains("DocumentNo: RP-1", printed)
+        Assert.Contains("StockID: RICE", printed)
+        Assert.Contains("CompanyName: My Company", printed)
+    End Sub
+
+    <Fact>
+    Public Sub CashSaleReceiptIsPrintedFromTheLayoutTheSalesScreenCompiles()
+        SaveSale("RC-1")
+        FuncLib.ExecSQL("Update SysTerminalSetting Set ReceiptPrinting = 1")
+        DefaultSetting.GetCompanyName()
+        DefaultSetting.DefaultValue()
+        ' The sales screen compiles the receipt layout to Report\CashSales.dll as it loads; the payment prints from that.
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        WithLayout("CashSales.mrt", Sub() main.GenReportDlls("CashSales.mrt"))
+        ' The payment screen opens on the sales screen's current sale, numbered from this terminal's document numbers.
+        FuncLib.ExecSQL("Insert Into SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) Values (" & FuncLib.stQuotedStr(DefaultSetting.sTerminal) & ", 'CS', 'ARCSH', 1)")
+        TouchFNB.My.MyProject.Forms.frmLogin.sCashier = "ADMIN"
+        main.AddNew()
+        Dim sale = CType(main.BSAccsm.Current, DataRowView).Row
+        For Each col In sale.Table.Columns.Cast(Of DataColumn).Where(Function(c) c.DataType Is GetType(Decimal) AndAlso IsDBNull(sale(c)))
+            sale(col) = 0D ' the totals the sales screen keeps
+        Next
+        WithLayout("CashSales.mrt", Sub() Call New frmPayment().GenReceipt("Exec pfRpPosCashSales" & FuncLib.stQuotedStr("RC-1"), "CashSales", "CashSales.mrt", 2, "N"))
+        Dim printed = File.ReadAllLines(Directory.GetFiles(ReportOutput).Single())
+        Assert.Equal("CashSales", printed(0))
+        Assert.Contains("DocumentNo: RC-1", printed)
         Assert.Contains("StockID: RICE", printed)
         Assert.Contains("CompanyName: My Company", printed)
     End Sub
@@ -96,7 +120,7 @@ Public Class StandInUseTests
                         End Function)
     End Function
 
-    <Fact(Skip:="The report path answers with its error dialog since the sale-screen and payment work landed; to mend next.")>
+    <Fact>
     Public Sub EReceiptMailReachesTheShopsSmtpServerWithTheReceiptAttached()
         Dim port As Integer
         Dim smtp = SmtpListener(port)
