@@ -1031,7 +1031,6 @@ CREATE TABLE AcCshCnt (
     DepositCard decimal(18,2) NULL,
     DepositOther decimal(18,2) NULL,
     PreviousDeposit decimal(18,2) NULL,
-    TotalDeposit decimal(18,2) NULL,
     ShiftNo nvarchar(20) NULL,
     Cash nvarchar(255) NULL
 )
@@ -2514,9 +2513,14 @@ CREATE TABLE AcOccupation (
 )
 GO
 CREATE TABLE AcOnlineSalesHist (
+    AcOnlineSalesHistMID nvarchar(50) NULL,
     SolvaDexOrderID nvarchar(255) NULL,
     OrderStatus nvarchar(255) NULL,
-    DocumentNo nvarchar(255) NULL
+    DocumentNo nvarchar(255) NULL,
+    EditDate datetime NULL,
+    EditBy nvarchar(50) NULL,
+    CreateBy nvarchar(50) NULL,
+    CreateDate datetime NULL
 )
 GO
 CREATE TABLE AcPayment (
@@ -2996,7 +3000,7 @@ CREATE TABLE AcSolvaDexOnlineOrder (
     VerificationCode nvarchar(255) NULL,
     DeliveryOrderNo nvarchar(255) NULL,
     PreferredSlot nvarchar(255) NULL,
-    NextDayDelivery nvarchar(255) NULL,
+    NextDayDelivery bit NULL,
     MemberCardNumber nvarchar(255) NULL,
     ShippingAddress1 nvarchar(255) NULL,
     ShippingAddress2 nvarchar(255) NULL,
