@@ -60,7 +60,8 @@ Public Class SalesScreen
         f.dtSysModule.Columns.Add("TranID", GetType(Integer))
         f.dtSysModule.Columns.Add("TranCode", GetType(String))
         f.dtUserAccess = f.dtSysModule.Clone()
-        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"}}
+        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"},
+                        New With {.Id = 10004, .Code = "Delete Item"}, New With {.Id = 10061, .Code = "Undo All"}, New With {.Id = 10059, .Code = "Negative"}, New With {.Id = 10114, .Code = "Add On"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -101,6 +102,9 @@ Public Class SalesScreen
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not frm.Modal OrElse Not frm.Visible Then Continue For
             If FSeen.Add(frm) Then
+                ' A default instance shown again is a new dialog.
+                RemoveHandler frm.FormClosed, AddressOf Forget
+                AddHandler frm.FormClosed, AddressOf Forget
                 Dialogs.Add(String.Join(" ", AllControls(frm).OfType(Of Label).Select(Function(l) l.Text).Concat(
                             AllControls(frm).OfType(Of DevExpress.XtraEditors.LabelControl).Select(Function(l) l.Text))))
                 If Answers.ContainsKey(frm.GetType()) Then
@@ -115,6 +119,11 @@ Public Class SalesScreen
             frm.DialogResult = DialogResult.OK
             frm.Close()
         Next
+    End Sub
+
+    Private Sub Forget(sender As Object, e As EventArgs)
+        FSeen.Remove(CType(sender, Form))
+        FAnswered.Remove(CType(sender, Form))
     End Sub
 
     Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
@@ -305,6 +314,28 @@ Public Class SellingTests
         DiscountLine("70")
         Assert.Equal(11.5D, CDec(Sale("Amount")))
         Assert.Contains(S.Dialogs, Function(d) d.Contains("Price below MAP Price"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletedLineLeavesTheBillAndIsAuditedAndUndoAllStartsANewSale()
+        DefaultSetting.sAuditTrack = "Y"
+        Try
+            Scan("1001")
+            Scan("1002")
+            Dim docNo = Sale("DocumentNo").ToString()
+            S.Answers(GetType(frmConfirmDialog)) = Sub(frm) frm.DialogResult = DialogResult.Yes
+            Raise("btnDelItem_Click", F.btnDelItem, EventArgs.Empty)
+            Assert.Equal(1, F.BSAccsD.Count)
+            Assert.Equal(10D, CDec(Sale("Amount")))
+            Assert.Equal({"1002 ITEM ADMIN"}, S.Query("Select Barcode, DeleteType, UserCode From AcAuditTrailD Where DocumentNo = '" & docNo & "'").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+
+            Raise("btnUndoAll_Click", F.btnUndoAll, EventArgs.Empty)
+            Assert.Equal(0, F.BSAccsD.Count)
+            Assert.Equal(0D, CDec(Sale("Amount")))
+            Assert.Equal(2, S.Query("Select Barcode From AcAuditTrailD Where DocumentNo = '" & docNo & "'").Rows.Count)
+        Finally
+            DefaultSetting.sAuditTrack = ""
+        End Try
     End Sub
 
 End Class
