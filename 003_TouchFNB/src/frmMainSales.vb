@@ -587,6 +587,9 @@ Partial Public Class frmMain
         dr("ItemNo") = iItemNo
         dr("PositionNo") = drDish("PositionNo")
         dr("RecNo") = ""
+        ' The promotion engines group every line by its stock and unit.
+        dr("StockID") = drDish("StockID")
+        dr("UOM") = drDish("UOM")
         dr("TableNo") = drDish("TableNo")
         dr("ModifierGroup") = lblModGroup.Text
         dr("Notes") = sModifier
@@ -594,6 +597,12 @@ Partial Public Class frmMain
         dr("UomQty") = If(sBarcode <> "", If(bModQtyFollowMainQty, CDec(drDish("UomQty")), 1D), 0D)
         dr("PriceInput") = If(sBarcode <> "", ReturnModifierPrice(lblModGroup.Text, sBarcode), 0D)
         dr("Price") = dr("PriceInput")
+        dr("PromoPrice") = dr("PriceInput")
+        dr("ItemPriceDefault") = dr("PriceInput")
+        dr("IsManualDiscount") = "N"
+        dr("IsManualChangePrice") = "N"
+        dr("StockPriceGlobal") = dr("PriceInput")
+        dr("StockPriceGlobalTotal") = dr("PriceInput")
         dr("Discount") = 0
         dr("DiscountUser") = 0
         dr("Printer") = CInt(Val(sPrinter.ToString))

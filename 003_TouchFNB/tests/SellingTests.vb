@@ -338,4 +338,41 @@ Public Class SellingTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PricedModifierAndAddOnJoinTheItemAboveThem()
+        S.Execute("Insert Into AcModifierGroup (Code, Description, Printer) Values ('TOPPING', 'Topping', 0)")
+        S.Execute("Insert Into AcModifier (ModifierGroup, Modifier, Barcode, IsStk, Price) Values ('TOPPING', 'Egg', 'EGG', 'Y', 1.5)")
+        Try
+            ' The screen reads its modifiers as it loads.
+            GetType(frmMain).GetMethod("LoadData", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F, Nothing)
+            Scan("1001")
+            Raise("btnModifier_Click", F.btnModifier, EventArgs.Empty)
+            Assert.Equal({"TOPPING", "Egg"}, {F.lblModGroup.Text, F.btnMod1.Text})
+            Raise("btnMod1_Click", F.btnMod1, EventArgs.Empty)
+            Assert.Equal(11.5D, CDec(Sale("Amount")))
+
+            ' Teh Tarik made an add-on of the line above it.
+            Scan("1002")
+            S.Answers(GetType(frmConfirmDialog)) = Sub(frm) frm.DialogResult = DialogResult.Yes
+            Raise("btnAddOn_Click", F.btnAddon, EventArgs.Empty)
+            Assert.Equal({"1001 1 10.00 Nasi Lemak", "EGG 1 1.50 Egg", "1002 1 2.50 **Teh Tarik"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(
+                         Function(d) String.Format("{0} {1} {2:0.00} {3}", d("BarCode"), d("PositionNo"), d("ItemTotal"), d("Notes"))))
+            Assert.Equal(14D, CDec(Sale("Amount")))
+            Assert.Empty(S.Dialogs.Where(Function(d) Not d.StartsWith("Confirm to Set", StringComparison.Ordinal)))
+        Finally
+            S.Execute("Delete From AcModifier")
+            S.Execute("Delete From AcModifierGroup")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NegativeTurnsTheLineIntoAReturn()
+        Scan("1001")
+        Scan("1002")
+        Raise("btnNegative_Click", F.btnNegative, EventArgs.Empty)
+        Assert.Equal(-1D, CDec(CType(F.BSAccsD.Current, DataRowView).Row("UomQty")))
+        Assert.Equal(7.5D, CDec(Sale("Amount")))
+        Assert.Empty(S.Dialogs)
+    End Sub
+
 End Class
