@@ -61,7 +61,8 @@ Public Class SalesScreen
         f.dtSysModule.Columns.Add("TranCode", GetType(String))
         f.dtUserAccess = f.dtSysModule.Clone()
         For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"},
-                        New With {.Id = 10004, .Code = "Delete Item"}, New With {.Id = 10061, .Code = "Undo All"}, New With {.Id = 10059, .Code = "Negative"}, New With {.Id = 10114, .Code = "Add On"}}
+                        New With {.Id = 10004, .Code = "Delete Item"}, New With {.Id = 10061, .Code = "Undo All"}, New With {.Id = 10059, .Code = "Negative"}, New With {.Id = 10114, .Code = "Add On"},
+                        New With {.Id = 10011, .Code = "Customer"}, New With {.Id = 10012, .Code = "Sales Person"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -373,6 +374,43 @@ Public Class SellingTests
         Assert.Equal(-1D, CDec(CType(F.BSAccsD.Current, DataRowView).Row("UomQty")))
         Assert.Equal(7.5D, CDec(Sale("Amount")))
         Assert.Empty(S.Dialogs)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerAndSalespersonPickedInTheirLookupsGoOnTheBill()
+        S.Execute("Delete From AcCard Where Code = 'M001'")
+        S.Execute("Insert Into AcCard (Code, Name, MemberNo, IsMember, Active, IsAllowCreditSalesForPOS, IsINCard, CustomerDiscount1) Values ('M001', 'Ali', 'M001', 'Y', 'Y', 'N', 'N', 0)")
+        S.Execute("Delete From AcSm")
+        S.Execute("Insert Into AcSm (Code, Name, SMName, Active) Values ('S01', 'Siti', 'Siti', 'Y')")
+        Scan("1001")
+        S.Answers(GetType(frmCustomerLookup)) = Sub(frm)
+                                                    Dim c = CType(frm, frmCustomerLookup)
+                                                    c.txtValue.Text = "M001"
+                                                    Raise(c, "btnSearch_Click", c.btnSearch, EventArgs.Empty)
+                                                End Sub
+        ' The customer button answers only while the screen shows it (a button template shows it,
+        ' the designer hides it); Mono's own flag stands for the shown screen.
+        Dim shown = GetType(Control).GetField("is_visible", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        shown.SetValue(F, True)
+        F.btnCustomer.Visible = True
+        ' The terminal reads member cards from no fixed positions.
+        DefaultSetting.sMManualReadFr = "0"
+        DefaultSetting.sMManualReadTo = "0"
+        ' No member card is read on this sale (nothing in the program clears the label's design text).
+        F.lblInCardId.Text = ""
+        Try
+            Raise("btnCustomer_Click", F.btnCustomer, EventArgs.Empty)
+        Finally
+            F.btnCustomer.Visible = False
+            shown.SetValue(F, False)
+        End Try
+        Assert.Equal({"M001", "Ali"}, {Sale("CardID"), Sale("CustomerName")})
+
+        S.Answers(GetType(frmSalesPersonLookup)) = Sub(frm) Raise(frm, "btnOK_Click", frm.Controls.Find("btnOK", True)(0), EventArgs.Empty)
+        Raise("btnSalesPerson_Click", F.btnSalesPerson, EventArgs.Empty)
+        Assert.Equal({"S01", "S01"}, {Sale("SalesPerson"), CType(F.BSAccsD.Current, DataRowView).Row("SMCode")})
+        Assert.Empty(S.Dialogs.Where(Function(d) d.Contains("Transaction ID")))
+        S.Screen.SetMember("CASH")
     End Sub
 
 End Class
