@@ -62,7 +62,8 @@ Public Class SalesScreen
         f.dtUserAccess = f.dtSysModule.Clone()
         For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"},
                         New With {.Id = 10004, .Code = "Delete Item"}, New With {.Id = 10061, .Code = "Undo All"}, New With {.Id = 10059, .Code = "Negative"}, New With {.Id = 10114, .Code = "Add On"},
-                        New With {.Id = 10011, .Code = "Customer"}, New With {.Id = 10012, .Code = "Sales Person"}}
+                        New With {.Id = 10011, .Code = "Customer"}, New With {.Id = 10012, .Code = "Sales Person"},
+                        New With {.Id = 10223, .Code = "Void Deposit"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -411,6 +412,37 @@ Public Class SellingTests
         Assert.Equal({"S01", "S01"}, {Sale("SalesPerson"), CType(F.BSAccsD.Current, DataRowView).Row("SMCode")})
         Assert.Empty(S.Dialogs.Where(Function(d) d.Contains("Transaction ID")))
         S.Screen.SetMember("CASH")
+    End Sub
+
+    <Fact>
+    Public Sub DepositHeldBillForfeitedInRetrieveIsClosedWithItsRemark()
+        Scan("1001")
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim heldNo = F.sHoldDocNo
+        ' The deposit the customer paid on the held bill.
+        S.Execute("Update AcCSM Set Deposit = 5 Where DocumentNo = '" & heldNo & "'")
+
+        S.Answers(GetType(frmVoidDeposit)) = Sub(frm)
+                                                 CType(frm, frmVoidDeposit).txtRemark.Text = "No show"
+                                                 frm.DialogResult = DialogResult.Yes
+                                             End Sub
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.rbDeposit.Checked = True
+                                               Raise(r, "btnRefresh_Click", r.btnRefresh, EventArgs.Empty)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
+                                               Raise(r, "btnVoidDeposit_Click", r.btnVoidDeposit, EventArgs.Empty)
+                                               ' The screen (one for the program) goes back to the held bills.
+                                               r.rbHoldSales.Checked = True
+                                               r.Close()
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Dim voided = S.Query("Select Status, IsDepositVoid, Remark, Deposit From AcCSM Where DocumentNo = '" & heldNo & "'").Rows(0)
+        Assert.Equal({"C", "Y", "No show"}, {voided("Status"), voided("IsDepositVoid"), voided("Remark")})
+        Assert.Equal(5D, CDec(voided("Deposit")))
+        Assert.Contains(S.Dialogs, Function(d) d.Contains("Forfeit the Deposit") AndAlso d.Contains(heldNo))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
     End Sub
 
 End Class
