@@ -245,7 +245,9 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub btnWaitList_Click(sender As Object, e As EventArgs)
-
+        Timer1.Enabled = False
+        ShowDialogWithSplash(Me, frmWaitingList)
+        Timer1.Enabled = True
     End Sub
 
     Private Sub btnAddOn_Click(sender As Object, e As EventArgs) Handles btnAddon.Click

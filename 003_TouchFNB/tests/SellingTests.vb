@@ -63,7 +63,8 @@ Public Class SalesScreen
         For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"},
                         New With {.Id = 10004, .Code = "Delete Item"}, New With {.Id = 10061, .Code = "Undo All"}, New With {.Id = 10059, .Code = "Negative"}, New With {.Id = 10114, .Code = "Add On"},
                         New With {.Id = 10011, .Code = "Customer"}, New With {.Id = 10012, .Code = "Sales Person"},
-                        New With {.Id = 10223, .Code = "Void Deposit"}}
+                        New With {.Id = 10223, .Code = "Void Deposit"},
+                        New With {.Id = 10048, .Code = "Process Kitchen Item"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -442,6 +443,30 @@ Public Class SellingTests
         Assert.Equal({"C", "Y", "No show"}, {voided("Status"), voided("IsDepositVoid"), voided("Remark")})
         Assert.Equal(5D, CDec(voided("Deposit")))
         Assert.Contains(S.Dialogs, Function(d) d.Contains("Forfeit the Deposit") AndAlso d.Contains(heldNo))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
+    End Sub
+
+    <Fact>
+    Public Sub WaitListSendsAHeldBillsDishToTheKitchenProgress()
+        S.Execute("Update SysSetting Set KitchenWaitTime = 10, KitchenProgressTime = 10, KitchenWaitLstPrint = 'N', KitchenPrgLstPrint = 'N', KitchenWaitLstOrder = '0'")
+        S.Execute("Delete From SysTerminalSetting Where Terminal = 'T1'")
+        S.Execute("Insert Into SysTerminalSetting (Terminal, Printer) Values ('T1', '0')")
+        Scan("1001")
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim heldNo = F.sHoldDocNo
+
+        Dim waiting As New List(Of String)
+        S.Answers(GetType(frmWaitingList)) = Sub(frm)
+                                                 Dim w = CType(frm, frmWaitingList)
+                                                 waiting.AddRange(w.LookUpDataSet.vwSearchWaitList.Rows.Cast(Of DataRow).Select(Function(r) r("DocumentNo").ToString() & " " & r("StockID").ToString()))
+                                                 w.BSSearchWaitList.Position = w.BSSearchWaitList.Find("DocumentNo", heldNo)
+                                                 Raise(w, "btnProcess_Click_1", w.btnProcess, EventArgs.Empty)
+                                                 w.Close()
+                                             End Sub
+        F.btnWaitList_Click(Nothing, Nothing)
+        Assert.Contains(heldNo & " NASI", waiting)
+        Assert.Equal({"Y ADMIN"}, S.Query("Select IsCookProgress, ItemProgressBy From AcCSD Where DocumentNo = '" & heldNo & "'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString() & " " & r(1).ToString()))
         Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
     End Sub
 

@@ -7,7 +7,7 @@ SELECT d.StockID, d.StockDescription AS Description, d.UomQty, d.CreateDate AS T
     DATEDIFF(minute, d.CreateDate, GETDATE()) AS Minutes, d.ItemNo, d.UOM AS Uom, d.DocumentNo,
     d.IsCookProgress, m.TableNo, (SELECT TOP 1 s.Category FROM AcStkAll s WHERE s.Code = d.StockID) AS Category
 FROM AcCSD d JOIN AcCSM m ON m.DocumentNo = d.DocumentNo
-WHERE d.IsCookProgress = 'N'
+WHERE ISNULL(d.IsCookProgress, 'N') = 'N'
 GO
 
 -- Kitchen items being cooked (started, not done); KitchenWaitTime holds the minutes they waited.
