@@ -470,4 +470,21 @@ Public Class SellingTests
         Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
     End Sub
 
+    <Fact>
+    Public Sub ScaleLabelBarcodeSellsItsItemByTheWeightOnTheLabel()
+        ' Labels "21" + item barcode + the weight in grams: 21 1001 01250 is 1.25 kg of item 1001.
+        DefaultSetting.sIsWeighing = "Y"
+        DefaultSetting.iWeightPrefixFrom = 1 : DefaultSetting.iWeightPrefixTo = 2 : DefaultSetting.sWeightPrefixQty = "21" : DefaultSetting.sWeightPrefixAmt = "22"
+        DefaultSetting.iWeightBarcodeFrom = 3 : DefaultSetting.iWeightBarcodeTo = 6
+        DefaultSetting.iWeightQtyAmtFrom = 7 : DefaultSetting.iWeightQtyAmtTo = 11 : DefaultSetting.iWeightQtyDec = 3
+        Try
+            Scan("21100101250")
+            Assert.Equal({"1001 1.2500 Y"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) String.Format("{0} {1:0.0000} {2}", d("BarCode"), d("UomQty"), d("IsWeight"))))
+            Assert.Equal(12.5D, CDec(Sale("Amount")))
+            Assert.Empty(S.Dialogs)
+        Finally
+            DefaultSetting.sIsWeighing = ""
+        End Try
+    End Sub
+
 End Class
