@@ -64,7 +64,8 @@ Public Class SalesScreen
                         New With {.Id = 10004, .Code = "Delete Item"}, New With {.Id = 10061, .Code = "Undo All"}, New With {.Id = 10059, .Code = "Negative"}, New With {.Id = 10114, .Code = "Add On"},
                         New With {.Id = 10011, .Code = "Customer"}, New With {.Id = 10012, .Code = "Sales Person"},
                         New With {.Id = 10223, .Code = "Void Deposit"},
-                        New With {.Id = 10048, .Code = "Process Kitchen Item"}}
+                        New With {.Id = 10048, .Code = "Process Kitchen Item"},
+                        New With {.Id = 10113, .Code = "Stock Lookup"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -485,6 +486,24 @@ Public Class SellingTests
         Finally
             DefaultSetting.sIsWeighing = ""
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub StockLookupFindsTheKeyedNameAndSellsThePickedItem()
+        Dim found As New List(Of String)
+        S.Answers(GetType(frmstockLookup)) = Sub(frm)
+                                                 Dim l = CType(frm, frmstockLookup)
+                                                 For r = 0 To l.GridMainView1.RowCount - 1
+                                                     found.Add(l.GridMainView1.GetRowCellValue(r, "Barcode").ToString() & " " & l.GridMainView1.GetRowCellValue(r, "PosPrice").ToString())
+                                                 Next
+                                                 Raise(l, "btnOK_Click", l.btnOK, EventArgs.Empty)
+                                             End Sub
+        F.txtBarcode.Text = "teh"
+        Raise("btnStockLookUp2_Click", F.btnStockLookup, EventArgs.Empty)
+        Assert.Equal({"1002 2.50"}, found)
+        Assert.Equal({"1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Assert.Equal(2.5D, CDec(Sale("Amount")))
+        F.txtBarcode.Text = ""
     End Sub
 
 End Class
