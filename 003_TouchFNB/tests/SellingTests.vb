@@ -60,7 +60,12 @@ Public Class SalesScreen
         f.dtSysModule.Columns.Add("TranID", GetType(Integer))
         f.dtSysModule.Columns.Add("TranCode", GetType(String))
         f.dtUserAccess = f.dtSysModule.Clone()
-        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"}}
+        For Each acc In {New With {.Id = 10006, .Code = "Hold"}, New With {.Id = 10007, .Code = "Retrieve"}, New With {.Id = 10075, .Code = "Go To Sales"}, New With {.Id = 10250, .Code = "Allow F5 Change Qty"}, New With {.Id = 10003, .Code = "Discount"},
+                        New With {.Id = 10004, .Code = "Delete Item"}, New With {.Id = 10061, .Code = "Undo All"}, New With {.Id = 10059, .Code = "Negative"}, New With {.Id = 10114, .Code = "Add On"},
+                        New With {.Id = 10011, .Code = "Customer"}, New With {.Id = 10012, .Code = "Sales Person"},
+                        New With {.Id = 10223, .Code = "Void Deposit"},
+                        New With {.Id = 10048, .Code = "Process Kitchen Item"},
+                        New With {.Id = 10113, .Code = "Stock Lookup"}}
             f.dtSysModule.Rows.Add(acc.Id, acc.Code)
             f.dtUserAccess.Rows.Add(acc.Id, acc.Code)
         Next
@@ -101,6 +106,9 @@ Public Class SalesScreen
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not frm.Modal OrElse Not frm.Visible Then Continue For
             If FSeen.Add(frm) Then
+                ' A default instance shown again is a new dialog.
+                RemoveHandler frm.FormClosed, AddressOf Forget
+                AddHandler frm.FormClosed, AddressOf Forget
                 Dialogs.Add(String.Join(" ", AllControls(frm).OfType(Of Label).Select(Function(l) l.Text).Concat(
                             AllControls(frm).OfType(Of DevExpress.XtraEditors.LabelControl).Select(Function(l) l.Text))))
                 If Answers.ContainsKey(frm.GetType()) Then
@@ -115,6 +123,11 @@ Public Class SalesScreen
             frm.DialogResult = DialogResult.OK
             frm.Close()
         Next
+    End Sub
+
+    Private Sub Forget(sender As Object, e As EventArgs)
+        FSeen.Remove(CType(sender, Form))
+        FAnswered.Remove(CType(sender, Form))
     End Sub
 
     Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
@@ -305,6 +318,192 @@ Public Class SellingTests
         DiscountLine("70")
         Assert.Equal(11.5D, CDec(Sale("Amount")))
         Assert.Contains(S.Dialogs, Function(d) d.Contains("Price below MAP Price"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletedLineLeavesTheBillAndIsAuditedAndUndoAllStartsANewSale()
+        DefaultSetting.sAuditTrack = "Y"
+        Try
+            Scan("1001")
+            Scan("1002")
+            Dim docNo = Sale("DocumentNo").ToString()
+            S.Answers(GetType(frmConfirmDialog)) = Sub(frm) frm.DialogResult = DialogResult.Yes
+            Raise("btnDelItem_Click", F.btnDelItem, EventArgs.Empty)
+            Assert.Equal(1, F.BSAccsD.Count)
+            Assert.Equal(10D, CDec(Sale("Amount")))
+            Assert.Equal({"1002 ITEM ADMIN"}, S.Query("Select Barcode, DeleteType, UserCode From AcAuditTrailD Where DocumentNo = '" & docNo & "'").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+
+            Raise("btnUndoAll_Click", F.btnUndoAll, EventArgs.Empty)
+            Assert.Equal(0, F.BSAccsD.Count)
+            Assert.Equal(0D, CDec(Sale("Amount")))
+            Assert.Equal(2, S.Query("Select Barcode From AcAuditTrailD Where DocumentNo = '" & docNo & "'").Rows.Count)
+        Finally
+            DefaultSetting.sAuditTrack = ""
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PricedModifierAndAddOnJoinTheItemAboveThem()
+        S.Execute("Insert Into AcModifierGroup (Code, Description, Printer) Values ('TOPPING', 'Topping', 0)")
+        S.Execute("Insert Into AcModifier (ModifierGroup, Modifier, Barcode, IsStk, Price) Values ('TOPPING', 'Egg', 'EGG', 'Y', 1.5)")
+        Try
+            ' The screen reads its modifiers as it loads.
+            GetType(frmMain).GetMethod("LoadData", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F, Nothing)
+            Scan("1001")
+            Raise("btnModifier_Click", F.btnModifier, EventArgs.Empty)
+            Assert.Equal({"TOPPING", "Egg"}, {F.lblModGroup.Text, F.btnMod1.Text})
+            Raise("btnMod1_Click", F.btnMod1, EventArgs.Empty)
+            Assert.Equal(11.5D, CDec(Sale("Amount")))
+
+            ' Teh Tarik made an add-on of the line above it.
+            Scan("1002")
+            S.Answers(GetType(frmConfirmDialog)) = Sub(frm) frm.DialogResult = DialogResult.Yes
+            Raise("btnAddOn_Click", F.btnAddon, EventArgs.Empty)
+            Assert.Equal({"1001 1 10.00 Nasi Lemak", "EGG 1 1.50 Egg", "1002 1 2.50 **Teh Tarik"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(
+                         Function(d) String.Format("{0} {1} {2:0.00} {3}", d("BarCode"), d("PositionNo"), d("ItemTotal"), d("Notes"))))
+            Assert.Equal(14D, CDec(Sale("Amount")))
+            Assert.Empty(S.Dialogs.Where(Function(d) Not d.StartsWith("Confirm to Set", StringComparison.Ordinal)))
+        Finally
+            S.Execute("Delete From AcModifier")
+            S.Execute("Delete From AcModifierGroup")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NegativeTurnsTheLineIntoAReturn()
+        Scan("1001")
+        Scan("1002")
+        Raise("btnNegative_Click", F.btnNegative, EventArgs.Empty)
+        Assert.Equal(-1D, CDec(CType(F.BSAccsD.Current, DataRowView).Row("UomQty")))
+        Assert.Equal(7.5D, CDec(Sale("Amount")))
+        Assert.Empty(S.Dialogs)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerAndSalespersonPickedInTheirLookupsGoOnTheBill()
+        S.Execute("Delete From AcCard Where Code = 'M001'")
+        S.Execute("Insert Into AcCard (Code, Name, MemberNo, IsMember, Active, IsAllowCreditSalesForPOS, IsINCard, CustomerDiscount1) Values ('M001', 'Ali', 'M001', 'Y', 'Y', 'N', 'N', 0)")
+        S.Execute("Delete From AcSm")
+        S.Execute("Insert Into AcSm (Code, Name, SMName, Active) Values ('S01', 'Siti', 'Siti', 'Y')")
+        Scan("1001")
+        S.Answers(GetType(frmCustomerLookup)) = Sub(frm)
+                                                    Dim c = CType(frm, frmCustomerLookup)
+                                                    c.txtValue.Text = "M001"
+                                                    Raise(c, "btnSearch_Click", c.btnSearch, EventArgs.Empty)
+                                                End Sub
+        ' The customer button answers only while the screen shows it (a button template shows it,
+        ' the designer hides it); Mono's own flag stands for the shown screen.
+        Dim shown = GetType(Control).GetField("is_visible", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        shown.SetValue(F, True)
+        F.btnCustomer.Visible = True
+        ' The terminal reads member cards from no fixed positions.
+        DefaultSetting.sMManualReadFr = "0"
+        DefaultSetting.sMManualReadTo = "0"
+        ' No member card is read on this sale (nothing in the program clears the label's design text).
+        F.lblInCardId.Text = ""
+        Try
+            Raise("btnCustomer_Click", F.btnCustomer, EventArgs.Empty)
+        Finally
+            F.btnCustomer.Visible = False
+            shown.SetValue(F, False)
+        End Try
+        Assert.Equal({"M001", "Ali"}, {Sale("CardID"), Sale("CustomerName")})
+
+        S.Answers(GetType(frmSalesPersonLookup)) = Sub(frm) Raise(frm, "btnOK_Click", frm.Controls.Find("btnOK", True)(0), EventArgs.Empty)
+        Raise("btnSalesPerson_Click", F.btnSalesPerson, EventArgs.Empty)
+        Assert.Equal({"S01", "S01"}, {Sale("SalesPerson"), CType(F.BSAccsD.Current, DataRowView).Row("SMCode")})
+        Assert.Empty(S.Dialogs.Where(Function(d) d.Contains("Transaction ID")))
+        S.Screen.SetMember("CASH")
+    End Sub
+
+    <Fact>
+    Public Sub DepositHeldBillForfeitedInRetrieveIsClosedWithItsRemark()
+        Scan("1001")
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim heldNo = F.sHoldDocNo
+        ' The deposit the customer paid on the held bill.
+        S.Execute("Update AcCSM Set Deposit = 5 Where DocumentNo = '" & heldNo & "'")
+
+        S.Answers(GetType(frmVoidDeposit)) = Sub(frm)
+                                                 CType(frm, frmVoidDeposit).txtRemark.Text = "No show"
+                                                 frm.DialogResult = DialogResult.Yes
+                                             End Sub
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.rbDeposit.Checked = True
+                                               Raise(r, "btnRefresh_Click", r.btnRefresh, EventArgs.Empty)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
+                                               Raise(r, "btnVoidDeposit_Click", r.btnVoidDeposit, EventArgs.Empty)
+                                               ' The screen (one for the program) goes back to the held bills.
+                                               r.rbHoldSales.Checked = True
+                                               r.Close()
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Dim voided = S.Query("Select Status, IsDepositVoid, Remark, Deposit From AcCSM Where DocumentNo = '" & heldNo & "'").Rows(0)
+        Assert.Equal({"C", "Y", "No show"}, {voided("Status"), voided("IsDepositVoid"), voided("Remark")})
+        Assert.Equal(5D, CDec(voided("Deposit")))
+        Assert.Contains(S.Dialogs, Function(d) d.Contains("Forfeit the Deposit") AndAlso d.Contains(heldNo))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
+    End Sub
+
+    <Fact>
+    Public Sub WaitListSendsAHeldBillsDishToTheKitchenProgress()
+        S.Execute("Update SysSetting Set KitchenWaitTime = 10, KitchenProgressTime = 10, KitchenWaitLstPrint = 'N', KitchenPrgLstPrint = 'N', KitchenWaitLstOrder = '0'")
+        S.Execute("Delete From SysTerminalSetting Where Terminal = 'T1'")
+        S.Execute("Insert Into SysTerminalSetting (Terminal, Printer) Values ('T1', '0')")
+        Scan("1001")
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim heldNo = F.sHoldDocNo
+
+        Dim waiting As New List(Of String)
+        S.Answers(GetType(frmWaitingList)) = Sub(frm)
+                                                 Dim w = CType(frm, frmWaitingList)
+                                                 waiting.AddRange(w.LookUpDataSet.vwSearchWaitList.Rows.Cast(Of DataRow).Select(Function(r) r("DocumentNo").ToString() & " " & r("StockID").ToString()))
+                                                 w.BSSearchWaitList.Position = w.BSSearchWaitList.Find("DocumentNo", heldNo)
+                                                 Raise(w, "btnProcess_Click_1", w.btnProcess, EventArgs.Empty)
+                                                 w.Close()
+                                             End Sub
+        F.btnWaitList_Click(Nothing, Nothing)
+        Assert.Contains(heldNo & " NASI", waiting)
+        Assert.Equal({"Y ADMIN"}, S.Query("Select IsCookProgress, ItemProgressBy From AcCSD Where DocumentNo = '" & heldNo & "'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString() & " " & r(1).ToString()))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
+    End Sub
+
+    <Fact>
+    Public Sub ScaleLabelBarcodeSellsItsItemByTheWeightOnTheLabel()
+        ' Labels "21" + item barcode + the weight in grams: 21 1001 01250 is 1.25 kg of item 1001.
+        DefaultSetting.sIsWeighing = "Y"
+        DefaultSetting.iWeightPrefixFrom = 1 : DefaultSetting.iWeightPrefixTo = 2 : DefaultSetting.sWeightPrefixQty = "21" : DefaultSetting.sWeightPrefixAmt = "22"
+        DefaultSetting.iWeightBarcodeFrom = 3 : DefaultSetting.iWeightBarcodeTo = 6
+        DefaultSetting.iWeightQtyAmtFrom = 7 : DefaultSetting.iWeightQtyAmtTo = 11 : DefaultSetting.iWeightQtyDec = 3
+        Try
+            Scan("21100101250")
+            Assert.Equal({"1001 1.2500 Y"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) String.Format("{0} {1:0.0000} {2}", d("BarCode"), d("UomQty"), d("IsWeight"))))
+            Assert.Equal(12.5D, CDec(Sale("Amount")))
+            Assert.Empty(S.Dialogs)
+        Finally
+            DefaultSetting.sIsWeighing = ""
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StockLookupFindsTheKeyedNameAndSellsThePickedItem()
+        Dim found As New List(Of String)
+        S.Answers(GetType(frmstockLookup)) = Sub(frm)
+                                                 Dim l = CType(frm, frmstockLookup)
+                                                 For r = 0 To l.GridMainView1.RowCount - 1
+                                                     found.Add(l.GridMainView1.GetRowCellValue(r, "Barcode").ToString() & " " & l.GridMainView1.GetRowCellValue(r, "PosPrice").ToString())
+                                                 Next
+                                                 Raise(l, "btnOK_Click", l.btnOK, EventArgs.Empty)
+                                             End Sub
+        F.txtBarcode.Text = "teh"
+        Raise("btnStockLookUp2_Click", F.btnStockLookup, EventArgs.Empty)
+        Assert.Equal({"1002 2.50"}, found)
+        Assert.Equal({"1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Assert.Equal(2.5D, CDec(Sale("Amount")))
+        F.txtBarcode.Text = ""
     End Sub
 
 End Class
