@@ -136,6 +136,8 @@ Public Class frmUserSetting
     Private Sub btnNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNewDoc.Click, btnNew.Click
         OnNewEdit()
         BSAcPersonal.AddNew()
+        ' Mono's BindingSource stays on the old row after AddNew: the new row, added last, is made current.
+        BSAcPersonal.Position = BSAcPersonal.Count - 1
         txtCode.Enabled = True
         txtCode.Focus()
         rbActive.Checked = True
@@ -352,8 +354,13 @@ Public Class frmUserSetting
     End Sub
 
 
+    Private drShown As DataRow
+
     Private Sub BSAcPersonal_PositionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles BSAcPersonal.PositionChanged
         If BSAcPersonal.Count > 0 Then
+            ' Mono raises PositionChanged also when the shown row is saved in place: its unsaved rights stay.
+            If sender IsNot Nothing AndAlso CType(BSAcPersonal.Current, DataRowView).Row Is drShown Then Exit Sub
+            drShown = CType(BSAcPersonal.Current, DataRowView).Row
             With CType(BSAcPersonal.Current, DataRowView).Row
                 If .Item("active").ToString = "Y" Then
                     rbActive.Checked = True

@@ -1,0 +1,61 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports TouchFNB
+Imports Xunit
+
+''' <summary>
+''' The administration jobs through their screens' own code on the TouchPOS database (PosProgram):
+''' users and their rights, the setup wizard, backup, barcode labels, the price checker, bank-in
+''' reconciliation and the customer display.
+''' </summary>
+Public Class AdminTests
+    Implements IClassFixture(Of PosProgram)
+
+    Private ReadOnly FPos As PosProgram
+
+    Public Sub New(pos As PosProgram)
+        FPos = pos
+    End Sub
+
+    Private Shared Sub Click(f As Form, handler As String, Optional sender As Object = Nothing)
+        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, {sender, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Keys text into a box and leaves it, which writes a bound box's text to its row.</summary>
+    Private Shared Sub Type(box As Control, text As String)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NewUserIsSavedWithItsRightsAndLogsInHoldingThemOnly()
+        FPos.Execute("Insert Into SysModule (ModuleID, ModuleCode, TranID, TranCode) Values (90001, 'Maintenance', 10021, 'User'), (90001, 'Maintenance', 10025, 'Setting')")
+        FPos.Run(Sub()
+                     Using f As New frmUserSetting
+                         f.Show()
+                         Click(f, "btnNew_Click")
+                         Type(f.txtCode, "CASHIER1")
+                         Type(f.txtName, "Cashier One")
+                         Type(f.txtPassword, "5678")
+                         f.LookUpDataSet.SysModule.Select("TranID = 10021")(0)("Access") = "Y"
+                         Click(f, "btnSave_Click")
+                     End Using
+                 End Sub)
+        Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+        Dim user = FPos.Query("Select Name, Active, CanPassword, dbo.fn_DesEncriptar(FNBPassword) As Pwd From AcPersonal Where Code = 'CASHIER1'").Rows(0)
+        Assert.Equal({"Cashier One", "Y", "Y", "5678"}, user.ItemArray.Select(Function(v) v.ToString()))
+        Assert.Equal({"10021"}, FPos.Query("Select TranID From SysModuleUser Where UserCode = 'CASHIER1'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+
+        FPos.Run(Sub()
+                     Dim login = CType(FPos.DefaultForm("frmLogin"), frmLogin)
+                     login.txtUserName.Text = "5678"
+                     Click(login, "btnOK_Click", login.btnOK)
+                     Assert.True(FuncLib.CheckUserAccessIsGranted("10021"))
+                     Assert.False(FuncLib.CheckUserAccessIsGranted("10025"))
+                     FPos.DefaultForm("frmMain").Hide()
+                 End Sub)
+        Assert.Equal("CASHIER1", FPos.Query("Select UserCode From SysLogUserLogin").Rows(0)(0))
+    End Sub
+End Class
