@@ -228,7 +228,7 @@ Partial Public Class frmSetupWizard
         End If
     End Sub
 
-    Private Sub btnSave_Click(sender As Object, e As EventArgs)
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         SaveRecord()
         If bIsWarningInSaveRecord = False Then
             WCSetting.SetNextPage()
@@ -240,35 +240,35 @@ Partial Public Class frmSetupWizard
 
 #Region "Wizard Page Selection"
 
-    Private Sub tsmcompany_Click(sender As Object, e As EventArgs)
+    Private Sub tsmcompany_Click(sender As Object, e As EventArgs) Handles tsmcompany.Click
         WCSetting.SelectedPage = wpCompanyInfo
     End Sub
 
-    Private Sub tmsSync_Click(sender As Object, e As EventArgs)
+    Private Sub tmsSync_Click(sender As Object, e As EventArgs) Handles tmsSync.Click
         WCSetting.SelectedPage = WpSync
     End Sub
 
-    Private Sub tmsTerminal_Click(sender As Object, e As EventArgs)
+    Private Sub tmsTerminal_Click(sender As Object, e As EventArgs) Handles tmsTerminal.Click
         WCSetting.SelectedPage = wpTerminalSetting
     End Sub
 
-    Private Sub tmsSales_Click(sender As Object, e As EventArgs)
+    Private Sub tmsSales_Click(sender As Object, e As EventArgs) Handles tmsSales.Click
         WCSetting.SelectedPage = wpSales
     End Sub
 
-    Private Sub tmsSystem_Click(sender As Object, e As EventArgs)
+    Private Sub tmsSystem_Click(sender As Object, e As EventArgs) Handles tmsSystem.Click
         WCSetting.SelectedPage = wpOperation
     End Sub
 
-    Private Sub tmsPrinting_Click(sender As Object, e As EventArgs)
+    Private Sub tmsPrinting_Click(sender As Object, e As EventArgs) Handles tmsPrinting.Click
         WCSetting.SelectedPage = wpPrinting
     End Sub
 
-    Private Sub tmsOpenCounter_Click(sender As Object, e As EventArgs)
+    Private Sub tmsOpenCounter_Click(sender As Object, e As EventArgs) Handles tmsOpenCounter.Click
         WCSetting.SelectedPage = wpOpenCounter
     End Sub
 
-    Private Sub tmsMisc_Click(sender As Object, e As EventArgs)
+    Private Sub tmsMisc_Click(sender As Object, e As EventArgs) Handles tmsMisc.Click
         WCSetting.SelectedPage = wpMisc
     End Sub
 
@@ -276,27 +276,27 @@ Partial Public Class frmSetupWizard
         WCSetting.SelectedPage = wpPOSServer
     End Sub
 
-    Private Sub tmsPromotion_Click(sender As Object, e As EventArgs)
+    Private Sub tmsPromotion_Click(sender As Object, e As EventArgs) Handles tmsPromotion.Click
         WCSetting.SelectedPage = wpPromotion
     End Sub
 
-    Private Sub tmsCashDrawer_Click(sender As Object, e As EventArgs)
+    Private Sub tmsCashDrawer_Click(sender As Object, e As EventArgs) Handles tmsCashDrawer.Click
         WCSetting.SelectedPage = wpCashDrawer
     End Sub
 
-    Private Sub tmsDisplay_Click(sender As Object, e As EventArgs)
+    Private Sub tmsDisplay_Click(sender As Object, e As EventArgs) Handles tmsDisplay.Click
         WCSetting.SelectedPage = wpDisplay
     End Sub
 
-    Private Sub tmsGHL_Click(sender As Object, e As EventArgs)
+    Private Sub tmsGHL_Click(sender As Object, e As EventArgs) Handles tmsGHL.Click
         WCSetting.SelectedPage = wpGHL
     End Sub
 
-    Private Sub tmsMagnetic_Click(sender As Object, e As EventArgs)
+    Private Sub tmsMagnetic_Click(sender As Object, e As EventArgs) Handles tmsMagnetic.Click
         WCSetting.SelectedPage = wpMagnetic
     End Sub
 
-    Private Sub tmsWeighing_Click(sender As Object, e As EventArgs)
+    Private Sub tmsWeighing_Click(sender As Object, e As EventArgs) Handles tmsWeighing.Click
         WCSetting.SelectedPage = wpWeighing
     End Sub
 
@@ -313,7 +313,7 @@ Partial Public Class frmSetupWizard
     End Sub
 
 
-    Private Sub WCSetting_SelectedPageChanged(sender As Object, e As DevExpress.XtraWizard.WizardPageChangedEventArgs)
+    Private Sub WCSetting_SelectedPageChanged(sender As Object, e As DevExpress.XtraWizard.WizardPageChangedEventArgs) Handles WCSetting.SelectedPageChanged
         If WCSetting.SelectedPage.Name.ToString = "wpWelcome" Or WCSetting.SelectedPage.Name.ToString = "wpActivation" Or WCSetting.SelectedPage.Name.ToString = "wpComplete" Then
             btnSave.Visible = False
         Else

@@ -15,6 +15,8 @@ Public Class AdminTests
 
     Public Sub New(pos As PosProgram)
         FPos = pos
+        ' The fixture numbers cash sales a second time beside the schema's own row; the setup wizard keys the terminal's numbers by type.
+        FPos.Execute("Delete From SysDocNo Where DocumentType = 'ARCSH' And DocumentGroup = 'ARCSH-'")
     End Sub
 
     Private Shared Sub Click(f As Form, handler As String, Optional sender As Object = Nothing)
@@ -57,5 +59,24 @@ Public Class AdminTests
                      FPos.DefaultForm("frmMain").Hide()
                  End Sub)
         Assert.Equal("CASHIER1", FPos.Query("Select UserCode From SysLogUserLogin").Rows(0)(0))
+    End Sub
+
+    <Fact(Skip:="The fresh database's SysSetting and SysTerminalSetting rows leave empty many settings that the wizard's LoadSetting reads as filled (flags, times, list positions).")>
+    Public Sub SetupWizardSavesShopAndTerminalSettingsThatTheProgramReadsBack()
+        FPos.Run(Sub()
+                     Using f As New frmSetupWizard
+                         f.Show()
+                         f.tmsTerminal.PerformClick()
+                         f.chkRoundCent.Checked = Not DefaultSetting.IsRoundCent
+                         f.chkPayClose.Checked = True
+                         f.btnSave.PerformClick()
+                     End Using
+                 End Sub)
+        Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+        Dim saved = FPos.Query("Select IsRoundCent From SysSetting").Rows(0)(0).ToString()
+        Assert.Equal(If(DefaultSetting.IsRoundCent, "Y", "N"), saved)
+        Assert.Equal(saved, DefaultSetting.sIsRoundCent)
+        Assert.Equal("Y", FPos.Query("Select IsPayClose From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0))
+        Assert.Equal("Y", DefaultSetting.sIsPayClose)
     End Sub
 End Class

@@ -13,8 +13,11 @@ GO
 -- start, written year first, which the program reads back whatever its date format.
 UPDATE SysSetting SET BusinessCutOffDate = CONVERT(nvarchar(11), GETDATE(), 23)
 GO
--- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates).
-INSERT INTO AcDefAcc (AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'N', N'SR', N'SV')
+-- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates), and
+-- the default customer, the key by which the setup wizard loads this row, and its group (the wizard lists the groups).
+INSERT INTO AcDefAcc (DefaultCardId, DefaultCardGroup, AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'NORMAL', N'N', N'SR', N'SV')
+GO
+INSERT INTO AcCardGroup (Code, Description) VALUES (N'NORMAL', N'Normal')
 GO
 INSERT INTO AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) VALUES (N'SR', N'Sales Tax', 10), (N'SV', N'Service Tax', 6)
 GO
