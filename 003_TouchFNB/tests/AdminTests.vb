@@ -79,4 +79,22 @@ Public Class AdminTests
         Assert.Equal("Y", FPos.Query("Select IsPayClose From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0))
         Assert.Equal("Y", DefaultSetting.sIsPayClose)
     End Sub
+
+    <Fact>
+    Public Sub BarcodeLabelIsPrintedWithTheItemsBarcodeAndPrice()
+        Dim before = FPos.Printed().Length
+        FPos.Run(Sub()
+                     Using f As New frmBarcodeLabel
+                         f.Show()
+                         f.btnStaStockID.Text = "D002"
+                         f.btnPrint.PerformClick()
+                     End Using
+                 End Sub)
+        Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+        Dim label = FPos.Printed().Skip(before).Single()
+        Assert.Contains("D002", label)
+        Assert.Contains("Coffee", label)
+        Assert.Contains("3.5", label)
+        Assert.DoesNotContain("D001", label)
+    End Sub
 End Class
