@@ -58,7 +58,7 @@ Public Class AdminTests
                      Assert.False(FuncLib.CheckUserAccessIsGranted("10025"))
                      FPos.DefaultForm("frmMain").Hide()
                  End Sub)
-        Assert.Equal("CASHIER1", FPos.Query("Select UserCode From SysLogUserLogin").Rows(0)(0))
+        Assert.Equal(1, FPos.Query("Select UserCode From SysLogUserLogin Where UserCode = 'CASHIER1'").Rows.Count)
     End Sub
 
     <Fact(Skip:="The fresh database's SysSetting and SysTerminalSetting rows leave empty many settings that the wizard's LoadSetting reads as filled (flags, times, list positions).")>
@@ -96,5 +96,25 @@ Public Class AdminTests
         Assert.Contains("Coffee", label)
         Assert.Contains("3.5", label)
         Assert.DoesNotContain("D001", label)
+    End Sub
+
+    <Fact>
+    Public Sub PriceCheckerShowsTheScannedItemsPrice()
+        Dim shown As String() = Nothing
+        FPos.Run(Sub()
+                     ' The price checker opens from the sales screen, whose user rights it reads.
+                     Dim main = CType(FPos.DefaultForm("frmMain"), frmMain)
+                     For Each rights In {main.dtUserAccess, main.dtSysModule}
+                         If Not rights.Columns.Contains("TranID") Then rights.Columns.Add("TranID")
+                     Next
+                     Using f As New frmKiosk2
+                         f.Show()
+                         f.txtBarcode.Text = "D002"
+                         f.GetType().GetMethod("txtBarcode_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.txtBarcode, New KeyEventArgs(Keys.Enter)})
+                         shown = {f.lblStockId.Text, f.lblDescription.Text, f.lblPrice.Text}
+                     End Using
+                 End Sub)
+        Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+        Assert.Equal({"D002", "Coffee", "3.50"}, shown)
     End Sub
 End Class

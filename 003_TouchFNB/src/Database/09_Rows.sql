@@ -13,6 +13,9 @@ GO
 -- start, written year first, which the program reads back whatever its date format.
 UPDATE SysSetting SET BusinessCutOffDate = CONVERT(nvarchar(11), GETDATE(), 23)
 GO
+-- The price checker clears a shown item after this many seconds.
+UPDATE SysSetting SET KioskRefreshTime = 10
+GO
 -- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates), and
 -- the default customer, the key by which the setup wizard loads this row, and its group (the wizard lists the groups).
 INSERT INTO AcDefAcc (DefaultCardId, DefaultCardGroup, AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'NORMAL', N'N', N'SR', N'SV')
