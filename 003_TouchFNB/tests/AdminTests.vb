@@ -15,6 +15,7 @@ Public Class AdminTests
 
     Public Sub New(pos As PosProgram)
         FPos = pos
+        FPos.Messages.Clear()
         ' The fixture numbers cash sales a second time beside the schema's own row; the setup wizard keys the terminal's numbers by type.
         FPos.Execute("Delete From SysDocNo Where DocumentType = 'ARCSH' And DocumentGroup = 'ARCSH-'")
     End Sub
@@ -116,5 +117,25 @@ Public Class AdminTests
                  End Sub)
         Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
         Assert.Equal({"D002", "Coffee", "3.50"}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub BackupWritesTheDatabaseAndTheReportLayoutsToTheChosenFolder()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "AdminBackup" & Guid.NewGuid().ToString("N"))
+        Try
+            FPos.Run(Sub()
+                         Using f As New frmBackup
+                             f.Show()
+                             f.txtBackupPath.Text = folder
+                             f.btnOK.PerformClick()
+                         End Using
+                     End Sub)
+            Assert.Equal({"frmDialog: Backup Completed"}, FPos.Messages)
+            Dim backup = IO.File.ReadAllBytes(IO.Path.Combine(folder, "TNP.Bak"))
+            Assert.True(backup.Length > 0)
+            Assert.True(IO.File.Exists(IO.Path.Combine(IO.Directory.GetDirectories(folder, "Report-*").Single(), "BarcodeLabel.mrt")))
+        Finally
+            If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        End Try
     End Sub
 End Class
