@@ -62,7 +62,7 @@ Public Class AdminTests
         Assert.Equal(1, FPos.Query("Select UserCode From SysLogUserLogin Where UserCode = 'CASHIER1'").Rows.Count)
     End Sub
 
-    <Fact(Skip:="The fresh database's SysSetting and SysTerminalSetting rows leave empty many settings that the wizard's LoadSetting reads as filled (flags, times, list positions).")>
+    <Fact(Skip:="The wizard's lists (reserve and refresh times, display lines, report order, start screen) have no entries in its layout, so LoadSetting cannot select the stored settings.")>
     Public Sub SetupWizardSavesShopAndTerminalSettingsThatTheProgramReadsBack()
         FPos.Run(Sub()
                      Using f As New frmSetupWizard
