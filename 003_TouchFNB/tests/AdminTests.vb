@@ -55,10 +55,13 @@ Public Class AdminTests
                      Dim login = CType(FPos.DefaultForm("frmLogin"), frmLogin)
                      login.txtUserName.Text = "5678"
                      Click(login, "btnOK_Click", login.btnOK)
-                     Assert.True(FuncLib.CheckUserAccessIsGranted("10021"))
-                     Assert.False(FuncLib.CheckUserAccessIsGranted("10025"))
-                     FPos.DefaultForm("frmMain").Hide()
+                     Dim main = FPos.DefaultForm("frmMain")
+                     Click(main, "btnUser_Click")
+                     Assert.False(FuncLib.CheckUserAccess("10025"))
+                     main.Hide()
                  End Sub)
+        ' The users screen opens; the setup right asks for another user's password, and without it is refused.
+        Assert.Equal({"frmUserSetting", "frmPassword"}, FPos.Messages)
         Assert.Equal(1, FPos.Query("Select UserCode From SysLogUserLogin Where UserCode = 'CASHIER1'").Rows.Count)
     End Sub
 
