@@ -141,4 +141,49 @@ Public Class AdminTests
             If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
         End Try
     End Sub
+
+    ''' <summary>The back-office server (stubs/SmartIMSServer) on this database, as the shop's settings name it, for the screens that check with it.</summary>
+    Private Function StartBackOffice() As Diagnostics.Process
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+        Dim exe = IO.Path.Combine(TouchPosDatabase.SourceFolder, "..", "..", "stubs", "SmartIMSServer", "bin", "Debug", "net48", "SmartIMSServer.exe")
+        Dim server = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", $"""{exe}"" {port} ""{FPos.ConnectionString}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        server.StandardOutput.ReadLine()
+        FPos.Execute($"Update SysSetting Set DownHost = '127.0.0.1', Downport = '{port}', DownDbName = 'TouchPOS', DownUserName = 'ADMIN', DownPassword = ''")
+        FPos.Run(Sub() DefaultSetting.DefaultValue())
+        Return server
+    End Function
+
+    <Fact>
+    Public Sub ChangePasswordRefusesAWrongCurrentOneAndSavesTheNewOneOnBothSides()
+        Using server = StartBackOffice()
+            Try
+                Dim cashier = ""
+                FPos.Run(Sub() cashier = CType(FPos.DefaultForm("frmLogin"), frmLogin).sCashier)
+                FPos.Execute($"Update AcPersonal Set Password = dbo.fn_Encriptar('OLDPASS1'), FNBPassword = dbo.fn_Encriptar('OLDPASS1') Where Code = '{cashier}'")
+                Dim change = Sub(current As String)
+                                 FPos.Run(Sub()
+                                              Using f As New frmChangePassword
+                                                  f.Show()
+                                                  f.txtCurrentPassword.Text = current
+                                                  f.txtNewPassword.Text = "NEWPASS9"
+                                                  f.txtConfirmPassword.Text = "NEWPASS9"
+                                                  f.btnOK.PerformClick()
+                                              End Using
+                                          End Sub)
+                             End Sub
+                Dim saved = Function() FPos.Query($"Select dbo.fn_DesEncriptar(Password), dbo.fn_DesEncriptar(FNBPassword) From AcPersonal Where Code = '{cashier}'").Rows(0).ItemArray.Select(Function(v) v.ToString())
+                change("WRONGPW1")
+                Assert.Equal({"frmDialog: Process Abort! Current Password Not Matched!"}, FPos.Messages)
+                Assert.Equal({"OLDPASS1", "OLDPASS1"}, saved())
+                change("OLDPASS1")
+                Assert.Equal("frmDialog: New Password Changed Successfully!", FPos.Messages.Last())
+                Assert.Equal({"NEWPASS9", "NEWPASS9"}, saved())
+            Finally
+                server.Kill()
+            End Try
+        End Using
+    End Sub
 End Class
