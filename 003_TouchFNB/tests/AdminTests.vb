@@ -58,7 +58,8 @@ Public Class AdminTests
                      Dim main = FPos.DefaultForm("frmMain")
                      Click(main, "btnUser_Click")
                      Assert.False(FuncLib.CheckUserAccess("10025"))
-                     main.Hide()
+                     ' Logged out, as the log-out button leaves the sales screen.
+                     main.Dispose()
                  End Sub)
         ' The users screen opens; the setup right asks for another user's password, and without it is refused.
         Assert.Equal({"frmUserSetting", "frmPassword"}, FPos.Messages)
@@ -185,5 +186,38 @@ Public Class AdminTests
                 server.Kill()
             End Try
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustomerScreenShowsTheScannedItemAndTheBillTotal()
+        FPos.Execute("Update SysTerminalSetting Set IsLinkScreenDisplay = 'Y' Where Terminal = HOST_NAME()")
+        FPos.Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, " &
+                     "IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem) Values ('TEH', '1002', 'Teh Tarik', 'UNIT', 'Y', 'Y', 2.5, 2.5, 1, 1, 0, 0, 'Y', 'N', 'N', 'N', 'N')")
+        ' The customer screen's slide show reads its pictures and films from Picture\Kiosk beside the program.
+        Dim slides = IO.Path.Combine(Application.StartupPath, "Picture", "Kiosk", "Movie")
+        Dim placed = Not IO.Directory.Exists(slides)
+        IO.Directory.CreateDirectory(slides)
+        Dim shown As String() = Nothing
+        Try
+            FPos.Run(Sub()
+                         DefaultSetting.DefaultValue()
+                         Dim login = CType(FPos.DefaultForm("frmLogin"), frmLogin)
+                         login.txtUserName.Text = "1234"
+                         Click(login, "btnOK_Click", login.btnOK)
+                         Dim main = CType(FPos.DefaultForm("frmMain"), frmMain)
+                         main.txtBarcode.Text = "1002"
+                         main.GetType().GetMethod("txtBarcode_KeyDown", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(main, {main.txtBarcode, New KeyEventArgs(Keys.Enter)})
+                         Dim display = CType(FPos.DefaultForm("frmDisplay"), frmDisplay)
+                         shown = {display.Visible.ToString(), display.lblTotal.Text, display.lblAmount.Text, display.BsAccsd.Count.ToString()}
+                         display.Dispose()
+                         main.Dispose()
+                     End Sub)
+        Finally
+            FPos.Execute("Update SysTerminalSetting Set IsLinkScreenDisplay = 'N' Where Terminal = HOST_NAME()")
+            FPos.Run(Sub() DefaultSetting.DefaultValue())
+            If placed Then IO.Directory.Delete(IO.Path.Combine(Application.StartupPath, "Picture"), True)
+        End Try
+        Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+        Assert.Equal({"True", "Total:", "2.50", "1"}, shown)
     End Sub
 End Class

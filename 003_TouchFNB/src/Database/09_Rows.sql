@@ -17,8 +17,9 @@ GO
 UPDATE SysSetting SET KioskRefreshTime = 10
 GO
 -- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates), and
--- the default customer, the key by which the setup wizard loads this row, and its group (the wizard lists the groups).
-INSERT INTO AcDefAcc (DefaultCardId, DefaultCardGroup, AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'NORMAL', N'N', N'SR', N'SV')
+-- the default customer, the key by which the setup wizard loads this row, its group (the wizard lists the groups),
+-- and the points a sale line earns (Points for each PointAmount spent), which every line works out.
+INSERT INTO AcDefAcc (DefaultCardId, DefaultCardGroup, AllowPoint, Points, PointAmount, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'NORMAL', N'N', 1, 1, N'SR', N'SV')
 GO
 INSERT INTO AcCardGroup (Code, Description) VALUES (N'NORMAL', N'Normal')
 GO
