@@ -223,4 +223,23 @@ Public Class AdminTests
         Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
         Assert.Equal({"True", "Total:", "2.50", "1"}, shown)
     End Sub
+
+    <Fact>
+    Public Sub RightsAreClonedToTheTickedUsersOnly()
+        FPos.Execute("Insert Into AcPersonal (Code, Name, Active) Values ('CLSRC', 'Source', 'Y'), ('CLONE1', 'First', 'Y'), ('CLONE2', 'Second', 'Y')")
+        FPos.Execute("Insert Into SysModuleUser (TranID, UserCode) Values ('10021', 'CLSRC'), ('10025', 'CLSRC'), ('10001', 'CLONE2'), ('10001', 'CLONE1')")
+        FPos.Run(Sub()
+                     Using f As New frmCloneAccess
+                         f.lblUserCode.Text = "CLSRC"
+                         f.Show()
+                         Dim row = f.dgAccess.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Code").Value.ToString() = "CLONE2")
+                         f.dgAccess.CurrentCell = row.Cells("Code")
+                         f.GetType().GetMethod("dgAccess_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.dgAccess, New DataGridViewCellEventArgs(0, row.Index)})
+                         f.btnClone.PerformClick()
+                     End Using
+                 End Sub)
+        Dim rights = Function(user As String) FPos.Query($"Select TranID From SysModuleUser Where UserCode = '{user}' Order By TranID").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString())
+        Assert.Equal({"10021", "10025"}, rights("CLONE2"))
+        Assert.Equal({"10001"}, rights("CLONE1"))
+    End Sub
 End Class
