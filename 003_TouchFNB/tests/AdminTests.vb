@@ -108,7 +108,8 @@ Public Class AdminTests
 
     <Fact>
     Public Sub PriceCheckerShowsTheScannedItemsPrice()
-        Dim shown As String() = Nothing
+        FPos.Execute("Insert Into AcStkMultiBarcode (BarCode, StockID, Uom) Values ('9555', 'D002', 'UNIT')")
+        Dim shown As String() = {}
         FPos.Run(Sub()
                      ' The price checker opens from the sales screen, whose user rights it reads.
                      Dim main = CType(FPos.DefaultForm("frmMain"), frmMain)
@@ -117,13 +118,16 @@ Public Class AdminTests
                      Next
                      Using f As New frmKiosk2
                          f.Show()
-                         f.txtBarcode.Text = "D002"
-                         f.GetType().GetMethod("txtBarcode_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.txtBarcode, New KeyEventArgs(Keys.Enter)})
-                         shown = {f.lblStockId.Text, f.lblDescription.Text, f.lblPrice.Text}
+                         For Each barcode In {"D002", "9555"}
+                             f.txtBarcode.Text = barcode
+                             f.GetType().GetMethod("txtBarcode_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.txtBarcode, New KeyEventArgs(Keys.Enter)})
+                             shown = shown.Concat({f.lblBarCode.Text, f.lblStockId.Text, f.lblDescription.Text, f.lblPrice.Text}).ToArray()
+                         Next
                      End Using
                  End Sub)
         Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
-        Assert.Equal({"D002", "Coffee", "3.50"}, shown)
+        ' An item's other barcode shows the item, under the barcode scanned.
+        Assert.Equal({"D002", "D002", "Coffee", "3.50", "9555", "D002", "Coffee", "3.50"}, shown)
     End Sub
 
     <Fact>
