@@ -9,8 +9,15 @@ INSERT INTO SysSetting (LoginBackgroundPicPath, DownHost, WeighingIsLinked, Weig
 VALUES (NULL, N'', N'N', N'', 0, 0, N'N', 0, 8, N'N', N'N', '2018-09-01', '2099-12-31', N'N', '2018-09-01', '2099-12-31',
     N'N', 5, N'Minutes', 0)
 GO
--- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates).
-INSERT INTO AcDefAcc (AllowPoint, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'N', N'SR', N'SV')
+-- The price checker clears a shown item after this many seconds.
+UPDATE SysSetting SET KioskRefreshTime = 10
+GO
+-- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates), and
+-- the default customer, the key by which the setup wizard loads this row, its group (the wizard lists the groups),
+-- and the points a sale line earns (Points for each PointAmount spent), which every line works out.
+INSERT INTO AcDefAcc (DefaultCardId, DefaultCardGroup, AllowPoint, Points, PointAmount, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'NORMAL', N'N', 1, 1, N'SR', N'SV')
+GO
+INSERT INTO AcCardGroup (Code, Description) VALUES (N'NORMAL', N'Normal')
 GO
 INSERT INTO AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) VALUES (N'SR', N'Sales Tax', 10), (N'SV', N'Service Tax', 6)
 GO
