@@ -106,6 +106,12 @@ Public Class PaymentTests
                     wallet.btnCancel.PerformClick()
                 End If
             End If
+            ' The card terminal's screen: a failed sale is cancelled there.
+            Dim terminal = TryCast(f, frmGHLPaySysECRPayment)
+            If terminal IsNot Nothing AndAlso terminal.Modal AndAlso terminal.lblProcess.Text = "FAILED" AndAlso terminal.btnCancel.Visible Then
+                mDialogs.Add(terminal.lblResponse.Text)
+                terminal.btnCancel.PerformClick()
+            End If
             If TypeOf f Is frmDialog OrElse TypeOf f Is frmConfirmDialog OrElse TypeOf f Is frmErrorDialog Then
                 If f.Modal Then
                     mDialogs.Add(String.Join(" / ", f.Controls.Find(If(TypeOf f Is frmErrorDialog, "txtErrorDetail", "lblText"), True).Select(Function(c) c.Text)))
@@ -310,5 +316,40 @@ Public Class PaymentTests
             device.StandardInput.Close()
             If Not device.WaitForExit(3000) Then device.Kill()
         End Try
+    End Sub
+    <Fact>
+    Public Sub CardTerminalSaleAddsItsLineAndSettlementOnlyWhenTheTerminalApproves()
+        AddPaymentType("PAYSYS", "PAYSYS", 1)
+        Exec("DELETE FROM SysLogCreditCardTerminal")
+        NewSale(25.5D)
+        Dim linesAfterFailure = -1, settledAfterFailure = -1, sent As String = Nothing
+        ' The terminal's reply to a sale: card, expiry, status 00, approval code, RRN, trace, batch, host, TID, MID, AID, TC, name, card type.
+        Dim approved = "R200" & "5123XXXXXXXX1234".PadRight(19) & "2812" & "00" & "AP1234" & "RRN000000001" & "000045" & "000007" & "CP" &
+            "TID00001" & "MID000000000001" & "".PadRight(14) & "".PadRight(16) & "CARD HOLDER".PadRight(26) & "02"
+        Try
+            Pay(Tender("PAYSYS", ""),
+                Sub(screen)
+                    linesAfterFailure = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    settledAfterFailure = Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count
+                    PayECRx32.ECR.Terminal = Function(command)
+                                                 sent = command
+                                                 Return approved
+                                             End Function
+                End Sub,
+                Tender("PAYSYS", ""))
+        Finally
+            PayECRx32.ECR.Terminal = Nothing
+        End Try
+        Assert.Contains("No terminal connected.", mDialogs)
+        Assert.Equal(0, linesAfterFailure)
+        Assert.Equal(0, settledAfterFailure)
+        Assert.StartsWith("C200CP000000002550", sent)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Dim docNo = s.Sale.Rows(0)("DocumentNo")
+        Assert.Equal({"PAYSYS", "25.50"}, {s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode").ToString(), CDec(s.Lines.Rows(0)("Amount")).ToString("0.00")})
+        Dim settle = Query("SELECT ApprovalCode, Amount, MID, TID FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", docNo).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"AP1234", "25.50", "MID000000000001", "TID00001"}, {settle("ApprovalCode").ToString(), CDec(settle("Amount")).ToString("0.00"), settle("MID").ToString(), settle("TID").ToString()})
+        Assert.NotEmpty(Query("SELECT 1 FROM SysLogCreditCardTerminal WHERE DocumentNo = @p0", docNo).Rows)
     End Sub
 End Class
