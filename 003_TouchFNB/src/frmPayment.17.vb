@@ -358,7 +358,7 @@ Partial Public Class frmPayment
                         Dim paymentServiceFactory As PaymentServiceFactory = PaymentServiceFactory.GetFactoryInstance
                         Dim paymentServiceVendorName As String = paymentServiceFactory.GetPaymentServicePaymentVendorName(paymentServiceEnum)
 
-                        cboPaymentType.SelectedItem = paymentCode
+                        cboPaymentType.SelectedValue = paymentCode
 
                         FuncLib.InsertPaymentSettle(.ResMerchantID, CType(row("DocumentNo"), String), paymentCode, cardPan, paymentServiceVendorName, paymentTypeName, Convert.ToDecimal(.ReqTransactionAmount),
                                .ResCardHolderName, .ResApprovalCode, .ResBatchNumber,

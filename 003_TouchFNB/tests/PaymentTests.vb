@@ -21,6 +21,7 @@ Public Class PaymentTests
     Private mSteps As New Queue(Of Action(Of frmPayment))
     Private mStepping As Boolean
     Private mStepError As Exception
+    Private mButtons As Integer
 
     <DllImport("__Internal")>
     Private Shared Sub mono_config_parse_memory(config As String)
@@ -73,8 +74,8 @@ Public Class PaymentTests
     ''' </summary>
     Private Sub mCloser_Tick(sender As Object, e As EventArgs) Handles mCloser.Tick
         Dim screen = Application.OpenForms.OfType(Of frmPayment)().FirstOrDefault()
-        ' Its Load pumps messages; it is done once the payment-type buttons are laid out.
-        If screen IsNot Nothing AndAlso screen.Modal AndAlso screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Any() AndAlso Not mStepping Then
+        ' Its Load pumps messages; it is done once the payment-type buttons are laid out, one for each active type.
+        If screen IsNot Nothing AndAlso screen.Modal AndAlso screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Count() = mButtons AndAlso Not mStepping Then
             ' Taken from the screen's message queue, not in this tick, so that this timer still answers the
             ' dialogs the step opens (Mono fires no tick of a timer within its own).
             mStepping = True
@@ -148,6 +149,39 @@ Public Class PaymentTests
              "VALUES (@p0, @p0, @p1, 'Y', 'Y', @p2, @p0, -1, 'N', 0, 'N', 'N', 'N', @p3, 'N')", code, type, seq, If(type = "CASH", "Y", "N"))
     End Sub
 
+    ''' <summary>
+    ''' An e-wallet gateway on this machine for the test's own approval: it answers every request with answer and keeps
+    ''' each request's path and body in requests. Stopped by the caller.
+    ''' </summary>
+    Private Shared Function StartGateway(answer As String, requests As List(Of String)) As Net.HttpListener
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim listener As New Net.HttpListener()
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Threading.Tasks.Task.Run(
+            Sub()
+                While listener.IsListening
+                    Try
+                        Dim context = listener.GetContext()
+                        Using reader As New IO.StreamReader(context.Request.InputStream)
+                            SyncLock requests
+                                requests.Add(context.Request.Url.AbsolutePath & " " & reader.ReadToEnd())
+                            End SyncLock
+                        End Using
+                        Dim bytes = Text.Encoding.UTF8.GetBytes(answer)
+                        context.Response.ContentType = "application/json"
+                        context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                        context.Response.Close()
+                    Catch ex As Exception When Not listener.IsListening
+                    End Try
+                End While
+            End Sub)
+        Return listener
+    End Function
+
     ''' <summary>A new sale on the sales screen with one line, its total as the bill's amount.</summary>
     Private Shared Function NewSale(total As Decimal) As DataRow
         Dim main = TouchFNB.My.MyProject.Forms.frmMain
@@ -177,6 +211,9 @@ Public Class PaymentTests
     Private Sub Pay(ParamArray steps As Action(Of frmPayment)())
         mSteps = New Queue(Of Action(Of frmPayment))(steps)
         mStepError = Nothing
+        ' The screen is shown again for each sale: the buttons of the last one are not taken for this one's.
+        mButtons = Query("SELECT 1 FROM AcPayment WHERE Active = 'Y'").Rows.Count
+        TouchFNB.My.MyProject.Forms.frmPayment.pnlPaymentType.Controls.Clear()
         Dim main = TouchFNB.My.MyProject.Forms.frmMain
         main.btnPayment_Click(main.btnPayment, EventArgs.Empty)
         If mStepError IsNot Nothing Then Throw New Exception("A step on the payment screen failed", mStepError)
@@ -351,5 +388,40 @@ Public Class PaymentTests
         Dim settle = Query("SELECT ApprovalCode, Amount, MID, TID FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", docNo).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"AP1234", "25.50", "MID000000000001", "TID00001"}, {settle("ApprovalCode").ToString(), CDec(settle("Amount")).ToString("0.00"), settle("MID").ToString(), settle("TID").ToString()})
         Assert.NotEmpty(Query("SELECT 1 FROM SysLogCreditCardTerminal WHERE DocumentNo = @p0", docNo).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub IPay88ScanPaymentIsDeclinedUntilTheGatewayPaysAndTheUnifiedScanRoutesOtherCodesToIt()
+        AddPaymentType("IPAY88", "IPAY88", 1)
+        AddPaymentType("88ALL", "88UNIFIED", 2)
+        Exec("DELETE FROM AciPay88Setting; INSERT INTO AciPay88Setting (MerchantID, MerchantKey, IsSandBox, EntryDate) VALUES ('M0088', @p0, 'N', @p1)", FuncLib.EncryptData("key88"), Date.Now)
+        Exec("DELETE FROM AcBoostPaymentSetting; INSERT INTO AcBoostPaymentSetting (APIToken, MerchantID, OutletID, IsSandBox, EntryDate) VALUES ('token', 'M100', 'O1', 'N', @p0)", Date.Now)
+        NewSale(40D)
+        Dim linesAfterDecline = -1
+        Dim requests As New List(Of String)
+        Dim gateway = StartGateway("{""Status"":""1"",""TransId"":""T8801"",""AuthCode"":""A1""}", requests)
+        Dim defaultUrl = iPay88API.ApiUrl.GatewayService_URL
+        Try
+            ' Nothing answers at the gateway's own address: the scan is declined.
+            Pay(Tender("IPAY88", "15"),
+                Sub(screen)
+                    linesAfterDecline = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    iPay88API.ApiUrl.GatewayService_URL = gateway.Prefixes.First() & "GatewayService"
+                End Sub,
+                Tender("IPAY88", "15"),
+                Tender("88ALL", ""))
+        Finally
+            iPay88API.ApiUrl.GatewayService_URL = defaultUrl
+            gateway.Stop()
+        End Try
+        Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment not successful. iPay88 gateway did not answer."))
+        Assert.Equal(0, linesAfterDecline)
+        Assert.Equal(2, requests.Count)
+        Assert.All(requests, Sub(r) Assert.Contains("""BarcodeNo"":""112233445566""", r))
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal({"IPAY88", "88ALL"}, s.Lines.Rows.Cast(Of DataRow).Select(Function(r) r("AcPaymentCode").ToString()).ToArray())
+        Dim settled = Query("SELECT AcPaymentCode, Amount, ApprovalCode, MerchantId FROM AcCSMPaymentSettle WHERE DocumentNo = @p0 ORDER BY Amount", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow)
+        Assert.Equal({"IPAY88 15.00 T8801 M0088", "88ALL 25.00 T8801 M0088"}, settled.Select(Function(r) String.Join(" ", r("AcPaymentCode"), CDec(r("Amount")).ToString("0.00"), r("ApprovalCode"), r("MerchantId"))).ToArray())
     End Sub
 End Class
