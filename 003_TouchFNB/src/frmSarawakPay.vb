@@ -146,8 +146,9 @@ Public Class frmSarawakPay
                                                                                                     End Sub
 
             ' The countdown is stopped before confirmation starts, so the timeout cannot cancel an
-            ' order the provider has already answered.
-            createOrderTask.ContinueWith(onCompleteAction, TaskContinuationOptions.OnlyOnRanToCompletion)
+            ' order the provider has already answered. It runs on the UI context, as it shows the
+            ' confirmation screen and messages.
+            createOrderTask.ContinueWith(onCompleteAction, Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnRanToCompletion, TaskScheduler.FromCurrentSynchronizationContext)
             createOrderTask.Start()
 
 
@@ -265,8 +266,8 @@ Public Class frmSarawakPay
     End Function
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
-        ' The form is disposed without setting IsTransactionSuccess, so the caller sees False.
-        Me.Dispose()
+        ' The form is closed without setting IsTransactionSuccess, so the caller sees False.
+        Me.Close()
     End Sub
 
     Private Sub btn_Cancel_Click(sender As Object, e As EventArgs) Handles btn_Cancel.Click

@@ -104,9 +104,9 @@ Public Class frmSarawakPayPaymentWaitConfirmation
 
                                        End If
 
-                                   End Sub, TaskContinuationOptions.NotOnFaulted Or
+                                   End Sub, CancellationToken.None, TaskContinuationOptions.NotOnFaulted Or
                                            TaskContinuationOptions.NotOnCanceled Or
-                                           TaskContinuationOptions.ExecuteSynchronously)
+                                           TaskContinuationOptions.ExecuteSynchronously, TaskScheduler.FromCurrentSynchronizationContext)
 
             ' A faulted query closes the form without setting IsTransactionSuccess, so the caller
             ' sees False.

@@ -107,6 +107,16 @@ Public Class PaymentTests
                     wallet.btnCancel.PerformClick()
                 End If
             End If
+            ' The SarawakPay screen: the code is scanned once; once the payment is over without closing the screen, it is closed.
+            Dim sarawak = TryCast(f, frmSarawakPay)
+            If sarawak IsNot Nothing AndAlso sarawak.Modal Then
+                If mScanned.Add(sarawak) Then
+                    sarawak.txtBarcode.Text = "112233445566"
+                    sarawak.btnPayment.PerformClick()
+                ElseIf sarawak.btnPayment.Enabled Then
+                    sarawak.btnClose.PerformClick()
+                End If
+            End If
             ' The card terminal's screen: a failed sale is cancelled there.
             Dim terminal = TryCast(f, frmGHLPaySysECRPayment)
             If terminal IsNot Nothing AndAlso terminal.Modal AndAlso terminal.lblProcess.Text = "FAILED" AndAlso terminal.btnCancel.Visible Then
@@ -423,5 +433,32 @@ Public Class PaymentTests
         Assert.Equal({"IPAY88", "88ALL"}, s.Lines.Rows.Cast(Of DataRow).Select(Function(r) r("AcPaymentCode").ToString()).ToArray())
         Dim settled = Query("SELECT AcPaymentCode, Amount, ApprovalCode, MerchantId FROM AcCSMPaymentSettle WHERE DocumentNo = @p0 ORDER BY Amount", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow)
         Assert.Equal({"IPAY88 15.00 T8801 M0088", "88ALL 25.00 T8801 M0088"}, settled.Select(Function(r) String.Join(" ", r("AcPaymentCode"), CDec(r("Amount")).ToString("0.00"), r("ApprovalCode"), r("MerchantId"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SarawakPayScanIsDeclinedUntilTheWalletPaysThenSettledAndLogged()
+        AddPaymentType("SARAWAKPAY", "SARAWAKPAY", 1)
+        Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
+        Exec("DELETE FROM SysLogEWalletTrx")
+        NewSale(12D)
+        Dim linesAfterDecline = -1
+        Try
+            Pay(Tender("SARAWAKPAY", ""),
+                Sub(screen)
+                    linesAfterDecline = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    SarawakPayAPI.SarawakPayManager.Approve = True
+                End Sub,
+                Tender("SARAWAKPAY", ""))
+        Finally
+            SarawakPayAPI.SarawakPayManager.Approve = False
+        End Try
+        Assert.Contains("Communication Failed: The payment was declined.", mDialogs)
+        Assert.Equal(0, linesAfterDecline)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal("SARAWAKPAY", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+        Dim settle = Query("SELECT Amount, MerchantId, PaymentVendor FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"12.00", "SPM01", "SARAWAKPAY"}, {CDec(settle("Amount")).ToString("0.00"), settle("MerchantId").ToString(), settle("PaymentVendor").ToString()})
+        Assert.NotEmpty(Query("SELECT 1 FROM SysLogEWalletTrx WHERE LogInfo = 'SarawakPay Payment Response'").Rows)
     End Sub
 End Class

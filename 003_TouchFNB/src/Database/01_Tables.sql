@@ -2960,6 +2960,14 @@ CREATE TABLE AcSalesman (
     AcSalesmanID nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcSarawakPayPaymentSetting (
+    MerchantID nvarchar(255) NULL,
+    BaseApiUrl nvarchar(max) NULL,
+    IsActive nvarchar(1) NULL,
+    MerchantRSAPrivateKey nvarchar(max) NULL,
+    SarawakPayRSAPublicKey nvarchar(max) NULL
+)
+GO
 CREATE TABLE AcScanVoucher (
     DocumentNo nvarchar(20) NULL,
     VoucherNo nvarchar(50) NULL,
