@@ -278,7 +278,7 @@ Partial Public Class frmPayment
                     If .TransactionSuccess = True Then
                         txtCardNo2.Text = .ResCardPan
                         txtApprovalCode2.Text = .ResApprovalCode
-                        InsertPaymentSettle(.ResMerchantID, dr.Item("DocumentNo"), cboPaymentType.SelectedItem.ToString, .ResCardPan, "WECHAT", "WECHAT", .ReqTransactionAmount, .ResCardHolderName, .ResApprovalCode, .ResBatchNumber, "WECHAT", .ReqInvoiceNumber, .ResStatusCode, .ResTerminalID, .ReqInvoiceNumber, "SALES", .ResMerchantID, "", "WECHAT", "False", .ResTraceNo, "N")
+                        InsertPaymentSettle(.ResMerchantID, dr.Item("DocumentNo"), cboPaymentType.SelectedValue.ToString, .ResCardPan, "WECHAT", "WECHAT", .ReqTransactionAmount, .ResCardHolderName, .ResApprovalCode, .ResBatchNumber, "WECHAT", .ReqInvoiceNumber, .ResStatusCode, .ResTerminalID, .ReqInvoiceNumber, "SALES", .ResMerchantID, "", "WECHAT", "False", .ResTraceNo, "N")
                         btnAdd.PerformClick()
                     Else
                         ' On a failed or cancelled payment the payment type goes back to the first

@@ -38,7 +38,7 @@ Public Class frmWeChatPay
     Dim _OrderId As String = String.Empty
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub frmWeChatPay_Load(sender As Object, e As EventArgs) Handles MyBase.Load

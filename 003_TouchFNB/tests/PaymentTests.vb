@@ -117,6 +117,16 @@ Public Class PaymentTests
                     sarawak.btnClose.PerformClick()
                 End If
             End If
+            ' The WeChat Pay screen: the code is scanned once; once a decline is answered, the screen is closed.
+            Dim weChat = TryCast(f, frmWeChatPay)
+            If weChat IsNot Nothing AndAlso weChat.Modal Then
+                If mScanned.Add(weChat) Then
+                    weChat.txtBarcode.Text = "112233445566"
+                    weChat.btnCheckNow.PerformClick()
+                ElseIf mDialogs.Any(Function(d) d.StartsWith("Payment Failure.")) AndAlso weChat.btnCheckNow.Enabled Then
+                    weChat.btnClose.PerformClick()
+                End If
+            End If
             ' The card terminal's screen: a failed sale is cancelled there.
             Dim terminal = TryCast(f, frmGHLPaySysECRPayment)
             If terminal IsNot Nothing AndAlso terminal.Modal AndAlso terminal.lblProcess.Text = "FAILED" AndAlso terminal.btnCancel.Visible Then
@@ -460,5 +470,30 @@ Public Class PaymentTests
         Dim settle = Query("SELECT Amount, MerchantId, PaymentVendor FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"12.00", "SPM01", "SARAWAKPAY"}, {CDec(settle("Amount")).ToString("0.00"), settle("MerchantId").ToString(), settle("PaymentVendor").ToString()})
         Assert.NotEmpty(Query("SELECT 1 FROM SysLogEWalletTrx WHERE LogInfo = 'SarawakPay Payment Response'").Rows)
+    End Sub
+
+    <Fact>
+    Public Sub WeChatPayIsDeclinedUntilTheGatewayApprovesThenSettled()
+        AddPaymentType("WECHAT", "WECHAT", 1)
+        Exec("DELETE FROM ACWeChatPaymentSetting; INSERT INTO ACWeChatPaymentSetting VALUES ('RMC01', @p0, 'token', 'refresh', 'private-key', 'STORE9', 'Y')", FuncLib.EncryptData("secret"))
+        NewSale(9.9D)
+        Dim linesAfterDecline = -1
+        Try
+            Pay(Tender("WECHAT", ""),
+                Sub(screen)
+                    linesAfterDecline = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    RevenueMonsterSDK.RMManager.Approve = True
+                End Sub,
+                Tender("WECHAT", ""))
+        Finally
+            RevenueMonsterSDK.RMManager.Approve = False
+        End Try
+        Assert.Contains(mDialogs, Function(d) d.Contains("Error Message: The payment was declined."))
+        Assert.Equal(0, linesAfterDecline)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal("WECHAT", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+        Dim settle = Query("SELECT AcPaymentCode, Amount, MerchantId, CardNo FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"WECHAT", "9.90", "STORE9", "WECHATPAY"}, {settle("AcPaymentCode").ToString(), CDec(settle("Amount")).ToString("0.00"), settle("MerchantId").ToString(), settle("CardNo").ToString()})
     End Sub
 End Class
