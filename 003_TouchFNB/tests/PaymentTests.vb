@@ -496,4 +496,33 @@ Public Class PaymentTests
         Dim settle = Query("SELECT AcPaymentCode, Amount, MerchantId, CardNo FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"WECHAT", "9.90", "STORE9", "WECHATPAY"}, {settle("AcPaymentCode").ToString(), CDec(settle("Amount")).ToString("0.00"), settle("MerchantId").ToString(), settle("CardNo").ToString()})
     End Sub
+
+    <Fact>
+    Public Sub CreditSaleIsOfferedOnlyToACreditCustomerAndSavedAsAnInvoiceWithoutPayment()
+        AddPaymentType("CASH", "CASH", 1)
+        Exec("UPDATE SysSetting SET IsEnableCreditSales = 'Y'; DELETE FROM AcCIM; DELETE FROM AcCID")
+        Exec("INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'IV', 'ARINV', 500)", DefaultSetting.sTerminal)
+        DefaultSetting.DefaultValue()
+        Dim offeredWithoutCredit = True
+        Try
+            NewSale(45D)
+            Pay(Sub(screen) offeredWithoutCredit = screen.btnCreditSales.Visible)
+            Exec("UPDATE AcCard SET IsAllowCreditSalesForPOS = 'Y' WHERE Code = @p0", DefaultSetting.sDefaultCardId)
+            NewSale(45D)
+            Pay(Sub(screen) screen.btnCreditSales.PerformClick())
+        Finally
+            Exec("UPDATE SysSetting SET IsEnableCreditSales = 'N'; UPDATE AcCard SET IsAllowCreditSalesForPOS = 'N'")
+            DefaultSetting.DefaultValue()
+        End Try
+        Assert.False(offeredWithoutCredit)
+        Assert.Contains(mDialogs, Function(d) d.Contains("treat this transaction as Credit Sales"))
+        ' A credit sale is kept as an invoice with its lines, not as a cash sale.
+        Dim invoice = Query("SELECT DocumentNo, Status, Cash FROM AcCIM").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"IV500", "C", "0.00"}, {invoice("DocumentNo").ToString(), invoice("Status").ToString(), CDec(invoice("Cash")).ToString("0.00")})
+        Assert.Equal("RICE", Query("SELECT StockID FROM AcCID WHERE DocumentNo = 'IV500'").Rows.Cast(Of DataRow).Single()(0))
+        Assert.Equal(501, CInt(Query("SELECT LastNumber FROM SysDocNo WHERE DocumentType = 'ARINV'").Rows(0)(0)))
+        Dim s = Saved()
+        Assert.Equal(0, s.Sale.Rows.Count)
+        Assert.Equal(0, s.Lines.Rows.Count)
+    End Sub
 End Class
