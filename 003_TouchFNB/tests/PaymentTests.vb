@@ -127,6 +127,12 @@ Public Class PaymentTests
                     weChat.btnClose.PerformClick()
                 End If
             End If
+            ' The MIFARE balance screen: what it shows is kept, then it is closed.
+            Dim balance = TryCast(f, frmMifareCheckBalance)
+            If balance IsNot Nothing AndAlso balance.Modal Then
+                mDialogs.Add("Card " & balance.lblCardNo.Text & " balance " & balance.lblCardBalance.Text)
+                balance.btnClose.PerformClick()
+            End If
             ' The card terminal's screen: a failed sale is cancelled there.
             Dim terminal = TryCast(f, frmGHLPaySysECRPayment)
             If terminal IsNot Nothing AndAlso terminal.Modal AndAlso terminal.lblProcess.Text = "FAILED" AndAlso terminal.btnCancel.Visible Then
@@ -333,7 +339,7 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSaleButNotOnABlockedCard()
+    Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSaleButNotOnABlockedCardAndTheBalanceCheckShowsIt()
         Const site = "0060000001"
         Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
             IO.Path.Combine(Environment.CurrentDirectory, "COM7") & """ " & site & " 1234567890 0001 50") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
@@ -365,8 +371,10 @@ Public Class PaymentTests
             Assert.Equal("1234567890", trx.Rows(0)("MifareCardNo"))
             Assert.Equal(50D, CDec(trx.Rows(0)("MifareOpenValue")))
             Assert.Equal(80D, CDec(trx.Rows(0)("MifareBalanceValue")))
-            Assert.True(MifareManager.Instance.ReadCard())
-            Assert.Equal(80D, MifareManager.Instance.MifareCardValue)
+            ' The sales screen's balance check (right 10231) reads the card as the top-up left it.
+            main.dtUserAccess.Rows.Add(10231, "Mifare Balance")
+            main.btnMifareBalance.PerformClick()
+            Assert.Contains("Card 1234567890 balance 80.00", mDialogs)
         Finally
             main.isMifareTopup = False
             main.dMifareTopupValue = 0D
