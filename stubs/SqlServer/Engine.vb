@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft SQL Server: the databases and a small T-SQL interpreter. Each database is
 ' a SQLite database (a file in the data folder, or in memory). Batches and stored procedures run
 ' statement by statement: SELECT/INSERT/UPDATE/DELETE go to SQLite after translation (TSql.vb);
-' DECLARE, SET, IF/ELSE, WHILE, BEGIN/END, EXEC, RETURN, RAISERROR and USE are run here.
+' DECLARE, SET, IF/ELSE, WHILE, BEGIN/END, EXEC, RETURN, RAISERROR and USE are run here;
+' BEGIN TRAN, COMMIT and ROLLBACK become SQLite transactions.
 ' CREATE PROCEDURE and CREATE FUNCTION (one RETURN expression) are kept by the stand-in.
 
 Public Enum ColType
@@ -200,6 +201,10 @@ Public Class Session
     Private ReadOnly _loginDb As Database
     Private _db As Database
     Private _noCount As Boolean
+    Private _tranCount As Integer
+    Private _tranDb As Database
+    ''' <summary>True when SqlTransaction began the transaction: its client, not an error, ends it.</summary>
+    Public TranByClient As Boolean
 
     Private Shared ReadOnly Starters As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "IF", "ELSE", "DECLARE", "SET", "EXEC", "EXECUTE", "BEGIN", "END",
@@ -217,10 +222,50 @@ Public Class Session
         End Get
     End Property
 
-    ''' <summary>What a pooled connection's reset asks for.</summary>
+    ''' <summary>What a pooled connection's reset asks for, and what the end of a connection does.</summary>
     Public Sub Reset()
+        If _tranCount > 0 Then RollbackTran()
         _db = _loginDb
         _noCount = False
+    End Sub
+
+    ''' <summary>
+    ''' BEGIN TRAN: the databases share one SQLite connection each, so the session keeps the engine's
+    ''' lock until its transaction ends, and other sessions wait for it as they would for its locks.
+    ''' </summary>
+    Public Sub BeginTran()
+        If _tranCount = 0 Then
+            If Not Threading.Monitor.TryEnter(_engine.Lock, 30000) Then Throw New SqlFail("Lock request time out period exceeded.", 1222)
+            _tranDb = _db
+            TranCommand("BEGIN")
+        End If
+        _tranCount += 1
+    End Sub
+
+    Public Sub CommitTran()
+        If _tranCount = 0 Then Throw New SqlFail("The COMMIT TRANSACTION request has no corresponding BEGIN TRANSACTION.", 3902)
+        _tranCount -= 1
+        If _tranCount = 0 Then TranByClient = False : TranCommand("COMMIT") : Threading.Monitor.Exit(_engine.Lock)
+    End Sub
+
+    Public ReadOnly Property InTran As Boolean
+        Get
+            Return _tranCount > 0
+        End Get
+    End Property
+
+    Public Sub RollbackTran()
+        If _tranCount = 0 Then Throw New SqlFail("The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.", 3903)
+        _tranCount = 0
+        TranByClient = False
+        TranCommand("ROLLBACK")
+        Threading.Monitor.Exit(_engine.Lock)
+    End Sub
+
+    Private Sub TranCommand(sql As String)
+        Using cmd As New SqliteCommand(sql, _tranDb.Conn)
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     Public Function Execute(sql As String, vars As Dictionary(Of String, Object)) As List(Of Result)
@@ -248,7 +293,12 @@ Public Class Session
     End Function
 
     Private Sub Guarded(f As Frame, body As Action)
-        SyncLock _engine.Lock
+        ' Another session's open transaction holds the lock; after 30 s this one gives up as SQL Server's lock timeout does.
+        If Not Threading.Monitor.TryEnter(_engine.Lock, 30000) Then
+            f.Results.Add(New Result With {.ErrorMessage = "Lock request time out period exceeded.", .ErrorNumber = 1222})
+            Return
+        End If
+        Try
             TsqlFunction.CurrentDatabase = _db.Name
             Try
                 body()
@@ -257,7 +307,11 @@ Public Class Session
             Catch ex As Exception
                 f.Results.Add(New Result With {.ErrorMessage = ex.Message, .ErrorNumber = 50000})
             End Try
-        End SyncLock
+            ' An error ends the batch here, and with it a transaction that the SQL text began, as SET XACT_ABORT ON has it.
+            If _tranCount > 0 AndAlso Not TranByClient AndAlso f.Results.Any(Function(r) r.ErrorMessage IsNot Nothing) Then RollbackTran()
+        Finally
+            Threading.Monitor.Exit(_engine.Lock)
+        End Try
     End Sub
 
     Private Shared Function BaseName(name As String) As String
@@ -458,7 +512,10 @@ Public Class Session
                 If Path.DirectorySeparatorChar = "/"c Then file = file.Replace("\"c, "/"c)
                 If IO.File.Exists(file) Then IO.File.Delete(file)
                 NonQuery("VACUUM INTO @file", New Frame With {.Vars = New Dictionary(Of String, Object) From {{"@file", file}}})
-            Case "PRINT", "BEGIN", "COMMIT", "ROLLBACK", "GO"
+            Case "BEGIN" : BeginTran()
+            Case "COMMIT" : CommitTran()
+            Case "ROLLBACK" : RollbackTran()
+            Case "PRINT", "GO"
             Case Else
                 NonQuery(Translate(t, _db, f.Vars), f)
         End Select
@@ -466,7 +523,8 @@ Public Class Session
 
     ''' <summary>
     ''' SQL Server keeps decimal and money values to their scale and int values whole; SQLite keeps
-    ''' what it is given. Triggers round what is written, so values read back compare equal.
+    ''' what it is given. Triggers round what is written, so values read back compare equal. A text
+    ''' longer than its column only by trailing blanks is cut to the column, as SQL Server does.
     ''' </summary>
     Private Sub AddRoundingTriggers(table As String)
         Dim sets As New List(Of String)
@@ -482,6 +540,11 @@ Public Class Session
                         sets.Add(col & " = ROUND(" & col & ", 4)")
                     ElseIf typ = "int" OrElse typ = "bigint" OrElse typ = "smallint" OrElse typ = "tinyint" Then
                         sets.Add(col & " = CASE WHEN typeof(" & col & ") = 'real' THEN CAST(" & col & " AS INTEGER) ELSE " & col & " END")
+                    End If
+                    Dim w = Text.RegularExpressions.Regex.Match(typ, "^n?(var)?char\s*\(\s*(\d+)\s*\)")
+                    If w.Success Then
+                        Dim n = w.Groups(2).Value
+                        sets.Add(col & " = CASE WHEN length(" & col & ") > " & n & " AND length(rtrim(" & col & ")) <= " & n & " THEN substr(" & col & ", 1, " & n & ") ELSE " & col & " END")
                     End If
                 End While
             End Using

@@ -184,7 +184,17 @@ CREATE TABLE AcCarPromoHeader (
     IsStoreWide nvarchar(255) NULL,
     IsAutoApply nvarchar(255) NULL,
     IsMemberOnly nvarchar(255) NULL,
-    AcCARPromoHeaderID nvarchar(255) NULL
+    AcCARPromoHeaderID nvarchar(255) NULL,
+    StartDate datetime NULL,
+    EndDate datetime NULL,
+    AcLocationID nvarchar(255) NULL,
+    PromoTitle nvarchar(255) NULL,
+    PromoSequence int NULL,
+    MaxLimit decimal(18,2) NULL,
+    IsNonCoExist nvarchar(255) NULL,
+    MaxDiscountAmount decimal(18,2) NULL,
+    DiscountType nvarchar(255) NULL,
+    DiscountValue decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcCashCountType (
@@ -1031,7 +1041,6 @@ CREATE TABLE AcCshCnt (
     DepositCard decimal(18,2) NULL,
     DepositOther decimal(18,2) NULL,
     PreviousDeposit decimal(18,2) NULL,
-    TotalDeposit decimal(18,2) NULL,
     ShiftNo nvarchar(20) NULL,
     Cash nvarchar(255) NULL
 )
@@ -2514,9 +2523,14 @@ CREATE TABLE AcOccupation (
 )
 GO
 CREATE TABLE AcOnlineSalesHist (
+    AcOnlineSalesHistMID nvarchar(50) NULL,
     SolvaDexOrderID nvarchar(255) NULL,
     OrderStatus nvarchar(255) NULL,
-    DocumentNo nvarchar(255) NULL
+    DocumentNo nvarchar(255) NULL,
+    EditDate datetime NULL,
+    EditBy nvarchar(50) NULL,
+    CreateBy nvarchar(50) NULL,
+    CreateDate datetime NULL
 )
 GO
 CREATE TABLE AcPayment (
@@ -3004,7 +3018,7 @@ CREATE TABLE AcSolvaDexOnlineOrder (
     VerificationCode nvarchar(255) NULL,
     DeliveryOrderNo nvarchar(255) NULL,
     PreferredSlot nvarchar(255) NULL,
-    NextDayDelivery nvarchar(255) NULL,
+    NextDayDelivery bit NULL,
     MemberCardNumber nvarchar(255) NULL,
     ShippingAddress1 nvarchar(255) NULL,
     ShippingAddress2 nvarchar(255) NULL,
