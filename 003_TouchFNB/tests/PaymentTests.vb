@@ -21,6 +21,7 @@ Public Class PaymentTests
     Private mSteps As New Queue(Of Action(Of frmPayment))
     Private mStepping As Boolean
     Private mStepError As Exception
+    Private mButtons As Integer
 
     <DllImport("__Internal")>
     Private Shared Sub mono_config_parse_memory(config As String)
@@ -73,8 +74,8 @@ Public Class PaymentTests
     ''' </summary>
     Private Sub mCloser_Tick(sender As Object, e As EventArgs) Handles mCloser.Tick
         Dim screen = Application.OpenForms.OfType(Of frmPayment)().FirstOrDefault()
-        ' Its Load pumps messages; it is done once the payment-type buttons are laid out.
-        If screen IsNot Nothing AndAlso screen.Modal AndAlso screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Any() AndAlso Not mStepping Then
+        ' Its Load pumps messages; it is done once the payment-type buttons are laid out, one for each active type.
+        If screen IsNot Nothing AndAlso screen.Modal AndAlso screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Count() = mButtons AndAlso Not mStepping Then
             ' Taken from the screen's message queue, not in this tick, so that this timer still answers the
             ' dialogs the step opens (Mono fires no tick of a timer within its own).
             mStepping = True
@@ -105,6 +106,38 @@ Public Class PaymentTests
                     mDialogs.Add(wallet.lblStatus.Text)
                     wallet.btnCancel.PerformClick()
                 End If
+            End If
+            ' The SarawakPay screen: the code is scanned once; once the payment is over without closing the screen, it is closed.
+            Dim sarawak = TryCast(f, frmSarawakPay)
+            If sarawak IsNot Nothing AndAlso sarawak.Modal Then
+                If mScanned.Add(sarawak) Then
+                    sarawak.txtBarcode.Text = "112233445566"
+                    sarawak.btnPayment.PerformClick()
+                ElseIf sarawak.btnPayment.Enabled Then
+                    sarawak.btnClose.PerformClick()
+                End If
+            End If
+            ' The WeChat Pay screen: the code is scanned once; once a decline is answered, the screen is closed.
+            Dim weChat = TryCast(f, frmWeChatPay)
+            If weChat IsNot Nothing AndAlso weChat.Modal Then
+                If mScanned.Add(weChat) Then
+                    weChat.txtBarcode.Text = "112233445566"
+                    weChat.btnCheckNow.PerformClick()
+                ElseIf mDialogs.Any(Function(d) d.StartsWith("Payment Failure.")) AndAlso weChat.btnCheckNow.Enabled Then
+                    weChat.btnClose.PerformClick()
+                End If
+            End If
+            ' The MIFARE balance screen: what it shows is kept, then it is closed.
+            Dim balance = TryCast(f, frmMifareCheckBalance)
+            If balance IsNot Nothing AndAlso balance.Modal Then
+                mDialogs.Add("Card " & balance.lblCardNo.Text & " balance " & balance.lblCardBalance.Text)
+                balance.btnClose.PerformClick()
+            End If
+            ' The card terminal's screen: a failed sale is cancelled there.
+            Dim terminal = TryCast(f, frmGHLPaySysECRPayment)
+            If terminal IsNot Nothing AndAlso terminal.Modal AndAlso terminal.lblProcess.Text = "FAILED" AndAlso terminal.btnCancel.Visible Then
+                mDialogs.Add(terminal.lblResponse.Text)
+                terminal.btnCancel.PerformClick()
             End If
             If TypeOf f Is frmDialog OrElse TypeOf f Is frmConfirmDialog OrElse TypeOf f Is frmErrorDialog Then
                 If f.Modal Then
@@ -142,6 +175,39 @@ Public Class PaymentTests
              "VALUES (@p0, @p0, @p1, 'Y', 'Y', @p2, @p0, -1, 'N', 0, 'N', 'N', 'N', @p3, 'N')", code, type, seq, If(type = "CASH", "Y", "N"))
     End Sub
 
+    ''' <summary>
+    ''' An e-wallet gateway on this machine for the test's own approval: it answers every request with answer and keeps
+    ''' each request's path and body in requests. Stopped by the caller.
+    ''' </summary>
+    Private Shared Function StartGateway(answer As String, requests As List(Of String)) As Net.HttpListener
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim listener As New Net.HttpListener()
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Threading.Tasks.Task.Run(
+            Sub()
+                While listener.IsListening
+                    Try
+                        Dim context = listener.GetContext()
+                        Using reader As New IO.StreamReader(context.Request.InputStream)
+                            SyncLock requests
+                                requests.Add(context.Request.Url.AbsolutePath & " " & reader.ReadToEnd())
+                            End SyncLock
+                        End Using
+                        Dim bytes = Text.Encoding.UTF8.GetBytes(answer)
+                        context.Response.ContentType = "application/json"
+                        context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                        context.Response.Close()
+                    Catch ex As Exception When Not listener.IsListening
+                    End Try
+                End While
+            End Sub)
+        Return listener
+    End Function
+
     ''' <summary>A new sale on the sales screen with one line, its total as the bill's amount.</summary>
     Private Shared Function NewSale(total As Decimal) As DataRow
         Dim main = TouchFNB.My.MyProject.Forms.frmMain
@@ -171,6 +237,9 @@ Public Class PaymentTests
     Private Sub Pay(ParamArray steps As Action(Of frmPayment)())
         mSteps = New Queue(Of Action(Of frmPayment))(steps)
         mStepError = Nothing
+        ' The screen is shown again for each sale: the buttons of the last one are not taken for this one's.
+        mButtons = Query("SELECT 1 FROM AcPayment WHERE Active = 'Y'").Rows.Count
+        TouchFNB.My.MyProject.Forms.frmPayment.pnlPaymentType.Controls.Clear()
         Dim main = TouchFNB.My.MyProject.Forms.frmMain
         main.btnPayment_Click(main.btnPayment, EventArgs.Empty)
         If mStepError IsNot Nothing Then Throw New Exception("A step on the payment screen failed", mStepError)
@@ -270,7 +339,7 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSaleButNotOnABlockedCard()
+    Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSaleButNotOnABlockedCardAndTheBalanceCheckShowsIt()
         Const site = "0060000001"
         Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
             IO.Path.Combine(Environment.CurrentDirectory, "COM7") & """ " & site & " 1234567890 0001 50") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
@@ -302,13 +371,166 @@ Public Class PaymentTests
             Assert.Equal("1234567890", trx.Rows(0)("MifareCardNo"))
             Assert.Equal(50D, CDec(trx.Rows(0)("MifareOpenValue")))
             Assert.Equal(80D, CDec(trx.Rows(0)("MifareBalanceValue")))
-            Assert.True(MifareManager.Instance.ReadCard())
-            Assert.Equal(80D, MifareManager.Instance.MifareCardValue)
+            ' The sales screen's balance check (right 10231) reads the card as the top-up left it.
+            main.dtUserAccess.Rows.Add(10231, "Mifare Balance")
+            main.btnMifareBalance.PerformClick()
+            Assert.Contains("Card 1234567890 balance 80.00", mDialogs)
         Finally
             main.isMifareTopup = False
             main.dMifareTopupValue = 0D
             device.StandardInput.Close()
             If Not device.WaitForExit(3000) Then device.Kill()
         End Try
+    End Sub
+    <Fact>
+    Public Sub CardTerminalSaleAddsItsLineAndSettlementOnlyWhenTheTerminalApproves()
+        AddPaymentType("PAYSYS", "PAYSYS", 1)
+        Exec("DELETE FROM SysLogCreditCardTerminal")
+        NewSale(25.5D)
+        Dim linesAfterFailure = -1, settledAfterFailure = -1, sent As String = Nothing
+        ' The terminal's reply to a sale: card, expiry, status 00, approval code, RRN, trace, batch, host, TID, MID, AID, TC, name, card type.
+        Dim approved = "R200" & "5123XXXXXXXX1234".PadRight(19) & "2812" & "00" & "AP1234" & "RRN000000001" & "000045" & "000007" & "CP" &
+            "TID00001" & "MID000000000001" & "".PadRight(14) & "".PadRight(16) & "CARD HOLDER".PadRight(26) & "02"
+        Try
+            Pay(Tender("PAYSYS", ""),
+                Sub(screen)
+                    linesAfterFailure = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    settledAfterFailure = Query("SELECT 1 FROM AcCSMPaymentSettle").Rows.Count
+                    PayECRx32.ECR.Terminal = Function(command)
+                                                 sent = command
+                                                 Return approved
+                                             End Function
+                End Sub,
+                Tender("PAYSYS", ""))
+        Finally
+            PayECRx32.ECR.Terminal = Nothing
+        End Try
+        Assert.Contains("No terminal connected.", mDialogs)
+        Assert.Equal(0, linesAfterFailure)
+        Assert.Equal(0, settledAfterFailure)
+        Assert.StartsWith("C200CP000000002550", sent)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Dim docNo = s.Sale.Rows(0)("DocumentNo")
+        Assert.Equal({"PAYSYS", "25.50"}, {s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode").ToString(), CDec(s.Lines.Rows(0)("Amount")).ToString("0.00")})
+        Dim settle = Query("SELECT ApprovalCode, Amount, MID, TID FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", docNo).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"AP1234", "25.50", "MID000000000001", "TID00001"}, {settle("ApprovalCode").ToString(), CDec(settle("Amount")).ToString("0.00"), settle("MID").ToString(), settle("TID").ToString()})
+        Assert.NotEmpty(Query("SELECT 1 FROM SysLogCreditCardTerminal WHERE DocumentNo = @p0", docNo).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub IPay88ScanPaymentIsDeclinedUntilTheGatewayPaysAndTheUnifiedScanRoutesOtherCodesToIt()
+        AddPaymentType("IPAY88", "IPAY88", 1)
+        AddPaymentType("88ALL", "88UNIFIED", 2)
+        Exec("DELETE FROM AciPay88Setting; INSERT INTO AciPay88Setting (MerchantID, MerchantKey, IsSandBox, EntryDate) VALUES ('M0088', @p0, 'N', @p1)", FuncLib.EncryptData("key88"), Date.Now)
+        Exec("DELETE FROM AcBoostPaymentSetting; INSERT INTO AcBoostPaymentSetting (APIToken, MerchantID, OutletID, IsSandBox, EntryDate) VALUES ('token', 'M100', 'O1', 'N', @p0)", Date.Now)
+        NewSale(40D)
+        Dim linesAfterDecline = -1
+        Dim requests As New List(Of String)
+        Dim gateway = StartGateway("{""Status"":""1"",""TransId"":""T8801"",""AuthCode"":""A1""}", requests)
+        Dim defaultUrl = iPay88API.ApiUrl.GatewayService_URL
+        Try
+            ' Nothing answers at the gateway's own address: the scan is declined.
+            Pay(Tender("IPAY88", "15"),
+                Sub(screen)
+                    linesAfterDecline = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    iPay88API.ApiUrl.GatewayService_URL = gateway.Prefixes.First() & "GatewayService"
+                End Sub,
+                Tender("IPAY88", "15"),
+                Tender("88ALL", ""))
+        Finally
+            iPay88API.ApiUrl.GatewayService_URL = defaultUrl
+            gateway.Stop()
+        End Try
+        Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment not successful. iPay88 gateway did not answer."))
+        Assert.Equal(0, linesAfterDecline)
+        Assert.Equal(2, requests.Count)
+        Assert.All(requests, Sub(r) Assert.Contains("""BarcodeNo"":""112233445566""", r))
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal({"IPAY88", "88ALL"}, s.Lines.Rows.Cast(Of DataRow).Select(Function(r) r("AcPaymentCode").ToString()).ToArray())
+        Dim settled = Query("SELECT AcPaymentCode, Amount, ApprovalCode, MerchantId FROM AcCSMPaymentSettle WHERE DocumentNo = @p0 ORDER BY Amount", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow)
+        Assert.Equal({"IPAY88 15.00 T8801 M0088", "88ALL 25.00 T8801 M0088"}, settled.Select(Function(r) String.Join(" ", r("AcPaymentCode"), CDec(r("Amount")).ToString("0.00"), r("ApprovalCode"), r("MerchantId"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SarawakPayScanIsDeclinedUntilTheWalletPaysThenSettledAndLogged()
+        AddPaymentType("SARAWAKPAY", "SARAWAKPAY", 1)
+        Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
+        Exec("DELETE FROM SysLogEWalletTrx")
+        NewSale(12D)
+        Dim linesAfterDecline = -1
+        Try
+            Pay(Tender("SARAWAKPAY", ""),
+                Sub(screen)
+                    linesAfterDecline = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    SarawakPayAPI.SarawakPayManager.Approve = True
+                End Sub,
+                Tender("SARAWAKPAY", ""))
+        Finally
+            SarawakPayAPI.SarawakPayManager.Approve = False
+        End Try
+        Assert.Contains("Communication Failed: The payment was declined.", mDialogs)
+        Assert.Equal(0, linesAfterDecline)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal("SARAWAKPAY", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+        Dim settle = Query("SELECT Amount, MerchantId, PaymentVendor FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"12.00", "SPM01", "SARAWAKPAY"}, {CDec(settle("Amount")).ToString("0.00"), settle("MerchantId").ToString(), settle("PaymentVendor").ToString()})
+        Assert.NotEmpty(Query("SELECT 1 FROM SysLogEWalletTrx WHERE LogInfo = 'SarawakPay Payment Response'").Rows)
+    End Sub
+
+    <Fact>
+    Public Sub WeChatPayIsDeclinedUntilTheGatewayApprovesThenSettled()
+        AddPaymentType("WECHAT", "WECHAT", 1)
+        Exec("DELETE FROM ACWeChatPaymentSetting; INSERT INTO ACWeChatPaymentSetting VALUES ('RMC01', @p0, 'token', 'refresh', 'private-key', 'STORE9', 'Y')", FuncLib.EncryptData("secret"))
+        NewSale(9.9D)
+        Dim linesAfterDecline = -1
+        Try
+            Pay(Tender("WECHAT", ""),
+                Sub(screen)
+                    linesAfterDecline = screen.FNBDataSet.AcCSMPayment.Rows.Count
+                    RevenueMonsterSDK.RMManager.Approve = True
+                End Sub,
+                Tender("WECHAT", ""))
+        Finally
+            RevenueMonsterSDK.RMManager.Approve = False
+        End Try
+        Assert.Contains(mDialogs, Function(d) d.Contains("Error Message: The payment was declined."))
+        Assert.Equal(0, linesAfterDecline)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal("WECHAT", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+        Dim settle = Query("SELECT AcPaymentCode, Amount, MerchantId, CardNo FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"WECHAT", "9.90", "STORE9", "WECHATPAY"}, {settle("AcPaymentCode").ToString(), CDec(settle("Amount")).ToString("0.00"), settle("MerchantId").ToString(), settle("CardNo").ToString()})
+    End Sub
+
+    <Fact>
+    Public Sub CreditSaleIsOfferedOnlyToACreditCustomerAndSavedAsAnInvoiceWithoutPayment()
+        AddPaymentType("CASH", "CASH", 1)
+        Exec("UPDATE SysSetting SET IsEnableCreditSales = 'Y'; DELETE FROM AcCIM; DELETE FROM AcCID")
+        Exec("INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'IV', 'ARINV', 500)", DefaultSetting.sTerminal)
+        DefaultSetting.DefaultValue()
+        Dim offeredWithoutCredit = True
+        Try
+            NewSale(45D)
+            Pay(Sub(screen) offeredWithoutCredit = screen.btnCreditSales.Visible)
+            Exec("UPDATE AcCard SET IsAllowCreditSalesForPOS = 'Y' WHERE Code = @p0", DefaultSetting.sDefaultCardId)
+            NewSale(45D)
+            Pay(Sub(screen) screen.btnCreditSales.PerformClick())
+        Finally
+            Exec("UPDATE SysSetting SET IsEnableCreditSales = 'N'; UPDATE AcCard SET IsAllowCreditSalesForPOS = 'N'")
+            DefaultSetting.DefaultValue()
+        End Try
+        Assert.False(offeredWithoutCredit)
+        Assert.Contains(mDialogs, Function(d) d.Contains("treat this transaction as Credit Sales"))
+        ' A credit sale is kept as an invoice with its lines, not as a cash sale.
+        Dim invoice = Query("SELECT DocumentNo, Status, Cash FROM AcCIM").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"IV500", "C", "0.00"}, {invoice("DocumentNo").ToString(), invoice("Status").ToString(), CDec(invoice("Cash")).ToString("0.00")})
+        Assert.Equal("RICE", Query("SELECT StockID FROM AcCID WHERE DocumentNo = 'IV500'").Rows.Cast(Of DataRow).Single()(0))
+        Assert.Equal(501, CInt(Query("SELECT LastNumber FROM SysDocNo WHERE DocumentType = 'ARINV'").Rows(0)(0)))
+        Dim s = Saved()
+        Assert.Equal(0, s.Sale.Rows.Count)
+        Assert.Equal(0, s.Lines.Rows.Count)
     End Sub
 End Class
