@@ -2974,6 +2974,14 @@ CREATE TABLE AcSalesman (
     AcSalesmanID nvarchar(255) NULL
 )
 GO
+CREATE TABLE AcSarawakPayPaymentSetting (
+    MerchantID nvarchar(255) NULL,
+    BaseApiUrl nvarchar(max) NULL,
+    IsActive nvarchar(1) NULL,
+    MerchantRSAPrivateKey nvarchar(max) NULL,
+    SarawakPayRSAPublicKey nvarchar(max) NULL
+)
+GO
 CREATE TABLE AcScanVoucher (
     DocumentNo nvarchar(20) NULL,
     VoucherNo nvarchar(50) NULL,
@@ -3092,10 +3100,10 @@ CREATE TABLE AcStkAll (
     Category nvarchar(10) NULL,
     Cost decimal(18,4) NULL,
     Price1 decimal(18,2) NULL,
-    Price2 decimal(18,2) NULL,
-    Price3 decimal(18,2) NULL,
-    Price4 decimal(18,2) NULL,
-    Price5 decimal(18,2) NULL,
+    Price2 decimal(18,2) NULL DEFAULT 0,
+    Price3 decimal(18,2) NULL DEFAULT 0,
+    Price4 decimal(18,2) NULL DEFAULT 0,
+    Price5 decimal(18,2) NULL DEFAULT 0,
     Margin decimal(18,2) NULL,
     MinimumQty decimal(18,4) NULL,
     ReOrderQty decimal(18,4) NULL,
@@ -4253,6 +4261,18 @@ CREATE TABLE SysTerminalSetting (
     GHLComPortName nvarchar(255) NULL,
     GHLComPortParity nvarchar(255) NULL,
     GHLComPortStopBits nvarchar(255) NULL,
+    GHLComPortFlowControl nvarchar(255) NULL,
+    GHLIsLink nvarchar(1) NULL,
+    EISComPortName nvarchar(255) NULL,
+    EISComPortBaudRate nvarchar(255) NULL,
+    EISComPortDataBits nvarchar(255) NULL,
+    EISComPortParity nvarchar(255) NULL,
+    EISComPortStopBits nvarchar(255) NULL,
+    FasspayComport nvarchar(255) NULL,
+    IsPrintFassPaySlip nvarchar(1) NULL,
+    IsKioskVisibleQty nvarchar(1) NULL,
+    sIsUseCashCount nvarchar(1) NULL,
+    sIsUseFloorPlan nvarchar(1) NULL,
     GHLLinkToBank nvarchar(255) NULL,
     isDescription1 nvarchar(255) NULL,
     IsEnableFingerPrintDevice nvarchar(255) NULL,

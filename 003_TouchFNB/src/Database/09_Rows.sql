@@ -9,12 +9,18 @@ INSERT INTO SysSetting (LoginBackgroundPicPath, DownHost, WeighingIsLinked, Weig
 VALUES (NULL, N'', N'N', N'', 0, 0, N'N', 0, 8, N'N', N'N', '2018-09-01', '2099-12-31', N'N', '2018-09-01', '2099-12-31',
     N'N', 5, N'Minutes', 0)
 GO
--- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates).
--- A new sale's customer is AcDefAcc.DefaultCardId: the walk-in customer CASH. A sale line's points are
--- its total x Points / PointAmount (none are given while AllowPoint is N).
-INSERT INTO AcDefAcc (DefaultCardId, AllowPoint, Points, PointAmount, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'N', 1, 1, N'SR', N'SV')
+-- The price checker clears a shown item after this many seconds.
+UPDATE SysSetting SET KioskRefreshTime = 10
 GO
-INSERT INTO AcCard (Code, Name, Active, IsMember) VALUES (N'CASH', N'Cash Customer', N'Y', N'N')
+-- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates), and
+-- the default customer, the key by which the setup wizard loads this row, its group (the wizard lists the groups),
+-- and the points a sale line earns (Points for each PointAmount spent), which every line works out.
+INSERT INTO AcDefAcc (DefaultCardId, DefaultCardGroup, AllowPoint, Points, PointAmount, AcTaxIDSupplySST, AcTaxIDServiceChargeSVT) VALUES (N'CASH', N'NORMAL', N'N', 1, 1, N'SR', N'SV')
+GO
+INSERT INTO AcCardGroup (Code, Description) VALUES (N'NORMAL', N'Normal')
+GO
+-- The walk-in customer that a new sale is for.
+INSERT INTO AcCard (Code, Name, Active, IsMember, CardGroup) VALUES (N'CASH', N'Cash Customer', N'Y', N'N', N'NORMAL')
 GO
 -- The payment screen's one payment type: cash, which may exceed the bill (the rest is change).
 INSERT INTO AcPayment (AcPaymentCode, AcPaymentDesc, PaymentType, Active, Visible, DisplaySeq, DisplayButtonText, DisplayButtonBgColor, IsSystem,
