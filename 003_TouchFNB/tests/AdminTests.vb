@@ -37,7 +37,6 @@ Public Class AdminTests
 
     <Fact>
     Public Sub NewUserIsSavedWithItsRightsAndLogsInHoldingThemOnly()
-        FPos.Execute("Insert Into SysModule (ModuleID, ModuleCode, TranID, TranCode) Values (90001, 'Maintenance', 10021, 'User'), (90001, 'Maintenance', 10025, 'Setting')")
         FPos.Run(Sub()
                      Using f As New frmUserSetting
                          f.Show()
