@@ -855,6 +855,7 @@ Partial Class frmSetupWizard
         Me.Label49.Name = "Label49"
         Me.Label49.AutoSize = True
         Me.cboStartupScreen.Name = "cboStartupScreen"
+        Me.cboStartupScreen.Items.AddRange(New Object() {"Fast Menu", "Barcode", "Table", "Retrieve", "Waiting List", "Kiosk"})
         Me.chkRoundCent.Name = "chkRoundCent"
         Me.chkTable.Name = "chkTable"
         Me.chkPax.Name = "chkPax"
@@ -912,8 +913,10 @@ Partial Class frmSetupWizard
         Me.Label89.AutoSize = True
         Me.chkPrintRefund.Name = "chkPrintRefund"
         Me.cboThenby.Name = "cboThenby"
+        Me.cboThenby.Items.AddRange(New Object() {"Date", "Terminal", "Cashier", "Sales Person", "Customer", "Waiter", "Table", "Dine Type", "Brand", "Group", "Category", "Colour", "Size", "Stock Code", "Top Sales Quantity", "Category Desc"})
         Me.chkDailyDetail.Name = "chkDailyDetail"
         Me.cboOrderBy.Name = "cboOrderBy"
+        Me.cboOrderBy.Items.AddRange(New Object() {"Date", "Terminal", "Cashier", "Sales Person", "Customer", "Waiter", "Table", "Dine Type", "Brand", "Group", "Category", "Colour", "Size", "Stock Code", "Top Sales Quantity", "Category Desc"})
         Me.txtCounterOpenAmount.Name = "txtCounterOpenAmount"
         Me.chkDailyCollection.Name = "chkDailyCollection"
         Me.chkPrintCashCount.Name = "chkPrintCashCount"
@@ -932,12 +935,15 @@ Partial Class frmSetupWizard
         Me.Label24.Name = "Label24"
         Me.Label24.AutoSize = True
         Me.cboKioskRefreshTime.Name = "cboKioskRefreshTime"
+        Me.cboKioskRefreshTime.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60"})
         Me.Label19.Name = "Label19"
         Me.Label19.AutoSize = True
         Me.chkKioskDisNotes.Name = "chkKioskDisNotes"
         Me.chkEnqQty.Name = "chkEnqQty"
         Me.cboAfterReserveTime.Name = "cboAfterReserveTime"
+        Me.cboAfterReserveTime.Items.AddRange(New Object() {"0.30", "1.00", "2.00", "3.00"})
         Me.cboB4ReserverTime.Name = "cboB4ReserverTime"
+        Me.cboB4ReserverTime.Items.AddRange(New Object() {"0.30", "1.00", "2.00", "3.00"})
         Me.Label71.Name = "Label71"
         Me.Label71.AutoSize = True
         Me.Label72.Name = "Label72"
@@ -1346,11 +1352,13 @@ Partial Class frmSetupWizard
         Me.Label105.AutoSize = True
         Me.cboMifareComPort.Name = "cboMifareComPort"
         Me.cboDisplayLine1.Name = "cboDisplayLine1"
+        Me.cboDisplayLine1.Items.AddRange(New Object() {"Qty x Unit Price", "Qty x Unit Price  T:Amount", "Total: Amount", "Description", "Description 1"})
         Me.Label118.Name = "Label118"
         Me.Label118.AutoSize = True
         Me.Label109.Name = "Label109"
         Me.Label109.AutoSize = True
         Me.cboDisplayLine2.Name = "cboDisplayLine2"
+        Me.cboDisplayLine2.Items.AddRange(New Object() {"Qty x Unit Price", "Qty x Unit Price  T:Amount", "Total: Amount", "Description", "Description 1"})
         Me.txtGSTRegisterCode.Name = "txtGSTRegisterCode"
         Me.Label119.Name = "Label119"
         Me.Label119.AutoSize = True
@@ -1361,6 +1369,7 @@ Partial Class frmSetupWizard
         Me.Label121.Name = "Label121"
         Me.Label121.AutoSize = True
         Me.cboPointMethod.Name = "cboPointMethod"
+        Me.cboPointMethod.Items.AddRange(New Object() {"Whole Points", "Two Decimals", "Round to Nearest", "Round Up"})
         Me.chkIsEnableCreditSales.Name = "chkIsEnableCreditSales"
         Me.Label122.Name = "Label122"
         Me.Label122.AutoSize = True

@@ -69,23 +69,34 @@ Public Class AdminTests
         Assert.Equal(1, FPos.Query("Select UserCode From SysLogUserLogin Where UserCode = 'CASHIER1'").Rows.Count)
     End Sub
 
-    <Fact(Skip:="The wizard's lists (reserve and refresh times, display lines, report order, start screen) have no entries in its layout, so LoadSetting cannot select the stored settings.")>
+    <Fact>
     Public Sub SetupWizardSavesShopAndTerminalSettingsThatTheProgramReadsBack()
-        FPos.Run(Sub()
-                     Using f As New frmSetupWizard
-                         f.Show()
-                         f.tmsTerminal.PerformClick()
-                         f.chkRoundCent.Checked = Not DefaultSetting.IsRoundCent
-                         f.chkPayClose.Checked = True
-                         f.btnSave.PerformClick()
-                     End Using
-                 End Sub)
-        Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
-        Dim saved = FPos.Query("Select IsRoundCent From SysSetting").Rows(0)(0).ToString()
-        Assert.Equal(If(DefaultSetting.IsRoundCent, "Y", "N"), saved)
-        Assert.Equal(saved, DefaultSetting.sIsRoundCent)
-        Assert.Equal("Y", FPos.Query("Select IsPayClose From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0))
-        Assert.Equal("Y", DefaultSetting.sIsPayClose)
+        Dim roundCent = DefaultSetting.IsRoundCent
+        Dim payClose = FPos.Query("Select IsPayClose From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0).ToString()
+        Try
+            FPos.Run(Sub()
+                         Using f As New frmSetupWizard
+                             ' The wizard first selects the first installed printer; this machine has none, so one is listed.
+                             f.cboPrinter.Items.Add("Receipt")
+                             f.Show()
+                             f.tmsTerminal.PerformClick()
+                             f.chkRoundCent.Checked = Not roundCent
+                             f.chkPayClose.Checked = True
+                             Click(f, "btnSave_Click", f.btnSave)
+                         End Using
+                     End Sub)
+            Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+            Dim saved = FPos.Query("Select IsRoundCent From SysSetting").Rows(0)(0).ToString()
+            Assert.Equal(If(roundCent, "N", "Y"), saved)
+            Assert.Equal(saved, DefaultSetting.sIsRoundCent)
+            Assert.Equal("Y", FPos.Query("Select IsPayClose From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0))
+            Assert.Equal("Y", DefaultSetting.sIsPayClose)
+        Finally
+            ' The other tests sell with the first start's rounding and payment settings.
+            FPos.Execute("Update SysSetting Set IsRoundCent = '" & If(roundCent, "Y", "N") & "'")
+            FPos.Execute("Update SysTerminalSetting Set IsPayClose = '" & payClose & "' Where Terminal = HOST_NAME()")
+            FPos.Run(Sub() DefaultSetting.DefaultValue())
+        End Try
     End Sub
 
     <Fact>
