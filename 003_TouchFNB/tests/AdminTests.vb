@@ -16,8 +16,6 @@ Public Class AdminTests
     Public Sub New(pos As PosProgram)
         FPos = pos
         FPos.Messages.Clear()
-        ' The fixture numbers cash sales a second time beside the schema's own row; the setup wizard keys the terminal's numbers by type.
-        FPos.Execute("Delete From SysDocNo Where DocumentType = 'ARCSH' And DocumentGroup = 'ARCSH-'")
         ' A sale saved mid-payment is restored at the next login from RestoreFile\<sale no> beside the program, a folder that
         ' other runs on this machine share: this run's sales are numbered apart from theirs.
         FPos.Execute($"Update SysDocNo Set LastNumber = {Diagnostics.Process.GetCurrentProcess().Id}00 Where DocumentType = 'ARCSH'")
