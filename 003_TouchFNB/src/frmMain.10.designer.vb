@@ -880,6 +880,7 @@ Partial Class frmMain
         '
         'lblInCardId
         '
+        Me.lblInCardId.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BSAccsm, "InCardNo", True))
         Me.lblInCardId.AutoSize = True
         Me.lblInCardId.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblInCardId.ForeColor = System.Drawing.Color.Red

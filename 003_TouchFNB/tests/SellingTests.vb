@@ -398,8 +398,6 @@ Public Class SellingTests
         ' The terminal reads member cards from no fixed positions.
         DefaultSetting.sMManualReadFr = "0"
         DefaultSetting.sMManualReadTo = "0"
-        ' No member card is read on this sale (nothing in the program clears the label's design text).
-        F.lblInCardId.Text = ""
         Try
             Raise("btnCustomer_Click", F.btnCustomer, EventArgs.Empty)
         Finally
