@@ -1915,6 +1915,28 @@ CREATE TABLE AcEInvoiceAddressState (
     AcEInvoiceAddressCountryID nvarchar(max) NULL
 )
 GO
+CREATE TABLE AcEInvoiceStore (
+    AcEInvoiceStoreID nvarchar(50) NULL,
+    ClientID nvarchar(255) NULL,
+    ClientSecret nvarchar(255) NULL,
+    TaxpayerTIN nvarchar(50) NULL,
+    ClientLoginOption nvarchar(10) NULL,
+    TaxpayerSoftCertFileName nvarchar(255) NULL,
+    TaxpayerSoftCertFilePassword nvarchar(255) NULL,
+    TaxpayerSoftCertFileAttachment varbinary(max) NULL,
+    IntermediarySoftCertFileName nvarchar(255) NULL,
+    IntermediarySoftCertFilePassword nvarchar(255) NULL,
+    IntermediarySoftCertFileAttachment varbinary(max) NULL,
+    IsActive nvarchar(1) NULL
+)
+GO
+CREATE TABLE AcEInvoiceProject (
+    EInvoiceVersion nvarchar(10) NULL,
+    ApiBaseUrl nvarchar(255) NULL,
+    InvoicingPortalUrl nvarchar(255) NULL,
+    IsActive nvarchar(1) NULL
+)
+GO
 CREATE TABLE AcEInvoiceTransactionM (
     EinvoiceDate datetime NULL,
     EInvoiceDateTime datetime NULL,

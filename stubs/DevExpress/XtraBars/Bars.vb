@@ -121,6 +121,7 @@ Namespace DevExpress.XtraBars
     ''' <summary>A popup menu of bar items; choosing an entry raises that item's ItemClick.</summary>
     Public Class PopupMenu
         Inherits Component
+        Implements ISupportInitialize
 
         Public Sub New()
         End Sub
@@ -132,6 +133,12 @@ Namespace DevExpress.XtraBars
         Public Property Manager As BarManager
         Public Property Name As String = ""
         Public ReadOnly Property LinksPersistInfo As New LinksInfo
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Sub ShowPopup(screenPoint As Point)
             Dim menu As New ContextMenuStrip()
