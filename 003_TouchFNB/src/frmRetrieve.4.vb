@@ -156,6 +156,16 @@ Partial Public Class frmRetrieve
         End If
     End Sub
 
+    Private Sub btnResendKitchen_Click(sender As Object, e As EventArgs) Handles btnResendKitchen.Click
+        ' The chosen bill's kitchen slips go again to the printer picked on frmResendKitchen.
+        If GridMainView1.RowCount > 0 Then
+            Using frm As New frmResendKitchen
+                frm.lblBillNo.Text = CType(BSOpenSales.Current, DataRowView).Row("DocumentNO").ToString
+                frm.ShowDialog()
+            End Using
+        End If
+    End Sub
+
     Private Sub btnReprintOrderList_Click(sender As Object, e As EventArgs) Handles btnReprintOrderList.Click
         ' Choosing Yes resets every line to IsPrint='N' so the kitchen report prints all items.
         ' Choosing No leaves printed lines flagged, so only unprinted add-ons go out. All lines

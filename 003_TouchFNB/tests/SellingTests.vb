@@ -469,6 +469,41 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub ResendKitchenPrintsTheHeldBillsSlipAgainOnThePickedPrinter()
+        S.Execute("Delete From AcMultiPrinter")
+        S.Execute("Insert Into AcMultiPrinter (Code, PrinterDesc, PrinterName) Values ('1', 'Kitchen', 'KITCHEN1')")
+        Scan("1001")
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim heldNo = F.sHoldDocNo
+        S.Execute("Update AcCSD Set Printer = '1', IsPrint = 'Y' Where DocumentNo = '" & heldNo & "'")
+        ' The kitchen layout beside the running program (the test host's), and a folder for what prints.
+        Dim layout = Path.Combine(Application.StartupPath, "Report", "Kitchen.mrt")
+        Directory.CreateDirectory(Path.GetDirectoryName(layout))
+        Try
+            If Not File.Exists(layout) Then File.Copy(Path.Combine(TouchPosDatabase.SourceFolder, "Report", "Kitchen.mrt"), layout)
+        Catch ex As IOException When File.Exists(layout)
+        End Try
+        Dim output = Path.Combine(Path.GetTempPath(), "resend-kitchen-" & Guid.NewGuid().ToString("N"))
+        Stimulsoft.Report.StiReport.OutputFolder = output
+
+        S.Answers(GetType(frmResendKitchen)) = Sub(frm) Raise(frm, "btnYes_Click", Nothing, EventArgs.Empty)
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
+                                               Raise(r, "btnResendKitchen_Click", r.btnResendKitchen, EventArgs.Empty)
+                                               r.Close()
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Dim printed = Directory.GetFiles(output).Select(Function(f) File.ReadAllLines(f)).Single()
+        ' The slip is named after the bill.
+        Assert.Equal(heldNo, printed(0))
+        Assert.Contains("StockID: NASI", printed)
+        Assert.Equal({"Y"}, S.Query("Select IsPrint From AcCSD Where DocumentNo = '" & heldNo & "'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+        Directory.Delete(output, True)
+    End Sub
+
+    <Fact>
     Public Sub ScaleLabelBarcodeSellsItsItemByTheWeightOnTheLabel()
         ' Labels "21" + item barcode + the weight in grams: 21 1001 01250 is 1.25 kg of item 1001.
         DefaultSetting.sIsWeighing = "Y"
