@@ -18,6 +18,18 @@ Friend Module TouchPosDatabase
         Return cs
     End Function
 
+    ''' <summary>The program reads its layouts from Report beside the running executable, the test host's here, a
+    ''' folder that every test run on this machine shares: a layout is put there when missing and left there for the
+    ''' other runs that may be reading it.</summary>
+    Public Sub PlaceLayout(name As String)
+        Dim target = IO.Path.Combine(Application.StartupPath, "Report", name)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(target))
+        Try
+            If Not IO.File.Exists(target) Then IO.File.Copy(IO.Path.Combine(SourceFolder, "Report", name), target)
+        Catch ex As IO.IOException When IO.File.Exists(target)
+        End Try
+    End Sub
+
     ''' <summary>Runs the action while closing each error dialog the program shows, and returns what those dialogs said.</summary>
     Public Function ClosingErrorDialogs(action As Action) As List(Of String)
         Dim shown As New List(Of String)

@@ -477,13 +477,8 @@ Public Class SellingTests
         Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
         Dim heldNo = F.sHoldDocNo
         S.Execute("Update AcCSD Set Printer = '1', IsPrint = 'Y' Where DocumentNo = '" & heldNo & "'")
-        ' The kitchen layout beside the running program (the test host's), and a folder for what prints.
-        Dim layout = Path.Combine(Application.StartupPath, "Report", "Kitchen.mrt")
-        Directory.CreateDirectory(Path.GetDirectoryName(layout))
-        Try
-            If Not File.Exists(layout) Then File.Copy(Path.Combine(TouchPosDatabase.SourceFolder, "Report", "Kitchen.mrt"), layout)
-        Catch ex As IOException When File.Exists(layout)
-        End Try
+        ' The kitchen layout beside the running program, and a folder for what prints.
+        TouchPosDatabase.PlaceLayout("Kitchen.mrt")
         Dim output = Path.Combine(Path.GetTempPath(), "resend-kitchen-" & Guid.NewGuid().ToString("N"))
         Stimulsoft.Report.StiReport.OutputFolder = output
 

@@ -16,18 +16,9 @@ Public Class StandInUseTests
         Stimulsoft.Report.StiReport.OutputFolder = ReportOutput
     End Sub
 
-    ''' <summary>The program reads its layouts from Report beside the running executable, the test host's here, a
-    ''' folder that every test run on this machine shares: the layout is put there when missing and left there for the
-    ''' other runs that may be reading it.</summary>
+    ''' <summary>Runs the action with the layout in place, and no error dialog shown.</summary>
     Private Shared Sub WithLayout(name As String, action As Action)
-        Dim target = Path.Combine(Application.StartupPath, "Report", name)
-        If Not File.Exists(target) Then
-            Directory.CreateDirectory(Path.GetDirectoryName(target))
-            Try
-                File.Copy(Path.Combine(TouchPosDatabase.SourceFolder, "Report", name), target)
-            Catch ex As IOException When File.Exists(target)
-            End Try
-        End If
+        TouchPosDatabase.PlaceLayout(name)
         Assert.Empty(TouchPosDatabase.ClosingErrorDialogs(action))
     End Sub
 
