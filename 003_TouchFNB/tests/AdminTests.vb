@@ -160,13 +160,8 @@ Public Class AdminTests
 
     ''' <summary>The back-office server (stubs/SmartIMSServer) on this database, as the shop's settings name it, for the screens that check with it.</summary>
     Private Function StartBackOffice() As Diagnostics.Process
-        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        listener.Start()
-        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
-        listener.Stop()
-        Dim exe = IO.Path.Combine(TouchPosDatabase.SourceFolder, "..", "..", "stubs", "SmartIMSServer", "bin", "Debug", "net48", "SmartIMSServer.exe")
-        Dim server = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", $"""{exe}"" {port} ""{FPos.ConnectionString}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        server.StandardOutput.ReadLine()
+        Dim port = TouchPosDatabase.FreePort()
+        Dim server = TouchPosDatabase.StartStub("SmartIMSServer", $"{port} ""{FPos.ConnectionString}""")
         FPos.Execute($"Update SysSetting Set DownHost = '127.0.0.1', Downport = '{port}', DownDbName = 'TouchPOS', DownUserName = 'ADMIN', DownPassword = ''")
         FPos.Run(Sub() DefaultSetting.DefaultValue())
         Return server

@@ -30,6 +30,24 @@ Friend Module TouchPosDatabase
         End Try
     End Sub
 
+    ''' <summary>A port of 127.0.0.1 that nothing listens on now.</summary>
+    Public Function FreePort() As Integer
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+        Return port
+    End Function
+
+    ''' <summary>A stand-in server of stubs/ (its built exe, under mono), once it has said it is ready.</summary>
+    Public Function StartStub(name As String, args As String) As Diagnostics.Process
+        Dim exe = IO.Path.Combine(SourceFolder, "..", "..", "stubs", name, "bin", "Debug", "net48", name & ".exe")
+        Dim server = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", $"""{exe}"" {args}") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardInput = True})
+        server.StandardOutput.ReadLine()
+        Return server
+    End Function
+
     ''' <summary>Runs the action while closing each error dialog the program shows, and returns what those dialogs said.</summary>
     Public Function ClosingErrorDialogs(action As Action) As List(Of String)
         Dim shown As New List(Of String)

@@ -18,22 +18,6 @@ Public Class EInvoiceTests
         FPos.Messages.Clear()
     End Sub
 
-    Private Shared Function FreePort() As Integer
-        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        listener.Start()
-        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
-        listener.Stop()
-        Return port
-    End Function
-
-    Private Shared Function StartStub(name As String, args As String) As Diagnostics.Process
-        Dim exe = IO.Path.Combine(TouchPosDatabase.SourceFolder, "..", "..", "stubs", name, "bin", "Debug", "net48", name & ".exe")
-        Dim server = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", $"""{exe}"" {args}") With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardInput = True})
-        server.StandardOutput.ReadLine()
-        Return server
-    End Function
-
     <Fact>
     Public Sub BuyerTinIsVerifiedOnlyWithTheIdItIsRegisteredWith()
         Dim imsPort = FreePort()

@@ -16,14 +16,6 @@ Public Class LoyaltyFixture
     Public ReadOnly Rms As Global.RazerRMSServer
     Public Const RmsKey As String = "MDEyMzQ1Njc4OWFi", RmsVector As String = "dmVjdG9yMTI="
 
-    Public Shared Function FreePort() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Return port
-    End Function
-
     Public Sub New()
         TouchPosDatabase.Use()
         DefaultSetting.sTerminal = FuncLib.OpenSql("Select Terminal From SysTerminalSetting").Rows(0)(0).ToString

@@ -180,10 +180,7 @@ Public Class PaymentTests
     ''' each request's path and body in requests. Stopped by the caller.
     ''' </summary>
     Private Shared Function StartGateway(answer As String, requests As List(Of String)) As Net.HttpListener
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
+        Dim port = TouchPosDatabase.FreePort()
         Dim listener As New Net.HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
         listener.Start()
