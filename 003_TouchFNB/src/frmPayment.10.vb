@@ -43,6 +43,7 @@ Partial Public Class frmPayment
                     .IsForceBankName = dr("IsForceBankName")
                     .IsForceCardNo = dr("IsForceCardNo")
                     .IsForceApprovalCode = dr("IsForceApprovalCode")
+                    .IsForceCheckUniqueCardNo = dr("IsForceCheckUniqueCardNo").ToString
                     .Height = 55
                     .Width = 97
                     .Appearance.TextOptions.WordWrap = WordWrap.Wrap
@@ -145,6 +146,7 @@ Partial Public Class frmPayment
                     .IsForceBankName = dr("IsForceBankName")
                     .IsForceCardNo = dr("IsForceCardNo")
                     .IsForceApprovalCode = dr("IsForceApprovalCode")
+                    .IsForceCheckUniqueCardNo = dr("IsForceCheckUniqueCardNo").ToString
                     .Height = 55
                     .Width = 97
                     .ButtonStyle = BorderStyles.Simple

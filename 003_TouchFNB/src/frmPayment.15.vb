@@ -5,7 +5,7 @@ Imports SmartIMSConnectionLib
 Partial Public Class frmPayment
     Inherits System.Windows.Forms.Form
 
-    Private Shared mRespBuffer() As Byte
+    Private Shared mRespBuffer As Byte() = New Byte(1024) {}
 
     Public Function IncardRedeemStamp(sStamp As String, sIncardPassword As String, dtStampRedeem As DataTable) As Boolean
         Dim incardStampTRX As New FNBDataSetTableAdapters.AcCSMINCardStampTrxTableAdapter

@@ -258,6 +258,7 @@ Partial Public Class frmPayment
         rdPayment.ForeColor = Color.Black
         txtPaymentAmount.Properties.AdvancedModeOptions.Label = "Amount"
         IsEnableDeposit = "N"
+        bPayDeposit = False
     End Sub
 
     Public Sub RemoveRestoreFile(ByVal DocumentNo As String)

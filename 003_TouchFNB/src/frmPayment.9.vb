@@ -74,6 +74,7 @@ Partial Public Class frmPayment
                         .IsForceBankName = CStr(dr("IsForceBankName"))
                         .IsForceCardNo = CStr(dr("IsForceCardNo"))
                         .IsForceApprovalCode = CStr(dr("IsForceApprovalCode"))
+                        .IsForceCheckUniqueCardNo = dr("IsForceCheckUniqueCardNo").ToString
                         .Height = 55
                         .Width = 97
                         .Appearance.TextOptions.WordWrap = WordWrap.Wrap
@@ -173,6 +174,7 @@ Partial Public Class frmPayment
                         .IsForceBankName = CStr(dr("IsForceBankName"))
                         .IsForceCardNo = CStr(dr("IsForceCardNo"))
                         .IsForceApprovalCode = CStr(dr("IsForceApprovalCode"))
+                        .IsForceCheckUniqueCardNo = dr("IsForceCheckUniqueCardNo").ToString
                         .Height = 55
                         .Width = 97
                         .ButtonStyle = BorderStyles.NoBorder

@@ -30,6 +30,18 @@ Partial Public Class frmPayment
             If due <> 0 Then txtPaymentAmount.Text = due.ToString("0.00")
         End If
 
+        ' A deposit line is taken only when it passes the deposit checks (btnPayDeposit_Click),
+        ' which mark the payment as a deposit; a refused line leaves that mark as it was.
+        If btn.IsEnableDeposit = "Y" Then
+            Dim bDeposit As Boolean = bPayDeposit
+            bPayDeposit = False
+            btnPayDeposit_Click(btn, e)
+            If Not bPayDeposit Then
+                bPayDeposit = bDeposit
+                Exit Sub
+            End If
+        End If
+
         Dim drAcsm As DataRow = CType(frmMain.BSAccsm.Current, DataRowView).Row
         Select Case btn.PaymentType.ToUpper
             Case "PAYSYS"
@@ -49,6 +61,8 @@ Partial Public Class frmPayment
             Case PaymentType.GetPaymentTypeNames().ToUpper
                 DoiPay88MerchantScanPayment(PaymentType.PaymentTypesEnum.All)
             Case "TOUCHNGO"
+                ' The reply timer takes the device's answer, as for a refund (frmPayment.8).
+                WaitReplyTimer.Enabled = True
                 ProcessTouchNGO(drAcsm("DocumentNo").ToString, btn.PaymentCode, 0, "", "SALES")
             Case "FASSPAY"
                 FASSPAYPayment(btn.PaymentCode)
@@ -76,6 +90,10 @@ Partial Public Class frmPayment
             Case "INCARDVC"
                 Using frm As New frmInCardVoucherRedeem
                     frm.ShowReDeem()
+                End Using
+            Case "RAZEREWALL"
+                Using frm As New frmRazerPay
+                    frm.ShowReDeem(CDec(txtPaymentAmount.Text))
                 End Using
             Case Else
                 IsCardPayment = btn.IsForceCardNo = "Y"
@@ -140,6 +158,16 @@ Partial Public Class frmPayment
         dr.EndEdit()
         FNBDataSet.AcCSMPayment.Rows.Add(dr)
         BSAcCSMPayment.Position = BSAcCSMPayment.Count - 1
+        ' A voucher line has its row in dtVoucher under its card number (btnDelete_ButtonClick
+        ' drops it with the line); Payment records each one as used.
+        If dr("PaymentType").ToString = "VOUCHER" Then
+            Dim drVoucher As DataRow = dtVoucher.NewRow
+            drVoucher("DocumentNo") = dr("DocumentNo")
+            drVoucher("VoucherNo") = dr("CardNo")
+            drVoucher("Amount") = dr("Amount")
+            drVoucher("CreateBy") = frmLogin.sCashier
+            dtVoucher.Rows.Add(drVoucher)
+        End If
 
         txtPaymentAmount.Text = ""
         txtCardNo2.Text = ""

@@ -2574,6 +2574,7 @@ CREATE TABLE AcPayment (
     IsForceBankName nvarchar(1) NULL,
     IsForceCardNo nvarchar(1) NULL,
     IsForceApprovalCode nvarchar(1) NULL,
+    IsForceCheckUniqueCardNo nvarchar(1) NULL,
     DisplayButtonText nvarchar(20) NULL,
     DisplayButtonImage varbinary(max) NULL,
     POSShortCutKey nvarchar(20) NULL
@@ -3394,7 +3395,8 @@ CREATE TABLE AcSurveyQuestion (
 GO
 CREATE TABLE AcSurveyTemplateD (
     AcSurveyQuestionID nvarchar(255) NULL,
-    AcSurveyTemplateMID nvarchar(255) NULL
+    AcSurveyTemplateMID nvarchar(255) NULL,
+    ItemDisplaySeq int NULL
 )
 GO
 CREATE TABLE AcTaxEffectiveAs (
