@@ -127,6 +127,28 @@ Public Class PaymentTests
                     weChat.btnClose.PerformClick()
                 End If
             End If
+            ' The deposit's order details: a name and telephone number, then Save.
+            Dim order = TryCast(f, frmOrderInfo)
+            If order IsNot Nothing AndAlso order.Modal Then
+                order.txtCustomerName.Text = "Ali" : order.txtShipTel1.Text = "0123456789"
+                order.btnSave.PerformClick()
+            End If
+            ' The survey: the first answer of each question, then Submit.
+            Dim survey = TryCast(f, frmSurvey)
+            If survey IsNot Nothing AndAlso survey.Modal Then
+                For Each answers In survey.Controls.Find("pnlA0", True).Concat(survey.Controls.Find("pnlA1", True))
+                    CType(answers.Controls(0), SurveyAnswerButtons).Checked = True
+                Next
+                survey.btnDone.PerformClick()
+            End If
+            ' The Razer e-wallet screen: the amount it shows is kept, the code is scanned once, then it is closed.
+            Dim razer = TryCast(f, frmRazerPay)
+            If razer IsNot Nothing AndAlso razer.Modal AndAlso mScanned.Add(razer) Then
+                mDialogs.Add("E-wallet " & razer.lblAmount.Text)
+                razer.txtBarcode.Text = "112233445566"
+                razer.btnPayment.PerformClick()
+                razer.btnClose.PerformClick()
+            End If
             ' The MIFARE balance screen: what it shows is kept, then it is closed.
             Dim balance = TryCast(f, frmMifareCheckBalance)
             If balance IsNot Nothing AndAlso balance.Modal Then
@@ -278,6 +300,24 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
+    Public Sub SurveyOfTheActiveCampaignShowsItsQuestionsInOrderAndSavesTheAnswers()
+        AddPaymentType("CASH", "CASH", 1)
+        Exec("DELETE FROM AcCSMSurveyResult; DELETE FROM AcSurveyCampaign; DELETE FROM AcSurveyTemplateD; DELETE FROM AcSurveyQuestion; DELETE FROM AcSurveyAnswer; " &
+             "INSERT INTO AcSurveyCampaign VALUES ('C1', 'T1', @p0, @p0); INSERT INTO AcSurveyTemplateD VALUES ('Q2', 'T1', 2), ('Q1', 'T1', 1); " &
+             "INSERT INTO AcSurveyQuestion VALUES ('Food?', 'Q1', 'Y'), ('Again?', 'Q2', 'Y'); INSERT INTO AcSurveyAnswer VALUES ('A1', 'Good', 'Q1', 1), ('A2', 'Yes', 'Q2', 1)", Date.Today)
+        TouchFNB.My.MyProject.Forms.frmMain.IsDoneSurvey = False
+        Try
+            NewSale(5D)
+            Pay(Tender("CASH", "5"))
+        Finally
+            Exec("DELETE FROM AcSurveyCampaign")
+        End Try
+        Dim answers = Query("SELECT ItemNo, AcSurveyQuestionID, SurveyAnswer FROM AcCSMSurveyResult ORDER BY ItemNo").Rows.Cast(Of DataRow)
+        Assert.Equal({"1 Q1 1. Good", "2 Q2 2. Yes"}, answers.Select(Function(r) String.Join(" ", r.ItemArray)).ToArray())
+        Assert.Equal("C", Saved().Sale.Rows.Cast(Of DataRow).Single()("Status"))
+    End Sub
+
+    <Fact>
     Public Sub SplitPaymentCompletesTheSaleOnTheLineThatCoversIt()
         AddPaymentType("CASH", "CASH", 1)
         AddPaymentType("VISA", "CARD", 2)
@@ -307,6 +347,43 @@ Public Class PaymentTests
         Assert.Contains(mDialogs, Function(d) d.Contains("Payment is more than the Total Amount without change."))
         Assert.Equal(0, Saved().Sale.Rows.Count)
         Assert.Equal(0, Saved().Lines.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub VoucherIsRecordedAsUsedAndRefusedTheSecondTime()
+        AddPaymentType("VOUCHER", "VOUCHER", 1)
+        Exec("UPDATE AcPayment SET IsForceCardNo = 'Y', IsForceCheckUniqueCardNo = 'Y'; DELETE FROM AcVoucherTrx; DELETE FROM AcVoucherD; INSERT INTO AcVoucherD (VoucherNo, VoucherUsedCount) VALUES ('V100', 0)")
+        Dim useVoucher = Sub(screen As frmPayment)
+                             screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Single().PerformClick()
+                             screen.txtCardNo2.Text = "V100"
+                             screen.btnAdd.PerformClick()
+                         End Sub
+        NewSale(10D)
+        Pay(useVoucher)
+        NewSale(10D)
+        Pay(useVoucher)
+        Assert.Contains("Card No. already used for this Payment Type.", mDialogs)
+        Assert.Equal("CS100", Saved().Sale.Rows.Cast(Of DataRow).Single()("DocumentNo"))
+        Dim trx = Query("SELECT ReceiptNo, VoucherNo FROM AcVoucherTrx").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"CS100", "V100"}, {trx("ReceiptNo").ToString(), trx("VoucherNo").ToString()})
+        Assert.Equal(1, CInt(Query("SELECT VoucherUsedCount FROM AcVoucherD").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub DepositIsTakenAndTheBillHeldWithIt()
+        AddPaymentType("CASH", "CASH", 1)
+        Exec("UPDATE AcPayment SET IsEnableDeposit = 'Y'; INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'H', 'RN', 7), (@p0, 'D', 'DEP', 3)", DefaultSetting.sTerminal)
+        NewSale(20D)
+        Pay(Sub(screen)
+                screen.rdDeposit.PerformClick()
+                screen.txtPaymentAmount.Text = "5"
+                screen.pnlPaymentTypeDeposit.Controls.OfType(Of PaymentTypeButton)().Single().PerformClick()
+                screen.btnPaymentOK2.PerformClick()
+            End Sub)
+        Assert.DoesNotContain(mDialogs, Function(d) d.Contains("Payment less than the Total Amount."))
+        Dim bill = Query("SELECT DocumentNo, Status, Deposit, DepositNo, CustomerName FROM AcCSM").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"H7", "O", "5.00", "D3", "Ali"}, {bill("DocumentNo").ToString(), bill("Status").ToString(), CDec(bill("Deposit")).ToString("0.00"), bill("DepositNo").ToString(), bill("CustomerName").ToString()})
+        Assert.Equal("D3", Query("SELECT DepositNo FROM AcCSMPayment WHERE DocumentNo = 'H7'").Rows.Cast(Of DataRow).Single()(0))
     End Sub
 
     <Fact>
@@ -500,6 +577,42 @@ Public Class PaymentTests
         Assert.Equal("WECHAT", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
         Dim settle = Query("SELECT AcPaymentCode, Amount, MerchantId, CardNo FROM AcCSMPaymentSettle WHERE DocumentNo = @p0", s.Sale.Rows(0)("DocumentNo")).Rows.Cast(Of DataRow).Single()
         Assert.Equal({"WECHAT", "9.90", "STORE9", "WECHATPAY"}, {settle("AcPaymentCode").ToString(), CDec(settle("Amount")).ToString("0.00"), settle("MerchantId").ToString(), settle("CardNo").ToString()})
+    End Sub
+
+    <Fact>
+    Public Sub RazerEWalletButtonOpensItsScreenAndAnUnansweredScanAddsNoLine()
+        AddPaymentType("RAZER", "RAZEREWALL", 1)
+        Exec("DELETE FROM AcRazerEWalletStore; INSERT INTO AcRazerEWalletStore (AcTerminalID, MerchantID, MerchantKey, MerchantAppCode, ServiceUrlProduction, ServiceUrlProduction2, IsActive) " &
+             "VALUES (@p0, 'M1', @p1, 'APP1', 'http://127.0.0.1:9', 'http://127.0.0.1:9', 'Y')", DefaultSetting.sTerminal, FuncLib.EncryptData("key"))
+        NewSale(7.5D)
+        Pay(Tender("RAZER", ""))
+        Assert.Contains("E-wallet 7.50", mDialogs)
+        Assert.Equal(0, Saved().Sale.Rows.Count)
+        Assert.Equal(0, Saved().Lines.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TouchNGoButtonSendsThePaymentToTheDeviceAndWaitsForTheCard()
+        AddPaymentType("TNG", "TOUCHNGO", 1)
+        Exec("UPDATE SysTerminalSetting SET TouchNGoPortName = 'COM8', TouchNGoAccessCode = 'A1', TouchNGoTerminalID = 'TNG00001' WHERE Terminal = @p0", DefaultSetting.sTerminal)
+        ' A device on the port that answers nothing: the card is never placed.
+        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
+            IO.Path.Combine(Environment.CurrentDirectory, "COM8") & """") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim shown As String = Nothing
+        Try
+            Assert.StartsWith("ready", device.StandardOutput.ReadLine())
+            NewSale(8.5D)
+            Pay(Tender("TNG", ""),
+                Sub(screen)
+                    shown = TouchFNB.My.MyProject.Forms.frmProcess.ProgressPanel.Caption
+                    TouchFNB.My.MyProject.Forms.frmProcess.Close()
+                End Sub)
+        Finally
+            device.StandardInput.Close()
+            If Not device.WaitForExit(3000) Then device.Kill()
+        End Try
+        Assert.Equal("TouchNGo-Payment", shown)
+        Assert.Equal(0, Saved().Sale.Rows.Count)
     End Sub
 
     <Fact>
