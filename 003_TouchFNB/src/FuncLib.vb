@@ -3446,6 +3446,8 @@ terr:
     Public Sub ShowDialogWithSplash(ByVal Currentform As Form, ByVal Popupform As Form)
         Dim handle As IOverlaySplashScreenHandle = Nothing
         Dim bIsTopMost As Boolean = False
+        'Mono enables the screens a modal form disabled only when it closes, not when it disposes itself
+        Dim enabledForms As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Enabled).ToList()
         Try
             'Show Progress Panel
             handle = ShowProgressPanel(Currentform)
@@ -3470,10 +3472,14 @@ terr:
             End If
 
             'Disable Form TopMost  after close the form
-            Popupform.TopMost = False
+            If Not Popupform.IsDisposed Then Popupform.TopMost = False
 
             'Close Progress Panel
             CloseProgressPanel(handle)
+
+            For Each f In enabledForms.Where(Function(x) Not x.IsDisposed)
+                f.Enabled = True
+            Next
         End Try
     End Sub
 

@@ -473,6 +473,7 @@ Partial Public Class frmPayment
         Else
             ' The form is disposed before the follow-up calls on frmMain, so nothing after this
             ' may use its controls.
+            Me.Close()
             Me.Dispose()
             frmMain.checkINCard_IsEnableNewTranPromptScanINCardMember()
 

@@ -65,6 +65,7 @@ Partial Public Class frmPayment
         ' Runs after the dialog whether the refund succeeded, failed or threw. This form is
         ' disposed and the current sale is always undone. Nothing on Me may be used after this
         ' line.
+        Me.Close()
         Me.Dispose()
         frmMain.UndoNewSales()
     End Sub

@@ -618,6 +618,7 @@ Partial Public Class frmPayment
             ' The summary stays up until the TimerClose countdown from iTimer runs out.
             TimerClose.Enabled = True
         Else
+            MyBase.Close()
             MyBase.Dispose()
             frmMain.checkINCard_IsEnableNewTranPromptScanINCardMember()
             If DefaultSetting.sIsSalesPerson = "Y" Then

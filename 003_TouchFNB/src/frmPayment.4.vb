@@ -263,6 +263,7 @@ Partial Public Class frmPayment
             TimerClose.Enabled = True
 
         Else
+            MyBase.Close()
             MyBase.Dispose()
         End If
     End Sub

@@ -316,6 +316,7 @@ Partial Public Class frmPayment
             End If
             ' The handler keeps running after Dispose. The lines below read only fields and
             ' frmMain state.
+            MyBase.Close()
             MyBase.Dispose()
 
             If frmMain.bRefund Then

@@ -263,7 +263,8 @@ Namespace DevExpress.XtraSplashScreen
         Public Property Opacity As Double
     End Class
 
-    ''' <summary>Shows a shaded, borderless window over a form while it waits, and closes it again.</summary>
+    ''' <summary>Shows a shaded, borderless window over a form while it waits, and closes it again. The shade is drawn over
+    ''' a copy of the form as it is on screen, since a window's Opacity needs a compositor that X may lack.</summary>
     Public Class SplashScreenManager
         Inherits Component
 
@@ -283,10 +284,17 @@ Namespace DevExpress.XtraSplashScreen
         Public Shared Function ShowOverlayForm(owner As Control, options As OverlayWindowOptions) As IOverlaySplashScreenHandle
             Dim top = If(owner Is Nothing, Nothing, owner.FindForm())
             If top Is Nothing Then Return New OverlayHandle
+            Dim bounds = top.RectangleToScreen(top.ClientRectangle)
+            Dim shade = If(options Is Nothing OrElse options.BackColor.IsEmpty, Color.Black, options.BackColor)
+            Dim opacity = If(options Is Nothing OrElse options.Opacity <= 0, 0.5, Math.Min(options.Opacity, 1))
+            Dim picture As New Bitmap(Math.Max(bounds.Width, 1), Math.Max(bounds.Height, 1))
+            Using g = Graphics.FromImage(picture), b As New SolidBrush(Color.FromArgb(CInt(opacity * 255), shade))
+                g.CopyFromScreen(bounds.Location, Point.Empty, picture.Size)
+                g.FillRectangle(b, 0, 0, picture.Width, picture.Height)
+            End Using
             Dim w As New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual,
-                                    .BackColor = If(options Is Nothing OrElse options.BackColor.IsEmpty, Color.Black, options.BackColor),
-                                    .Opacity = If(options Is Nothing OrElse options.Opacity <= 0, 0.5, options.Opacity),
-                                    .Bounds = top.RectangleToScreen(top.ClientRectangle)}
+                                    .BackgroundImage = picture, .Bounds = bounds}
+            AddHandler w.Disposed, Sub() picture.Dispose()
             w.Show(top)
             Return New OverlayHandle With {.Window = w}
         End Function
