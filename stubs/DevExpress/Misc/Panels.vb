@@ -273,11 +273,12 @@ Namespace DevExpress.XtraSplashScreen
 
         Public Property ClosingDelay As Integer
 
+        ''' <summary>Disposes the window: Mono ignores Close on a window that a modal form left disabled.</summary>
         Private Class OverlayHandle
             Implements IOverlaySplashScreenHandle
             Public Window As Form
             Public Sub Close() Implements IOverlaySplashScreenHandle.Close
-                If Window IsNot Nothing AndAlso Not Window.IsDisposed Then Window.Close()
+                If Window IsNot Nothing Then Window.Dispose()
             End Sub
         End Class
 
