@@ -354,7 +354,7 @@ Public Class PaymentTests
         AddPaymentType("VOUCHER", "VOUCHER", 1)
         Exec("UPDATE AcPayment SET IsForceCardNo = 'Y', IsForceCheckUniqueCardNo = 'Y'; DELETE FROM AcVoucherTrx; DELETE FROM AcVoucherD; INSERT INTO AcVoucherD (VoucherNo, VoucherUsedCount) VALUES ('V100', 0)")
         Dim useVoucher = Sub(screen As frmPayment)
-                             screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Single().PerformClick()
+                             Tender("VOUCHER", "10")(screen)
                              screen.txtCardNo2.Text = "V100"
                              screen.btnAdd.PerformClick()
                          End Sub
