@@ -363,9 +363,11 @@ Public Class PaymentTests
             Assert.Contains(mDialogs, Function(d) d.Contains("1234567890 Already Blocked"))
             Assert.Equal(0, savedWhileBlocked)
             Assert.Equal(1, Saved().Sale.Rows.Count)
-            Dim trx = Query("SELECT MifareTrxType, MifareCardNo, MifareOpenValue, MifareValue, MifareBalanceValue FROM AcCSMMifareTrx")
+            Dim trx = Query("SELECT MifareTrxType, MifareCardNo, MifareOpenValue, MifareValue, MifareBalanceValue, MifareOriginalDataValue, MifareUpdatedDataValue FROM AcCSMMifareTrx")
             Assert.Equal(1, trx.Rows.Count)
             Assert.Equal("1234567890", trx.Rows(0)("MifareCardNo"))
+            ' The reader's replies to the read and to the write, as it gave them.
+            Assert.Equal({"1234567890000100005000", "1234567890005000008000"}, {trx.Rows(0)("MifareOriginalDataValue"), trx.Rows(0)("MifareUpdatedDataValue")})
             Assert.Equal(50D, CDec(trx.Rows(0)("MifareOpenValue")))
             Assert.Equal(80D, CDec(trx.Rows(0)("MifareBalanceValue")))
             ' The sales screen's balance check (right 10231) reads the card as the top-up left it.

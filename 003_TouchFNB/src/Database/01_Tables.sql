@@ -1365,9 +1365,9 @@ CREATE TABLE AcCSMMifareTrx (
     MifareTrxType nvarchar(max) NULL,
     MifareCardNo nvarchar(max) NULL,
     MifareOpenValue decimal(18,2) NULL,
-    MifareOriginalDataValue decimal(18,2) NULL,
+    MifareOriginalDataValue nvarchar(max) NULL,
     MifareValue decimal(18,2) NULL,
-    MifareUpdatedDataValue decimal(18,2) NULL,
+    MifareUpdatedDataValue nvarchar(max) NULL,
     MifareBalanceValue decimal(18,2) NULL
 )
 GO
