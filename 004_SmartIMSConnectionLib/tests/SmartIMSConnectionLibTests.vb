@@ -151,6 +151,20 @@ Public Class SmartIMSConnectionLibTests
     End Sub
 
     <Fact>
+    Public Sub MagentoOrderStatus_MovesTheOrderOrReportsItUnknown()
+        Dim errors As New SmartAccErrMsgList, done As Boolean
+        With SmartConnectionLib.Instance
+            .DBExecuteSQL("Create Table AcMagentoOrderM (MG_Increment_ID nvarchar(50), MG_Status nvarchar(50)); Insert Into AcMagentoOrderM Values ('100000021', 'pending')", errors)
+            .DoMagentoUpdateOrderStatus("S1", "Store", "Y", "1", "", "", "", 21, "100000021", "complete", "", "KL01", "T1", "ADMIN", errors, done)
+            Assert.True(done)
+            Assert.Equal("complete", New SmartCommand("Select MG_Status From AcMagentoOrderM").ExecuteDataTable(errors).Rows(0)(0))
+            .DoMagentoUpdateOrderStatus("S1", "Store", "Y", "1", "", "", "", 22, "100000022", "complete", "", "KL01", "T1", "ADMIN", errors, done)
+            Assert.False(done)
+        End With
+        Assert.Empty(errors)
+    End Sub
+
+    <Fact>
     Public Sub UnreachableServer_LoginThrowsAndQueriesReportTheError()
         SmartIMSSocket.Instance.InitSocketInstance(String.Format("127.0.0.1:{0}/bin", BackOfficeServers.FreePort()))
         Assert.ThrowsAny(Of Exception)(Sub() SmartIMSSocket.Instance.LoginWithEncryptPassword("ADMIN", "encrypted", "BackOffice"))

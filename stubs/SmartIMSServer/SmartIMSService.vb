@@ -78,6 +78,29 @@ Public Class SmartIMSService
             Return ex.Message
         End Try
     End Function
+
+    ''' <summary>Sets the web store order's status (AcMagentoOrderM.MG_Status, found by its increment id);
+    ''' answers one row whose RequestIsSuccess is Y, or N when no order has that id.</summary>
+    Public Function DoMagentoOrderStatusUpdate(AcMagentoStoreID As String, AcMagentoStoreDesc As String, IsActive As String, MagentoStoreID As String,
+                                               MagentoAPIUrl As String, MagentoUserName As String, MagentoPassword As String, MG_Entity_ID As Long,
+                                               MG_Increment_ID As String, MG_Status_UpdateTo As String, AcClientSocketID As String,
+                                               AcLocationID As String, AcTerminalID As String, AcPersonalID As String) As Binary
+        Dim updated As Integer
+        Using connection As New SqlConnection(FSession.ConnectionString),
+              command As New SqlCommand("Update AcMagentoOrderM Set MG_Status=@Status Where MG_Increment_ID=@IncrementID", connection)
+            command.Parameters.AddWithValue("@Status", MG_Status_UpdateTo)
+            command.Parameters.AddWithValue("@IncrementID", MG_Increment_ID)
+            connection.Open()
+            updated = command.ExecuteNonQuery()
+        End Using
+        Dim result As New DataSet("MagentoOrderStatus")
+        result.Tables.Add("Result").Columns.Add("RequestIsSuccess")
+        result.Tables(0).Rows.Add(If(updated > 0, "Y", "N"))
+        Dim stream As New Binary
+        result.WriteXml(stream, XmlWriteMode.WriteSchema)
+        stream.Position = 0
+        Return stream
+    End Function
 End Class
 
 ''' <summary>Login to a database of the server by its name. The password is not checked: this
