@@ -110,7 +110,7 @@ Public Class frmBankInRecon
 
                                                           Union All
                                                         
-                                                          Select Amount , DocumentDate, 0 as AmountChange
+                                                          Select AP.Amount , DocumentDate, 0 as AmountChange
                                                           from AcCSMPayment AP 
                                                           Left Join AcCSM A on AP.DocumentNo = A.DocumentNo
                                                           Left Join AcPayment P on Ap.AcPaymentCode = P.AcPaymentCode 

@@ -199,6 +199,49 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub BankInMakesTheDaysRecordTakesABankInAndPostsTheClosedDay()
+        Using server = StartBackOffice()
+            Try
+                FPos.Execute("Update SysSetting Set UpCounter = 'KL01'")
+                FPos.Run(Sub() DefaultSetting.DefaultValue())
+                ' A cash sale of the day as the back office holds it: 20.00 paid, 4.50 change.
+                FPos.Execute($"Insert Into AcCSM (DocumentNo, DocumentDate, AcLocationId, IsDepositTransaction, AmountChange) Values ('BIR-CS1', '{Date.Today:yyyy-MM-dd}', 'KL01', 'N', 4.5); " &
+                             "Insert Into AcCSMPayment (DocumentNo, AcPaymentCode, Amount) Values ('BIR-CS1', 'CASH', 20)")
+                FPos.OnScreen("frmBankInReconDetails") = Sub(d)
+                                                             CType(d, frmBankInReconDetails).txtBankInAmount.Text = "15.50"
+                                                             CType(d, frmBankInReconDetails).btnSave.PerformClick()
+                                                         End Sub
+                FPos.Run(Sub()
+                             Dim f = CType(FPos.DefaultForm("frmBankInRecon"), frmBankInRecon)
+                             f.Show()
+                             Click(f, "btnNewReconcilation_Click")
+                             Click(f, "btnCloseReconcilation_Click")
+                             f.Dispose()
+                         End Sub)
+                Dim day = FPos.Query("Select BusinessDate, CashAmount, TotalBankInAmount, OutstandingAmount, Status, IsSync From AcPOSCashBankInM Where AcLocationID = 'KL01'").Rows.Cast(Of DataRow).Single()
+                Assert.Equal({Date.Today.ToString(), "15.50", "15.50", "0.00", "Closed", "Y"}, day.ItemArray.Select(Function(v) v.ToString()))
+                Assert.Equal({"frmBankInReconDetails", "frmDialog: Reconcilliation Record Inserted.", "frmConfirmDialog: Are you sure you want to POST?"}, FPos.Messages)
+            Finally
+                FPos.OnScreen.Remove("frmBankInReconDetails")
+                server.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientSocketCheckAsksTheBackOfficeWithoutAnError()
+        Using server = StartBackOffice()
+            Try
+                FPos.Execute("Delete From AcClientSocketLog; Delete From SysLogTrxErr")
+                FuncLib.CheckTrigger().Wait()
+                Assert.Empty(FPos.Query("Select ErrorMessage From SysLogTrxErr Where ModuleCode = '99000'").Rows)
+            Finally
+                server.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CustomerScreenShowsTheScannedItemAndTheBillTotal()
         FPos.Execute("Update SysTerminalSetting Set IsLinkScreenDisplay = 'Y' Where Terminal = HOST_NAME()")
         FPos.Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, " &

@@ -1199,6 +1199,7 @@ CREATE TABLE AcCSM (
     Cash decimal(18,2) NULL,
     Cashier nvarchar(10) NULL,
     Change decimal(18,2) NULL,
+    AmountChange decimal(18,2) NULL,
     DocumentTime datetime NULL,
     Card decimal(18,2) NULL,
     Other decimal(18,2) NULL,
@@ -1544,7 +1545,9 @@ CREATE TABLE AcCSMPayment (
 GO
 CREATE TABLE AcCSMPaymentDeposit (
     DocumentNo nvarchar(255) NULL,
-    AcPaymentCode nvarchar(255) NULL
+    AcPaymentCode nvarchar(255) NULL,
+    Amount decimal(18,2) NULL,
+    DepositDate datetime NULL
 )
 GO
 CREATE TABLE AcCSMPaymentLog (

@@ -327,6 +327,50 @@ BEGIN
 END
 GO
 
+-- Bank-in reconciliation, on the back office: a day's record (AcPOSCashBankInM) and its bank-in,
+-- petty cash, other and loose change lines (AcPOSCashBankInD), in the order the screens pass them.
+CREATE PROCEDURE dbo.pfAcPOSCashBankInMAddNew @DocumentNo nvarchar(50), @BusinessDate datetime, @AcLocationID nvarchar(50),
+    @AcTerminalID nvarchar(50), @AcPersonalID nvarchar(50), @CashAmountUpdateDate datetime, @CashAmountUpdateDateTime datetime,
+    @Status nvarchar(20), @CashAmount decimal(18,2), @TotalBankInAmount decimal(18,2), @TotalPettyCashAmount decimal(18,2),
+    @TotalOtherAmount decimal(18,2), @TotalLooseChangeAmount decimal(18,2), @TotalReconAmount decimal(18,2),
+    @OutstandingAmount decimal(18,2), @CreateBy nvarchar(50), @CreateDate datetime, @EditBy nvarchar(50), @EditDate datetime
+AS
+INSERT INTO AcPOSCashBankInM (DocumentNo, BusinessDate, AcLocationID, AcTerminalID, AcPersonalID, CashAmountUpdateDate,
+    CashAmountUpdateDateTime, Status, CashAmount, TotalBankInAmount, TotalPettyCashAmount, TotalOtherAmount,
+    TotalLooseChangeAmount, TotalReconAmount, OutstandingAmount, CreateBy, CreateDate, EditBy, EditDate)
+VALUES (@DocumentNo, @BusinessDate, @AcLocationID, @AcTerminalID, @AcPersonalID, @CashAmountUpdateDate,
+    @CashAmountUpdateDateTime, @Status, @CashAmount, @TotalBankInAmount, @TotalPettyCashAmount, @TotalOtherAmount,
+    @TotalLooseChangeAmount, @TotalReconAmount, @OutstandingAmount, @CreateBy, @CreateDate, @EditBy, @EditDate)
+GO
+
+CREATE PROCEDURE dbo.pfAcPOSCashBankInDAddNew @AcPOSCashBankInDID nvarchar(50), @DocumentNo nvarchar(50), @ItemNo int,
+    @ActionDate datetime, @AcPersonalID nvarchar(50), @BankInAmount decimal(18,2), @BankInRemark nvarchar(200),
+    @PettyCashAmount decimal(18,2), @PettyCashRemark nvarchar(200), @OtherAmount decimal(18,2), @OtherRemark nvarchar(200),
+    @LooseChangeAmount decimal(18,2), @BeginTime datetime, @EndTime datetime, @CreateBy nvarchar(50), @CreateDate datetime,
+    @EditBy nvarchar(50), @EditDate datetime
+AS
+INSERT INTO AcPOSCashBankInD (AcPOSCashBankInDID, DocumentNo, ItemNo, ActionDate, AcPersonalID, BankInAmount, BankInRemark,
+    PettyCashAmount, PettyCashRemark, OtherAmount, OtherRemark, LooseChangeAmount, BeginTime, EndTime, CreateBy, CreateDate,
+    EditBy, EditDate)
+VALUES (@AcPOSCashBankInDID, @DocumentNo, @ItemNo, @ActionDate, @AcPersonalID, @BankInAmount, @BankInRemark,
+    @PettyCashAmount, @PettyCashRemark, @OtherAmount, @OtherRemark, @LooseChangeAmount, @BeginTime, @EndTime, @CreateBy, @CreateDate,
+    @EditBy, @EditDate)
+GO
+
+-- Posting hands a closed day over to the accounts: it is marked synced (IsSync 'Y').
+CREATE PROCEDURE dbo.pfPostCARPOSCashBankIn @DocumentNo nvarchar(50)
+AS
+UPDATE AcPOSCashBankInM SET IsSync = 'Y' WHERE DocumentNo = @DocumentNo AND Status = 'Closed'
+GO
+
+-- Whether a client socket's cash sales sync is stale (last logged more than an hour ago), so
+-- that the POS restarts it: one row, IsRestartClientSocket 'Y' or 'N'.
+CREATE PROCEDURE dbo.pfGetAcClientSocketSyncAsCashSalesTaskToRestart @AcClientSocketID nvarchar(40)
+AS
+SELECT CASE WHEN MAX(LogDateTime) < DATEADD(hour, -1, GETDATE()) THEN 'Y' ELSE 'N' END AS IsRestartClientSocket
+FROM AcClientSocketLog WHERE LogTaskID = 'CashSales'
+GO
+
 -- Detail reports over a period, each code range left empty meaning "all".
 CREATE PROCEDURE dbo.PfRpPosDailyDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
     @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
