@@ -39,6 +39,7 @@ Public Class frmBackup
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs)
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -172,6 +173,7 @@ Public Class frmBackup
         sSQL = "Update AcDatabase SET BackupPath=" & stQuotedStr(txtBackupPath.Text) & ""
         Dim resultTbl As DataTable
         resultTbl = FuncLib.ExecuteSQLCommand(sSQL)
+        Me.Close()
         Me.Dispose()
     End Sub
 

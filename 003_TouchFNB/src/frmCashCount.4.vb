@@ -122,16 +122,19 @@ Partial Public Class frmCashCount
 
         If DefaultSetting.sIsUseOpenCounter = "Y" And DefaultSetting.sCounterStatus = "C" And frmCloseCounter.Created And DefaultSetting.sIsPrintCashCount = "Y" Then
             btnPrint.PerformClick()
+            Me.Close()
             Me.Dispose()
         End If
 
         ' This condition covers every case of the one above, so the form closes whether or not
         ' printing is enabled.
         If DefaultSetting.sIsUseOpenCounter = "Y" And DefaultSetting.sCounterStatus = "C" And frmCloseCounter.Created Then
+            Me.Close()
             Me.Dispose()
         End If
 
         If DefaultSetting.sShiftStatus = "C" And frmCloseShift.Created Then
+            Me.Close()
             Me.Dispose()
         End If
 
@@ -196,6 +199,7 @@ Partial Public Class frmCashCount
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
 
+        Me.Close()
         Me.Dispose()
 
     End Sub

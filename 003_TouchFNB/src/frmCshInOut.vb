@@ -173,6 +173,7 @@ Public Class frmCshInOut
             End Try
             ' The form disposes itself after a save; keyboard handlers calling this method must
             ' not rely on the form afterwards.
+            Me.Close()
             Me.Dispose()
         Catch ex As Exception
             CatchError(50028, "Error Saving Record", ex.Message)

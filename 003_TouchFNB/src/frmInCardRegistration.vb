@@ -69,12 +69,14 @@ Public Class frmInCardRegistration
         If OTPVerified Then
             frmIncardCustomer.txtCardNo.Text = txtMobileNo.Text
             frmIncardCustomer.cboSearchType.SelectedIndex = 0
+            Me.Close()
             Me.Dispose()
             frmIncardCustomer.btnSearch2.PerformClick()
         End If
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -47,6 +47,7 @@ Partial Public Class frmIncardCustomer
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         ' Dispose closes the window and releases it, so this instance cannot be shown again.
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -26,6 +26,7 @@ Partial Public Class frmIncardCustomer
         ' If the bill already has a card attached and this is not the first load, the form closes
         ' without searching.
         If Not row("InCardNo").ToString = "" And bIsFirstLoad = False Then
+            Me.Close()
             Me.Dispose()
             Exit Sub
         End If

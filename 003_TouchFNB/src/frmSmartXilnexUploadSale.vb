@@ -170,6 +170,7 @@ Public Class frmSmartXilnexUploadSale
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         ' Disposing closes the form, and this instance cannot be shown again.
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -381,6 +381,7 @@ Public Class frmTimeAttendance
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        MyBase.Close()
         MyBase.Dispose()
     End Sub
     Private Sub btnNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNo.Click

@@ -59,8 +59,8 @@ Public Class frmTimeAttendanceList
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub txtValue_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtValue.KeyDown
@@ -138,6 +138,7 @@ Public Class frmTimeAttendanceList
 
     Private Sub dgSearch_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgSearch.CellDoubleClick
         frmTimeAttendance.ShowDialog()
+        Me.Close()
         Me.Dispose()
     End Sub
 

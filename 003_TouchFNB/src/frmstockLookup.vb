@@ -95,6 +95,7 @@ Public Class frmstockLookup
             ' The caller reads strReturnBarcode after the form is disposed. With no rows the form
             ' stays open, and closing by other means leaves it "".
             strReturnBarcode = GridMainView1.GetFocusedRowCellValue("Barcode").ToString()
+            MyBase.Close()
             MyBase.Dispose()
         End If
 
@@ -300,6 +301,7 @@ Public Class frmstockLookup
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
 
+        MyBase.Close()
         MyBase.Dispose()
 
     End Sub
