@@ -457,6 +457,10 @@ Partial Public Class frmMain
             Exit Sub
         End If
         Timer1.Enabled = True
+        ' A paid sale is done: the next sale begins.
+        If bIsPaymentCompleted Then
+            UndoNewSales()
+        End If
 
         ' Auto-lock follows only when the bill was cleared, i.e. payment completed and no lines
         ' remain.

@@ -278,6 +278,17 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
+    Public Sub AfterACashSaleIsPaidTheSalesScreenHoldsTheNextEmptySale()
+        AddPaymentType("CASH", "CASH", 1)
+        NewSale(12.3D)
+        Pay(Tender("CASH", "20"))
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        Assert.Equal("CS101", CType(main.BSAccsm.Current, DataRowView).Row("DocumentNo"))
+        Assert.Equal(0, main.BSAccsD.Count)
+        Assert.True(main.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub SplitPaymentCompletesTheSaleOnTheLineThatCoversIt()
         AddPaymentType("CASH", "CASH", 1)
         AddPaymentType("VISA", "CARD", 2)
