@@ -290,7 +290,10 @@ Namespace DevExpress.XtraSplashScreen
             Dim opacity = If(options Is Nothing OrElse options.Opacity <= 0, 0.5, Math.Min(options.Opacity, 1))
             Dim picture As New Bitmap(Math.Max(bounds.Width, 1), Math.Max(bounds.Height, 1))
             Using g = Graphics.FromImage(picture), b As New SolidBrush(Color.FromArgb(CInt(opacity * 255), shade))
-                g.CopyFromScreen(bounds.Location, Point.Empty, picture.Size)
+                Dim onScreen = Rectangle.Intersect(bounds, Screen.FromControl(top).Bounds)
+                If onScreen.Width > 0 AndAlso onScreen.Height > 0 Then
+                    g.CopyFromScreen(onScreen.Location, New Point(onScreen.X - bounds.X, onScreen.Y - bounds.Y), onScreen.Size)
+                End If
                 g.FillRectangle(b, 0, 0, picture.Width, picture.Height)
             End Using
             Dim w As New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual,
