@@ -160,15 +160,14 @@ Public Class RawPrinter
     ' the function sends the string to the printer as raw bytes.
     Public Shared Function SendStringToPrinter(ByVal szPrinterName As String, ByVal szString As String) As Boolean
         Dim pBytes As IntPtr
-        ' The byte count is the character count, which matches the converted buffer only in
-        ' single-byte ANSI code pages. The terminating null added by StringToCoTaskMemAnsi is not
-        ' sent.
+        ' The byte count is the character count: each character is sent as its own byte.
         Dim dwCount As Int32
         ' How many characters are in the string?
         dwCount = szString.Length()
-        ' Assume that the printer is expecting ANSI text, and then convert
-        ' the string to ANSI text.
-        pBytes = Marshal.StringToCoTaskMemAnsi(szString)
+        ' Each character, control codes from Chr(0) to Chr(255) included, becomes the one byte of
+        ' its code (the ANSI conversion is UTF-8 under Mono, where Chr(250) took two bytes).
+        pBytes = Marshal.AllocCoTaskMem(dwCount)
+        Marshal.Copy(Text.Encoding.GetEncoding("iso-8859-1").GetBytes(szString), 0, pBytes, dwCount)
         ' Send the converted ANSI string to the printer.
         SendBytesToPrinter(szPrinterName, pBytes, dwCount)
         Marshal.FreeCoTaskMem(pBytes)
