@@ -685,7 +685,7 @@ Public Class frmLogin
 
     End Sub
 
-    Private Sub txtUserName_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtUserName_TextChanged(sender As Object, e As EventArgs) Handles txtUserName.TextChanged
         If DefaultSetting.iUserTime > 0 Then
             ' The timer starts only on the first character; later keystrokes do not restart the
             ' count.

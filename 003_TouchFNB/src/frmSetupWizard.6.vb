@@ -218,7 +218,7 @@ Partial Public Class frmSetupWizard
 #End Region
 
 #Region "Save Record"
-    Private Sub WizardControl1_FinishClick(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub WizardControl1_FinishClick(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WCSetting.FinishClick
         SaveRecord()
         If frmMain.lblSalesNo.Text = "" Then 'Auto Load New Sales no.
             frmMain.AddNew()

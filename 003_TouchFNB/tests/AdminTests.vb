@@ -73,8 +73,6 @@ Public Class AdminTests
         Try
             FPos.Run(Sub()
                          Using f As New frmSetupWizard
-                             ' The wizard first selects the first installed printer; this machine has none, so one is listed.
-                             f.cboPrinter.Items.Add("Receipt")
                              f.Show()
                              f.tmsTerminal.PerformClick()
                              f.chkRoundCent.Checked = Not roundCent

@@ -62,6 +62,20 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub CardSwipeOfAUsersTrackLogsIn()
+        Using pos As New PosProgram()
+            ' The card's track 1 holds the user's password between ';' and '?'.
+            pos.Execute("Update SysSetting Set sTrackNum = '1', sTrackStart = ';', sTrackEnd = '?'")
+            pos.Run(Sub()
+                        DefaultSetting.DefaultValue()
+                        CType(pos.DefaultForm("frmLogin"), frmLogin).txtUserName.Text = ";1234?"
+                    End Sub)
+            Assert.Equal(1, Logins(pos))
+            pos.Run(Sub() pos.DefaultForm("frmMain").Hide())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EvaluationCopyRefusesLoginOnceItHoldsAHundredSales()
         Using pos As New PosProgram()
             For i = 1 To 99
