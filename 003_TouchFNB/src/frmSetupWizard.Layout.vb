@@ -1,7 +1,8 @@
 Partial Class frmSetupWizard
 
     ''' <summary>
-    ''' Builds the wizard: each page lists the controls declared after it, in a scrolling flow.
+    ''' Builds the wizard: each page lists its settings top down, each input beside its label, in the order the
+    ''' wizard walks them; btnSave lies below the pages.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -719,80 +720,77 @@ Partial Class frmSetupWizard
         Me.SuspendLayout()
         Me.WCSetting.Dock = System.Windows.Forms.DockStyle.Fill
         Me.wpWelcome.Name = "wpWelcome"
-        Me.wpWelcome.Text = "Welcome"
+        Me.wpWelcome.Text = "Welcome to the Setup Wizard"
         Me.WCSetting.Controls.Add(Me.wpWelcome)
         Me.wpCompanyInfo.Name = "wpCompanyInfo"
-        Me.wpCompanyInfo.Text = "CompanyInfo"
+        Me.wpCompanyInfo.Text = "Company Information"
         Me.WCSetting.Controls.Add(Me.wpCompanyInfo)
-        Me.wpComplete.Name = "wpComplete"
-        Me.wpComplete.Text = "Complete"
-        Me.WCSetting.Controls.Add(Me.wpComplete)
         Me.WpSync.Name = "WpSync"
-        Me.WpSync.Text = "WpSync"
+        Me.WpSync.Text = "Data Synchronisation"
         Me.WCSetting.Controls.Add(Me.WpSync)
         Me.wpTerminalSetting.Name = "wpTerminalSetting"
-        Me.wpTerminalSetting.Text = "TerminalSetting"
+        Me.wpTerminalSetting.Text = "Terminal"
         Me.WCSetting.Controls.Add(Me.wpTerminalSetting)
         Me.wpSales.Name = "wpSales"
         Me.wpSales.Text = "Sales"
         Me.WCSetting.Controls.Add(Me.wpSales)
         Me.wpOperation.Name = "wpOperation"
-        Me.wpOperation.Text = "Operation"
+        Me.wpOperation.Text = "System"
         Me.WCSetting.Controls.Add(Me.wpOperation)
         Me.wpPrinting.Name = "wpPrinting"
         Me.wpPrinting.Text = "Printing"
         Me.WCSetting.Controls.Add(Me.wpPrinting)
         Me.wpOpenCounter.Name = "wpOpenCounter"
-        Me.wpOpenCounter.Text = "OpenCounter"
+        Me.wpOpenCounter.Text = "Open and Close Counter"
         Me.WCSetting.Controls.Add(Me.wpOpenCounter)
         Me.wpMisc.Name = "wpMisc"
-        Me.wpMisc.Text = "Misc"
+        Me.wpMisc.Text = "Miscellaneous"
         Me.WCSetting.Controls.Add(Me.wpMisc)
         Me.wpPromotion.Name = "wpPromotion"
-        Me.wpPromotion.Text = "Promotion"
+        Me.wpPromotion.Text = "Promotion and Discount"
         Me.WCSetting.Controls.Add(Me.wpPromotion)
         Me.wpCashDrawer.Name = "wpCashDrawer"
-        Me.wpCashDrawer.Text = "CashDrawer"
+        Me.wpCashDrawer.Text = "Cash Drawer"
         Me.WCSetting.Controls.Add(Me.wpCashDrawer)
+        Me.wpDisplay.Name = "wpDisplay"
+        Me.wpDisplay.Text = "Customer Display"
+        Me.WCSetting.Controls.Add(Me.wpDisplay)
         Me.wpGHL.Name = "wpGHL"
-        Me.wpGHL.Text = "GHL"
+        Me.wpGHL.Text = "Credit Card Terminal"
         Me.WCSetting.Controls.Add(Me.wpGHL)
         Me.wpMagnetic.Name = "wpMagnetic"
-        Me.wpMagnetic.Text = "Magnetic"
+        Me.wpMagnetic.Text = "Magnetic Card Reader"
         Me.WCSetting.Controls.Add(Me.wpMagnetic)
-        Me.wpActivation.Name = "wpActivation"
-        Me.wpActivation.Text = "Activation"
-        Me.WCSetting.Controls.Add(Me.wpActivation)
-        Me.wpIncard.Name = "wpIncard"
-        Me.wpIncard.Text = "Incard"
-        Me.WCSetting.Controls.Add(Me.wpIncard)
-        Me.wpRevenueTerminal.Name = "wpRevenueTerminal"
-        Me.wpRevenueTerminal.Text = "RevenueTerminal"
-        Me.WCSetting.Controls.Add(Me.wpRevenueTerminal)
         Me.wpWeighing.Name = "wpWeighing"
         Me.wpWeighing.Text = "Weighing"
         Me.WCSetting.Controls.Add(Me.wpWeighing)
-        Me.WizardPage9.Name = "WizardPage9"
-        Me.WizardPage9.Text = "WizardPage9"
-        Me.WCSetting.Controls.Add(Me.WizardPage9)
-        Me.wpDisplay.Name = "wpDisplay"
-        Me.wpDisplay.Text = "Display"
-        Me.WCSetting.Controls.Add(Me.wpDisplay)
+        Me.wpIncard.Name = "wpIncard"
+        Me.wpIncard.Text = "InCard Loyalty"
+        Me.WCSetting.Controls.Add(Me.wpIncard)
+        Me.wpActivation.Name = "wpActivation"
+        Me.wpActivation.Text = "Activation"
+        Me.WCSetting.Controls.Add(Me.wpActivation)
+        Me.wpRevenueTerminal.Name = "wpRevenueTerminal"
+        Me.wpRevenueTerminal.Text = "Payment Terminals"
+        Me.WCSetting.Controls.Add(Me.wpRevenueTerminal)
         Me.wpMyegEIS.Name = "wpMyegEIS"
-        Me.wpMyegEIS.Text = "MyegEIS"
+        Me.wpMyegEIS.Text = "MyEG EIS"
         Me.WCSetting.Controls.Add(Me.wpMyegEIS)
         Me.wpSolvaDex.Name = "wpSolvaDex"
         Me.wpSolvaDex.Text = "SolvaDex"
         Me.WCSetting.Controls.Add(Me.wpSolvaDex)
         Me.wpGKash.Name = "wpGKash"
-        Me.wpGKash.Text = "GKash"
+        Me.wpGKash.Text = "GKash mPOS"
         Me.WCSetting.Controls.Add(Me.wpGKash)
         Me.wpGSTSST.Name = "wpGSTSST"
-        Me.wpGSTSST.Text = "GSTSST"
+        Me.wpGSTSST.Text = "Tax"
         Me.WCSetting.Controls.Add(Me.wpGSTSST)
         Me.wpPOSServer.Name = "wpPOSServer"
-        Me.wpPOSServer.Text = "POSServer"
+        Me.wpPOSServer.Text = "POS Server"
         Me.WCSetting.Controls.Add(Me.wpPOSServer)
+        Me.wpComplete.Name = "wpComplete"
+        Me.wpComplete.Text = "Setup Complete"
+        Me.WCSetting.Controls.Add(Me.wpComplete)
         Me.txtWebsite.Name = "txtWebsite"
         Me.Label17.Name = "Label17"
         Me.Label17.AutoSize = True
@@ -1558,104 +1556,684 @@ Partial Class frmSetupWizard
         Me.Label152.AutoSize = True
         Me.Label151.Name = "Label151"
         Me.Label151.AutoSize = True
-        Dim flpwpCompanyInfo As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpCompanyInfo.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtWebsite, Me.Label17, Me.txtEmail, Me.Label23, Me.txtFax, Me.Label21, Me.txtTelephone, Me.Label22, Me.txtAdd4, Me.txtAdd3, Me.txtAdd2, Me.txtAdd1})
-        flpwpCompanyInfo.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label18, Me.txtRocNo, Me.Label15, Me.txtCompanyName, Me.Label16, Me.ToolStrip4, Me.txtUpPort, Me.Label4, Me.txtUpHost, Me.Label2, Me.txtUpCounter, Me.Label1})
-        flpwpCompanyInfo.Controls.AddRange(New System.Windows.Forms.Control() {Me.ToolStrip5, Me.txtDownPort, Me.Label11, Me.txtDownHost, Me.Label12, Me.txtDownCounter, Me.Label13, Me.DataGridView1, Me.txtTerminal, Me.Label20})
-        Me.wpCompanyInfo.Controls.Add(flpwpCompanyInfo)
-        Dim flpwpSales As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpSales.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtDefaultCardId, Me.Label3, Me.chkSMPromptForItem, Me.chkSMTrxType})
-        Me.wpSales.Controls.Add(flpwpSales)
-        Dim flpwpOperation As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpOperation.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkPayClose, Me.chkDescription1, Me.chkAutoUser, Me.chkShutDown, Me.Label49, Me.cboStartupScreen, Me.chkRoundCent, Me.chkTable, Me.chkPax, Me.chkGoSalesAfterSelectTable, Me.chkValidateTable, Me.Label74})
-        flpwpOperation.Controls.AddRange(New System.Windows.Forms.Control() {Me.NumRefreshRetrieve, Me.Label46, Me.NumericUpDown2, Me.Label45, Me.NumericUpDown1, Me.chkChgLstQty, Me.chkDelHoldControl, Me.chkAllowOutOfStockOrder, Me.chkAllowZeroPayment, Me.chkAllowRefundBill, Me.chkUserCreditCrtlOnHold, Me.rgCreditLimitOnPayment})
-        flpwpOperation.Controls.AddRange(New System.Windows.Forms.Control() {Me.rgCreditLimitOnHold, Me.chkUserCreditCrtl, Me.chkDisAllowStkZero, Me.chkQtyHoldControl, Me.chkUserToSmDetail, Me.chkUserToSmMaster, Me.chkAddUserToSm, Me.chkAlertPrice, Me.chkCancelItemReason})
-        Me.wpOperation.Controls.Add(flpwpOperation)
-        Dim flpwpPrinting As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpPrinting.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkPrgPrint, Me.chkWaitPrint, Me.chkTranTable, Me.chkPromptHold, Me.chkPrintHoldMulti, Me.chkPrintPayMulti, Me.IsDivertPrinter, Me.rbHoldNew, Me.rbHoldAll, Me.rbHoldDonPrint, Me.chkShowMultiReceiptFormat, Me.edtPaperFeed})
-        flpwpPrinting.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label68, Me.chkEnablePrintCut, Me.rbPrintAfterScan, Me.rbPrintAfterPay, Me.rbDontPrint})
-        Me.wpPrinting.Controls.Add(flpwpPrinting)
-        Dim flpwpOpenCounter As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpOpenCounter.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkClockOut, Me.chkHoldSale, Me.chkCompulsoryCashCount, Me.Label90, Me.Label89, Me.chkPrintRefund, Me.cboThenby, Me.chkDailyDetail, Me.cboOrderBy, Me.txtCounterOpenAmount, Me.chkDailyCollection, Me.chkPrintCashCount})
-        flpwpOpenCounter.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label88, Me.chkOpenDrawerAfterClose, Me.chkCashCount, Me.chkDailySummary, Me.chkOpenDrawerAfterOpen, Me.BusinessCutOffTime, Me.lblBusinessTime})
-        Me.wpOpenCounter.Controls.Add(flpwpOpenCounter)
-        Dim flpwpMisc As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpMisc.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkUseFloorPlan, Me.chkVisibleButton, Me.cboAuditTrack, Me.Label24, Me.cboKioskRefreshTime, Me.Label19, Me.chkKioskDisNotes, Me.chkEnqQty, Me.cboAfterReserveTime, Me.cboB4ReserverTime, Me.Label71, Me.Label72})
-        flpwpMisc.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label70, Me.Label69, Me.chkAfterReserve, Me.chkB4Reserve, Me.chkSwipeOnly, Me.chkTAType, Me.chkTALoginPwdType, Me.chkAlertMemExpDate, Me.chkPointExcludeDiscount, Me.chkAllowPoint})
-        Me.wpMisc.Controls.Add(flpwpMisc)
-        Dim flpwpPromotion As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpPromotion.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkAlertMinPriceMsg, Me.chkUseMinPrice, Me.chkMemDiscNBuy1Free1, Me.chkMemDiscNMixNMatch, Me.chkMemDiscNQtyDisc, Me.rgMemDiscNPWP1, Me.rgMemDiscNPWP3, Me.rgMemDiscNPWP2, Me.rgMemDiscNStkPromo1, Me.rgMemDiscNStkPromo3, Me.rgMemDiscNStkPromo2, Me.chkPwpSameItem})
-        flpwpPromotion.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtPwpDifferentQty, Me.Label44, Me.chkPwpAllowDifferent, Me.ChkIsMemConTrx, Me.Label73, Me.CboMemPurQty, Me.chkIsMemPurQty})
-        Me.wpPromotion.Controls.Add(flpwpPromotion)
-        Dim flpwpCashDrawer As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpCashDrawer.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkDiscountReason, Me.chkDiscountScreen, Me.Label39, Me.chkDrawerCashCount, Me.chkDrawerCashInout, Me.chkDrawerCreditCard, Me.cboDrawerCommand, Me.btnTestDrawer, Me.cboDrawerPort, Me.chkLinkDrawer, Me.Label76, Me.Label78})
-        flpwpCashDrawer.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label77, Me.Label38, Me.Label10, Me.Label33, Me.Label32, Me.CheckBox16, Me.Label5, Me.Label6, Me.ComboBox1, Me.ComboBox2, Me.ComboBox3, Me.Label7})
-        flpwpCashDrawer.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label8, Me.Button1, Me.TextBox2, Me.Label9, Me.TextBox3, Me.RadioButton3, Me.RadioButton4, Me.CheckBox17, Me.ComboBox4, Me.TextBox4, Me.TextBox5, Me.Label14})
-        flpwpCashDrawer.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox6, Me.Button2, Me.TextBox7, Me.Label25, Me.CheckBox18})
-        Me.wpCashDrawer.Controls.Add(flpwpCashDrawer)
-        Dim flpwpGHL As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpGHL.Controls.AddRange(New System.Windows.Forms.Control() {Me.gvGHLCardType, Me.Label84, Me.Label83, Me.GHLTransactionResponseTimeout, Me.GHLBankCharges, Me.Label82, Me.Label81, Me.GHLFlowControl, Me.Label80, Me.GHLParity, Me.Label79, Me.GHLStopBits})
-        flpwpGHL.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label75, Me.GHLDataBits, Me.Label85, Me.GHLBaudRate, Me.Label86, Me.Label87, Me.GHLComPort, Me.GHLCreditCardLink})
-        Me.wpGHL.Controls.Add(flpwpGHL)
-        Dim flpwpMagnetic As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpMagnetic.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnTest, Me.Label91, Me.cboTrackNum, Me.Label92, Me.Label93, Me.cboUserStartedWith, Me.cboUserEndWith, Me.tbTestBox, Me.Label94, Me.cboUserColumn, Me.Label95, Me.cboColumnSeparator})
-        flpwpMagnetic.Controls.AddRange(New System.Windows.Forms.Control() {Me.tbResult, Me.txtcardNum, Me.cboCardNameChar, Me.Label103, Me.cboCardNumChar, Me.Label104, Me.btnTestCreditCard, Me.txtcardName, Me.tbCreditCardInput, Me.chkMaskCardNum, Me.cboCreditCardEnd, Me.Label97})
-        flpwpMagnetic.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkdisplayscreen, Me.txtClose2, Me.txtClose1, Me.Label34, Me.txtDisplay2, Me.txtDisplay1, Me.Label36})
-        Me.wpMagnetic.Controls.Add(flpwpMagnetic)
-        Dim flpwpActivation As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpActivation.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnCheckUpdates, Me.btnLicensedeactivate, Me.btnLicenseActive, Me.btnSave, Me.txtOpeningAmt, Me.Label66, Me.ToolStrip1, Me.TextBox9, Me.Label61, Me.TextBox1, Me.Label59, Me.txtManualReadTo})
-        flpwpActivation.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label62, Me.txtManualReadFr, Me.Label60, Me.txtMManualReadTo, Me.Label63, Me.txtMManualReadFr, Me.Label65, Me.rgDepositType1, Me.rgDepositType0, Me.chkPrintEOD, Me.chkBillDiscExclItemDisc, Me.cboPrinter})
-        flpwpActivation.Controls.AddRange(New System.Windows.Forms.Control() {Me.rbCCTVFile, Me.beFile, Me.rbCCTVPrinter, Me.chkCCTVFile})
-        Me.wpActivation.Controls.Add(flpwpActivation)
-        Dim flpwpIncard As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpIncard.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblInCardSecureCode, Me.Label150, Me.Label149, Me.txtWeightM2QtyTo, Me.txtWeightM2QtyFrom, Me.txtWeightM2PrefixQtyWithoutDecimal, Me.txtWeightM2PrefixQtyWithDecimal, Me.Label147, Me.Label140, Me.Label106, Me.chkIsWeighingMethod2, Me.txtWeightM2AmtTo})
-        flpwpIncard.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtWeightM2AmtFrom, Me.txtWeightM2BarcodeTo, Me.txtWeightM2BarcodeFrom, Me.txtWeightM2PrefixTo, Me.txtWeightM2PrefixFrom, Me.Label159})
-        Me.wpIncard.Controls.Add(flpwpIncard)
-        Dim flpwpRevenueTerminal As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpRevenueTerminal.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblRevenueCOMPort, Me.cboRevenueCOMPort, Me.Label160, Me.btnLogoPic, Me.txtLogoPicPath, Me.lblIncardRequestTime, Me.txtInCardRequestTime, Me.LinkLabel2, Me.LinkLabel1, Me.chkFingerPrint, Me.beSolvaDexSoundFile, Me.chkEnableSoundNotification})
-        flpwpRevenueTerminal.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label164, Me.txtSolvaDexSoundFile, Me.txtSolvaDexLicenseID, Me.txtSolvaDexIdentity, Me.Label163, Me.cboRMSTouchNGoComport, Me.Button3, Me.LabelControl1, Me.cboPOSTheme, Me.Label162, Me.txtCashLimitAlert, Me.Label161})
-        flpwpRevenueTerminal.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkIsSubmitNonMemSales, Me.chkEnableINCardAPIRequestLog, Me.chkPrintCloseCounterSlip, Me.cboCreditCardStart, Me.Label96, Me.cboMemberEndWith, Me.Label102, Me.cboMemberTrackNum, Me.Label101, Me.Label100, Me.TbMemberResult, Me.cboMemberStartWith})
-        flpwpRevenueTerminal.Controls.AddRange(New System.Windows.Forms.Control() {Me.cboMemberFieldSeparator, Me.btnMemberTest, Me.Label98, Me.tbMemberInput, Me.cboMemberColumn, Me.Label99})
-        Me.wpRevenueTerminal.Controls.Add(flpwpRevenueTerminal)
-        Dim flpwpWeighing As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpWeighing.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label42, Me.Label41, Me.txtWeightPreAmtDec, Me.txtWeightPreQtyDec, Me.Label40, Me.Label37, Me.txtWeightPreAmt, Me.txtWeightPreQty, Me.Label50, Me.Label51, Me.Label52, Me.Label53})
-        flpwpWeighing.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label54, Me.Label55, Me.Label56, Me.txtWeightQtyAmtTo, Me.txtWeightBarcodeTo, Me.txtWeightPrefixTo, Me.txtWeightQtyAmtFrom, Me.txtWeightBarcodeFrom, Me.txtWeightPrefixFrom, Me.Label57, Me.chkIsWeighing, Me.chkSendItem})
-        flpwpWeighing.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label58, Me.cboCatPrinter, Me.chkWaitLstSort, Me.cboKitchenPrgTime, Me.Label67, Me.Label64, Me.cboKitchenWaitTime})
-        Me.wpWeighing.Controls.Add(flpwpWeighing)
-        Dim flpWizardPage9 As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpWizardPage9.Controls.AddRange(New System.Windows.Forms.Control() {Me.ComboBox7})
-        Me.WizardPage9.Controls.Add(flpWizardPage9)
-        Dim flpwpDisplay As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpDisplay.Controls.AddRange(New System.Windows.Forms.Control() {Me.cboDisPoolManual, Me.Label26, Me.Label27, Me.cboBaudRate, Me.cboDataBit, Me.cboStopBit, Me.Label28, Me.cboDisplayport, Me.btnTestDisplay, Me.chkLinkDisplay, Me.Label29, Me.btnLogo})
-        flpwpDisplay.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtLogo, Me.Label30, Me.txtscroll, Me.rbright, Me.rbleft, Me.txtInCardSecureCode, Me.Label108, Me.txtInCardTerminalId, Me.txtInCardMerchantId, Me.Label107, Me.btnInCardRegister, Me.chkBillDiscount})
-        flpwpDisplay.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label110, Me.cboDisplayParity, Me.rbInCardTesting, Me.Label111, Me.rbInCardProduction, Me.chkAllowTradeIn, Me.TextBox8, Me.Label114, Me.Label115, Me.TextBox10, Me.txtInCardProductionURL, Me.Label112})
-        flpwpDisplay.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtInCardTestingURL, Me.Label113, Me.rbInCardLifeStyle, Me.Label117, Me.TextBox12, Me.lblInCardActivate, Me.cboDefaultCardGroup, Me.Label116, Me.Label105, Me.cboMifareComPort, Me.cboDisplayLine1, Me.Label118})
-        flpwpDisplay.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label109, Me.cboDisplayLine2, Me.txtGSTRegisterCode, Me.Label119, Me.ChkInCompleteSales, Me.chkPrnPointRedemption, Me.chkincardPointExcludeRedeem, Me.chkBlockMemExpDate, Me.Label121, Me.cboPointMethod, Me.chkIsEnableCreditSales, Me.Label122})
-        flpwpDisplay.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtMifareSiteCode, Me.chkSalesPerson, Me.chkUseCashDrawerCommand, Me.chkNowAllowDecimalQty})
-        Me.wpDisplay.Controls.Add(flpwpDisplay)
-        Dim flpwpMyegEIS As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpMyegEIS.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label31, Me.cboEISParity, Me.Label127, Me.Label128, Me.cboEISBaudRate, Me.cboEISDataBits, Me.cboEISStopBits, Me.Label129, Me.cboEISComport, Me.chkEISLink})
-        Me.wpMyegEIS.Controls.Add(flpwpMyegEIS)
-        Dim flpwpSolvaDex As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpSolvaDex.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label131, Me.cboSolvaDexTerminal, Me.txtAutoRefreshTimeFormat, Me.txtAutoRefreshIn, Me.chkAutoRefresh, Me.chkCreditCardPrintDuplicate, Me.Label136, Me.txtTouchNGoAccessCode, Me.Label134, Me.txtTouchNGoTerminalID, Me.Label135, Me.cboTouchNGoComport})
-        flpwpSolvaDex.Controls.AddRange(New System.Windows.Forms.Control() {Me.GHLLinkToBank, Me.Label130})
-        Me.wpSolvaDex.Controls.Add(flpwpSolvaDex)
-        Dim flpwpGKash As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpGKash.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblGKashDriver, Me.chkPrintFassPayMpos, Me.chkCashInOutOnNew})
-        Me.wpGKash.Controls.Add(flpwpGKash)
-        Dim flpwpGSTSST As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpGSTSST.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label146, Me.chkManualSSTActivation, Me.LookUpEdit2, Me.cboDefaultSSTTaxCode, Me.Label138, Me.Label141, Me.DateTimePicker2, Me.Label142, Me.DateTimePicker1, Me.Label143, Me.Label144, Me.txtSVTRegCode})
-        flpwpGSTSST.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkSVTEnable, Me.Label145, Me.txtSLTRegCode, Me.chkSLTEnable, Me.ComboBox5, Me.chkIsUseDefaultTaxCode, Me.Label120, Me.txtGSTEffectiveDate, Me.lblfGSTRate, Me.rbDisableGST, Me.rbEnableGST, Me.rbTax1NonCompoundTax})
-        flpwpGSTSST.Controls.AddRange(New System.Windows.Forms.Control() {Me.rbTax1CompoundTax, Me.chkTax1TakeAway, Me.Label35, Me.Label48, Me.txtTax1, Me.chkItemIncludeTax, Me.Label43, Me.txtTax, Me.rbGoverBillTax, Me.rbGoverItemTax, Me.Label47, Me.chkOfflineStockBalance})
-        flpwpGSTSST.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkIsPriceSSTExclusive, Me.Label123, Me.cboFassPayComport, Me.chkEwalletMerchantSlip, Me.Label148, Me.edtMenuFontSize, Me.lblWeighingText, Me.cboWeighingComPort, Me.chkWeighingLink, Me.Label124, Me.Label126, Me.Label125})
-        flpwpGSTSST.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label132, Me.txtWeighingDisplayResult, Me.txtWeighingQtyPositionTo, Me.txtWeighingQtyPositionFrom, Me.lblWeighingQtyResult, Me.btnWeighingQtyResult, Me.btnWeighingTestCon, Me.Label133})
-        Me.wpGSTSST.Controls.Add(flpwpGSTSST)
-        Dim flpwpPOSServer As New System.Windows.Forms.FlowLayoutPanel With {.Dock = System.Windows.Forms.DockStyle.Fill, .AutoScroll = True}
-        flpwpPOSServer.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnTestConnectionPOSServer, Me.chkIsPOSServer, Me.txtPOSServerDBName, Me.txtPOSServerDBInstance, Me.txtPOSServerClientSocketID, Me.lblPOSServerDBPassword, Me.lblPOSServerDBUserName, Me.lblPOSServerDBName, Me.lblPOSServerDBInstance, Me.txtPOSServerDBPassword, Me.txtPOSServerDBUserName, Me.lblPOSServerClientSocketID})
-        flpwpPOSServer.Controls.AddRange(New System.Windows.Forms.Control() {Me.cboWeighingModel, Me.Label137, Me.chkPrintInDotMatrix, Me.Label139, Me.chkUseNewScreenDisplay, Me.lblInCardAPIEndPoint, Me.txtInCardAPIEndPointURL, Me.rbInCardServer2, Me.rbInCardServer1, Me.lblInCardServer, Me.cbTLS, Me.lblSecurityProtocol})
-        flpwpPOSServer.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtSolvaDexShippingUOM, Me.txtSolvaDexShippingStockID, Me.lblShippingUOM, Me.lblShippingStockID, Me.chkIsEnableSolvaDexDeliveryApp, Me.Label158, Me.Label157, Me.Label156, Me.txtWeightM2QtyDecimal, Me.txtWeightM2AmtDecimal, Me.Label155, Me.Label154})
-        flpwpPOSServer.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label153, Me.Label152, Me.Label151})
-        Me.wpPOSServer.Controls.Add(flpwpPOSServer)
+        Me.Label16.Text = "Company Name"
+        Me.Label15.Text = "Registration No."
+        Me.Label18.Text = "Address"
+        Me.Label22.Text = "Telephone"
+        Me.Label21.Text = "Fax"
+        Me.Label23.Text = "E-mail"
+        Me.Label17.Text = "Website"
+        Me.Label160.Text = "Logo Picture"
+        Me.btnLogoPic.Text = "Browse..."
+        Me.Label1.Text = "Counter"
+        Me.Label2.Text = "Host"
+        Me.Label4.Text = "Port"
+        Me.GroupBox1.Text = "Upload"
+        Me.Label13.Text = "Counter"
+        Me.Label12.Text = "Host"
+        Me.Label11.Text = "Port"
+        Me.GroupBox2.Text = "Download"
+        Me.Label20.Text = "Terminal"
+        Me.GroupBox5.Text = "Terminal"
+        Me.GroupBox7.Text = "Document Numbers"
+        Me.Label3.Text = "Default Customer"
+        Me.chkSalesPerson.Text = "Enable Sales Person"
+        Me.chkSMTrxType.Text = "One Sales Person per Bill"
+        Me.chkSMPromptForItem.Text = "Ask Sales Person for Each Item"
+        Me.grpSalesPerson.Text = "Sales Person"
+        Me.chkIsEnableCreditSales.Text = "Enable Credit Sales"
+        Me.chkNowAllowDecimalQty.Text = "Do Not Allow Decimal Quantity"
+        Me.chkBillDiscount.Text = "Allow Bill Discount"
+        Me.chkBillDiscExclItemDisc.Text = "Bill Discount Excludes Discounted Items"
+        Me.chkAllowTradeIn.Text = "Allow Trade-In"
+        Me.ChkInCompleteSales.Text = "Keep Incomplete Sales"
+        Me.rgDepositType0.Text = "Deposit Only"
+        Me.rgDepositType1.Text = "Deposit with Void and Refund"
+        Me.grpOnHold.Text = "Deposit"
+        Me.chkPayClose.Text = "Close Sale After Payment"
+        Me.chkDescription1.Text = "Show Item Description 1"
+        Me.chkAutoUser.Text = "Log User Out After Each Sale"
+        Me.chkShutDown.Text = "Shut Down Computer on Exit"
+        Me.Label49.Text = "Startup Screen"
+        Me.GroupBox3.Text = "This Terminal"
+        Me.chkRoundCent.Text = "Round Cents"
+        Me.chkTable.Text = "Use Tables"
+        Me.chkPax.Text = "Ask Number of Pax"
+        Me.chkGoSalesAfterSelectTable.Text = "Go to Sales After Choosing a Table"
+        Me.chkValidateTable.Text = "Validate Table"
+        Me.GroupBox4.Text = "Sales"
+        Me.chkDelHoldControl.Text = "Control Deleting Items of a Held Bill"
+        Me.chkQtyHoldControl.Text = "Control Quantity Changes of a Held Bill"
+        Me.chkChgLstQty.Text = "Control Changing the Last Quantity"
+        Me.GroupBox17.Text = "Hold Bills"
+        Me.chkAllowRefundBill.Text = "Allow Refund Bill"
+        Me.chkAllowZeroPayment.Text = "Allow Zero Payment"
+        Me.chkAllowOutOfStockOrder.Text = "Allow Out-of-Stock Orders"
+        Me.chkDisAllowStkZero.Text = "Do Not Allow Sales at Zero Stock"
+        Me.GroupBox19.Text = "Payment"
+        Me.chkUserCreditCrtl.Text = "Check User Credit"
+        Me.rgCreditLimitOnPayment.Text = "On Payment"
+        Me.rgCreditLimitOnHold.Text = "On Hold"
+        Me.chkUserCreditCrtlOnHold.Text = "Check User Credit on Hold"
+        Me.GrpCreditControl.Text = "User Credit Control"
+        Me.chkAddUserToSm.Text = "Add Cashier as Sales Person"
+        Me.chkUserToSmMaster.Text = "To the Bill"
+        Me.chkUserToSmDetail.Text = "To Each Item"
+        Me.GroupBox8.Text = "Cashier as Sales Person"
+        Me.chkAlertPrice.Text = "Alert on Zero Price"
+        Me.chkCancelItemReason.Text = "Ask Reason for Cancelling an Item"
+        Me.chkOfflineStockBalance.Text = "Use Offline Stock Balance"
+        Me.LabelControl1.Text = "Theme"
+        Me.Label148.Text = "Menu Font Size"
+        Me.rbPrintAfterPay.Text = "Print After Payment"
+        Me.rbPrintAfterScan.Text = "Print After Each Scan"
+        Me.rbDontPrint.Text = "Do Not Print"
+        Me.Label58.Text = "Receipt Printer"
+        Me.chkShowMultiReceiptFormat.Text = "Choose a Receipt Format"
+        Me.chkEnablePrintCut.Text = "Cut Paper After a Scan Print"
+        Me.Label68.Text = "Paper Feed Lines"
+        Me.chkPrintPayMulti.Text = "Print Payment on Several Copies"
+        Me.chkPrintInDotMatrix.Text = "Print Reports in Dot Matrix Format"
+        Me.rgPrinting.Text = "Receipt"
+        Me.rbHoldNew.Text = "Print New Items"
+        Me.rbHoldAll.Text = "Print All Items"
+        Me.rbHoldDonPrint.Text = "Do Not Print"
+        Me.chkPromptHold.Text = "Ask Before Holding"
+        Me.chkPrintHoldMulti.Text = "Print Hold on Several Copies"
+        Me.IsDivertPrinter.Text = "Divert Printer"
+        Me.GrpHoldSales.Text = "Hold Sales"
+        Me.chkWaitPrint.Text = "Print Waiting List"
+        Me.chkPrgPrint.Text = "Print Progress List"
+        Me.chkSendItem.Text = "Send Items After Payment"
+        Me.chkWaitLstSort.Text = "Sort Waiting List"
+        Me.Label64.Text = "Waiting Time"
+        Me.Label67.Text = "Progress Time"
+        Me.GrpKitchenWaitLst.Text = "Kitchen"
+        Me.chkTranTable.Text = "Print Table Transfer"
+        Me.chkEwalletMerchantSlip.Text = "Print e-Wallet Merchant Slip"
+        Me.chkCreditCardPrintDuplicate.Text = "Print Credit Card Slip Twice"
+        Me.GrpMiscPrinting.Text = "Slips"
+        Me.Label88.Text = "Opening Amount"
+        Me.Label66.Text = "Cash Drawer Opening Amount"
+        Me.chkOpenDrawerAfterOpen.Text = "Open Cash Drawer After Opening"
+        Me.lblBusinessTime.Text = "Business Day Cut-Off Time"
+        Me.Label162.Text = "Cash Limit Alert"
+        Me.GrpOpenCounter.Text = "Open Counter"
+        Me.chkHoldSale.Text = "Check Bills on Hold"
+        Me.chkClockOut.Text = "Check Staff Clocked Out"
+        Me.chkCashCount.Text = "Count Cash"
+        Me.chkCompulsoryCashCount.Text = "Cash Count Compulsory"
+        Me.chkPrintCashCount.Text = "Print Cash Count"
+        Me.chkOpenDrawerAfterClose.Text = "Open Cash Drawer After Closing"
+        Me.chkDailySummary.Text = "Print Daily Summary"
+        Me.chkDailyCollection.Text = "Print Daily Collection"
+        Me.chkDailyDetail.Text = "Print Daily Detail"
+        Me.Label89.Text = "Detail Order By"
+        Me.Label90.Text = "Then By"
+        Me.chkPrintRefund.Text = "Print Refunds"
+        Me.chkPrintEOD.Text = "Print End of Day"
+        Me.chkPrintCloseCounterSlip.Text = "Print Close Counter Slip"
+        Me.GrpCloseCounter.Text = "Close Counter"
+        Me.chkVisibleButton.Text = "Show Hidden Buttons"
+        Me.cboAuditTrack.Text = "Keep Audit Trail"
+        Me.chkUseFloorPlan.Text = "Use Floor Plan"
+        Me.GroupBox11.Text = "General"
+        Me.Label24.Text = "Refresh Every (Seconds)"
+        Me.chkKioskDisNotes.Text = "Show Notes"
+        Me.chkEnqQty.Text = "Show Quantity"
+        Me.GrpKioskEnquiry.Text = "Kiosk Enquiry"
+        Me.chkB4Reserve.Text = "Hold Reserved Tables Before the Time"
+        Me.Label69.Text = "Hours Before"
+        Me.chkAfterReserve.Text = "Hold Reserved Tables After the Time"
+        Me.Label70.Text = "Hours After"
+        Me.GrpReservation.Text = "Reservation"
+        Me.chkTALoginPwdType.Text = "Clock In with Password"
+        Me.chkTAType.Text = "Advanced Time Attendance"
+        Me.chkSwipeOnly.Text = "Card Swipe Only"
+        Me.GrpTimeAttend.Text = "Time Attendance"
+        Me.chkAllowPoint.Text = "Allow Points"
+        Me.chkPointExcludeDiscount.Text = "Points Exclude Discount"
+        Me.chkAlertMemExpDate.Text = "Alert on Expired Membership"
+        Me.chkBlockMemExpDate.Text = "Block Expired Membership"
+        Me.GrpMemberPoint.Text = "Member and Points"
+        Me.chkFingerPrint.Text = "Enable Fingerprint Reader"
+        Me.LinkLabel2.Text = "Driver (32-bit)"
+        Me.LinkLabel1.Text = "Driver (64-bit)"
+        Me.grpFingerPrint.Text = "Fingerprint"
+        Me.chkCCTVFile.Text = "Send Sales to CCTV"
+        Me.rbCCTVPrinter.Text = "Printer"
+        Me.rbCCTVFile.Text = "File"
+        Me.GroupBox34.Text = "CCTV"
+        Me.chkDiscountScreen.Text = "Use Default Discount"
+        Me.chkDiscountReason.Text = "Ask Reason for Discount"
+        Me.chkUseMinPrice.Text = "Use Minimum Price for Member Discount"
+        Me.chkAlertMinPriceMsg.Text = "Alert When Below Minimum Price"
+        Me.chkMemDiscNQtyDisc.Text = "With Quantity Discount"
+        Me.chkMemDiscNMixNMatch.Text = "With Mix and Match"
+        Me.chkMemDiscNBuy1Free1.Text = "With Buy 1 Free 1"
+        Me.GroupBox12.Text = "Member Discount"
+        Me.rgMemDiscNStkPromo1.Text = "Promotion Only"
+        Me.rgMemDiscNStkPromo2.Text = "Member Discount Only"
+        Me.rgMemDiscNStkPromo3.Text = "Both"
+        Me.GroupBox27.Text = "Member Discount with Item Promotion"
+        Me.rgMemDiscNPWP1.Text = "PWP Only"
+        Me.rgMemDiscNPWP2.Text = "Member Discount Only"
+        Me.rgMemDiscNPWP3.Text = "Both"
+        Me.GroupBox28.Text = "Member Discount with Purchase with Purchase"
+        Me.chkPwpSameItem.Text = "Allow Same Item"
+        Me.chkPwpAllowDifferent.Text = "Allow Different Items"
+        Me.GrpPwp.Text = "Purchase with Purchase"
+        Me.ChkIsMemConTrx.Text = "Allow Member Consecutive Purchases"
+        Me.chkIsMemPurQty.Text = "Limit Member Purchase per Day"
+        Me.Label73.Text = "Quantity per Day"
+        Me.GrpMember.Text = "Member"
+        Me.chkLinkDrawer.Text = "Cash Drawer Linked"
+        Me.Label76.Text = "Port"
+        Me.Label77.Text = "Command"
+        Me.chkUseCashDrawerCommand.Text = "Open with Drawer Command"
+        Me.chkDrawerCreditCard.Text = "Credit Card Payment"
+        Me.chkDrawerCashInout.Text = "Cash In/Out"
+        Me.chkCashInOutOnNew.Text = "Cash In/Out on a New Sale"
+        Me.chkDrawerCashCount.Text = "Cash Count"
+        Me.GroupBox13.Text = "Open Drawer On"
+        Me.chkLinkDisplay.Text = "Pole Display Linked"
+        Me.Label28.Text = "Port"
+        Me.btnTestDisplay.Text = "Test"
+        Me.cboDisPoolManual.Text = "Set Port Manually"
+        Me.Label26.Text = "Baud Rate"
+        Me.Label27.Text = "Data and Stop Bits"
+        Me.Label110.Text = "Parity"
+        Me.Label118.Text = "Line 1"
+        Me.Label109.Text = "Line 2"
+        Me.GroupBox14.Text = "Pole Display"
+        Me.chkdisplayscreen.Text = "Second Screen Display"
+        Me.chkUseNewScreenDisplay.Text = "Use the New Screen Display"
+        Me.Label36.Text = "Welcome Text"
+        Me.Label34.Text = "Closed Text"
+        Me.gbDisplayScreen.Text = "Second Screen"
+        Me.Label29.Text = "Logo"
+        Me.btnLogo.Text = "Browse..."
+        Me.Label30.Text = "Scrolling Text"
+        Me.rbleft.Text = "Display on the Left"
+        Me.rbright.Text = "Display on the Right"
+        Me.GroupBox26.Text = "Logo and Scrolling Text"
+        Me.GHLCreditCardLink.Text = "Card Terminal Linked"
+        Me.Label87.Text = "COM Port"
+        Me.Label86.Text = "Baud Rate"
+        Me.Label85.Text = "Data Bits"
+        Me.Label75.Text = "Stop Bits"
+        Me.Label79.Text = "Parity"
+        Me.Label80.Text = "Flow Control"
+        Me.Label81.Text = "Bank Charges"
+        Me.Label82.Text = "Response Timeout"
+        Me.Label130.Text = "Link to Bank"
+        Me.GroupBox22.Text = "Card Types"
+        Me.Label91.Text = "Track"
+        Me.Label92.Text = "Start Sentinel"
+        Me.Label93.Text = "End Sentinel"
+        Me.Label94.Text = "Column"
+        Me.Label95.Text = "Field Separator"
+        Me.Label60.Text = "Read From Position"
+        Me.Label62.Text = "Read To Position"
+        Me.btnTest.Text = "Test"
+        Me.GroupBox23.Text = "User Card"
+        Me.Label96.Text = "Start Character"
+        Me.Label97.Text = "End Character"
+        Me.Label104.Text = "Card Number Character"
+        Me.Label103.Text = "Card Name Character"
+        Me.chkMaskCardNum.Text = "Mask Card Number"
+        Me.btnTestCreditCard.Text = "Test"
+        Me.GrpMSR.Text = "Credit Card"
+        Me.Label100.Text = "Track"
+        Me.Label101.Text = "Start Sentinel"
+        Me.Label102.Text = "End Sentinel"
+        Me.Label99.Text = "Column"
+        Me.Label98.Text = "Field Separator"
+        Me.Label65.Text = "Read From Position"
+        Me.Label63.Text = "Read To Position"
+        Me.btnMemberTest.Text = "Test"
+        Me.GroupBox24.Text = "Member Card"
+        Me.chkIsWeighing.Text = "Weighing Barcode"
+        Me.chkIsWeighingMethod2.Text = "Weighing Barcode, Method 2"
+        Me.Label151.Text = "Prefix with Decimal Quantity"
+        Me.Label152.Text = "Prefix without Decimal Quantity"
+        Me.chkWeighingLink.Text = "Weighing Scale Linked"
+        Me.lblWeighingText.Text = "COM Port"
+        Me.Label137.Text = "Model"
+        Me.btnWeighingTestCon.Text = "Test Connection"
+        Me.GrpWeighingGetQty.Text = "Weighing Scale"
+        Me.Label107.Text = "Merchant ID"
+        Me.Label108.Text = "Terminal ID"
+        Me.lblInCardSecureCode.Text = "Secure Code"
+        Me.gbInCardSetting.Text = "Registration"
+        Me.btnInCardRegister.Text = "Register"
+        Me.lblInCardActivate.Text = "Not Yet Activated"
+        Me.lblInCardServer.Text = "Server"
+        Me.rbInCardServer1.Text = "InCard Server"
+        Me.rbInCardServer2.Text = "InCard API"
+        Me.rbInCardProduction.Text = "Production"
+        Me.rbInCardTesting.Text = "Testing"
+        Me.rbInCardLifeStyle.Text = "LifeStyle"
+        Me.gbInCardMode.Text = "Mode"
+        Me.Label112.Text = "Address"
+        Me.gbInCardProduction.Text = "Production Server"
+        Me.Label113.Text = "Address"
+        Me.gbInCardTesting.Text = "Testing Server"
+        Me.Label117.Text = "Address"
+        Me.gbInCardOther.Text = "LifeStyle Server"
+        Me.lblInCardAPIEndPoint.Text = "End Point"
+        Me.gbInCardAPIEndPoint.Text = "InCard API"
+        Me.lblSecurityProtocol.Text = "Security Protocol"
+        Me.lblIncardRequestTime.Text = "Request Timeout (Seconds)"
+        Me.gbIncardRequestTime.Text = "Requests"
+        Me.chkEnableINCardAPIRequestLog.Text = "Log InCard Requests"
+        Me.Label116.Text = "Default Card Group"
+        Me.Label105.Text = "COM Port"
+        Me.Label122.Text = "Site Code"
+        Me.GroupBox33.Text = "MIFARE Card Reader"
+        Me.Label121.Text = "Point Method"
+        Me.chkincardPointExcludeRedeem.Text = "Points Exclude Redemption"
+        Me.chkPrnPointRedemption.Text = "Print Point Redemption"
+        Me.chkIsSubmitNonMemSales.Text = "Submit Non-Member Sales"
+        Me.GroupBox36.Text = "Points"
+        Me.btnLicenseActive.Text = "Activate Licence"
+        Me.btnLicensedeactivate.Text = "Deactivate Licence"
+        Me.btnCheckUpdates.Text = "Check for Updates"
+        Me.lblRevenueCOMPort.Text = "Revenue Monster Terminal COM Port"
+        Me.Label135.Text = "COM Port"
+        Me.Label134.Text = "Terminal ID"
+        Me.Label136.Text = "Access Code"
+        Me.GroupBox41.Text = "Touch 'n Go"
+        Me.Label163.Text = "COM Port"
+        Me.GroupBox44.Text = "Razer Touch 'n Go"
+        Me.chkEISLink.Text = "EIS Linked"
+        Me.Label129.Text = "COM Port"
+        Me.Label128.Text = "Baud Rate"
+        Me.Label127.Text = "Data and Stop Bits"
+        Me.Label31.Text = "Parity"
+        Me.Label131.Text = "Terminal"
+        Me.chkAutoRefresh.Text = "Auto Refresh Every"
+        Me.chkEnableSoundNotification.Text = "Sound Notification"
+        Me.Label123.Text = "FassPay COM Port"
+        Me.chkPrintFassPayMpos.Text = "Print FassPay Slip"
+        Me.lblGKashDriver.Text = "Driver"
+        Me.rbEnableGST.Text = "Enable GST"
+        Me.rbDisableGST.Text = "Disable GST"
+        Me.Label120.Text = "Effective Date"
+        Me.Label43.Text = "Tax (%)"
+        Me.chkItemIncludeTax.Text = "Item Price Includes Tax"
+        Me.rbGoverItemTax.Text = "Tax by Item"
+        Me.rbGoverBillTax.Text = "Tax by Bill"
+        Me.chkIsUseDefaultTaxCode.Text = "Use Default Tax Code"
+        Me.grpTax.Text = "GST"
+        Me.Label35.Text = "Tax 1 (%)"
+        Me.chkTax1TakeAway.Text = "Tax 1 on Take Away"
+        Me.rbTax1CompoundTax.Text = "Compound Tax"
+        Me.rbTax1NonCompoundTax.Text = "Non-Compound Tax"
+        Me.GroupBox20.Text = "Tax 1"
+        Me.chkManualSSTActivation.Text = "Manual SST Activation"
+        Me.chkSLTEnable.Text = "Sales Tax"
+        Me.Label145.Text = "Sales Tax Registration No."
+        Me.chkSVTEnable.Text = "Service Tax"
+        Me.Label144.Text = "Service Tax Registration No."
+        Me.chkIsPriceSSTExclusive.Text = "Prices Exclude SST"
+        Me.gbSST.Text = "SST"
+        Me.chkIsPOSServer.Text = "This Terminal Uses a POS Server"
+        Me.lblPOSServerClientSocketID.Text = "Client Socket ID"
+        Me.lblPOSServerDBInstance.Text = "Database Instance"
+        Me.lblPOSServerDBName.Text = "Database Name"
+        Me.lblPOSServerDBUserName.Text = "User Name"
+        Me.lblPOSServerDBPassword.Text = "Password"
+        Me.btnTestConnectionPOSServer.Text = "Test Connection"
+        Me.btnLicensedeactivate.Visible = False
+        Me.lblBusinessTime.Visible = False
+        Me.BusinessCutOffTime.Visible = False
+        Me.gbInCardProduction.Visible = False
+        Me.gbInCardTesting.Visible = False
+        Me.gbInCardOther.Visible = False
+        Me.gbInCardAPIEndPoint.Visible = False
+        Me.lblInCardServer.Visible = False
+        Me.rbInCardServer1.Visible = False
+        Me.rbInCardServer2.Visible = False
+        Me.lblSecurityProtocol.Visible = False
+        Me.cbTLS.Visible = False
+        Me.gbIncardRequestTime.Visible = False
+        Me.chkEnableINCardAPIRequestLog.Visible = False
+        Page(Me.wpCompanyInfo,
+            Row(Me.Label16, Me.txtCompanyName),
+            Row(Me.Label15, Me.txtRocNo),
+            Row(Me.Label18, Me.txtAdd1),
+            Row(Me.txtAdd2),
+            Row(Me.txtAdd3),
+            Row(Me.txtAdd4),
+            Row(Me.Label22, Me.txtTelephone),
+            Row(Me.Label21, Me.txtFax),
+            Row(Me.Label23, Me.txtEmail),
+            Row(Me.Label17, Me.txtWebsite),
+            Row(Me.Label160, Me.txtLogoPicPath, Me.btnLogoPic))
+        Page(Me.WpSync,
+            Group(Me.GroupBox1,
+                Row(Me.Label1, Me.txtUpCounter),
+                Row(Me.Label2, Me.txtUpHost),
+                Row(Me.Label4, Me.txtUpPort)),
+            Group(Me.GroupBox2,
+                Row(Me.Label13, Me.txtDownCounter),
+                Row(Me.Label12, Me.txtDownHost),
+                Row(Me.Label11, Me.txtDownPort)))
+        Page(Me.wpTerminalSetting,
+            Group(Me.GroupBox5,
+                Row(Me.Label20, Me.txtTerminal)),
+            Group(Me.GroupBox7,
+                Me.DataGridView1))
+        Page(Me.wpSales,
+            Row(Me.Label3, Me.txtDefaultCardId),
+            Group(Me.grpSalesPerson,
+                Me.chkSalesPerson,
+                Me.chkSMTrxType,
+                Me.chkSMPromptForItem),
+            Me.chkIsEnableCreditSales,
+            Me.chkNowAllowDecimalQty,
+            Me.chkBillDiscount,
+            Me.chkBillDiscExclItemDisc,
+            Me.chkAllowTradeIn,
+            Me.ChkInCompleteSales,
+            Group(Me.grpOnHold,
+                Row(Me.rgDepositType0, Me.rgDepositType1)))
+        Page(Me.wpOperation,
+            Group(Me.GroupBox3,
+                Me.chkPayClose,
+                Me.chkDescription1,
+                Me.chkAutoUser,
+                Me.chkShutDown,
+                Row(Me.Label49, Me.cboStartupScreen)),
+            Group(Me.GroupBox4,
+                Me.chkRoundCent,
+                Me.chkTable,
+                Me.chkPax,
+                Me.chkGoSalesAfterSelectTable,
+                Me.chkValidateTable),
+            Group(Me.GroupBox17,
+                Me.chkDelHoldControl,
+                Me.chkQtyHoldControl,
+                Me.chkChgLstQty),
+            Group(Me.GroupBox19,
+                Me.chkAllowRefundBill,
+                Me.chkAllowZeroPayment,
+                Me.chkAllowOutOfStockOrder,
+                Me.chkDisAllowStkZero),
+            Group(Me.GrpCreditControl,
+                Me.chkUserCreditCrtl,
+                Row(Me.rgCreditLimitOnPayment, Me.rgCreditLimitOnHold),
+                Me.chkUserCreditCrtlOnHold),
+            Group(Me.GroupBox8,
+                Me.chkAddUserToSm,
+                Me.chkUserToSmMaster,
+                Me.chkUserToSmDetail),
+            Me.chkAlertPrice,
+            Me.chkCancelItemReason,
+            Me.chkOfflineStockBalance,
+            Row(Me.LabelControl1, Me.cboPOSTheme),
+            Row(Me.Label148, Me.edtMenuFontSize))
+        Page(Me.wpPrinting,
+            Group(Me.rgPrinting,
+                Row(Me.rbPrintAfterPay, Me.rbPrintAfterScan, Me.rbDontPrint),
+                Row(Me.Label58, Me.cboCatPrinter),
+                Me.chkShowMultiReceiptFormat,
+                Me.chkEnablePrintCut,
+                Row(Me.Label68, Me.edtPaperFeed),
+                Me.chkPrintPayMulti,
+                Me.chkPrintInDotMatrix),
+            Group(Me.GrpHoldSales,
+                Row(Me.rbHoldNew, Me.rbHoldAll, Me.rbHoldDonPrint),
+                Me.chkPromptHold,
+                Me.chkPrintHoldMulti,
+                Me.IsDivertPrinter),
+            Group(Me.GrpKitchenWaitLst,
+                Me.chkWaitPrint,
+                Me.chkPrgPrint,
+                Me.chkSendItem,
+                Me.chkWaitLstSort,
+                Row(Me.Label64, Me.cboKitchenWaitTime),
+                Row(Me.Label67, Me.cboKitchenPrgTime)),
+            Group(Me.GrpMiscPrinting,
+                Me.chkTranTable,
+                Me.chkEwalletMerchantSlip,
+                Me.chkCreditCardPrintDuplicate))
+        Page(Me.wpOpenCounter,
+            Group(Me.GrpOpenCounter,
+                Row(Me.Label88, Me.txtCounterOpenAmount),
+                Row(Me.Label66, Me.txtOpeningAmt),
+                Me.chkOpenDrawerAfterOpen,
+                Row(Me.lblBusinessTime, Me.BusinessCutOffTime),
+                Row(Me.Label162, Me.txtCashLimitAlert)),
+            Group(Me.GrpCloseCounter,
+                Me.chkHoldSale,
+                Me.chkClockOut,
+                Me.chkCashCount,
+                Me.chkCompulsoryCashCount,
+                Me.chkPrintCashCount,
+                Me.chkOpenDrawerAfterClose,
+                Me.chkDailySummary,
+                Me.chkDailyCollection,
+                Me.chkDailyDetail,
+                Row(Me.Label89, Me.cboOrderBy),
+                Row(Me.Label90, Me.cboThenby),
+                Me.chkPrintRefund,
+                Me.chkPrintEOD,
+                Me.chkPrintCloseCounterSlip))
+        Page(Me.wpMisc,
+            Group(Me.GroupBox11,
+                Me.chkVisibleButton,
+                Me.cboAuditTrack,
+                Me.chkUseFloorPlan),
+            Group(Me.GrpKioskEnquiry,
+                Row(Me.Label24, Me.cboKioskRefreshTime),
+                Me.chkKioskDisNotes,
+                Me.chkEnqQty),
+            Group(Me.GrpReservation,
+                Me.chkB4Reserve,
+                Row(Me.Label69, Me.cboB4ReserverTime),
+                Me.chkAfterReserve,
+                Row(Me.Label70, Me.cboAfterReserveTime)),
+            Group(Me.GrpTimeAttend,
+                Me.chkTALoginPwdType,
+                Me.chkTAType,
+                Me.chkSwipeOnly),
+            Group(Me.GrpMemberPoint,
+                Me.chkAllowPoint,
+                Me.chkPointExcludeDiscount,
+                Me.chkAlertMemExpDate,
+                Me.chkBlockMemExpDate),
+            Group(Me.grpFingerPrint,
+                Me.chkFingerPrint,
+                Me.LinkLabel2,
+                Me.LinkLabel1),
+            Group(Me.GroupBox34,
+                Me.chkCCTVFile,
+                Row(Me.rbCCTVPrinter, Me.cboPrinter, Me.rbCCTVFile, Me.beFile)))
+        Page(Me.wpPromotion,
+            Me.chkDiscountScreen,
+            Me.chkDiscountReason,
+            Group(Me.GroupBox12,
+                Me.chkUseMinPrice,
+                Me.chkAlertMinPriceMsg,
+                Me.chkMemDiscNQtyDisc,
+                Me.chkMemDiscNMixNMatch,
+                Me.chkMemDiscNBuy1Free1),
+            Group(Me.GroupBox27,
+                Row(Me.rgMemDiscNStkPromo1, Me.rgMemDiscNStkPromo2, Me.rgMemDiscNStkPromo3)),
+            Group(Me.GroupBox28,
+                Row(Me.rgMemDiscNPWP1, Me.rgMemDiscNPWP2, Me.rgMemDiscNPWP3)),
+            Group(Me.GrpPwp,
+                Me.chkPwpSameItem,
+                Me.chkPwpAllowDifferent),
+            Group(Me.GrpMember,
+                Me.ChkIsMemConTrx,
+                Me.chkIsMemPurQty,
+                Row(Me.Label73, Me.CboMemPurQty)))
+        Page(Me.wpCashDrawer,
+            Me.chkLinkDrawer,
+            Row(Me.Label76, Me.cboDrawerPort),
+            Row(Me.Label77, Me.cboDrawerCommand),
+            Me.chkUseCashDrawerCommand,
+            Group(Me.GroupBox13,
+                Me.chkDrawerCreditCard,
+                Me.chkDrawerCashInout,
+                Me.chkCashInOutOnNew,
+                Me.chkDrawerCashCount))
+        Page(Me.wpDisplay,
+            Group(Me.GroupBox14,
+                Me.chkLinkDisplay,
+                Row(Me.Label28, Me.cboDisplayport, Me.btnTestDisplay),
+                Me.cboDisPoolManual,
+                Row(Me.Label26, Me.cboBaudRate),
+                Row(Me.Label27, Me.cboDataBit, Me.cboStopBit),
+                Row(Me.Label110, Me.cboDisplayParity),
+                Row(Me.Label118, Me.cboDisplayLine1),
+                Row(Me.Label109, Me.cboDisplayLine2)),
+            Me.chkdisplayscreen,
+            Me.chkUseNewScreenDisplay,
+            Group(Me.gbDisplayScreen,
+                Row(Me.Label36, Me.txtDisplay1),
+                Row(Me.txtDisplay2),
+                Row(Me.Label34, Me.txtClose1),
+                Row(Me.txtClose2)),
+            Group(Me.GroupBox26,
+                Row(Me.Label29, Me.txtLogo, Me.btnLogo),
+                Row(Me.Label30, Me.txtscroll),
+                Row(Me.rbleft, Me.rbright)))
+        Page(Me.wpGHL,
+            Me.GHLCreditCardLink,
+            Row(Me.Label87, Me.GHLComPort),
+            Row(Me.Label86, Me.GHLBaudRate),
+            Row(Me.Label85, Me.GHLDataBits),
+            Row(Me.Label75, Me.GHLStopBits),
+            Row(Me.Label79, Me.GHLParity),
+            Row(Me.Label80, Me.GHLFlowControl),
+            Row(Me.Label81, Me.GHLBankCharges),
+            Row(Me.Label82, Me.GHLTransactionResponseTimeout),
+            Row(Me.Label130, Me.GHLLinkToBank),
+            Group(Me.GroupBox22,
+                Me.gvGHLCardType))
+        Page(Me.wpMagnetic,
+            Group(Me.GroupBox23,
+                Row(Me.Label91, Me.cboTrackNum),
+                Row(Me.Label92, Me.cboUserStartedWith),
+                Row(Me.Label93, Me.cboUserEndWith),
+                Row(Me.Label94, Me.cboUserColumn),
+                Row(Me.Label95, Me.cboColumnSeparator),
+                Row(Me.Label60, Me.txtManualReadFr),
+                Row(Me.Label62, Me.txtManualReadTo),
+                Row(Me.btnTest, Me.tbTestBox, Me.tbResult)),
+            Group(Me.GrpMSR,
+                Row(Me.Label96, Me.cboCreditCardStart),
+                Row(Me.Label97, Me.cboCreditCardEnd),
+                Row(Me.Label104, Me.cboCardNumChar),
+                Row(Me.Label103, Me.cboCardNameChar),
+                Me.chkMaskCardNum,
+                Row(Me.btnTestCreditCard, Me.tbCreditCardInput, Me.txtcardNum, Me.txtcardName)),
+            Group(Me.GroupBox24,
+                Row(Me.Label100, Me.cboMemberTrackNum),
+                Row(Me.Label101, Me.cboMemberStartWith),
+                Row(Me.Label102, Me.cboMemberEndWith),
+                Row(Me.Label99, Me.cboMemberColumn),
+                Row(Me.Label98, Me.cboMemberFieldSeparator),
+                Row(Me.Label65, Me.txtMManualReadFr),
+                Row(Me.Label63, Me.txtMManualReadTo),
+                Row(Me.btnMemberTest, Me.tbMemberInput, Me.TbMemberResult)))
+        Page(Me.wpWeighing,
+            Me.chkIsWeighing,
+            Me.chkIsWeighingMethod2,
+            Row(Me.Label151, Me.txtWeightM2PrefixQtyWithDecimal),
+            Row(Me.Label152, Me.txtWeightM2PrefixQtyWithoutDecimal),
+            Group(Me.GrpWeighingGetQty,
+                Me.chkWeighingLink,
+                Row(Me.lblWeighingText, Me.cboWeighingComPort),
+                Row(Me.Label137, Me.cboWeighingModel),
+                Me.btnWeighingTestCon))
+        Page(Me.wpIncard,
+            Group(Me.gbInCardSetting,
+                Row(Me.Label107, Me.txtInCardMerchantId),
+                Row(Me.Label108, Me.txtInCardTerminalId),
+                Row(Me.lblInCardSecureCode, Me.txtInCardSecureCode)),
+            Row(Me.btnInCardRegister, Me.lblInCardActivate),
+            Row(Me.lblInCardServer, Me.rbInCardServer1, Me.rbInCardServer2),
+            Group(Me.gbInCardMode,
+                Row(Me.rbInCardProduction, Me.rbInCardTesting, Me.rbInCardLifeStyle)),
+            Group(Me.gbInCardProduction,
+                Row(Me.Label112, Me.txtInCardProductionURL)),
+            Group(Me.gbInCardTesting,
+                Row(Me.Label113, Me.txtInCardTestingURL)),
+            Group(Me.gbInCardOther,
+                Row(Me.Label117, Me.TextBox12)),
+            Group(Me.gbInCardAPIEndPoint,
+                Row(Me.lblInCardAPIEndPoint, Me.txtInCardAPIEndPointURL)),
+            Row(Me.lblSecurityProtocol, Me.cbTLS),
+            Group(Me.gbIncardRequestTime,
+                Row(Me.lblIncardRequestTime, Me.txtInCardRequestTime)),
+            Me.chkEnableINCardAPIRequestLog,
+            Row(Me.Label116, Me.cboDefaultCardGroup),
+            Group(Me.GroupBox33,
+                Row(Me.Label105, Me.cboMifareComPort),
+                Row(Me.Label122, Me.txtMifareSiteCode)),
+            Group(Me.GroupBox36,
+                Row(Me.Label121, Me.cboPointMethod),
+                Me.chkincardPointExcludeRedeem,
+                Me.chkPrnPointRedemption,
+                Me.chkIsSubmitNonMemSales))
+        Page(Me.wpActivation,
+            Me.btnLicenseActive,
+            Me.btnLicensedeactivate,
+            Me.btnCheckUpdates)
+        Page(Me.wpRevenueTerminal,
+            Row(Me.lblRevenueCOMPort, Me.cboRevenueCOMPort),
+            Group(Me.GroupBox41,
+                Row(Me.Label135, Me.cboTouchNGoComport),
+                Row(Me.Label134, Me.txtTouchNGoTerminalID),
+                Row(Me.Label136, Me.txtTouchNGoAccessCode)),
+            Group(Me.GroupBox44,
+                Row(Me.Label163, Me.cboRMSTouchNGoComport)))
+        Page(Me.wpMyegEIS,
+            Me.chkEISLink,
+            Row(Me.Label129, Me.cboEISComport),
+            Row(Me.Label128, Me.cboEISBaudRate),
+            Row(Me.Label127, Me.cboEISDataBits, Me.cboEISStopBits),
+            Row(Me.Label31, Me.cboEISParity))
+        Page(Me.wpSolvaDex,
+            Row(Me.Label131, Me.cboSolvaDexTerminal),
+            Row(Me.chkAutoRefresh, Me.txtAutoRefreshIn, Me.txtAutoRefreshTimeFormat),
+            Row(Me.chkEnableSoundNotification, Me.beSolvaDexSoundFile))
+        Page(Me.wpGKash,
+            Row(Me.Label123, Me.cboFassPayComport),
+            Me.chkPrintFassPayMpos,
+            Me.lblGKashDriver)
+        Page(Me.wpGSTSST,
+            Group(Me.grpTax,
+                Row(Me.rbEnableGST, Me.rbDisableGST),
+                Row(Me.Label120, Me.txtGSTEffectiveDate),
+                Row(Me.Label43, Me.txtTax),
+                Me.chkItemIncludeTax,
+                Row(Me.rbGoverItemTax, Me.rbGoverBillTax),
+                Me.chkIsUseDefaultTaxCode),
+            Group(Me.GroupBox20,
+                Row(Me.Label35, Me.txtTax1),
+                Me.chkTax1TakeAway,
+                Row(Me.rbTax1CompoundTax, Me.rbTax1NonCompoundTax)),
+            Me.chkManualSSTActivation,
+            Group(Me.gbSST,
+                Me.chkSLTEnable,
+                Row(Me.Label145, Me.txtSLTRegCode),
+                Me.chkSVTEnable,
+                Row(Me.Label144, Me.txtSVTRegCode),
+                Me.chkIsPriceSSTExclusive))
+        Page(Me.wpPOSServer,
+            Me.chkIsPOSServer,
+            Row(Me.lblPOSServerClientSocketID, Me.txtPOSServerClientSocketID),
+            Row(Me.lblPOSServerDBInstance, Me.txtPOSServerDBInstance),
+            Row(Me.lblPOSServerDBName, Me.txtPOSServerDBName),
+            Row(Me.lblPOSServerDBUserName, Me.txtPOSServerDBUserName),
+            Row(Me.lblPOSServerDBPassword, Me.txtPOSServerDBPassword),
+            Me.btnTestConnectionPOSServer)
         Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmcompany, Me.tmsSync, Me.tmsTerminal, Me.tmsSales, Me.tmsSystem, Me.tmsPrinting, Me.tmsOpenCounter, Me.tmsMisc, Me.tmsPromotion, Me.tmsCashDrawer, Me.tmsDisplay, Me.tmsGHL, Me.tmsMagnetic, Me.tmsWeighing, Me.tmsIncard, Me.tmsRevenueTerminal, Me.tmsActivation, Me.MYEGEISIntegrationToolStripMenuItem, Me.tmsSolvaDexIntegrationSetting, Me.tmsGkashMpos, Me.tmsgstsst, Me.tmsPOSServer})
         Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.txtWebsite.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysCompanyProfileBindingSource, "WebSite", True))
@@ -1679,12 +2257,65 @@ Partial Class frmSetupWizard
         Me.txtTax1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysSettingBindingSource, "Tax1", True))
         Me.txtTax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysSettingBindingSource, "Tax", True))
         Me.txtInCardAPIEndPointURL.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SysSettingBindingSource, "InCardAPIEndPointUrl", True))
+        Me.DataGridView1.DataSource = Me.SysDocNoBindingSource
+        Me.btnSave.Text = "Save"
+        Me.btnSave.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.btnSave.Visible = False
         Me.Controls.Add(Me.WCSetting)
+        Me.Controls.Add(Me.btnSave)
         Me.ClientSize = New System.Drawing.Size(960, 680)
         Me.Name = "frmSetupWizard"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Setup Wizard"
         Me.ResumeLayout(False)
     End Sub
+
+    ''' <summary>Lays a page out as a scrolling list, top down, of its lines, check boxes and groups.</summary>
+    Private Shared Sub Page(ByVal page As DevExpress.XtraWizard.BaseWizardPage, ByVal ParamArray lines As Control())
+        page.Controls.Add(TopDown(New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}, lines))
+    End Sub
+
+    ''' <summary>A group box holding its lines top down, sized to them.</summary>
+    Private Shared Function Group(ByVal box As GroupBox, ByVal ParamArray lines As Control()) As GroupBox
+        box.Controls.Add(TopDown(New FlowLayoutPanel With {.Location = New Point(6, 18), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}, lines))
+        box.AutoSize = True
+        box.AutoSizeMode = AutoSizeMode.GrowAndShrink
+        Return box
+    End Function
+
+    Private Shared Function TopDown(ByVal flow As FlowLayoutPanel, ByVal lines As Control()) As FlowLayoutPanel
+        flow.FlowDirection = FlowDirection.TopDown
+        flow.WrapContents = False
+        For Each c In lines
+            Fit(c)
+        Next
+        flow.Controls.AddRange(lines)
+        Return flow
+    End Function
+
+    ''' <summary>Sizes a control of a line: check boxes, radio buttons and buttons to their text; text boxes, and
+    ''' editors with no size of their own, as wide as a label.</summary>
+    Private Shared Sub Fit(ByVal c As Control)
+        If TypeOf c Is ButtonBase Then c.AutoSize = True
+        If TypeOf c Is TextBox OrElse (TypeOf c Is DevExpress.XtraEditors.BaseEdit AndAlso c.Width = 0) Then c.Size = New Size(240, Math.Max(c.Height, 21))
+    End Sub
+
+    ''' <summary>One line: a label, as wide as every other so that the inputs line up, then its inputs; a line
+    ''' that starts with an input starts under the inputs above it.</summary>
+    Private Shared Function Row(ByVal ParamArray controls As Control()) As FlowLayoutPanel
+        If TypeOf controls(0) Is Label Then
+            CType(controls(0), Label).AutoSize = False
+            CType(controls(0), Label).TextAlign = ContentAlignment.MiddleLeft
+            controls(0).Size = New Size(240, 23)
+        ElseIf Not TypeOf controls(0) Is ButtonBase AndAlso Not TypeOf controls(0) Is DevExpress.XtraEditors.CheckEdit Then
+            controls(0).Margin = New Padding(249, 3, 3, 3)
+        End If
+        For Each c In controls
+            Fit(c)
+        Next
+        Dim line As New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Margin = New Padding(0)}
+        line.Controls.AddRange(controls)
+        Return line
+    End Function
 
 End Class

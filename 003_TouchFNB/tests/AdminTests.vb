@@ -95,6 +95,40 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub SetupWizardWalksItsPagesAndFinishSavesATerminalSettingThatReopeningShows()
+        Dim description1 = FPos.Query("Select isDescription1 From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0).ToString()
+        Dim walked As New List(Of String)
+        Dim shown As Boolean
+        Try
+            FPos.Run(Sub()
+                         Using f As New frmSetupWizard
+                             f.Show()
+                             Dim nav = f.WCSetting.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().ToDictionary(Function(b) b.Text)
+                             While nav("Next >").Visible
+                                 walked.Add(f.WCSetting.SelectedPage.Name)
+                                 nav("Next >").PerformClick()
+                             End While
+                             walked.Add(f.WCSetting.SelectedPage.Name)
+                             f.chkDescription1.Checked = description1 <> "Y"
+                             nav("Finish").PerformClick()
+                         End Using
+                         Using f As New frmSetupWizard
+                             f.Show()
+                             shown = f.chkDescription1.Checked
+                         End Using
+                     End Sub)
+            Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+            Assert.Equal({"wpWelcome", "wpCompanyInfo", "WpSync", "wpTerminalSetting"}, walked.Take(4))
+            Assert.Equal("wpComplete", walked.Last())
+            Assert.Equal(If(description1 = "Y", "N", "Y"), FPos.Query("Select isDescription1 From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0))
+            Assert.Equal(description1 <> "Y", shown)
+        Finally
+            FPos.Execute("Update SysTerminalSetting Set isDescription1 = '" & description1 & "' Where Terminal = HOST_NAME()")
+            FPos.Run(Sub() DefaultSetting.DefaultValue())
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BarcodeLabelIsPrintedWithTheItemsBarcodeAndPrice()
         Dim before = FPos.Printed().Length
         FPos.Run(Sub()

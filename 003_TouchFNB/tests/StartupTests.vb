@@ -64,10 +64,15 @@ Public Class StartupTests
     <Fact>
     Public Sub CardSwipeOfAUsersTrackLogsIn()
         Using pos As New PosProgram()
-            ' The card's track 1 holds the user's password between ';' and '?'.
-            pos.Execute("Update SysSetting Set sTrackNum = '1', sTrackStart = ';', sTrackEnd = '?'")
             pos.Run(Sub()
-                        DefaultSetting.DefaultValue()
+                        ' Set up on the wizard's card reader page: track 1 holds the user's password between ';' and '?'.
+                        Using f As New frmSetupWizard
+                            f.Show()
+                            f.cboTrackNum.Text = "1"
+                            f.cboUserStartedWith.Text = ";"
+                            f.cboUserEndWith.Text = "?"
+                            GetType(frmSetupWizard).GetMethod("btnSave_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.btnSave, EventArgs.Empty})
+                        End Using
                         CType(pos.DefaultForm("frmLogin"), frmLogin).txtUserName.Text = ";1234?"
                     End Sub)
             Assert.Equal(1, Logins(pos))

@@ -43,7 +43,7 @@ Namespace DevExpress.XtraWizard
 
     ''' <summary>Shows the selected page of its pages (its child pages, in the order they were added) between the
     ''' page's title and the buttons. Back and Next walk the pages; the completion page offers Finish, which raises
-    ''' FinishClick and, unless cancelled, closes a modal form, as Cancel does.</summary>
+    ''' FinishClick and, unless cancelled, ends a modal form's dialog, as Cancel does.</summary>
     Public Class WizardControl
         Inherits Panel
 
@@ -68,14 +68,14 @@ Namespace DevExpress.XtraWizard
             AddHandler _finish.Click, Sub()
                                           Dim e As New CancelEventArgs()
                                           RaiseEvent FinishClick(Me, e)
-                                          If Not e.Cancel Then CloseModalForm()
+                                          If Not e.Cancel Then CloseModalForm(DialogResult.OK)
                                       End Sub
-            AddHandler _cancel.Click, Sub() CloseModalForm()
+            AddHandler _cancel.Click, Sub() CloseModalForm(DialogResult.Cancel)
         End Sub
 
-        Private Sub CloseModalForm()
+        Private Sub CloseModalForm(result As DialogResult)
             Dim f = FindForm()
-            If f IsNot Nothing AndAlso f.Modal Then f.Close()
+            If f IsNot Nothing AndAlso f.Modal Then f.DialogResult = result
         End Sub
 
         ''' <summary>The title of the selected page, and the buttons that fit where it stands.</summary>
