@@ -905,6 +905,7 @@ Partial Class frmMain
         '
         'lblcardName
         '
+        Me.lblcardName.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BSAccsm, "CardID", True))
         Me.lblcardName.AutoSize = True
         Me.lblcardName.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblcardName.ForeColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(93, Byte), Integer), CType(CType(95, Byte), Integer))

@@ -701,7 +701,6 @@ Partial Class frmSmartRMSList
         'SerialPort1
         '
         Me.SerialPort1.BaudRate = 115200
-        Me.SerialPort1.DiscardNull = True
         '
         'tmTNGReload
         '

@@ -1,8 +1,11 @@
 ' Stand-in for the InCard loyalty web service (members, points, prepaid credit, vouchers). It answers
 ' the form-encoded commands that TouchFNB's SmartIncardManager posts (command=..., both the LFS... and
 ' IN... command names) on http://127.0.0.1:<port>/, keeps members, sessions and transactions in memory,
-' and replies with JSON (XML for the credit top-up/top-down replies, which the program reads as XML).
-' Start: mono InCardServer.exe [port]   (default 8870); point SysSetting's InCard URLs at it.
+' and replies with JSON, or XML where the command asks for it (xml1json0=1) or names no form (the renewal, credit
+' and void replies, which the program reads as XML).
+' Start: mono InCardServer.exe [port]   (default 8870); point SysSetting's InCard URLs at it. Typed at its console:
+' "voucher <card> <voucherNo> <value> <minSpend>" gives a member a voucher, "batch <batchID> <value> <minSpend>" sets a
+' voucher batch that sales award from, "ereceipt <card> <1|0>" is the member's e-receipt choice.
 Imports System.Net
 Imports System.Text
 Imports System.Web
@@ -12,7 +15,9 @@ Public Class InCardMember
     Public CardNumber, Name, LastName, Salutation, Mobile, IDType, IDNo, Email, Addr1, Addr2, City, Poskod, State, Country, HomeNo As String
     Public DOB As String = "1990-01-01", Gender, Race, Remarks As String, Pin As String = ""
     Public RegDate As String = Date.Today.ToString("yyyy-MM-dd"), Expiry As String = Date.Today.AddYears(1).ToString("yyyy-MM-dd")
-    Public Points As Decimal, Credit As Decimal, Verified As Boolean = True
+    Public Points As Decimal, Credit As Decimal, Verified As Boolean = True, EReceipt As String = "0", Package As String = "STD"
+    ''' <summary>Stamp id to {stamp balance, new gift balance, total stamps}.</summary>
+    Public Stamps As New Dictionary(Of String, Integer())
     Public Vouchers As New List(Of InCardVoucher)
     Public History As New List(Of Dictionary(Of String, Object))
 End Class
@@ -29,6 +34,12 @@ Public Class InCardServer
     Private ReadOnly FSessions As New HashSet(Of String)
     Private ReadOnly FInvoices As New HashSet(Of String)
     Private ReadOnly FOtps As New Dictionary(Of String, String)
+    ''' <summary>Voucher batches the award commands draw from (value and minimum spend), and the codes booked from them.</summary>
+    Public ReadOnly Batches As New Dictionary(Of String, InCardVoucher)
+    Private ReadOnly FBookings As New Dictionary(Of String, InCardVoucher)
+    ''' <summary>What each approval changed (member, points, credit), for its void.</summary>
+    Private ReadOnly FApprovals As New Dictionary(Of String, Tuple(Of InCardMember, Decimal, Decimal))
+    Private FOpenPoints, FOpenCredit As Decimal
     Private ReadOnly FListener As New HttpListener
     Private FApproval As Integer = 1000
 
@@ -36,6 +47,23 @@ Public Class InCardServer
         Dim server As New InCardServer
         server.Start(If(args.Length > 0, CInt(args(0)), 8870))
         Console.WriteLine("InCardServer listening; Ctrl+C stops it.")
+        Dim line = Console.ReadLine()
+        Do While line IsNot Nothing
+            Dim w = line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim m As InCardMember = Nothing
+            SyncLock server.Members
+                If w.Length = 4 AndAlso w(0) = "batch" Then
+                    server.Batches(w(1)) = New InCardVoucher With {.VoucherNo = w(1), .Value = Dec(w(2)), .MinSpend = Dec(w(3))}
+                ElseIf w.Length < 3 OrElse Not server.Members.TryGetValue(w(1), m) Then
+                    Console.WriteLine("no such member")
+                ElseIf w(0) = "voucher" And w.Length = 5 Then
+                    m.Vouchers.Add(New InCardVoucher With {.VoucherNo = w(2), .Value = Dec(w(3)), .MinSpend = Dec(w(4))})
+                ElseIf w(0) = "ereceipt" Then
+                    m.EReceipt = w(2)
+                End If
+            End SyncLock
+            line = Console.ReadLine()
+        Loop
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
@@ -66,7 +94,7 @@ Public Class InCardServer
         SyncLock Members
             reply = Handle(p)
         End SyncLock
-        Dim asXml As Boolean = p("xml1json0") = "1" OrElse (p("xml1json0") Is Nothing AndAlso p("command").ToLower.StartsWith("incredittop"))
+        Dim asXml As Boolean = p("xml1json0") = "1" OrElse (p("xml1json0") Is Nothing AndAlso Not p("command").ToLower.EndsWith("activate"))
         Dim text As String = If(asXml, ToXml(reply), JsonConvert.SerializeObject(reply))
         Dim bytes = Encoding.UTF8.GetBytes(HttpUtility.UrlEncode(text))
         ctx.Response.ContentType = "text/plain"
@@ -93,6 +121,33 @@ Public Class InCardServer
     Private Function Approval() As String
         FApproval += 1
         Return "AP" & FApproval
+    End Function
+
+    ''' <summary>Undoes what an approval changed on its member; False when there is no such approval.</summary>
+    Private Function VoidApproval(ByVal approvalNo As String) As Boolean
+        Dim t As Tuple(Of InCardMember, Decimal, Decimal) = Nothing
+        If Not FApprovals.TryGetValue(If(approvalNo, ""), t) Then Return False
+        t.Item1.Points -= t.Item2
+        t.Item1.Credit -= t.Item3
+        FApprovals.Remove(approvalNo)
+        Return True
+    End Function
+
+    ''' <summary>Moves the member's stamps by each {"ID","Q"} of the list (sign +1 adds, -1 takes away; a redemption
+    ''' leaves the total collected as it is); Nothing when a balance would go below zero.</summary>
+    Private Shared Function MoveStamps(ByVal m As InCardMember, ByVal list As String, ByVal sign As Integer, ByVal redeem As Boolean, ByVal apply As Boolean) As Dictionary(Of String, Object)
+        Dim opening As New Dictionary(Of String, Object), closing As New Dictionary(Of String, Object)
+        For Each s In Linq.JArray.Parse(If(list, "[]"))
+            Dim id = CStr(s("ID")), q = CInt(s("Q")) * sign
+            If Not m.Stamps.ContainsKey(id) Then m.Stamps(id) = {0, 0, 0}
+            Dim b = m.Stamps(id)
+            opening(id) = New Dictionary(Of String, Object) From {{"SB", b(0)}, {"NG", b(1)}}
+            Dim n = {b(0) + q, b(1), b(2) + If(redeem, 0, q)}
+            If n(0) < 0 Then Return Nothing
+            If apply Then m.Stamps(id) = n
+            closing(id) = New Dictionary(Of String, Object) From {{"SB", n(0)}, {"NG", n(1)}}
+        Next
+        Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"CardNumber", m.CardNumber}, {"stampOpening", opening}, {"stampBalance", closing}}
     End Function
 
     Private Shared Function Dec(ByVal s As String) As Decimal
@@ -144,17 +199,34 @@ Public Class InCardServer
                 End If
                 FOtps(mobile) = New Random().Next(100000, 999999).ToString
                 Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"pin", New String() {FOtps(mobile), Date.Now.AddMinutes(10).ToString("yyyy-MM-dd HH:mm:ss"), If(p("staffID"), "")}}}
+            Case "insearchnewcard"
+                Dim no = Members.Count + 1
+                Do While Members.ContainsKey("IC" & (100000 + no))
+                    no += 1
+                Loop
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"CardMember", {New Dictionary(Of String, Object) From {{"CardNumber", "IC" & (100000 + no)}}}}}
+            Case "inrvoucherfindnewmulti"
+                Dim batch As InCardVoucher = Nothing
+                If Not Batches.TryGetValue(If(p("Search"), ""), batch) Then Return Fail("Voucher Batch Not Found")
+                Dim booking = "BK" & Approval()
+                Dim code = batch.VoucherNo & "-" & (FBookings.Count + 1)
+                FBookings(booking) = New InCardVoucher With {.VoucherNo = code, .Value = batch.Value, .MinSpend = batch.MinSpend}
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"voucherBatchID", p("Search")}, {"quantity", "1"}, {"voucherCode", {code}}, {"batchBookingID", booking},
+                    {"voucherType", "VALUE"}, {"voucherValue", batch.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"voucherUnit", "RM"}}
         End Select
 
         Dim member As InCardMember = Nothing
         If Not Members.TryGetValue(If(p("cardNo"), ""), member) Then Return Fail("Card Not Found")
         Dim pinOk As Boolean = member.Pin = "" OrElse p("cardPin") = member.Pin
+        FOpenPoints = member.Points
+        FOpenCredit = member.Credit
 
         Select Case cmd
             Case "lfschkbalance", "inchkbalance"
                 Dim usable = member.Vouchers.Where(Function(v) Not v.Redeemed).ToList
                 Return New Dictionary(Of String, Object) From {{"Status", "BALANCE"}, {"CardNumber", member.CardNumber}, {"CardStatus", "Active"}, {"name", member.Name},
-                    {"balance", member.Points.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"creditbalance", member.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)},
+                    {"balance", member.Points.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"amount", (member.Points * PointValue).ToString(System.Globalization.CultureInfo.InvariantCulture)},
+                    {"creditBalance", member.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"balanceMsg", ""},
                     {"CardPinVerified", If(p("cardPin") <> "" And Not pinOk, "0", "1")},
                     {"voucher", New Dictionary(Of String, Object) From {{"count", usable.Count}, {"voucher", usable.Select(AddressOf VoucherInfo).ToList},
                         {"voucher_complete", member.Vouchers.Where(Function(v) v.Redeemed).Select(AddressOf VoucherInfo).ToList}, {"voucher_expired", New List(Of Object)}}},
@@ -207,6 +279,38 @@ Public Class InCardServer
                 Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
             Case "inreqcardpinsms"
                 Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
+            Case "inupdatecardinfo"
+                member.Remarks = p("Remarks")
+                Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
+            Case "inrenewal", "invoidrenewal"
+                member.Expiry = Date.Parse(member.Expiry).AddYears(CInt(Dec(p("RenewalYear"))) * If(cmd = "inrenewal", 1, -1)).ToString("yyyy-MM-dd")
+                Return Record(member, cmd, p("invoiceNo"), 0, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()}, {"CardNumber", member.CardNumber}, {"Expiry", member.Expiry}})
+            Case "inmemlevelchange"
+                member.Package = p("CardPackage")
+                Return Record(member, cmd, p("invoiceNo"), 0, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"statusMsg", "Member Level Changed To " & member.Package}, {"ApprovalNo", Approval()}})
+            Case "inrvoucherawardmulti"
+                Dim v As InCardVoucher = Nothing
+                If Not FBookings.TryGetValue(If(p("BookingID"), ""), v) Then Return Fail("Invalid Booking ID")
+                FBookings.Remove(p("BookingID"))
+                member.Vouchers.Add(v)
+                Return Record(member, cmd, p("invoiceNo"), v.Value, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"statusMsg", "Voucher " & v.VoucherNo & " Awarded"}, {"invoiceNo", p("invoiceNo")}, {"approvalNo", Approval()}})
+            Case "ingetstamp2", "invoidgetstamp2", "inrefundstamp2", "inredeemstamp2", "invoidredeemstamp2"
+                If cmd = "inredeemstamp2" And Not pinOk Then Return Fail("Invalid Card Pin")
+                Dim taking = cmd = "invoidgetstamp2" Or cmd = "inrefundstamp2" Or cmd = "inredeemstamp2"
+                Dim reply = MoveStamps(member, p("stamp"), If(taking, -1, 1), cmd.Contains("redeem"), p("verifyOnly") <> "1")
+                If reply Is Nothing Then Return Fail("Insufficient Stamp Balance")
+                reply("approvalNo") = Approval()
+                Return Record(member, cmd, p("invoiceNo"), Dec(p("amount")), reply)
+            Case "invoidsales", "lfsvoidsales", "invoidredeem", "lfsvoidredeem", "invoidcredittopup", "invoidcredittopdown"
+                If Not VoidApproval(p("approvalNo")) Then Return Fail("Invalid Approval No")
+                Return Record(member, cmd, p("invoiceNo"), Dec(p("amount")), New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()}, {"PointBalance", member.Points}, {"CreditBalance", member.Credit}})
+            Case "inparvoidsales", "lfsparvoidsales"
+                member.Points -= Dec(p("ppoints"))
+                Return Record(member, cmd, p("invoiceNo"), Dec(p("vamount")), New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()}, {"PointBalance", member.Points}})
+            Case "increditrefunds"
+                If member.Credit < Dec(p("amount")) Then Return Fail("Insufficient Credit Balance")
+                member.Credit -= Dec(p("amount"))
+                Return Record(member, cmd, p("invoiceNo"), -Dec(p("amount")), New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()}, {"Credit", Dec(p("amount"))}, {"CreditBalance", member.Credit}})
             Case "insearchcardtrxhis"
                 Dim page = Math.Max(1, CInt(Dec(p("page")))), limit = Math.Max(1, CInt(Dec(p("limit"))))
                 Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"CardNo", member.CardNumber}, {"Option", p("Option")}, {"Page", page.ToString}, {"PerPage", limit.ToString},
@@ -216,6 +320,7 @@ Public Class InCardServer
     End Function
 
     Private Function Record(ByVal m As InCardMember, ByVal cmd As String, ByVal invoiceNo As String, ByVal amount As Decimal, ByVal reply As Dictionary(Of String, Object)) As Dictionary(Of String, Object)
+        If reply.ContainsKey("ApprovalNo") Then FApprovals(CStr(reply("ApprovalNo"))) = Tuple.Create(m, m.Points - FOpenPoints, m.Credit - FOpenCredit)
         m.History.Insert(0, New Dictionary(Of String, Object) From {{"TrxDate", Date.Now.ToString("yyyy-MM-ddTHH:mm:ss")}, {"TrxType", cmd}, {"TrxDesc", cmd}, {"InvoiceNo", invoiceNo},
             {"Amount", amount}, {"TotalPoint", If(reply.ContainsKey("PointCollect"), reply("PointCollect"), If(reply.ContainsKey("Point"), -CDec(reply("Point")), 0D))}, {"Balance", m.Points}, {"CreditBalance", m.Credit}})
         Return reply
@@ -234,10 +339,11 @@ Public Class InCardServer
             {"HomeNo", m.HomeNo}, {"Status", "Active"}, {"DOB", m.DOB}, {"Gender", m.Gender}, {"Race", m.Race}, {"RegDate", m.RegDate}, {"RegOutletID", "HQ"}, {"RegOutlet", "HQ"},
             {"Expiry", m.Expiry}, {"PtBal", m.Points.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"PtValBal", (m.Points * PointValue).ToString(System.Globalization.CultureInfo.InvariantCulture)},
             {"PtExp", "0"}, {"PtExpDate", ""}, {"PointExpiry", New List(Of Object)}, {"CreditBal", m.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"DOBPromo", "0"},
-            {"PackageName", "Member"}, {"CardPackageID", "STD"}, {"MemberLvl", "1"}, {"DiscountLvl", "0"}, {"PriceLvl", "1"}, {"OwnerID", ""}, {"PreActiveCard", "1"}, {"SelfRegPin", ""},
-            {"VoucherEn", "1"}, {"CouponEn", "1"}, {"ReferEn", "0"}, {"StampEn", "0"}, {"ReferrerCardNo", ""}, {"Remarks", m.Remarks}, {"Remarks2", ""}, {"EReceipt", "0"},
+            {"PackageName", m.Package}, {"CardPackageID", m.Package}, {"MemberLvl", "1"}, {"DiscountLvl", "0"}, {"PriceLvl", "1"}, {"OwnerID", ""}, {"PreActiveCard", "1"}, {"SelfRegPin", ""},
+            {"VoucherEn", "1"}, {"CouponEn", "1"}, {"ReferEn", "0"}, {"StampEn", If(m.Stamps.Count > 0, "1", "0")}, {"ReferrerCardNo", ""}, {"Remarks", m.Remarks}, {"Remarks2", ""}, {"EReceipt", m.EReceipt},
             {"CardPinEn", If(m.Pin <> "", "1", "0")}, {"CardExpiryEn", "0"}, {"VoucherCardPinEn", If(m.Pin <> "", "1", "0")}, {"MemberVerifyStatus", If(m.Verified, "3", "2")},
             {"DefaultEmail", "0"}, {"MXP", 0}, {"OXP", 0}, {"BXP", 0}, {"Email", m.Email}, {"MAPEn", "0"}, {"MAPAmount", "0"}, {"MAPInfo", "[0,0]"}, {"LastName", m.LastName},
-            {"Salutation", m.Salutation}, {"PMRID", ""}, {"PMRLink", ""}}
+            {"Salutation", m.Salutation}, {"PMRID", ""}, {"PMRLink", ""},
+            {"Stamp2Bal", m.Stamps.ToDictionary(Function(kv) kv.Key, Function(kv) New Dictionary(Of String, Object) From {{"SB", kv.Value(0)}, {"NG", kv.Value(1)}, {"TS", kv.Value(2)}})}}
     End Function
 End Class

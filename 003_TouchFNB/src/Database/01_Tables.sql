@@ -2928,7 +2928,19 @@ CREATE TABLE AcRazerInvoiceStore (
 )
 GO
 CREATE TABLE AcRazerMerchantService (
-    RMSCategory nvarchar(255) NULL
+    AcRazerMerchantServiceID nvarchar(40) NULL,
+    RMSCategory nvarchar(20) NULL,
+    RMSProvider nvarchar(100) NULL,
+    RMSProductCode nvarchar(20) NULL,
+    RMSProductName nvarchar(200) NULL,
+    TriggerAPI nvarchar(20) NULL,
+    Price decimal(18,2) NULL,
+    BillReferenceNo1 nvarchar(100) NULL,
+    BillReferenceNo2 nvarchar(100) NULL,
+    BillReferenceNo3 nvarchar(100) NULL,
+    BillReferenceNo4 nvarchar(100) NULL,
+    BillMinAmount decimal(18,2) NULL,
+    BillMaxAmount decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcRazerRMSExceptionalTrxRecords (
@@ -3636,10 +3648,19 @@ CREATE TABLE AcXilnexShipmentSubmitHist (
 )
 GO
 CREATE TABLE AcXilnexStore (
-    IsActive nvarchar(255) NULL
+    AcXilnexStoreID nvarchar(255) NULL,
+    AcXilnexStoreDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL,
+    XilnexAPIUrl nvarchar(255) NULL,
+    XilnexAPIKeyAppID nvarchar(255) NULL,
+    XilnexAPIKeyToken nvarchar(max) NULL,
+    XilnexAPIKeyAuth nvarchar(max) NULL,
+    XilnexAPIKeyIdempotencyKey nvarchar(255) NULL
 )
 GO
 CREATE TABLE acxilnexStorelocationas (
+    AcXilnexStoreID nvarchar(255) NULL,
     acXilnexOutletID nvarchar(255) NULL
 )
 GO
@@ -3849,6 +3870,18 @@ CREATE TABLE SysLogGivadoWebAPIRequest (
     RequestResult nvarchar(max) NULL,
     Usercode nvarchar(max) NULL,
     TrxDate datetime NULL
+)
+GO
+CREATE TABLE SysLogGrabMartAPI (
+    LogDate datetime NULL,
+    Cashier nvarchar(max) NULL,
+    OrderID nvarchar(max) NULL,
+    APIName nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
+    StatusCode nvarchar(max) NULL,
+    RequestData nvarchar(max) NULL,
+    ResponseData nvarchar(max) NULL,
+    ErrorMessage nvarchar(max) NULL
 )
 GO
 CREATE TABLE SysLogINCardAPI (
