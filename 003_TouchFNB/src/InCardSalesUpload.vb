@@ -31,6 +31,13 @@ Public Module InCardSalesUpload
             cmd.SetParameter("OpenPoint", CDec(reply("OpenPointBalance")))
             cmd.SetParameter("PointCollect", CDec(reply("PointCollect")))
             cmd.SetParameter("PointBalance", CDec(reply("PointBalance")))
+            ' The payment uploads its bill before saving it: the row itself takes the approval, as the update finds no row yet.
+            If dr.RowState = DataRowState.Added Then
+                dr("InCardSaleApprovalNo") = reply("ApprovalNo").ToString
+                dr("InCardOpenPointBalance") = CDec(reply("OpenPointBalance"))
+                dr("InCardPointCollect") = CDec(reply("PointCollect"))
+                dr("InCardPointBalance") = CDec(reply("PointBalance"))
+            End If
         Else
             cmd = New SmartPOSCommand("Update AcCSM Set InCardIsUploadFailed = 'Y', InCardUploadFailedLog = @Log#s Where DocumentNo = @DocumentNo#s")
             cmd.SetParameter("Log", sResult, True)

@@ -27,10 +27,9 @@ Partial Public Class frmPayment
         Return frmMain.NewSmartInCard.SesCode <> ""
     End Function
 
-    ''' <summary>Uploads the saved sale (or refund) of the current bill to the member's card.</summary>
+    ''' <summary>Uploads the sale (or refund) of the current bill, before it is saved, to the member's card.</summary>
     Private Sub IncardSales()
-        Dim dt As DataTable = OpenSql("Select DocumentDate,DocumentTime,DocumentNO, InCardNo, InCardName, Amount,Discount,NetAmount,centBalance,IsNull(RefundReceiptNo,'') as RefundReceiptNo,InCardRedeemAmount , PointCollect from ACCSM Where DocumentNo = " & stQuotedStr(sdocumentNo))
-        If dt.Rows.Count > 0 Then InCardSalesUpload.IncardSales(dt.Rows(0))
+        InCardSalesUpload.IncardSales()
     End Sub
 
     Private Function InCardRenewal() As Boolean

@@ -172,7 +172,7 @@ Public Class InCardServer
                 Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}}
             Case "inscrhmember"
                 Dim found = Members.Values.Where(Function(m) (p("ScrhCardNo") <> "" AndAlso (m.CardNumber = p("ScrhCardNo") Or m.Mobile = p("ScrhCardNo"))) Or
-                                                   (p("ScrhIDNo") <> "" AndAlso (m.IDNo = p("ScrhIDNo") Or m.Mobile = p("ScrhIDNo"))) Or
+                                                   (p("ScrhIDNo") <> "" AndAlso (m.IDNo = p("ScrhIDNo") Or m.Mobile = p("ScrhIDNo") Or m.CardNumber = p("ScrhIDNo"))) Or
                                                    (p("ScrhName") <> "" AndAlso (m.Name & " " & m.LastName).IndexOf(p("ScrhName"), StringComparison.OrdinalIgnoreCase) >= 0)).ToList
                 If found.Count = 0 Then Return Fail("Member Not Found")
                 Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"TotalCard", found.Count.ToString}, {"CardMember", found.Select(AddressOf MemberInfo).ToList}}
@@ -340,7 +340,7 @@ Public Class InCardServer
             {"Expiry", m.Expiry}, {"PtBal", m.Points.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"PtValBal", (m.Points * PointValue).ToString(System.Globalization.CultureInfo.InvariantCulture)},
             {"PtExp", "0"}, {"PtExpDate", ""}, {"PointExpiry", New List(Of Object)}, {"CreditBal", m.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"DOBPromo", "0"},
             {"PackageName", m.Package}, {"CardPackageID", m.Package}, {"MemberLvl", "1"}, {"DiscountLvl", "0"}, {"PriceLvl", "1"}, {"OwnerID", ""}, {"PreActiveCard", "1"}, {"SelfRegPin", ""},
-            {"VoucherEn", "1"}, {"CouponEn", "1"}, {"ReferEn", "0"}, {"StampEn", If(m.Stamps.Count > 0, "1", "0")}, {"ReferrerCardNo", ""}, {"Remarks", m.Remarks}, {"Remarks2", ""}, {"EReceipt", m.EReceipt},
+            {"VoucherEn", "1"}, {"CouponEn", "1"}, {"ReferEn", "0"}, {"StampEn", "1"}, {"ReferrerCardNo", ""}, {"Remarks", m.Remarks}, {"Remarks2", ""}, {"EReceipt", m.EReceipt},
             {"CardPinEn", If(m.Pin <> "", "1", "0")}, {"CardExpiryEn", "0"}, {"VoucherCardPinEn", If(m.Pin <> "", "1", "0")}, {"MemberVerifyStatus", If(m.Verified, "3", "2")},
             {"DefaultEmail", "0"}, {"MXP", 0}, {"OXP", 0}, {"BXP", 0}, {"Email", m.Email}, {"MAPEn", "0"}, {"MAPAmount", "0"}, {"MAPInfo", "[0,0]"}, {"LastName", m.LastName},
             {"Salutation", m.Salutation}, {"PMRID", ""}, {"PMRLink", ""},

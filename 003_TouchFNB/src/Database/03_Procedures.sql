@@ -674,11 +674,11 @@ AS
 IF EXISTS (SELECT 1 FROM AcCard WHERE Code = @Code)
     UPDATE AcCard SET Name = @Name, ICNo = @ICNo, ExpireDate = @ExpiryDate, JoinDate = @RegDate, CardGroup = @MemberLv1, PriceCode = @PriceLv1,
         InCardCardType = @CardType, Address1 = @Addr1, Address2 = @Addr2, Address3 = @PosKod + ' ' + @City, Address4 = @State,
-        HandPhone = @MobileNo, Tel1 = @HomeTelNo, LastName = @LastName, Salutation = @Salutation, IsINCard = 'Y', EditDate = GETDATE()
+        HandPhone = @MobileNo, Tel1 = @HomeTelNo, LastName = @LastName, Salutation = @Salutation, IsINCard = 'Y', INCardStampEnable = @StampEn, EditDate = GETDATE()
     WHERE Code = @Code
 ELSE
     INSERT INTO AcCard (Code, Name, ICNo, ExpireDate, JoinDate, CardGroup, PriceCode, InCardCardType, Address1, Address2, Address3, Address4,
-        HandPhone, Tel1, LastName, Salutation, IsINCard, IsMember, Active, CreateDate)
+        HandPhone, Tel1, LastName, Salutation, IsINCard, INCardStampEnable, IsMember, Active, CreateDate)
     VALUES (@Code, @Name, @ICNo, @ExpiryDate, @RegDate, @MemberLv1, @PriceLv1, @CardType, @Addr1, @Addr2, @PosKod + ' ' + @City, @State,
-        @MobileNo, @HomeTelNo, @LastName, @Salutation, 'Y', 'Y', 'Y', GETDATE())
+        @MobileNo, @HomeTelNo, @LastName, @Salutation, 'Y', @StampEn, 'Y', 'Y', GETDATE())
 GO
