@@ -262,7 +262,7 @@ Public Class InCardServer
                 If cmd = "inrvoucherredeem" Then
                     If Not pinOk Then Return Fail("Invalid Card Pin")
                     v.Redeemed = True
-                    Return Record(member, cmd, p("invoiceNo"), v.Value, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"ApprovalNo", Approval()}, {"voucherNo", v.VoucherNo}, {"voucherValue", v.Value}})
+                    Return Record(member, cmd, p("invoiceNo"), v.Value, New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"approvalNo", Approval()}, {"voucherNo", v.VoucherNo}, {"voucherValue", v.Value}})
                 End If
                 Return New Dictionary(Of String, Object) From {{"Status", "COMPLETE"}, {"voucherNo", v.VoucherNo}, {"voucherValue", v.Value}, {"voucherType", "VALUE"}, {"VType", "VOUCHER"},
                     {"minSpendAmount", v.MinSpend}, {"maxDisAmount", v.Value}, {"voucherUnit", "RM"}, {"title", "Voucher " & v.VoucherNo}, {"BatchID", ""}, {"RedeemLimitPerTrx", "1"},
