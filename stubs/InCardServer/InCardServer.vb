@@ -133,8 +133,8 @@ Public Class InCardServer
         Return True
     End Function
 
-    ''' <summary>Moves the member's stamps by each {"ID","Q"} of the list (sign +1 adds, -1 takes away; a redemption
-    ''' leaves the total collected as it is); Nothing when a balance would go below zero.</summary>
+    ''' <summary>Moves the member's stamps and gift balance (one a stamp) by each {"ID","Q"} of the list (sign +1 adds,
+    ''' -1 takes away; a redemption leaves the total collected as it is); Nothing when a balance would go below zero.</summary>
     Private Shared Function MoveStamps(ByVal m As InCardMember, ByVal list As String, ByVal sign As Integer, ByVal redeem As Boolean, ByVal apply As Boolean) As Dictionary(Of String, Object)
         Dim opening As New Dictionary(Of String, Object), closing As New Dictionary(Of String, Object)
         For Each s In Linq.JArray.Parse(If(list, "[]"))
@@ -142,8 +142,8 @@ Public Class InCardServer
             If Not m.Stamps.ContainsKey(id) Then m.Stamps(id) = {0, 0, 0}
             Dim b = m.Stamps(id)
             opening(id) = New Dictionary(Of String, Object) From {{"SB", b(0)}, {"NG", b(1)}}
-            Dim n = {b(0) + q, b(1), b(2) + If(redeem, 0, q)}
-            If n(0) < 0 Then Return Nothing
+            Dim n = {b(0) + q, b(1) + q, b(2) + If(redeem, 0, q)}
+            If n(0) < 0 Or n(1) < 0 Then Return Nothing
             If apply Then m.Stamps(id) = n
             closing(id) = New Dictionary(Of String, Object) From {{"SB", n(0)}, {"NG", n(1)}}
         Next
@@ -226,7 +226,7 @@ Public Class InCardServer
                 Dim usable = member.Vouchers.Where(Function(v) Not v.Redeemed).ToList
                 Return New Dictionary(Of String, Object) From {{"Status", "BALANCE"}, {"CardNumber", member.CardNumber}, {"CardStatus", "Active"}, {"name", member.Name},
                     {"balance", member.Points.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"amount", (member.Points * PointValue).ToString(System.Globalization.CultureInfo.InvariantCulture)},
-                    {"creditBalance", member.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"balanceMsg", ""},
+                    {"creditBalance", member.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"balanceMsg", ""}, {"statusMsg", ""},
                     {"CardPinVerified", If(p("cardPin") <> "" And Not pinOk, "0", "1")},
                     {"voucher", New Dictionary(Of String, Object) From {{"count", usable.Count}, {"voucher", usable.Select(AddressOf VoucherInfo).ToList},
                         {"voucher_complete", member.Vouchers.Where(Function(v) v.Redeemed).Select(AddressOf VoucherInfo).ToList}, {"voucher_expired", New List(Of Object)}}},
@@ -341,7 +341,7 @@ Public Class InCardServer
             {"PtExp", "0"}, {"PtExpDate", ""}, {"PointExpiry", New List(Of Object)}, {"CreditBal", m.Credit.ToString(System.Globalization.CultureInfo.InvariantCulture)}, {"DOBPromo", "0"},
             {"PackageName", m.Package}, {"CardPackageID", m.Package}, {"MemberLvl", "1"}, {"DiscountLvl", "0"}, {"PriceLvl", "1"}, {"OwnerID", ""}, {"PreActiveCard", "1"}, {"SelfRegPin", ""},
             {"VoucherEn", "1"}, {"CouponEn", "1"}, {"ReferEn", "0"}, {"StampEn", "1"}, {"ReferrerCardNo", ""}, {"Remarks", m.Remarks}, {"Remarks2", ""}, {"EReceipt", m.EReceipt},
-            {"CardPinEn", If(m.Pin <> "", "1", "0")}, {"CardExpiryEn", "0"}, {"VoucherCardPinEn", If(m.Pin <> "", "1", "0")}, {"MemberVerifyStatus", If(m.Verified, "3", "2")},
+            {"CardPinEn", If(m.Pin <> "", "1", "0")}, {"CardExpiryEn", "1"}, {"VoucherCardPinEn", If(m.Pin <> "", "1", "0")}, {"MemberVerifyStatus", If(m.Verified, "3", "2")},
             {"DefaultEmail", "0"}, {"MXP", 0}, {"OXP", 0}, {"BXP", 0}, {"Email", m.Email}, {"MAPEn", "0"}, {"MAPAmount", "0"}, {"MAPInfo", "[0,0]"}, {"LastName", m.LastName},
             {"Salutation", m.Salutation}, {"PMRID", ""}, {"PMRLink", ""},
             {"Stamp2Bal", m.Stamps.ToDictionary(Function(kv) kv.Key, Function(kv) New Dictionary(Of String, Object) From {{"SB", kv.Value(0)}, {"NG", kv.Value(1)}, {"TS", kv.Value(2)}})}}

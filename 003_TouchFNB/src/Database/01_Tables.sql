@@ -2125,13 +2125,16 @@ CREATE TABLE AcInCardStampStockAs (
     AcStockId nvarchar(255) NULL,
     AcStockUomId nvarchar(255) NULL,
     EarnQuantity decimal(18,4) NULL,
-    RedeemQuantity decimal(18,4) NULL
+    RedeemQuantity decimal(18,4) NULL,
+    Stamp int NULL
 )
 GO
 CREATE TABLE AcINCardStockAs (
     AcStockID nvarchar(255) NULL,
     AcStockUOMID nvarchar(255) NULL,
-    Active nvarchar(255) NULL
+    Active nvarchar(255) NULL,
+    RenewalYear int NULL,
+    POSDisplaySeq int NULL
 )
 GO
 CREATE TABLE AcINCardVoucherPlanLocationRedeemAs (
