@@ -149,6 +149,7 @@ Partial Public Class frmSmartRMSList
         Dim mButton As RMSButtonList = CType(sender, RMSButtonList)
         txtServiceProvider.Text = mButton.Text
         lblListType.Text = "Products"
+        pnlRightContainer.Visible = True
         pnlButtonListing3.Controls.Clear()
         Dim cmd As New SmartPOSCommand("Select * from AcRazerMerchantService where RMSCategory = @Category#s and RMSProvider = @Provider#s order by RMSProductName")
         cmd.SetParameter("Category", mButton.CategoryValue, True)
