@@ -89,6 +89,12 @@ Public Class LoyaltyTests
     End Function
 
     <Fact>
+    Public Sub NewWalkInSaleShowsTheWalkInCardSoCaringIsOpen()
+        Assert.Equal(DefaultSetting.sDefaultCardId, Main.lblcardName.Text)
+        Assert.Equal("", Main.lblInCardId.Text)
+    End Sub
+
+    <Fact>
     Public Sub MemberIsFoundWithItsPointsAndAnUnknownCardIsReportedNotFound()
         Member("IC7001", 250D)
         Dim sm = LoggedIn()
@@ -103,6 +109,16 @@ Public Class LoyaltyTests
             p.ProcessJsonResult(unknown)
             Assert.Equal("FAIL", p.lblStatus.Text)
             Assert.Contains("Member Not Found", p.rtbMessage.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BalanceCheckShowsTheCardsPointsTheirValueAndItsCredit()
+        Member("IC7010", 250D).Credit = 12.5D
+        Using f As New frmInCardCheckBalance
+            f.txtCardNo.Text = "IC7010"
+            Assert.Empty(TouchPosDatabase.ClosingErrorDialogs(Sub() f.GetType().GetMethod("btnCheckBalance_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.btnCheckBalance, EventArgs.Empty})))
+            Assert.Equal({"250", "RM 2", "12.5"}, {f.lblPoints.Text, f.lblAmount.Text, f.lblCredit.Text})
         End Using
     End Sub
 
@@ -122,6 +138,55 @@ Public Class LoyaltyTests
     End Sub
 
     <Fact>
+    Public Sub VoucherBookedFromABatchIsAwardedToTheMember()
+        Member("IC7013", 0D)
+        F.InCard.Batches("B1") = New Global.InCardVoucher With {.VoucherNo = "B1", .Value = 8D}
+        Dim sm = LoggedIn()
+        Main.NewSmartInCard.CardNo = "IC7013"
+        Dim found = JsonConvert.DeserializeObject(Of SmartInCard_VoucherAPI_INRVoucherFindNEWMulti_Response)(sm.FindNewVoucher(Main.NewSmartInCard, "B1", 1))
+        Dim award = Function() JsonConvert.DeserializeObject(Of SmartInCard_VoucherAPI_INRVoucherAWardMulti_Response)(sm.AwardVoucher(Main.NewSmartInCard, "B1", found.batchBookingID, 1, 30D, "INV-7013"))
+        Assert.Equal("COMPLETE", award().Status)
+        Assert.Equal(8D, CDec(JObject.Parse(sm.VerifyVoucher(Main.NewSmartInCard, found.voucherCode(0), "INV-7014", 30D))("voucherValue")))
+        Assert.Equal("Invalid Booking ID", award().statusMsg)
+    End Sub
+
+    <Fact>
+    Public Sub StampsCollectedOnASaleAreRedeemedUpToTheirBalance()
+        Member("IC7011", 0D)
+        Dim sm = LoggedIn()
+        Main.NewSmartInCard.CardNo = "IC7011"
+        Dim stamps As New DataTable
+        stamps.Columns.Add("StampID")
+        stamps.Rows.Add("1")
+        Assert.Equal(3, sm.ReadGetStampJson(sm.GetStamp(Main.NewSmartInCard, "INV-7011", 20, "[{""ID"":""1"",""Q"":""3""}]"), stamps).Rows(0)("StampBalance"))
+        Dim redeem = Function() sm.ReadGetStampJson(sm.RedeemStamp(Main.NewSmartInCard, "INV-7012", 0, "[{""ID"":""1"",""Q"":""2""}]", ""), stamps).Rows(0)
+        Assert.Equal(1, redeem()("StampBalance"))
+        Assert.Equal("Insufficient Stamp Balance", redeem()("statusMsg"))
+    End Sub
+
+    <Fact>
+    Public Sub RenewalMovesTheExpiryOnAndAnUpgradeChangesThePackage()
+        Dim expiry = CDate(Member("IC7012", 0D).Expiry)
+        Dim sm = LoggedIn()
+        Main.NewSmartInCard.CardNo = "IC7012"
+        Dim renewal As New DataSet
+        renewal.ReadXml(New IO.StringReader(sm.RenewCard(Main.NewSmartInCard, "INV-7015", 2)))
+        Assert.Equal(expiry.AddYears(2), CDate(renewal.Tables(0).Rows(0)("Expiry")))
+        Assert.Equal("COMPLETE", CStr(JObject.Parse(sm.MemberLevelChange(Main.NewSmartInCard, "INV-7016", "GOLD"))("Status")))
+        Assert.Equal("GOLD", JsonConvert.DeserializeObject(Of SmartIncardManager.INCardMember)(sm.MemberSearch("IC7012", "", "", 0, Date.MinValue)).CardMember(0).CardPackageID)
+    End Sub
+
+    <Fact>
+    Public Sub OnlyTheMemberWhoChoseEReceiptsIsSentOne()
+        Member("IC7017", 0D).EReceipt = "1"
+        Member("IC7018", 0D)
+        Dim info As SmartIncardManager.INCardMemberList = Nothing
+        Assert.True(New frmPayment_eReceiptMailController().CheckInCardMemberOptInEReceipt("IC7017", info))
+        Assert.Equal("IC7017", info.CardNumber)
+        Assert.False(New frmPayment_eReceiptMailController().CheckInCardMemberOptInEReceipt("IC7018", info))
+    End Sub
+
+    <Fact>
     Public Sub PendingMemberSaleIsUploadedOnceAndADuplicateIsMarkedFailed()
         Member("IC7003", 10D)
         LoyaltyFixture.Sql("Insert Into AcCSM (DocumentNo, DocumentDate, DocumentTime, InCardNo, NetAmount, PointCollect, RefundReceiptNo) Values (@Doc, @Date, @Time, 'IC7003', 42.5, 42, '')",
@@ -137,6 +202,44 @@ Public Class LoyaltyTests
         row = sale()
         Assert.Equal("Y", row("InCardIsUploadFailed").ToString)
         Assert.Contains("Duplicate Invoice No", row("InCardUploadFailedLog").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub BillIsUploadedBeforeItIsSavedAndKeepsItsApproval()
+        Member("IC7019", 0D)
+        Dim bill = CType(Main.BSAccsm.Current, DataRowView).Row
+        bill("InCardNo") = "IC7019" : bill("NetAmount") = 30D : bill("PointCollect") = 0D : bill("DocumentDate") = Date.Today : bill("DocumentTime") = Date.Now : bill("RefundReceiptNo") = ""
+        Assert.True(InCardSalesUpload.IncardSales())
+        Assert.StartsWith("AP", bill("InCardSaleApprovalNo").ToString)
+        Assert.Equal(30D, CDec(bill("InCardPointBalance")))
+    End Sub
+
+    <Fact>
+    Public Sub SaleIsQueuedForUploadOnceTheXilnexStoreIsSet()
+        LoyaltyFixture.Sql("Insert Into AcXilnexStore (AcXilnexStoreID, IsActive, XilnexAPIUrl) Values ('XS7', 'Y', 'http://127.0.0.1:1/logic/v2')")
+        LoyaltyFixture.Sql("Insert Into acxilnexOutlet (AcXilnexOutletID, Xilnex_LocationName) Values ('OUT7', 'Outlet 7')")
+        LoyaltyFixture.Sql("Insert Into acxilnexStorelocationas (AcXilnexStoreID, acXilnexOutletID) Values ('XS7', 'OUT7')")
+        Try
+            Assert.True(FuncLib.IsXilnexSubmitActive())
+            Call New SmartXilnexProcessManager().CreateXilnexSalesSubmition("XL-7001")
+            Assert.Equal(1, FuncLib.OpenSql("Select 1 From AcXilnexSalesSubmit Where DocumentNo = 'XL-7001'").Rows.Count)
+        Finally
+            LoyaltyFixture.Sql("Update AcXilnexStore Set IsActive = 'N'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RazerProductSetUpInItsTableIsListedUnderItsProviderAndReserved()
+        LoyaltyFixture.Sql("Insert Into AcRazerMerchantService (AcRazerMerchantServiceID, RMSCategory, RMSProvider, RMSProductCode, RMSProductName, TriggerAPI, Price) Values ('RMS-7', 'Reload', 'Digi', 'DIGI5', 'Digi RM5', 'StockReq', 5)")
+        F.Rms.Products("DIGI5") = 5D
+        Using f As New frmSmartRMSList
+            Dim click = Sub(handler As String, b As Windows.Forms.Control) f.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {b, EventArgs.Empty})
+            f.GetType().GetMethod("LoadSecondLayer", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {"Reload"})
+            click("SecondLayerButton_Click", f.pnlButtonListing2.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "Digi"))
+            click("ThirdLayerButton_Click", f.pnlButtonListing3.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "Digi RM5"))
+            Assert.True(f.btnPayment.Enabled)
+            Assert.Equal("5", f.Amount.Text)
+        End Using
     End Sub
 
     <Fact>
