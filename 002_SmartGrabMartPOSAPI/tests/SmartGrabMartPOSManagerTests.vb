@@ -47,6 +47,20 @@ Public Class SmartGrabMartPOSManagerTests
     End Function
 
     <Fact>
+    Public Async Function CallsWithACashierAndConnectionAreLoggedInThePosDatabase() As Task
+        Dim port = SqlServer.Program.Start(0, Nothing, Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "003_TouchFNB", "src", "Database")), False)
+        Dim cs = $"Data Source=127.0.0.1,{port};Initial Catalog=TouchPOS;User ID=sa;Password=sa"
+        Await api.GetOAuth2Token("client", "secret", "ADMIN", cs)
+        Await api.AcceptRejectOrder("GM-1001", AcceptanceOrderEnum.Accepted, "ADMIN", cs)
+        Using cn As New Data.SqlClient.SqlConnection(cs), cmd As New Data.SqlClient.SqlCommand("Select APIName, Cashier, OrderID, StatusCode From SysLogGrabMartAPI", cn)
+            cn.Open()
+            Dim log As New Data.DataTable
+            log.Load(cmd.ExecuteReader())
+            Assert.Equal({"GetOAuth2Token ADMIN  200", "AcceptRejectOrder ADMIN GM-1001 200"}, log.Rows.Cast(Of Data.DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        End Using
+    End Function
+
+    <Fact>
     Public Async Function ListsOrdersByDateAndById() As Task
         Dim day = Await api.ListOrder("MEX-1", New Date(2026, 12, 14), 1, Nothing)
         Assert.Equal({"GM-1001", "GM-1002"}, day.orders.Select(Function(o) o.orderID))
