@@ -55,6 +55,7 @@ Public Class frmInCardVerifyMember
         If sFromAction = 2 Then
             'incard Redeem
             frmIncardPointRedemption.sInCardPassword = txtOTP.Text
+            Me.Close()
             Me.Dispose()
             Exit Sub
         Else
@@ -73,6 +74,7 @@ Public Class frmInCardVerifyMember
                         If sFromAction = 0 Then
                             frmInCardRegistration.OTPVerified = True
                         End If
+                        Me.Close()
                         Me.Dispose()
                         Exit Sub
                     Else
