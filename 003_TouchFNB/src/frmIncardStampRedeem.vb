@@ -428,8 +428,10 @@ Public Class frmIncardStampRedeem
                     End If
                     frmMain.IsStampRedeem = False
 
-                    frmIncardCustomer.Dispose()
+                    Me.Close()
                     Me.Dispose()
+                    frmIncardCustomer.Close()
+                    frmIncardCustomer.Dispose()
                 End If
             Catch ex As Exception
                 ' IsStampRedeem is reset on every path so the main form does not stay in redeem
