@@ -136,6 +136,8 @@ Partial Public Class frmPayment
                 PaymentChange = 0
                 frmMain.SetDocumentNo("RN", 0)
                 sdocumentNo = frmMain.sLastDocNo
+                ' The bill is held with its deposit: the sales screen begins the next sale, as after a hold.
+                frmMain.bIsPaymentCompleted = True
             ElseIf bPayDeposit And frmMain.bIsRefundDeposit Then
                 Row!IsDepositRefund = "Y"
                 Row!IsDepositVoid = "Y"

@@ -395,6 +395,7 @@ Public Class PaymentTests
         Dim bill = Query("SELECT DocumentNo, Status, Deposit, DepositNo, CustomerName FROM AcCSM").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"H7", "O", "5.00", "D3", "Ali"}, {bill("DocumentNo").ToString(), bill("Status").ToString(), CDec(bill("Deposit")).ToString("0.00"), bill("DepositNo").ToString(), bill("CustomerName").ToString()})
         Assert.Equal("D3", Query("SELECT DepositNo FROM AcCSMPayment WHERE DocumentNo = 'H7'").Rows.Cast(Of DataRow).Single()(0))
+        Assert.Equal(0, TouchFNB.My.MyProject.Forms.frmMain.BSAccsD.Count)
     End Sub
 
     <Fact>
