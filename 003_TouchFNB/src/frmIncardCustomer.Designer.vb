@@ -597,7 +597,7 @@ Partial Class frmIncardCustomer
         Me.btnCardRenew.ImageOptions.Image = CType(resources.GetObject("btnCardRenew.ImageOptions.Image"), System.Drawing.Image)
         Me.btnCardRenew.ImageOptions.ImageToTextAlignment = DevExpress.XtraEditors.ImageAlignToText.TopCenter
         Me.btnCardRenew.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.btnCardRenew.Location = New System.Drawing.Point(340, 24)
+        Me.btnCardRenew.Location = New System.Drawing.Point(510, 270)
         Me.btnCardRenew.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.btnCardRenew.LookAndFeel.UseDefaultLookAndFeel = False
         Me.btnCardRenew.Name = "btnCardRenew"
@@ -890,7 +890,7 @@ Partial Class frmIncardCustomer
         Me.PanelControl3.Controls.Add(Me.lblRemark)
         Me.PanelControl3.Controls.Add(Me.lblPackage)
         Me.PanelControl3.Controls.Add(Me.lblIDNO)
-        Me.PanelControl3.Controls.Add(Me.btnCardRenew)
+        Me.pnlCenter.Controls.Add(Me.btnCardRenew)
         Me.PanelControl3.Controls.Add(Me.lblRegisteredOutlet)
         Me.PanelControl3.Controls.Add(Me.lblExpiryDate)
         Me.PanelControl3.Controls.Add(Me.lblCardNo)

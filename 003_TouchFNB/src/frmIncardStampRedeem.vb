@@ -431,7 +431,7 @@ Public Class frmIncardStampRedeem
                     Me.Close()
                     Me.Dispose()
                     frmIncardCustomer.Close()
-                    frmIncardCustomer.Dispose()
+                    frmIncardCustomer.BeginInvoke(New MethodInvoker(AddressOf frmIncardCustomer.Dispose))
                 End If
             Catch ex As Exception
                 ' IsStampRedeem is reset on every path so the main form does not stay in redeem

@@ -183,7 +183,7 @@ Partial Public Class frmPayment
         lblPaymentType.Text = ""
 
         Dim total As Decimal = CDec(lblTotal.Text)
-        If IsEnableDeposit <> "Y" And total <> 0 And Math.Abs(CalAccsmBalance()) >= Math.Abs(total) Then
+        If IsEnableDeposit <> "Y" And Math.Abs(CalAccsmBalance()) >= Math.Abs(total) Then
             btnPaymentOK_Click(sender, e)
         End If
     End Sub
