@@ -153,6 +153,7 @@ Partial Public Class frmSmartRMSList
             End If
             frmMain.txtBarcode.Select()
             frmMain.Timer1.Enabled = True
+            Me.Close()
             Me.Dispose()
         Else
             Exit Sub

@@ -76,11 +76,11 @@ Partial Public Class frmSmartRMSList
                     txtChange.Text = Decimal.Parse(txtCash.Text) - Decimal.Parse(Amount.Text)
 
                     'Show cash payment to record
-                    frmPayment.Show()
                     ' Waits for frmPayment's Shown event before filling its fields and clicking
                     ' Add.
                     Dim Tcs As New TaskCompletionSource(Of Boolean)
                     AddHandler frmPayment.Shown, Sub(sender, e) Tcs.SetResult(True)
+                    frmPayment.Show()
                     Await Tcs.Task
 
                     Try
@@ -127,9 +127,9 @@ Partial Public Class frmSmartRMSList
                     txtChange.Text = Decimal.Parse(txtCash.Text) - Decimal.Parse(Amount.Text)
 
                     'Show cash payment to record
-                    frmPayment.Show()
                     Dim Tcs As New TaskCompletionSource(Of Boolean)
                     AddHandler frmPayment.Shown, Sub(sender, e) Tcs.SetResult(True)
+                    frmPayment.Show()
                     Await Tcs.Task
 
                     Try
@@ -172,9 +172,9 @@ Partial Public Class frmSmartRMSList
                 txtChange.Text = Decimal.Parse(txtCash.Text) - Decimal.Parse(Amount.Text)
 
                 'Show cash payment to record
-                frmPayment.Show()
                 Dim Tcs As New TaskCompletionSource(Of Boolean)
                 AddHandler frmPayment.Shown, Sub(sender, e) Tcs.SetResult(True)
+                frmPayment.Show()
                 Await Tcs.Task
 
                 Try

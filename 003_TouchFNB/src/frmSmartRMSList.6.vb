@@ -82,9 +82,9 @@ Partial Public Class frmSmartRMSList
 
                     'Show Payment Form
 
-                    frmPayment.Show()
                     Dim taskCompletionSource = New TaskCompletionSource(Of Boolean)()
                     AddHandler frmPayment.Shown, Sub(sender, e) taskCompletionSource.SetResult(True)
+                    frmPayment.Show()
                     Await taskCompletionSource.Task
 
                     Try

@@ -274,12 +274,12 @@ Partial Public Class frmSmartRMSList
                 txtChange.Text = Decimal.Parse(txtCash.Text) - Decimal.Parse(Amount.Text)
 
                 'TNG card no need prompt PaymentType form
-                frmPayment.Show()
                 ' Waits until frmPayment has been shown before filling its fields and clicking
                 ' Add.
                 Dim source As New TaskCompletionSource(Of Boolean)
                 AddHandler frmPayment.Shown, Sub() source.TrySetResult(True)
 
+                frmPayment.Show()
                 Await source.Task 'continue after Shown
 
                 ' Finally always clears IsRMSTrx and closes frmPayment, even when adding the

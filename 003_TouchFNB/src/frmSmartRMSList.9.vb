@@ -46,6 +46,7 @@ Partial Public Class frmSmartRMSList
         FReferenceDocumentNo = FDocumentNo & "-" & GetRandom(1, 9990)
         Dim sResponse As String = New SmartRMSManager().DoInitPayBill(FReferenceDocumentNo, txtProductCode.Text, txtReference1.Text, txtReference2.Text, txtReference3.Text, txtReference4.Text, dAmount)
         If Not Verified(sResponse) Then Exit Sub
+        Amount.Text = dAmount.ToString("F")
         NewRMSRow(txtProductCode.Text, txtProductCode.Tag, JObject.Parse(sResponse)("authorizationToken").ToString)
         drRMS("BillReferenceNo1") = txtReference1.Text
         drRMS("BillReferenceNo2") = txtReference2.Text
@@ -53,7 +54,6 @@ Partial Public Class frmSmartRMSList
         drRMS("BillReferenceNo4") = txtReference4.Text
         drRMS("BillAccount") = txtReference1.Text
         drRMS("BillAmount") = dAmount
-        Amount.Text = dAmount.ToString("F")
         txtAccount.Text = txtReference1.Text
         btnVerify.Enabled = False
         btnPayment.Enabled = True
@@ -89,7 +89,8 @@ Partial Public Class frmSmartRMSList
         Return False
     End Function
 
-    ''' <summary>The bill's Razer transaction, pending until it is paid and confirmed.</summary>
+    ''' <summary>The bill's Razer transaction, pending until it is paid and confirmed; its product (a stock item
+    ''' whose barcode is the product code) goes on the sale at Amount, IsRMSTrx letting a zero-priced one on.</summary>
     Private Sub NewRMSRow(ByVal sProductCode As String, ByVal sMerchantServiceID As String, ByVal sAuthToken As String)
         drRMS = frmMain.FNBDataSet.AcCSMRazerMerchantServices.NewRow
         drRMS("DocumentNo") = FDocumentNo
@@ -100,10 +101,19 @@ Partial Public Class frmSmartRMSList
         drRMS("RMSAuthToken") = sAuthToken
         drRMS("TrxStatus") = "Pending"
         drRMS("IsPrinted") = "N"
+        frmMain.IsRMSTrx = True
+        frmMain.SetItem(sProductCode)
+        frmMain.IsRMSTrx = False
+        Dim drCSD As DataRow = CType(frmMain.BSAccsD.Current, DataRowView).Row
+        drCSD("PriceInput") = CDec(Amount.Text)
+        drCSD("Price") = drCSD("PriceInput")
+        frmMain.CalDetail()
     End Sub
 
-    ''' <summary>Back to the service lists, with no transaction under way.</summary>
+    ''' <summary>Back to the service lists, with no transaction under way: a paid sale gives way to the
+    ''' next one, an unpaid product leaves the sale.</summary>
     Private Sub ResetRMSTransaction(ByVal iMode As Integer)
+        If frmMain.BSAccsD.Count > 0 Then frmMain.UndoNewSales()
         drRMS = Nothing
         CurrentActiveAPI = ""
         Amount.Text = ""
