@@ -81,6 +81,14 @@ Public Class LoyaltyTests
         End Get
     End Property
 
+    ''' <summary>Day-first dates, as frmLogin sets them, and the business date as the sales screen's Load shows it.</summary>
+    Private Shared Sub ReadyToSell()
+        Dim culture = CType(Threading.Thread.CurrentThread.CurrentCulture.Clone(), Globalization.CultureInfo)
+        culture.DateTimeFormat.ShortDatePattern = "dd/MM/yyyy" : culture.DateTimeFormat.DateSeparator = "/"
+        Threading.Thread.CurrentThread.CurrentCulture = culture
+        Main.lblBusinessDate.Text = DefaultSetting.sBusinessCutOffDate.ToShortDateString
+    End Sub
+
     Private Shared Function LoggedIn() As SmartIncardManager
         Dim sm As New SmartIncardManager
         sm.DoLogin(Main.NewSmartInCard)
@@ -165,6 +173,34 @@ Public Class LoyaltyTests
     End Sub
 
     <Fact>
+    Public Sub StampRedeemedForAFreeItemLeavesTheFreeItemSaleSaved()
+        Member("IC7020", 0D)
+        Main.NewSmartInCard.CardNo = "IC7020"
+        LoggedIn().GetStamp(Main.NewSmartInCard, "INV-7020", 20, "[{""ID"":""1"",""Q"":""1""}]")
+        CType(Main.BSAccsm.Current, DataRowView).Row("InCardNo") = "IC7020"
+        ReadyToSell()
+        ' The confirmation is answered Yes and the member's PIN keyed in.
+        Dim answer As EventHandler = Sub()
+                                         For Each d In Windows.Forms.Application.OpenForms.OfType(Of frmConfirmDialog)().Where(Function(x) x.Visible).ToList() : d.DialogResult = Windows.Forms.DialogResult.Yes : Next
+                                         For Each pin In Windows.Forms.Application.OpenForms.OfType(Of frmInCardPassword)().Where(Function(x) x.Visible).ToList() : pin.txtPassword.Text = "1" : pin.btnOK.PerformClick() : Next
+                                     End Sub
+        AddHandler Windows.Forms.Application.Idle, answer
+        Try
+            Dim shown = TouchFNB.My.MyProject.Forms.frmIncardCustomer.Handle ' the member screen it is opened from
+            Using f As New frmIncardStampRedeem
+                f.LookUpDataSet.StampRedeemList.Rows.Add(f.LookUpDataSet.StampRedeemList.NewRow().ItemArray)
+                Dim r = f.LookUpDataSet.StampRedeemList.Rows(0)
+                r("Barcode") = "D001" : r("ItemDescription") = "Iced Tea" : r("StampID") = "1" : r("StampRedeemValue") = 1 : r("Qty") = 1
+                TouchPosDatabase.ClosingErrorDialogs(Sub() f.GetType().GetMethod("btnRedeemNow_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.btnRedeemNow, EventArgs.Empty}))
+            End Using
+        Finally
+            RemoveHandler Windows.Forms.Application.Idle, answer
+        End Try
+        Dim sale = FuncLib.OpenSql("Select m.NetAmount, d.DiscountUser From AcCSM m Join AcCSD d On d.DocumentNo = m.DocumentNo Where d.BarCode = 'D001'")
+        Assert.Equal({0D, 3D}, {CDec(sale.Rows(0)(0)), CDec(sale.Rows(0)(1))})
+    End Sub
+
+    <Fact>
     Public Sub RenewalMovesTheExpiryOnAndAnUpgradeChangesThePackage()
         Dim expiry = CDate(Member("IC7012", 0D).Expiry)
         Dim sm = LoggedIn()
@@ -229,17 +265,26 @@ Public Class LoyaltyTests
     End Sub
 
     <Fact>
-    Public Sub RazerProductSetUpInItsTableIsListedUnderItsProviderAndReserved()
+    Public Sub RazerProductSetUpInItsTableIsListedUnderItsProviderReservedAndItsReloadPaidAndSaved()
         LoyaltyFixture.Sql("Insert Into AcRazerMerchantService (AcRazerMerchantServiceID, RMSCategory, RMSProvider, RMSProductCode, RMSProductName, TriggerAPI, Price) Values ('RMS-7', 'Reload', 'Digi', 'DIGI5', 'Digi RM5', 'StockReq', 5)")
+        LoyaltyFixture.Sql("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem) " &
+                           "Values ('DIGI5', 'DIGI5', 'Digi RM5', 'UNIT', 'Y', 'Y', 5, 5, 0, 0, 0, 0, 'Y', 'N', 'N', 'N', 'N')")
         F.Rms.Products("DIGI5") = 5D
+        ReadyToSell()
         Using f As New frmSmartRMSList
-            Dim click = Sub(handler As String, b As Windows.Forms.Control) f.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {b, EventArgs.Empty})
-            f.GetType().GetMethod("LoadSecondLayer", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {"Reload"})
-            click("SecondLayerButton_Click", f.pnlButtonListing2.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "Digi"))
-            click("ThirdLayerButton_Click", f.pnlButtonListing3.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "Digi RM5"))
+            Dim run = Function(method As String, args As Object()) f.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, args)
+            run("LoadSecondLayer", {"Reload"})
+            run("SecondLayerButton_Click", {f.pnlButtonListing2.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "Digi"), EventArgs.Empty})
+            run("ThirdLayerButton_Click", {f.pnlButtonListing3.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "Digi RM5"), EventArgs.Empty})
             Assert.True(f.btnPayment.Enabled)
             Assert.Equal("5", f.Amount.Text)
+            f.txtCash.Text = "5"
+            ' The sales screen's own menu is not laid out here: its error once the sale is saved is closed.
+            TouchPosDatabase.ClosingErrorDialogs(Sub() Assert.True(CType(run("ProcessStockRequest", Nothing), Task(Of Boolean)).Wait(30000)))
+            run("ResetRMSTransaction", {0})
         End Using
+        Dim doc = FuncLib.OpenSql("Select DocumentNo From AcCSMRazerMerchantServices Where RMSProductCode = 'DIGI5' And TrxStatus = 'Success'").Rows(0)(0).ToString
+        Assert.Equal(5D, CDec(FuncLib.OpenSql("Select NetAmount From AcCSM Where DocumentNo = " & FuncLib.stQuotedStr(doc)).Rows(0)(0)))
     End Sub
 
     <Fact>
