@@ -412,10 +412,11 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Shows the picture of the line that becomes current.
+    ''' Shows the picture of the line that becomes current. Mono raises this while the lines are
+    ''' refilled (a bill taken back) with rows in the list and none current yet, where Current throws.
     ''' </summary>
     Private Sub BSAccsD_PositionChanged(sender As Object, e As EventArgs) Handles BSAccsD.PositionChanged
-        If BSAccsD.Current Is Nothing Then Exit Sub
+        If BSAccsD.Position < 0 Then Exit Sub
         Dim sPath As String = CType(BSAccsD.Current, DataRowView).Row("PicturePath").ToString
         If sPath <> "" AndAlso IO.File.Exists(sPath) Then
             PicItem.ImageLocation = sPath

@@ -275,7 +275,11 @@ Public Class SellingTests
         Assert.Equal(heldNo, Sale("DocumentNo"))
         Assert.Equal({"1001", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
         Assert.Equal(12.5D, CDec(Sale("Amount")))
-        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
+        ' The taken-back bill takes another item.
+        Scan("1002")
+        Assert.Equal({"1001", "1002", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Assert.Equal(15D, CDec(Sale("Amount")))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID") OrElse d.Contains("Error"))
     End Sub
 
     <Fact>

@@ -12,6 +12,9 @@ GO
 -- The price checker clears a shown item after this many seconds.
 UPDATE SysSetting SET KioskRefreshTime = 10
 GO
+-- Retrieve lists the held bills again after this many seconds.
+UPDATE SysSetting SET iRefreshRetrieve = 30
+GO
 -- The sales and service tax codes (off in SysSetting above; frmMain's start still reads their rates), and
 -- the default customer, the key by which the setup wizard loads this row, its group (the wizard lists the groups),
 -- and the points a sale line earns (Points for each PointAmount spent), which every line works out.
