@@ -94,8 +94,8 @@ Partial Public Class frmRetrieve
 
         If Me.LookUpDataSet.OpenSales.Rows.Count > 0 Then
             For i As Integer = 0 To GridMainView1.RowCount - 1
-                If GridMainView1.GetChildRowHandle(4, i).ToString = _DocNo Then
-                    GridMainView1.FocusedRowHandle = GridMainView1.GetChildRowHandle(1, i)
+                If GridMainView1.GetRowCellValue(i, "DocumentNo").ToString = _DocNo Then
+                    GridMainView1.FocusedRowHandle = i
                     Exit For
                 End If
             Next

@@ -283,6 +283,26 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub RetrieveKeepsTheChosenHeldBillFocusedWhenItsListIsRefreshed()
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        For Each barcode In {"1001", "1002"}
+            Scan(barcode)
+            Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Next
+        Dim chosen = "", focused = ""
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Count - 1
+                                               chosen = r.GridMainView1.GetFocusedRowCellValue("DocumentNo").ToString()
+                                               Raise(r, "btnRefresh_Click", r.btnRefresh, EventArgs.Empty)
+                                               focused = r.GridMainView1.GetFocusedRowCellValue("DocumentNo").ToString()
+                                               r.Close()
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Assert.Equal(chosen, focused)
+    End Sub
+
+    <Fact>
     Public Sub SerialItemTakesTheSerialKeyedInItsSerialScreen()
         S.Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, " &
                   "IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcGSTTaxCodeSupply, AcTaxIDSupplySST) Values " &
