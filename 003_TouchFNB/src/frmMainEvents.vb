@@ -747,6 +747,8 @@ Partial Public Class frmMain
                         Else
                             NewRow("DiscountUser") = iDiscountAmount
                         End If
+                        ' The line's totals count DiscountUser on a line marked as discounted.
+                        If CDec(NewRow("DiscountUser")) > 0 Then NewRow("IsManualDiscount") = "Y"
                     End If
                 End If
 

@@ -537,6 +537,7 @@ Partial Public Class frmMain
             If drD.RowState = DataRowState.Deleted OrElse drD("Barcode").ToString = "" OrElse drD("NotAllowDiscount").ToString = "Y" Then Continue For
             drD.BeginEdit()
             drD("DiscountUser") = CalMultilevelDiscount(CDec(drD("PriceInput")))
+            drD("IsManualDiscount") = If(CDec(drD("DiscountUser")) > 0, "Y", "N")
             drD.EndEdit()
         Next
         If BSAccsD.Count > 0 Then CalAllDetail()

@@ -438,6 +438,19 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub MemberWithACustomerDiscountPaysLessOnEveryLine()
+        S.Execute("Delete From AcCard Where Code = 'M002'")
+        S.Execute("Insert Into AcCard (Code, Name, MemberNo, IsMember, Active, IsAllowCreditSalesForPOS, IsINCard, CustomerDiscount1) Values ('M002', 'Mei', 'M002', 'Y', 'Y', 'N', 'N', 10)")
+        Scan("1001")
+        F.SetMember("M002")
+        Scan("1002")
+        ' 10 % off the line scanned before the member was picked and the one after: 9.00 + 2.25.
+        Assert.Equal(11.25D, CDec(Sale("Amount")))
+        F.SetMember("CASH")
+        Assert.Equal(12.5D, CDec(Sale("Amount")))
+    End Sub
+
+    <Fact>
     Public Sub DepositHeldBillForfeitedInRetrieveIsClosedWithItsRemark()
         Scan("1001")
         S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
