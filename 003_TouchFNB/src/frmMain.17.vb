@@ -90,6 +90,7 @@ Partial Public Class frmMain
         Me.btnReprint.Visible = True
         Me.btnFunction.Visible = True
         Me.btnSalesPerson.Visible = True
+        Me.btnCustomer.Visible = True
         Me.btnPayment.Visible = True
         Me.btnCashInOut.Visible = True
         Me.btnCashCount.Visible = True

@@ -207,6 +207,7 @@ Public Class UserButtonVisibility
                 .pnlReprint.Visible = FMyButtonManager.MyfrmMainButtons.ButtonReprintReceiptVisible
                 .btnFunction.Visible = FMyButtonManager.MyfrmMainButtons.ButtonFunctionViewVisible
                 .btnSalesPerson.Visible = FMyButtonManager.MyfrmMainButtons.ButtonSalesPersonVisible
+                .btnCustomer.Visible = FMyButtonManager.MyfrmMainButtons.ButtonCustomerVisible
                 .btnPayment.Visible = FMyButtonManager.MyfrmMainButtons.ButtonPaymentVisible
                 .btnCashInOut.Visible = FMyButtonManager.MyfrmMainButtons.ButtonCashInOutVisible
                 .pnlCashInOut.Visible = FMyButtonManager.MyfrmMainButtons.ButtonCashInOutVisible
