@@ -414,11 +414,11 @@ Public Class SellingTests
                                                     c.txtValue.Text = "M001"
                                                     Raise(c, "btnSearch_Click", c.btnSearch, EventArgs.Empty)
                                                 End Sub
-        ' The customer button answers only while the screen shows it (a button template shows it,
-        ' the designer hides it); Mono's own flag stands for the shown screen.
+        ' The customer button answers only while the screen shows it (the designer hides it; a cashier
+        ' with no button template gets every button); Mono's own flag stands for the shown screen.
         Dim shown = GetType(Control).GetField("is_visible", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         shown.SetValue(F, True)
-        F.btnCustomer.Visible = True
+        F.AllVisibleButton()
         ' The terminal reads member cards from no fixed positions.
         DefaultSetting.sMManualReadFr = "0"
         DefaultSetting.sMManualReadTo = "0"
