@@ -120,9 +120,11 @@ Public Class frmRevenueTerminal
 
     Private Sub frmRevenueTerminal_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
-        ' This aborts before any request is sent if the port cannot be opened.
+        ' This aborts before any request is sent if the port cannot be opened. The close waits
+        ' for the dialog's message loop: Mono raises Shown before it, and a form closed and
+        ' disposed (FormClosed) by then leaves the screens beneath disabled.
         If Not CheckIsCOMPortReady() Then
-            Me.Close()
+            Me.BeginInvoke(New Action(AddressOf Me.Close))
             Exit Sub
         End If
         lblProcessMessage.Visible = True
