@@ -10,6 +10,10 @@ Public Class frmCshInOut
 
     Public Sub New()
         InitializeComponent()
+        ' Mono's BindingSource drops a DataMember that the form's own DataSet only holds once its
+        ' initialisation ends, so the cashier and supervisor lists are named again here.
+        CashierBindingSource.DataMember = "Cashier"
+        SupervisorBindingSource.DataMember = "Supervisor"
         ' This runs after InitializeComponent, so theme colours replace the designer colours.
         If DefaultSetting.sSysTheme <> "Default" Then LoadCustomTheme()
     End Sub
@@ -340,10 +344,10 @@ Public Class frmCshInOut
     Private Sub btn0_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click, SimpleButton7.Click, SimpleButton6.Click, SimpleButton5.Click, SimpleButton4.Click, SimpleButton13.Click, SimpleButton12.Click, SimpleButton11.Click, SimpleButton10.Click, SimpleButton9.Click, btn4.Click
         Dim btnNum As DevExpress.XtraEditors.SimpleButton
         btnNum = CType(sender, DevExpress.XtraEditors.SimpleButton)
-        ' Focus must move first, so that SendKeys types the button text ("0" to "9" or ".") into
-        ' the amount box.
+        ' The button text ("0" to "9" or ".") is added to the amount, as the other keypads do
+        ' (SendKeys types nothing under Mono).
         txtAmount.Focus()
-        SendKeys.Send(btnNum.Text.ToString())
+        txtAmount.Text &= btnNum.Text.ToString()
     End Sub
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
