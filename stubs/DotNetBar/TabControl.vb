@@ -105,7 +105,10 @@ Namespace DevComponents.DotNetBar
             Set(value As TabItem)
                 If value Is Nothing OrElse value.AttachedControl Is Nothing Then Return
                 Dim page = TryCast(value.AttachedControl, TabPage)
-                If page IsNot Nothing AndAlso TabPages.Contains(page) Then MyBase.SelectedTab = page
+                If page Is Nothing Then Return
+                ' A tab hidden from the headers is still selected from code: its page comes back.
+                If Not TabPages.Contains(page) AndAlso mTabs.Contains(value) Then TabPages.Add(page)
+                If TabPages.Contains(page) Then MyBase.SelectedTab = page
             End Set
         End Property
 
