@@ -66,7 +66,7 @@ GO
 CREATE PROCEDURE dbo.pfRpPOSCloseCounter @ShiftNo nvarchar(50)
 AS
 SELECT h.*,
-    (SELECT ISNULL(SUM(Amount), 0) FROM AcCSM c WHERE c.Terminal = h.Terminal AND c.DocumentDate >= h.ShiftOpenTime AND (h.ShiftCloseTime IS NULL OR c.DocumentDate <= h.ShiftCloseTime)) AS SalesAmount
+    (SELECT ISNULL(SUM(Amount), 0) FROM AcCSM c WHERE c.Terminal = h.Terminal AND c.DocumentTime >= h.ShiftOpenTime AND (h.ShiftCloseTime IS NULL OR c.DocumentTime <= h.ShiftCloseTime)) AS SalesAmount
 FROM SysTerminalCounterShiftHist h
 WHERE h.ShiftNo = @ShiftNo
 GO
@@ -88,14 +88,14 @@ GO
 CREATE PROCEDURE dbo.PfRpPosDailySummary @Terminal nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT * FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentDate, DocumentNo
 GO
 
 CREATE PROCEDURE dbo.pfRpPOSEndOfDay @Terminal nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT * FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentDate, DocumentNo
 GO
 
@@ -118,14 +118,14 @@ CREATE PROCEDURE dbo.PfRpPosDailyCollection @StartDate datetime, @EndDate dateti
 AS
 SELECT m.DocumentDate, m.Terminal, p.*
 FROM AcCSM m JOIN AcCSMPayment p ON p.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
+WHERE (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
 ORDER BY p.AcPaymentCode, m.DocumentNo
 GO
 
 CREATE PROCEDURE dbo.pfRpPOSDepositCollection @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
 AS
 SELECT * FROM AcDeposit
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentNo
 GO
 
@@ -140,7 +140,7 @@ CREATE PROCEDURE dbo.pfrpposRefund @StartDate datetime, @EndDate datetime, @Term
 AS
 SELECT m.*, d.*
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE d.RefundQty <> 0 AND m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
+WHERE d.RefundQty <> 0 AND (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
 ORDER BY m.DocumentNo, d.ItemNo
 GO
 
@@ -335,7 +335,7 @@ CREATE PROCEDURE dbo.PfRpPosDailyDetail @TerminalFrom nvarchar(50), @TerminalTo 
 AS
 SELECT m.*, d.*
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate)
     AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
     AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
