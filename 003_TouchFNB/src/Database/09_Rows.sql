@@ -92,6 +92,12 @@ VALUES (90001, N'Sales', 10002, N'Change Price'), (90001, N'Sales', 10003, N'Dis
        (90011, N'Stock', 10249, N'Price 5'), (90011, N'Stock', 10232, N'Kiosk Price 2'), (90011, N'Stock', 10233, N'Kiosk Price 3'), (90011, N'Stock', 10234, N'Kiosk Price 4'),
        (90011, N'Stock', 10235, N'Kiosk Price 5'), (90011, N'Stock', 10236, N'Kiosk Cost'), (90011, N'Stock', 10255, N'Product Balance Buffer')
 GO
+-- The notes and coins the cash count screens count (Denomination (RM)), in their order on the screen.
+INSERT INTO AcCashCountType (AcCashCountTypeCode, AcCashCountTypeDesc, CashCountValue, Active, DisplaySeq)
+VALUES (N'RM100', N'100.00', 100, N'Y', 1), (N'RM50', N'50.00', 50, N'Y', 2), (N'RM20', N'20.00', 20, N'Y', 3), (N'RM10', N'10.00', 10, N'Y', 4),
+       (N'RM5', N'5.00', 5, N'Y', 5), (N'RM1', N'1.00', 1, N'Y', 6), (N'SEN50', N'0.50', 0.50, N'Y', 7), (N'SEN20', N'0.20', 0.20, N'Y', 8),
+       (N'SEN10', N'0.10', 0.10, N'Y', 9), (N'SEN5', N'0.05', 0.05, N'Y', 10)
+GO
 INSERT INTO SysModuleUser (TranID, UserCode) SELECT TranID, N'ADMIN' FROM SysModule WHERE TranID NOT BETWEEN 10064 AND 10068
 GO
 -- The schema is that of the program's own version (SmartUpdaterInfo: 2023.2 Build 0009), so the
@@ -111,13 +117,13 @@ INSERT INTO AcPosMenuCategory (AcPosMenuCategoryId, AcPosMenuCategoryDesc) VALUE
 GO
 INSERT INTO AcPosCatMenu (Menu, Category, Position, Page) VALUES (N'MAIN', N'FOOD', 1, 1), (N'MAIN', N'DRINK', 2, 1)
 GO
--- Plain items: sold at the counter (POS scan on), no minimum price, no serial numbers, no gift or poison flags.
+-- Plain items, with the supply tax code SR: sold at the counter (POS scan on), no minimum price, no serial numbers, no gift or poison flags.
 INSERT INTO AcStkAll (Code, Uom, IsBaseUom, BaseUom, Operator, Conversion_Rate, BarCode, Description, Category, POSPrice, Price1, Cost, Active,
-    PriceGlobal, PosCost, MinimumPrice, Tax, IsEnablePOSScan, IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcTaxIDSupplySST)
-VALUES (N'F001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F001', N'Fried Rice', N'FOOD', 8.50, 8.50, 3, N'Y', 8.50, 3, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR'),
-       (N'F002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F002', N'Fried Noodles', N'FOOD', 8.00, 8.00, 3, N'Y', 8.00, 3, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR'),
-       (N'D001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D001', N'Iced Tea', N'DRINK', 3.00, 3.00, 1, N'Y', 3.00, 1, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR'),
-       (N'D002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D002', N'Coffee', N'DRINK', 3.50, 3.50, 1, N'Y', 3.50, 1, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR')
+    PriceGlobal, PosCost, MinimumPrice, Tax, IsEnablePOSScan, IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, AcTaxIDSupplySST, AcGstTaxCodeSupply)
+VALUES (N'F001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F001', N'Fried Rice', N'FOOD', 8.50, 8.50, 3, N'Y', 8.50, 3, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR', N'SR'),
+       (N'F002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'F002', N'Fried Noodles', N'FOOD', 8.00, 8.00, 3, N'Y', 8.00, 3, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR', N'SR'),
+       (N'D001', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D001', N'Iced Tea', N'DRINK', 3.00, 3.00, 1, N'Y', 3.00, 1, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR', N'SR'),
+       (N'D002', N'UNIT', N'Y', N'UNIT', N'*', 1, N'D002', N'Coffee', N'DRINK', 3.50, 3.50, 1, N'Y', 3.50, 1, 0, 0, N'Y', N'N', N'N', N'N', N'N', N'SR', N'SR')
 GO
 INSERT INTO AcPosItemMenu (Menu, Page, Category, Barcode, Position)
 VALUES (N'MAIN', 1, N'FOOD', N'F001', 1), (N'MAIN', 1, N'FOOD', N'F002', 2), (N'MAIN', 1, N'DRINK', N'D001', 1), (N'MAIN', 1, N'DRINK', N'D002', 2)
