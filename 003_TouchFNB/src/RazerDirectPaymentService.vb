@@ -34,7 +34,7 @@ Public Class RazerDirectPaymentService
             expireDate = Date.MaxValue
         Else
             Dim ExpiredInDay As Integer = _setting.PaymentLinkExpiredInDays
-            expireDate = Date.Now.AddHours(ExpiredInDay)
+            expireDate = Date.Now.AddDays(ExpiredInDay)
         End If
 
         param.expire_date = expireDate

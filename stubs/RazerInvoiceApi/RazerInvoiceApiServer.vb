@@ -1,7 +1,7 @@
 ' Stand-in for the payment gateway's merchant invoice API on 127.0.0.1 (index.php?op=AddInvoice,
 ' QueryStatus, EditInvoice, DeletePaymentLink). Each call's checksum is checked against the verify key
-' given at start. Invoices are held in memory and stay unpaid: only Pay (the "pay" command or a test's
-' own call) marks one paid.
+' given at start. Invoices are held in memory and stay unpaid (paid "PENDING"): only Pay (the "pay" command
+' or a test's own call) marks one paid ("TRUE").
 Imports System.IO
 Imports System.Net
 Imports System.Security.Cryptography
@@ -80,7 +80,7 @@ Namespace RazerInvoiceApi
             ElseIf op = "AddInvoice" Then
                 _next += 1
                 invoiceId = _next.ToString()
-                Invoices(invoiceId) = New JObject From {{"orderid", req("orderid")}, {"amount", req("amount")}, {"paid", "FALSE"}, {"deleted", "0"}}
+                Invoices(invoiceId) = New JObject From {{"orderid", req("orderid")}, {"amount", req("amount")}, {"paid", "PENDING"}, {"deleted", "0"}}
                 result("invoice_id") = invoiceId
                 result("pymt_link") = $"{BaseUrl}?pay={invoiceId}"
                 result("sms_send_status") = "0"
@@ -98,12 +98,13 @@ Namespace RazerInvoiceApi
             ElseIf op = "DeletePaymentLink" Then
                 Invoices(invoiceId)("deleted") = "1"
                 result("invoice_id") = invoiceId
-                result("response") = "SUCCESS"
+                result("response") = "Success"
             ElseIf op = "EditInvoice" Then
                 For Each p In req.Properties().Where(Function(x) x.Name <> "merchant_id" AndAlso x.Name <> "MsgID")
                     Invoices(invoiceId)(p.Name) = p.Value
                 Next
                 result("invoice_id") = invoiceId
+                result("response") = "Success"
             Else
                 result("error_code") = "E04" : result("error_desc") = "Unknown operation " & op
             End If
