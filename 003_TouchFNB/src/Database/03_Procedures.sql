@@ -66,7 +66,7 @@ GO
 CREATE PROCEDURE dbo.pfRpPOSCloseCounter @ShiftNo nvarchar(50)
 AS
 SELECT h.*,
-    (SELECT ISNULL(SUM(Amount), 0) FROM AcCSM c WHERE c.Terminal = h.Terminal AND c.DocumentTime >= h.ShiftOpenTime AND (h.ShiftCloseTime IS NULL OR c.DocumentTime <= h.ShiftCloseTime)) AS SalesAmount
+    (SELECT ISNULL(SUM(Amount), 0) FROM AcCSM c WHERE c.Terminal = h.Terminal AND c.Status = 'C' AND c.DocumentTime >= h.ShiftOpenTime AND (h.ShiftCloseTime IS NULL OR c.DocumentTime <= h.ShiftCloseTime)) AS SalesAmount
 FROM SysTerminalCounterShiftHist h
 WHERE h.ShiftNo = @ShiftNo
 GO
@@ -88,14 +88,14 @@ GO
 CREATE PROCEDURE dbo.PfRpPosDailySummary @Terminal nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT * FROM AcCSM
-WHERE (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentDate, DocumentNo
 GO
 
 CREATE PROCEDURE dbo.pfRpPOSEndOfDay @Terminal nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT * FROM AcCSM
-WHERE (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentDate, DocumentNo
 GO
 
@@ -110,7 +110,7 @@ CREATE PROCEDURE dbo.PfRpPosDailyTotal @StartDate datetime, @EndDate datetime, @
 AS
 SELECT Terminal, COUNT(*) AS NoOfBill, SUM(Amount) AS Amount, SUM(Discount) AS Discount, SUM(Tax) AS Tax, SUM(NetAmount) AS NetAmount
 FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY Terminal
 GO
 
@@ -148,7 +148,7 @@ CREATE PROCEDURE dbo.pfrpposSalesByHour @StartDate datetime, @EndDate datetime, 
 AS
 SELECT DATEPART(hour, DocumentTime) AS SalesHour, COUNT(*) AS NoOfBill, SUM(NetAmount) AS NetAmount
 FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY DATEPART(hour, DocumentTime)
 ORDER BY SalesHour
 GO
@@ -157,7 +157,7 @@ CREATE PROCEDURE dbo.pfrpposSalesByOrderHour @StartDate datetime, @EndDate datet
 AS
 SELECT DATEPART(hour, CreateDate) AS OrderHour, COUNT(*) AS NoOfBill, SUM(NetAmount) AS NetAmount
 FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY DATEPART(hour, CreateDate)
 ORDER BY OrderHour
 GO
@@ -379,7 +379,7 @@ CREATE PROCEDURE dbo.PfRpPosDailyDetail @TerminalFrom nvarchar(50), @TerminalTo 
 AS
 SELECT m.*, d.*
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate)
+WHERE m.Status = 'C' AND (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate)
     AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
     AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
@@ -394,7 +394,7 @@ CREATE PROCEDURE dbo.pfrpposSalesByHourDetail @TerminalFrom nvarchar(50), @Termi
 AS
 SELECT DATEPART(hour, m.DocumentTime) AS SalesHour, d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
     AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
@@ -410,7 +410,7 @@ CREATE PROCEDURE dbo.pfRpPOSDailyTopAnalysisDetail @TerminalFrom nvarchar(50), @
 AS
 SELECT d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
     AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
@@ -422,7 +422,7 @@ GO
 CREATE PROCEDURE dbo.pfRpPOSDailyDocSalesPerson @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT m.* FROM AcCSM m
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
 ORDER BY m.SalesPerson, m.DocumentNo
 GO
@@ -431,7 +431,7 @@ CREATE PROCEDURE dbo.pfRpPOSDailyItemSalesPerson @SalesPersonFrom nvarchar(50), 
 AS
 SELECT m.DocumentDate, m.Terminal, d.*
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@SalesPersonFrom, '') = '' OR d.SmCode >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR d.SmCode <= @SalesPersonTo)
 ORDER BY d.SmCode, m.DocumentNo, d.ItemNo
 GO
