@@ -2580,6 +2580,7 @@ CREATE TABLE AcPayment (
     IsForceBankName nvarchar(1) NULL,
     IsForceCardNo nvarchar(1) NULL,
     IsForceApprovalCode nvarchar(1) NULL,
+    IsForceCheckUniqueCardNo nvarchar(1) NULL,
     DisplayButtonText nvarchar(20) NULL,
     DisplayButtonImage varbinary(max) NULL,
     POSShortCutKey nvarchar(20) NULL
@@ -3412,7 +3413,8 @@ CREATE TABLE AcSurveyQuestion (
 GO
 CREATE TABLE AcSurveyTemplateD (
     AcSurveyQuestionID nvarchar(255) NULL,
-    AcSurveyTemplateMID nvarchar(255) NULL
+    AcSurveyTemplateMID nvarchar(255) NULL,
+    ItemDisplaySeq int NULL
 )
 GO
 CREATE TABLE AcTaxEffectiveAs (
