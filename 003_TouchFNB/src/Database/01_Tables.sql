@@ -1199,6 +1199,7 @@ CREATE TABLE AcCSM (
     Cash decimal(18,2) NULL,
     Cashier nvarchar(10) NULL,
     Change decimal(18,2) NULL,
+    AmountChange decimal(18,2) NULL,
     DocumentTime datetime NULL,
     Card decimal(18,2) NULL,
     Other decimal(18,2) NULL,
@@ -1365,9 +1366,9 @@ CREATE TABLE AcCSMMifareTrx (
     MifareTrxType nvarchar(max) NULL,
     MifareCardNo nvarchar(max) NULL,
     MifareOpenValue decimal(18,2) NULL,
-    MifareOriginalDataValue decimal(18,2) NULL,
+    MifareOriginalDataValue nvarchar(max) NULL,
     MifareValue decimal(18,2) NULL,
-    MifareUpdatedDataValue decimal(18,2) NULL,
+    MifareUpdatedDataValue nvarchar(max) NULL,
     MifareBalanceValue decimal(18,2) NULL
 )
 GO
@@ -1544,7 +1545,9 @@ CREATE TABLE AcCSMPayment (
 GO
 CREATE TABLE AcCSMPaymentDeposit (
     DocumentNo nvarchar(255) NULL,
-    AcPaymentCode nvarchar(255) NULL
+    AcPaymentCode nvarchar(255) NULL,
+    Amount decimal(18,2) NULL,
+    DepositDate datetime NULL
 )
 GO
 CREATE TABLE AcCSMPaymentLog (
@@ -2125,13 +2128,16 @@ CREATE TABLE AcInCardStampStockAs (
     AcStockId nvarchar(255) NULL,
     AcStockUomId nvarchar(255) NULL,
     EarnQuantity decimal(18,4) NULL,
-    RedeemQuantity decimal(18,4) NULL
+    RedeemQuantity decimal(18,4) NULL,
+    Stamp int NULL
 )
 GO
 CREATE TABLE AcINCardStockAs (
     AcStockID nvarchar(255) NULL,
     AcStockUOMID nvarchar(255) NULL,
-    Active nvarchar(255) NULL
+    Active nvarchar(255) NULL,
+    RenewalYear int NULL,
+    POSDisplaySeq int NULL
 )
 GO
 CREATE TABLE AcINCardVoucherPlanLocationRedeemAs (
@@ -2574,6 +2580,7 @@ CREATE TABLE AcPayment (
     IsForceBankName nvarchar(1) NULL,
     IsForceCardNo nvarchar(1) NULL,
     IsForceApprovalCode nvarchar(1) NULL,
+    IsForceCheckUniqueCardNo nvarchar(1) NULL,
     DisplayButtonText nvarchar(20) NULL,
     DisplayButtonImage varbinary(max) NULL,
     POSShortCutKey nvarchar(20) NULL
@@ -2928,7 +2935,19 @@ CREATE TABLE AcRazerInvoiceStore (
 )
 GO
 CREATE TABLE AcRazerMerchantService (
-    RMSCategory nvarchar(255) NULL
+    AcRazerMerchantServiceID nvarchar(40) NULL,
+    RMSCategory nvarchar(20) NULL,
+    RMSProvider nvarchar(100) NULL,
+    RMSProductCode nvarchar(20) NULL,
+    RMSProductName nvarchar(200) NULL,
+    TriggerAPI nvarchar(20) NULL,
+    Price decimal(18,2) NULL,
+    BillReferenceNo1 nvarchar(100) NULL,
+    BillReferenceNo2 nvarchar(100) NULL,
+    BillReferenceNo3 nvarchar(100) NULL,
+    BillReferenceNo4 nvarchar(100) NULL,
+    BillMinAmount decimal(18,2) NULL,
+    BillMaxAmount decimal(18,2) NULL
 )
 GO
 CREATE TABLE AcRazerRMSExceptionalTrxRecords (
@@ -3394,7 +3413,8 @@ CREATE TABLE AcSurveyQuestion (
 GO
 CREATE TABLE AcSurveyTemplateD (
     AcSurveyQuestionID nvarchar(255) NULL,
-    AcSurveyTemplateMID nvarchar(255) NULL
+    AcSurveyTemplateMID nvarchar(255) NULL,
+    ItemDisplaySeq int NULL
 )
 GO
 CREATE TABLE AcTaxEffectiveAs (
@@ -3636,10 +3656,19 @@ CREATE TABLE AcXilnexShipmentSubmitHist (
 )
 GO
 CREATE TABLE AcXilnexStore (
-    IsActive nvarchar(255) NULL
+    AcXilnexStoreID nvarchar(255) NULL,
+    AcXilnexStoreDesc nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    IsActive nvarchar(255) NULL,
+    XilnexAPIUrl nvarchar(255) NULL,
+    XilnexAPIKeyAppID nvarchar(255) NULL,
+    XilnexAPIKeyToken nvarchar(max) NULL,
+    XilnexAPIKeyAuth nvarchar(max) NULL,
+    XilnexAPIKeyIdempotencyKey nvarchar(255) NULL
 )
 GO
 CREATE TABLE acxilnexStorelocationas (
+    AcXilnexStoreID nvarchar(255) NULL,
     acXilnexOutletID nvarchar(255) NULL
 )
 GO
@@ -3849,6 +3878,18 @@ CREATE TABLE SysLogGivadoWebAPIRequest (
     RequestResult nvarchar(max) NULL,
     Usercode nvarchar(max) NULL,
     TrxDate datetime NULL
+)
+GO
+CREATE TABLE SysLogGrabMartAPI (
+    LogDate datetime NULL,
+    Cashier nvarchar(max) NULL,
+    OrderID nvarchar(max) NULL,
+    APIName nvarchar(max) NULL,
+    RequestUrl nvarchar(max) NULL,
+    StatusCode nvarchar(max) NULL,
+    RequestData nvarchar(max) NULL,
+    ResponseData nvarchar(max) NULL,
+    ErrorMessage nvarchar(max) NULL
 )
 GO
 CREATE TABLE SysLogINCardAPI (
