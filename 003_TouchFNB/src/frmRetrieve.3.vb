@@ -531,6 +531,7 @@ Partial Public Class frmRetrieve
     '20160310
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' The form is disposed rather than only closed.
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class
