@@ -16772,9 +16772,9 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Overloads Function AddSysLogAPITrxRowRow(ByVal RecordID As Global.System.Guid, ByVal LogLevel As Integer, ByVal LogModule As String, ByVal LogInfo As String, ByVal TrxDate As Date, ByVal LogData As String) As SysLogAPITrxRowRow
+        Public Overloads Function AddSysLogAPITrxRowRow(ByVal LogLevel As String, ByVal LogModule As String, ByVal LogInfo As String, ByVal TrxDate As Date, ByVal LogData As String) As SysLogAPITrxRowRow
             Dim rowSysLogAPITrxRowRow As SysLogAPITrxRowRow = CType(Me.NewRow,SysLogAPITrxRowRow)
-            Dim columnValuesArray() As Object = New Object() {RecordID, LogLevel, LogModule, LogInfo, TrxDate, LogData}
+            Dim columnValuesArray() As Object = New Object() {Nothing, LogLevel, LogModule, LogInfo, TrxDate, LogData}
             rowSysLogAPITrxRowRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowSysLogAPITrxRowRow)
             Return rowSysLogAPITrxRowRow
@@ -16782,7 +16782,7 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindByRecordID(ByVal RecordID As Global.System.Guid) As SysLogAPITrxRowRow
+        Public Function FindByRecordID(ByVal RecordID As Integer) As SysLogAPITrxRowRow
             Return CType(Me.Rows.Find(New Object() {RecordID}),SysLogAPITrxRowRow)
         End Function
         
@@ -16814,9 +16814,9 @@ Partial Public Class LalamoveDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnRecordID = New Global.System.Data.DataColumn("RecordID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRecordID = New Global.System.Data.DataColumn("RecordID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRecordID)
-            Me.columnLogLevel = New Global.System.Data.DataColumn("LogLevel", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLogLevel = New Global.System.Data.DataColumn("LogLevel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLogLevel)
             Me.columnLogModule = New Global.System.Data.DataColumn("LogModule", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLogModule)
@@ -16827,7 +16827,11 @@ Partial Public Class LalamoveDataSet
             Me.columnLogData = New Global.System.Data.DataColumn("LogData", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLogData)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRecordID}, true))
+            Me.columnRecordID.AutoIncrement = true
+            Me.columnRecordID.AutoIncrementSeed = -1
+            Me.columnRecordID.AutoIncrementStep = -1
             Me.columnRecordID.AllowDBNull = false
+            Me.columnRecordID.ReadOnly = true
             Me.columnRecordID.Unique = true
         End Sub
         
@@ -16975,9 +16979,9 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Property RecordID() As Global.System.Guid
+        Public Property RecordID() As Integer
             Get
-                Return CType(Me(Me.tableSysLogAPITrxRow.RecordIDColumn),Global.System.Guid)
+                Return CType(Me(Me.tableSysLogAPITrxRow.RecordIDColumn),Integer)
             End Get
             Set
                 Me(Me.tableSysLogAPITrxRow.RecordIDColumn) = value
@@ -16986,10 +16990,10 @@ Partial Public Class LalamoveDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Property LogLevel() As Integer
+        Public Property LogLevel() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableSysLogAPITrxRow.LogLevelColumn),Integer)
+                    Return CType(Me(Me.tableSysLogAPITrxRow.LogLevelColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'LogLevel' in table 'SysLogAPITrxRow' is DBNull.", e)
                 End Try

@@ -90,7 +90,7 @@ Namespace LalamoveApi
             Dim id = If(parts.Length > 2, parts(2), Nothing)
             Select Case True
                 Case resource = "cities" AndAlso req.HttpMethod = "GET"
-                    Reply(ctx, 200, New JObject From {{"data", New JArray(New JObject From {{"locode", "MY_KUL"}, {"name", "Kuala Lumpur"},
+                    Reply(ctx, 200, New JObject From {{"data", New JArray(New JObject From {{"locode", "MY KUL"}, {"name", "Kuala Lumpur"},
                         {"services", New JArray(Fares.Keys.Select(Function(k) New JObject From {{"key", k}, {"description", k},
                             {"specialRequests", New JArray(New JObject From {{"name", "DOOR_TO_DOOR"}, {"description", "Door to door"}})}}))}})}})
                 Case resource = "quotations" AndAlso req.HttpMethod = "POST"

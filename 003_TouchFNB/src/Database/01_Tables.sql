@@ -3034,13 +3034,13 @@ CREATE TABLE AcSm (
 )
 GO
 CREATE TABLE AcSolvaDexOnlineOrder (
-    PaymentMethod nvarchar(255) NULL,
-    DeliveryType nvarchar(255) NULL,
+    PaymentMethod nvarchar(255) NOT NULL DEFAULT '',
+    DeliveryType nvarchar(255) NOT NULL DEFAULT '',
     DriverType nvarchar(255) NULL,
     VerificationCode nvarchar(255) NULL,
-    DeliveryOrderNo nvarchar(255) NULL,
-    PreferredSlot nvarchar(255) NULL,
-    NextDayDelivery bit NULL,
+    DeliveryOrderNo nvarchar(255) NOT NULL DEFAULT '',
+    PreferredSlot nvarchar(255) NOT NULL DEFAULT '',
+    NextDayDelivery bit NOT NULL DEFAULT 0,
     MemberCardNumber nvarchar(255) NULL,
     ShippingAddress1 nvarchar(255) NULL,
     ShippingAddress2 nvarchar(255) NULL,
@@ -3805,8 +3805,8 @@ CREATE TABLE SysDocNo (
 )
 GO
 CREATE TABLE SysLogAPITrx (
-    RecordID uniqueidentifier NULL,
-    LogLevel int NULL,
+    RecordID int IDENTITY(1,1) NOT NULL,
+    LogLevel nvarchar(max) NULL,
     LogModule nvarchar(max) NULL,
     LogInfo nvarchar(max) NULL,
     TrxDate datetime NULL,

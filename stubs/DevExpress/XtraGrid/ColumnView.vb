@@ -84,6 +84,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _lastRowCount As Integer
         Private _newItem As Object
         Private _adding As Boolean
+        Private _autoColumns As Boolean
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
@@ -145,7 +146,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If source Is _source AndAlso If(member, "") = _member AndAlso source IsNot Nothing Then Return
             _source = source
             _member = If(member, "")
-            If _manager IsNot Nothing Then RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged
+            If _manager IsNot Nothing Then RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged
             _manager = Nothing
             _newItem = Nothing
             LayoutChanged()
@@ -166,13 +167,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ctx = _ownContext
             End If
             If _manager IsNot Nothing AndAlso ctx IsNot _managerContext Then
-                RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged
+                RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged
                 _manager = Nothing
             End If
             If _manager Is Nothing Then
                 _managerContext = ctx
                 _manager = TryCast(ctx(_source, _member), CurrencyManager)
-                If _manager IsNot Nothing Then AddHandler _manager.PositionChanged, AddressOf OnPositionChanged
+                If _manager IsNot Nothing Then AddHandler _manager.PositionChanged, AddressOf OnPositionChanged : AddHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged
                 _prevFocused = FocusedRowHandle
             End If
             Return _manager
@@ -205,6 +206,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, now))
         End Sub
 
+        ''' <summary>The list's fields changed: a view showing the list's own columns (or none) shows its fields anew.</summary>
+        Private Sub OnMetaDataChanged(sender As Object, e As EventArgs)
+            If Columns.Count > 0 AndAlso Not _autoColumns Then Return
+            _syncing = True
+            Columns.Clear()
+            _syncing = False
+            LayoutChanged()
+        End Sub
+
         Private Sub CheckRowCount()
             Dim n = RowCount
             If n <> _lastRowCount Then
@@ -218,6 +228,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
 #Region "Columns shown"
         Friend Sub ColumnsChanged()
+            If Not _syncing Then _autoColumns = False
             LayoutChanged()
         End Sub
 
@@ -296,6 +307,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Columns.Add(New GridColumn With {.FieldName = pd.Name, .Name = "col" & pd.Name, .VisibleIndex = i})
                 i += 1
             Next
+            _autoColumns = True
         End Sub
 
         Protected Overridable Function AllowSort() As Boolean

@@ -293,8 +293,10 @@ Namespace DevExpress.XtraLayout
         Private ReadOnly _frames As New List(Of Tuple(Of String, Rectangle))
         Private Const GroupMargin As Integer = 12
 
+        ''' <summary>A layout taller or wider than the control scrolls.</summary>
         Public Sub New()
             Root = New LayoutControlGroup With {.Name = "Root"}
+            AutoScroll = True
         End Sub
 
         Public ReadOnly Property OptionsCustomizationForm As New OptionsCustomizationForm
@@ -417,11 +419,13 @@ Namespace DevExpress.XtraLayout
                     controlArea = New Rectangle(area.X + gap, area.Y, Math.Max(0, area.Width - gap), area.Height)
                 End If
             End If
+            controlArea.Offset(AutoScrollPosition)
             lci.Control.Bounds = controlArea
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
+            e.Graphics.TranslateTransform(AutoScrollPosition.X, AutoScrollPosition.Y)
             For Each f In _frames
                 Dim r = f.Item2
                 e.Graphics.DrawRectangle(SystemPens.ControlDark, r.X + 1, r.Y + 1, r.Width - 3, r.Height - 3)
