@@ -144,7 +144,8 @@ Partial Public Class frmLalamoveNewDeliveryOrder
 
     Public Function GetScheduleDate() As Date
 
-        Return Me.dateEdit_ScheduleDeliveryDate.DateTime
+        ' A delivery now is scheduled now; the date editor then holds no date.
+        Return If(chk_IsDeliveryNow.Checked, Date.Now, Me.dateEdit_ScheduleDeliveryDate.DateTime)
 
     End Function
 

@@ -3485,36 +3485,6 @@ CREATE TABLE AcvwHomeDeliveryServiceDocNo (
     CustomerName nvarchar(max) NULL
 )
 GO
-CREATE TABLE AcvwLalmoveDeliveryOrderM (
-    AcLalamoveDeliveryOrderMID nvarchar(100) NULL,
-    DeliveryStatus nvarchar(50) NULL,
-    Price decimal(18,2) NULL,
-    DriverId nvarchar(50) NULL,
-    ServiceType nvarchar(100) NULL,
-    RequesterName nvarchar(100) NULL,
-    RequesterContact nvarchar(100) NULL,
-    AdditionalServices nvarchar(max) NULL,
-    IsRequireProofOfDelivery nvarchar(1) NULL,
-    ShareLink nvarchar(max) NULL,
-    CreateAt datetime NULL,
-    ScheduleAt datetime NULL,
-    LalamoveOrderRef nvarchar(200) NULL,
-    LalamoveCustomerOrderId nvarchar(200) NULL,
-    IsSMSNotification nvarchar(1) NULL,
-    FleetOption nvarchar(100) NULL,
-    CreateBy nvarchar(10) NULL,
-    DocumentNoList nvarchar(max) NULL,
-    DriverName nvarchar(200) NULL,
-    VehiclePlateNo nvarchar(50) NULL,
-    DriverPhone nvarchar(200) NULL,
-    AcLalamoveGUID uniqueidentifier NULL,
-    CustomerNameList nvarchar(max) NULL,
-    HoldBillNoList nvarchar(max) NULL,
-    TotalBillAmount decimal(18,2) NULL,
-    EditAt datetime NULL,
-    EditBy nvarchar(255) NULL
-)
-GO
 CREATE TABLE AcWaitLstProgress (
     DocumentNo nvarchar(255) NULL,
     Terminal nvarchar(255) NULL,

@@ -30,3 +30,15 @@ SELECT BarCode AS Barcode, Code, Uom, Description FROM AcStkAll
 UNION
 SELECT mb.BarCode, mb.StockID, mb.Uom, (SELECT TOP 1 s.Description FROM AcStkAll s WHERE s.Code = mb.StockID) FROM AcStkMultiBarcode mb
 GO
+
+-- Delivery-service orders with their documents, customers, held bills, bill total and driver.
+CREATE VIEW AcvwLalmoveDeliveryOrderM
+AS
+SELECT m.*,
+    STUFF((SELECT ',' + d.DocumentNo FROM AcLalamoveDODocumentNo d WHERE d.AcLalamoveGuid = m.AcLalamoveGUID FOR XML PATH('')), 1, 1, '') AS DocumentNoList,
+    STUFF((SELECT ',' + c.CustomerName FROM AcLalamoveDODocumentNo d JOIN AcCSM c ON c.DocumentNo = d.DocumentNo WHERE d.AcLalamoveGuid = m.AcLalamoveGUID FOR XML PATH('')), 1, 1, '') AS CustomerNameList,
+    STUFF((SELECT ',' + c.DocumentNo FROM AcLalamoveDODocumentNo d JOIN AcCSM c ON c.DocumentNo = d.DocumentNo WHERE d.AcLalamoveGuid = m.AcLalamoveGUID AND c.Status = 'O' FOR XML PATH('')), 1, 1, '') AS HoldBillNoList,
+    (SELECT SUM(c.NetAmount) FROM AcLalamoveDODocumentNo d JOIN AcCSM c ON c.DocumentNo = d.DocumentNo WHERE d.AcLalamoveGuid = m.AcLalamoveGUID) AS TotalBillAmount,
+    dr.DriverName, dr.VehiclePlateNo, dr.DriverPhone
+FROM AcLalamoveDeliveryOrderM m LEFT JOIN AcLalamoveDriver dr ON dr.DriverID = m.DriverId
+GO
