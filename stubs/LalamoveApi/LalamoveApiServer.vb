@@ -69,6 +69,11 @@ Namespace LalamoveApi
                 Else
                     o("status") = status
                 End If
+                If status = "COMPLETED" Then
+                    For Each dropOff In o("stops").Skip(1)
+                        dropOff("POD")("status") = "DELIVERED"
+                    Next
+                End If
                 Return True
             End SyncLock
         End Function
@@ -160,6 +165,10 @@ Namespace LalamoveApi
             Dim o As New JObject From {{"orderId", "O" & _next}, {"quotationId", qid}, {"priceBreakdown", q("priceBreakdown").DeepClone()},
                 {"driverId", ""}, {"shareLink", BaseUrl & "share/O" & _next}, {"status", "ASSIGNING_DRIVER"},
                 {"distance", New JObject From {{"value", "0"}, {"unit", "m"}}}, {"stops", q("stops").DeepClone()}, {"metadata", data("metadata")}}
+            ' Each drop-off stop carries its proof of delivery, pending until the order is completed.
+            For Each dropOff In o("stops").Skip(1)
+                dropOff("POD") = New JObject From {{"status", "PENDING"}}
+            Next
             _orders(CStr(o("orderId"))) = o
             _quotations.Remove(qid)
             Reply(ctx, 201, New JObject From {{"data", o}})
