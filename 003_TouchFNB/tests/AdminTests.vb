@@ -73,8 +73,6 @@ Public Class AdminTests
         Try
             FPos.Run(Sub()
                          Using f As New frmSetupWizard
-                             ' The wizard first selects the first installed printer; this machine has none, so one is listed.
-                             f.cboPrinter.Items.Add("Receipt")
                              f.Show()
                              f.tmsTerminal.PerformClick()
                              f.chkRoundCent.Checked = Not roundCent
@@ -92,6 +90,40 @@ Public Class AdminTests
             ' The other tests sell with the first start's rounding and payment settings.
             FPos.Execute("Update SysSetting Set IsRoundCent = '" & If(roundCent, "Y", "N") & "'")
             FPos.Execute("Update SysTerminalSetting Set IsPayClose = '" & payClose & "' Where Terminal = HOST_NAME()")
+            FPos.Run(Sub() DefaultSetting.DefaultValue())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SetupWizardWalksItsPagesAndFinishSavesATerminalSettingThatReopeningShows()
+        Dim description1 = FPos.Query("Select isDescription1 From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0).ToString()
+        Dim walked As New List(Of String)
+        Dim shown As Boolean
+        Try
+            FPos.Run(Sub()
+                         Using f As New frmSetupWizard
+                             f.Show()
+                             Dim nav = f.WCSetting.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().ToDictionary(Function(b) b.Text)
+                             While nav("Next >").Visible
+                                 walked.Add(f.WCSetting.SelectedPage.Name)
+                                 nav("Next >").PerformClick()
+                             End While
+                             walked.Add(f.WCSetting.SelectedPage.Name)
+                             f.chkDescription1.Checked = description1 <> "Y"
+                             nav("Finish").PerformClick()
+                         End Using
+                         Using f As New frmSetupWizard
+                             f.Show()
+                             shown = f.chkDescription1.Checked
+                         End Using
+                     End Sub)
+            Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+            Assert.Equal({"wpWelcome", "wpCompanyInfo", "WpSync", "wpTerminalSetting"}, walked.Take(4))
+            Assert.Equal("wpComplete", walked.Last())
+            Assert.Equal(If(description1 = "Y", "N", "Y"), FPos.Query("Select isDescription1 From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0))
+            Assert.Equal(description1 <> "Y", shown)
+        Finally
+            FPos.Execute("Update SysTerminalSetting Set isDescription1 = '" & description1 & "' Where Terminal = HOST_NAME()")
             FPos.Run(Sub() DefaultSetting.DefaultValue())
         End Try
     End Sub
@@ -192,6 +224,49 @@ Public Class AdminTests
                 change("OLDPASS1")
                 Assert.Equal("frmDialog: New Password Changed Successfully!", FPos.Messages.Last())
                 Assert.Equal({"NEWPASS9", "NEWPASS9"}, saved())
+            Finally
+                server.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BankInMakesTheDaysRecordTakesABankInAndPostsTheClosedDay()
+        Using server = StartBackOffice()
+            Try
+                FPos.Execute("Update SysSetting Set UpCounter = 'KL01'")
+                FPos.Run(Sub() DefaultSetting.DefaultValue())
+                ' A cash sale of the day as the back office holds it: 20.00 paid, 4.50 change.
+                FPos.Execute($"Insert Into AcCSM (DocumentNo, DocumentDate, AcLocationId, IsDepositTransaction, AmountChange) Values ('BIR-CS1', '{Date.Today:yyyy-MM-dd}', 'KL01', 'N', 4.5); " &
+                             "Insert Into AcCSMPayment (DocumentNo, AcPaymentCode, Amount) Values ('BIR-CS1', 'CASH', 20)")
+                FPos.OnScreen("frmBankInReconDetails") = Sub(d)
+                                                             CType(d, frmBankInReconDetails).txtBankInAmount.Text = "15.50"
+                                                             CType(d, frmBankInReconDetails).btnSave.PerformClick()
+                                                         End Sub
+                FPos.Run(Sub()
+                             Dim f = CType(FPos.DefaultForm("frmBankInRecon"), frmBankInRecon)
+                             f.Show()
+                             Click(f, "btnNewReconcilation_Click")
+                             Click(f, "btnCloseReconcilation_Click")
+                             f.Dispose()
+                         End Sub)
+                Dim day = FPos.Query("Select BusinessDate, CashAmount, TotalBankInAmount, OutstandingAmount, Status, IsSync From AcPOSCashBankInM Where AcLocationID = 'KL01'").Rows.Cast(Of DataRow).Single()
+                Assert.Equal({Date.Today.ToString(), "15.50", "15.50", "0.00", "Closed", "Y"}, day.ItemArray.Select(Function(v) v.ToString()))
+                Assert.Equal({"frmBankInReconDetails", "frmDialog: Reconcilliation Record Inserted.", "frmConfirmDialog: Are you sure you want to POST?"}, FPos.Messages)
+            Finally
+                FPos.OnScreen.Remove("frmBankInReconDetails")
+                server.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientSocketCheckAsksTheBackOfficeWithoutAnError()
+        Using server = StartBackOffice()
+            Try
+                FPos.Execute("Delete From AcClientSocketLog; Delete From SysLogTrxErr")
+                FuncLib.CheckTrigger().Wait()
+                Assert.Empty(FPos.Query("Select ErrorMessage From SysLogTrxErr Where ModuleCode = '99000'").Rows)
             Finally
                 server.Kill()
             End Try

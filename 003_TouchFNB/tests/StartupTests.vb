@@ -62,6 +62,25 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub CardSwipeOfAUsersTrackLogsIn()
+        Using pos As New PosProgram()
+            pos.Run(Sub()
+                        ' Set up on the wizard's card reader page: track 1 holds the user's password between ';' and '?'.
+                        Using f As New frmSetupWizard
+                            f.Show()
+                            f.cboTrackNum.Text = "1"
+                            f.cboUserStartedWith.Text = ";"
+                            f.cboUserEndWith.Text = "?"
+                            GetType(frmSetupWizard).GetMethod("btnSave_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.btnSave, EventArgs.Empty})
+                        End Using
+                        CType(pos.DefaultForm("frmLogin"), frmLogin).txtUserName.Text = ";1234?"
+                    End Sub)
+            Assert.Equal(1, Logins(pos))
+            pos.Run(Sub() pos.DefaultForm("frmMain").Hide())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EvaluationCopyRefusesLoginOnceItHoldsAHundredSales()
         Using pos As New PosProgram()
             For i = 1 To 99

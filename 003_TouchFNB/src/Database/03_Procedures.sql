@@ -66,7 +66,7 @@ GO
 CREATE PROCEDURE dbo.pfRpPOSCloseCounter @ShiftNo nvarchar(50)
 AS
 SELECT h.*,
-    (SELECT ISNULL(SUM(Amount), 0) FROM AcCSM c WHERE c.Terminal = h.Terminal AND c.DocumentDate >= h.ShiftOpenTime AND (h.ShiftCloseTime IS NULL OR c.DocumentDate <= h.ShiftCloseTime)) AS SalesAmount
+    (SELECT ISNULL(SUM(Amount), 0) FROM AcCSM c WHERE c.Terminal = h.Terminal AND c.Status = 'C' AND c.DocumentTime >= h.ShiftOpenTime AND (h.ShiftCloseTime IS NULL OR c.DocumentTime <= h.ShiftCloseTime)) AS SalesAmount
 FROM SysTerminalCounterShiftHist h
 WHERE h.ShiftNo = @ShiftNo
 GO
@@ -88,14 +88,14 @@ GO
 CREATE PROCEDURE dbo.PfRpPosDailySummary @Terminal nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT * FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentDate, DocumentNo
 GO
 
 CREATE PROCEDURE dbo.pfRpPOSEndOfDay @Terminal nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT * FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentDate, DocumentNo
 GO
 
@@ -110,7 +110,7 @@ CREATE PROCEDURE dbo.PfRpPosDailyTotal @StartDate datetime, @EndDate datetime, @
 AS
 SELECT Terminal, COUNT(*) AS NoOfBill, SUM(Amount) AS Amount, SUM(Discount) AS Discount, SUM(Tax) AS Tax, SUM(NetAmount) AS NetAmount
 FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY Terminal
 GO
 
@@ -118,14 +118,14 @@ CREATE PROCEDURE dbo.PfRpPosDailyCollection @StartDate datetime, @EndDate dateti
 AS
 SELECT m.DocumentDate, m.Terminal, p.*
 FROM AcCSM m JOIN AcCSMPayment p ON p.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
+WHERE (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
 ORDER BY p.AcPaymentCode, m.DocumentNo
 GO
 
 CREATE PROCEDURE dbo.pfRpPOSDepositCollection @StartDate datetime, @EndDate datetime, @Terminal nvarchar(50) = NULL, @Option nvarchar(50) = NULL
 AS
 SELECT * FROM AcDeposit
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE (DocumentDate BETWEEN @StartDate AND @EndDate OR DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 ORDER BY DocumentNo
 GO
 
@@ -140,7 +140,7 @@ CREATE PROCEDURE dbo.pfrpposRefund @StartDate datetime, @EndDate datetime, @Term
 AS
 SELECT m.*, d.*
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE d.RefundQty <> 0 AND m.DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
+WHERE d.RefundQty <> 0 AND (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate) AND (ISNULL(@Terminal, '') = '' OR m.Terminal = @Terminal)
 ORDER BY m.DocumentNo, d.ItemNo
 GO
 
@@ -148,7 +148,7 @@ CREATE PROCEDURE dbo.pfrpposSalesByHour @StartDate datetime, @EndDate datetime, 
 AS
 SELECT DATEPART(hour, DocumentTime) AS SalesHour, COUNT(*) AS NoOfBill, SUM(NetAmount) AS NetAmount
 FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY DATEPART(hour, DocumentTime)
 ORDER BY SalesHour
 GO
@@ -157,7 +157,7 @@ CREATE PROCEDURE dbo.pfrpposSalesByOrderHour @StartDate datetime, @EndDate datet
 AS
 SELECT DATEPART(hour, CreateDate) AS OrderHour, COUNT(*) AS NoOfBill, SUM(NetAmount) AS NetAmount
 FROM AcCSM
-WHERE DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
+WHERE Status = 'C' AND DocumentDate BETWEEN @StartDate AND @EndDate AND (ISNULL(@Terminal, '') = '' OR Terminal = @Terminal)
 GROUP BY DATEPART(hour, CreateDate)
 ORDER BY OrderHour
 GO
@@ -327,6 +327,50 @@ BEGIN
 END
 GO
 
+-- Bank-in reconciliation, on the back office: a day's record (AcPOSCashBankInM) and its bank-in,
+-- petty cash, other and loose change lines (AcPOSCashBankInD), in the order the screens pass them.
+CREATE PROCEDURE dbo.pfAcPOSCashBankInMAddNew @DocumentNo nvarchar(50), @BusinessDate datetime, @AcLocationID nvarchar(50),
+    @AcTerminalID nvarchar(50), @AcPersonalID nvarchar(50), @CashAmountUpdateDate datetime, @CashAmountUpdateDateTime datetime,
+    @Status nvarchar(20), @CashAmount decimal(18,2), @TotalBankInAmount decimal(18,2), @TotalPettyCashAmount decimal(18,2),
+    @TotalOtherAmount decimal(18,2), @TotalLooseChangeAmount decimal(18,2), @TotalReconAmount decimal(18,2),
+    @OutstandingAmount decimal(18,2), @CreateBy nvarchar(50), @CreateDate datetime, @EditBy nvarchar(50), @EditDate datetime
+AS
+INSERT INTO AcPOSCashBankInM (DocumentNo, BusinessDate, AcLocationID, AcTerminalID, AcPersonalID, CashAmountUpdateDate,
+    CashAmountUpdateDateTime, Status, CashAmount, TotalBankInAmount, TotalPettyCashAmount, TotalOtherAmount,
+    TotalLooseChangeAmount, TotalReconAmount, OutstandingAmount, CreateBy, CreateDate, EditBy, EditDate)
+VALUES (@DocumentNo, @BusinessDate, @AcLocationID, @AcTerminalID, @AcPersonalID, @CashAmountUpdateDate,
+    @CashAmountUpdateDateTime, @Status, @CashAmount, @TotalBankInAmount, @TotalPettyCashAmount, @TotalOtherAmount,
+    @TotalLooseChangeAmount, @TotalReconAmount, @OutstandingAmount, @CreateBy, @CreateDate, @EditBy, @EditDate)
+GO
+
+CREATE PROCEDURE dbo.pfAcPOSCashBankInDAddNew @AcPOSCashBankInDID nvarchar(50), @DocumentNo nvarchar(50), @ItemNo int,
+    @ActionDate datetime, @AcPersonalID nvarchar(50), @BankInAmount decimal(18,2), @BankInRemark nvarchar(200),
+    @PettyCashAmount decimal(18,2), @PettyCashRemark nvarchar(200), @OtherAmount decimal(18,2), @OtherRemark nvarchar(200),
+    @LooseChangeAmount decimal(18,2), @BeginTime datetime, @EndTime datetime, @CreateBy nvarchar(50), @CreateDate datetime,
+    @EditBy nvarchar(50), @EditDate datetime
+AS
+INSERT INTO AcPOSCashBankInD (AcPOSCashBankInDID, DocumentNo, ItemNo, ActionDate, AcPersonalID, BankInAmount, BankInRemark,
+    PettyCashAmount, PettyCashRemark, OtherAmount, OtherRemark, LooseChangeAmount, BeginTime, EndTime, CreateBy, CreateDate,
+    EditBy, EditDate)
+VALUES (@AcPOSCashBankInDID, @DocumentNo, @ItemNo, @ActionDate, @AcPersonalID, @BankInAmount, @BankInRemark,
+    @PettyCashAmount, @PettyCashRemark, @OtherAmount, @OtherRemark, @LooseChangeAmount, @BeginTime, @EndTime, @CreateBy, @CreateDate,
+    @EditBy, @EditDate)
+GO
+
+-- Posting hands a closed day over to the accounts: it is marked synced (IsSync 'Y').
+CREATE PROCEDURE dbo.pfPostCARPOSCashBankIn @DocumentNo nvarchar(50)
+AS
+UPDATE AcPOSCashBankInM SET IsSync = 'Y' WHERE DocumentNo = @DocumentNo AND Status = 'Closed'
+GO
+
+-- Whether a client socket's cash sales sync is stale (last logged more than an hour ago), so
+-- that the POS restarts it: one row, IsRestartClientSocket 'Y' or 'N'.
+CREATE PROCEDURE dbo.pfGetAcClientSocketSyncAsCashSalesTaskToRestart @AcClientSocketID nvarchar(40)
+AS
+SELECT CASE WHEN MAX(LogDateTime) < DATEADD(hour, -1, GETDATE()) THEN 'Y' ELSE 'N' END AS IsRestartClientSocket
+FROM AcClientSocketLog WHERE LogTaskID = 'CashSales'
+GO
+
 -- Detail reports over a period, each code range left empty meaning "all".
 CREATE PROCEDURE dbo.PfRpPosDailyDetail @TerminalFrom nvarchar(50), @TerminalTo nvarchar(50), @CashierFrom nvarchar(50), @CashierTo nvarchar(50),
     @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @CustomerFrom nvarchar(50), @CustomerTo nvarchar(50),
@@ -335,7 +379,7 @@ CREATE PROCEDURE dbo.PfRpPosDailyDetail @TerminalFrom nvarchar(50), @TerminalTo 
 AS
 SELECT m.*, d.*
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND (m.DocumentDate BETWEEN @StartDate AND @EndDate OR m.DocumentTime BETWEEN @StartDate AND @EndDate)
     AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
     AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
@@ -350,7 +394,7 @@ CREATE PROCEDURE dbo.pfrpposSalesByHourDetail @TerminalFrom nvarchar(50), @Termi
 AS
 SELECT DATEPART(hour, m.DocumentTime) AS SalesHour, d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
     AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
@@ -366,7 +410,7 @@ CREATE PROCEDURE dbo.pfRpPOSDailyTopAnalysisDetail @TerminalFrom nvarchar(50), @
 AS
 SELECT d.StockID, d.StockDescription, SUM(d.UomQty) AS Qty, SUM(d.ItemTotal) AS ItemTotal
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@TerminalFrom, '') = '' OR m.Terminal >= @TerminalFrom) AND (ISNULL(@TerminalTo, '') = '' OR m.Terminal <= @TerminalTo)
     AND (ISNULL(@CashierFrom, '') = '' OR m.Cashier >= @CashierFrom) AND (ISNULL(@CashierTo, '') = '' OR m.Cashier <= @CashierTo)
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
@@ -378,7 +422,7 @@ GO
 CREATE PROCEDURE dbo.pfRpPOSDailyDocSalesPerson @SalesPersonFrom nvarchar(50), @SalesPersonTo nvarchar(50), @StartDate datetime, @EndDate datetime
 AS
 SELECT m.* FROM AcCSM m
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@SalesPersonFrom, '') = '' OR m.SalesPerson >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR m.SalesPerson <= @SalesPersonTo)
 ORDER BY m.SalesPerson, m.DocumentNo
 GO
@@ -387,7 +431,7 @@ CREATE PROCEDURE dbo.pfRpPOSDailyItemSalesPerson @SalesPersonFrom nvarchar(50), 
 AS
 SELECT m.DocumentDate, m.Terminal, d.*
 FROM AcCSM m JOIN AcCSD d ON d.DocumentNo = m.DocumentNo
-WHERE m.DocumentDate BETWEEN @StartDate AND @EndDate
+WHERE m.Status = 'C' AND m.DocumentDate BETWEEN @StartDate AND @EndDate
     AND (ISNULL(@SalesPersonFrom, '') = '' OR d.SmCode >= @SalesPersonFrom) AND (ISNULL(@SalesPersonTo, '') = '' OR d.SmCode <= @SalesPersonTo)
 ORDER BY d.SmCode, m.DocumentNo, d.ItemNo
 GO
@@ -674,11 +718,11 @@ AS
 IF EXISTS (SELECT 1 FROM AcCard WHERE Code = @Code)
     UPDATE AcCard SET Name = @Name, ICNo = @ICNo, ExpireDate = @ExpiryDate, JoinDate = @RegDate, CardGroup = @MemberLv1, PriceCode = @PriceLv1,
         InCardCardType = @CardType, Address1 = @Addr1, Address2 = @Addr2, Address3 = @PosKod + ' ' + @City, Address4 = @State,
-        HandPhone = @MobileNo, Tel1 = @HomeTelNo, LastName = @LastName, Salutation = @Salutation, IsINCard = 'Y', EditDate = GETDATE()
+        HandPhone = @MobileNo, Tel1 = @HomeTelNo, LastName = @LastName, Salutation = @Salutation, IsINCard = 'Y', INCardStampEnable = @StampEn, EditDate = GETDATE()
     WHERE Code = @Code
 ELSE
     INSERT INTO AcCard (Code, Name, ICNo, ExpireDate, JoinDate, CardGroup, PriceCode, InCardCardType, Address1, Address2, Address3, Address4,
-        HandPhone, Tel1, LastName, Salutation, IsINCard, IsMember, Active, CreateDate)
+        HandPhone, Tel1, LastName, Salutation, IsINCard, INCardStampEnable, IsMember, Active, CreateDate)
     VALUES (@Code, @Name, @ICNo, @ExpiryDate, @RegDate, @MemberLv1, @PriceLv1, @CardType, @Addr1, @Addr2, @PosKod + ' ' + @City, @State,
-        @MobileNo, @HomeTelNo, @LastName, @Salutation, 'Y', 'Y', 'Y', GETDATE())
+        @MobileNo, @HomeTelNo, @LastName, @Salutation, 'Y', @StampEn, 'Y', 'Y', GETDATE())
 GO
