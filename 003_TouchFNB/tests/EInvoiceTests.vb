@@ -54,10 +54,14 @@ Public Class EInvoiceTests
                                While Date.Now < deadline AndAlso Not answered()
                                    Threading.Thread.Sleep(100)
                                End While
-                               FPos.Run(Sub()
-                                            verified = f.isTINVerified
-                                            f.Dispose()
-                                        End Sub)
+                               ' The screen sets its flag once the result dialog it shows is answered.
+                               Dim settled = Date.Now.AddSeconds(5)
+                               Do
+                                   FPos.Run(Sub() verified = f.isTINVerified)
+                                   If verified OrElse Date.Now > settled Then Exit Do
+                                   Threading.Thread.Sleep(100)
+                               Loop
+                               FPos.Run(Sub() f.Dispose())
                                Return verified
                            End Function
 
