@@ -412,10 +412,11 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Shows the picture of the line that becomes current.
+    ''' Shows the picture of the line that becomes current. Mono raises this while the lines are
+    ''' refilled (a bill taken back) with rows in the list and none current yet, where Current throws.
     ''' </summary>
     Private Sub BSAccsD_PositionChanged(sender As Object, e As EventArgs) Handles BSAccsD.PositionChanged
-        If BSAccsD.Current Is Nothing Then Exit Sub
+        If BSAccsD.Position < 0 Then Exit Sub
         Dim sPath As String = CType(BSAccsD.Current, DataRowView).Row("PicturePath").ToString
         If sPath <> "" AndAlso IO.File.Exists(sPath) Then
             PicItem.ImageLocation = sPath
@@ -536,6 +537,7 @@ Partial Public Class frmMain
             If drD.RowState = DataRowState.Deleted OrElse drD("Barcode").ToString = "" OrElse drD("NotAllowDiscount").ToString = "Y" Then Continue For
             drD.BeginEdit()
             drD("DiscountUser") = CalMultilevelDiscount(CDec(drD("PriceInput")))
+            drD("IsManualDiscount") = If(CDec(drD("DiscountUser")) > 0, "Y", "N")
             drD.EndEdit()
         Next
         If BSAccsD.Count > 0 Then CalAllDetail()

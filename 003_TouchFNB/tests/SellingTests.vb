@@ -275,7 +275,31 @@ Public Class SellingTests
         Assert.Equal(heldNo, Sale("DocumentNo"))
         Assert.Equal({"1001", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
         Assert.Equal(12.5D, CDec(Sale("Amount")))
-        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID"))
+        ' The taken-back bill takes another item.
+        Scan("1002")
+        Assert.Equal({"1001", "1002", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
+        Assert.Equal(15D, CDec(Sale("Amount")))
+        Assert.DoesNotContain(S.Dialogs, Function(d) d.Contains("Transaction ID") OrElse d.Contains("Error"))
+    End Sub
+
+    <Fact>
+    Public Sub RetrieveKeepsTheChosenHeldBillFocusedWhenItsListIsRefreshed()
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        For Each barcode In {"1001", "1002"}
+            Scan(barcode)
+            Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Next
+        Dim chosen = "", focused = ""
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Count - 1
+                                               chosen = r.GridMainView1.GetFocusedRowCellValue("DocumentNo").ToString()
+                                               Raise(r, "btnRefresh_Click", r.btnRefresh, EventArgs.Empty)
+                                               focused = r.GridMainView1.GetFocusedRowCellValue("DocumentNo").ToString()
+                                               r.Close()
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Assert.Equal(chosen, focused)
     End Sub
 
     <Fact>
@@ -390,11 +414,11 @@ Public Class SellingTests
                                                     c.txtValue.Text = "M001"
                                                     Raise(c, "btnSearch_Click", c.btnSearch, EventArgs.Empty)
                                                 End Sub
-        ' The customer button answers only while the screen shows it (a button template shows it,
-        ' the designer hides it); Mono's own flag stands for the shown screen.
+        ' The customer button answers only while the screen shows it (the designer hides it; a cashier
+        ' with no button template gets every button); Mono's own flag stands for the shown screen.
         Dim shown = GetType(Control).GetField("is_visible", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         shown.SetValue(F, True)
-        F.btnCustomer.Visible = True
+        F.AllVisibleButton()
         ' The terminal reads member cards from no fixed positions.
         DefaultSetting.sMManualReadFr = "0"
         DefaultSetting.sMManualReadTo = "0"
@@ -411,6 +435,19 @@ Public Class SellingTests
         Assert.Equal({"S01", "S01"}, {Sale("SalesPerson"), CType(F.BSAccsD.Current, DataRowView).Row("SMCode")})
         Assert.Empty(S.Dialogs.Where(Function(d) d.Contains("Transaction ID")))
         S.Screen.SetMember("CASH")
+    End Sub
+
+    <Fact>
+    Public Sub MemberWithACustomerDiscountPaysLessOnEveryLine()
+        S.Execute("Delete From AcCard Where Code = 'M002'")
+        S.Execute("Insert Into AcCard (Code, Name, MemberNo, IsMember, Active, IsAllowCreditSalesForPOS, IsINCard, CustomerDiscount1) Values ('M002', 'Mei', 'M002', 'Y', 'Y', 'N', 'N', 10)")
+        Scan("1001")
+        F.SetMember("M002")
+        Scan("1002")
+        ' 10 % off the line scanned before the member was picked and the one after: 9.00 + 2.25.
+        Assert.Equal(11.25D, CDec(Sale("Amount")))
+        F.SetMember("CASH")
+        Assert.Equal(12.5D, CDec(Sale("Amount")))
     End Sub
 
     <Fact>

@@ -3053,13 +3053,13 @@ CREATE TABLE AcSm (
 )
 GO
 CREATE TABLE AcSolvaDexOnlineOrder (
-    PaymentMethod nvarchar(255) NULL,
-    DeliveryType nvarchar(255) NULL,
+    PaymentMethod nvarchar(255) NOT NULL DEFAULT '',
+    DeliveryType nvarchar(255) NOT NULL DEFAULT '',
     DriverType nvarchar(255) NULL,
     VerificationCode nvarchar(255) NULL,
-    DeliveryOrderNo nvarchar(255) NULL,
-    PreferredSlot nvarchar(255) NULL,
-    NextDayDelivery bit NULL,
+    DeliveryOrderNo nvarchar(255) NOT NULL DEFAULT '',
+    PreferredSlot nvarchar(255) NOT NULL DEFAULT '',
+    NextDayDelivery bit NOT NULL DEFAULT 0,
     MemberCardNumber nvarchar(255) NULL,
     ShippingAddress1 nvarchar(255) NULL,
     ShippingAddress2 nvarchar(255) NULL,
@@ -3505,36 +3505,6 @@ CREATE TABLE AcvwHomeDeliveryServiceDocNo (
     CustomerName nvarchar(max) NULL
 )
 GO
-CREATE TABLE AcvwLalmoveDeliveryOrderM (
-    AcLalamoveDeliveryOrderMID nvarchar(100) NULL,
-    DeliveryStatus nvarchar(50) NULL,
-    Price decimal(18,2) NULL,
-    DriverId nvarchar(50) NULL,
-    ServiceType nvarchar(100) NULL,
-    RequesterName nvarchar(100) NULL,
-    RequesterContact nvarchar(100) NULL,
-    AdditionalServices nvarchar(max) NULL,
-    IsRequireProofOfDelivery nvarchar(1) NULL,
-    ShareLink nvarchar(max) NULL,
-    CreateAt datetime NULL,
-    ScheduleAt datetime NULL,
-    LalamoveOrderRef nvarchar(200) NULL,
-    LalamoveCustomerOrderId nvarchar(200) NULL,
-    IsSMSNotification nvarchar(1) NULL,
-    FleetOption nvarchar(100) NULL,
-    CreateBy nvarchar(10) NULL,
-    DocumentNoList nvarchar(max) NULL,
-    DriverName nvarchar(200) NULL,
-    VehiclePlateNo nvarchar(50) NULL,
-    DriverPhone nvarchar(200) NULL,
-    AcLalamoveGUID uniqueidentifier NULL,
-    CustomerNameList nvarchar(max) NULL,
-    HoldBillNoList nvarchar(max) NULL,
-    TotalBillAmount decimal(18,2) NULL,
-    EditAt datetime NULL,
-    EditBy nvarchar(255) NULL
-)
-GO
 CREATE TABLE AcWaitLstProgress (
     DocumentNo nvarchar(255) NULL,
     Terminal nvarchar(255) NULL,
@@ -3834,8 +3804,8 @@ CREATE TABLE SysDocNo (
 )
 GO
 CREATE TABLE SysLogAPITrx (
-    RecordID uniqueidentifier NULL,
-    LogLevel int NULL,
+    RecordID int IDENTITY(1,1) NOT NULL,
+    LogLevel nvarchar(max) NULL,
     LogModule nvarchar(max) NULL,
     LogInfo nvarchar(max) NULL,
     TrxDate datetime NULL,
