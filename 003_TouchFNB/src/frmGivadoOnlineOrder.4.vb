@@ -475,7 +475,7 @@ Partial Public Class frmGivadoOnlineOrder
                     'Process Payment
                     frmPayment.bIsOnlineOrderDocument = True
                     GoToSales(sDocumentNo)
-                    CType(frmMain.btnPayment, DevExpress.XtraEditors.SimpleButton).PerformClick()
+                    frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
 
                     'After completed payment updateonline order status
                     If frmMain.bIsOnlineOrderPaymentComplete = True Then

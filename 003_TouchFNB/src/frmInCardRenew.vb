@@ -181,7 +181,7 @@ Public Class frmInCardRenew
                     ' The form is hidden rather than disposed so the lines after payment can still
                     ' run.
                     Me.Hide()
-                    frmMain.btnPayment.PerformClick()
+                    frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
                     frmMain.sIsSmartInCardRenew = False
                     Me.Cursor = Cursors.Default
                     MyBase.Dispose()

@@ -229,8 +229,8 @@ Partial Public Class frmO2OEComOnlineOrder
                         My.Forms.frmPayment.bIsOnlineOrderDocument = True
                         GoToSales(sDocumentNo)
                         ' Payment runs through the main form's button. The outcome is read from
-                        ' frmMain.bIsOnlineOrderPaymentComplete once PerformClick returns.
-                        My.Forms.frmMain.btnPayment.PerformClick()
+                        ' frmMain.bIsOnlineOrderPaymentComplete once the handler returns.
+                        My.Forms.frmMain.btnPayment_Click(My.Forms.frmMain.btnPayment, EventArgs.Empty)
 
                         If My.Forms.frmMain.bIsOnlineOrderPaymentComplete = True Then
                             My.Forms.frmPayment.bIsOnlineOrderDocument = False

@@ -573,7 +573,7 @@ Partial Public Class frmRefund
                     frmMain.EwalletRefundAmount = lDSIpay88MerchantScan.Rows(0)("Amount") * (-1)
                     ' The refund is posted through the main payment button only after the provider
                     ' confirms it. A provider failure undoes the pending sale instead.
-                    frmMain.btnPayment.PerformClick()
+                    frmMain.btnPayment_Click(Nothing, Nothing)
                 Else
                     frmMain.UndoNewSales()
                     Return False
@@ -669,7 +669,7 @@ Partial Public Class frmRefund
                             frmMain.EwalletType = lcSarawakPayRefundPaymentType
                             frmMain.EwalletCardNo = lDSSarawakPay.Rows(0)("CardNo")
                             frmMain.EwalletRefundAmount = lDSSarawakPay.Rows(0)("Amount") * (-1)
-                            frmMain.btnPayment.PerformClick()
+                            frmMain.btnPayment_Click(Nothing, Nothing)
                         Else
                             frmMain.UndoNewSales()
                             bSuccess = False

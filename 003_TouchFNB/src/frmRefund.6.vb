@@ -90,14 +90,14 @@ Partial Public Class frmRefund
 
 
                 If IsSuccess = True Then
-                    ' These flags are set before PerformClick, so they are already in place when
+                    ' These flags are set before the payment handler is called, so they are already in place when
                     ' the payment handler runs.
                     frmMain.EwalletRefund = True
                     frmMain.EwalletApprovalCode = dt.Rows(0).Item("ApprovalCode")
                     frmMain.EwalletType = EwalletProvider
                     frmMain.EwalletCardNo = dt.Rows(0).Item("CardNo")
                     frmMain.EwalletRefundAmount = dt.Rows(0).Item("Amount") * -1
-                    frmMain.btnPayment.PerformClick()
+                    frmMain.btnPayment_Click(Nothing, Nothing)
                 Else
                     frmMain.UndoNewSales()
                     Return False

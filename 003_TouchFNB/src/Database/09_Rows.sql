@@ -30,7 +30,7 @@ GO
 INSERT INTO AcGstTax (AcGstTaxCode, AcGstTaxDesc, GSTTax) VALUES (N'SR', N'Sales Tax', 10), (N'SV', N'Service Tax', 6)
 GO
 -- No cash limit alert (0 turns it off).
-INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus, Menu, TerminalCashLimitAlert) VALUES (HOST_NAME(), N'1', N'N', N'C', N'MAIN', N'0')
+INSERT INTO SysTerminalSetting (Terminal, StartupScreen, sIsUseOpenCounter, sCounterStatus, sShiftStatus, Menu, TerminalCashLimitAlert) VALUES (HOST_NAME(), N'1', N'N', N'C', N'C', N'MAIN', N'0')
 GO
 -- The business date the sales screen shows and dates sales with, as opening a counter stores it
 -- (day first); the next counter opens from it.
