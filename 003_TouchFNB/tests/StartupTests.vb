@@ -54,6 +54,25 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub WithCountersInUseLoginOpensTheCounterAndItsFirstShiftAndTheSalesScreenTakesInput()
+        Using pos As New PosProgram()
+            pos.Execute("Update SysTerminalSetting Set sIsUseOpenCounter = 'Y'")
+            pos.Run(Sub() DefaultSetting.DefaultValue())
+            pos.OnScreen("frmOpenCounter") = Sub(f)
+                                                 CType(f, frmOpenCounter).txtInput.Text = "100"
+                                                 CType(f, frmOpenCounter).btnOK.PerformClick()
+                                             End Sub
+            LogIn(pos, "1234")
+            Assert.Equal({"O", "O", "SHFT1"}, pos.Query("Select sCounterStatus, sShiftStatus, CurrentShiftNo From SysTerminalSetting").Rows(0).ItemArray.Select(Function(v) v.ToString))
+            pos.Run(Sub()
+                        Dim main = CType(pos.DefaultForm("frmMain"), frmMain)
+                        Assert.True(main.Visible AndAlso main.Enabled AndAlso main.plGrid.Enabled)
+                        main.Hide()
+                    End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordIsRefused()
         Using pos As New PosProgram()
             LogIn(pos, "9999")
