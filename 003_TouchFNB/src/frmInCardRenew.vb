@@ -27,6 +27,7 @@ Public Class frmInCardRenew
         If ShowConfirmDialog("Are You Sure to Cancel InCard Renewal") = Windows.Forms.DialogResult.Yes Then
             frmIncardCustomer.ClearCardInfo()
             Me.Cursor = Cursors.Default
+            Me.Close()
             MyBase.Dispose()
         End If
     End Sub
@@ -67,6 +68,7 @@ Public Class frmInCardRenew
             Case Keys.Escape
                 ' Escape closes without confirmation and does not clear the card info in
                 ' frmIncardCustomer.
+                Me.Close()
                 MyBase.Dispose()
             Case Keys.Enter
                 ' Only Ctrl exactly is accepted; Ctrl+Shift+Enter does nothing here.
