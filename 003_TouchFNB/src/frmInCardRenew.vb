@@ -27,6 +27,7 @@ Public Class frmInCardRenew
         If ShowConfirmDialog("Are You Sure to Cancel InCard Renewal") = Windows.Forms.DialogResult.Yes Then
             frmIncardCustomer.ClearCardInfo()
             Me.Cursor = Cursors.Default
+            Me.Close()
             MyBase.Dispose()
         End If
     End Sub
@@ -67,6 +68,7 @@ Public Class frmInCardRenew
             Case Keys.Escape
                 ' Escape closes without confirmation and does not clear the card info in
                 ' frmIncardCustomer.
+                Me.Close()
                 MyBase.Dispose()
             Case Keys.Enter
                 ' Only Ctrl exactly is accepted; Ctrl+Shift+Enter does nothing here.
@@ -181,7 +183,7 @@ Public Class frmInCardRenew
                     ' The form is hidden rather than disposed so the lines after payment can still
                     ' run.
                     Me.Hide()
-                    frmMain.btnPayment.PerformClick()
+                    frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
                     frmMain.sIsSmartInCardRenew = False
                     Me.Cursor = Cursors.Default
                     MyBase.Dispose()
