@@ -8,9 +8,6 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
 
     Public Class BandedGridColumn
         Inherits GridColumn
-        Public Sub New()
-            VisibleIndexQuiet(0)
-        End Sub
         Public Property AutoFillDown As Boolean
         Public Property RowIndex As Integer
     End Class

@@ -146,7 +146,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If source Is _source AndAlso If(member, "") = _member AndAlso source IsNot Nothing Then Return
             _source = source
             _member = If(member, "")
-            If _manager IsNot Nothing Then RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged
+            If _manager IsNot Nothing Then RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged : RemoveHandler _manager.ListChanged, AddressOf OnListChanged
             _manager = Nothing
             _newItem = Nothing
             LayoutChanged()
@@ -167,13 +167,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ctx = _ownContext
             End If
             If _manager IsNot Nothing AndAlso ctx IsNot _managerContext Then
-                RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged
+                RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged : RemoveHandler _manager.ListChanged, AddressOf OnListChanged
                 _manager = Nothing
             End If
             If _manager Is Nothing Then
                 _managerContext = ctx
                 _manager = TryCast(ctx(_source, _member), CurrencyManager)
-                If _manager IsNot Nothing Then AddHandler _manager.PositionChanged, AddressOf OnPositionChanged : AddHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged
+                If _manager IsNot Nothing Then AddHandler _manager.PositionChanged, AddressOf OnPositionChanged : AddHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged : AddHandler _manager.ListChanged, AddressOf OnListChanged
                 _prevFocused = FocusedRowHandle
             End If
             Return _manager
@@ -204,6 +204,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim prev = _prevFocused
             _prevFocused = now
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, now))
+        End Sub
+
+        ''' <summary>Rows added, removed, changed or reloaded: the footer's summaries follow.</summary>
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            GridControl?.FooterDue()
         End Sub
 
         ''' <summary>The list's fields changed: a view showing the list's own columns (or none) shows its fields anew.</summary>
@@ -272,6 +277,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             dc.HeaderText = c.GetCaption()
             dc.MinimumWidth = Math.Max(2, c.MinWidth)
             dc.Width = Math.Max(dc.MinimumWidth, c.Width)
+            dc.FillWeight = dc.Width
             dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse IsCheckColumn(c)
             dc.Frozen = c.Fixed = FixedStyle.Left
             ' A fixed column keeps its width when the others fill the view (the grid refuses Fill for a frozen column that follows it).

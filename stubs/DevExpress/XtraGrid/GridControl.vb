@@ -139,6 +139,21 @@ Namespace DevExpress.XtraGrid
             _footer.Visible = parts.Count > 0
         End Sub
 
+        Private _footerDue As Boolean
+
+        ''' <summary>Works the footer out again once the program is idle, after a run of list changes.</summary>
+        Friend Sub FooterDue()
+            If _footerDue Then Return
+            _footerDue = True
+            AddHandler Application.Idle, AddressOf FooterIdle
+        End Sub
+
+        Private Sub FooterIdle(sender As Object, e As EventArgs)
+            RemoveHandler Application.Idle, AddressOf FooterIdle
+            _footerDue = False
+            If Not IsDisposed Then UpdateFooter()
+        End Sub
+
         ''' <summary>The find box above the rows, shown when the main view has its find panel or filter row on.</summary>
         Friend Sub UpdateFindBox()
             Dim gv = TryCast(_mainView, GridView)
