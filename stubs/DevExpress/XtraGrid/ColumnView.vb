@@ -146,7 +146,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If source Is _source AndAlso If(member, "") = _member AndAlso source IsNot Nothing Then Return
             _source = source
             _member = If(member, "")
-            If _manager IsNot Nothing Then RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged : RemoveHandler _manager.ListChanged, AddressOf OnListChanged
+            If _manager IsNot Nothing Then UnhookManager()
             _manager = Nothing
             _newItem = Nothing
             LayoutChanged()
@@ -167,7 +167,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ctx = _ownContext
             End If
             If _manager IsNot Nothing AndAlso ctx IsNot _managerContext Then
-                RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged : RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged : RemoveHandler _manager.ListChanged, AddressOf OnListChanged
+                UnhookManager()
                 _manager = Nothing
             End If
             If _manager Is Nothing Then
@@ -204,6 +204,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim prev = _prevFocused
             _prevFocused = now
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, now))
+        End Sub
+
+        ''' <summary>Stops following the list's current manager.</summary>
+        Private Sub UnhookManager()
+            RemoveHandler _manager.PositionChanged, AddressOf OnPositionChanged
+            RemoveHandler _manager.MetaDataChanged, AddressOf OnMetaDataChanged
+            RemoveHandler _manager.ListChanged, AddressOf OnListChanged
         End Sub
 
         ''' <summary>Rows added, removed, changed or reloaded: the footer's summaries follow.</summary>
