@@ -3440,6 +3440,15 @@ terr:
 #Region "Load Dynamic Form"
 
     ''' <summary>
+    ''' Ends the modal dialog of a screen that disposes itself. Mono enables the screens beneath a
+    ''' modal form again only when it closes, and refuses Close while the form is disabled or its
+    ''' bound boxes fail validation; setting its result closes it all the same.
+    ''' </summary>
+    Public Sub CloseDialog(ByVal frm As Form)
+        If frm.Modal AndAlso frm.DialogResult = DialogResult.None Then frm.DialogResult = DialogResult.Cancel
+    End Sub
+
+    ''' <summary>
     ''' Dims the parent with an overlay while the popup is modal. The Finally restores TopMost and
     ''' removes the overlay even if ShowDialog throws.
     ''' </summary>

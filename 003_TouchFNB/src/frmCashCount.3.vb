@@ -250,6 +250,9 @@ Partial Public Class frmCashCount
             Else
                 AcCshCntTableAdapter.Fill(FNBDataSet.AcCshCnt)
             End If
+            ' Mono leaves no row current after the refill, and the boxes bound to it then fail the
+            ' validation that Close runs, so the screen would not close.
+            BSAcCshCnt.MoveFirst()
         Catch ex As Exception
             CatchError(50025, "Error Check Balance", ex.Message)
         End Try

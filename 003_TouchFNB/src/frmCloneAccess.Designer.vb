@@ -5,6 +5,7 @@ Partial Class frmCloneAccess
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then CloseDialog(Me)
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If

@@ -5,6 +5,7 @@ Partial Class frmInCardMemberSearch
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then CloseDialog(Me)
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

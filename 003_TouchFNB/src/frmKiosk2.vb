@@ -7,6 +7,7 @@ Partial Public Class frmKiosk2
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then CloseDialog(Me)
         ' Components are disposed only when disposing is True. On a finalizer call, other managed
         ' objects may already be finalized. Components also stays Nothing when the designer added
         ' no container components.

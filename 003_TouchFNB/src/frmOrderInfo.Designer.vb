@@ -6,6 +6,7 @@ Partial Class frmOrderInfo
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then CloseDialog(Me)
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -5,6 +5,7 @@ Partial Public Class frmPointRedemption
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then CloseDialog(Me)
         ' The Finally makes sure the base form releases its window handle and child controls even
         ' if disposing the component list throws.
         Try

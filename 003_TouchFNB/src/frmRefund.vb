@@ -6,6 +6,7 @@ Partial Public Class frmRefund
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then CloseDialog(Me)
         ' The Finally block makes sure the base form is disposed even if disposing the component
         ' container throws.
         Try

@@ -90,7 +90,8 @@ Public Class PaymentTests
                         End If
                     Catch ex As Exception
                         mStepError = ex
-                        screen.Close()
+                        ' Its result ends the screen also when it is left disabled (Mono refuses Close then).
+                        screen.DialogResult = DialogResult.Cancel
                     Finally
                         mStepping = False
                     End Try
@@ -148,6 +149,12 @@ Public Class PaymentTests
                 razer.txtBarcode.Text = "112233445566"
                 razer.btnPayment.PerformClick()
                 razer.btnClose.PerformClick()
+            End If
+            ' The member's voucher screen: the voucher number keyed in, then Redeem Now.
+            Dim voucher = TryCast(f, frmInCardVoucherRedeem)
+            If voucher IsNot Nothing AndAlso voucher.Modal AndAlso mScanned.Add(voucher) Then
+                voucher.txtVoucherNumber.Text = "VC2201"
+                voucher.BeginInvoke(New Action(AddressOf voucher.btnRedeemNow.PerformClick))
             End If
             ' The MIFARE balance screen: what it shows is kept, then it is closed.
             Dim balance = TryCast(f, frmMifareCheckBalance)
@@ -308,6 +315,28 @@ Public Class PaymentTests
         Assert.Equal("CS101", CType(main.BSAccsm.Current, DataRowView).Row("DocumentNo"))
         Assert.Equal(0, main.BSAccsD.Count)
         Assert.True(main.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub MemberVoucherPaysPartOfTheSaleAndCashTheRest()
+        AddPaymentType("CASH", "CASH", 1)
+        AddPaymentType("INCARDVC", "INCARDVC", 2)
+        Dim inCard As New Global.InCardServer, port = TouchPosDatabase.FreePort()
+        inCard.Start(port)
+        Try
+            Exec("UPDATE SysSetting SET InCardServer = 0, InCardAPIEndPointUrl = @p0", $"http://127.0.0.1:{port}/")
+            DefaultSetting.DefaultValue()
+            Dim member As New Global.InCardMember With {.CardNumber = "IC9001", .Name = "Ali", .Mobile = "0123456789"}
+            member.Vouchers.Add(New Global.InCardVoucher With {.VoucherNo = "VC2201", .Value = 5D, .MinSpend = 10D})
+            inCard.Members("IC9001") = member
+            NewSale(11D)("InCardNo") = "IC9001"
+            ' The voucher screen closes itself once the voucher is taken; the payment screen then takes the cash.
+            Pay(Tender("INCARDVC", "11"), Sub(screen) Assert.True(screen.Enabled), Tender("CASH", "6"))
+            Assert.Equal({"INCARDVC 5", "CASH 6"}, Saved().Lines.Rows.Cast(Of DataRow).Select(Function(r) r("PaymentType").ToString & " " & CDec(r("Amount")).ToString("0")).OrderByDescending(Function(x) x))
+            Assert.True(member.Vouchers(0).Redeemed)
+        Finally
+            inCard.Stop()
+        End Try
     End Sub
 
     <Fact>
