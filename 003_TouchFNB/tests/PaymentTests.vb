@@ -385,17 +385,36 @@ Public Class PaymentTests
         AddPaymentType("CASH", "CASH", 1)
         Exec("UPDATE AcPayment SET IsEnableDeposit = 'Y'; INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'H', 'RN', 7), (@p0, 'D', 'DEP', 3)", DefaultSetting.sTerminal)
         NewSale(20D)
-        Pay(Sub(screen)
-                screen.rdDeposit.PerformClick()
-                screen.txtPaymentAmount.Text = "5"
-                screen.pnlPaymentTypeDeposit.Controls.OfType(Of PaymentTypeButton)().Single().PerformClick()
-                screen.btnPaymentOK2.PerformClick()
-            End Sub)
+        Pay(AddressOf Deposit)
         Assert.DoesNotContain(mDialogs, Function(d) d.Contains("Payment less than the Total Amount."))
         Dim bill = Query("SELECT DocumentNo, Status, Deposit, DepositNo, CustomerName FROM AcCSM").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"H7", "O", "5.00", "D3", "Ali"}, {bill("DocumentNo").ToString(), bill("Status").ToString(), CDec(bill("Deposit")).ToString("0.00"), bill("DepositNo").ToString(), bill("CustomerName").ToString()})
         Assert.Equal("D3", Query("SELECT DepositNo FROM AcCSMPayment WHERE DocumentNo = 'H7'").Rows.Cast(Of DataRow).Single()(0))
         Assert.Equal(0, TouchFNB.My.MyProject.Forms.frmMain.BSAccsD.Count)
+    End Sub
+
+    ''' <summary>A step: 5.00 taken as deposit on the Deposit tab, and the bill held with it.</summary>
+    Private Shared Sub Deposit(screen As frmPayment)
+        screen.rdDeposit.PerformClick()
+        screen.txtPaymentAmount.Text = "5"
+        screen.pnlPaymentTypeDeposit.Controls.OfType(Of PaymentTypeButton)().Single().PerformClick()
+        screen.btnPaymentOK2.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub DepositHeldBillRetrievedAndPaidOffIsSavedWithTheDepositAndTheRestPaid()
+        AddPaymentType("CASH", "CASH", 1)
+        Exec("UPDATE AcPayment SET IsEnableDeposit = 'Y'; INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'H', 'RN', 7), (@p0, 'D', 'DEP', 3)", DefaultSetting.sTerminal)
+        NewSale(20D)
+        Pay(AddressOf Deposit)
+        ' Retrieve's Go To Sales takes the held bill back to the sales screen.
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        main.AcCSMTableAdapter.Fill(main.FNBDataSet.AcCSM, "H7")
+        main.AcCSDTableAdapter.Fill(main.FNBDataSet.AcCSD, "H7")
+        Pay(Tender("CASH", ""))
+        Assert.Equal("CS100 C", String.Join(" ", Query("SELECT DocumentNo, Status FROM AcCSM").Rows(0).ItemArray))
+        Dim lines = Query("SELECT DocumentNo, Amount, DepositNo FROM AcCSMPayment ORDER BY Amount").Rows.Cast(Of DataRow)
+        Assert.Equal({"CS100 5.00 D3", "CS100 15.00 "}, lines.Select(Function(r) r(0).ToString() & " " & CDec(r(1)).ToString("0.00") & " " & r(2).ToString()).ToArray())
     End Sub
 
     <Fact>
