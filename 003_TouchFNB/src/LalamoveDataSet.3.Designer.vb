@@ -337,6 +337,7 @@ Partial Public Class LalamoveDataSet
             Me.columnIsEnableSLT = MyBase.Columns("IsEnableSLT")
             Me.columnParcelHandlingMethod = MyBase.Columns("ParcelHandlingMethod")
             Me.columnStatus = MyBase.Columns("Status")
+            Me.columnTam8NnEvcWdiMewb = MyBase.Columns("Tam8NnEvcWdiMewb")
         End Sub
         
     End Class

@@ -228,6 +228,8 @@ Partial Public Class LalamoveDataSet
             MyBase.Columns.Add(Me.columnParcelHandlingMethod)
             Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnStatus)
+            Me.columnTam8NnEvcWdiMewb = New Global.System.Data.DataColumn("Tam8NnEvcWdiMewb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTam8NnEvcWdiMewb)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDocumentNo}, true))
             Me.columnDocumentNo.AllowDBNull = false
             Me.columnDocumentNo.Unique = true

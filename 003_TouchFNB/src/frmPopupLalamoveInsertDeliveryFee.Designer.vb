@@ -595,7 +595,6 @@ Partial Class frmPopupLalamoveInsertDeliveryFee
 		'
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.AutoSize = True
 		Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
 		Me.BackColor = System.Drawing.Color.GhostWhite
 		Me.ClientSize = New System.Drawing.Size(904, 600)
