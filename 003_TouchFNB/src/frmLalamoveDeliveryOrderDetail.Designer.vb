@@ -764,7 +764,6 @@ Partial Class frmLalamoveDeliveryOrderDetail
         'te_DriverName
         '
         Me.te_DriverName.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BS_Driver, "DriverName", True))
-        Me.te_DriverName.DataBindings.Add(New System.Windows.Forms.Binding("ReadOnly", Me.BS_Driver, "DriverName", True))
         Me.te_DriverName.Location = New System.Drawing.Point(913, 71)
         Me.te_DriverName.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.te_DriverName.Name = "te_DriverName"
@@ -782,7 +781,6 @@ Partial Class frmLalamoveDeliveryOrderDetail
         '
         'te_DriverVehicleNo
         '
-        Me.te_DriverVehicleNo.DataBindings.Add(New System.Windows.Forms.Binding("ReadOnly", Me.BS_Driver, "VehiclePlateNo", True))
         Me.te_DriverVehicleNo.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.BS_Driver, "VehiclePlateNo", True))
         Me.te_DriverVehicleNo.Location = New System.Drawing.Point(913, 120)
         Me.te_DriverVehicleNo.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)

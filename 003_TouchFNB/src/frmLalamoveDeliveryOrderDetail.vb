@@ -12,6 +12,9 @@ Public Class frmLalamoveDeliveryOrderDetail
 
         ' This call is required by the designer.
         InitializeComponent()
+        ' Mono's BindingSource drops a DataMember that its parent BindingSource only resolves once its
+        ' initialisation ends, so the stops' binding is named again here.
+        BS_OrderM_AcLalamoveDeliveryOrderDBindingSource.DataMember = "AcvwLalmoveDeliveryOrderM_AcLalamoveDeliveryOrderD"
 
         ' Add any initialization after the InitializeComponent() call.
         _AcLalamoveGuid = acLalamoveGuid

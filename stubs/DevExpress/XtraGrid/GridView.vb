@@ -251,6 +251,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Grid.ColumnHeadersHeight = ColumnPanelRowHeight
             End If
             ApplyAppearance(Appearance.Row, Grid.DefaultCellStyle)
+            ' Rows are as high as their font needs (Mono draws no text that does not fit its row), unless RowHeight sets them.
+            If RowHeight <= 0 AndAlso Grid.DefaultCellStyle.Font IsNot Nothing Then Grid.RowTemplate.Height = Math.Max(Grid.RowTemplate.Height, Grid.DefaultCellStyle.Font.Height + 6)
             ApplyAppearance(Appearance.HeaderPanel, Grid.ColumnHeadersDefaultCellStyle)
             If Appearance.FocusedRow.Options.UseBackColor Then Grid.DefaultCellStyle.SelectionBackColor = Appearance.FocusedRow.BackColor
             If Appearance.FocusedRow.Options.UseForeColor Then Grid.DefaultCellStyle.SelectionForeColor = Appearance.FocusedRow.ForeColor
