@@ -257,6 +257,7 @@ Partial Public Class frmPayment
 
         If TouchNGOAccessCode = "" Or TouchNGoTerminalID = "" Then
             ShowWaitDialog("TouchNGo TerminalID or Access Code is Blank." & vbLf & "TouchNGO Check Balance Failed.", True, "")
+            Close()
             Dispose()
             Exit Sub
         End If
@@ -482,10 +483,12 @@ Partial Public Class frmPayment
     End Sub
 
     ''' <summary>
-    ''' The timer polls the Status and Failed flags set while the response is processed. Each flag
+    ''' The timer hands the reply waiting on the port to DataReceived (which Mono's SerialPort never
+    ''' raises), then polls the Status and Failed flags set while the response is processed. Each flag
     ''' is cleared once handled so a result is acted on only once.
     ''' </summary>
     Private Sub WaitReplyTimer_Tick(sender As Object, e As EventArgs) Handles WaitReplyTimer.Tick
+        If SerialPort1.IsOpen AndAlso SerialPort1.BytesToRead > 0 Then SerialPort1_DataReceived(SerialPort1, Nothing)
         If NewTouchNGO.Status Then
             WaitReplyTimer.Enabled = False
             NewTouchNGO.Status = False

@@ -285,9 +285,12 @@ Partial Public Class frmSmartRMSList
     End Sub
 
     Private Sub tmTNGReload_Tick(sender As Object, e As EventArgs) Handles tmTNGReload.Tick
+        ' A reply waiting on the port goes to DataReceived (which Mono's SerialPort never raises).
         ' The timeout fires one tick after TickSec reaches zero, so NetworkTick's 30 gives 31
         ' ticks before aborting.
-        If TickSec > 0 Then
+        If SerialPort1.IsOpen AndAlso SerialPort1.BytesToRead > 0 Then
+            SerialPort1_DataReceived(SerialPort1, Nothing)
+        ElseIf TickSec > 0 Then
             TickSec -= 1
         Else
             CloseWaitDialog(frmDialog)

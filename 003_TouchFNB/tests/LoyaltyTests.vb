@@ -66,6 +66,15 @@ Public Class LoyaltyTests
         F = fixture
     End Sub
 
+    <Runtime.InteropServices.DllImport("__Internal")>
+    Private Shared Sub mono_config_parse_memory(config As String)
+    End Sub
+
+    Shared Sub New()
+        ' The reader stand-in's port is a pseudo-terminal; these lines let Mono's SerialPort open it.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then mono_config_parse_memory(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mono-pty.config")))
+    End Sub
+
     ''' <summary>A member on the InCard server with points and one voucher.</summary>
     Private Function Member(cardNo As String, points As Decimal) As Global.InCardMember
         Dim m As New Global.InCardMember With {.CardNumber = cardNo, .Name = "Ali", .Mobile = "01" & cardNo, .Points = points}
@@ -285,6 +294,54 @@ Public Class LoyaltyTests
         End Using
         Dim doc = FuncLib.OpenSql("Select DocumentNo From AcCSMRazerMerchantServices Where RMSProductCode = 'DIGI5' And TrxStatus = 'Success'").Rows(0)(0).ToString
         Assert.Equal(5D, CDec(FuncLib.OpenSql("Select NetAmount From AcCSM Where DocumentNo = " & FuncLib.stQuotedStr(doc)).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub TouchNGoReloadLinksTheReaderReloadsTheCardAndSavesThePaidSale()
+        LoyaltyFixture.Sql("Update AcRazerRMSStore Set MerchantTNGTerminalID = 'TNGT1', MerchantTNGSecretKey = @Key, MerchantRefStoreID = 'ST01'", "@Key", FuncLib.EncryptData(LoyaltyFixture.RmsKey))
+        LoyaltyFixture.Sql("Insert Into AcRazerMerchantService (AcRazerMerchantServiceID, RMSCategory, RMSProvider, RMSProductCode, RMSProductName, TriggerAPI, Price) Values ('RMS-8', 'Reload', 'TNG', 'TNG10', 'TNG RM10', 'TNGReload', 10)")
+        LoyaltyFixture.Sql("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem) " &
+                           "Values ('TNG10', 'TNG10', 'TNG RM10', 'UNIT', 'Y', 'Y', 10, 10, 0, 0, 0, 0, 'Y', 'N', 'N', 'N', 'N')")
+        F.Rms.WalletBalance += 10D ' the reload's fund, so the wallet stays as the other tests expect
+        DefaultSetting.sRMSTouchNGOPortName = "COM9"
+        ReadyToSell()
+        ' The reload terminal on the port, with a card of 5.00 on it.
+        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TNGReader.exe") & """ """ &
+            IO.Path.Combine(Environment.CurrentDirectory, "COM9") & """ 6014000000001234 5") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim context = Threading.SynchronizationContext.Current
+        ' The screen's awaits go on on its own thread, whose messages (timers, replies) are pumped here.
+        Threading.SynchronizationContext.SetSynchronizationContext(New Windows.Forms.WindowsFormsSynchronizationContext())
+        Try
+            Assert.StartsWith("ready", device.StandardOutput.ReadLine())
+            Dim f As New frmSmartRMSList
+            Dim run = Function(method As String, args As Object()) f.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, args)
+            Dim pump = Sub(done As Func(Of Boolean))
+                           Dim until = Date.Now.AddSeconds(30)
+                           While Not done() AndAlso Date.Now < until
+                               Windows.Forms.Application.DoEvents()
+                           End While
+                       End Sub
+            TouchPosDatabase.ClosingErrorDialogs(
+                Sub()
+                    f.Show()
+                    run("LoadSecondLayer", {"Reload"})
+                    run("SecondLayerButton_Click", {f.pnlButtonListing2.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "TNG"), EventArgs.Empty})
+                    run("ThirdLayerButton_Click", {f.pnlButtonListing3.Controls.Cast(Of Windows.Forms.Control).Single(Function(b) b.Text = "TNG RM10"), EventArgs.Empty})
+                    pump(Function() f.btnPayment.Enabled)
+                    Assert.True(f.btnPayment.Enabled, "the reader was not linked")
+                    f.txtCash.Text = "10"
+                    f.ProcessTNGReload()
+                    pump(Function() f.IsDisposed)
+                End Sub)
+            Assert.True(f.IsDisposed)
+        Finally
+            Threading.SynchronizationContext.SetSynchronizationContext(context)
+            device.StandardInput.Close()
+            If Not device.WaitForExit(3000) Then device.Kill()
+        End Try
+        Dim reload = FuncLib.OpenSql("Select DocumentNo, TNGStartPurse, TNGEndPurse From AcCSMRazerMerchantServices Where RMSProductCode = 'TNG10' And TrxStatus = 'Success'").Rows(0)
+        Assert.Equal({5D, 15D}, {CDec(reload("TNGStartPurse")), CDec(reload("TNGEndPurse"))})
+        Assert.Equal(10D, CDec(FuncLib.OpenSql("Select NetAmount From AcCSM Where DocumentNo = " & FuncLib.stQuotedStr(reload("DocumentNo").ToString)).Rows(0)(0)))
     End Sub
 
     <Fact>

@@ -606,27 +606,40 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub TouchNGoButtonSendsThePaymentToTheDeviceAndWaitsForTheCard()
+    Public Sub TouchNGoCardTooLowOnTheReaderIsDeclinedAndAnotherCardPaysTheSale()
         AddPaymentType("TNG", "TOUCHNGO", 1)
         Exec("UPDATE SysTerminalSetting SET TouchNGoPortName = 'COM8', TouchNGoAccessCode = 'A1', TouchNGoTerminalID = 'TNG00001' WHERE Terminal = @p0", DefaultSetting.sTerminal)
-        ' A device on the port that answers nothing: the card is never placed.
-        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
-            IO.Path.Combine(Environment.CurrentDirectory, "COM8") & """") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-        Dim shown As String = Nothing
+        ' The reader on the port, with a card of 5.00 on it.
+        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TNGReader.exe") & """ """ &
+            IO.Path.Combine(Environment.CurrentDirectory, "COM8") & """ 6014000000001234 5") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim declined As String = Nothing
+        ' Until the screen has taken the reader's answer.
+        Dim answered = Sub(screen As frmPayment)
+                           Dim until = Date.Now.AddSeconds(10)
+                           While screen.WaitReplyTimer.Enabled AndAlso Date.Now < until
+                               Application.DoEvents()
+                           End While
+                       End Sub
         Try
             Assert.StartsWith("ready", device.StandardOutput.ReadLine())
-            NewSale(8.5D)
-            Pay(Tender("TNG", ""),
+            NewSale(11D)
+            Pay(Tender("TNG", ""), answered,
                 Sub(screen)
-                    shown = TouchFNB.My.MyProject.Forms.frmProcess.ProgressPanel.Caption
+                    declined = TouchFNB.My.MyProject.Forms.frmProcess.ProgressPanel.Description
                     TouchFNB.My.MyProject.Forms.frmProcess.Close()
-                End Sub)
+                    device.StandardInput.WriteLine("card 6014000000005678 20")
+                    device.StandardOutput.ReadLine()
+                End Sub, Tender("TNG", ""), answered)
         Finally
             device.StandardInput.Close()
             If Not device.WaitForExit(3000) Then device.Kill()
         End Try
-        Assert.Equal("TouchNGo-Payment", shown)
-        Assert.Equal(0, Saved().Sale.Rows.Count)
+        Assert.EndsWith("Insufficient purse", declined)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Dim line = s.Lines.Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"TNG", "11.00"}, {line("AcPaymentCode").ToString(), CDec(line("Amount")).ToString("0.00")})
+        Assert.Equal("006014000000005678", Query("SELECT CardNo FROM AcCSMPaymentSettle").Rows.Cast(Of DataRow).Single()(0))
     End Sub
 
     <Fact>

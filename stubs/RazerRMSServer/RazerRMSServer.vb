@@ -1,6 +1,7 @@
 ' Stand-in for Razer Merchant Services' terminal API, as TouchFNB's SmartRMSManager calls it: reload PINs
 ' (stock/initiate, stock/confirm, stock inquiry), bill payment (bill/initiate, bill/confirm) and the
-' Touch 'n Go reload host (tngreload/*). It checks each request's mol-req-sign HMAC-SHA1 signature with
+' Touch 'n Go reload host (tngreload/*: profile, host authentication, card validation, fund request taken from the
+' wallet, card transaction and blacklist uploads). It checks each request's mol-req-sign HMAC-SHA1 signature with
 ' the merchant's secret key, keeps its wallet, products and orders in memory, and returns reload PINs
 ' triple-DES encrypted with the merchant key and vector key, as the program expects.
 ' Start: mono RazerRMSServer.exe <port> <merchant secret key> <vector key (Base64)> [wallet balance]
@@ -134,6 +135,17 @@ Public Class RazerRMSServer
             Case "/terminal/v1/tngreload/hostauthentication"
                 Return New JObject From {{"messageCode", "TA201"}, {"respCode", "00"}, {"referenceId", req("referenceId")}, {"hostChallenge", "0000000000000000"},
                     {"hostCryptogram", "0000000000000000"}, {"transactionDateTime", req("transactionDateTime")}}
+            Case "/terminal/v1/tngreload/onlinecardvalidation"
+                Return New JObject From {{"messageCode", "TA301"}, {"respCode", "00"}, {"referenceId", req("referenceId")}}
+            Case "/terminal/v1/tngreload/fundrequest"
+                Dim amount = CDec(req("requestedAmount"))
+                If amount > WalletBalance Then Return New JObject From {{"messageCode", "TA401"}, {"respCode", "14"}, {"referenceId", req("referenceId")}}
+                WalletBalance -= amount
+                FSerial += 1
+                Return New JObject From {{"messageCode", "TA401"}, {"respCode", "00"}, {"referenceId", req("referenceId")}, {"receiptNo", "RC" & FSerial},
+                    {"transactionDateTime", req("transactionDateTime")}, {"approvalCryptogram", Guid.NewGuid.ToString("N").Substring(0, 16).ToUpper}, {"cardTransNumber", req("CardTransNumber")},
+                    {"cardMfgNumber", req("cardMfgNumber")}, {"requestedAmount", amount}, {"productName", "Touch 'n Go reload"}, {"denomination", amount}, {"serviceCharge", 0},
+                    {"gstAmount", 0}, {"instruction", "Card reloaded."}}
             Case "/terminal/v1/tngreload/cardtransaction"
                 Return New JObject From {{"messageCode", "TA501"}, {"respCode", "00"}, {"referenceId", req("referenceId")}}
             Case "/terminal/v1/tngreload/blacklistedcard"
