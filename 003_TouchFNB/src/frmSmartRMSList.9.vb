@@ -7,6 +7,7 @@ Partial Public Class frmSmartRMSList
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         If SerialPort1.IsOpen Then SerialPort1.Close()
+        Me.Close()
         Me.Dispose()
     End Sub
 
