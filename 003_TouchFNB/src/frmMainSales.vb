@@ -457,7 +457,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Puts a customer on the sale; the card's price level, discounts and price book then apply
-    ''' to every line.
+    ''' to every line; a retrieved bill keeps the prices and discounts it was held with.
     ''' </summary>
     Public Sub SetMember(ByVal sCardID As String)
         Dim dt As New DataTable
@@ -482,6 +482,7 @@ Partial Public Class frmMain
             drM("CustomerName") = r("Name").ToString
             drM.EndEdit()
         End If
+        If bIsRetrieveSales Then Exit Sub
         CalAllMultiLevelPrice()
         CalAllMultiLevelDiscount()
     End Sub

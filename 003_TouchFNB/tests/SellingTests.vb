@@ -283,6 +283,30 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub HeldBillRetrievedKeepsTheDeliveryFeeItWasGiven()
+        S.Execute("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, IsGiftWithPurchaseItem, " &
+                  "NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, IsEnableServiceCharge, AcGSTTaxCodeSupply, AcTaxIDSupplySST) Values ('SHIP', 'SHIP', 'Delivery', 'UNIT', 'Y', 'Y', 1, 1, 0, 0, 0, 0, 'Y', 'N', 'N', 'N', 'N', 'N', 'ST0', 'ST0')")
+        S.Execute("Insert Into AcLalamoveAPISetting (AcStockIDShipping, AcStockUOMIDShipping) Values ('SHIP', 'UNIT')")
+        Scan("1001")
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim heldNo = F.sHoldDocNo
+        ' A quotation of 7.00 goes on the bill marked up to 8.00, on the shipping item (list price 1.00).
+        Using fee As New frmPopupLalamoveInsertDeliveryFee(New LalamoveDataSetTableAdapters.AcCSMTableAdapter().GetDataByDocNo(heldNo).Select(), 7D)
+            fee.Show()
+            Raise(fee, "btn_SaveRecord_Click", fee.btn_SaveRecord, EventArgs.Empty)
+        End Using
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
+                                               Raise(r, "btnGoToSales_Click", r.btnGoToSales, EventArgs.Empty)
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Assert.Equal({"1001 10.00", "SHIP 8.00"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) String.Format("{0} {1:0.00}", d("BarCode"), d("PriceInput"))))
+        Assert.Equal(18D, CDec(Sale("Amount")))
+    End Sub
+
+    <Fact>
     Public Sub RetrieveKeepsTheChosenHeldBillFocusedWhenItsListIsRefreshed()
         S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
         For Each barcode In {"1001", "1002"}
