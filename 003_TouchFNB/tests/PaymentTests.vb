@@ -414,17 +414,36 @@ Public Class PaymentTests
         AddPaymentType("CASH", "CASH", 1)
         Exec("UPDATE AcPayment SET IsEnableDeposit = 'Y'; INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'H', 'RN', 7), (@p0, 'D', 'DEP', 3)", DefaultSetting.sTerminal)
         NewSale(20D)
-        Pay(Sub(screen)
-                screen.rdDeposit.PerformClick()
-                screen.txtPaymentAmount.Text = "5"
-                screen.pnlPaymentTypeDeposit.Controls.OfType(Of PaymentTypeButton)().Single().PerformClick()
-                screen.btnPaymentOK2.PerformClick()
-            End Sub)
+        Pay(AddressOf Deposit)
         Assert.DoesNotContain(mDialogs, Function(d) d.Contains("Payment less than the Total Amount."))
         Dim bill = Query("SELECT DocumentNo, Status, Deposit, DepositNo, CustomerName FROM AcCSM").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"H7", "O", "5.00", "D3", "Ali"}, {bill("DocumentNo").ToString(), bill("Status").ToString(), CDec(bill("Deposit")).ToString("0.00"), bill("DepositNo").ToString(), bill("CustomerName").ToString()})
         Assert.Equal("D3", Query("SELECT DepositNo FROM AcCSMPayment WHERE DocumentNo = 'H7'").Rows.Cast(Of DataRow).Single()(0))
         Assert.Equal(0, TouchFNB.My.MyProject.Forms.frmMain.BSAccsD.Count)
+    End Sub
+
+    ''' <summary>A step: 5.00 taken as deposit on the Deposit tab, and the bill held with it.</summary>
+    Private Shared Sub Deposit(screen As frmPayment)
+        screen.rdDeposit.PerformClick()
+        screen.txtPaymentAmount.Text = "5"
+        screen.pnlPaymentTypeDeposit.Controls.OfType(Of PaymentTypeButton)().Single().PerformClick()
+        screen.btnPaymentOK2.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub DepositHeldBillRetrievedAndPaidOffIsSavedWithTheDepositAndTheRestPaid()
+        AddPaymentType("CASH", "CASH", 1)
+        Exec("UPDATE AcPayment SET IsEnableDeposit = 'Y'; INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'H', 'RN', 7), (@p0, 'D', 'DEP', 3)", DefaultSetting.sTerminal)
+        NewSale(20D)
+        Pay(AddressOf Deposit)
+        ' Retrieve's Go To Sales takes the held bill back to the sales screen.
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        main.AcCSMTableAdapter.Fill(main.FNBDataSet.AcCSM, "H7")
+        main.AcCSDTableAdapter.Fill(main.FNBDataSet.AcCSD, "H7")
+        Pay(Tender("CASH", ""))
+        Assert.Equal("CS100 C", String.Join(" ", Query("SELECT DocumentNo, Status FROM AcCSM").Rows(0).ItemArray))
+        Dim lines = Query("SELECT DocumentNo, Amount, DepositNo FROM AcCSMPayment ORDER BY Amount").Rows.Cast(Of DataRow)
+        Assert.Equal({"CS100 5.00 D3", "CS100 15.00 "}, lines.Select(Function(r) r(0).ToString() & " " & CDec(r(1)).ToString("0.00") & " " & r(2).ToString()).ToArray())
     End Sub
 
     <Fact>
@@ -635,27 +654,40 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub TouchNGoButtonSendsThePaymentToTheDeviceAndWaitsForTheCard()
+    Public Sub TouchNGoCardTooLowOnTheReaderIsDeclinedAndAnotherCardPaysTheSale()
         AddPaymentType("TNG", "TOUCHNGO", 1)
         Exec("UPDATE SysTerminalSetting SET TouchNGoPortName = 'COM8', TouchNGoAccessCode = 'A1', TouchNGoTerminalID = 'TNG00001' WHERE Terminal = @p0", DefaultSetting.sTerminal)
-        ' A device on the port that answers nothing: the card is never placed.
-        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
-            IO.Path.Combine(Environment.CurrentDirectory, "COM8") & """") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-        Dim shown As String = Nothing
+        ' The reader on the port, with a card of 5.00 on it.
+        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TNGReader.exe") & """ """ &
+            IO.Path.Combine(Environment.CurrentDirectory, "COM8") & """ 6014000000001234 5") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim declined As String = Nothing
+        ' Until the screen has taken the reader's answer.
+        Dim answered = Sub(screen As frmPayment)
+                           Dim until = Date.Now.AddSeconds(10)
+                           While screen.WaitReplyTimer.Enabled AndAlso Date.Now < until
+                               Application.DoEvents()
+                           End While
+                       End Sub
         Try
             Assert.StartsWith("ready", device.StandardOutput.ReadLine())
-            NewSale(8.5D)
-            Pay(Tender("TNG", ""),
+            NewSale(11D)
+            Pay(Tender("TNG", ""), answered,
                 Sub(screen)
-                    shown = TouchFNB.My.MyProject.Forms.frmProcess.ProgressPanel.Caption
+                    declined = TouchFNB.My.MyProject.Forms.frmProcess.ProgressPanel.Description
                     TouchFNB.My.MyProject.Forms.frmProcess.Close()
-                End Sub)
+                    device.StandardInput.WriteLine("card 6014000000005678 20")
+                    device.StandardOutput.ReadLine()
+                End Sub, Tender("TNG", ""), answered)
         Finally
             device.StandardInput.Close()
             If Not device.WaitForExit(3000) Then device.Kill()
         End Try
-        Assert.Equal("TouchNGo-Payment", shown)
-        Assert.Equal(0, Saved().Sale.Rows.Count)
+        Assert.EndsWith("Insufficient purse", declined)
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Dim line = s.Lines.Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"TNG", "11.00"}, {line("AcPaymentCode").ToString(), CDec(line("Amount")).ToString("0.00")})
+        Assert.Equal("006014000000005678", Query("SELECT CardNo FROM AcCSMPaymentSettle").Rows.Cast(Of DataRow).Single()(0))
     End Sub
 
     <Fact>
