@@ -15,7 +15,6 @@ Partial Public Class frmSmartRMSList
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing Then CloseDialog(Me)
         ' Try/Finally makes the base form release its handle and controls even if disposing the
         ' component container throws.
         Try
