@@ -482,6 +482,7 @@ Partial Public Class frmMain
             drM("CustomerName") = r("Name").ToString
             drM.EndEdit()
         End If
+        If bIsRetrieveSales AndAlso BSAccsD.Count > 0 Then CalAllDetail()
         If bIsRetrieveSales Then Exit Sub
         CalAllMultiLevelPrice()
         CalAllMultiLevelDiscount()

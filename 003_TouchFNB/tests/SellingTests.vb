@@ -304,6 +304,7 @@ Public Class SellingTests
         Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
         Assert.Equal({"1001 10.00", "SHIP 8.00"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) String.Format("{0} {1:0.00}", d("BarCode"), d("PriceInput"))))
         Assert.Equal(18D, CDec(Sale("Amount")))
+        Assert.Equal("18.00", F.lblAmount.Text)
     End Sub
 
     <Fact>
