@@ -457,7 +457,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Puts a customer on the sale; the card's price level, discounts and price book then apply
-    ''' to every line; a retrieved bill keeps the prices and discounts it was held with.
+    ''' to every line; a retrieved bill keeps the name, prices and discounts it was held with.
     ''' </summary>
     Public Sub SetMember(ByVal sCardID As String)
         Dim dt As New DataTable
@@ -475,7 +475,7 @@ Partial Public Class frmMain
         fCustomerDiscount3 = ReadDecimal(r, "CustomerDiscount3")
         fCustomerDiscount4 = ReadDecimal(r, "CustomerDiscount4")
         sStockPriceBookMID = If(r.Table.Columns.Contains("AcStockPriceBookMID"), r("AcStockPriceBookMID").ToString, "")
-        If BSAccsm.Count > 0 Then
+        If BSAccsm.Count > 0 AndAlso Not bIsRetrieveSales Then
             Dim drM As DataRow = CType(BSAccsm.Current, DataRowView).Row
             drM.BeginEdit()
             drM("CardID") = sCardID

@@ -288,6 +288,7 @@ Public Class SellingTests
                   "NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem, IsEnableServiceCharge, AcGSTTaxCodeSupply, AcTaxIDSupplySST) Values ('SHIP', 'SHIP', 'Delivery', 'UNIT', 'Y', 'Y', 1, 1, 0, 0, 0, 0, 'Y', 'N', 'N', 'N', 'N', 'N', 'ST0', 'ST0')")
         S.Execute("Insert Into AcLalamoveAPISetting (AcStockIDShipping, AcStockUOMIDShipping) Values ('SHIP', 'UNIT')")
         Scan("1001")
+        Sale("CustomerName") = "Ali"
         S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
         Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
         Dim heldNo = F.sHoldDocNo
@@ -305,6 +306,7 @@ Public Class SellingTests
         Assert.Equal({"1001 10.00", "SHIP 8.00"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) String.Format("{0} {1:0.00}", d("BarCode"), d("PriceInput"))))
         Assert.Equal(18D, CDec(Sale("Amount")))
         Assert.Equal("18.00", F.lblAmount.Text)
+        Assert.Equal("Ali", Sale("CustomerName"))
     End Sub
 
     <Fact>
