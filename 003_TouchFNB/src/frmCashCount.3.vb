@@ -226,6 +226,7 @@ Partial Public Class frmCashCount
                 .Item("CashOut") = txtCashOut.Text
                 .Item("CashReceived") = txtCashReceived.Text
                 .Item("TotalCashCollect") = txtTotalCashReceived.Text
+                .Item("StartDateTime") = dtpStaTime.DateTime
                 .Item("EndDateTime") = dtpEndTime.DateTime
                 ' Saving always closes the session. There is no path here that stores an open
                 ' count.
