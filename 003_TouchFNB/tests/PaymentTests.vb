@@ -691,6 +691,23 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
+    Public Sub TouchNGoOnATerminalWhoseReaderIsNotSetUpSaysSoAndPaysNothing()
+        AddPaymentType("TNG", "TOUCHNGO", 1)
+        NewSale(11D)
+        ' A terminal row as a first start makes it, with no reader settings.
+        Dim terminal = DefaultSetting.sTerminal
+        Exec("INSERT INTO SysTerminalSetting (Terminal) VALUES ('TILL2')")
+        DefaultSetting.sTerminal = "TILL2"
+        Try
+            Pay(Tender("TNG", ""))
+        Finally
+            DefaultSetting.sTerminal = terminal
+        End Try
+        Assert.Contains("TouchNGo TerminalID or Access Code is Blank." & vbLf & "TouchNGO Check Balance Failed.", mDialogs)
+        Assert.Equal(0, Saved().Lines.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub CreditSaleIsOfferedOnlyToACreditCustomerAndSavedAsAnInvoiceWithoutPayment()
         AddPaymentType("CASH", "CASH", 1)
         Exec("UPDATE SysSetting SET IsEnableCreditSales = 'Y'; DELETE FROM AcCIM; DELETE FROM AcCID")
