@@ -5,36 +5,10 @@
 '   PR500Device <port path> [site cardNo type balance]
 '   stdin: "card <site> <cardNo> <type> <balance>" places a card, "remove" takes it away; each answers "ok".
 Imports System.IO
-Imports System.Runtime.InteropServices
 Imports System.Text
 Imports System.Threading
 
 Module Program
-    <DllImport("libc", SetLastError:=True)> Private Function posix_openpt(flags As Integer) As Integer
-    End Function
-    <DllImport("libc")> Private Function grantpt(fd As Integer) As Integer
-    End Function
-    <DllImport("libc")> Private Function unlockpt(fd As Integer) As Integer
-    End Function
-    <DllImport("libc")> Private Function ptsname(fd As Integer) As IntPtr
-    End Function
-    <DllImport("libc")> Private Function open(path As String, flags As Integer) As Integer
-    End Function
-    <DllImport("libc")> Private Function read(fd As Integer, buf As Byte(), count As IntPtr) As IntPtr
-    End Function
-    <DllImport("libc")> Private Function write(fd As Integer, buf As Byte(), count As IntPtr) As IntPtr
-    End Function
-    <DllImport("libc")> Private Function tcgetattr(fd As Integer, termios As Byte()) As Integer
-    End Function
-    <DllImport("libc")> Private Sub cfmakeraw(termios As Byte())
-    End Sub
-    <DllImport("libc")> Private Function tcsetattr(fd As Integer, action As Integer, termios As Byte()) As Integer
-    End Function
-    <DllImport("libc")> Private Function symlink(target As String, link As String) As Integer
-    End Function
-    <DllImport("libc")> Private Function unlink(path As String) As Integer
-    End Function
-
     Private Const ESC As String = ChrW(27)
     Private ReadOnly Card As New Object
     Private HasCard As Boolean
@@ -42,19 +16,9 @@ Module Program
     Private Balance As Long ' in cents
 
     Sub Main(args As String())
-        Dim master As Integer = posix_openpt(&H102) ' O_RDWR Or O_NOCTTY
-        If master < 0 OrElse grantpt(master) <> 0 OrElse unlockpt(master) <> 0 Then
-            Console.Error.WriteLine("cannot create a pseudo-terminal")
-            Environment.Exit(1)
-        End If
-        Dim slaveName As String = Marshal.PtrToStringAnsi(ptsname(master))
-        ' Held open so the line stays up while the program opens and closes the port between calls.
-        Dim slave As Integer = open(slaveName, &H102)
-        Dim tio(255) As Byte
-        tcgetattr(slave, tio) : cfmakeraw(tio) : tcsetattr(slave, 0, tio)
         Dim link As String = Path.GetFullPath(args(0))
-        unlink(link)
-        symlink(slaveName, link)
+        Dim slaveName As String = Nothing
+        Dim master As Integer = PseudoTerminal.Create(link, slaveName)
         If args.Length >= 5 Then SetCard(args.Skip(1).ToArray())
         Dim t As New Thread(Sub() Serve(master)) With {.IsBackground = True}
         t.Start()
