@@ -48,6 +48,20 @@ Friend Module TouchPosDatabase
         Return server
     End Function
 
+    <Runtime.InteropServices.DllImport("__Internal")>
+    Private Sub mono_config_parse_memory(config As String)
+    End Sub
+    Private PtyConfigRead As Boolean
+
+    ''' <summary>A card-reader stand-in of stubs/ (built beside the tests) on a pseudo-terminal linked at port in the
+    ''' working directory; Mono's SerialPort is let open such a port first (the lines of mono-pty.config).</summary>
+    Public Function StartReader(name As String, port As String, args As String) As Diagnostics.Process
+        If Not PtyConfigRead AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then mono_config_parse_memory(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mono-pty.config")))
+        PtyConfigRead = True
+        Return Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono", $"""{IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name & ".exe")}"" ""{IO.Path.Combine(Environment.CurrentDirectory, port)}"" {args}") With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+    End Function
+
     ''' <summary>Runs the action while closing each error dialog the program shows, and returns what those dialogs said.</summary>
     Public Function ClosingErrorDialogs(action As Action) As List(Of String)
         Dim shown As New List(Of String)

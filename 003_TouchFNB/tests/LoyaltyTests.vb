@@ -66,15 +66,6 @@ Public Class LoyaltyTests
         F = fixture
     End Sub
 
-    <Runtime.InteropServices.DllImport("__Internal")>
-    Private Shared Sub mono_config_parse_memory(config As String)
-    End Sub
-
-    Shared Sub New()
-        ' The reader stand-in's port is a pseudo-terminal; these lines let Mono's SerialPort open it.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then mono_config_parse_memory(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mono-pty.config")))
-    End Sub
-
     ''' <summary>A member on the InCard server with points and one voucher.</summary>
     Private Function Member(cardNo As String, points As Decimal) As Global.InCardMember
         Dim m As New Global.InCardMember With {.CardNumber = cardNo, .Name = "Ali", .Mobile = "01" & cardNo, .Points = points}
@@ -306,8 +297,7 @@ Public Class LoyaltyTests
         DefaultSetting.sRMSTouchNGOPortName = "COM9"
         ReadyToSell()
         ' The reload terminal on the port, with a card of 5.00 on it.
-        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TNGReader.exe") & """ """ &
-            IO.Path.Combine(Environment.CurrentDirectory, "COM9") & """ 6014000000001234 5") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim device = TouchPosDatabase.StartReader("TNGReader", "COM9", "6014000000001234 5")
         Dim context = Threading.SynchronizationContext.Current
         ' The screen's awaits go on on its own thread, whose messages (timers, replies) are pumped here.
         Threading.SynchronizationContext.SetSynchronizationContext(New Windows.Forms.WindowsFormsSynchronizationContext())

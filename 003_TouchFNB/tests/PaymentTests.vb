@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
 Imports TouchFNB
 Imports Xunit
@@ -22,15 +21,6 @@ Public Class PaymentTests
     Private mStepping As Boolean
     Private mStepError As Exception
     Private mButtons As Integer
-
-    <DllImport("__Internal")>
-    Private Shared Sub mono_config_parse_memory(config As String)
-    End Sub
-
-    Shared Sub New()
-        ' The reader stand-in's port is a pseudo-terminal; these lines let Mono's SerialPort open it.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then mono_config_parse_memory(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mono-pty.config")))
-    End Sub
 
     Public Sub New()
         Dim cs = "Data Source=127.0.0.1," & Port & ";Initial Catalog=TouchPOS;User ID=sa;Password=sa"
@@ -475,8 +465,7 @@ Public Class PaymentTests
     <Fact>
     Public Sub MifareTopUpIsWrittenToTheCardAndKeptWithTheSaleButNotOnABlockedCardAndTheBalanceCheckShowsIt()
         Const site = "0060000001"
-        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PR500Device.exe") & """ """ &
-            IO.Path.Combine(Environment.CurrentDirectory, "COM7") & """ " & site & " 1234567890 0001 50") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim device = TouchPosDatabase.StartReader("PR500Device", "COM7", site & " 1234567890 0001 50")
         Dim main = TouchFNB.My.MyProject.Forms.frmMain
         Try
             Assert.StartsWith("ready", device.StandardOutput.ReadLine())
@@ -658,8 +647,7 @@ Public Class PaymentTests
         AddPaymentType("TNG", "TOUCHNGO", 1)
         Exec("UPDATE SysTerminalSetting SET TouchNGoPortName = 'COM8', TouchNGoAccessCode = 'A1', TouchNGoTerminalID = 'TNG00001' WHERE Terminal = @p0", DefaultSetting.sTerminal)
         ' The reader on the port, with a card of 5.00 on it.
-        Dim device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TNGReader.exe") & """ """ &
-            IO.Path.Combine(Environment.CurrentDirectory, "COM8") & """ 6014000000001234 5") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim device = TouchPosDatabase.StartReader("TNGReader", "COM8", "6014000000001234 5")
         Dim declined As String = Nothing
         ' Until the screen has taken the reader's answer.
         Dim answered = Sub(screen As frmPayment)
