@@ -181,6 +181,16 @@ Public Class SellingTests
         Raise("txtBarcode_KeyDown", F.txtBarcode, New KeyEventArgs(Keys.Enter))
     End Sub
 
+    ''' <summary>Retrieve, the held bill docNo chosen and Go To Sales pressed.</summary>
+    Private Sub RetrieveToSales(docNo As String)
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", docNo)
+                                               Raise(r, "btnGoToSales_Click", r.btnGoToSales, EventArgs.Empty)
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+    End Sub
+
     Private ReadOnly Property Sale As DataRow
         Get
             Return CType(F.BSAccsm.Current, DataRowView).Row
@@ -266,12 +276,7 @@ Public Class SellingTests
         Assert.StartsWith("CS", Sale("DocumentNo").ToString())
 
         ' Retrieve lists the held bills; Go To Sales takes this one back to the screen.
-        S.Answers(GetType(frmRetrieve)) = Sub(frm)
-                                               Dim r = CType(frm, frmRetrieve)
-                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
-                                               Raise(r, "btnGoToSales_Click", r.btnGoToSales, EventArgs.Empty)
-                                           End Sub
-        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        RetrieveToSales(heldNo)
         Assert.Equal(heldNo, Sale("DocumentNo"))
         Assert.Equal({"1001", "1002"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString()))
         Assert.Equal(12.5D, CDec(Sale("Amount")))
@@ -297,12 +302,7 @@ Public Class SellingTests
             fee.Show()
             Raise(fee, "btn_SaveRecord_Click", fee.btn_SaveRecord, EventArgs.Empty)
         End Using
-        S.Answers(GetType(frmRetrieve)) = Sub(frm)
-                                               Dim r = CType(frm, frmRetrieve)
-                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
-                                               Raise(r, "btnGoToSales_Click", r.btnGoToSales, EventArgs.Empty)
-                                           End Sub
-        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        RetrieveToSales(heldNo)
         Assert.Equal({"1001 10.00", "SHIP 8.00"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) String.Format("{0} {1:0.00}", d("BarCode"), d("PriceInput"))))
         Assert.Equal(18D, CDec(Sale("Amount")))
         Assert.Equal("18.00", F.lblAmount.Text)
