@@ -475,15 +475,17 @@ Partial Public Class frmMain
         fCustomerDiscount3 = ReadDecimal(r, "CustomerDiscount3")
         fCustomerDiscount4 = ReadDecimal(r, "CustomerDiscount4")
         sStockPriceBookMID = If(r.Table.Columns.Contains("AcStockPriceBookMID"), r("AcStockPriceBookMID").ToString, "")
-        If BSAccsm.Count > 0 AndAlso Not bIsRetrieveSales Then
+        If bIsRetrieveSales Then
+            If BSAccsD.Count > 0 Then CalAllDetail()
+            Exit Sub
+        End If
+        If BSAccsm.Count > 0 Then
             Dim drM As DataRow = CType(BSAccsm.Current, DataRowView).Row
             drM.BeginEdit()
             drM("CardID") = sCardID
             drM("CustomerName") = r("Name").ToString
             drM.EndEdit()
         End If
-        If bIsRetrieveSales AndAlso BSAccsD.Count > 0 Then CalAllDetail()
-        If bIsRetrieveSales Then Exit Sub
         CalAllMultiLevelPrice()
         CalAllMultiLevelDiscount()
     End Sub
