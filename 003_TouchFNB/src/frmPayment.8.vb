@@ -13,6 +13,33 @@ Imports TouchFNB.TouchFNBRazerPaymentLink
 Partial Public Class frmPayment
     Inherits System.Windows.Forms.Form
 
+    Private mInShown As Boolean
+    Private mDisposeAfterShown As Boolean
+
+    ''' <summary>
+    ''' Mono raises Shown inside ShowDialog before the dialog's message loop runs, and its ShowDialog
+    ''' fails on a form disposed by then (a payment link that pays the bill in full saves it in Shown
+    ''' and disposes the form): such a form ends its dialog there and is disposed from the loop.
+    ''' </summary>
+    Protected Overrides Sub OnShown(e As EventArgs)
+        mInShown = True
+        Try
+            MyBase.OnShown(e)
+        Finally
+            mInShown = False
+        End Try
+        If mDisposeAfterShown Then BeginInvoke(New Action(AddressOf Dispose))
+    End Sub
+
+    Protected Overrides Sub Dispose(disposing As Boolean)
+        If disposing AndAlso mInShown AndAlso Modal Then
+            CloseDialog(Me)
+            mDisposeAfterShown = True
+            Return
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub frmPayment_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         WriteLog("+++++++++++++frmPayment_Shown+++++++++++++")
 
