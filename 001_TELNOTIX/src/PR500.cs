@@ -92,38 +92,45 @@ namespace TELNOTIX
             comport.Write("\x1B" + "01A04005F$");
             Thread.Sleep(500);
             string ReadMesage = comport.ReadExisting();
-            if (ReadMesage.Substring(1, 7) == "01A0436")
+            try
             {
-                if (ReadMesage.Substring(12, 10) == "0060000001")
+                if (ReadMesage.Substring(1, 7) == "01A0436")
                 {
-                    // The card number is characters 22-31 of the same reply and the site is 38-43.
-                    IDNo = ReadMesage.Substring(22, 10);
-                    site = ReadMesage.Substring(38, 6);
-                    amount1 = caljobamt(amount);
-                    display = ChecksunFunc("\x1B" + "01A060800" + amount1) + "$";
-                    comport.Write(display);
-                    Thread.Sleep(120);
-                    ReadMesage = comport.ReadExisting();
-                    if (ReadMesage.Substring(1, 9) == "01A060200")
+                    if (ReadMesage.Substring(12, 10) == "0060000001")
                     {
-                        // Only a reply that starts with the write acknowledgement fills SMS with
-                        // the 10-character card number, the 6-character site and the padded
-                        // amount. Otherwise an empty string is returned.
-                        SMS = (IDNo + site + amount1).ToString();
+                        // The card number is characters 22-31 of the same reply and the site is 38-43.
+                        IDNo = ReadMesage.Substring(22, 10);
+                        site = ReadMesage.Substring(38, 6);
+                        amount1 = caljobamt(amount);
+                        display = ChecksunFunc("\x1B" + "01A060800" + amount1) + "$";
+                        comport.Write(display);
+                        Thread.Sleep(120);
+                        ReadMesage = comport.ReadExisting();
+                        if (ReadMesage.Substring(1, 9) == "01A060200")
+                        {
+                            // Only a reply that starts with the write acknowledgement fills SMS with
+                            // the 10-character card number, the 6-character site and the padded
+                            // amount. Otherwise an empty string is returned.
+                            SMS = (IDNo + site + amount1).ToString();
+                        }
+                        Close();
+                        return SMS;
                     }
-                    Close();
-                    return SMS;
+                    else
+                    {
+                        Close();
+                        return "SiteCodeError";
+                    }
                 }
                 else
                 {
                     Close();
-                    return "SiteCodeError";
+                    return "Failure";
                 }
             }
-            else
+            finally
             {
                 Close();
-                return "Failure";
             }
         }
 
@@ -209,6 +216,10 @@ namespace TELNOTIX
                         {
                             jobAmt = jobAmount2;
                         }
+                        else
+                        {
+                            jobAmt = "";
+                        }
                     }
                 }
                 if (jobAmt.IndexOfAny(".".ToCharArray()) != -1)
@@ -231,9 +242,8 @@ namespace TELNOTIX
                 byte b = System.Convert.ToByte(SENDSTR[i]);
                 Check_Sun ^= b;
             }
-            // "X" writes no leading zero, so a checksum below 0x10 adds one hex character, not
-            // two.
-            SENDSTR = SENDSTR + Check_Sun.ToString("X");
+            // "X2" writes a leading zero, so the checksum always adds two hex characters.
+            SENDSTR = SENDSTR + Check_Sun.ToString("X2");
             return SENDSTR;
         }
 
