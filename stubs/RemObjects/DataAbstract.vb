@@ -1,4 +1,4 @@
-' Stand-in for the RemObjects Data Abstract parts that 004_SmartIMSConnectionLib uses. Tables travel
+' Stand-in for the RemObjects Data Abstract parts that SmartIMSConnectionLib uses. Tables travel
 ' in a Binary as DataSet XML with its schema.
 Imports RemObjects.SDK
 Imports RemObjects.SDK.Types

@@ -1,5 +1,5 @@
 ' Stand-in for the RemObjects SDK: the client channel, binary message, remote service, proxy and
-' event sink types that 004_SmartIMSConnectionLib uses, and the HTTP server channel of the
+' event sink types that SmartIMSConnectionLib uses, and the HTTP server channel of the
 ' SmartIMSServer stand-in. The wire format is its own: see BinMessage.
 Imports System.IO.Compression
 Imports System.Net

@@ -1,5 +1,5 @@
 ' Stand-in for the back-office application server (SmartIMS). It answers the SmartIMSService and
-' SmartMultiDBLoginService calls of 004_SmartIMSConnectionLib over the RemObjects stand-in by running
+' SmartMultiDBLoginService calls of SmartIMSConnectionLib over the RemObjects stand-in by running
 ' them on the back-office SQL Server database through System.Data.SqlClient.
 ' Start: mono SmartIMSServer.exe <port> "<connection string>"; without arguments it takes appSettings
 ' Port and connectionStrings BackOffice from SmartIMSServer.exe.config.

@@ -6,7 +6,7 @@ Imports Xunit
 ''' <summary>One in-memory TouchPOS (stubs/SqlServer, started in this process) for the database tests,
 ''' and the program pointed at it as its start points it: frmLogin's connection and the TableAdapters' setting.</summary>
 Friend Module TouchPosDatabase
-    ''' <summary>003_TouchFNB/src, where the schema and the report layouts ship.</summary>
+    ''' <summary>TouchFNB/src, where the schema and the report layouts ship.</summary>
     Public ReadOnly SourceFolder As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src"))
     Private ReadOnly Port As New Lazy(Of Integer)(Function() SqlServer.Program.Start(0, Nothing, IO.Path.Combine(SourceFolder, "Database"), False))
 

@@ -48,7 +48,7 @@ Public Class SmartGrabMartPOSManagerTests
 
     <Fact>
     Public Async Function CallsWithACashierAndConnectionAreLoggedInThePosDatabase() As Task
-        Dim port = SqlServer.Program.Start(0, Nothing, Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "003_TouchFNB", "src", "Database")), False)
+        Dim port = SqlServer.Program.Start(0, Nothing, Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "TouchFNB", "src", "Database")), False)
         Dim cs = $"Data Source=127.0.0.1,{port};Initial Catalog=TouchPOS;User ID=sa;Password=sa"
         Await api.GetOAuth2Token("client", "secret", "ADMIN", cs)
         Await api.AcceptRejectOrder("GM-1001", AcceptanceOrderEnum.Accepted, "ADMIN", cs)

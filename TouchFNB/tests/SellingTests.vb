@@ -23,10 +23,10 @@ Public Class SalesScreen
 
     Public Sub New()
         Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Do Until Directory.Exists(Path.Combine(dir.FullName, "003_TouchFNB", "src", "Database"))
+        Do Until Directory.Exists(Path.Combine(dir.FullName, "TouchFNB", "src", "Database"))
             dir = dir.Parent
         Loop
-        Dim port = SqlServer.Program.Start(0, Nothing, Path.Combine(dir.FullName, "003_TouchFNB", "src", "Database"), False)
+        Dim port = SqlServer.Program.Start(0, Nothing, Path.Combine(dir.FullName, "TouchFNB", "src", "Database"), False)
         ConnectionString = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=TouchPOS;User ID=sa;Password=stand-in", port)
         ' Sales and service tax (SST) off, its codes at 0 %.
         Execute("Update SysSetting Set IsGSTEnable = 'N', GSTEffectiveDate = '2015-04-01', IsEnableSLT = 'N', IsEnableSVT = 'N', SSTManualActivation = 'N', " &
