@@ -1,5 +1,4 @@
-' Types, proxy and event invoker of the SmartIMS services, written in place of the generated code
-' that the first commit lacks.
+' Types, proxy and event invoker of the SmartIMS services.
 Imports RemObjects.SDK
 
 Namespace SmartIMSLibrary

@@ -1,5 +1,5 @@
-' Client proxy of the SmartIMSService, written in place of the generated proxy that the first commit
-' lacks: each member sends its name and arguments through the channel (see RemObjects.SDK.Proxy).
+' Client proxy of the SmartIMSService: each member sends its name and arguments through the channel
+' (see RemObjects.SDK.Proxy).
 Imports RemObjects.SDK
 
 Namespace SmartIMSLibrary
