@@ -105,12 +105,12 @@ Public Class InCardServer
     Private Shared Function ToXml(ByVal reply As Dictionary(Of String, Object)) As String
         Dim sb As New StringBuilder("<NewDataSet><Table>")
         For Each kv In reply
-            sb.Append($"<{kv.Key}>{SecurityElement(kv.Value)}</{kv.Key}>")
+            sb.Append($"<{kv.Key}>{EscapeXml(kv.Value)}</{kv.Key}>")
         Next
         Return sb.Append("</Table></NewDataSet>").ToString
     End Function
 
-    Private Shared Function SecurityElement(ByVal v As Object) As String
+    Private Shared Function EscapeXml(ByVal v As Object) As String
         Return System.Security.SecurityElement.Escape(Convert.ToString(v, System.Globalization.CultureInfo.InvariantCulture))
     End Function
 
