@@ -67,7 +67,7 @@ Public Class GetOAuth2TokenHttpRequest
         Dim reqBodyText = JsonConvert.SerializeObject(reqBody)
 
         Dim response As HttpResponseMessage = Nothing
-        Dim readings As GetOAuth2TokenResponse
+        Dim tokenResponse As GetOAuth2TokenResponse
         Dim resBodyText As String
         Dim client = GrabAPIHttpClientHelper.GetHttpClientInstance()
 
@@ -78,30 +78,30 @@ Public Class GetOAuth2TokenHttpRequest
         ' SendAsync does not throw on a non-success status, so the status is checked below.
         response = Await client.SendAsync(requestMsg)
         If response Is Nothing Then
-            Dim ex = "Response return is nothing/null. Unable to process web response."
+            Dim errMsg = "Response return is nothing/null. Unable to process web response."
             If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, String.Empty, JsonConvert.SerializeObject(reqBody), "", ex)
+                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, String.Empty, JsonConvert.SerializeObject(reqBody), "", errMsg)
             End If
             Throw New SmartGrabMart_POSAPI_WebException($"Response return is nothing/null. Unable to process web response.", response)
         End If
 
         ' On a non-2xx status the body is never read, so the log gets an empty reply.
         If response IsNot Nothing AndAlso Not response.IsSuccessStatusCode Then
-            Dim ex = $"Failed to GET OAuth2 Token. {CInt(response.StatusCode)} {response.ReasonPhrase}"
+            Dim errMsg = $"Failed to GET OAuth2 Token. {CInt(response.StatusCode)} {response.ReasonPhrase}"
             If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, JsonConvert.SerializeObject(reqBody), "", ex)
+                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, JsonConvert.SerializeObject(reqBody), "", errMsg)
             End If
             Throw New SmartGrabMart_POSAPI_WebException($"Failed to GET OAuth2 Token. {CInt(response.StatusCode)} {response.ReasonPhrase}", response)
         End If
 
         ' The body is read only after a success status.
         resBodyText = Await response.Content.ReadAsStringAsync()
-        readings = Nothing
+        tokenResponse = Nothing
 
         ' Only JsonReaderException is caught here. Other Json.NET errors, such as a type mismatch,
         ' propagate unwrapped and unlogged. A literal null body returns Nothing.
         Try
-            readings = JsonConvert.DeserializeObject(Of GetOAuth2TokenResponse)(resBodyText)
+            tokenResponse = JsonConvert.DeserializeObject(Of GetOAuth2TokenResponse)(resBodyText)
         Catch ex As JsonReaderException
             ' The inner exception may be absent, so ?. keeps this message from failing.
             Dim exDesc = $"response body is not a valid JSON. See inner exception for detail.{vbCrLf}{ex.Message}{vbCrLf}{ex.InnerException?.Message}"
@@ -113,10 +113,10 @@ Public Class GetOAuth2TokenHttpRequest
         ' The success entry logs the re-serialized reply, not the raw text, with an empty error
         ' field.
         If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-            LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, JsonConvert.SerializeObject(reqBody), JsonConvert.SerializeObject(readings), "")
+            LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, JsonConvert.SerializeObject(reqBody), JsonConvert.SerializeObject(tokenResponse), "")
         End If
 
-        Return readings
+        Return tokenResponse
     End Function
 
 
