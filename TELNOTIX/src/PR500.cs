@@ -111,7 +111,7 @@ namespace TELNOTIX
                             // Only a reply that starts with the write acknowledgement fills SMS with
                             // the 10-character card number, the 6-character site and the padded
                             // amount. Otherwise an empty string is returned.
-                            SMS = (IDNo + site + amount1).ToString();
+                            SMS = IDNo + site + amount1;
                         }
                         Close();
                         return SMS;
