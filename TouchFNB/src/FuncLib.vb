@@ -801,7 +801,7 @@ Module FuncLib
                 oCom.CommandTimeout = 100000
                 oCom.Parameters.Add("@UserCode", SqlDbType.VarChar).Value = sUserCode
                 oCom.Parameters.Add("@TranCode", SqlDbType.VarChar).Value = TranId
-                oCom.Parameters.Add("@Terminal", SqlDbType.VarChar).Value = CStr(sTerminal)
+                oCom.Parameters.Add("@Terminal", SqlDbType.VarChar).Value = sTerminal
                 ' Description records the sales number shown on the main form at the time of the
                 ' override.
                 oCom.Parameters.Add("@Description", SqlDbType.VarChar).Value = frmMain.lblSalesNo.Text

@@ -69,7 +69,7 @@ Public Class MifareManager
                 End If
                 MifareCardType = rtn.Substring(10, 4)
                 ' Six whole-unit digits plus two cent digits, e.g. "000123" and "45" give 123.45.
-                MifareCardValue = CDec(CDec(rtn.Substring(14, 6)) + (CDec(rtn.Substring(20, 2)) / 100))
+                MifareCardValue = CDec(rtn.Substring(14, 6)) + (CDec(rtn.Substring(20, 2)) / 100)
                 CustomerDisplay(MifareCardNo, "Balance:" + FormatNumber(MifareCardValue, 2).ToString)
                 Return True
             End If

@@ -189,7 +189,7 @@ Public Class SmartXilnexProcessManager
                         ' no such row exists, because receipts with deposits were redirected
                         ' above.
                         If PymtRow("DepositNo").ToString <> "" Then
-                            PaymentLine.isDeposit = CStr("true")
+                            PaymentLine.isDeposit = "true"
                         End If
 
                         PaymentLine.businessDate = Convert.ToDateTime(CSMRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
@@ -739,7 +739,7 @@ Public Class SmartXilnexProcessManager
                 SubmitSales.sale.outlet = OutletID
                 SubmitSales.sale.customFieldValueThree = CSMRow("DocumentNo").ToString
                 ' The return is sent with a term of zero.
-                SubmitSales.sale.term = CStr("0")
+                SubmitSales.sale.term = "0"
                 SubmitSales.sale.salesPerson = CSMRow("SalesManCodeName").ToString
                 Dim clientData As New SmartXilnexStore_SalesAPI_CreateSalesInvoice_Data_Client
                 clientData.id = ClientID
@@ -925,7 +925,7 @@ Public Class SmartXilnexProcessManager
                         PaymentLine.paymentDate = Convert.ToDateTime(PymtRow("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                         PaymentLine.tenderAmount = PymtRow("Amount").ToString
                         If PymtRow("DepositNo").ToString <> "" Then
-                            PaymentLine.isDeposit = CStr("true")
+                            PaymentLine.isDeposit = "true"
                         End If
                         PaymentLine.businessDate = Convert.ToDateTime(CSMRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                         PaymentLine.receivedByCashierName = CSMRow("Cashier").ToString
@@ -1106,7 +1106,7 @@ Public Class SmartXilnexProcessManager
                         PaymentLine.paymentDate = Convert.ToDateTime(PymtRow("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                         PaymentLine.tenderAmount = PymtRow("Amount").ToString
                         If PymtRow("DepositNo").ToString <> "" Then
-                            PaymentLine.isDeposit = CStr("true")
+                            PaymentLine.isDeposit = "true"
                             PaymentLine.id = If(PymtRow("XilnexPaymentID").ToString = "", 0, PymtRow("XilnexPaymentID"))
                         End If
                         PaymentLine.businessDate = Convert.ToDateTime(CSMRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")

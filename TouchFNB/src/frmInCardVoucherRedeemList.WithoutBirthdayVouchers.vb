@@ -745,7 +745,7 @@ Public Class frmInCardVoucherRedeemList
             ' midpoint away from zero. It is added to Z007FixDiscAmt and recorded as one Z007 row
             ' per line. Example: base 45.50 at 10 gives 4.55. VoucherValue is only stored on the
             ' rows here and does not cap the total.
-            If CStr(dt.Rows(0)("DiscountType").ToString) = "%" Then
+            If dt.Rows(0)("DiscountType").ToString = "%" Then
                 For Each row As DataRow In drCSDItem
                     If row.RowState <> DataRowState.Deleted Then
                         dNetFixAmount = CDec(row("ItemTotal")) + CDec(row("Z007FixDiscAmt")) + CDec(row("Z007AutoFixDiscAmt"))

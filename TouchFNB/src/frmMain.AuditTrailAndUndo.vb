@@ -26,7 +26,7 @@ Partial Public Class frmMain
                 Dim dr1 As DataRow = CType(BSAccsD.Current, DataRowView).Row
                 ' On a held bill (status "O"), only rows added in this session may change quantity
                 ' while QtyHoldControl is on. Rows already saved are locked.
-                If CStr(DefaultSetting.sQtyHoldControl) = "Y" And dr("Status").ToString = "O" And dr1.RowState <> DataRowState.Added Then
+                If DefaultSetting.sQtyHoldControl = "Y" And dr("Status").ToString = "O" And dr1.RowState <> DataRowState.Added Then
                     FuncLib.ShowWaitDialog("Cannot Change Quantity for Hold Sales Bill.", True, "")
                     Exit Sub
                 End If
@@ -286,7 +286,7 @@ Partial Public Class frmMain
 
     Private Sub SetRetailScreen()
         ' In retail mode, or when iRockey is 3, the add-on and modifier controls are hidden.
-        If CStr(DefaultSetting.sIsRetail) = "Y" Or frmLogin.iRockey = 3 Then
+        If DefaultSetting.sIsRetail = "Y" Or frmLogin.iRockey = 3 Then
             PlAddonUp.Visible = False
             btnItemModifier.Visible = False
         Else
@@ -339,7 +339,7 @@ Partial Public Class frmMain
                 ' printer starts with a new header.
                 iPrintCount = 0
                 bIsPrintHeader = "Y"
-                If CStr(DefaultSetting.sIsScanPrintCut) = "Y" Then
+                If DefaultSetting.sIsScanPrintCut = "Y" Then
                     RawPrinter.FeedPaper()
                     RawPrinter.CutPaper()
                 End If
@@ -350,7 +350,7 @@ Partial Public Class frmMain
 
             EnableDisplay(True)
             checkINCard_IsEnableNewTranPromptScanINCardMember()
-            If CStr(DefaultSetting.sIsSalesPerson) = "Y" Then
+            If DefaultSetting.sIsSalesPerson = "Y" Then
                 btnSalesPerson_Click(Nothing, Nothing)
             End If
         End If

@@ -251,7 +251,7 @@ Partial Public Class frmMain
         ShowDialogWithSplash(Me, frmUserLock)
         ' With sAddUserToSm "Y" and iUserToSm 1, the current bill's SalesPerson is overwritten
         ' with the new cashier.
-        If CStr(DefaultSetting.sAddUserToSm) = "Y" Then
+        If DefaultSetting.sAddUserToSm = "Y" Then
             If DefaultSetting.iUserToSm = 1 Then   ' First User
                 Dim iRow As DataRow = CType(BSAccsm.Current, DataRowView).Row
                 iRow.BeginEdit()
@@ -498,7 +498,7 @@ Partial Public Class frmMain
                 ' Type "N" looks for staff with an IN or OUT swap and no time-out. Other types
                 ' take each staff member's latest swap that is not IN or OUT, and count it
                 ' unless it is WORKOUT. Either way, forced-out rows are ignored.
-                If CStr(DefaultSetting.sTimeAttendType) = "N" Then
+                If DefaultSetting.sTimeAttendType = "N" Then
                     sTimeAttendQuery = "SELECT a.* FROM AcTimeAttend a WHERE (a.SwapTimeOut IS NULL AND a.SwapType IN ('IN', 'OUT')) AND a.IsForceOut <>'Y'"
                 Else
                     sTimeAttendQuery = "SELECT a.* FROM AcTimeAttend a JOIN (SELECT x.Code, MAX(x.SwapTimeIn) AS LastSwapTimeIn FROM AcTimeAttend x WHERE x.SwapType NOT IN ('IN','OUT') GROUP BY x.Code) b ON b.Code = a.Code AND b.LastSwapTimeIn = a.SwapTimeIn WHERE a.IsForceOut <> 'Y' AND a.SwapType <> 'WORKOUT'"
@@ -507,7 +507,7 @@ Partial Public Class frmMain
                 Dim sIsActiveTimeAttend As Boolean = True
                 ' The clock-out check runs only when sIsCheckClockOut is "Y" and the
                 ' time-attend type is "N".
-                Dim sIsEnableTimeAttend As Boolean = DefaultSetting.sIsCheckClockOut = "Y" And CStr(DefaultSetting.sTimeAttendType) = "N"
+                Dim sIsEnableTimeAttend As Boolean = DefaultSetting.sIsCheckClockOut = "Y" And DefaultSetting.sTimeAttendType = "N"
 
                 If DefaultSetting.sIsCheckHoldSale = "Y" Then
                     ' The payment link check runs before the bill and clock-out checks, and it

@@ -52,7 +52,7 @@ Partial Public Class frmMain
                             ' A manual discount replaces promotions but still adds any coupon
                             ' amounts.
                             iDiscount = CDec(rowD("DiscountUser")) + CDec(rowD("Z007FixDiscAmt")) + CDec(rowD("Z007AutoFixDiscAmt"))
-                        ElseIf rowD("UOMQty") < 1 And (CStr(rowD("MixID").ToString()) <> "") Then
+                        ElseIf rowD("UOMQty") < 1 And (rowD("MixID").ToString() <> "") Then
                             iDiscount = CDec(rowD("Discount"))
                         Else
 
@@ -129,38 +129,38 @@ Partial Public Class frmMain
                         For Each row As DataRow In rowsAcCSDPromotion
                             ' Several promotions are joined with "+", e.g. "Best
                             ' Buy(10)+Coupon(5)".
-                            If CStr(rowD("PromotionType").ToString) <> String.Empty Then
-                                rowD("PromotionType") = CStr(rowD("PromotionType").ToString) + "+"
+                            If rowD("PromotionType").ToString <> String.Empty Then
+                                rowD("PromotionType") = rowD("PromotionType").ToString + "+"
                             End If
 
-                            If CStr(row("AcPromotionSettingID").ToString) = "Z001" Then
+                            If row("AcPromotionSettingID").ToString = "Z001" Then
 
                                 sPT = "Best Buy"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z002" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z002" Then
 
                                 sPT = "Range Discount"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z003" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z003" Then
 
                                 sPT = "Volume Discount"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z004" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z004" Then
 
                                 sPT = "Quantity Discount"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z004Tier" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z004Tier" Then
 
                                 sPT = "Quantity Discount - Tier"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z005" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z005" Then
 
                                 sPT = "Mix and Match"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z006" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z006" Then
 
                                 sPT = "Free Article Promo"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z007" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z007" Then
 
                                 sPT = "Coupon"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z007Auto" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z007Auto" Then
 
                                 sPT = "Coupon - Auto"
-                            ElseIf CStr(row("AcPromotionSettingID").ToString) = "Z008" Then
+                            ElseIf row("AcPromotionSettingID").ToString = "Z008" Then
 
                                 sPT = "Purchase with Purchase"
                             Else
@@ -168,30 +168,30 @@ Partial Public Class frmMain
                                 sPT = row("AcPromotionSettingID").ToString
 
                             End If
-                            rowD("PromotionType") = CStr(rowD("PromotionType").ToString) + sPT & "(" & row("DiscountValue").ToString & ")"
+                            rowD("PromotionType") = rowD("PromotionType").ToString + sPT & "(" & row("DiscountValue").ToString & ")"
 
                         Next row
 
                     Else
                         ' Manually discounted lines list only coupon promotions, since the
                         ' others were replaced. Refund lines list none.
-                        If CStr(rowD("IsRefund").ToString) = "N" Then
+                        If rowD("IsRefund").ToString = "N" Then
                             Dim sPT As String
                             Dim rowsAcCSDPromotion() As DataRow = FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & rowD("ItemNo").ToString.Replace("'", "''") & "'")
                             For Each row As DataRow In rowsAcCSDPromotion
-                                If CStr(rowD("PromotionType").ToString) <> String.Empty Then
-                                    rowD("PromotionType") = CStr(rowD("PromotionType").ToString) + "+"
+                                If rowD("PromotionType").ToString <> String.Empty Then
+                                    rowD("PromotionType") = rowD("PromotionType").ToString + "+"
                                 End If
 
-                                If CStr(row("AcPromotionSettingID").ToString) = "Z007" Then
+                                If row("AcPromotionSettingID").ToString = "Z007" Then
 
                                     sPT = "Coupon"
-                                    rowD("PromotionType") = CStr(rowD("PromotionType").ToString) + sPT & "(" & row("DiscountValue").ToString & ")"
+                                    rowD("PromotionType") = rowD("PromotionType").ToString + sPT & "(" & row("DiscountValue").ToString & ")"
                                 End If
 
-                                If CStr(row("AcPromotionSettingID").ToString) = "Z007Auto" Then
+                                If row("AcPromotionSettingID").ToString = "Z007Auto" Then
                                     sPT = "Coupon - Auto"
-                                    rowD("PromotionType") = CStr(rowD("PromotionType").ToString) + sPT & "(" & row("DiscountValue").ToString & ")"
+                                    rowD("PromotionType") = rowD("PromotionType").ToString + sPT & "(" & row("DiscountValue").ToString & ")"
                                 End If
 
 
@@ -201,7 +201,7 @@ Partial Public Class frmMain
                     End If
 
                     discAmount = 0
-                    If CStr(rowD("RecNo").ToString) <> "" Then
+                    If rowD("RecNo").ToString <> "" Then
                         If CDec(rowD("ItemAmount")) > 0 Then
                             discAmount = CDec(rowD("Discount"))
                         Else

@@ -185,7 +185,7 @@ Public Class frmMifareThemePark
     End Function
 
     Private Sub ShowSecondDisplayCardInfo()
-        If CStr(DefaultSetting.sIsLinkScreenDisplay) = "Y" Then
+        If DefaultSetting.sIsLinkScreenDisplay = "Y" Then
             If frmMifareThemeParkSecondDisplay.Created Then
                 frmMifareThemeParkSecondDisplay.Dispose()
             End If
@@ -204,7 +204,7 @@ Public Class frmMifareThemePark
                 .txtNoOfDay.Text = Me.txtNoOfDay.Text
                 .txtCashSalesNo.Text = Me.txtCashSalesNo.Text
 
-                If CStr(DefaultSetting.sIsUseNewScreenDisplay) = "Y" Then
+                If DefaultSetting.sIsUseNewScreenDisplay = "Y" Then
                     .Show(frmDisplay2)
                 Else
                     .Show(frmDisplay)

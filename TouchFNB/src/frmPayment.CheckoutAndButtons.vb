@@ -456,7 +456,7 @@ Partial Public Class frmPayment
         If txtEntertainment.Text = "" Then txtEntertainment.Text = "0"
         ' Card is prefilled with what is left, only when it is empty or "0". For example, total
         ' 100, cash 30, other 20 and entertainment 0 gives 50.
-        If txtCard.Text = "" Or txtCard.Text = "0" Then txtCard.Text = CDec(CDec(CDec(lblTotal.Text) - CDec(txtCash.Text)) - CDec(txtOther.Text)) - CDec(txtEntertainment.Text)
+        If txtCard.Text = "" Or txtCard.Text = "0" Then txtCard.Text = CDec(lblTotal.Text) - CDec(txtCash.Text) - CDec(txtOther.Text) - CDec(txtEntertainment.Text)
         txtCardNo.Focus()
     End Sub
 
@@ -562,7 +562,7 @@ Partial Public Class frmPayment
         If plcard.Visible = True Then
             ' Card is refilled from the total before the discount. Cash, Other and Entertainment
             ' must hold numbers here, or CDec throws.
-            txtCard.Text = CType(CDec(CDec(CDec(lblTotal.Text) - CDec(txtCash.Text)) - CDec(txtOther.Text)) - CDec(txtEntertainment.Text), String)
+            txtCard.Text = CType(CDec(lblTotal.Text) - CDec(txtCash.Text) - CDec(txtOther.Text) - CDec(txtEntertainment.Text), String)
         End If
 
         drAcp.Item("Discount") = txtDiscount.Text

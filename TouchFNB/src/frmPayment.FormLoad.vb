@@ -100,7 +100,7 @@ Partial Public Class frmPayment
         End If
 
         ' Cent rounding changes only the displayed amount and total, not the row.
-        If CStr(DefaultSetting.sIsRoundCent) = "Y" Then
+        If DefaultSetting.sIsRoundCent = "Y" Then
             lblAmount.Text = FormatNumber(CDec(FormatNumber(FuncLib.stRoundCent(FormatNumber(dr("Amount").ToString())))), 2)
             lblTotal.Text = FormatNumber(CDec(FormatNumber(FuncLib.stRoundCent(FormatNumber(dr("NetAmount").ToString())))))
         Else
@@ -172,7 +172,7 @@ Partial Public Class frmPayment
             btnCreditSales.Visible = False
             rdDeposit.Enabled = False
 
-            If CStr(DefaultSetting.sIsRoundCent) = "Y" Then
+            If DefaultSetting.sIsRoundCent = "Y" Then
 
                 ' The refund path rebuilds the total, replacing the value set above.
                 lblTotal.Text = FormatNumber((CDec(FormatNumber(FuncLib.stRoundCent(FormatNumber(dr("NetAmount").ToString())))) + fBankCharges))
@@ -255,10 +255,10 @@ Partial Public Class frmPayment
         End If
 
         Call AddHandlerForDatatable(FNBDataSet, "AcCSMPayment")
-        If CStr(DefaultSetting.sIsLinkScreenDisplay) = "Y" Then
-            If CStr(DefaultSetting.sIsLinkScreenDisplay) = "Y" Then
+        If DefaultSetting.sIsLinkScreenDisplay = "Y" Then
+            If DefaultSetting.sIsLinkScreenDisplay = "Y" Then
                 ' Chooses which customer display form switches to full-screen payment detail.
-                If CStr(DefaultSetting.sIsUseNewScreenDisplay) = "Y" Then
+                If DefaultSetting.sIsUseNewScreenDisplay = "Y" Then
 
 
                     With frmDisplay2

@@ -192,12 +192,12 @@ Partial Public Class frmPayment
                     .SetParameter("DepositNo", dr.Item("DepositNo").ToString, True)
                     ' ToString of DBNull is empty, so a missing deposit time or date is logged as
                     ' the current time.
-                    If CStr(dr.Item("DepositTime").ToString) <> "" Then
+                    If dr.Item("DepositTime").ToString <> "" Then
                         .SetParameter("DepositTime", dr("DepositTime"))
                     Else
                         .SetParameter("DepositTime", Now)
                     End If
-                    If CStr(dr.Item("DepositDate").ToString) <> "" Then
+                    If dr.Item("DepositDate").ToString <> "" Then
                         .SetParameter("DepositDate", dr("DepositDate"))
                     Else
                         .SetParameter("DepositDate", Now)

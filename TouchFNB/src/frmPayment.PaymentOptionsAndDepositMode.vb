@@ -306,7 +306,7 @@ Partial Public Class frmPayment
     End Sub
     Private Function FilterNonNumeric(input As String) As String
         Dim result As String = ""
-        For Each character As Char In CStr(input)
+        For Each character As Char In input
             ' Char.IsDigit also accepts Unicode decimal digits outside 0-9. For example,
             ' "4111-1111 1111" gives "411111111111".
             If Char.IsDigit(character) Then

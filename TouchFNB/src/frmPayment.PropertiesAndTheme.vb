@@ -97,7 +97,7 @@ Partial Public Class frmPayment
         Dim _NetAmount As Decimal
         ' Only the exact value "Y" turns on cent rounding. Any other value, including Nothing,
         ' takes the unrounded branch.
-        If CStr(DefaultSetting.sIsRoundCent) = "Y" Then
+        If DefaultSetting.sIsRoundCent = "Y" Then
             ' The sum is passed to stRoundCent as a string, so the charge plus net amount is
             ' formatted before rounding.
             _NetAmount = FuncLib.stRoundCent((CDec(txtBankCharges2.Text) + mNetAmount).ToString())

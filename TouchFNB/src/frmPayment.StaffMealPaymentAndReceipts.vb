@@ -130,7 +130,7 @@ Partial Public Class frmPayment
             m("DocumentDate") = frmMain.lblBusinessDate.Text
 
             m("DocumentTime") = Now
-            If CStr(DefaultSetting.sIsRoundCent) = "Y" Then
+            If DefaultSetting.sIsRoundCent = "Y" Then
                 m("NetAmount") = FormatNumber(CDec(m("NetAmount")))
                 ' CentBalance is the cent-rounded net minus the net, kept to 2 decimals. It is
                 ' positive when rounding goes up.
@@ -255,7 +255,7 @@ Partial Public Class frmPayment
         ' This runs after a failed payment too. decTotal and decChange stay 0 if the failure came
         ' before they were set. The summary stays up on a 60-tick close timer; otherwise the form
         ' is disposed at once.
-        If CStr(DefaultSetting.sIsPayClose) = "Y" Then
+        If DefaultSetting.sIsPayClose = "Y" Then
             lblBillTotalAmount.Text = "RM" & FormatNumber(lblTotal.Text, 2)
             lblTotalPaidAmount.Text = "RM" & FormatNumber(decTotal, 2)
             lblChangeAmount.Text = "RM" & FormatNumber(decChange, 2)
@@ -339,7 +339,7 @@ Partial Public Class frmPayment
                     ' In mode 2, frmMain.iPrintCount is reset after printing, and paper is fed and
                     ' cut only when sIsScanPrintCut is "Y".
                     If DefaultSetting.iReceiptPrinting = 2 Then
-                        If CStr(DefaultSetting.sIsScanPrintCut) = "Y" Then
+                        If DefaultSetting.sIsScanPrintCut = "Y" Then
                             RawPrinter.FeedPaper()
                             RawPrinter.CutPaper()
                         End If
@@ -405,7 +405,7 @@ Partial Public Class frmPayment
                     Me.Report.Print(bPrompt, 1)
                     CloseWaitDialog(Me)
                     If DefaultSetting.iReceiptPrinting = 2 Then
-                        If CStr(DefaultSetting.sIsScanPrintCut) = "Y" Then
+                        If DefaultSetting.sIsScanPrintCut = "Y" Then
                             RawPrinter.FeedPaper()
                             RawPrinter.CutPaper()
                         End If
@@ -455,7 +455,7 @@ Partial Public Class frmPayment
                     Me.Report.Print(bPrompt, 1)
                     CloseWaitDialog(Me)
                     If DefaultSetting.iReceiptPrinting = 2 Then
-                        If CStr(DefaultSetting.sIsScanPrintCut) <> "Y" Then
+                        If DefaultSetting.sIsScanPrintCut <> "Y" Then
                             RawPrinter.FeedPaper()
                             RawPrinter.CutPaper()
                         End If

@@ -178,7 +178,7 @@ Partial Public Class frmPreviewReport
                 adp.Dispose()
                 ' Only "N" selects the basic layout. Any other value, including empty, loads the
                 ' advanced one.
-                If CStr(DefaultSetting.sTimeAttendType) = "N" Then
+                If DefaultSetting.sTimeAttendType = "N" Then
                     rptCashSales.Load(Application.StartupPath & "\Report\TimeAttendance.mrt")
                 Else
                     rptCashSales.Load(Application.StartupPath & "\Report\TimeAttendanceAdv.mrt")
