@@ -494,7 +494,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                             Dim xxx As DataRow() = Myromintion
                                             For Each row As DataRow In xxx
                                                 row.BeginEdit()
-                                                row("DiscountValue") = CDec(row("DiscountValue")) + CDec(dtmpIteOriDis)
+                                                row("DiscountValue") = CDec(row("DiscountValue")) + dtmpIteOriDis
                                                 row.EndEdit()
                                                 Exit For
                                             Next
@@ -517,7 +517,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                     Else
                                         dActualDiscountFixPrice = dActualDiscountFixPrice - dActualDivDiscountFixPrice
                                         'update this row fix discount value base on real addOn discount
-                                        aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + CDec(dActualDivDiscountFixPrice)
+                                        aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dActualDivDiscountFixPrice
 
                                         'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                         'insert the promotion setting for this row
@@ -526,7 +526,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                             Dim xxx As DataRow() = Myromintion
                                             For Each row As DataRow In xxx
                                                 row.BeginEdit()
-                                                row("DiscountValue") = CDec(row("DiscountValue")) + CDec(dActualDivDiscountFixPrice)
+                                                row("DiscountValue") = CDec(row("DiscountValue")) + dActualDivDiscountFixPrice
                                                 row.EndEdit()
                                                 Exit For
                                             Next
@@ -798,7 +798,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                         Dim xxx As DataRow() = Myswromintion
                                         For Each row As DataRow In xxx
                                             row.BeginEdit()
-                                            row("DiscountValue") = CDec(row("DiscountValue")) + CDec(dtmpIteOriDis)
+                                            row("DiscountValue") = CDec(row("DiscountValue")) + dtmpIteOriDis
                                             row.EndEdit()
                                             Exit For
                                         Next
@@ -821,7 +821,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                 Else
                                     dActualDiscountFixPriceSW = dActualDiscountFixPriceSW - dDivSWDiscount
                                     'update this row fix discount value base on real addOn discount
-                                    aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + CDec(dDivSWDiscount)
+                                    aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dDivSWDiscount
                                     'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                     'insert the promotion setting for this row
                                     Dim Myswromintion As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strSWPromotionID & "'")
@@ -829,7 +829,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                         Dim xxx As DataRow() = Myswromintion
                                         For Each row As DataRow In xxx
                                             row.BeginEdit()
-                                            row("DiscountValue") = CDec(row("DiscountValue")) + CDec(dDivSWDiscount)
+                                            row("DiscountValue") = CDec(row("DiscountValue")) + dDivSWDiscount
                                             row.EndEdit()
                                             Exit For
                                         Next

@@ -432,9 +432,9 @@ Public Class SmartCusCashSalesMasterCalculator
                 ' adding the discount shrinks the magnitude. Example: -10.60 with discount 1.06
                 ' gives -9.54.
                 If CDec(myRow.Item("UomQty")) < 0 Then
-                    GSTDefaultAmount = CDec(objItemCalculator.ItemAmountWithGST) + CDec(myRow.Item("DiscountWGST"))
+                    GSTDefaultAmount = objItemCalculator.ItemAmountWithGST + CDec(myRow.Item("DiscountWGST"))
                 Else
-                    GSTDefaultAmount = CDec(objItemCalculator.ItemAmountWithGST) - CDec(myRow.Item("DiscountWGST"))
+                    GSTDefaultAmount = objItemCalculator.ItemAmountWithGST - CDec(myRow.Item("DiscountWGST"))
                 End If
 
                 ' This extracts GST from a price that includes it. Example: 10.60 at rate 6 gives
@@ -442,9 +442,9 @@ Public Class SmartCusCashSalesMasterCalculator
                 GSTAmount = (GSTDefaultAmount * GSTRates) / (100 + GSTRates)
             Else   ' Exclusive Tax
                 If CDec(myRow.Item("UomQty")) < 0 Then
-                    GSTDefaultAmount = CDec(objItemCalculator.ItemAmountWithoutGST) + CDec(myRow.Item("DiscountWOGST"))
+                    GSTDefaultAmount = objItemCalculator.ItemAmountWithoutGST + CDec(myRow.Item("DiscountWOGST"))
                 Else
-                    GSTDefaultAmount = CDec(objItemCalculator.ItemAmountWithoutGST) - CDec(myRow.Item("DiscountWOGST"))
+                    GSTDefaultAmount = objItemCalculator.ItemAmountWithoutGST - CDec(myRow.Item("DiscountWOGST"))
                 End If
                 ' Example: 10.00 at rate 6 gives 0.60.
                 GSTAmount = (GSTDefaultAmount * GSTRates) / 100
@@ -477,18 +477,18 @@ Public Class SmartCusCashSalesMasterCalculator
                 End If
 
                 ' UOM Item Price
-                myRow("Price") = CDec(objItemCalculator.ItemPrice)
+                myRow("Price") = objItemCalculator.ItemPrice
                 myRow("Discount") = Math.Abs(objItemCalculator.ItemDiscountAmount)
-                myRow("PriceWGST") = CDec(objItemCalculator.ItemPriceWithGST)
+                myRow("PriceWGST") = objItemCalculator.ItemPriceWithGST
                 myRow("DiscountWGST") = Math.Abs(objItemCalculator.ItemDiscountAmountWithGST)
                 myRow("DiscountWOGST") = Math.Abs(objItemCalculator.ItemDiscountAmountWithoutGST)
 
             Else
                 myRow("ItemTotal") = GSTDefaultAmount
                 myRow("ItemTotalWGST") = GSTDefaultAmount + myRow("fGSTAmt")
-                myRow("Price") = CDec(objItemCalculator.ItemPrice)
+                myRow("Price") = objItemCalculator.ItemPrice
                 myRow("Discount") = Math.Abs(objItemCalculator.ItemDiscountAmount)
-                myRow("PriceWGST") = CDec(objItemCalculator.ItemPriceWithGST)
+                myRow("PriceWGST") = objItemCalculator.ItemPriceWithGST
                 myRow("DiscountWGST") = Math.Abs(objItemCalculator.ItemDiscountAmountWithGST)
                 myRow("PriceWOGST") = Math.Abs(objItemCalculator.ItemPriceWithoutGST)
 

@@ -684,8 +684,8 @@ Public Class frmDiscount
 
                 ' For example, the 3rd button lands at (2 × 134 + 5, 10) = (273, 10), and the 4th
                 ' wraps to (5, 68).
-                .Location = New Point(CType((ColumnCounter - 1) * (.Width + 10) + If(ColumnCounter - 1 = 0, 5, 5), Integer),
-                                      CType((RowCounter * (.Height + 10) + If(RowCounter = 0, 10, 10)), Integer))
+                .Location = New Point((ColumnCounter - 1) * (.Width + 10) + If(ColumnCounter - 1 = 0, 5, 5),
+                                      (RowCounter * (.Height + 10) + If(RowCounter = 0, 10, 10)))
             End With
 
             AddHandler DiscTypeBtn(ee - 1).Click, AddressOf DiscTypeButtonClick

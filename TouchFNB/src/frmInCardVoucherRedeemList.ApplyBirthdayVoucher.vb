@@ -102,7 +102,7 @@ Partial Public Class frmInCardVoucherRedeemList
                         If VouArray(intCount)("voucherUnit") = "RM" Then
                             dVouAmount = VouArray(intCount)("voucherValue")
                         Else
-                            If CDec(stRound((VouArray(intCount)("voucherValue") * rowAccsm("NetAmount")) / 100, 2)) > VouArray(intCount)("maxDisAmount") Then
+                            If stRound((VouArray(intCount)("voucherValue") * rowAccsm("NetAmount")) / 100, 2) > VouArray(intCount)("maxDisAmount") Then
                                 dVouAmount = VouArray(intCount)("maxDisAmount")
                             Else
                                 dVouAmount = stRound(stRoundCent((Convert.ToDecimal(VouArray(intCount)("voucherValue") * rowAccsm("NetAmount")) / 100).ToString("F")), 2)

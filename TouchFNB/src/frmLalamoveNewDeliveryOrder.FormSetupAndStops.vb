@@ -688,7 +688,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
 
 
             Dim dateObj = latestRows.DefaultDeliveryScheduleTime
-            Dim datetimeDefaultDeliveryTime = DirectCast(dateObj, Date)
+            Dim datetimeDefaultDeliveryTime = dateObj
             ' A stored schedule time is applied only if it is still in the future, which matches
             ' the editor's MinValue.
             If datetimeDefaultDeliveryTime > Date.Now Then

@@ -254,9 +254,9 @@ Partial Public Class frmMain
                     If (DefaultSetting.sTax1TakeAway = "Y") Then
                         ' The take-away portion is excluded from service tax: Amount 100.00,
                         ' take-away 40.00 and a 10% rate give 6.00.
-                        rowM("Tax1") = stRound((CDec(rowM("Amount")) - CheckTax1TakeAway()) * CDec(DefaultSetting.fTax1) / 100, 2)
+                        rowM("Tax1") = stRound((CDec(rowM("Amount")) - CheckTax1TakeAway()) * DefaultSetting.fTax1 / 100, 2)
                     Else
-                        rowM("Tax1") = stRound(CDec(rowM("Amount")) * CDec(DefaultSetting.fTax1) / 100, 2)
+                        rowM("Tax1") = stRound(CDec(rowM("Amount")) * DefaultSetting.fTax1 / 100, 2)
                     End If
 
                     ' Sale-level tax is recalculated over every detail row after Tax1 is set.

@@ -578,7 +578,7 @@ Partial Public Class frmPayment
         CalDisplayValue()
 
         ' Logs the discount from before the change.
-        frmMain.TrackTrxChange("MASTER", "Discount", CDec(oldDiscount), 0, "", "")
+        frmMain.TrackTrxChange("MASTER", "Discount", oldDiscount, 0, "", "")
         txtPaymentAmount.Focus()
     End Sub
 

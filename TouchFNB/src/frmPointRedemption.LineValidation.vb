@@ -51,7 +51,7 @@ Partial Public Class frmPointRedemption
                     ' A new row is numbered one past the existing rows; an existing row keeps its
                     ' ItemNo, which links its serial rows.
                     If gvRedemption.IsNewItemRow(gvRedemption.FocusedRowHandle) Then
-                        drv("ItemNo") = CInt(gvRedemption.DataRowCount) + 1
+                        drv("ItemNo") = gvRedemption.DataRowCount + 1
                     Else
                         Dim drSN = FNBDataSet.AcMemberPointRedemptionDSerial.Select("ItemNo=" & drv("ItemNo"))
                         If drSN.Length > 0 Then

@@ -352,7 +352,7 @@ Partial Public Class frmPointRedemption
         cmd.SetParameter("ItemNo", ItemNo)
         Using dv As New DataView(Me.FNBDataSet.AcMemberPointRedemptionDSerial)
             dv.RowFilter = cmd.GenerateScript(cmd.SQL)
-            Using f As New frmSerialNumberInput(DocumentNo, CInt(ItemNo), ItemCode, ItemUOM, ItemDescription, _
+            Using f As New frmSerialNumberInput(DocumentNo, ItemNo, ItemCode, ItemUOM, ItemDescription, _
                                                 dv, Me.FNBDataSet.AcMemberPointRedemptionDSerial, IsReadOnly)
                 If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Dim valueQty As Integer = 1

@@ -94,7 +94,7 @@ Public Class frmQty
         If DefaultSetting.IsNotAllowDecimalQty = "Y" And dRow("Barcode") <> "" Then 'IsNotAllowDecimalQty control
 
             ' E.g. 2.5 differs from its 0-place rounding, so it goes on to the stock lookup.
-            If CDec(txtInput.Text) <> CDec(stRound(CDec(txtInput.Text), 0)) Then
+            If CDec(txtInput.Text) <> stRound(CDec(txtInput.Text), 0) Then
                 Dim dtUOM As DataTable = OpenSql("Select IsWeightItem,StockIsOpenQuantity From AcStkall Where Barcode = " & stQuotedStr(CStr(dRow("Barcode"))))
                 If dtUOM.Rows.Count > 0 Then
                     If dtUOM.Rows(0)("IsWeightItem") = "N" And dtUOM.Rows(0)("StockIsOpenQuantity") = "N" Then 'IsWeightItem=N and StockIsOpenQuantity=N 

@@ -150,7 +150,7 @@ Partial Public Class frmRefund
             ' The promotion managers are rebuilt only while the main detail table is still empty,
             ' meaning before the first refund line. An unknown card falls back to non-member with
             ' group "NA".
-            If CType(frmMain.FNBDataSet.AcCSD.Rows.Count, Integer) = 0 Then
+            If frmMain.FNBDataSet.AcCSD.Rows.Count = 0 Then
                 Dim bIsMember As String, sCardGroup As String
                 Dim dtTmp As DataTable = OpenSql("select IsMember,IsNull(CardGroup,'NA') as CardGroup from AcCard where Code = " & FuncLib.stQuotedStr(dRow("CardID").ToString))
                 If dtTmp.Rows.Count > 0 Then
