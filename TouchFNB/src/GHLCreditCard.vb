@@ -794,7 +794,7 @@ Public Class GHLCreditCard
 
         ' Amounts become whole cents, zero-padded to 12 digits, for example 12.50 gives
         ' "000000001250". PadLeft never truncates, so longer values widen the field.
-        sbData.Append((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").ToString.PadLeft(12, "0")) 'transaction amounr
+        sbData.Append((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").PadLeft(12, "0")) 'transaction amounr
         sbData.Append(ReqInvoiceNumber.ToString.PadLeft(6, "0")) 'invoice number
         sbData.Append(ReqLengthOfCashierInfo.ToString.PadLeft(2, "0")) 'Length of cashier Info
         sbData.Append(StrToAnsiString(ReqCashierID)) 'Cashier ID
@@ -825,7 +825,7 @@ Public Class GHLCreditCard
         sbCRCInput.Append(ReqDestinationID) 'Destination
         sbCRCInput.Append(ReqCommandID) 'Command ID
         sbCRCInput.Append(ReqDataLength.ToString.PadLeft(4, "0")) 'Data Length
-        sbCRCInput.Append((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").ToString.PadLeft(12, "0")) 'transaction amounr
+        sbCRCInput.Append((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").PadLeft(12, "0")) 'transaction amounr
         sbCRCInput.Append(ReqInvoiceNumber.ToString.PadLeft(6, "0")) 'invoice number
         sbCRCInput.Append(ReqLengthOfCashierInfo.ToString.PadLeft(2, "0")) 'Length of cashier Info
         sbCRCInput.Append(StrToAnsiString(ReqCashierID)) 'Cashier ID
@@ -863,7 +863,7 @@ Public Class GHLCreditCard
 
         sbPacket.Append(ReqSTX)
         sbData.Append(ReqCommandID) 'Command ID
-        sbData.Append((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").ToString.PadLeft(12, "0")) 'transaction amounr
+        sbData.Append((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").PadLeft(12, "0")) 'transaction amounr
         sbData.Append(ReqInvoiceNumber.ToString.PadLeft(6, "0")) 'invoice number
         Dim sCashier As String
         sCashier = ReqCashierID
@@ -926,7 +926,7 @@ Public Class GHLCreditCard
         sData_Code = "1C"
         sData_Length = "3430"
         sData_Amount = "0012"
-        sData_Value = StringToHexString((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").ToString.PadLeft(12, "0"))
+        sData_Value = StringToHexString((ReqTransactionAmount * 100).ToString.Replace(",", "").Replace(".", "").PadLeft(12, "0"))
         sSeparator2 = "1C"
         sETX = "03"
 

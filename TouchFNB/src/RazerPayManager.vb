@@ -112,7 +112,7 @@ Public Class RazerPayManager
                 ' failures that carry a response return "" without logging.
                 If webEx.Status = WebExceptionStatus.ProtocolError Then
                     Dim errorResponse As HttpWebResponse = CType(webEx.Response, HttpWebResponse)
-                    CatchError(70001, String.Format("Webexception! {0} : {1}", CType(errorResponse.StatusCode, Integer), errorResponse.StatusDescription), responseRead.ReadToEnd.ToString())
+                    CatchError(70001, String.Format("Webexception! {0} : {1}", CType(errorResponse.StatusCode, Integer), errorResponse.StatusDescription), responseRead.ReadToEnd)
                 End If
 
                 Return ""
@@ -160,7 +160,7 @@ Public Class RazerPayManager
 
                 If webEx.Status = WebExceptionStatus.ProtocolError Then
                     Dim errorResponse As HttpWebResponse = CType(webEx.Response, HttpWebResponse)
-                    InsertError(70001, String.Format("Webexception! {0} : {1}", CType(errorResponse.StatusCode, Integer), errorResponse.StatusDescription), responseRead.ReadToEnd.ToString())
+                    InsertError(70001, String.Format("Webexception! {0} : {1}", CType(errorResponse.StatusCode, Integer), errorResponse.StatusDescription), responseRead.ReadToEnd)
                 End If
 
                 Return ""

@@ -180,7 +180,7 @@ Public Class SmartRMSManager
                 Dim sr As StreamReader = New StreamReader(eResponse)
                 If eweb.Status = WebExceptionStatus.ProtocolError Then
                     Dim httpResponse = CType(eweb.Response, HttpWebResponse)
-                    InsertError(70001, String.Format("Webexception! {0} : {1}", CInt(httpResponse.StatusCode), httpResponse.StatusDescription), sr.ReadToEnd.ToString)
+                    InsertError(70001, String.Format("Webexception! {0} : {1}", CInt(httpResponse.StatusCode), httpResponse.StatusDescription), sr.ReadToEnd)
                 End If
             Else
                 InsertError(70009, "Failed to Connect to Razer Merchant Service Server", eweb.Message & strStatus)

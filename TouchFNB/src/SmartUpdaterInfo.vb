@@ -497,7 +497,7 @@ Public Class SmartUpdaterInfo
 
                     FTPPath = FolderFromFileName(FTPPath, "/")
                     FTPPath = FTPPath.Substring(FTPPath.Length - 18, 18)
-                    FTPPath = FTPPath.Replace("/", " ").Trim.ToString
+                    FTPPath = FTPPath.Replace("/", " ").Trim
                     ZipFileURL = ZipFileURL.Substring(0, ZipFileURL.Length - 4)
 
                     If System.IO.Directory.Exists(ZipFileURL) Then
@@ -545,7 +545,7 @@ Public Class SmartUpdaterInfo
 
                 FTPPath = FolderFromFileName(FTPPath, "/")
                 FTPPath = FTPPath.Substring(FTPPath.Length - 18, 18)
-                FTPPath = FTPPath.Replace("/", " ").Trim.ToString
+                FTPPath = FTPPath.Replace("/", " ").Trim
                 ZipFileURL = ZipFileURL.Substring(0, ZipFileURL.Length - 4)
 
                 If System.IO.Directory.Exists(ZipFileURL) Then

@@ -86,7 +86,7 @@ Public Class frmBuildItem
                 If webEx.Status = WebExceptionStatus.ProtocolError Then
 
                     Dim response As HttpWebResponse = DirectCast(webEx.Response, HttpWebResponse)
-                    InsertError(70001, $"Webexception! {CInt(response.StatusCode)} : {response.StatusDescription}", dReader.ReadToEnd().ToString())
+                    InsertError(70001, $"Webexception! {CInt(response.StatusCode)} : {response.StatusDescription}", dReader.ReadToEnd())
                 End If
             Else
                 InsertError(70001, "Failed to Connect to Razer Merchant Service Server", webEx.Message + strResponse)

@@ -348,7 +348,7 @@ Public Class frmCshInOut
         ' The button text ("0" to "9" or ".") is added to the amount, as the other keypads do
         ' (SendKeys types nothing under Mono).
         txtAmount.Focus()
-        txtAmount.Text &= btnNum.Text.ToString()
+        txtAmount.Text &= btnNum.Text
     End Sub
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click

@@ -23,10 +23,10 @@ Partial Public Class frmGivadoOnlineOrder
                 ' The first selected order starts the list without a comma, so orders A, B and C
                 ' give "A,B,C".
                 If sCheck = True Then
-                    sOrderList = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo".ToString)
+                    sOrderList = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo")
                     sCheck = False
                 Else
-                    sOrderList = sOrderList + "," + SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo".ToString)
+                    sOrderList = sOrderList + "," + SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo")
                 End If
             Next
 
@@ -36,13 +36,13 @@ Partial Public Class frmGivadoOnlineOrder
         Else
             For Each RowIndex As Integer In SmartGivadoOnlineOrderList.gvMaster.GetSelectedRows
                 If sReportType = "ORDERLIST" Then
-                    GenerateReport("Exec pfRpSolvadexOrder " & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo".ToString)), "SolvaDex", "S2GoOrder.mrt", CInt(PrintType), "")
+                    GenerateReport("Exec pfRpSolvadexOrder " & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo")), "SolvaDex", "S2GoOrder.mrt", CInt(PrintType), "")
                 ElseIf sReportType = "PICKLIST" Then
-                    GenerateReport("Exec pfRpSolvadexPickingList " & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo".ToString)), "SolvaDex", "S2GoPickList.mrt", CInt(PrintType), "")
+                    GenerateReport("Exec pfRpSolvadexPickingList " & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo")), "SolvaDex", "S2GoPickList.mrt", CInt(PrintType), "")
                 ElseIf sReportType = "SHIPPINGLABEL" Then
                     ' The shipping label reads the same order procedure as ORDERLIST and only uses
                     ' a different layout.
-                    GenerateReport("Exec pfRpSolvadexOrder " & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo".ToString)), "SolvaDex", "S2GoShippingLabel.mrt", CInt(PrintType), "")
+                    GenerateReport("Exec pfRpSolvadexOrder " & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo")), "SolvaDex", "S2GoShippingLabel.mrt", CInt(PrintType), "")
                 End If
             Next
 

@@ -259,7 +259,7 @@ Public Class frmInCardVoucherRedeem
                                 If frmMain.FNBDataSet.AcCSDPromotionType.Count > 0 Then
                                     ' A serial coupon is refused if the bill already has a Z007
                                     ' row with the same plan and batch number.
-                                    If frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & result("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & result("voucherNo").ToString.Replace("'", "''").ToString & "'").Length > 0 Then
+                                    If frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & result("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & result("voucherNo").ToString.Replace("'", "''") & "'").Length > 0 Then
                                         FuncLib.ShowWaitDialog("Cannot Redeem Same Coupon Number.", True, "")
                                         Exit Sub
                                     End If

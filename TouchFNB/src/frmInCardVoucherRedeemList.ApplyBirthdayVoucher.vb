@@ -163,7 +163,7 @@ Partial Public Class frmInCardVoucherRedeemList
                                 If My.Forms.frmMain.FNBDataSet.AcCSDPromotionType.Count > 0 Then
                                     ' Single quotes are doubled to keep the values valid inside
                                     ' the filter literals.
-                                    Dim drCoupon() As DataRow = My.Forms.frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & obj("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & obj("voucherNo").ToString.Replace("'", "''").ToString & "'")
+                                    Dim drCoupon() As DataRow = My.Forms.frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & obj("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & obj("voucherNo").ToString.Replace("'", "''") & "'")
                                     If drCoupon.Length > 0 Then
                                         ' Exiting here or at the limit check leaves vouchers
                                         ' earlier in this loop already applied.

@@ -157,7 +157,7 @@ Partial Public Class frmInCardVoucherRedeemList
                                 If frmMain.FNBDataSet.AcCSDPromotionType.Count > 0 Then
                                     ' Single quotes are doubled so the codes stay literal inside
                                     ' the DataTable filter expression.
-                                    If frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & c("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & c("voucherNo").ToString.Replace("'", "''").ToString & "'").Length > 0 Then
+                                    If frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & c("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & c("voucherNo").ToString.Replace("'", "''") & "'").Length > 0 Then
                                         ShowWaitDialog("Cannot Redeem Same Coupon Number.", True, "")
                                         Exit Sub
                                     End If

@@ -388,13 +388,13 @@ Partial Public Class frmO2OEComOnlineOrder
 
             For Each onlinerow As Integer In SmartO2OEComOnlineOrderList.gvMaster.GetSelectedRows()
                 If First = True Then
-                    sDocumentNo = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(onlinerow, "DocumentNo".ToString())
+                    sDocumentNo = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(onlinerow, "DocumentNo")
 
                     First = False
                 Else
                     ' Document numbers are joined with commas into one parameter, e.g. rows A1, A2
                     ' and A3 give "A1,A2,A3".
-                    sDocumentNo = sDocumentNo + "," + SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(onlinerow, "DocumentNo".ToString())
+                    sDocumentNo = sDocumentNo + "," + SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(onlinerow, "DocumentNo")
                 End If
             Next
 
@@ -407,7 +407,7 @@ Partial Public Class frmO2OEComOnlineOrder
             GenerateReport(SQL, "SolvaDex", "S2GoPickListSummary.mrt", CInt(PrintType), "")
         Else
             For Each onlinerow As Integer In SmartO2OEComOnlineOrderList.gvMaster.GetSelectedRows()
-                sSelectedDocument = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(onlinerow, "DocumentNo".ToString())
+                sSelectedDocument = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(onlinerow, "DocumentNo")
 
                 If sReportType = "ORDERLIST" Then
                     SQL = "Exec pfRpSolvadexOrder " & stQuotedStr(sSelectedDocument)

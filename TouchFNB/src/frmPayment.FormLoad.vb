@@ -146,7 +146,7 @@ Partial Public Class frmPayment
         ' For a negative bill paid by neither card nor other, the payment amount defaults to the
         ' displayed total.
         If mNetAmount < 0 And txtCard.Text = "" And (txtOther.Text = "" Or (CDbl(txtOther.Text) = 0)) Then
-            txtPaymentAmount.Text = lblTotal.Text.ToString()
+            txtPaymentAmount.Text = lblTotal.Text
         End If
 
 

@@ -215,7 +215,7 @@ Public Class frmPineLabsTerminal
             ' other 4006 reply, and every 5121 reply, falls through to the delimited parse below.
             If FTransactionCode = "4006" Then
                 'Void Sales Response
-                If sCSVResponseText.ToUpper.ToString = "APPROVED" Then
+                If sCSVResponseText.ToUpper = "APPROVED" Then
                     Dim sSQL As String = "Select * from AcCSMPayment Where DocumentNo=" & FuncLib.stQuotedStr(frmMain.sSalesDocumentNo_ForRefund) &
                         " And AcPaymentCode=" & FuncLib.stQuotedStr(FPOSPaymentCode)
                     Dim MyTable As DataTable = FuncLib.OpenSql(sSQL)
@@ -299,7 +299,7 @@ Public Class frmPineLabsTerminal
                 End If
             Next i
 
-            If oResponse.F03_HostResponse.ToUpper.ToString = "APPROVED" Then
+            If oResponse.F03_HostResponse.ToUpper = "APPROVED" Then
                 TimerCountDown.Enabled = False
                 MarqueeProgressBarControl1.Properties.Stopped = True
 

@@ -459,7 +459,7 @@ Public Class frmPositionTable
             ShowWaitDialog("Table - " & txtTable.Text & " Already Exists", True)
             Return
         End If
-        AddTableRecord(lblSection.Text.ToString, 0, txtTable.Text)
+        AddTableRecord(lblSection.Text, 0, txtTable.Text)
         SetTableMenu()
         txtTable.Focus()
     End Sub

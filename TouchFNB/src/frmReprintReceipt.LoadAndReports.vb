@@ -125,7 +125,7 @@ Partial Public Class frmReprintReceipt
                 ' folder. For example, with StartupPath "C:\POS", "C:\POS\Report\CashSales\A.mrt"
                 ' becomes "CashSales\A.mrt". A returned string shorter than the prefix makes
                 ' Substring throw.
-                sReportPath = sSelectedMultiReport.Substring((Application.StartupPath + "\Report\").ToString.Length, sSelectedMultiReport.Length - (Application.StartupPath + "\Report\").ToString.Length)
+                sReportPath = sSelectedMultiReport.Substring((Application.StartupPath + "\Report\").Length, sSelectedMultiReport.Length - (Application.StartupPath + "\Report\").Length)
 
                 ' Only a preview asks for a printer. If the dialog is cancelled, the printer name
                 ' stays empty.
@@ -196,7 +196,7 @@ Partial Public Class frmReprintReceipt
                 Dim sPrinterName As String = ""
                 sSelectedMultiReport = frmMultiReport.ExecMultiReport("CashSales")
 
-                sReportPath = sSelectedMultiReport.Substring((Application.StartupPath + "\Report\").ToString.Length, sSelectedMultiReport.Length - (Application.StartupPath + "\Report\").ToString.Length)
+                sReportPath = sSelectedMultiReport.Substring((Application.StartupPath + "\Report\").Length, sSelectedMultiReport.Length - (Application.StartupPath + "\Report\").Length)
 
                 If PrintType = 0 Then
                     Dim dr As DialogResult = PrintDialog1.ShowDialog
@@ -242,7 +242,7 @@ Partial Public Class frmReprintReceipt
                 Dim sPrinterName As String = ""
                 sSelectedMultiReport = frmMultiReport.ExecMultiReport("CreditSales")
 
-                sReportPath = sSelectedMultiReport.Substring((Application.StartupPath + "\Report\").ToString.Length, sSelectedMultiReport.Length - (Application.StartupPath + "\Report\").ToString.Length)
+                sReportPath = sSelectedMultiReport.Substring((Application.StartupPath + "\Report\").Length, sSelectedMultiReport.Length - (Application.StartupPath + "\Report\").Length)
 
                 If PrintType = 0 Then
                     Dim dr As DialogResult = PrintDialog1.ShowDialog

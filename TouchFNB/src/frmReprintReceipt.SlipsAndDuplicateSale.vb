@@ -288,8 +288,8 @@ Partial Public Class frmReprintReceipt
                     ' assignment throws. Values are copied as text, and DBNull becomes an empty
                     ' string.
                     For i As Integer = 0 To dtCIM.Columns.Count - 1
-                        If Not arlCIM.Contains(dtCIM.Columns(i).ColumnName.ToString) Then
-                            drFNBCSM(dtCIM.Columns(i).ColumnName.ToString) = dtCIM.Rows(0)(dtCIM.Columns(i).ColumnName.ToString).ToString
+                        If Not arlCIM.Contains(dtCIM.Columns(i).ColumnName) Then
+                            drFNBCSM(dtCIM.Columns(i).ColumnName) = dtCIM.Rows(0)(dtCIM.Columns(i).ColumnName).ToString
                         End If
                     Next
                     drFNBCSM.EndEdit()
@@ -328,8 +328,8 @@ Partial Public Class frmReprintReceipt
                     dr1.BeginEdit()
 
                     For i As Integer = 0 To dtCID.Columns.Count - 1
-                        If Not arlCID.Contains(dtCID.Columns(i).ColumnName.ToString) Then
-                            dr1(dtCID.Columns(i).ColumnName.ToString) = dtCID.Rows(0)(dtCID.Columns(i).ColumnName.ToString).ToString
+                        If Not arlCID.Contains(dtCID.Columns(i).ColumnName) Then
+                            dr1(dtCID.Columns(i).ColumnName) = dtCID.Rows(0)(dtCID.Columns(i).ColumnName).ToString
                         End If
                     Next
                     dr1.EndEdit()

@@ -511,7 +511,7 @@ Public Class frmRevenueTerminal
                 Dim TransactionAmount As Decimal = 0
                 ' A settlement row is written only for reply codes 20, 21 and 26. Code 96 is the
                 ' cancel reply. Any other code with an approved response leaves the form open.
-                If newA920SalesResponse.TransactionCode = "20".ToString Or newA920SalesResponse.TransactionCode = "21".ToString Or newA920SalesResponse.TransactionCode = "26".ToString Then
+                If newA920SalesResponse.TransactionCode = "20" Or newA920SalesResponse.TransactionCode = "21" Or newA920SalesResponse.TransactionCode = "26" Then
                     'Insert into Settle table
                     If IsNumeric(newA920SalesResponse.F40_AmountTransaction) Then
                         ' This falls back to the requested amount only when F40 is missing or not

@@ -29,7 +29,7 @@ Public Class frmiPay88eWalletRequery
     Public Function RequeryTransaction() As IeWalletRequeryResult
         Dim receiptNo As String = txt_ReceiptNo.Text
         Dim amount As Double = 0
-        Dim isAmountParsed As Boolean = Double.TryParse(txtAmount.Text.ToString, amount)
+        Dim isAmountParsed As Boolean = Double.TryParse(txtAmount.Text, amount)
 
         Dim resTransaction As IeWalletRequeryResult = Nothing
         ' TryParse leaves amount at 0 on failure, and the requery still runs with 0 after this

@@ -343,7 +343,7 @@ Public Class LoyaltyTests
         Assert.Equal("00", confirmed.respCode)
         Dim keys As New SmartRMS
         Dim sec As New SmartAccLibrary.SmartAcc.Security.SmartAccSecurity(Convert.FromBase64String(keys.TripleDESSecretKey), Convert.FromBase64String(keys.TripleDESVectorKey))
-        Dim pin = Text.Encoding.UTF8.GetString(sec.Decrypt(Convert.FromBase64String(confirmed.stocks(0).pin1.ToString)))
+        Dim pin = Text.Encoding.UTF8.GetString(sec.Decrypt(Convert.FromBase64String(confirmed.stocks(0).pin1)))
         Assert.Matches("^\d{13}$", pin)
         Assert.Equal(5D, F.Rms.WalletBalance)
         Assert.Equal({"RMS_PINREQ_CONFIRM", "RMS_PINREQ_VERIFY"}, FuncLib.OpenSql("Select ServiceType From SysLogRMSTNGTerminal Where DocumentNo = 'R-1' And MessageType = 'SEND' Order By ServiceType").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
