@@ -118,7 +118,7 @@ Partial Public Class frmBarcodeLabelMulti
         ' Enter (key code 13) searches and then clears the box so the next scan starts empty.
         ' Empty text is ignored here, so the load-all prompt is only reached from the button or
         ' F10.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If txtValue.Text <> "" Then
                 btnSearch_Click(sender, e)
                 txtValue.Text = ""

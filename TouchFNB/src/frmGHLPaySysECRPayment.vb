@@ -133,8 +133,8 @@ Public Class frmGHLPaySysECRPayment
 		' The card type is read from the shared container, which a successful sale fills in.
 		Dim cardType As String = PaySysContainer.GetInstance().PaySysPaymentResult_CardType
 		Dim CardTypeEnum As PaySysCardTypeEnum = PaysysECRCardTypeEnumHelper.GetEnumByString(cardType)
-		' A zero enum value leaves lblStatus empty.
-		If CardTypeEnum <> 0 Then
+		' A card type of NONE leaves lblStatus empty.
+		If CardTypeEnum <> PaySysCardTypeEnum.NONE Then
 			lblStatus.Text = "Card Type: " & PaysysECRCardTypeEnumHelper.GetNameByEnum(CardTypeEnum)
 		End If
 		Dim firstProcessMessage = "PROCESSING VOID..."

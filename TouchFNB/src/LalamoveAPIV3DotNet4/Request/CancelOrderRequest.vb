@@ -60,7 +60,7 @@ Public Class CancelOrderRequest
         Dim httpResponse As HttpWebResponse = CType(response, HttpWebResponse)
         ' Only 204 No Content counts as cancelled. Any other status that reaches here, including
         ' 200, gives False.
-        If httpResponse.StatusCode = 204 Then
+        If httpResponse.StatusCode = HttpStatusCode.NoContent Then
             Return True
         Else
             Return False

@@ -68,7 +68,7 @@ Public Class ChangeDriverRequest
 
         Dim httpResponse As HttpWebResponse = CType(response, HttpWebResponse)
         ' Success is only 204 No Content. Any other status that reaches here returns False.
-        If httpResponse.StatusCode = 204 Then
+        If httpResponse.StatusCode = HttpStatusCode.NoContent Then
             Return True
         Else
             Return False
