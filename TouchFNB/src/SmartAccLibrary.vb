@@ -1,4 +1,4 @@
-' SmartAccLibrary: the maker's shared security helpers, written from their callers. The callers
+' SmartAccLibrary: the maker's shared security helpers. The callers
 ' import them as SmartAccLibrary.SmartAcc.Security.SmartAccSecurity and SmartAccLibrary.SmartAccSecureKey.
 Imports System.Configuration
 Imports System.Security.Cryptography
