@@ -4,39 +4,50 @@ Imports System.Threading
 
 Public Class GrabAPIHttpClientHelper
     ''' <summary>
-    ''' One HttpClient is shared by all requests. Either overload creates it on first use.
+    ''' One message handler is shared by all requests. Either overload creates it on first use.
     ''' </summary>
     Private Shared _HttpClient As HttpClient
+    Private Shared _Handler As HttpMessageHandler
+    Private Shared ReadOnly _Lock As New Object()
 
     Public Const BEARER_TOKEN_SCHEMA As String = "Bearer"
 
     Friend Shared Function GetHttpClientInstance() As HttpClient
-        If (_HttpClient Is Nothing) Then
-            ' Every request passes through the logging handler, which records it in the
-            ' WebRequestInfo container.
-            _HttpClient = New HttpClient(New HttpLoggingHandler(New HttpClientHandler()))
-            _HttpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
-            _HttpClient.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
-        End If
+        SyncLock _Lock
+            If (_HttpClient Is Nothing) Then
+                ' Every request passes through the logging handler, which records it in the
+                ' WebRequestInfo container.
+                _Handler = New HttpLoggingHandler(New HttpClientHandler())
+                _HttpClient = New HttpClient(_Handler, False)
+                _HttpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
+                _HttpClient.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
+            End If
+        End SyncLock
 
         Return _HttpClient
     End Function
 
     Friend Shared Function GetHttpClientInstance(ByVal schema As String, ByVal authenticationValue As String) As HttpClient
-        If (_HttpClient Is Nothing) Then
-            _HttpClient = New HttpClient(New HttpLoggingHandler(New HttpClientHandler()))
-            _HttpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
-            _HttpClient.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
-        End If
+        SyncLock _Lock
+            If (_HttpClient Is Nothing) Then
+                _Handler = New HttpLoggingHandler(New HttpClientHandler())
+                _HttpClient = New HttpClient(_Handler, False)
+                _HttpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
+                _HttpClient.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
+            End If
+        End SyncLock
 
-        ' Authorization is a default header on the shared client. Each call replaces it, so the
-        ' latest token applies to every later request.
-        If (_HttpClient.DefaultRequestHeaders.Contains("Authorization")) Then
-            _HttpClient.DefaultRequestHeaders.Remove("Authorization")
+        ' Authorization is a default header on a client made for this call over the shared
+        ' handler, so each caller's token applies only to its own requests.
+        Dim client As New HttpClient(_Handler, False)
+        client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
+        client.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
+        If (client.DefaultRequestHeaders.Contains("Authorization")) Then
+            client.DefaultRequestHeaders.Remove("Authorization")
         End If
-        _HttpClient.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(schema, authenticationValue)
+        client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(schema, authenticationValue)
 
-        Return _HttpClient
+        Return client
     End Function
 
 End Class
