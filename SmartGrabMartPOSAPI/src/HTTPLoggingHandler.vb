@@ -9,14 +9,16 @@ Friend Class HttpLoggingHandler
         Protected Overrides Async Function SendAsync(request As HttpRequestMessage, cancellationToken As Threading.CancellationToken) As Threading.Tasks.Task(Of HttpResponseMessage)
 
             Dim info As SmartGrabMart_POSAPI_WebRequestInfo_Container = SmartGrabMart_POSAPI_WebRequestInfo_Container.GetInstance()
-            ' RequestBody and ResponseBody are only set when content exists. Otherwise they keep
-            ' the previous call's values.
+            ' RequestBody is cleared when the request has no content. ResponseBody is only set when
+            ' content exists; otherwise it keeps the previous call's value.
             info.RequestURL = request.RequestUri.ToString()
 
             If (request.Content IsNot Nothing) Then
                 ' Buffering lets the body be read here and still be sent afterwards.
                 Await request.Content.LoadIntoBufferAsync()
                 info.RequestBody = Await request.Content.ReadAsStringAsync()
+            Else
+                info.RequestBody = Nothing
             End If
 
             info.RequestMessageInfo = request
