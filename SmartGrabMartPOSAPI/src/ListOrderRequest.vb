@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports System.Net.Http
 Imports System.Web
 Imports Newtonsoft.Json
@@ -51,7 +52,7 @@ Public Class ListOrderRequest : Implements IGrabMartPOSRequest
         Return String.Format("{0}?merchantId={1}&Date={2}&page={3}",
                              strBaseUrl,
                              HttpUtility.UrlEncode(merchantId),
-                             orderDate.ToString("yyyy-MM-dd"),
+                             orderDate.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture),
                              page
                              )
     End Function
