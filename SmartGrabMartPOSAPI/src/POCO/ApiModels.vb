@@ -1,5 +1,6 @@
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Converters
+Imports System.Globalization
 
 Namespace POCO
     Public Class NewOrderReadyTimeRequestBody
@@ -16,7 +17,7 @@ Namespace POCO
         ''' milliseconds always have three digits.
         ''' </summary>
         Private Function GetUTCString_OrderTime(orderTime As DateTime) As String
-            Return orderTime.ToUniversalTime().ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+            Return orderTime.ToUniversalTime().ToString("yyyy-MM-ddTHH:mm:ss.fffZ", CultureInfo.InvariantCulture)
 
         End Function
     End Class
