@@ -56,7 +56,7 @@ Public Class TemporarilyPauseStoreRequest : Implements IGrabMartPOSRequest
                 strURI,
                 response.StatusCode, JsonConvert.SerializeObject(requestBody), "", errMsg)
             End If
-            ' A 409 is logged here and then falls through. It is logged a second time below, and
+            ' A 409 is logged here and then falls through, and
             ' the method returns False.
             If response.StatusCode <> HttpStatusCode.Conflict Then
                 Throw New SmartGrabMart_POSAPI_WebException(errMsg, response)
@@ -65,7 +65,7 @@ Public Class TemporarilyPauseStoreRequest : Implements IGrabMartPOSRequest
         End If
 
 
-        If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
+        If response.IsSuccessStatusCode AndAlso Not String.IsNullOrEmpty(cashier) AndAlso Not String.IsNullOrEmpty(connectionString) Then
             LogHelper.InsertGrabMartAPILog(connectionString, cashier, "",
             "TemporarilyPauseStore",
             strURI,
