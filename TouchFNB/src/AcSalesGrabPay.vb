@@ -65,7 +65,7 @@ Where AcLocationID = " & stQuotedStr(DefaultSetting.sDefaultCounter) & " and AcT
     ''' </summary>
     Public Function GetRecord() As AcRazerInvoiceStoreSetting
         Try
-            Dim dbObj As New SqlClient.SqlConnection(_conn)
+            Using dbObj As New SqlClient.SqlConnection(_conn)
             dbObj.Open()
 
             Dim selectCommand As String
@@ -100,6 +100,7 @@ Where AcLocationID = " & stQuotedStr(DefaultSetting.sDefaultCounter) & " and AcT
             End If
 
             Return pd
+            End Using
 
         Catch ex As Exception
             Throw
