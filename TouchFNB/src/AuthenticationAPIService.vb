@@ -47,8 +47,8 @@ Public Class AuthenticationAPIService
         LWebClient.Headers.Add(HttpRequestHeader.ContentType, "application/json")
 
         ' ApiKey must already be Base64. With the username/password constructor it is Nothing, and
-        ' the header carries only "Basic ".
-        LWebClient.Headers.Add(HttpRequestHeader.Authorization, "Basic " & ApiKey)
+        ' the header carries the Base64 of Username:Password instead.
+        LWebClient.Headers.Add(HttpRequestHeader.Authorization, "Basic " & If(ApiKey, GetBased64AuthCode()))
 
 
         ' Posts an empty body. WebClient throws WebException on an error status.
