@@ -104,11 +104,13 @@ Public Class C200SaleTransactionECRRequest
 				Dim MAHTrxID = String.Empty
 				Dim AppTrxID = String.Empty
 
-				' The two 16-character transaction IDs are read only for replies longer than 158;
-				' shorter replies leave them empty.
+				' Each 16-character transaction ID is read only when the reply is long enough to hold it;
+				' otherwise it is left empty.
 				If readMessage.Length > 158 Then
 					MAHTrxID = readMessage.Substring(142, 16)
-					AppTrxID = readMessage.Substring(158, 16)
+					If readMessage.Length >= 174 Then
+						AppTrxID = readMessage.Substring(158, 16)
+					End If
 				End If
 
 				res = New ECR_Sale_Response With {
