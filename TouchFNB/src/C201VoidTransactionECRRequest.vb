@@ -67,9 +67,9 @@ Public Class C201VoidTransactionECRRequest
 				Dim AlipayTrxID = String.Empty
 				Dim CustomerID = String.Empty
 
-				' The three wallet ID fields are read only when the reply runs past the
-				' 50-character base record; otherwise they stay empty.
-				If readMessage.Length > 50 Then
+				' The three wallet ID fields are read only when the reply holds all of them,
+				' ending at 172 characters; otherwise they stay empty.
+				If readMessage.Length >= 172 Then
 					PartnerTrxID = readMessage.Substring(50, 32)
 					AlipayTrxID = readMessage.Substring(82, 64)
 					CustomerID = readMessage.Substring(146, 26)
