@@ -6,21 +6,21 @@ Public Class ECRResponseData
     Public Property StatusRemark As String
 
     ''' <summary>
-    ''' Returns JSON with the card number masked. Expects the reply to hold at least 23 characters.
+    ''' Returns JSON with the card number masked. A reply shorter than 23 characters has whatever follows position 4 masked.
     ''' </summary>
     Public Function GetLogMessage() As String
         Dim readData As String = Me.ReadData
         If String.IsNullOrEmpty(readData) Then Return String.Empty
 
-        Dim cardno As String = readData.Substring(4, 19)
+        Dim cardno As String = readData.Substring(Math.Min(4, readData.Length), Math.Max(0, Math.Min(19, readData.Length - 4)))
         Dim totalCharCount As Integer = cardno.Length
-        ' Pads the 13-character tag to the card field's 19 characters, giving
-        ' "CARDNOREMOVEDXXXXXX".
+        ' Pads the 13-character tag to the card field's length, giving
+        ' "CARDNOREMOVEDXXXXXX" for a full 19-character field.
         Dim FINAL_CARDNo As String = (("CARDNOREMOVED").PadRight(totalCharCount, "X"c))
 
         ' Replaces every occurrence of that text, and the masked copy leaves this object
         ' unchanged.
-        readData = readData.Replace(cardno, FINAL_CARDNo)
+        If cardno.Length > 0 Then readData = readData.Replace(cardno, FINAL_CARDNo)
         Dim logResponseData As ECRResponseData = New ECRResponseData With {
             .ReadData = readData,
             .StatusCode = Me.StatusCode,
