@@ -66,6 +66,7 @@ Public Class ECR_RefundTransaction_Response
         Dim obscure As ECR_RefundTransaction_Response = CType(Me.MemberwiseClone(), ECR_RefundTransaction_Response)
         obscure.CardNo = "REDACTED"
         obscure.CardholderName = "REDACTED"
+        obscure.ECRResponseData = Nothing
         Return Newtonsoft.Json.JsonConvert.SerializeObject(obscure)
     End Function
 
@@ -267,7 +268,7 @@ Public Class ECR_Refund_Response_Factory
                 .Mid = sMID,
                 .MAHTrxID = sTransNo,
                 .AppTrxID = sAppTrxID,
-                .ProductBrand = sCustomerID,
+                .CustomerID = sCustomerID,
                 .TotalRMB = sTotalRMB,
                 .ExhangeRate = sExhangeRate
             }
