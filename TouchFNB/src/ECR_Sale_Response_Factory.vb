@@ -112,17 +112,17 @@ Public Class ECR_Sale_Response_Factory
             Dim hostNo As String = ReadData.Substring(18, 2)
             Dim TID As String = ReadData.Substring(20, 8)
             Dim MID As String = ReadData.Substring(28, 15)
-            Dim MAHTrxID As String = ReadData.Substring(33, 40)
-            Dim AppTrxID As String = ReadData.Substring(73, 40)
-            Dim ProductBrand As String = ReadData.Substring(113, 40)
+            Dim MAHTrxID As String = ReadData.Substring(43, 40)
+            Dim AppTrxID As String = ReadData.Substring(83, 40)
+            Dim ProductBrand As String = ReadData.Substring(123, 40)
 
             Dim TotalRMB As String = String.Empty
             Dim ExhangeRate As String = String.Empty
-            ' Total RMB and exchange rate are optional. A reply of 153 characters or fewer leaves
+            ' Total RMB and exchange rate are optional. A reply of 163 characters or fewer leaves
             ' them empty.
-            If ecrResponse.ReadData.Length > 153 Then
-                TotalRMB = ReadData.Substring(153, 16)
-                ExhangeRate = ReadData.Substring(169, 16)
+            If ecrResponse.ReadData.Length > 163 Then
+                TotalRMB = ReadData.Substring(163, 16)
+                ExhangeRate = ReadData.Substring(179, 16)
 
             End If
             response = New ECR_Sale_Response With {.ECRResponseData = ecrResponse, .ResponseMsg = ackno, .StatusCode = statusCode, .TransactionTrace = transactionTrace, .BatchNumber = batchNo, .HostNo = hostNo, .TID = TID, .Mid = MID, .MAHTrxID = MAHTrxID, .AppTrxID = AppTrxID, .ProductBrand = ProductBrand, .TotalRMB = TotalRMB, .ExhangeRate = ExhangeRate}
