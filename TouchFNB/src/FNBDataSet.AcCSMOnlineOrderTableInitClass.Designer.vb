@@ -311,7 +311,7 @@ Partial Public Class FNBDataSet
             Me.columnShipAddress1.Caption = "Ship Address 1"
             Me.columnShipAddress1.MaxLength = 100
             Me.columnShipAddress2.Caption = "Ship Address 2"
-            Me.columnShipAddress2.MaxLength = 50
+            Me.columnShipAddress2.MaxLength = 100
             Me.columnShipAddress3.Caption = "Ship Address 3"
             Me.columnShipAddress3.MaxLength = 100
             Me.columnShipAddress4.Caption = "Ship Address 4"
