@@ -281,7 +281,7 @@ Namespace FNBDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT Amount, CashierId, Counter, CreateBy, CreateDate, CshInOut, DocumentDate, "& _ 
                 "DocumentNo, DocumentTime, EditBy, EditDate, IsSync, Notes, SupervisorId, Terminal"& _ 
-                " FROM AcCshInOut WHERE (MONTH(DocumentDate) = MONTH(GETDATE())) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY "& _ 
+                " FROM AcCshInOut WHERE (MONTH(DocumentDate) = MONTH(GETDATE())) AND (YEAR(DocumentDate) = YEAR(GETDATE())) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY "& _ 
                 "DocumentTime DESC"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
         End Sub
