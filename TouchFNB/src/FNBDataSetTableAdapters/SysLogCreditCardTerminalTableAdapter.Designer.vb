@@ -202,7 +202,7 @@ Namespace FNBDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT IntegrationType, DocumentNo, MessageData, MessageDataType, UserCode, TrxD"& _ 
+            Me._commandCollection(0).CommandText = "SELECT RecordID, IntegrationType, DocumentNo, MessageData, MessageDataType, UserCode, TrxD"& _ 
                 "ate, IsSync, TerminalID FROM SysLogCreditCardTerminal"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
