@@ -778,6 +778,18 @@ Public Class GHLCreditCard
             End If
 
         Catch ex As Exception
+            ResStatusCode = String.Empty
+            ResText = String.Empty
+            ResApprovalCode = String.Empty
+            ResTraceId = String.Empty
+            ResTerminalID = String.Empty
+            ResMerchantID = String.Empty
+            ResCardType = String.Empty
+            ResCardPAN = String.Empty
+            ResExpiryDate = String.Empty
+            ResBatchNumber = String.Empty
+            ResRetrievalReferenceNumber = String.Empty
+            ResCardHolderName = String.Empty
             MsgBox(ResResponseRaw)
         End Try
     End Sub
