@@ -148,11 +148,12 @@ from dbo.AcRazerDirectPaymentLinkCallback cb
 
         If dataTable.Rows.Count < 1 Then Return forReturn.ToArray()
         Dim dataView As DataView = dataTable.DefaultView
-        ' Rows are processed newest first. When an order has several callbacks, each one updates
-        ' the local record, so the last write for that order comes from its oldest callback.
+        ' Rows are processed newest first. When an order has several callbacks, only the first
+        ' (newest) one updates the local record for that order.
         dataView.Sort = "CreateDate desc"
 
         Dim sortedDataTable As DataTable = dataView.ToTable()
+        Dim updatedOrderIDs As New HashSet(Of String)()
 
         For Each row As DataRow In sortedDataTable.Rows
             Dim callbackRecord As New AcRazerDirectPaymentLinkCallback()
@@ -185,7 +186,9 @@ from dbo.AcRazerDirectPaymentLinkCallback cb
 
             Dim orderDocumentNo As String = orderID
             Dim callbackstatus As String = row("status").ToString()
-            UpdateStatusToLocalAcCSMRazerPaymentRecord(orderDocumentNo, callbackstatus)
+            If updatedOrderIDs.Add(orderDocumentNo) Then
+                UpdateStatusToLocalAcCSMRazerPaymentRecord(orderDocumentNo, callbackstatus)
+            End If
 
         Next
 
