@@ -36,8 +36,9 @@ Public Class GivadoException
                 ' read.
                 If wex.Response.ContentLength > 0 Then
                     Dim responseBodyObject = ""
-                    Dim stream As StreamReader = New StreamReader(wex.Response.GetResponseStream())
-                    responseBodyObject = stream.ReadToEnd()
+                    Using stream As StreamReader = New StreamReader(wex.Response.GetResponseStream())
+                        responseBodyObject = stream.ReadToEnd()
+                    End Using
                     sb.AppendLine("Response body: " + responseBodyObject)
                 End If
             End If
