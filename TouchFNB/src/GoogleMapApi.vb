@@ -24,8 +24,10 @@ Public Class GeoCodeRequest
         'perform get
         Dim request = WebRequest.Create(finalURL)
         request.Method = _httpMethod
-        Dim response = request.GetResponse()
-        Dim jsonResult As String = ProcessWebResponse(response)
+        Dim jsonResult As String
+        Using response = request.GetResponse()
+            jsonResult = ProcessWebResponse(response)
+        End Using
 
 
         Dim jsonResponse As GoogleAPIGeoCodeResponse = JsonConvert.DeserializeObject(Of GoogleAPIGeoCodeResponse)(jsonResult)
@@ -36,10 +38,11 @@ Public Class GeoCodeRequest
 
     Public Function ProcessWebResponse(ByVal apiResponse As WebResponse) As String
         Dim responseStream = apiResponse.GetResponseStream()
-        Dim responseStr = New System.IO.StreamReader(responseStream)
-        Dim output = responseStr.ReadToEnd()
+        Using responseStr = New System.IO.StreamReader(responseStream)
+            Dim output = responseStr.ReadToEnd()
 
-        Return output
+            Return output
+        End Using
     End Function
 End Class
 ''' <summary>
