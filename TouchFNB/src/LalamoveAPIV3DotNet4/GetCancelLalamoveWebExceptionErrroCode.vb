@@ -9,6 +9,9 @@ Public Module HandleCancelRequestWebException
     ''' </summary>
     Public Function GetCancelLalamoveWebExceptionErrroCode(ByVal webEx As WebException) As String
         Dim httpWebResp As HttpWebResponse = CType(webEx.Response, HttpWebResponse)
+        If httpWebResp Is Nothing Then
+            Return Nothing
+        End If
         ' For example, status 422 with description "Unprocessable Entity" gives errMsg "422
         ' Unprocessable Entity".
         Dim statusCode As String = CInt(httpWebResp.StatusCode)
