@@ -32,8 +32,7 @@ Public Class LalamoveAutoPrintContainer
         ' Because the field is WithEvents, assigning a new Timer moves the Elapsed handler onto
         ' it.
         _AutoRefreshTimer = New Timers.Timer
-        ' Interval is in milliseconds: 2 Minutes gives 120 seconds, which is 120000 ms. A value of
-        ' 0 makes the setter throw ArgumentException.
+        ' Interval is in milliseconds: 2 Minutes gives 120 seconds, which is 120000 ms.
         _AutoRefreshTimer.Interval = _autoRefreshInterval * 1000
         _AutoRefreshTimer.Stop()
     End Sub
@@ -47,7 +46,7 @@ Public Class LalamoveAutoPrintContainer
 
         Dim timerSpan As TimeSpan
 
-        ' An unmatched unit leaves timerSpan at zero, so the interval becomes 0.
+        ' An unmatched unit leaves timerSpan at zero, so the previous interval is kept.
         Select Case timeFormat
             Case frmLalamoveDeliveryOrder.AutoRefreshTimeFormatList.Seconds.ToString
                 timerSpan = TimeSpan.FromSeconds(intervalInTimeFormat)
@@ -58,7 +57,9 @@ Public Class LalamoveAutoPrintContainer
         End Select
 
         ' For example, 5 Minutes gives 300.
-        _autoRefreshInterval = Convert.ToInt32(timerSpan.TotalSeconds)
+        If timerSpan.TotalSeconds > 0 Then
+            _autoRefreshInterval = Convert.ToInt32(timerSpan.TotalSeconds)
+        End If
     End Sub
 
     Public Shared Function GetInstance() As LalamoveAutoPrintContainer
