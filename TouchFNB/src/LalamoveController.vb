@@ -56,6 +56,7 @@ Public Class LalamoveDriverController
                 CatchError(97200, "Failed to load driver image. Image url: " + imageUrl, ex.ToString)
             End Try
         End If
+        wc.Dispose()
 
         ' driverLocation.location is read without a null check, so a location response is required
         ' here.
