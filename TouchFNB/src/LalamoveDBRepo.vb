@@ -175,9 +175,8 @@ Public Module LalamoveDBRepo
             DateTime.TryParse(alreadyHaveData.Rows(0)("CreateAt").ToString, _createAt)
             _createBy = alreadyHaveData.Rows(0)("CreateBy").ToString
         End If
-        ' EditBy takes dbParam.CreateBy when it is set. It falls back to the logged-in or
-        ' auto-print cashier only when it is empty.
-        Dim _editBy As String = doCreateBy
+        ' EditBy is the logged-in cashier, or the auto-print cashier when none is logged in.
+        Dim _editBy As String = If(String.IsNullOrEmpty(frmLogin.sCashier), LalamoveAutoPrintContainer.GetInstance.CashierName, frmLogin.sCashier)
         Dim _editAt As String = Date.Now
 
         Dim updated As Integer = tblAdapt.UpdateByGUID(
