@@ -273,8 +273,8 @@ Namespace LalamoveDataSetTableAdapters
                 "@InCardNo, @InCardName, @InCardOpenPointBalance, @InCardPointBalance, @InCardAmou"& _ 
                 "ntAvailable, @InCardSaleApprovalNo, @InCardPointCollect, @InCardRedeemApprovalNo,"& _ 
                 " @InCardRedeemAmount, @InCardPointRedeem, @IsGSTReg, @fGSTAmt, @fGSTAmtExc, @Tax1"& _ 
-                "fGSTAmt, @Tax1WGST, @Tax1WOGST, @fGSTAmtDep, @IsTax1CompoundTax, @Tax1AcGstTaxCo"& _ 
-                "de, @fGstRate, @InCardOpenCreditBalance, @CustomerName, @IncardRemark1, @IncardRe"& _ 
+                "fGSTAmt, @Tax1WGST, @Tax1WOGST, @fGSTAmtDep, @IsTax1CompoundTax, @Tam8NnEvcWdiMewb"& _ 
+                ", @fGstRate, @InCardOpenCreditBalance, @CustomerName, @IncardRemark1, @IncardRe"& _ 
                 "mark2, @IsEnableSVT, @IsEnableSLT, @ParcelHandlingMethod);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT DocumentNo, CardID, DocumentDate, SalesPerson, Area, ShipV"& _ 
                 "ia, ShipAttention, ShipAddress1, ShipAddress2, ShipAddress3, ShipAddress4, ShipT"& _ 
                 "el1, ShipTel2, Amount, Discount, Tax, Remark, CreateBy, CreateDate, EditBy, EditD"& _ 
