@@ -131,7 +131,7 @@ Namespace LookUpDataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT        a.Section, a.Code, a.Position, b.ReservationDate, m.SalesPerson, m."& _ 
                 "Cashier, m.DocumentNo, m.CreateDate, m.DocumentTime, m.Pax, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         CASE WHEN b.CreateBy IS NULL THEN m.CreateBy ELSE b.CreateBy EN"& _ 
-                "D AS CreateBy, ROUND(DATEDIFF(mi, m.DocumentTime, GETDATE()) / 60, 0) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "D AS CreateBy, ROUND(DATEDIFF(mi, m.CreateDate, GETDATE()) / 60, 0) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         AS ElapseHour, DATEDIFF(mi, m.CreateDate, GETDATE()) % 60 AS E"& _ 
                 "lapseMinutes, m.IsPrinted, d.TableNo, m.TableNo AS MasterTableNo, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         CASE WHEN m.TableNo = d .TableNo THEN 'O' WHEN b.TableNo IS NU"& _ 
