@@ -4,20 +4,20 @@
 ''' reads as 0 or "" and not as Nothing.
 ''' </summary>
 Public Class SmartMagento_OrderAPI_GetOrders_Order_ExtensionAttributes_ShippingAssignments_Items
-    Public Property amount_refunded As Integer = 0
+    Public Property amount_refunded As Decimal = 0
     Public Property applied_rule_ids As String = String.Empty
-    Public Property base_amount_refunded As Integer = 0
+    Public Property base_amount_refunded As Decimal = 0
     Public Property base_discount_amount As Decimal = 0
     Public Property base_discount_invoiced As Decimal = 0
-    Public Property base_discount_tax_compensation_amount As Integer = 0
+    Public Property base_discount_tax_compensation_amount As Decimal = 0
     Public Property base_original_price As Decimal = 0
     Public Property base_price As Decimal = 0
     Public Property base_price_incl_tax As Decimal = 0
     Public Property base_row_invoiced As Decimal = 0
     Public Property base_row_total As Decimal = 0
     Public Property base_row_total_incl_tax As Decimal = 0
-    Public Property base_tax_amount As Integer = 0
-    Public Property base_tax_invoiced As Integer = 0
+    Public Property base_tax_amount As Decimal = 0
+    Public Property base_tax_invoiced As Decimal = 0
     ''' <summary>
     ''' Timestamps are kept as the text received and are not parsed here, so any date comparison
     ''' must convert them first.
@@ -27,8 +27,8 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order_ExtensionAttributes_ShippingA
     Public Property discount_invoiced As Decimal = 0
     Public Property discount_percent As Integer = 0
     Public Property free_shipping As Integer = 0
-    Public Property discount_tax_compensation_amount As Integer = 0
-    Public Property discount_tax_compensation_canceled As Integer = 0
+    Public Property discount_tax_compensation_amount As Decimal = 0
+    Public Property discount_tax_compensation_canceled As Decimal = 0
     Public Property is_qty_decimal As Integer = 0
     Public Property is_virtual As Integer = 0
     Public Property item_id As Integer = 0
@@ -52,14 +52,14 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order_ExtensionAttributes_ShippingA
     Public Property row_weight As Decimal = 0
     Public Property sku As String = String.Empty
     Public Property store_id As Integer = 0
-    Public Property tax_amount As Integer = 0
-    Public Property tax_canceled As Integer = 0
-    Public Property tax_invoiced As Integer = 0
-    Public Property tax_percent As Integer = 0
+    Public Property tax_amount As Decimal = 0
+    Public Property tax_canceled As Decimal = 0
+    Public Property tax_invoiced As Decimal = 0
+    Public Property tax_percent As Decimal = 0
     Public Property updated_at As String = String.Empty
     Public Property weight As Decimal = 0
-    Public Property base_discount_tax_compensation_invoiced As Integer = 0
-    Public Property discount_tax_compensation_invoiced As Integer = 0
+    Public Property base_discount_tax_compensation_invoiced As Decimal = 0
+    Public Property discount_tax_compensation_invoiced As Decimal = 0
     Public Property weee_tax_applied As String = String.Empty
 
 End Class
