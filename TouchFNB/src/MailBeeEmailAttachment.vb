@@ -38,8 +38,8 @@ Public Class MailBeeEmailAttachment
     End Function
 
     ''' <summary>
-    ''' Errors are reported through CatchError and not rethrown, so callers can get back a report
-    ''' that was never rendered.
+    ''' Errors are reported through CatchError and then rethrown, so callers never get back a report
+    ''' that was not rendered.
     ''' </summary>
     Private Function GenerateReceiptRender(ByVal SqlStr As String, ByVal sDataTableName As String, _
                                            ByVal sReportName As String, PrintType As Integer, ByVal CreditCardPayment As String) As StiReport
@@ -65,6 +65,7 @@ Public Class MailBeeEmailAttachment
 
         Catch ex As Exception
             FuncLib.CatchError(50072, "Error Generating Report for email Attachment.", ex.Message)
+            Throw
         End Try
 
         Return GenerateReceiptNoPrint
