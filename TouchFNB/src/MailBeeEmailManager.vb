@@ -132,10 +132,10 @@ Public Class MailBeeEmailManager
         smtpServer.Timeout = _EmailSetting.MailServerTimeoutSeconds
 
         If _EmailSetting.IsEnableSSL Then
-            smtpServer.SslMode = MailBee.Security.SslStartupMode.UseStartTlsIfSupported
+            smtpServer.SslMode = MailBee.Security.SslStartupMode.UseStartTls
         End If
-        ' With SSL enabled, STARTTLS is used only if the server offers it. Otherwise the session
-        ' is unencrypted.
+        ' With SSL enabled, STARTTLS is required, and the send fails if the server does not
+        ' offer it.
         smtpServer.SslProtocol = MailBee.Security.SecurityProtocol.Auto
 
         smtpServer.MaxConnectionCount = -1
