@@ -1,3 +1,5 @@
+Imports Newtonsoft.Json
+
 ''' <summary>
 ''' All fields are strings, so Json.NET sends every value quoted, e.g. notify as "1" rather than 1.
 ''' </summary>
@@ -8,6 +10,7 @@ Public Class O2OEComUpdateOrderHistory
 End Class
 Public Class O2OEComUpdateOrderHistoryResult
     Public Property success As String
+    <JsonProperty("error")>
     Public Property _error As String
 End Class
 
@@ -17,6 +20,7 @@ End Class
 
 Public Class O2OEComUpdateOrderStatusResult
     Public Property success As String
+    <JsonProperty("error")>
     Public Property _error As String
 End Class
 
