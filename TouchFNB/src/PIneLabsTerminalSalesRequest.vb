@@ -27,6 +27,7 @@ Public Class PineLabsTerminalSalesRequest
             str.Append(PineLabsTerminalBaseRequest.FieldSeperator)
             str.Append(PineLabsTerminalBaseRequest.FieldSeperator)
             str.Append(PineLabsTerminalBaseRequest.FieldSeperator)
+            str.Append(PineLabsTerminalBaseRequest.FieldSeperator)
             Return str.ToString
         End Get
     End Property
