@@ -158,7 +158,7 @@ Public Class POSCarPromotionZ001BestBuy
                 dsNewType("PromotionBatchID") = "1"
                 AcCsdPromotionType.Rows.Add(dsNewType)
 
-            Else
+            ElseIf Convert.ToDecimal(oRow("PromoPrice")) < fPromoPrice Then
                 'Remove AcPromotionSettingID='Z001' if there is any
                 Dim PromoTypes = AcCsdPromotionType.Select("ItemNo='" + oRow("ItemNo").ToString + "' And AcPromotionSettingID='Z001'")
                 For Each PromoTypeRow In PromoTypes
