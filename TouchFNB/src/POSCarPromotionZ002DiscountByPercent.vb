@@ -149,7 +149,7 @@ Public Class POSCarPromotionZ002DiscountByPercent
                 dsNewType("PromotionSchID") = objRows(0)("BonusBuyDescription").ToString
                 dsNewType("PromotionBatchID") = "1"
                 AcCsdPromotionType.Rows.Add(dsNewType)
-            Else
+            ElseIf Convert.ToDecimal(oRow("PromoPrice")) < fPromoPrice Then
                 'Remove AcPromotionSettingID='Z002' if there is any
                 Dim PromoTypes = AcCsdPromotionType.Select("ItemNo='" + oRow("ItemNo").ToString + "' And AcPromotionSettingID='Z002'")
                 For Each PromoTypeRow In PromoTypes
