@@ -91,6 +91,7 @@ Public Class POSCarPromotionZ003VolumnDiscount
     ''' a pair keep the location, date and membership that were in effect at its first lookup.
     ''' </summary>
     Public Function FindBarcode(ByVal strStockID As String, ByVal strUOMID As String, ByVal bIsPriceBookExclude As Boolean) As DataRow()
+        If bIsPriceBookExclude Then Return New DataRow() {}
         ' Quotes are doubled so the DataTable filter expression stays well-formed.
         Dim drResult() As DataRow = Me.FPromotionTableCache.Select("BuyStockID='" & strStockID.Replace("'", "''") _
                                                                    & "' And BuyUOMID='" & strUOMID.Replace("'", "''") & "'")
@@ -408,9 +409,9 @@ Public Class POSCarPromotionZ003VolumnDiscount
             Next
 
             If nZ003PromoQty > 0 Then
-                ' Each granted get unit consumes nBuyQty buy units. Example: 2 get units at buy 3
-                ' mark 6 buy units.
-                Dim nBuyableQty As Decimal = nZ003PromoQty * nBuyQty
+                ' Each set of nGetQty granted get units consumes nBuyQty buy units. Example: 2 get
+                ' units at buy 3 get 1 mark 6 buy units.
+                Dim nBuyableQty As Decimal = Math.Ceiling(nZ003PromoQty / nGetQty) * nBuyQty
                 ' Buy units are charged to the highest PriceInput lines first.
                 Dim drZ003BuyIDs As DataRow() = Me.TargetStockList.Select("Z003BuyID='" & drcsproProfile("BonusBuyNumber").ToString.Replace("'", "''") & "'", "PriceInput DESC, ItemNo ASC")
 
