@@ -430,7 +430,7 @@ Public Class POSCarPromotionZ004QuantityDiscount
                 For i As Integer = 0 To sGroupByColumns.Length - 1
                     filter.Append(sGroupByColumns(i))
                     filter.Append(" = '")
-                    filter.Append(dr(sGroupByColumns(i)))
+                    filter.Append(dr(sGroupByColumns(i)).ToString.Replace("'", "''"))
                     filter.Append("' ")
                     If (i < sGroupByColumns.Length - 1) Then filter.Append(" AND ")
                 Next
