@@ -187,7 +187,7 @@ Public Class POSCarPromotionZ004TierPricing
 
                         ' Z003 units are taken back only if the tier price is lower. Z003 is
                         ' queued once in PromoRecalculateList so it can be worked out again.
-                        If CDec(drEV.Item("Z003PromoQty")) > 0 And CDec(drW("PromoPrice")) < CDec(drEV.Item("Z003PromoPrice")) Then
+                        If CDec(drEV.Item("Z003PromoQty")) > 0 And CDec(drW("PromoPrice")) < CDec(drEV.Item("Z003PromoPrice")) And CDec(drW("PromoPrice")) < CDec(drEV.Item("PromoPrice")) Then
                             Dim drRow() As DataRow
                             drRow = PromoRecalculateList.Select("ProfileID='Z003'")
                             If drRow.Length = 0 Then
@@ -206,7 +206,7 @@ Public Class POSCarPromotionZ004TierPricing
                         End If
 
                         ' Same take-back as Z003, for Z005.
-                        If CDec(drEV.Item("Z005PromoQty")) > 0 And CDec(drW("PromoPrice")) < CDec(drEV.Item("Z005PromoPrice")) Then
+                        If CDec(drEV.Item("Z005PromoQty")) > 0 And CDec(drW("PromoPrice")) < CDec(drEV.Item("Z005PromoPrice")) And CDec(drW("PromoPrice")) < CDec(drEV.Item("PromoPrice")) Then
                             Dim drRow() As DataRow
                             drRow = PromoRecalculateList.Select("ProfileID='Z005'")
                             If drRow.Length = 0 Then
@@ -254,9 +254,9 @@ Public Class POSCarPromotionZ004TierPricing
                             drIns("DocumentNo") = drEV.Item("DocumentNo").ToString
                             drIns("ItemNo") = drEV.Item("ItemNo").ToString
 
-                            ' Based on the line's whole UomQty, which is also stored as the batch
-                            ' ID. Example: 1.50 x 4 gives 6.00.
-                            drIns("DiscountValue") = Math.Round(CDec(drEV.Item("Z004TierDiscPerQty")) * CDec(drEV.Item("UomQty")), 2)
+                            ' Based on the units claimed by the tier; the line's UomQty is stored
+                            ' as the batch ID. Example: 1.50 x 4 gives 6.00.
+                            drIns("DiscountValue") = Math.Round(CDec(drEV.Item("Z004TierDiscPerQty")) * CDec(drEV.Item("Z004TierPromoQty")), 2)
                             drIns("AcPromotionSettingID") = "Z004Tier"
                             drIns("PromotionPlanID") = drW.Item("BonusBuyNumber").ToString
                             drIns("PromotionSchID") = drW.Item("BonusBuyDescription").ToString
@@ -295,7 +295,7 @@ Public Class POSCarPromotionZ004TierPricing
                 For i As Integer = 0 To sGroupByColumns.Length - 1
                     filter.Append(sGroupByColumns(i))
                     filter.Append(" = '")
-                    filter.Append(dr(sGroupByColumns(i)))
+                    filter.Append(dr(sGroupByColumns(i)).ToString.Replace("'", "''"))
                     filter.Append("' ")
                     If (i < sGroupByColumns.Length - 1) Then filter.Append(" AND ")
                 Next
