@@ -269,7 +269,7 @@ Public Class POSCarPromotionZ005MixAndMatch
 
                     ' This line is both a buy and a get item, so one set needs BuyQty + GetQty
                     ' units from the same pool.
-                    If dr("Z005BuyID").ToString() <> String.Empty Then
+                    If dr("Z005BuyID").ToString() = pr("BonusBuyNumber").ToString() Then
                         AppliedQty = currentSetQty
                         getCounter = 0
                         z005PromoQty = 0.0
