@@ -89,6 +89,8 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
         FPromotionTableCache.Columns.Add("MaxLimit", GetType(Decimal))
         FPromotionTableCache.Columns.Add("MinValue", GetType(Decimal))
         FPromotionTableCache.Columns.Add("BonusBuyDescription")
+        FPromotionTableCache.Columns.Add("BuyStockID")
+        FPromotionTableCache.Columns.Add("BuyUOMID")
 
         FStockCheckTable = New DataTable
         FStockCheckTable.Columns.Add("AcStockID")
@@ -425,6 +427,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                 ' checks at 221 and 516 can find it.
                                 dtrAcPromoDet("VoucherNonCoExists") = tbPromoRow("IsNonCoExist").ToString
                                 frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(dtrAcPromoDet)
+                                aryRow.EndEdit()
 
                             Next
                         Else
@@ -480,6 +483,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                     If dActualDiscountFixPrice <= 0 Then Exit For
                                     If CDec(aryRow("UomQty")) < 0 Then Continue For
                                     aryRow.BeginEdit()
+                                    dActualDivDiscountFixPrice = dActualDiscountFixPrice
                                     'check the left over discount value can pass to the current item
                                     Dim dtmpIteOriDis As Decimal = CDec(aryRow("ItemTotal")) - CDec(aryRow("Z007AutoFixDiscAmt")) - CDec(aryRow("Z007FixDiscAmt"))
                                     If dActualDivDiscountFixPrice > dtmpIteOriDis Then
@@ -685,6 +689,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                 End If
 
                 While dDivSWRound > 0
+                    dActualDiscountFixPriceSW = dActualDiscountLimit
                     'the target stock is the stock that has been given the Z007Auto fixed price
                     Dim Z007TargetStockList = TargetStockList.Select("Z007Auto='Y'")
                     Dim strVoucherStockID As String = String.Empty
@@ -729,6 +734,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                             dtrAcPromoDet("VoucherValue") = dActualDiscountLimit
                             dtrAcPromoDet("VoucherNonCoExists") = tbPromoSWDayRow("IsNonCoExist").ToString
                             frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(dtrAcPromoDet)
+                            aryRow.EndEdit()
 
                         Next
                     Else
@@ -780,6 +786,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                 'no give discount for qty line in minus
                                 If CDec(aryRow("UomQty")) < 0 Then Continue For
                                 aryRow.BeginEdit()
+                                dDivSWDiscount = dActualDiscountFixPriceSW
                                 'check the left discount for this row can pass to this item or not
                                 Dim dtmpIteOriDis As Decimal = CDec(aryRow("ItemTotal")) - CDec(aryRow("Z007AutoFixDiscAmt")) - CDec(aryRow("Z007FixDiscAmt"))
                                 ' When the line's open value is smaller than the leftover, the
