@@ -358,8 +358,8 @@ Public Class POSCarPromotionZ008PurchaseWithPurchase
                                     dStockQty = CType(dRow("UOMQty"), Decimal)
                                     dPromoQty = CType(dRow("ItemPromoQty"), Decimal)
                                     dTotalApplyQty = dStockQty - dPromoQty
-                                    ' Only when the Z008 price beats the line's current price.
-                                    If CType(dRow("Z008PromoPrice"), Decimal) < CType(dRow("PromoPrice"), Decimal) Then
+                                    ' Only when the Z008 price beats the line's current price and the bill floor allows one unit.
+                                    If CType(dRow("Z008PromoPrice"), Decimal) < CType(dRow("PromoPrice"), Decimal) And dBillAmount - CType(dRow("PromoPrice"), Decimal) >= GetMinValue Then
                                         '3003
                                         If CType(dRow("Z003PromoQty"), Decimal) > 0 And CType(dRow("Z008PromoPrice"), Decimal) < CType(dRow("Z003PromoPrice"), Decimal) Then
                                             ' The Z008 price beats the price Z003 gave this
@@ -455,7 +455,7 @@ Public Class POSCarPromotionZ008PurchaseWithPurchase
                                             If intloop > 0 Then
                                                 dRow.BeginEdit()
                                                 dRow("Z008") = "Y"
-                                                dRow("Z008PromoQty") = intloop
+                                                dRow("Z008PromoQty") = CType(dRow("Z008PromoQty"), Decimal) + intloop
                                                 Dim drKey As DataRow = Me.AcCsdPromotionType.NewRow()
                                                 drKey("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
                                                 drKey("DocumentNo") = dRow("DocumentNo").ToString
