@@ -193,8 +193,8 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                         '----------------------------------------------
                         If itemBarcodeText.ToUpper <> itemBarcodeAdd.ToUpper Then
                             ' With both factors 1 this is Floor(remainQty), so 2.5 main units
-                            ' allow 2 add-on units. It is not capped by tatgetRemainQty; the line
-                            ' walk below caps it by each line's free units.
+                            ' allow 2 add-on units. It is capped by tatgetRemainQty below, and the
+                            ' line walk caps it by each line's free units.
                             itemBarcodeQty = Math.Floor(remainQty / baseValue) * addOnValue
                         Else
                             ' Rows where the item is its own add-on are handled in the second pass
@@ -221,6 +221,9 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
 
                                 If tatgetRemainQty <= 0 Then
                                     Continue For
+                                End If
+                                If itemBarcodeQty > tatgetRemainQty Then
+                                    itemBarcodeQty = tatgetRemainQty
                                 End If
                             End If
                         End If
