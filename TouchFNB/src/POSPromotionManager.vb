@@ -230,10 +230,10 @@ Public Class POSPromotionManager
         For Each profileRow As DataRow In FPromoRecalculateList.Rows
             If profileRow.Item("ProfileID").ToString = "Z004" Then
 
-                ' Every row is written here, with no check for deleted rows. A DataRow in Deleted
-                ' state throws when written, so the stock table must hold no deleted rows while a
-                ' profile is listed.
+                ' A DataRow in Deleted state throws when written, so deleted rows are skipped
+                ' here.
                 For Each Drow As DataRow In tarStockList.Rows
+                    If Drow.RowState = DataRowState.Deleted Then Continue For
                     Drow.BeginEdit()
                     Drow("Z004") = "N"
                     Drow("Z004GetID") = String.Empty
@@ -255,6 +255,7 @@ Public Class POSPromotionManager
 
             ElseIf profileRow.Item("ProfileID").ToString = "Z005" Then
                 For Each Drow As DataRow In tarStockList.Rows
+                    If Drow.RowState = DataRowState.Deleted Then Continue For
                     Drow.BeginEdit()
                     Drow("Z005") = "N"
                     Drow("Z005BuyID") = String.Empty
@@ -275,6 +276,7 @@ Public Class POSPromotionManager
 
             ElseIf profileRow.Item("ProfileID").ToString = "Z004Tier" Then
                 For Each Drow As DataRow In tarStockList.Rows
+                    If Drow.RowState = DataRowState.Deleted Then Continue For
                     Drow.BeginEdit()
                     Drow("Z004Tier") = "N"
                     Drow("Z004TierDiscPerQty") = 0
@@ -294,6 +296,7 @@ Public Class POSPromotionManager
 
             ElseIf profileRow.Item("ProfileID").ToString = "Z003" Then
                 For Each Drow As DataRow In tarStockList.Rows
+                    If Drow.RowState = DataRowState.Deleted Then Continue For
                     Drow.BeginEdit()
                     Drow("Z003") = "N"
                     Drow("Z003BuyID") = String.Empty
