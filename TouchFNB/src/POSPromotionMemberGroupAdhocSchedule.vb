@@ -14,8 +14,8 @@ Public Class POSPromotionMemberGroupAdhocSchedule
     Dim bIsPOSServerQuerySuccess As Boolean = False
     Dim bMemberGroupIsEnableLimitedQty As Boolean = False
     ''' <summary>
-    ''' Only the server check in DoCalculation assigns this flag. Because it is a field, its value
-    ''' carries over between rows and calls whenever that check is skipped.
+    ''' DoCalculation clears this flag for each schedule row, and only the server check sets it
+    ''' to True.
     ''' </summary>
     Dim bIsHitLimitedQty As Boolean = False
 
@@ -137,6 +137,7 @@ Public Class POSPromotionMemberGroupAdhocSchedule
                 ' Each matching schedule row gets its own edit, closed after the discount
                 ' decisions.
                 oRowD.BeginEdit()
+                bIsHitLimitedQty = False
 
                 Dim dPromoPrice As Decimal = 0.0
                 Dim bIsSetPrice As Boolean = False
@@ -198,8 +199,8 @@ Public Class POSPromotionMemberGroupAdhocSchedule
                                 ' The four branches differ only in the sold-count columns. A reset
                                 ' flag of "Y" uses the PromoDate count, and "N" uses the
                                 ' PromoDateRange count. A flag value other than "Y" or "N" matches
-                                ' no branch, so every quantity stays 0 and bIsHitLimitedQty is
-                                ' left as it was.
+                                ' no branch, so every quantity stays 0 and bIsHitLimitedQty stays
+                                ' False.
                                 If findRow("MemberGroupResetQtyByLocation").ToString = "Y" And findRow("MemberGroupResetQtyByMember").ToString = "Y" Then
                                     ' Only a negative net quantity, such as a return, is added
                                     ' here, which lowers the counted total. Otherwise this stays 0
