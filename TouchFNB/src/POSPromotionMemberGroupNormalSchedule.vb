@@ -15,8 +15,8 @@ Public Class POSPromotionMemberGroupNormalSchedule
     Private FTargetMemberGroup As String
     ''' <summary>
     ''' These flags are instance fields, not locals, so they keep their values between found rows
-    ''' and between DoCalculation calls. bIsHitLimitedQty is only assigned inside the limit
-    ''' branches, so when no limit check runs it keeps whatever the last check left.
+    ''' and between DoCalculation calls. bIsHitLimitedQty is reset to False for each found row and
+    ''' otherwise only assigned inside the limit branches.
     ''' </summary>
     Dim bIsPOSServerQuerySuccess As Boolean = False
     Dim bMemberGroupIsEnableLimitedQty As Boolean = False
@@ -71,6 +71,7 @@ Public Class POSPromotionMemberGroupNormalSchedule
         ' primary key. Every later Merge relies on the same key to update rows rather than append
         ' duplicates.
         Me.FPromotionTableCache = CmdSQL.ExecuteDataTable
+        Me.FPromotionTableCache.PrimaryKey = New DataColumn() {Me.FPromotionTableCache.Columns("StockBarcode")}
     End Sub
 
 
@@ -152,6 +153,7 @@ Public Class POSPromotionMemberGroupNormalSchedule
                 Else
                     bMemberGroupIsEnableLimitedQty = False
                 End If
+                Me.bIsHitLimitedQty = False
 
                 oRowD.BeginEdit()
 
@@ -230,8 +232,8 @@ Public Class POSPromotionMemberGroupNormalSchedule
                                     ' A reset flag of Y uses the PromoDate column and N uses the
                                     ' PromoDateRange column, chosen separately for location and
                                     ' for member. A flag other than Y or N matches no branch,
-                                    ' leaving bIsHitLimitedQty and the quantities at their earlier
-                                    ' values.
+                                    ' leaving bIsHitLimitedQty False and the quantities at their
+                                    ' earlier values.
                                     If (oFoundRow.Item("MemberGroupResetQtyByLocation").ToString = "Y") And (oFoundRow.Item("MemberGroupResetQtyByMember").ToString = "Y") Then
                                         ' fCalUomQty is nonzero only for a negative net quantity,
                                         ' so a return lowers the counted total. A positive line is
