@@ -496,7 +496,7 @@ Public Class POSPromotionMixAndMatch : Inherits POSPromotionBase
                                     decDiscountAmount = Convert.ToDecimal(_dr("PriceInput")) * ((100 - Me.FMixMatchDiscountValue) / 100)
                                 Else
                                     'Money Amount
-                                    decDiscountAmount = Convert.ToDecimal(_dr("PriceInput")) - Me.FMixMatchDiscountValue
+                                    decDiscountAmount = Math.Max(0D, Convert.ToDecimal(_dr("PriceInput")) - Me.FMixMatchDiscountValue)
                                 End If
                                 decDiscountAmount = Math.Round(decDiscountAmount, 2)
                                 _dr.BeginEdit()
