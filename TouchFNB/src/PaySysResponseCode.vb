@@ -11,7 +11,7 @@ Public Class PaySysResponseCode
 			Return code.ToString()
 		End Get
 		Set(value As String)
-			PaySysResponseCodeHelper.GetInstance.ParseStringIntoEnum(value)
+			code = PaySysResponseCodeHelper.GetInstance.ParseStringIntoEnum(value)
 		End Set
 	End Property
 
