@@ -32,7 +32,9 @@ Public Class PaymentServiceFactory
     End Function
 
     Public Function MakeIpay88PaymentService(ByVal iPay88Setting As IiPay88Setting, ByVal iPay88Manager As iPay88Manager, ByVal webRequest As WebRequest) As IPay88PaymentService
-        webRequest = WebRequest.Create(iPay88API.ApiUrl.GatewayService_URL)
+        If webRequest Is Nothing Then
+            webRequest = WebRequest.Create(iPay88API.ApiUrl.GatewayService_URL)
+        End If
         Dim iPay88PaymentService As IPay88PaymentService = New IPay88PaymentService(iPay88Setting, iPay88Manager, webRequest)
         Return iPay88PaymentService
     End Function
