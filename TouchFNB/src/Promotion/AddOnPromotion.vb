@@ -33,22 +33,22 @@ Public Class RangePromotion
             For Each r As DataRow In dr
                 If dt.Rows(0)("DiscountType").ToString = "P" Then
                     r("RangediscAmt") = Math.Round(CDbl(r("UomQty")) * CDbl(r("Price")) * (dt.Rows(0)("DiscountValue") / 100), 2)
-                    dRow("DiscountPromo") = 0
-                    dRow("CardGroupDiscount") = 0
-                    Upd.DeletePromotionType(dRow("ItemNo"), "")
-                    Upd.InsertPromotionType(dRow("Documentno"), dRow("ItemNo"), dRow("RangeDiscAmt"), "RANGE QUANTITY DISCOUNT", dt.Rows(0)("PlanId"), dt.Rows(0)("ScheduleId"), dt.Rows(0)("BatchId"))
+                    r("DiscountPromo") = 0
+                    r("CardGroupDiscount") = 0
+                    Upd.DeletePromotionType(r("ItemNo"), "")
+                    Upd.InsertPromotionType(r("Documentno"), r("ItemNo"), r("RangeDiscAmt"), "RANGE QUANTITY DISCOUNT", dt.Rows(0)("PlanId"), dt.Rows(0)("ScheduleId"), dt.Rows(0)("BatchId"))
                 Else
                     r("RangediscAmt") = Math.Round(CDbl(r("UomQty")) * CDbl(dt.Rows(0)("DiscountValue")), 2)
-                    dRow("DiscountPromo") = 0
-                    dRow("CardGroupDiscount") = 0
-                    Upd.DeletePromotionType(dRow("ItemNo"), "")
-                    Upd.InsertPromotionType(dRow("Documentno"), dRow("ItemNo"), dRow("RangeDiscAmt"), "RANGE QUANTITY DISCOUNT", dt.Rows(0)("PlanId"), dt.Rows(0)("ScheduleId"), dt.Rows(0)("BatchId"))
+                    r("DiscountPromo") = 0
+                    r("CardGroupDiscount") = 0
+                    Upd.DeletePromotionType(r("ItemNo"), "")
+                    Upd.InsertPromotionType(r("Documentno"), r("ItemNo"), r("RangeDiscAmt"), "RANGE QUANTITY DISCOUNT", dt.Rows(0)("PlanId"), dt.Rows(0)("ScheduleId"), dt.Rows(0)("BatchId"))
                 End If
             Next
         Else '----No Promo Data
             For Each r As DataRow In dr
                 r("RangediscAmt") = 0
-                Upd.DeletePromotionType(dRow("ItemNo"), "RANGE QUANTITY DISCOUNT")
+                Upd.DeletePromotionType(r("ItemNo"), "RANGE QUANTITY DISCOUNT")
             Next
         End If
         If dr.Length > 0 Then
