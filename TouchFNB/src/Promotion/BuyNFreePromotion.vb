@@ -22,9 +22,9 @@ Public Class BuyNFreePromotion
         sBarcode = dRow("Barcode").ToString
         dtBuyNFree = OpenSql("pfGetBuyNFreePromotion " & stQuotedStr(sBarcode))
         If dtBuyNFree.Rows.Count > 0 Then
-            QualifyQtyBuy = 0
-            dQtyFree = 0
             For Each dr As DataRow In dtBuyNFree.Rows
+                QualifyQtyBuy = 0
+                dQtyFree = 0
                 For Each drAccsd As DataRow In dtAccsd.Rows
                     ' For a same-barcode promotion, each line of the barcode adds to both the
                     ' bought quantity and the free quantity already given. Otherwise the bought
