@@ -160,7 +160,7 @@ Public Class MemberGroupPromotion
         Dim fDiscountAmountLevel3 As Decimal
         Dim fDiscountAmountLevel4 As Decimal
         Dim fCardGroupDiscountAmount As Decimal
-        fDiscountAmountLevel1 = fPrice * fDiscountLevel1 / 100
+        fDiscountAmountLevel1 = FuncLib.stRound((fPrice * fDiscountLevel1 / 100), 2)
         fDiscountAmountLevel2 = FuncLib.stRound(((fPrice - fDiscountAmountLevel1) * fDiscountLevel2 / 100), 2)
         fDiscountAmountLevel3 = FuncLib.stRound(((fPrice - fDiscountAmountLevel1 - fDiscountAmountLevel2) * fDiscountLevel3 / 100), 2)
         fDiscountAmountLevel4 = FuncLib.stRound(((fPrice - fDiscountAmountLevel1 - fDiscountAmountLevel2 - fDiscountAmountLevel3) * fDiscountLevel4 / 100), 2)
