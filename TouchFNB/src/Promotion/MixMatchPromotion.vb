@@ -99,11 +99,11 @@ Public Class MixMatchPromotion
                                 End If
                                 dr1.BeginEdit()
                                 dr1("DiscountMixMatch") = NewDiscount
-                                If drow("DiscountMixMatch") <> 0 Then
-                                    drow("DiscountPromo") = 0
-                                    drow("CardGroupDiscount") = 0
-                                    obj.DeletePromotionType(CType(drow("ItemNo"), Integer), "")
-                                    obj.InsertPromotionType(CType(drow("Documentno"), String), CType(drow("ItemNo"), Integer), CType(drow("discountMixMatch"), Decimal),
+                                If dr1("DiscountMixMatch") <> 0 Then
+                                    dr1("DiscountPromo") = 0
+                                    dr1("CardGroupDiscount") = 0
+                                    obj.DeletePromotionType(CType(dr1("ItemNo"), Integer), "")
+                                    obj.InsertPromotionType(CType(dr1("Documentno"), String), CType(dr1("ItemNo"), Integer), CType(dr1("discountMixMatch"), Decimal),
                                    "MIX AND MATCH", CStr(dtPromo.Rows(0)("PlanId")), CStr(dtPromo.Rows(0)("ScheduleId")), CStr(dtPromo.Rows(0)("BatchId")))
                                 End If
                                 dr1.EndEdit()
@@ -124,16 +124,16 @@ Public Class MixMatchPromotion
                             Dim NewDiscount As Double
                             For Each dr1 As DataRow In drAcCsd
                                 If MMDiscType = "P" Then
-                                    NewDiscount = Math.Round((drow("Price") * MMDiscValue) / 100, 2)
+                                    NewDiscount = Math.Round((dr1("Price") * MMDiscValue) / 100, 2)
                                 Else
                                     NewDiscount = MMDiscValue
                                 End If
                                 dr1("discountMixMatch") = NewDiscount
-                                If drow("DiscountMixMatch") <> 0 Then
-                                    drow("DiscountPromo") = 0
-                                    drow("CardGroupDiscount") = 0
-                                    obj.DeletePromotionType(CType(drow("ItemNo"), Integer), "")
-                                    obj.InsertPromotionType(CType(drow("Documentno"), String), CType(drow("ItemNo"), Integer), CType(drow("discountMixMatch"), Decimal),
+                                If dr1("DiscountMixMatch") <> 0 Then
+                                    dr1("DiscountPromo") = 0
+                                    dr1("CardGroupDiscount") = 0
+                                    obj.DeletePromotionType(CType(dr1("ItemNo"), Integer), "")
+                                    obj.InsertPromotionType(CType(dr1("Documentno"), String), CType(dr1("ItemNo"), Integer), CType(dr1("discountMixMatch"), Decimal),
                                "MIX AND MATCH", CStr(dtPromo.Rows(0)("PlanId")), CStr(dtPromo.Rows(0)("ScheduleId")), CStr(dtPromo.Rows(0)("BatchId")))
                                 End If
                                 ' Only the first line, the lowest-priced one, receives the
