@@ -169,18 +169,18 @@ Public Class RawPrinter
         pBytes = Marshal.AllocCoTaskMem(dwCount)
         Marshal.Copy(Text.Encoding.GetEncoding("iso-8859-1").GetBytes(szString), 0, pBytes, dwCount)
         ' Send the converted ANSI string to the printer.
-        SendBytesToPrinter(szPrinterName, pBytes, dwCount)
+        Dim bSuccess As Boolean = SendBytesToPrinter(szPrinterName, pBytes, dwCount)
         Marshal.FreeCoTaskMem(pBytes)
-        ' This always returns True, whatever SendBytesToPrinter reported.
-        Return True
+        ' This returns whatever SendBytesToPrinter reported.
+        Return bSuccess
     End Function
     ' SendStringToPrinter()
 
     Public Shared Sub FeedPaper()
-        ' ScanNV starts as Nothing and & treats it as empty, so N feeds give N CR/LF pairs, and 3
-        ' feeds give 6 characters. With a setting below 1, ScanNV is still Nothing when it is
+        ' ScanNV starts as an empty string, so N feeds give N CR/LF pairs, and 3
+        ' feeds give 6 characters. With a setting below 1, ScanNV is still empty when it is
         ' sent.
-        Dim ScanNV As String
+        Dim ScanNV As String = ""
         For i As Integer = 1 To DefaultSetting.iScanPaperFeed
             ScanNV = ScanNV & vbCrLf
         Next
@@ -191,7 +191,7 @@ Public Class RawPrinter
     ''' Same as FeedPaper but for a named printer, so keep the two in step.
     ''' </summary>
     Public Shared Sub FeedPaperByPrinter(ByVal sPrinterName As String)
-        Dim ScanNV As String
+        Dim ScanNV As String = ""
         For i As Integer = 1 To DefaultSetting.iScanPaperFeed
             ScanNV = ScanNV & vbCrLf
         Next
