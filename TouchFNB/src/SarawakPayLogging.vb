@@ -3,8 +3,8 @@ Imports SarawakPayAPI.POCO
 
 ''' <summary>
 ''' Each method wraps one request or response object in a new VbJsonLogger, keyed by the object's
-''' type name. It then hands it to LogSarawakPayLogger with a fixed label at INFO level, so every
-''' request and response ends up as one database log entry.
+''' type name. It then hands it to LogSarawakPayLogger with a fixed label at INFO level (an error at
+''' FATAL_ERROR), so every request and response ends up as one database log entry.
 ''' </summary>
 Public Class SarawakPayLogging
     Public Sub LogSarawakPayPaymentRequest(ByVal CreateOrdersRequestParam As BarCodePaymentAction_CreateOrdersRequestParam)
@@ -80,7 +80,7 @@ Public Class SarawakPayLogging
         ' name>", e.g. "Payment failed: System.Net.WebException". The value is the whole exception
         ' object, not just its text.
         log.LogInfoDictionary.Add(String.Format("{1}: {0}", exptMsg, shortErrTypeMessage), ex)
-        LogSarawakPayLogger(log, "SarawakPay Closes Order Response", LoggingInfoLevel.INFO)
+        LogSarawakPayLogger(log, "SarawakPay Error", LoggingInfoLevel.FATAL_ERROR)
     End Sub
 
     ''' <summary>
