@@ -19,6 +19,7 @@ Public Class SarawakPaySetting
     Public Function GetRecord() As SarawakPayPaymentSettingPOCO
         _sqlConn.Open()
         Dim paymentSetting As SarawakPayPaymentSettingPOCO = Nothing
+        Try
         Using sqlCmd As SqlCommand = _sqlConn.CreateCommand
             Dim sqlStr As String = String.Format("SELECT * FROM {0}", TABLE_NAME)
 
@@ -46,7 +47,9 @@ Public Class SarawakPaySetting
                 End With
             End While
         End Using
-        _sqlConn.Close()
+        Finally
+            _sqlConn.Close()
+        End Try
         Return paymentSetting
     End Function
 
@@ -81,6 +84,7 @@ Public Class SarawakPaySetting
         _sqlConn.Close()
 
         _sqlConn.Open()
+        Try
         Using sqlCmd As SqlCommand = _sqlConn.CreateCommand
 
             Try
@@ -104,6 +108,8 @@ Public Class SarawakPaySetting
                 Throw New Exception(String.Format("Unable Update/Insert Row into {0}. See Inner exception", TABLE_NAME), ex)
             End Try
         End Using
-        _sqlConn.Close()
+        Finally
+            _sqlConn.Close()
+        End Try
     End Sub
 End Class
