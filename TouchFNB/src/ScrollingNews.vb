@@ -36,10 +36,13 @@ Protected Overrides Sub OnPaint(e As PaintEventArgs)
     End If
     Dim Bmp As New Bitmap(e.ClipRectangle.Width, e.ClipRectangle.Height)
     Dim G As Graphics = Graphics.FromImage(Bmp)
-    G.FillRectangle(New SolidBrush(Me.BackColor), e.ClipRectangle)
-    G.DrawString(FMarqueeText, Me.Font, New SolidBrush(Me.ForeColor), CSng(FMarqueeTextPosition), 0.0F)
+    Using BackBrush As New SolidBrush(Me.BackColor), ForeBrush As New SolidBrush(Me.ForeColor)
+        G.FillRectangle(BackBrush, e.ClipRectangle)
+        G.DrawString(FMarqueeText, Me.Font, ForeBrush, CSng(FMarqueeTextPosition), 0.0F)
+    End Using
     e.Graphics.DrawImageUnscaled(Bmp, 0, 0)
     G.Dispose()
+    Bmp.Dispose()
 End Sub
 
 Public Sub New()
@@ -160,9 +163,14 @@ Private Sub RefreshRate_Tick(sender As Object, e As EventArgs) Handles RefreshRa
                     TalentNewsSeparator = row("NewsSeparator")
                 Else
                     RefreshRate.Interval = GetRefreshRate(row("NewsRefreshRate"))
-                    Me.Visible = True
+                    Me.Visible = False
                 End If
             Next
+
+            If dtCom.Rows(dtCom.Rows.Count - 1)("EnableNews") <> "Y" Then
+                mTimer.Stop()
+                Exit Sub
+            End If
 
             ' Selects items dated today or earlier and expiring after today, compared at
             ' midnight, oldest first.
