@@ -364,7 +364,7 @@ Public Class SmartCCTVPrint
             If Not oRow.RowState = DataRowState.Deleted Then
                 With gsbText
                     .AppendLine()
-                    .AppendLine($"{oRow("ItemNo").ToString().PadRight(CCTVPrintColumn1Width, " "c)}{oRow("Barcode").ToString().PadRight(CCTVPrintColumn2Width)}{oRow("UomQty").ToString().PadLeft(CCTVPrintColumn3Width)}{Convert.ToDecimal(oRow("Price")).ToString("0.00").PadLeft(CCTVPrintColumn4Width)}{oRow("Discount").ToString().PadLeft(CCTVPrintColumn5Width)}{CCTVTransactionDeleteAllRowMark}")
+                    .AppendLine($"{oRow("ItemNo").ToString().PadRight(CCTVPrintColumn1Width, " "c)}{oRow("Barcode").ToString().PadRight(CCTVPrintColumn2Width)}{oRow("UomQty").ToString().PadLeft(CCTVPrintColumn3Width)}{Convert.ToDecimal(oRow("Price")).ToString("0.00").PadLeft(CCTVPrintColumn4Width)}{Convert.ToDecimal(oRow("Discount")).ToString("0.00").PadLeft(CCTVPrintColumn5Width)}{CCTVTransactionDeleteAllRowMark}")
                     .AppendLine($"{" ".PadRight(CCTVPrintColumn5Width, " "c)}{oRow("Notes").ToString()}")
                     .AppendLine()
                 End With
@@ -489,14 +489,18 @@ Class CCTVPrinting
     End Property
 
     Public Sub DoPrinting()
-        Using pCCTVPrint As New PCPrint()
-            With pCCTVPrint
-                .PrinterFont = CCTVPrinterFont
-                .PrinterSettings.PrinterName = CCTVPrinterName
-                .PrintController = New StandardPrintController()
-                .TextToPrint = TextToPrint
-                .Print()
-            End With
-        End Using
+        Try
+            Using pCCTVPrint As New PCPrint()
+                With pCCTVPrint
+                    .PrinterFont = CCTVPrinterFont
+                    .PrinterSettings.PrinterName = CCTVPrinterName
+                    .PrintController = New StandardPrintController()
+                    .TextToPrint = TextToPrint
+                    .Print()
+                End With
+            End Using
+        Catch ex As Exception
+            System.Diagnostics.Trace.WriteLine(ex.ToString())
+        End Try
     End Sub
 End Class
