@@ -170,7 +170,13 @@ Public Class SmartCardReaderManager
                 .txtIDNo.Text = SmartCardReader.mkNet.ReadInfo("IC".ToCharArray())
                 ' CDate parses the card date with the current culture and throws if it can't. The
                 ' result is re-rendered as dd/MM/yyyy for the picker.
-                .dtpDOB.Text = CDate(SmartCardReader.mkNet.ReadInfo("DOB".ToCharArray())).ToString("dd/MM/yyyy")
+                Try
+                    .dtpDOB.Text = CDate(SmartCardReader.mkNet.ReadInfo("DOB".ToCharArray())).ToString("dd/MM/yyyy")
+                Catch
+                    frmInCardRegistration.btnSmartCardReader.Enabled = True
+                    frmInCardRegistration.Status1.Text = "Ready"
+                    Throw
+                End Try
                 ' Only "L" maps to MALE. Any other value, including empty, becomes FEMALE.
                 If SmartCardReader.mkNet.ReadInfo("Gender".ToCharArray()) = "L" Then
                     .cboGender.Text = "MALE"
