@@ -140,7 +140,7 @@ Public Class SmartFNBManager
 
                         ' A level fails only when its group quantity is positive and the total is
                         ' below it. A zero quantity always passes.
-                        If vCurrentModifierGroupQty > 0 And vTotalSalesQty >= 0 And vTotalSalesQty < vCurrentModifierGroupQty Then
+                        If vCurrentModifierGroupQty * vQty > 0 And vTotalSalesQty >= 0 And vTotalSalesQty < vCurrentModifierGroupQty * vQty Then
                             itm("ModifierGroup01IsPass") = "N"
                             ' vFailCount tracks the current item; vErrCount runs across all rows
                             ' and decides the result.
