@@ -294,10 +294,10 @@ Public Class SmartIncard
 
     Public Property IsUsePOSPointCalc As Boolean
         Get
-            Return FIsUsePOSPointCalc
+            Return FIsUsePOSPointCalc = "Y"
         End Get
         Set(value As Boolean)
-            FIsUsePOSPointCalc = value
+            FIsUsePOSPointCalc = If(value, "Y", "N")
         End Set
     End Property
 
@@ -474,10 +474,10 @@ Public Class SmartIncard
 
     Public Property IncardIsPointExcludeVoucher As Integer
         Get
-            Return FIncardIsPointExcludeVoucher
+            Return If(FIncardIsPointExcludeVoucher = "Y", 1, 0)
         End Get
         Set(value As Integer)
-            FIncardIsPointExcludeVoucher = value
+            FIncardIsPointExcludeVoucher = If(value <> 0, "Y", "N")
         End Set
     End Property
 
@@ -890,7 +890,6 @@ Public Class SmartIncard
         If Not sPassword = "" Then sb.Append(String.Format("&RCardPin={0}", UrlEncode(sPassword)))
         ' Registration always sends card type "2", whatever card type the caller is using.
         sb.Append(String.Format("&cardType={0}", "2"))
-        If Not sRemarks = "" Then sb.Append(String.Format("&Remarks={0}", UrlEncode(sRemarks)))
         sb.Append(String.Format("&xml1json0={0}", 0))
         Me.IncardCommandText = sb.ToString
     End Sub
@@ -1241,7 +1240,7 @@ Public Class SmartIncard
         sb.Append(String.Format("&cardNo={0}", sInCardNo))
         sb.Append(String.Format("&cardType={0}", "2"))
         sb.Append(String.Format("&staffID={0}", System.Web.HttpUtility.UrlEncode(frmLogin.sCashier)))
-        sb.Append(String.Format("&Email={0}", sEmail))
+        sb.Append(String.Format("&Email={0}", UrlEncode(sEmail)))
         sb.Append(String.Format("&xml1json0={0}", 0))
         Me.IncardCommandText = sb.ToString
     End Sub
@@ -1300,22 +1299,22 @@ Public Class SmartIncard
         sb.Append(String.Format("&xml1json0={0}", 0))
         sb.Append(String.Format("&Request={0}", requestType))
         ' requestType decides which fields are added. Only "Address", "CustomerName" and "IDNo"
-        ' add fields; any other value sends only the Request name. These values are not
+        ' add fields; any other value sends only the Request name. These values are
         ' URL-encoded.
         If requestType = "Address" Then
-            sb.Append(String.Format("&Address1={0}", sAddress1))
-            sb.Append(String.Format("&Address2={0}", sAddress2))
-            sb.Append(String.Format("&City={0}", sCity))
-            sb.Append(String.Format("&PostCode={0}", sPostCode))
-            sb.Append(String.Format("&State={0}", sState))
-            sb.Append(String.Format("&Country={0}", sCountry))
+            sb.Append(String.Format("&Address1={0}", UrlEncode(sAddress1)))
+            sb.Append(String.Format("&Address2={0}", UrlEncode(sAddress2)))
+            sb.Append(String.Format("&City={0}", UrlEncode(sCity)))
+            sb.Append(String.Format("&PostCode={0}", UrlEncode(sPostCode)))
+            sb.Append(String.Format("&State={0}", UrlEncode(sState)))
+            sb.Append(String.Format("&Country={0}", UrlEncode(sCountry)))
         ElseIf requestType = "CustomerName" Then
-            sb.Append(String.Format("&Salutation={0}", salutation))
-            sb.Append(String.Format("&Name={0}", name))
-            sb.Append(String.Format("&LastName={0}", lastName))
+            sb.Append(String.Format("&Salutation={0}", UrlEncode(salutation)))
+            sb.Append(String.Format("&Name={0}", UrlEncode(name)))
+            sb.Append(String.Format("&LastName={0}", UrlEncode(lastName)))
         ElseIf requestType = "IDNo" Then
-            sb.Append(String.Format("&IDType={0}", IDType))
-            sb.Append(String.Format("&IDNo={0}", IDNumbers))
+            sb.Append(String.Format("&IDType={0}", UrlEncode(IDType)))
+            sb.Append(String.Format("&IDNo={0}", UrlEncode(IDNumbers)))
         End If
 
 
