@@ -84,7 +84,7 @@ Public Class SmartIncardManager
 
         Dim sender As frmIncardProcess
 
-        If NewSmartInCard.SesCode = "" Then
+        If NewSmartInCard.SesCode <> "" Then
 
             FSmartInCard.BuildCommandLogOut(SmartIncard.IncardCommandName.Login)
             strJsonResult = IncardRequest(FSmartInCard.IncardCommandText, FSmartInCard.InCardTransactionUrl)
@@ -501,21 +501,25 @@ Public Class SmartIncardManager
                 End If
             End If
 
-            Dim newStream As Stream = strRequest.GetRequestStream()
-            newStream.Write(bys, 0, bys.Length)
-            newStream.Close()
+            Using newStream As Stream = strRequest.GetRequestStream()
+                newStream.Write(bys, 0, bys.Length)
+                newStream.Close()
+            End Using
 
             '发送请求并获取服务器返回值
-            Dim _WebResponse As WebResponse = strRequest.GetResponse()
-            Dim _WebStream As Stream = _WebResponse.GetResponseStream()
-            Dim _WebStreamReader As StreamReader = New StreamReader(_WebStream)
+            Using _WebResponse As WebResponse = strRequest.GetResponse()
+                Using _WebStream As Stream = _WebResponse.GetResponseStream()
+                    Using _WebStreamReader As StreamReader = New StreamReader(_WebStream)
 
-            Dim _Responser As String = _WebStreamReader.ReadToEnd()
+                        Dim _Responser As String = _WebStreamReader.ReadToEnd()
 
-            strResponse = _Responser
-            _WebStreamReader.Close()
-            _WebStream.Close()
-            _WebResponse.Close()
+                        strResponse = _Responser
+                        _WebStreamReader.Close()
+                        _WebStream.Close()
+                        _WebResponse.Close()
+                    End Using
+                End Using
+            End Using
 
             ' The reply is logged before the session check, so an expired-session reply and its
             ' retry each get their own log row.
@@ -548,7 +552,7 @@ Public Class SmartIncardManager
                 strPostData = strPostData.Replace(sSesCodeParam, frmMain.NewSmartInCard.SesCode)
                 ' The retry passes bIsSetTimeOut False, so it runs under the default WebRequest
                 ' timeout of 100 seconds instead of sIncardRequestTime.
-                strResponse = Web.HttpUtility.UrlDecode(IncardRequest(strPostData, strUrl, False))
+                Return IncardRequest(strPostData, strUrl, False)
 
             End If
 
@@ -1144,6 +1148,7 @@ Public Class SmartIncardManager
         cmd.SetParameter("DocumentNo", paramDocumentNo, True)
         Dim dtCoupon As DataTable = cmd.ExecuteDataTable
         Try
+            DoINCardCouponAward = True
 
             For Each dr As DataRow In dtCoupon.Rows
                 Dim incardNo As String = dr("AwardINCardNumber").ToString
@@ -1161,6 +1166,7 @@ Public Class SmartIncardManager
                 If frmMain.NewSmartInCard.SesCode = "" Then
                     NewSmartInCardMgr.DoLogin(frmMain.NewSmartInCard)
                 End If
+                If frmMain.NewSmartInCard.SesCode = "" Then DoINCardCouponAward = False
 
                 If frmMain.NewSmartInCard.SesCode <> "" Then
                     ' This overwrites the card number on the shared frmMain.NewSmartInCard. After
@@ -1246,6 +1252,7 @@ Public Class SmartIncardManager
                             .AddWithValue("IsAward", "Y")
                         Else
                             .AddWithValue("IsAward", "N")
+                            DoINCardCouponAward = False
                         End If
                         .AddWithValue("AwardVoucherCode", voucherCode)
                         .AddWithValue("AwardStatus", IncardResultAwardV.Status)
@@ -1268,6 +1275,7 @@ Public Class SmartIncardManager
         Catch ex As Exception
             ' Any exception stops the remaining rows, including a failed database update. Rows
             ' already updated keep their results.
+            DoINCardCouponAward = False
             FuncLib.ShowWaitDialog("Coupon awarding failed as system offline. Kindly manual award coupon.", True, "")
             InsertError(94010, "Error Awarding Coupon", ex.ToString)
 
@@ -1282,9 +1290,9 @@ Public Class SmartIncardManager
     Public Shared Function DoINCardCouponReAward(ByVal paramDocumentNo As String, Optional ByVal IsManual As Boolean = False) As Boolean
         DoINCardCouponReAward = False
 
-        ' In SQL, rows whose AwardStatus is NULL do not satisfy "!=". Only rows already attempted
-        ' and not COMPLETE are picked up here.
-        Dim cmd As New SmartPOSCommand("SELECT * FROM AcCSMCouponAward WHERE DocumentNo = @DocumentNo#s and AwardStatus != 'COMPLETE' ORDER BY ItemNo")
+        ' In SQL, rows whose AwardStatus is NULL do not satisfy "!=", so they are matched
+        ' separately. Rows not yet attempted and rows not COMPLETE are picked up here.
+        Dim cmd As New SmartPOSCommand("SELECT * FROM AcCSMCouponAward WHERE DocumentNo = @DocumentNo#s and (AwardStatus IS NULL OR AwardStatus != 'COMPLETE') ORDER BY ItemNo")
         cmd.SetParameter("DocumentNo", paramDocumentNo, True)
         Dim dtCoupon As DataTable = cmd.ExecuteDataTable
         Try
