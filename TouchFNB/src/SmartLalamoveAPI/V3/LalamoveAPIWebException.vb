@@ -69,6 +69,9 @@ Namespace SmartLalamoveAPI.V3
 		Function GetLalamoveErrorPOCO() As LalamoveAPIErrorResponse
 
 			'Read the error content
+			If HttpResponseMessage Is Nothing Then
+				Return Nothing
+			End If
 			Dim errorString As String = HttpResponseMessage.Content.ReadAsStringAsync().Result
 			' The .Result above blocks until the body is read. An empty body gives Nothing instead
 			' of an empty POCO.
