@@ -42,9 +42,9 @@ Namespace SmartLalamoveAPI.V3.Request
         Public Async Function DoRequest(ByVal orderId As String) As Task(Of Boolean)
             Dim client As HttpClient = SmartLalamoveAPIV3Manager.GetHttpClientInstance()
 
-            Me._requestFullPath = Me._requestFullPath.Replace(orderId_PARAM, orderId)
+            Dim requestFullPath As String = Me._requestFullPath.Replace(orderId_PARAM, orderId)
 
-            Dim url As New Uri(Me._requestFullPath)
+            Dim url As New Uri(requestFullPath)
             Dim httpRequestHelper As New HttpRequestHelper()
 
             ' Sign the relative path with the same id as the URL, so the signed path matches the
