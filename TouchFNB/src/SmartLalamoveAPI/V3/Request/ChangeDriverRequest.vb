@@ -33,9 +33,9 @@ Namespace SmartLalamoveAPI.V3.Request
             Dim client As HttpClient = SmartLalamoveAPIV3Manager.GetHttpClientInstance()
 
             ' Both ids are filled into the full URL; the signed path below must use the same ids.
-            Me._requestFullPath = Me._requestFullPath.Replace(orderId_PARAM, orderId).Replace(driverId_PARAM, driverId)
+            Dim requestFullPath As String = Me._requestFullPath.Replace(orderId_PARAM, orderId).Replace(driverId_PARAM, driverId)
 
-            Dim url As New Uri(Me._requestFullPath)
+            Dim url As New Uri(requestFullPath)
             Dim httpRequestHelper As New HttpRequestHelper
             Dim relativeurl As String = REQUEST_URL_PATH.Replace(orderId_PARAM, orderId).Replace(driverId_PARAM, driverId)
             ' Signed path is built from the relative path with the ids filled in, not from the
