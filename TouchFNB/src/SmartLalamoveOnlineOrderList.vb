@@ -151,8 +151,8 @@ Public Class SmartLalamoveOnlineOrderList
         Try
             Me.LalamoveDS_AcLalamoveDeliveryOrderM_TableAdapter.Fill(Me.Lalamove_DataSet.AcvwLalmoveDeliveryOrderM)
 
-            ' Detail tables are filled only when the master has a current row.
-            If bsMaster.Current IsNot Nothing Then
+            ' Detail tables are filled only when the master table has rows.
+            If Me.Lalamove_DataSet.AcvwLalmoveDeliveryOrderM.Rows.Count > 0 Then
                 LalamoveDS_AcLalamoveDeliveryOrderD_TableAdapter.Fill(Me.Lalamove_DataSet.AcLalamoveDeliveryOrderD)
                 acvw_AcLalamoveDODocumentNoTableAdapter.Fill(Me.Lalamove_DataSet.acvw_AcLalamoveDODocumentNo)
 
@@ -423,6 +423,7 @@ Public Class SmartLalamoveOnlineOrderList
             If doDocDT.Rows.Count > 0 Then
                 Dim filterByGuid As String = $"AcLalamoveGuid = '{Guid.ToString()}'"
                 Dim doDocRowList As DataRow() = doDocDT.Select(filterByGuid)
+                If doDocRowList.Length = 0 Then Return False
 
                 For Each doDocRow As LalamoveDataSet.acvw_AcLalamoveDODocumentNoRow In doDocRowList
                     Dim documentNo As String = doDocRow.Item(doDocDT.DocumentNoColumn).ToString
@@ -431,7 +432,7 @@ Public Class SmartLalamoveOnlineOrderList
                     ' from the number searched.
                     Dim acCSMDT As LalamoveDataSet.AcCSMDataTable = acCSMTA.GetDataByDocNo_OR_ReceiptNo(documentNo)
                     If acCSMDT.Rows.Count > 0 Then
-                        Dim statusChar As String = acCSMDT.Rows(0).Item("Status").ToString()(0)
+                        Dim statusChar As String = acCSMDT.Rows(0).Item("Status").ToString().PadRight(1)(0)
                         If statusChar <> "C" Then
                             Return False
                         Else
@@ -508,6 +509,8 @@ Public Class SmartLalamoveOnlineOrderList
 
     Private Class SmartLalamoveOnlineOrderList_HoldBillGoSalesController
 
+        Private _isHoldBillRetrieved As Boolean
+
         Public Sub New()
 
         End Sub
@@ -516,11 +519,16 @@ Public Class SmartLalamoveOnlineOrderList
             Try
                 ' With "PAYMENT" set, RetrieveSales skips the user access check, which needs an
                 ' empty sGoToSalesType. Promotion calculation is off only while the bill loads.
+                Dim previousGoToSalesType As String = DefaultSetting.sGoToSalesType
                 DefaultSetting.sGoToSalesType = "PAYMENT"
                 frmMain.IsCalculatePromotion = False
 
                 RetrieveSales(DocumentNo)
                 frmMain.IsCalculatePromotion = True
+                If Not _isHoldBillRetrieved Then
+                    DefaultSetting.sGoToSalesType = previousGoToSalesType
+                    Exit Sub
+                End If
                 frmMain.btnPayment_Click(Me, Nothing)
             Catch ex As Exception
                 ' Errors are reported under code 50054 and not rethrown, so the caller still
@@ -530,6 +538,7 @@ Public Class SmartLalamoveOnlineOrderList
         End Sub
 
         Private Sub RetrieveSales(documentNo As String)
+            _isHoldBillRetrieved = False
             Dim lalamoveDS As New LalamoveDataSet
             Dim accsmDT As LalamoveDataSet.AcCSMDataTable = lalamoveDS.AcCSM
 
@@ -551,6 +560,7 @@ Public Class SmartLalamoveOnlineOrderList
                 FuncLib.ShowWaitDialog("This Deposit Transaction Already Voided. Delete order and redo delivery order.", True, "")
                 Exit Sub
             End If
+            _isHoldBillRetrieved = True
 
             Dim memberTrxTimeExceeded As Boolean = False
             ' The daily member limit is checked only when the setting is "Y", using the card on
