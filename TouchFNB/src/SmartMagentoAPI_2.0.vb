@@ -4,20 +4,20 @@
 ''' </summary>
 Public Class SmartMagento_OrderAPI_GetOrders_Order_Items
 
-   Public Property amount_refunded As Integer = 0
+   Public Property amount_refunded As Decimal = 0
    Public Property applied_rule_ids As String = String.Empty
-   Public Property base_amount_refunded As Integer = 0
+   Public Property base_amount_refunded As Decimal = 0
    Public Property base_discount_amount As Decimal = 0
    Public Property base_discount_invoiced As Decimal = 0
-   Public Property base_discount_tax_compensation_amount As Integer = 0
+   Public Property base_discount_tax_compensation_amount As Decimal = 0
    Public Property base_original_price As Decimal = 0
    Public Property base_price As Decimal = 0
    Public Property base_price_incl_tax As Decimal = 0
    Public Property base_row_invoiced As Decimal = 0
    Public Property base_row_total As Decimal = 0
    Public Property base_row_total_incl_tax As Decimal = 0
-   Public Property base_tax_amount As Integer = 0
-   Public Property base_tax_invoiced As Integer = 0
+   Public Property base_tax_amount As Decimal = 0
+   Public Property base_tax_invoiced As Decimal = 0
    ''' <summary>
    ''' Timestamps are kept as text and never parsed here; "1899-01-01" is what a record keeps when
    ''' no timestamp was assigned.
@@ -27,8 +27,8 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order_Items
    Public Property discount_invoiced As Decimal = 0
    Public Property discount_percent As Integer = 0
    Public Property free_shipping As Integer = 0
-   Public Property discount_tax_compensation_amount As Integer = 0
-   Public Property discount_tax_compensation_canceled As Integer = 0
+   Public Property discount_tax_compensation_amount As Decimal = 0
+   Public Property discount_tax_compensation_canceled As Decimal = 0
    Public Property is_qty_decimal As Integer = 0
    Public Property is_virtual As Integer = 0
    Public Property item_id As Integer = 0
@@ -55,12 +55,12 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order_Items
    Public Property row_weight As Decimal = 0
    Public Property sku As String = String.Empty
    Public Property store_id As Integer = 0
-   Public Property tax_amount As Integer = 0
-   Public Property tax_canceled As Integer = 0
-   Public Property tax_percent As Integer = 0
+   Public Property tax_amount As Decimal = 0
+   Public Property tax_canceled As Decimal = 0
+   Public Property tax_percent As Decimal = 0
    Public Property updated_at As String = "1899-01-01"
    Public Property weight As Decimal = 0
-   Public Property discount_tax_compensation_invoiced As Integer = 0
+   Public Property discount_tax_compensation_invoiced As Decimal = 0
 
 End Class
 ''' <summary>
@@ -76,7 +76,7 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order_Payment
    Public Property additional_information As List(Of String)
    Public Property amount_ordered As Decimal = 0
    Public Property base_amount_ordered As Decimal = 0
-   Public Property base_shipping_amount As Integer = 0
+   Public Property base_shipping_amount As Decimal = 0
    ''' <summary>
    ''' CStr(0) yields "0", so card fields default to "0" rather than empty text.
    ''' </summary>
@@ -87,9 +87,9 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order_Payment
    Public Property entity_id As Integer = 0
    Public Property method As String = String.Empty
    Public Property parent_id As Integer = 0
-   Public Property shipping_amount As Integer = 0
+   Public Property shipping_amount As Decimal = 0
    Public Property base_amount_paid_online As Decimal = 0
    Public Property last_trans_id As String = String.Empty
-   Public Property shipping_captured As Integer = 0
+   Public Property shipping_captured As Decimal = 0
 
 End Class
