@@ -53,20 +53,20 @@ End Class
 
 Public Class SmartMagento_OrderAPI_GetOrders_Order_ExtensionAttributes_ShippingAssignments_Shipping_Total
 
-    Public Property base_shipping_amount As Integer
-    Public Property base_shipping_discount_amount As Integer
-    Public Property base_shipping_discount_tax_compensation_amnt As Integer
-    Public Property base_shipping_incl_tax As Integer
-    Public Property base_shipping_tax_amount As Integer
-    Public Property shipping_amount As Integer
-    Public Property shipping_discount_amount As Integer
-    Public Property shipping_discount_tax_compensation_amount As Integer
-    Public Property shipping_incl_tax As Integer
-    Public Property shipping_tax_amount As Integer
-    Public Property base_shipping_invoiced As Integer
-    Public Property shipping_invoiced As Integer
-    Public Property base_shipping_canceled As Integer
-    Public Property shipping_canceled As Integer
+    Public Property base_shipping_amount As Decimal
+    Public Property base_shipping_discount_amount As Decimal
+    Public Property base_shipping_discount_tax_compensation_amnt As Decimal
+    Public Property base_shipping_incl_tax As Decimal
+    Public Property base_shipping_tax_amount As Decimal
+    Public Property shipping_amount As Decimal
+    Public Property shipping_discount_amount As Decimal
+    Public Property shipping_discount_tax_compensation_amount As Decimal
+    Public Property shipping_incl_tax As Decimal
+    Public Property shipping_tax_amount As Decimal
+    Public Property base_shipping_invoiced As Decimal
+    Public Property shipping_invoiced As Decimal
+    Public Property base_shipping_canceled As Decimal
+    Public Property shipping_canceled As Decimal
 
     ''' <summary>
     ''' A key missing from the feed leaves zero, which reads the same as a real zero charge.
