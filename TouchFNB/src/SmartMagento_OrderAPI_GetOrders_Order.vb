@@ -7,18 +7,18 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order
     Public Property base_currency_code As String
     Public Property base_discount_amount As Decimal
     Public Property base_grand_total As Decimal
-    Public Property base_discount_tax_compensation_amount As Integer
-    Public Property base_shipping_amount As Integer
-    Public Property base_shipping_discount_amount As Integer
-    Public Property base_shipping_discount_tax_compensation_amnt As Integer
-    Public Property base_shipping_incl_tax As Integer
-    Public Property base_shipping_tax_amount As Integer
+    Public Property base_discount_tax_compensation_amount As Decimal
+    Public Property base_shipping_amount As Decimal
+    Public Property base_shipping_discount_amount As Decimal
+    Public Property base_shipping_discount_tax_compensation_amnt As Decimal
+    Public Property base_shipping_incl_tax As Decimal
+    Public Property base_shipping_tax_amount As Decimal
     Public Property base_subtotal As Decimal
     Public Property base_subtotal_incl_tax As Decimal
-    Public Property base_tax_amount As Integer
+    Public Property base_tax_amount As Decimal
     Public Property base_total_due As Decimal
-    Public Property base_to_global_rate As Integer
-    Public Property base_to_order_rate As Integer
+    Public Property base_to_global_rate As Decimal
+    Public Property base_to_order_rate As Decimal
     Public Property billing_address_id As Integer
     Public Property coupon_code As String
     ''' <summary>
@@ -37,29 +37,29 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order
     Public Property entity_id As Integer
     Public Property global_currency_code As String
     Public Property grand_total As Decimal
-    Public Property discount_tax_compensation_amount As Integer
+    Public Property discount_tax_compensation_amount As Decimal
     Public Property increment_id As String
     Public Property is_virtual As Integer
     Public Property order_currency_code As String
     Public Property protect_code As String
     Public Property quote_id As Integer
     Public Property remote_ip As String
-    Public Property shipping_amount As Integer
+    Public Property shipping_amount As Decimal
     Public Property shipping_description As String
-    Public Property shipping_discount_amount As Integer
-    Public Property shipping_discount_tax_compensation_amount As Integer
-    Public Property shipping_incl_tax As Integer
-    Public Property shipping_tax_amount As Integer
+    Public Property shipping_discount_amount As Decimal
+    Public Property shipping_discount_tax_compensation_amount As Decimal
+    Public Property shipping_incl_tax As Decimal
+    Public Property shipping_tax_amount As Decimal
     Public Property state As String
     Public Property status As String
     Public Property store_currency_code As String
     Public Property store_id As Integer
     Public Property store_name As String
-    Public Property store_to_base_rate As Integer
-    Public Property store_to_order_rate As Integer
+    Public Property store_to_base_rate As Decimal
+    Public Property store_to_order_rate As Decimal
     Public Property subtotal As Decimal
     Public Property subtotal_incl_tax As Decimal
-    Public Property tax_amount As Integer
+    Public Property tax_amount As Decimal
     Public Property total_due As Decimal
     Public Property total_item_count As Integer
     Public Property total_qty_ordered As Integer
