@@ -228,6 +228,7 @@ Public Class SmartPOSCommand
         Catch ex As Exception
 
             MessageBox.Show("Exception with message: " & ex.Message, "Command Error ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
     Public Sub SetParameter(ByVal ParamName As String, ByVal ParamValue As Date)
