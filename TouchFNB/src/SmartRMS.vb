@@ -574,11 +574,13 @@ Public Class SmartRMS
 
     Public Sub BuildCommandInitPayBill(sReferenceID As String, sBillerCode As String, billreferenceNo1 As String, billreferenceNo2 As String, billreferenceNo3 As String, billreferenceNo4 As String, dAmount As Decimal)
         Dim c As New InitPayBillProperty
-        c.referenceId = sReferenceID
-        c.billerCode = sBillerCode
-        c.billReferenceNo1 = billreferenceNo1
-        ' Empty references are left unset here. They serialize as null and become empty strings at
-        ' the replace below.
+        c.referenceId = If(sReferenceID, "")
+        c.billerCode = If(sBillerCode, "")
+        c.billReferenceNo1 = If(billreferenceNo1, "")
+        c.billReferenceNo2 = ""
+        c.billReferenceNo3 = ""
+        c.billReferenceNo4 = ""
+        ' Empty references keep the empty string set above and serialize as empty strings.
         If billreferenceNo2 <> "" Then
             c.billReferenceNo2 = billreferenceNo2
         End If
@@ -592,11 +594,9 @@ Public Class SmartRMS
         Dim sJSON As String
         sJSON = Newtonsoft.Json.JsonConvert.SerializeObject(c)
 
-        ' Json.NET writes unset string properties as null, so any of billReferenceNo2 to 4 left
-        ' unset comes out as null. This text replace turns each null into an empty JSON string. It
-        ' runs over the whole serialized text rather than per field, so the four letters null are
-        ' replaced wherever they appear in the output.
-        Me.RMSCommandText = sJSON.Replace("null", """""")
+        ' Json.NET writes unset string properties as null. Every string property is set above, so
+        ' none comes out as null and missing values go out as empty JSON strings.
+        Me.RMSCommandText = sJSON
     End Sub
 
     ''' <summary>
