@@ -176,9 +176,12 @@ Public Class SmartSPPManager
                 ' Check the payment status
                 If CType(payload("paymentStatus"), String) = "FOUND" Then
                     isFound = True
+                    PaymentStatus = CType(payload("paymentStatus"), String)
+                    transactionReference = CType(payload("transactionReference"), String)
                     ' Every FOUND reply inserts a settlement, so inquiring again on a paid bill
                     ' calls InsertPaymentSettle again.
                     FuncLib.InsertPaymentSettle(RHBDuitNowMerchantID, billNumber, "RHBDNQR", "", "RHBDNQR", "RHBDNQR", transactionAmount, "", "", "", "RHBDNQR", referenceNo, PaymentStatus, "", referenceNo, "SALES", RHBDuitNowMerchantID, "N/A", "RHBDNQR", "False", transactionReference, "N", "", "", "", RHBDuitNowOutletID, RHBDuitNowOutletName, RHBDuitNowManagerID)
+                    Return True
                 End If
             End If
         Catch ex As Exception
@@ -194,7 +197,7 @@ Public Class SmartSPPManager
             Dim RequestMethod As String = "POST"
             Dim apiUrl As String = UATBaseUrl & endPoint
 
-            Dim httpClient As New HttpClient() ' Ensure HttpClient is properly initialized
+            Using httpClient As New HttpClient() ' Ensure HttpClient is properly initialized
 
             ' Clear and set headers
             httpClient.DefaultRequestHeaders.Clear()
@@ -209,7 +212,7 @@ Public Class SmartSPPManager
             Dim content As New StringContent(requestJson, Encoding.UTF8, "application/json")
 
             ' Send the request
-            Dim response As HttpResponseMessage = httpClient.PostAsync(apiUrl, content).Result
+            Using response As HttpResponseMessage = httpClient.PostAsync(apiUrl, content).Result
             ' The body is read whatever the HTTP status is, so error replies reach the caller's
             ' JSON parsing as well.
             responseBody = response.Content.ReadAsStringAsync().Result
@@ -217,6 +220,8 @@ Public Class SmartSPPManager
             ' was sent.
             FuncLib.InsertIntegrationAPILog(APIProvider, billNumber, RequestMethod, GetLogJson(requestBody), responseBody, "", apiUrl, False, "")
             Return responseBody
+            End Using
+            End Using
         Catch ex As Exception
             Dim requestJson As String = GetLogJson(requestBody)
             Dim apiUrl As String = UATBaseUrl & endPoint
