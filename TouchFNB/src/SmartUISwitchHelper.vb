@@ -2,6 +2,8 @@
 ''' Connects to the update FTP server when constructed, then looks up a release build folder.
 ''' </summary>
 Public Class SmartUISwitchHelper
+    Implements IDisposable
+
     Dim client As New Atp.Net.Ftp
     Dim FSmartFtpConnectionInfo As SmartFtpConnectionInfo
 
@@ -88,4 +90,11 @@ Public Class SmartUISwitchHelper
         End Try
         Return FoundVersionPath
     End Function
+
+    ''' <summary>
+    ''' Closes the FTP connection and releases its resources.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        client.Dispose()
+    End Sub
 End Class
