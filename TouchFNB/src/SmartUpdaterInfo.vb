@@ -285,6 +285,7 @@ Public Class SmartUpdaterInfo
                         End If
                     Catch ex As Exception
                         err &= ex.ToString
+                        MessageBox.Show(err, "Database Default Script", MessageBoxButtons.OK, MessageBoxIcon.Hand)
                         Exit For
                     End Try
                 End If
@@ -324,6 +325,7 @@ Public Class SmartUpdaterInfo
             End If
             sReturn(1) = sysParamVersion
         Else
+            sReturn(0) = SmartUpdaterInfo.VersionStatus.VersionNotFound.ToString()
             sReturn(1) = "Unknown"
         End If
         Return sReturn
