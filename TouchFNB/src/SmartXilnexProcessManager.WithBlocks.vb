@@ -458,6 +458,11 @@ Public Class SmartXilnexProcessManager
                     Dim DepostDoc As DataTable = OpenSql("Select * from AcCSM m left join AcXilnexSalesSubmit axss on m.documentno = axss.documentno where m.documentno =" & stQuotedStr(Documentno))
                     If DepostDoc.Rows.Count > 0 Then
                         If XilnexUpdateDepositStockList(DepostDoc.Rows(0)("ReceiptNo").ToString) Then
+                            da = New SqlClient.SqlDataAdapter(sql, frmLogin.ConnectionString)
+                            DS.Clear()
+                            da.Fill(DS, "Xilnex Cash Sales")
+                            da.Dispose()
+                            CSMRow = DS.Tables(0).Rows(0)
 
                         Else
                             Exit Sub
@@ -704,6 +709,11 @@ Public Class SmartXilnexProcessManager
                     Dim DepostDoc As DataTable = OpenSql("Select * from AcCSM m left join AcXilnexSalesSubmit axss on m.documentno = axss.documentno where m.documentno =" & stQuotedStr(CSMRow("RefundreceiptNo").ToString))
                     If DepostDoc.Rows.Count > 0 Then
                         If XilnexUpdateDepositStockList(DepostDoc.Rows(0)("ReceiptNo").ToString) Then
+                            da = New SqlClient.SqlDataAdapter(sql, frmLogin.ConnectionString)
+                            DS.Clear()
+                            da.Fill(DS, "Xilnex Cash Sales")
+                            da.Dispose()
+                            CSMRow = DS.Tables(0).Rows(0)
 
                         Else
                             Exit Sub
@@ -886,7 +896,7 @@ Public Class SmartXilnexProcessManager
                 SubmitOrder.salesOrder.outlet = OutletID
                 SubmitOrder.salesOrder.confirmOutlet = OutletID
                 SubmitOrder.salesOrder.customField3 = CSMRow("DocumentNo")
-                SubmitOrder.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SubmitOrder.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SubmitOrder.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 SubmitOrder.salesOrder.clientId = ClientID
 
@@ -1070,7 +1080,7 @@ Public Class SmartXilnexProcessManager
                 UpdateSalesOrder.salesOrder.outlet = OutletID
                 UpdateSalesOrder.salesOrder.confirmOutlet = OutletID
                 UpdateSalesOrder.salesOrder.customField3 = CSMRow("DocumentNo")
-                UpdateSalesOrder.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                UpdateSalesOrder.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 UpdateSalesOrder.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 UpdateSalesOrder.salesOrder.clientId = ClientID
 
@@ -1257,7 +1267,7 @@ Public Class SmartXilnexProcessManager
                 SubmitSales.salesOrder.outlet = OutletID
                 SubmitSales.salesOrder.confirmOutlet = OutletID
                 SubmitSales.salesOrder.customField3 = CSMRow("DocumentNo")
-                SubmitSales.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SubmitSales.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SubmitSales.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 SubmitSales.salesOrder.clientId = ClientID
 
@@ -1344,8 +1354,8 @@ Public Class SmartXilnexProcessManager
                 Else
                     Dim SubmitSalesUpdate As New SmartPOSCommand("Update AcXilnexDepositSalesSubmit Set IsCompletedSales = @IsCompletedSales#s,IsPostToSalesInvoice = @IsPostToSalesInvoice#s, LastSubmittedDate = @LastSubmittedDate#t where DocumentNo = @DocumentNo#s")
                     With SubmitSalesUpdate
-                        .SetParameter("IsCompletedSales", "Y", True)
-                        .SetParameter("IsPostToSalesInvoice", "Y", True)
+                        .SetParameter("IsCompletedSales", "N", True)
+                        .SetParameter("IsPostToSalesInvoice", "N", True)
                         .SetParameter("LastSubmittedDate", Date.Now)
                         .SetParameter("DocumentNo", HoldSalesDocumentno, True)
                     End With
@@ -1422,7 +1432,7 @@ Public Class SmartXilnexProcessManager
                 SubmitCancel.salesOrder.outlet = OutletID
                 SubmitCancel.salesOrder.confirmOutlet = OutletID
                 SubmitCancel.salesOrder.customField3 = CSMRow("DocumentNo")
-                SubmitCancel.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SubmitCancel.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SubmitCancel.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 SubmitCancel.salesOrder.clientId = ClientID
 
