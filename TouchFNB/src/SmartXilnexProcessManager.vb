@@ -1177,11 +1177,11 @@ Public Class SmartXilnexProcessManager
                     XilnexShipmentSubmit(CurrentDocumentno)
 
                 Else
-                    ' On failure both flags are still set to Y. XilnexDocumentNo is left
+                    ' On failure both flags are set to N. XilnexDocumentNo is left
                     ' unchanged, and the history row carries the error.
                     Dim SQLCmd = New SmartPOSCommand("Update AcXilnexDepositSalesSubmit Set IsCompletedSales = @IsCompletedSales#s,IsPostToSalesInvoice = @IsPostToSalesInvoice#s, LastSubmittedDate = @LastSubmittedDate#t where DocumentNo = @DocumentNo#s")
-                    SQLCmd.SetParameter("IsCompletedSales", "Y", True)
-                    SQLCmd.SetParameter("IsPostToSalesInvoice", "Y", True)
+                    SQLCmd.SetParameter("IsCompletedSales", "N", True)
+                    SQLCmd.SetParameter("IsPostToSalesInvoice", "N", True)
                     SQLCmd.SetParameter("LastSubmittedDate", Now)
                     SQLCmd.SetParameter("DocumentNo", HoldSalesDocumentno, True)
                     SQLCmd.ExecuteNonQueryCommand()
