@@ -101,7 +101,8 @@ Public Class SmartucLalamoveStop
             If String.IsNullOrWhiteSpace(Me.ContactName) Then Me.ContactName = defaultContactName
 
             Dim defaultContactPhoneNumber As String = GetCompanyPhoneNo(sysCompanyProfileDT)
-            defaultContactPhoneNumber = LalamoveV3_ContactPhoneHelper.HandleMalaysiaPhoneNo(defaultContactPhoneNumber)
+            ' A company with no mobile number leaves the phone blank for the user to fill in.
+            If defaultContactPhoneNumber <> "" Then defaultContactPhoneNumber = LalamoveV3_ContactPhoneHelper.HandleMalaysiaPhoneNo(defaultContactPhoneNumber)
             If String.IsNullOrWhiteSpace(Me.ContactPhoneNumber) Then Me.ContactPhoneNumber = defaultContactPhoneNumber
         End If
 
@@ -111,7 +112,7 @@ Public Class SmartucLalamoveStop
         Dim LalamoveSetting As LalamoveSetting
         LalamoveSetting = New LalamoveSetting
         LalamoveSetting = LalamoveSetting.GetSettingFromDatabase()
-        Dim POS_Location As String = $"{LalamoveSetting.TradeName} {LalamoveSetting.POSAddress}"
+        Dim POS_Location As String = If(LalamoveSetting Is Nothing, String.Empty, $"{LalamoveSetting.TradeName} {LalamoveSetting.POSAddress}")
         ' The settings address is used only when no address is set yet. Trade name "A" with POS
         ' address "B" gives "A B".
         If LalamoveSetting IsNot Nothing AndAlso Not isSet_Address Then Call Me.SetAddress(POS_Location, LalamoveSetting.POSLongitude, LalamoveSetting.POSLatitude)
@@ -158,7 +159,7 @@ Public Class SmartucLalamoveStop
     Private Function GetCompanyPhoneNo(sysCompanyProfileDT As LalamoveDataSet.SysCompanyProfileDataTable) As String
         Dim companyProfileDR As DataRow = sysCompanyProfileDT.Rows(0)
 
-        Dim companyPhoneNumber As String = companyProfileDR(sysCompanyProfileDT.CARMobileColumn)
+        Dim companyPhoneNumber As String = companyProfileDR(sysCompanyProfileDT.CARMobileColumn).ToString
 
         ' \W strips non-word characters, so "+60 12-345 6789" becomes "60123456789". Underscores
         ' are kept.
@@ -207,6 +208,10 @@ Public Class SmartucLalamoveStop
         If _RaiseEventWhenRemoved IsNot Nothing Then
             _RaiseEventWhenRemoved.Invoke()
         End If
+    End Sub
+
+    Private Sub SmartucLalamoveStop_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        _popUpFrm?.Dispose()
     End Sub
 
     Private Sub SetAddress(Address As String, Longitude As String, Latitude As String)
