@@ -621,26 +621,24 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        ' sData is cut before the length check, so a declared length longer than the reply throws
-        ' ArgumentOutOfRangeException here and never reaches the check.
+        ' 18 is the frame overhead in hex digits: STX 2, type 8, length 4, ETX 2, LRC 2. So a
+        ' 45-byte payload needs a 108-digit reply. The check runs before sData is cut and before
+        ' ResponseCode is set, so a mismatch returns without touching either.
+        If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
+            FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
+            Exit Sub
+        End If
         Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
         Dim sResponseCode = sData.Substring(0, 6) '3 byte   012 012 012
 
         'Handle for 000 – Success
         TouchNGoResponse.ResponseCode = ProcessResponseCode(sResponseCode)
-        ' Returning here skips both the length check and the field cuts, so a reply with a code
-        ' other than "000" needs to carry only the 3-byte code.
+        ' Returning here skips the field cuts, so a reply with a code other than "000" needs to
+        ' carry only the 3-byte code.
         If TouchNGoResponse.ResponseCode <> "000" Then
             Exit Sub
         End If
 
-        ' 18 is the frame overhead in hex digits: STX 2, type 8, length 4, ETX 2, LRC 2. So a
-        ' 45-byte payload needs a 108-digit reply. ResponseCode is already set by this point, so a
-        ' mismatch here returns with "000" and no card fields filled.
-        If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
-            FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
-            Exit Sub
-        End If
         ' Offsets below are in hex digits within the payload, so halve them for bytes. The fields
         ' need 90 digits (45 bytes) in total.
         Dim sCardNumber = sData.Substring(6, 36)
@@ -686,12 +684,12 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
         ' Here the length check runs before the code is read, so every reply must match its
         ' declared length. A code other than "000" then returns before the 164-digit (82-byte)
         ' field layout is cut.
@@ -742,16 +740,20 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
-        ' All fields are cut before the response code is looked at. Every reply, success or not,
-        ' must carry at least 192 hex digits (96 bytes) of data, or Substring throws.
+        ' The response code is read first, and a code other than "000" returns before the fields
+        ' are cut. A success reply must carry at least 192 hex digits (96 bytes) of data.
         Dim sResponseCode = sData.Substring(0, 6)
+        TouchNGoResponse.ResponseCode = ProcessResponseCode(sResponseCode)
+        If TouchNGoResponse.ResponseCode <> "000" Then
+            Exit Sub
+        End If
         Dim sCardNumber = sData.Substring(6, 36)
         Dim sAccountCode = sData.Substring(42, 8)
         Dim sLuhnKey = sData.Substring(50, 2)
@@ -797,12 +799,12 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         ' Fields are cut before the code is looked at, so any reply needs at least 96 hex digits
         ' (48 bytes) of data.
@@ -838,12 +840,12 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         ' Fields are cut before the code is looked at, so any reply needs at least 62 hex digits
         ' (31 bytes) of data.
@@ -870,12 +872,12 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         ' Only the 3-byte code is read; any further payload bytes are ignored.
         Dim sResponseCode = sData.Substring(0, 6)
@@ -888,12 +890,12 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         ' Fields are cut before the code is looked at, so any reply needs at least 132 hex digits
         ' (66 bytes) of data.
@@ -931,12 +933,12 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         ' Only the 3-byte code is read; any further payload bytes are ignored.
         Dim sResponseCode = sData.Substring(0, 6)
@@ -950,12 +952,12 @@ Public Class TouchNGoLib
 
         'Start Byte =02
         Dim sByteLength As String = Convert.ToInt32(sHexString.Substring(10, 4), 16)
-        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         If CInt(sByteLength) * 2 <> sHexString.Length - 18 Then
             FuncLib.ShowWaitDialog("DataLength not Matched!", True, "")
             Exit Sub
         End If
+        Dim sData = sHexString.Substring(14, CInt(sByteLength) * 2)
 
         ' Only the 3-byte code is read; any further payload bytes are ignored.
         Dim sResponseCode = sData.Substring(0, 6)
