@@ -27,7 +27,7 @@ Public Class UpdateOrderStatusAPIService
         If UpdateOrderStatusAPI Is Nothing Then Throw New ArgumentException("UpdateOrderStatusAPI is Nothing. Can not process online order without UpdateOrderStatusAPI information.")
 
         'Prepare Web Client
-        Dim webClient As New WebClient()
+        Using webClient As New WebClient()
         ' REQUEST_URL is relative and resolves against this base, e.g. ".../api/" plus
         ' "orderStatusUpdate" gives ".../api/orderStatusUpdate". Without a trailing slash, the
         ' base's last segment is replaced.
@@ -49,5 +49,6 @@ Public Class UpdateOrderStatusAPIService
         Dim response As String = webClient.UploadString(REQUEST_URL, jsonBody)
 
         Return response
+        End Using
     End Function
 End Class
