@@ -35,6 +35,7 @@ Public Class WeChatPaySetting
             conn.Open()
             Dim command As New SqlCommand(sql, conn)
             Dim reader As SqlDataReader = command.ExecuteReader()
+            If Not reader.HasRows Then MsgBox("No Setting available.")
             While reader.Read()
                 If reader.HasRows Then
                     ' Columns are assigned straight to strings, so a NULL column throws. The error
@@ -113,6 +114,7 @@ Public Class WeChatPaySetting
             conn.Open()
             Dim command As New SqlCommand(sql, conn)
             Dim reader As SqlDataReader = command.ExecuteReader()
+            If Not reader.HasRows Then MsgBox("No Setting available.")
             While reader.Read()
                 If reader.HasRows Then
                     ' Only "Y" after trimming and upper-casing counts as sandbox, so "y " is True.
