@@ -1,6 +1,7 @@
 Imports System.IO
 
 Public Class frmBackup
+    Private bDataBackupFailed As Boolean = False
     'PC Configuration
     '---------------------------------------------------------------------------------------------------------
     Public Sub New()
@@ -34,7 +35,9 @@ Public Class frmBackup
             GenDataBackup(txtBackupPath.Text)
             FuncLib.CloseWaitDialog(Me)
         End If
-        FuncLib.ShowWaitDialog("Backup Completed", True, "")
+        If Not (chkBackupDB.Checked AndAlso bDataBackupFailed) Then
+            FuncLib.ShowWaitDialog("Backup Completed", True, "")
+        End If
 
     End Sub
 
@@ -119,8 +122,8 @@ Public Class frmBackup
             ' CreateDirectory does nothing when the folder already exists.
             Directory.CreateDirectory(bakpath)
         End If
-        ' The parts are not zero-padded, so 5 March 2024 gives "Report-202435".
-        Dim sStartFileFolder As String = "\Report-" & Year(Date.Today).ToString & Month(Date.Today).ToString & Date.Today.Day.ToString
+        ' The parts are zero-padded, so 5 March 2024 gives "Report-20240305".
+        Dim sStartFileFolder As String = "\Report-" & Format(Date.Today, "yyyyMMdd")
         Directory.CreateDirectory(bakpath & sStartFileFolder)
         Dim reportDir As New IO.DirectoryInfo(Application.StartupPath & "\" & "Report")
         Dim F As IO.FileInfo
@@ -148,11 +151,13 @@ Public Class frmBackup
             filename = Format(Now, "yyMMdd") & "DataKeeping.bak"
         End If
 
+        bDataBackupFailed = False
         Try
             ' The database name is placed in brackets in the SQL text, and the file path is sent
             ' as a parameter.
             Dim backupDB As New SqlClient.SqlCommand("BACKUP DATABASE [" & frmLogin.conn.Database.ToString & "] TO DISK = @BackupFile")
             backupDB.CommandType = CommandType.Text
+            backupDB.CommandTimeout = 0
             backupDB.Parameters.AddWithValue("@BackupFile", bakpath & "\" & filename)
             backupDB.Connection = frmLogin.conn
             ' The shared login connection is opened if needed and is left closed afterwards.
@@ -160,6 +165,7 @@ Public Class frmBackup
             backupDB.ExecuteNonQuery()
             frmLogin.conn.Close()
         Catch ex As Exception
+            bDataBackupFailed = True
             MsgBox(ex.Message)
         End Try
 
@@ -198,12 +204,12 @@ Public Class frmBackup
     Private Sub btnRemove_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
         If CheckUserAccess("10252") = False Then Exit Sub
 
-        If cbYear.SelectedText = "" Or cbMonth.SelectedText = "" Then
+        If cbYear.Text = "" Or cbMonth.Text = "" Then
             FuncLib.ShowWaitDialog("Please Select Year/Month before proceed.", True, "")
             Exit Sub
         End If
 
-        Dim selectedDate As New Date(cbYear.SelectedText.ToString, cbMonth.SelectedText.ToString, 1)
+        Dim selectedDate As New Date(cbYear.Text.ToString, cbMonth.Text.ToString, 1)
 
         ' 131400 minutes is 91.25 days, so the first day of the chosen month must be at least that
         ' far back; a future month gives a negative span and is rejected too.
@@ -221,6 +227,10 @@ Public Class frmBackup
             ' A dated safety backup is taken before any rows are removed.
             GenDataBackup(txtBackupPath.Text, "DataKeeping Backup")
             FuncLib.CloseWaitDialog(Me)
+            If bDataBackupFailed Then
+                Me.Cursor = Cursors.Default
+                Exit Sub
+            End If
 
             FuncLib.ShowWaitDialog("Processing Data Cleaning.....", False, "")
             ' The cutoff is midnight on the first day of the chosen month.
@@ -288,12 +298,12 @@ Public Class frmBackup
             clearTables.Add("SysLogUserLogin")
         End If
 
-        If cbYear1.SelectedText = "" Or cbMonth1.SelectedText = "" Then
+        If cbYear1.Text = "" Or cbMonth1.Text = "" Then
             FuncLib.ShowWaitDialog("Please Select Year/Month before proceed.", True, "")
             Exit Sub
         End If
 
-        Dim selectedDate As New Date(cbYear1.SelectedText.ToString, cbMonth1.SelectedText.ToString, 1)
+        Dim selectedDate As New Date(cbYear1.Text.ToString, cbMonth1.Text.ToString, 1)
 
         If Now.Subtract(selectedDate).TotalMinutes < 131400 Then
             FuncLib.ShowWaitDialog("Selected date is less than 3 months/ Invalid Date Selected. Please try again.", True, "")
