@@ -301,7 +301,7 @@ Public Class frmBankInRecon
                     bPosted = ExecuteRemoteNonQuerySQL("Exec pfPostCARPOSCashBankIn " & stQuotedStr(row!DocumentNo))
                     ' After the sixth attempt the user is asked. Yes starts another six attempts;
                     ' No ends the loop by setting bPosted.
-                    If iLoop > 5 Then
+                    If iLoop > 5 AndAlso Not bPosted Then
                         If ShowConfirmDialog("Maximum Retry Reached, Continue try again?") = Windows.Forms.DialogResult.Yes Then
                             iLoop = 0
                         Else
@@ -405,6 +405,9 @@ Public Class frmBankInRecon
                     Next
                 Next
             End If
+            If SQLResultTable.Count > 0 Then
+                CatchError(99000, "Query-Error", SQLResultTable.Text)
+            End If
             btnHideDownload.PerformClick()
         Catch ex As Exception
             ' Any answer other than Yes starts the download again; Yes just hides the panel.
@@ -420,7 +423,9 @@ Public Class frmBankInRecon
     Private Sub btnCreateRecords_Click(sender As System.Object, e As System.EventArgs) Handles btnCreateRecords.Click
         ShowWaitDialog("Creating Records", False, "")
         ' CreateTodayReconcilation opens and closes its own wait dialog too.
-        CreateTodayReconcilation()
+        If CreateTodayReconcilation() AndAlso LoadMainRecordtoDatatable() Then
+            UpdateOpenBankRecon()
+        End If
         CloseWaitDialog(frmDialog)
         btnHideDownload.PerformClick()
     End Sub
