@@ -28,8 +28,8 @@ Public Class frmBankInReconDetails
         dtActionDate.EditValue = Date.Now
         lblDocumentNo.Text = sDocumentNo
         lblSalesDate.Text = SalesDate.ToString("yyyy - MM - dd")
-        ' "hh" is a 12-hour clock with no AM/PM marker.
-        lblTime.Text = Date.Now.ToString("hh:mm:ss")
+        ' "HH" is a 24-hour clock.
+        lblTime.Text = Date.Now.ToString("HH:mm:ss")
         lblTotalCollectionAmount.Text = TotalCollectionAmount.ToString("F")
         ' Shown negated, the same sign CalculateAmount starts from.
         lblOutstandingAmount.Text = (OutstandingAmount * -1).ToString("F")
