@@ -135,6 +135,7 @@ Public Class frmBarcodeLabel
             stQuotedStr(btnStaSize.Text) & "," & _
             stQuotedStr(btnEndSize.Text) & "," & CInt(txtNoOfCopies.Text).ToString & "," & stQuotedStr(sActive)
 
+            ShowWaitDialog("Generating Report...Please Wait...", False, "")
             ' Each adapter opens and closes its own connection inside Fill.
             Dim sdap1 As New SqlClient.SqlDataAdapter(sReportSql, frmLogin.ConnectionString)
 
@@ -162,7 +163,6 @@ Public Class frmBarcodeLabel
 
             ' The wait dialog stays up while printing. For preview and design it is closed first
             ' so that it does not sit over the viewer or designer window.
-            ShowWaitDialog("Generating Report...Please Wait...", False, "")
             Select Case PrintType
                 Case 0
                     CloseWaitDialog(Me)
