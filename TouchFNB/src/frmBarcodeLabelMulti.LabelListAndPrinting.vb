@@ -59,8 +59,11 @@ Partial Public Class frmBarcodeLabelMulti
         If GridResult.SelectedRowsCount > 0 Then
             Dim intSelected() As Integer = GridResult.GetSelectedRows
             Dim dt As DataTable = dgResult.DataSource
+            Dim drSelected As New List(Of DataRow)
             For Each i As Integer In intSelected
-                Dim dr As DataRow = GridResult.GetDataRow(i)
+                drSelected.Add(GridResult.GetDataRow(i))
+            Next
+            For Each dr As DataRow In drSelected
                 dt.Rows.Remove(dr)
             Next
             ' Once the list is empty the data source is dropped, so the next add builds a fresh
@@ -87,6 +90,7 @@ Partial Public Class frmBarcodeLabelMulti
                 Else
                     grid.SelectRow(info.RowHandle)
                 End If
+                DXMouseEventArgs.GetMouseArgs(e).Handled = True
             End If
         End If
     End Sub

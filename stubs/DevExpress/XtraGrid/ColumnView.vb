@@ -136,7 +136,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler Grid.DoubleClick, AddressOf OnGridDoubleClick
             AddHandler Grid.Click, AddressOf OnGridClick
             AddHandler Grid.KeyDown, AddressOf OnGridKeyDown
-            AddHandler Grid.MouseDown, AddressOf OnGridMouseDown
+            AddHandler Grid.ViewMouseDown, AddressOf OnGridMouseDown
             AddHandler Grid.MouseDoubleClick, Sub(s, e) GridControl?.RaiseMouseDoubleClick(e)
         End Sub
 

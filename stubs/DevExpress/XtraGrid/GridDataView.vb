@@ -4,13 +4,22 @@
 Namespace DevExpress.XtraGrid.Views.Base
 
     ''' <summary>Enter and Escape reach the view's KeyDown handlers (Escape then still reaches the form's cancel
-    ''' button); with check-box selection a click adds or removes its row.</summary>
+    ''' button); with check-box selection a click adds or removes its row. The view hears a press first, as
+    ''' DXMouseEventArgs, and one that it marks Handled gets no handling of the grid's own.</summary>
     Friend Class GridDataView
         Inherits DataGridView
 
         Private _keyDownDone As Boolean
 
         Friend Property ToggleSelection As Boolean
+
+        Friend Event ViewMouseDown As MouseEventHandler
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Dim args As New DevExpress.Utils.DXMouseEventArgs(e)
+            RaiseEvent ViewMouseDown(Me, args)
+            If Not args.Handled Then MyBase.OnMouseDown(args)
+        End Sub
 
         Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode Then Return True
