@@ -99,7 +99,7 @@ Partial Public Class frmBarcodeLabelMulti
 
             ' Runs the search passed in through frmMain when the form opens. The value is cleared
             ' afterwards so the next opening does not repeat it.
-            btnSearch.PerformClick()
+            btnSearch_Click(btnSearch, EventArgs.Empty)
 
             frmMain.CurrentSearchBarcode = ""
         End If
@@ -277,6 +277,7 @@ Partial Public Class frmBarcodeLabelMulti
         If e.KeyCode = Windows.Forms.Keys.Escape Then
 
             btnClose_Click(sender, e)
+            Exit Sub
         End If
 
         Select Case e.KeyCode
