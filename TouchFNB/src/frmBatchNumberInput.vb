@@ -90,6 +90,7 @@ Public Class frmBatchNumberInput
             .ShowDialog()
             ' On cancel the current selection is left as it was.
             If frmBatchSelect.DialogResult = Windows.Forms.DialogResult.Cancel Then
+                .Dispose()
                 Exit Sub
             End If
             SelectedBatchRecord = CType(.AcStockBatchBalanceLocationBindingSource.Current, DataRowView).Row
