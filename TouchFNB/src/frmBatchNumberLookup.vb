@@ -34,16 +34,23 @@ Public Class frmBatchNumberLookup
       ' With no refund rows, the full unexpired list stays bound.
       If MyRefundTable.Rows.Count > 0 Then
         Dim newtable As DataTable = dt.Clone()
+        Dim importedRows As New System.Collections.Generic.Dictionary(Of DataRow, DataRow)
 
         For Each drRefund As DataRow In MyRefundTable.Rows
           For Each dr As DataRow In dt.Rows
-            ' In refund mode each matching batch shows the refunded quantity instead of its stock
+            ' In refund mode each matching batch shows the total refunded quantity instead of its stock
             ' balance, and only batches in the refund table for this item appear.
             If dr("StockBatchNumber") = drRefund("StockBatchNumber") And drRefund("ItemNo").ToString = Itemno Then
-              dr.BeginEdit()
-              dr("BalanceQuantity") = drRefund("ItemQuantity")
-              dr.EndEdit()
-              newtable.ImportRow(dr)
+              If importedRows.ContainsKey(dr) Then
+                Dim drImported As DataRow = importedRows(dr)
+                drImported("BalanceQuantity") = CDec(drImported("BalanceQuantity")) + CDec(drRefund("ItemQuantity"))
+              Else
+                dr.BeginEdit()
+                dr("BalanceQuantity") = drRefund("ItemQuantity")
+                dr.EndEdit()
+                newtable.ImportRow(dr)
+                importedRows.Add(dr, newtable.Rows(newtable.Rows.Count - 1))
+              End If
             End If
           Next
         Next
