@@ -213,7 +213,7 @@ Public Class frmButtonVisibilityLookup
         ' TimerLogin ticks every 1000 ms, so with iMemberTime 30 the prompt appears after 29
         ' ticks, about 29 seconds.
         If iMemberTime - 1 = iLoginTime Then
-            ShowWaitDialog("Please Input Your Template ID Within " & iUserTime.ToString & " Seconds", True, "")
+            ShowWaitDialog("Please Input Your Template ID Within " & iMemberTime.ToString & " Seconds", True, "")
             TimerLogin.Enabled = False
             iLoginTime = 0
             cboValue.Items.Clear()
