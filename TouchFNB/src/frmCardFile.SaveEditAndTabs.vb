@@ -71,9 +71,9 @@ Partial Public Class frmCardFile
 
         Dim dt As DataTable = ExecuteSQLCommand(sSQLCmd)
         Dim dt2 As DataTable = ExecuteSQLCommand(sSQLCmd2)
-        ' A stored row with the same Code and MemberNo means an update, so CreateBy and CreateDate
-        ' are left as they are. When no stored row matches, the create fields are stamped as well.
-        If dt2.Rows.Count <> 0 Then
+        ' A row that already exists in the table means an update, so CreateBy and CreateDate
+        ' are left as they are. A new row gets the create fields stamped as well.
+        If (dt.Rows.Count = 0 OrElse txtMemberno.Text = "") AndAlso newRow.RowState <> DataRowState.Detached Then
             Try
                 newRow.BeginEdit()
 
@@ -109,15 +109,15 @@ Partial Public Class frmCardFile
                 End If
 
                 newRow("MemberNo") = txtMemberno.Text
-                ' Every save, including an edit of an existing card, writes zero to these
-                ' discount, point balance and group discount columns.
-                newRow("CustomerDiscount1") = "0"
-                newRow("CustomerDiscount2") = "0"
-                newRow("CustomerDiscount3") = "0"
-                newRow("CustomerDiscount4") = "0"
-                newRow("PointBal1") = "0"
-                newRow("PointBal2") = "0"
-                newRow("CardGroupDiscValue") = "0"
+                ' Only empty discount, point balance and group discount columns are set to
+                ' zero, so an edit keeps the stored values.
+                If IsDBNull(newRow("CustomerDiscount1")) Then newRow("CustomerDiscount1") = "0"
+                If IsDBNull(newRow("CustomerDiscount2")) Then newRow("CustomerDiscount2") = "0"
+                If IsDBNull(newRow("CustomerDiscount3")) Then newRow("CustomerDiscount3") = "0"
+                If IsDBNull(newRow("CustomerDiscount4")) Then newRow("CustomerDiscount4") = "0"
+                If IsDBNull(newRow("PointBal1")) Then newRow("PointBal1") = "0"
+                If IsDBNull(newRow("PointBal2")) Then newRow("PointBal2") = "0"
+                If IsDBNull(newRow("CardGroupDiscValue")) Then newRow("CardGroupDiscValue") = "0"
 
 
                 newRow.EndEdit()
@@ -154,7 +154,7 @@ Partial Public Class frmCardFile
             ' Runs whether the save succeeded or failed.
             onSaveCancel()
 
-        ElseIf dt2.Rows.Count = 0 Then
+        ElseIf dt.Rows.Count = 0 OrElse txtMemberno.Text = "" Then
             Try
                 newRow.BeginEdit()
 
@@ -234,6 +234,7 @@ Partial Public Class frmCardFile
 
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
 
+        If BSAcCard.Current Is Nothing Then Exit Sub
         Dim newRowsq As DataRow
         newRowsq = CType(BSAcCard.Current, DataRowView).Row
 
