@@ -33,20 +33,20 @@ Partial Public Class frmCashCount
                           "(Select IsNull(Sum(b.Amount),0) from AcCSM a , AcCSMPayment b Where a.Documentno = b.Documentno and a.Status = 'C' and a.IsDepositVoid ='N' and a.IsDepositTransaction = 'Y' and a.Terminal = " & stQuotedStr(txtTerminal.Text) & " and a.DocumentTime between " & stSqlDateTime(dtpStaTime.DateTime) & " and " & stSqlDateTime(dtpEndTime.DateTime) & " and b.DepositTime not between " & stSqlDateTime(dtpStaTime.DateTime) & " and " & stSqlDateTime(dtpEndTime.DateTime) & "  and a.IsDepositRefund = 'N') as PreviousDeposit"
 
         Dim DA As SqlClient.SqlDataAdapter
-        ' The login database is used when it holds this shift. Otherwise the shift's own POS
-        ' database is searched. An empty result gives an empty connection string, and Fill then
-        ' throws inside the Try.
-        If OpenSql("Select ShiftNo From SysTerminalCounterShiftHist Where ShiftNo = " & stQuotedStr(txtShiftNo.Text)).Rows.Count > 0 Then
-
-            DA = New SqlClient.SqlDataAdapter(sSql, frmLogin.ConnectionString)
-
-        Else
-            DA = New SqlClient.SqlDataAdapter(sSql, GetConnectoinStringForshiftNO(txtShiftNo.Text))
-        End If
-
         Dim DT As New DataTable
 
         Try
+            ' The login database is used when it holds this shift. Otherwise the shift's own POS
+            ' database is searched. An empty result gives an empty connection string, and Fill then
+            ' throws inside the Try.
+            If OpenSql("Select ShiftNo From SysTerminalCounterShiftHist Where ShiftNo = " & stQuotedStr(txtShiftNo.Text)).Rows.Count > 0 Then
+
+                DA = New SqlClient.SqlDataAdapter(sSql, frmLogin.ConnectionString)
+
+            Else
+                DA = New SqlClient.SqlDataAdapter(sSql, GetConnectoinStringForshiftNO(txtShiftNo.Text))
+            End If
+
             DA.Fill(DT)
             DA.Dispose()
 
@@ -155,13 +155,13 @@ Partial Public Class frmCashCount
             ' 20, out 10, sales 300, rounding 0.05, card charges 2, cash charges 1, deposit 30,
             ' previous deposit 15 gives 428.05.
             txtNetTotal.Text = FormatNumber(CDbl(txtOpeningAmt.Text) + CDbl(txtCashIn.Text) - CDbl(txtCashOut.Text) + CDbl(txtTotalSales.Text) + CDbl(txtRoundAdj.Text) + CDbl(txtBankChargesCard.Text) + CDbl(txtBankChargesCash.Text) + CDbl(txtDeposit.Text) - CDbl(txtPreviousDeposit.Text)).ToString
-            ' Balance is counted minus expected. A count of 385 against 390 expected shows -5.00.
-            txtBalance.Text = FormatNumber(CDbl(txtCountTotal.Text) - CDbl(txtTotalCashReceived.Text)).ToString
-
             ' Keeps an empty count box as "0" for later reads and for Save.
             If String.IsNullOrEmpty(txtCountTotal.Text) Then
                 txtCountTotal.Text = "0"
             End If
+
+            ' Balance is counted minus expected. A count of 385 against 390 expected shows -5.00.
+            txtBalance.Text = FormatNumber(CDbl(txtCountTotal.Text) - CDbl(txtTotalCashReceived.Text)).ToString
 
 
         Catch ex As Exception
