@@ -303,7 +303,7 @@ Partial Public Class frmCashCount
 
         Select Case e.KeyCode
             Case Keys.F2
-                btnNew_Click(sender, e)
+                If Me.btnNew.Enabled Then btnNew_Click(sender, e)
             Case Keys.Enter
                 ' ModifierKeys must equal Control alone; Ctrl+Shift+Enter does not save.
                 ' Ctrl+Enter still falls through to the focus check below.
