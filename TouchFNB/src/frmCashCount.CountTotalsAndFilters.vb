@@ -132,7 +132,7 @@ Partial Public Class frmCashCount
                    & " and CshInOut='O' and DocumentTime between " & stSqlDateTime(dtpStaTime.DateTime) & " and " & stSqlDateTime(dtpEndTime.DateTime) & ") as TotCashOut,"
         sSql += "(Select  IsNull(Sum(Amount),0) from accsmpayment where PaymentType = 'CASH' and Terminal = " & stQuotedStr(txtTerminal.Text) _
                    & "  and DepositTime  between " & stSqlDateTime(dtpStaTime.DateTime) & " and " & stSqlDateTime(dtpEndTime.DateTime) & " ) as CashCollected,"
-        sSql += "(Select IsNull(Sum(Change),0) from Accsm " & vbTab & "where IsNull(RetrieveByTerminal,'') = '' and DocumentTime between " & stSqlDateTime(dtpStaTime.DateTime) & " and " & stSqlDateTime(dtpEndTime.DateTime) & " ) As ChangeTotal"
+        sSql += "(Select IsNull(Sum(Change),0) from Accsm " & vbTab & "where Terminal = " & stQuotedStr(txtTerminal.Text) & " and IsNull(RetrieveByTerminal,'') = '' and DocumentTime between " & stSqlDateTime(dtpStaTime.DateTime) & " and " & stSqlDateTime(dtpEndTime.DateTime) & " ) As ChangeTotal"
 
         ' A shift found in the local history is queried on this database. Otherwise the query goes
         ' to the connection string looked up for that shift number.
@@ -244,6 +244,7 @@ Partial Public Class frmCashCount
 
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
         GenCountRecord()
+        CalculateTotalCashReceived()
     End Sub
 
     Private Sub rbTerminal_CheckedChanged_1(sender As Object, e As EventArgs) Handles rbTerminal.CheckedChanged
