@@ -5,6 +5,7 @@ Imports DevExpress.XtraEditors
 Public Class frmCashCountOpenCounter
 
     Friend ctrCurr As Control
+    Private bDocNoUpdated As Boolean = False
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono's BindingSource drops a DataMember that the form's own DataSet only holds once its
         ' initialisation ends, so the binding is named again here.
@@ -79,11 +80,12 @@ Public Class frmCashCountOpenCounter
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Dim dr As DataRow = Nothing
         Try
             ' A blank entry sets the focused line to zero.
             If String.IsNullOrWhiteSpace(txtInput.Text) Then txtInput.Text = "0"
 
-            Dim dr As DataRow = CType(BSCashCountOpenCounter.Current, DataRowView).Row
+            dr = CType(BSCashCountOpenCounter.Current, DataRowView).Row
             dr.BeginEdit()
             dr("Qty") = txtInput.Text
 
@@ -127,7 +129,10 @@ Public Class frmCashCountOpenCounter
                 Next
                 txtCountTotal.Text = totalQtyValue.ToString()
             End If
-        Catch
+        Catch ex As Exception
+            If dr IsNot Nothing Then dr.CancelEdit()
+            txtInput.Text = ""
+            ShowWaitDialog("Please enter a valid number.", True, "")
         End Try
     End Sub
 
@@ -194,7 +199,16 @@ Public Class frmCashCountOpenCounter
         DocumentNo = dsCashCountOpenCounter.Tables("AcCshCntOpenCounterD").Rows(0).Item("documentNo").ToString
 
         Try
-            UpdateLastDocNo(sTerminal, "CNTOC")
+            If bDocNoUpdated Then
+                Dim cmdDelete As New SqlClient.SqlCommand("DELETE FROM AcCshCntOpenCounterD WHERE DocumentNo = @DocumentNo; DELETE FROM AcCshCntOpenCounterM WHERE DocumentNo = @DocumentNo", frmLogin.conn)
+                cmdDelete.Parameters.AddWithValue("@DocumentNo", DocumentNo)
+                If frmLogin.conn.State = ConnectionState.Closed Then frmLogin.conn.Open()
+                cmdDelete.ExecuteNonQuery()
+                frmLogin.conn.Close()
+            Else
+                UpdateLastDocNo(sTerminal, "CNTOC")
+                bDocNoUpdated = True
+            End If
 
             ' DocumentDate is today's date with the time cut off by converting through style 101.
             ' DocumentTime keeps the full time.
