@@ -38,6 +38,10 @@ Public Class frmChangePassword
                 Dim errMsg As New SmartAccErrMsgList
                 Dim SQL As New SmartCommand($"Update AcPersonal set Password=dbo.fn_Encriptar({FuncLib.stQuotedStr(txtNewPassword.Text)}), EditBy={FuncLib.stQuotedStr(frmLogin.sCashier)}, EditDate=GETDATE() Where Code={FuncLib.stQuotedStr(frmLogin.sCashier)}")
                 SQL.ExecuteNonQueryCommand(errMsg)
+                If errMsg.Count > 0 Then
+                    ShowTrxWarningDialog("Failed to change password!", True)
+                    Exit Sub
+                End If
 
                 Dim sSQL As String = "Update AcPersonal set FNBPassword=dbo.fn_Encriptar(" & stQuotedStr(txtNewPassword.Text) & ") " &
                                 "Where Code=" & stQuotedStr(frmLogin.sCashier)
