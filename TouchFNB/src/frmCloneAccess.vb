@@ -56,6 +56,7 @@ Public Class frmCloneAccess
 
     Private Sub dgAccess_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgAccess.CellClick
         ' A click on any cell of a row toggles that row between "Y" and "N".
+        If e.RowIndex < 0 OrElse dgAccess.CurrentRow Is Nothing Then Exit Sub
         If dgAccess.CurrentRow.Cells("Clone").Value <> "Y" Then
             dgAccess.CurrentRow.Cells("Clone").Value = "Y"
 
