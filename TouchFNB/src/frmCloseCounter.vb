@@ -22,8 +22,9 @@ Public Class frmCloseCounter
     End Sub
 
     Private Sub frmCloseCounter_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Rows(0) throws if the opener's code has no AcPersonal row.
-        lblOpenBy.Text = OpenSql("Select Name from AcPersonal Where Code = " & stQuotedStr(DefaultSetting.sCounterOpenBy)).Rows(0)("Name").ToString
+        ' Shows the opener's code itself if it has no AcPersonal row.
+        Dim tblOpenBy As DataTable = OpenSql("Select Name from AcPersonal Where Code = " & stQuotedStr(DefaultSetting.sCounterOpenBy))
+        If tblOpenBy.Rows.Count > 0 Then lblOpenBy.Text = tblOpenBy.Rows(0)("Name").ToString Else lblOpenBy.Text = DefaultSetting.sCounterOpenBy
         lblOpenAt.Text = DefaultSetting.dCounterOpenTime
         ' Fills the clock at once instead of leaving it blank until the first tick.
         Timer1_Tick(Nothing, Nothing)
