@@ -7,6 +7,7 @@ Public Class frmConnectionSetup
 
     Dim servers As SqlDataSourceEnumerator
     Dim tableServers As DataTable
+    Dim strDBListInstance As String
     Public Property InstanceName As String
     Public Property DatabaseName As String
     Public Property UserName As String
@@ -298,8 +299,13 @@ Public Class frmConnectionSetup
 
         strConnection = builder.ConnectionString
 
-        ' Same once-only loading as the instance list. Later clicks reuse the databases already
-        ' loaded.
+        ' Same once-only loading as the instance list. Later clicks for the same instance reuse
+        ' the databases already loaded.
+        If cboDBInstanceName.Text <> strDBListInstance Then
+            cboDatabaseName.Items.Clear()
+            strDBListInstance = cboDBInstanceName.Text
+        End If
+
         If cboDatabaseName.Items.Count = 0 Then
 
             Try
