@@ -281,12 +281,15 @@ Public Class frmCshInOut
     Private Sub frmCshInOut_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.F2
-                btnNew_Click(sender, e)
+                If btnNew.Enabled Then
+                    btnNew_Click(sender, e)
+                End If
             Case Keys.Enter
                 ' KeyPreview is on, so these shortcuts fire before the focused control sees the
                 ' key.
-                If ModifierKeys = Keys.Control Then
+                If ModifierKeys = Keys.Control AndAlso btnSave.Enabled Then
                     btnSave_Click(sender, e)
+                    If Me.IsDisposed Then Exit Sub
                 End If
 
                 ' The exact type names are compared, so subclasses of TextBox or ComboBox do not
