@@ -9,7 +9,7 @@ Public Class frmDiscount
     Private FSelectedDiscountValue As Decimal
     Private FSelectedDiscountCode As String
     ''' <summary>
-    ''' Stays True, so AcDiscountCode is written empty, until a preset button is used.
+    ''' Stays True, so AcDiscountCode is written empty, except while a preset button is applied.
     ''' </summary>
     Private FDiscountByInput As Boolean = True
     Dim ee As Integer
@@ -156,6 +156,7 @@ Public Class frmDiscount
 
         If txtInput.Text = "" Then
             Me.Close()
+            Exit Sub
         End If
 
         If txtInput.Text = "" Then
@@ -640,7 +641,7 @@ Public Class frmDiscount
 
         For Each dRow As DataRow In DtData.Rows
             ee = ee + 1
-            ReDim DiscTypeBtn(ee)
+            ReDim Preserve DiscTypeBtn(ee)
             DiscTypeBtn(ee - 1) = New DiscountTypeButton
             With DiscTypeBtn(ee - 1)
                 .Name = "DiscTypeBtn" + CType(ee, String)
@@ -719,14 +720,15 @@ Public Class frmDiscount
         End If
 
         btnOK_Click(Nothing, Nothing)
+        If Not IsDisposed Then FDiscountByInput = True
     End Sub
 
     Private Sub txtInput_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtInput.KeyPress
-        ' Codes 48 to 58, backspace (8) and a single '.' (46) pass. Everything else, including
+        ' Codes 48 to 57, backspace (8) and a single '.' (46) pass. Everything else, including
         ' '-', is dropped.
         If txtInput.Text.Contains(".") And Asc(e.KeyChar) = 46 Then
             e.Handled = True
-        ElseIf (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 58) Then
+        ElseIf (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
             If Asc(e.KeyChar) <> 8 Then ' 8=BackSpace , allow this
                 If Asc(e.KeyChar) <> 46 Then
                     e.Handled = True 'do not allow   
