@@ -487,6 +487,7 @@ Public Class frmDisplay
         My.Settings.DisplayVideoSize = "Normal"
         If My.Settings.DisplayVideoMode = "2In1" Then
             My.Settings.DisplayVideoMode = "Normal"
+            timerKiosk.Enabled = True
         End If
         SetImage()
     End Sub
