@@ -508,11 +508,12 @@ Partial Public Class frmDisplay2
 
         End If
         If lstAuto.Items.Count > 0 Then
-            lstAuto.SelectedIndex = 0
+            lstAuto.SelectedIndex = -1
         End If
         Timer1.Enabled = False
-        ' If the slideshow timer is stopped, one tick is run by hand to show a picture now.
+        ' If the slideshow timer is stopped, it is restarted and one tick is run by hand to show a picture now.
         If timerKiosk.Enabled = False Then
+            timerKiosk.Enabled = True
             Timer2_Tick(Nothing, Nothing)
         Else
             timerKiosk.Enabled = True
