@@ -536,12 +536,20 @@ Partial Public Class frmEInvoiceBuyerInfoFill
     End Sub
 
     '------------------------ Click  to prompt Message --------------------------
+    Private mPromptLabel As DevExpress.XtraEditors.LabelControl
+    Private mPromptHandler As EventHandler
+
     Public Sub SetPromptMessage(ByRef cLabel As DevExpress.XtraEditors.LabelControl, sStringtoPrompt As String, Optional bIsError As Boolean = False)
+        If mPromptLabel IsNot Nothing AndAlso mPromptHandler IsNot Nothing Then
+            RemoveHandler mPromptLabel.Click, mPromptHandler
+        End If
         ' The message text is captured when this runs; later changes to colmsg do not reach the
         ' handler.
-        AddHandler cLabel.Click, Sub(sender As Object, e As EventArgs)
-                                     ShowWaitDialog(sStringtoPrompt, bIsError)
-                                 End Sub
+        mPromptHandler = Sub(sender As Object, e As EventArgs)
+                             ShowWaitDialog(sStringtoPrompt, bIsError)
+                         End Sub
+        mPromptLabel = cLabel
+        AddHandler cLabel.Click, mPromptHandler
     End Sub
 
 End Class
