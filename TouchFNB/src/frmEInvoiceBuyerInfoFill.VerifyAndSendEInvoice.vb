@@ -185,14 +185,14 @@ Partial Public Class frmEInvoiceBuyerInfoFill
 
                 If sAcEInvoiceDocumentStatusID = "Invalid" Then
 
-                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentOverallStatusID
+                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentStatusID & " - " & sAcEInvoiceDocumentOverallStatusID
 
                     SetFontTypeByStatus("Error", lblAcceptanceStatus)
                     SetPromptMessage(lblAcceptanceStatus, sLog, True)
 
                 ElseIf sAcEInvoiceDocumentOverallStatusID = "InProgress" Then
 
-                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentOverallStatusID
+                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentStatusID & " - " & sAcEInvoiceDocumentOverallStatusID
 
                     SetFontTypeByStatus("Success", lblAcceptanceStatus)
                     SetPromptMessage(lblAcceptanceStatus, sLog, False)
@@ -201,14 +201,14 @@ Partial Public Class frmEInvoiceBuyerInfoFill
             Case "Accepted"
                 If sAcEInvoiceDocumentOverallStatusID = "InProgress" Then
 
-                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentOverallStatusID
+                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentStatusID & " - " & sAcEInvoiceDocumentOverallStatusID
 
                     SetFontTypeByStatus("Success", lblAcceptanceStatus)
                     SetPromptMessage(lblAcceptanceStatus, sLog, False)
 
                 Else
 
-                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentOverallStatusID
+                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentStatusID & " - " & sAcEInvoiceDocumentOverallStatusID
 
                     SetFontTypeByStatus("Success", lblAcceptanceStatus)
                     SetPromptMessage(lblAcceptanceStatus, sLog, False)
@@ -221,7 +221,7 @@ Partial Public Class frmEInvoiceBuyerInfoFill
 
                 If sAcEInvoiceDocumentStatusID = "Invalid" Then
 
-                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentOverallStatusID
+                    lblAcceptanceStatus.Text = sAcEInvoiceDocumentFlowID & " - " & sAcEInvoiceDocumentStatusID & " - " & sAcEInvoiceDocumentOverallStatusID
 
                     SetFontTypeByStatus("Error", lblAcceptanceStatus)
                     SetPromptMessage(lblAcceptanceStatus, sLog, True)
@@ -322,6 +322,7 @@ Partial Public Class frmEInvoiceBuyerInfoFill
             ' On Cancel, sSendType stays empty and falls through to the empty Else, so nothing is
             ' sent. The dialog is disposed in both cases, after its fields have been read.
             If poEReceiptInfo.DialogResult = DialogResult.Cancel Then
+                FuncLib.CloseWaitDialog(Me)
             Else
                 sName = .txtCustomerName.Text
                 sNum = .txtCustomerNumber.Text
@@ -373,8 +374,6 @@ Partial Public Class frmEInvoiceBuyerInfoFill
         Dim bIsSuccess As Boolean
         '{ Performing Functions 
         Dim bSoftCertExtracted As Boolean = False
-#Disable Warning BC42105 ' Function does not return a value on all code paths
-#Disable Warning BC42105 ' Function does not return a value on all code paths
         If myEInvoiceApiManager.ClientLoginOptionEnum = EInvoiceManager.ClientLoginOptions.TPS Then
 
             '{ "Extract taxpayer soft cert file"
@@ -432,9 +431,8 @@ Partial Public Class frmEInvoiceBuyerInfoFill
 
         End If
         '} End Performing Functions
-#Enable Warning BC42105 ' Function does not return a value on all code paths
-#Enable Warning BC42105 ' Function does not return a value on all code paths
 
+        Return bSoftCertExtracted
     End Function
 #End Region
 
