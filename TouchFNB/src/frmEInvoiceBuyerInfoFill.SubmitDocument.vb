@@ -165,7 +165,7 @@ Partial Public Class frmEInvoiceBuyerInfoFill
 
                         'The document code number and hash 256 will only need to run once
                         oDoc = New MyInvoisDocument
-                        oDoc.format = "XML"
+                        oDoc.format = "JSON"
                         oDoc.documentHash = sHash256
                         oDoc.codeNumber = sDocNumber
                         oDoc.document = sBase64Document
@@ -445,9 +445,10 @@ Partial Public Class frmEInvoiceBuyerInfoFill
                                     If (ostep4.Data.documentSummary.Count = 0) Then
                                         sOutputLog.AppendLine("Get Submission get success response, but with empty document summary returned.")
                                         ' Continue For jumps past the exit check and the 3-second
-                                        ' delay, so an empty summary is polled again at once and
-                                        ' uses up an attempt. The Finally block below still saves
-                                        ' this attempt first.
+                                        ' delay at the end of the loop, so the delay is awaited here
+                                        ' and an empty summary still uses up an attempt. The Finally
+                                        ' block below saves this attempt after the delay.
+                                        Await Task.Delay(3000)
                                         Continue For
                                     End If
 
