@@ -45,7 +45,10 @@ Partial Public Class frmEInvoiceBuyerInfoFill
             Await dotaxpayertinvalidation_submitforvalidation(txtBuyerTIN.Text, id_type, id_number)
 
         Catch ex As Exception
+            CloseWaitDialog(frmDialog)
 
+            CatchError(40001, "Taxpayer TIN Validation",
+                       $"Failed to perform taxpayer TIN validation.{vbCrLf}{vbCrLf}" & "message: " & ex.Message, "")
         Finally
 
             ' This also runs on the early Exit Sub paths above, so the wait dialog is closed on
