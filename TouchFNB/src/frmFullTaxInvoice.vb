@@ -47,6 +47,12 @@ Public Class frmFullTaxInvoice
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         Dispose()
     End Sub
+
+    Private Sub frmFullTaxInvoice_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If Not String.IsNullOrEmpty(CashSalesTerminalConnectionStr) Then
+            mySqlClientConnection.Dispose()
+        End If
+    End Sub
     ''' <summary>
     ''' Loads any saved customer details for this receipt and locks the form once they exist.
     ''' </summary>
@@ -86,6 +92,7 @@ Public Class frmFullTaxInvoice
     ''' reloads the form.
     ''' </summary>
     Private Sub SaveRecord()
+        Dim myTrans As SqlTransaction = Nothing
         Try
             Dim sSQL As String = "Insert Into AcCSMFullTaxInv(DocumentNo,GSTFullTaxInvCompanyName," &
                                                               "GSTFullTaxInvCompanyAddress," &
@@ -122,18 +129,17 @@ Public Class frmFullTaxInvoice
             If mySqlClientConnection.State = ConnectionState.Closed Then
                 mySqlClientConnection.Open()
             End If
+            myTrans = mySqlClientConnection.BeginTransaction()
+            mySqlClientCommand.Transaction = myTrans
             mySqlClientCommand.ExecuteNonQuery()
-            mySqlClientConnection.Close()
-            ' The insert and the flag update are separate commands with no transaction, and the
-            ' insert runs first.
+            ' The insert and the flag update run in one transaction, and the insert runs first.
             Dim sMySQL As String = "Update Accsm Set IsGSTFullTaxInv='Y' where Documentno = @DocumentNo"
             Dim mySQLClientCommand1 As SqlCommand = New SqlCommand(sMySQL, mySqlClientConnection)
             mySQLClientCommand1.Parameters.Add(New SqlParameter("@DocumentNo", SqlDbType.VarChar, 20))
             mySQLClientCommand1.Parameters("@DocumentNo").Value = lblReceiptNo.Text
-            If mySqlClientConnection.State = ConnectionState.Closed Then
-                mySqlClientConnection.Open()
-            End If
+            mySQLClientCommand1.Transaction = myTrans
             mySQLClientCommand1.ExecuteNonQuery()
+            myTrans.Commit()
             mySqlClientConnection.Close()
             ' Called with no sender; it also sets LastPrintBy and increments PrintCount.
             btnPreview_Click(Nothing, Nothing)
@@ -141,7 +147,12 @@ Public Class frmFullTaxInvoice
             LoadRecord()
 
         Catch ex As Exception
+            If myTrans IsNot Nothing AndAlso myTrans.Connection IsNot Nothing Then
+                myTrans.Rollback()
+            End If
             CatchError(52000, "Error Update Full Tax Invoice Info", ex.Message)
+        Finally
+            mySqlClientConnection.Close()
         End Try
     End Sub
 
@@ -205,6 +216,8 @@ Public Class frmFullTaxInvoice
             mySqlClientConnection.Close()
         Catch ex As Exception
             CatchError(52000, "Error Update Full Tax Invoice Last Print Info", ex.Message)
+        Finally
+            mySqlClientConnection.Close()
         End Try
     End Sub
 
@@ -232,6 +245,8 @@ Public Class frmFullTaxInvoice
             mySqlClientConnection.Close()
         Catch ex As Exception
             CatchError(52000, "Error Update Full Tax Invoice Last Print Info", ex.Message)
+        Finally
+            mySqlClientConnection.Close()
         End Try
     End Sub
 
@@ -263,6 +278,8 @@ Public Class frmFullTaxInvoice
             mySqlClientConnection.Close()
         Catch ex As Exception
             CatchError(52000, "Error Update Full Tax Invoice Last Print Info", ex.Message)
+        Finally
+            mySqlClientConnection.Close()
         End Try
     End Sub
 End Class
