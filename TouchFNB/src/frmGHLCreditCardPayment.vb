@@ -179,7 +179,9 @@ Public Class frmGHLCreditCardPayment
                 End If
             End If
 
-        Else
+        End If
+
+        If GHLResponseWaitingTimer.Enabled Then
 
             FWaitingTimeCountDown -= 1
             lblWait.Text = "Waiting " & FWaitingTimeCountDown.ToString & " Seconds... (Click here for details)"
@@ -309,7 +311,7 @@ Public Class frmGHLCreditCardPayment
                     btnCancel.Visible = False
                     Application.DoEvents()
                     ' This keeps APPROVED on screen for two seconds, with the UI blocked, before
-                    ' the form is disposed.
+                    ' the form is closed.
                     Thread.Sleep(2000)
                 ElseIf .ResStatusCode = "BT" Then
                     FTransactionSuccess = False
@@ -369,11 +371,19 @@ Public Class frmGHLCreditCardPayment
             ' The form closes itself only on success. After a failure it stays open for Retry or
             ' Cancel, even if parsing threw.
             If FTransactionSuccess Then
-                Me.Dispose()
+                Me.Close()
             End If
         Catch ex As Exception
             If FTransactionSuccess Then
-                Me.Dispose()
+                Me.Close()
+            Else
+                lblStatus.Text = "RESPONSE ERROR." & vbCrLf & "RETRY or CANCEL."
+                lblProcess.Text = "FAILED"
+                lblProcess.ForeColor = System.Drawing.Color.Red
+
+                btnRetry.Visible = True
+                btnCancel.Visible = True
+                WriteMessageToRTB("Unable to read response data: " & ex.Message)
             End If
         End Try
     End Sub
