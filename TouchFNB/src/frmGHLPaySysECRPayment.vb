@@ -156,6 +156,7 @@ Public Class frmGHLPaySysECRPayment
 	End Sub
 
 	Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+		_paySysERCManager.CancelECRProcess()
 		frmPayment.cboPaymentType.SelectedIndex = 0
 		Me.Close()
 
@@ -271,6 +272,7 @@ Public Class frmGHLPaySysECRPayment
 	Private Sub EnabledCancelVisibleTimer()
 		Const WriteCancelButtonDelay As Integer = 1000
 		_cancelButtonVisibleTimer = New Timers.Timer(WriteCancelButtonDelay)
+		_cancelButtonVisibleTimer.SynchronizingObject = Me
 		_cancelButtonVisibleTimer.Enabled = True
 		_cancelButtonVisibleTimer.Start()
 	End Sub
@@ -377,7 +379,7 @@ Public Class frmGHLPaySysECRPayment
 			_frm.btnClose.Visible = True
 			_frm._IsTransactionSuccess = SalesSuccessful
 			If SalesSuccessful Then
-				_frm.Close()
+				Task.Factory.StartNew(Sub() Thread.Sleep(2000)).ContinueWith(Sub(t) _frm.Close(), TaskScheduler.FromCurrentSynchronizationContext())
 			End If
 		End Sub
 
@@ -394,8 +396,7 @@ Public Class frmGHLPaySysECRPayment
 			_frm.SmartPaysysECRResponse = taskResult
 			PaySysContainer.GetInstance().PaySysPaymentResult_CardType = taskResult.CardType
 
-			' Blocks the UI thread for two seconds before the form closes.
-			Thread.Sleep(2000)
+			' The form closes two seconds later, without blocking the UI thread.
 			Return True
 		End Function
 
