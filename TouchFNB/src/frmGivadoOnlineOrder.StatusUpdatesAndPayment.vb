@@ -114,9 +114,6 @@ Partial Public Class frmGivadoOnlineOrder
             UpdateOrderStatus_Delivery(myfrmGivadoOnlineOrderDeliveryStatusPopup.FinalOrderStatus)
             myfrmGivadoOnlineOrderDeliveryStatusPopup.Close()
         End If
-
-        bIsUserActionInProgress = False
-        TimerRefresh.Start()
     End Sub
 
     Private Sub myfrmGivadoOnlineOrder3rdPartyDeliveryStatusPopup_ButtonClick() Handles myfrmGivadoOnlineOrder3rdPartyDeliveryStatusPopup.ButtonClick
@@ -133,9 +130,6 @@ Partial Public Class frmGivadoOnlineOrder
             UpdateOrderStatus_Delivery(myfrmGivadoOnlineOrder3rdPartyDeliveryStatusPopup.FinalOrderStatus)
             myfrmGivadoOnlineOrder3rdPartyDeliveryStatusPopup.Close()
         End If
-
-        bIsUserActionInProgress = False
-        TimerRefresh.Start()
     End Sub
 
     Private Sub myfrmGivadoOnlineOrderSelfPickupStatusPopup_ButtonClick() Handles myfrmGivadoOnlineOrderSelfPickupStatusPopup.ButtonClick
@@ -152,9 +146,6 @@ Partial Public Class frmGivadoOnlineOrder
             UpdateOrderStatus_SelfPickup(myfrmGivadoOnlineOrderSelfPickupStatusPopup.FinalOrderStatus)
             myfrmGivadoOnlineOrderSelfPickupStatusPopup.Close()
         End If
-
-        bIsUserActionInProgress = False
-        TimerRefresh.Start()
     End Sub
 
     Private Sub btnPayment_Click(sender As Object, e As EventArgs) Handles btnPayment.Click
