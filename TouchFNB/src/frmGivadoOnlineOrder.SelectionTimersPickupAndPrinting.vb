@@ -143,6 +143,10 @@ Partial Public Class frmGivadoOnlineOrder
 
                                 Exit Sub
                             End If
+                        ElseIf ResultObj.TotalCard > 1 Then
+                            ShowWaitDialog("More than 1 same email account (" & sEmail & ") exists please verify it.", True, "")
+
+                            Exit Sub
                         End If
                         mRow("InCardNo") = ResultObj.CardMember(0).CardNumber
                         mRow("InCardName") = ResultObj.CardMember(0).Name
@@ -394,8 +398,8 @@ Partial Public Class frmGivadoOnlineOrder
 
     ''' <summary>
     ''' Stops the auto refresh first so a reload cannot replace the grid rows while the driver
-    ''' dialog, payment and status update are in progress. The timer is started again only on the
-    ''' normal path at the end.
+    ''' dialog, payment and status update are in progress. The timer is started again whenever the
+    ''' handler ends, if auto refresh is on.
     ''' </summary>
     Private Sub btnDriverPickup_Click(sender As Object, e As EventArgs) Handles btnDriverPickup.Click
         bIsUserActionInProgress = True
@@ -426,6 +430,8 @@ Partial Public Class frmGivadoOnlineOrder
                 sb.AppendLine("Delivery Order No " & sDriverDeliveryRefNo & " Not Found!")
                 sb.AppendLine("Not Allowed to proceed!")
                 FuncLib.ShowTrxWarningDialog(sb.ToString, True)
+                bIsUserActionInProgress = False
+                ResumeTimerRefresh()
                 Exit Sub
             Else
                 ' A delivery order with any order already in Shipping is refused, so one delivery
@@ -436,6 +442,8 @@ Partial Public Class frmGivadoOnlineOrder
                     sb.AppendLine("Delivery Order " & sDriverDeliveryRefNo & " is already in previous Shipping!")
                     sb.AppendLine("Not Allowed to proceed!")
                     FuncLib.ShowTrxWarningDialog(sb.ToString, True)
+                    bIsUserActionInProgress = False
+                    ResumeTimerRefresh()
                     Exit Sub
                 End If
             End If
@@ -470,6 +478,8 @@ Partial Public Class frmGivadoOnlineOrder
                     FuncLib.ShowTrxDialog(String.Format("This online order {0} is COD!" & vbNewLine & "Please complete payment before proceed Driver Pickup Collection.", sDocumentNo), True)
                     'Check User Access Right
                     If FuncLib.CheckUserAccess("10013") = False Then
+                        bIsUserActionInProgress = False
+                        ResumeTimerRefresh()
                         Exit Sub
                     End If
                     'Process Payment
@@ -497,6 +507,8 @@ Partial Public Class frmGivadoOnlineOrder
                         FuncLib.ShowTrxWarningDialog(String.Format("PAYMENT is NOT COMPLETED! " & vbNewLine & "Delivery Order {0} Pickup IS NOT ALLOWED!", sDriverDeliveryRefNo), True)
                         ' One unpaid order blocks the entire delivery order. No selected row moves
                         ' to Shipping.
+                        bIsUserActionInProgress = False
+                        ResumeTimerRefresh()
                         Exit Sub
                     End If
                 End If
@@ -513,7 +525,13 @@ Partial Public Class frmGivadoOnlineOrder
 
         bIsUserActionInProgress = False
 
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
+    End Sub
+
+    Private Sub ResumeTimerRefresh()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then
+            Me.TimerRefresh.Start()
+        End If
     End Sub
 
 #End Region
@@ -521,56 +539,56 @@ Partial Public Class frmGivadoOnlineOrder
 #Region "Print SolvaDex Report"
     ''' <summary>
     ''' Each report action stops the auto refresh while the report is open and restarts it
-    ''' afterwards. The second argument is 0 for preview, 1 for design and 2 for print.
+    ''' afterwards when auto refresh is on. The second argument is 0 for preview, 1 for design and 2 for print.
     ''' </summary>
     Private Sub btnOrderList_Design_Click(sender As Object, e As EventArgs) Handles btnOrderList_Design.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("ORDERLIST", 1)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
     Private Sub btnOrderList_Preview_Click(sender As Object, e As EventArgs) Handles btnOrderList_Preview.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("ORDERLIST", 0)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
     Private Sub btnOrderList_Print_Click(sender As Object, e As EventArgs) Handles btnOrderList_Print.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("ORDERLIST", 2)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
     Private Sub btnPickingList_Design_Click(sender As Object, e As EventArgs) Handles btnPickingList_Design.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("PICKLIST", 1)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
 
     Private Sub btnPickingList_Preview_Click(sender As Object, e As EventArgs) Handles btnPickingList_Preview.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("PICKLIST", 0)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
     Private Sub btnPickingList_Print_Click(sender As Object, e As EventArgs) Handles btnPickingList_Print.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("PICKLIST", 2)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
 
 
     Private Sub btnPrintPickingListSumm_Design_Click(sender As Object, e As EventArgs) Handles btnPrintPickingListSumm_Design.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("PICKLISTSUMM", 1)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
 
     Private Sub btnPrintPickingListSumm_Preview_Click(sender As Object, e As EventArgs) Handles btnPrintPickingListSumm_Preview.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("PICKLISTSUMM", 0)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
     Private Sub btnPrintPickingListSumm_Print_Click(sender As Object, e As EventArgs) Handles btnPrintPickingListSumm_Print.Click
         Me.TimerRefresh.Stop()
         S2GoOrder("PICKLISTSUMM", 2)
-        Me.TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
 #End Region
 
