@@ -75,7 +75,7 @@ Partial Public Class frmGivadoOnlineOrderAdjustItem
             Return
         End If
 
-        If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 58 Then
+        If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
             ' Backspace (8) and the decimal point (46) stay allowed.
             If Asc(e.KeyChar) <> 8 Then
                 If Asc(e.KeyChar) <> 46 Then
@@ -212,10 +212,9 @@ Partial Public Class frmGivadoOnlineOrderAdjustItem
                 If tDr("RefundQty") > 0 Then
                     For Each tRow As DataRow In tDt.Rows
                         If tRow.RowState <> DataRowState.Deleted Then
-                            ' Copies every non-negative row that shares this row's PositionNo,
-                            ' including the row itself. Existing negative adjustment lines are
-                            ' left out.
-                            If tRow("PositionNo").ToString = tDr("PositionNo").ToString And CInt(tRow("UomQty")) >= 0 Then
+                            ' Copies only the marked row itself. Existing negative adjustment
+                            ' lines are left out.
+                            If tRow Is tDr And CInt(tRow("UomQty")) >= 0 Then
                                 tDtItem.Rows.Add(tRow.ItemArray)
                             End If
                         End If
@@ -235,6 +234,7 @@ Partial Public Class frmGivadoOnlineOrderAdjustItem
                 tDr("ItemNo") = liMaxItemNo + 1
                 ' li counts in step with the loop, so Rows(li) is tDr itself. For example,
                 ' RefundQty 2 gives UomQty -2.
+                Dim ldblOrigQty As Decimal = CDec(tDr("UomQty"))
                 tDr.Table.Rows(li)("UOMQty") = CDbl(tDr.Table.Rows(li)("RefundQty")) * -1
                 tDr.Table.Rows(li)("RefundQty") = 0.0
                 tDr("PositionNo") = ldblNewPositionNo
@@ -247,11 +247,12 @@ Partial Public Class frmGivadoOnlineOrderAdjustItem
                 ' With UomQty -2 and Price 3.50, ItemAmount is -7.00.
                 tDr("ItemAmount") = stRound(stRound(New Decimal(CDbl(tDr("UomQty"))), 4) * stRound(New Decimal(CDbl(tDr("Price"))), 2), 2)
                 If CDec(tDr("UomQty")) < 0 Then
-                    ' Subtracting Discount * -1 adds the discount back. With a discount of 0.50,
-                    ' ItemTotal is -7.00 + 0.50 = -6.50.
-                    tDr("ItemTotal") = stRound(stRound(New Decimal(CDbl(tDr("UomQty"))), 4) * stRound(New Decimal(CDbl(tDr("Price"))), 2) - stRound(New Decimal(CDbl(tDr("Discount"))), 2) * -1, 2)
+                    ' Subtracting the discount share for the refunded quantity (negative here) adds
+                    ' it back. Refunding the whole quantity with a discount of 0.50, ItemTotal is
+                    ' -7.00 + 0.50 = -6.50.
+                    tDr("ItemTotal") = stRound(stRound(New Decimal(CDbl(tDr("UomQty"))), 4) * stRound(New Decimal(CDbl(tDr("Price"))), 2) - stRound(New Decimal(CDbl(tDr("Discount"))) * New Decimal(CDbl(tDr("UomQty"))) / ldblOrigQty, 2), 2)
 
-                    tDr("ItemTotalWGST") = stRound(stRound(New Decimal(CDbl(tDr("UomQty"))), 4) * stRound(New Decimal(CDbl(tDr("PriceWGST"))), 2) - stRound(New Decimal(CDbl(tDr("DiscountWgst"))), 2) * -1, 2)
+                    tDr("ItemTotalWGST") = stRound(stRound(New Decimal(CDbl(tDr("UomQty"))), 4) * stRound(New Decimal(CDbl(tDr("PriceWGST"))), 2) - stRound(New Decimal(CDbl(tDr("DiscountWgst"))) * New Decimal(CDbl(tDr("UomQty"))) / ldblOrigQty, 2), 2)
 
                     tDr("fGSTAmt") = tDr("ItemTotalWGST") - tDr("ItemTotal")
                 End If
