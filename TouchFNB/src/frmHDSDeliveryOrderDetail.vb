@@ -93,6 +93,7 @@ Public Class frmHDSDeliveryOrderDetail
 
                 Case HDSDeliveryStatusEnum.CANCELED
 
+                    Me.btn_CancelOrder.Enabled = False
                     Me.btn_ReorderDelivery.Visible = False
                     Me.btn_ReorderDelivery.Enabled = False
                 Case Else
@@ -133,6 +134,7 @@ Public Class frmHDSDeliveryOrderDetail
 
         Try
             LoadData()
+            Initialized_IsEnableButtons()
         Catch ex As Exception
             CatchError(97300, ex.Message, ex.ToString)
         Finally
@@ -171,6 +173,7 @@ Public Class frmHDSDeliveryOrderDetail
             ShowWaitDialog("Order Successfully Cancel.", True, "")
 
             LoadData()
+            Initialized_IsEnableButtons()
 
         End If
     End Sub
