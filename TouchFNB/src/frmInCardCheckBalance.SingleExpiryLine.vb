@@ -106,6 +106,12 @@ Public Class frmInCardCheckBalance
                         Application.DoEvents()
 
                     End If
+                Else
+                    lblName.Text = ""
+                    lblPoints.Text = ""
+                    lblAmount.Text = ""
+                    lblCredit.Text = ""
+                    ResetExpiryPointsLabel()
                 End If
 
             Else
