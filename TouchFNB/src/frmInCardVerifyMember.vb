@@ -134,9 +134,9 @@ Public Class frmInCardVerifyMember
     End Sub
 
     Private Sub txtOTP_Properties_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtOTP.KeyPress
-        ' Digits, control keys such as backspace, and "." pass through. Every other key is
+        ' Digits and control keys such as backspace pass through. Every other key is
         ' dropped.
-        If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) And CStr(e.KeyChar) <> "." Then
+        If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
