@@ -520,7 +520,11 @@ Public Class frmInCardVoucherRedeem
             ' The number of redemptions allowed is one per full MinValue of eligible spend, capped
             ' by MaxLimit. For example, a base of 250.00 with MinValue 100.00 gives 2; with
             ' MaxLimit 1 it gives 1.
-            dCouponMaxLimit = Math.Floor(dTotalItemTotal / dMinValue)
+            If dMinValue > 0 Then
+                dCouponMaxLimit = Math.Floor(dTotalItemTotal / dMinValue)
+            Else
+                dCouponMaxLimit = dMaxLimit
+            End If
             If dCouponMaxLimit > dMaxLimit Then
                 dCouponMaxLimit = dMaxLimit
             End If
@@ -694,9 +698,10 @@ Public Class frmInCardVoucherRedeem
 
                         dr.BeginEdit()
                         Dim dRest As Decimal
-                        dRest = CDec(dr.Item("ItemTotal")) - dLastAmt
+                        dRest = Math.Max(CDec(dr.Item("ItemTotal")) - dLastAmt, 0)
                         If dCalItem > dRest Then
                             dVoucherVal = dVoucherVal - dRest
+                            dCalItem = dVoucherVal
                             dr("Z007FixDiscAmt") = CDec(dr("Z007FixDiscAmt")) + dRest
 
                             If dr_discType.Length > 0 Then
