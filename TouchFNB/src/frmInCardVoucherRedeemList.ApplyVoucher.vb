@@ -45,6 +45,11 @@ Partial Public Class frmInCardVoucherRedeemList
 
                         If validVoucher(count)("Status") = "BALANCE" Or validVoucher(count)("Status") = "COMPLETE" Then
                             If validVoucher(count)("voucherType").ToString = "COUPON" Then
+                                ' A serial coupon already on the bill is refused before anything is applied.
+                                If validVoucher(count)("VType").ToString = "SERIAL" AndAlso frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & validVoucher(count)("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & validVoucher(count)("voucherNo").ToString.Replace("'", "''") & "'").Length > 0 Then
+                                    ShowWaitDialog("Cannot Redeem Same Coupon Number.", True, "")
+                                    Exit Sub
+                                End If
                                 Dim totalAddAmount As Decimal = 0
 
                                 ' Coupons already applied as Z007 or Z007Auto promotions have
@@ -86,6 +91,26 @@ Partial Public Class frmInCardVoucherRedeemList
                                 'incard adjusted with total value includes coupon voucher
                                 If (validVoucher(count)("minSpendAmount") > (dr!NetAmount + dr!CentBalance)) Then
                                     statusMsg.Add(vouchercode)
+                                End If
+
+                                ' The per-transaction batch limit is checked here too, counting existing
+                                ' payment lines and earlier selections, so nothing is applied when exceeded.
+                                If CInt(validVoucher(count)("RedeemLimitPerTrx")) <> 0 Then
+                                    Dim batchCount As Integer = 0
+                                    For Each drP As DataRow In frmPayment.FNBDataSet.AcCSMPayment.Rows
+                                        If drP("BatchID").ToString = validVoucher(count)("BatchID").ToString Then
+                                            batchCount = batchCount + 1
+                                        End If
+                                    Next
+                                    For i As Integer = 0 To count - 1
+                                        If (validVoucher(i)("Status") = "BALANCE" Or validVoucher(i)("Status") = "COMPLETE") AndAlso validVoucher(i)("voucherType").ToString <> "COUPON" AndAlso validVoucher(i)("BatchID").ToString = validVoucher(count)("BatchID").ToString Then
+                                            batchCount = batchCount + 1
+                                        End If
+                                    Next
+                                    If batchCount >= CInt(validVoucher(count)("RedeemLimitPerTrx")) Then
+                                        ShowWaitDialog("Redeemed Voucher Exceeded Max Redemption Limit.", True, "")
+                                        Exit Sub
+                                    End If
                                 End If
                             End If
                         Else
