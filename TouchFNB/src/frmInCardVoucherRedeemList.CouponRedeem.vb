@@ -151,7 +151,7 @@ Partial Public Class frmInCardVoucherRedeemList
             ' One voucher is allowed per full MinValue of eligible spend, so 250.00 at a MinValue
             ' of 100.00 allows 2, then MaxLimit caps it. The count only decides whether this
             ' coupon may apply; each call applies one voucher.
-            VoucherQty = Math.Floor(TotalAmount / MinValue)
+            VoucherQty = If(MinValue > 0, Math.Floor(TotalAmount / MinValue), MaxLimit)
             If VoucherQty > MaxLimit Then
                 VoucherQty = MaxLimit
             End If
@@ -323,6 +323,7 @@ Partial Public Class frmInCardVoucherRedeemList
                         If TotalVoucherAVA <= 0 Then
                             Exit For
                         End If
+                        VoucherAmount = TotalVoucherAVA
                         Dim DiscountValue As Decimal = 0
                         Dim oRow() As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" + DV("ItemNo").ToString + "' And AcPromotionSettingID='Z007'" +
                                                                                        " And PromotionPlanID='" + BonusBuyNumber + "'" +
