@@ -147,6 +147,35 @@ Partial Public Class frmInCardVoucherRedeemList
 
                     End If
 
+                    ' The per-sale limit and repeated serial coupons are checked for the whole
+                    ' selection before any voucher is applied, counting earlier vouchers of the same
+                    ' batch in this selection.
+                    Dim intChecked As Integer = 0
+                    For Each objChk As Object In VouArray
+                        If objChk("voucherType").ToString <> "COUPON" AndAlso CInt(objChk("RedeemLimitPerTrx")) <> 0 Then
+                            Dim CntChk As Integer = 0
+                            For Each drPayment As DataRow In My.Forms.frmPayment.FNBDataSet.AcCSMPayment.Rows
+                                If drPayment("BatchID").ToString = objChk("BatchID").ToString Then
+                                    CntChk += 1
+                                End If
+                            Next
+                            For intPrev As Integer = 0 To intChecked - 1
+                                If VouArray(intPrev)("voucherType").ToString <> "COUPON" AndAlso VouArray(intPrev)("BatchID").ToString = objChk("BatchID").ToString Then
+                                    CntChk += 1
+                                End If
+                            Next
+                            If CntChk >= CInt(objChk("RedeemLimitPerTrx")) Then
+                                ShowWaitDialog("Redeemed Voucher Exceeded Max Redemption Limit.", True, "")
+                                Exit Sub
+                            End If
+                        End If
+                        If objChk("voucherType").ToString = "COUPON" AndAlso objChk("VType").ToString = "SERIAL" AndAlso My.Forms.frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & objChk("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & objChk("voucherNo").ToString.Replace("'", "''") & "'").Length > 0 Then
+                            ShowWaitDialog("Cannot Redeem Same Coupon Number.", True, "")
+                            Exit Sub
+                        End If
+                        intChecked += 1
+                    Next
+
                     For Each obj As Object In VouArray
 
                         Dim Cnt As Integer = 0
@@ -165,8 +194,6 @@ Partial Public Class frmInCardVoucherRedeemList
                                     ' the filter literals.
                                     Dim drCoupon() As DataRow = My.Forms.frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" & obj("BonusBuyNumber").ToString.Replace("'", "''") & "' And PromotionBatchID='" & obj("voucherNo").ToString.Replace("'", "''") & "'")
                                     If drCoupon.Length > 0 Then
-                                        ' Exiting here or at the limit check leaves vouchers
-                                        ' earlier in this loop already applied.
                                         ShowWaitDialog("Cannot Redeem Same Coupon Number.", True, "")
                                         Exit Sub
                                     End If
