@@ -680,9 +680,12 @@ Public Class frmInCardVoucherRedeemList
             Dim dQuota As Decimal = 0
             ' The quota is how many times the eligible amount covers MinValue, capped at MaxLimit.
             ' Example: eligible 250, MinValue 100, MaxLimit 3 gives Floor(2.5) = 2. A MinValue of
-            ' 0 makes this decimal division throw, which ends in the catch below with nothing
-            ' applied.
-            dQuota = Math.Floor(dNetAmount / zMinVal)
+            ' 0 means no minimum spend, so the quota is MaxLimit.
+            If zMinVal > 0 Then
+                dQuota = Math.Floor(dNetAmount / zMinVal)
+            Else
+                dQuota = zQuotaLimit
+            End If
 
             If dQuota > zQuotaLimit Then
                 dQuota = zQuotaLimit
@@ -845,6 +848,7 @@ Public Class frmInCardVoucherRedeemList
 
                             If dApplied > dValue Then
                                 dDue -= dValue
+                                dApplied -= dValue
                                 row2("Z007FixDiscAmt") = CDec(row2("Z007FixDiscAmt")) + dValue
 
                                 If drCDPromotion.Length > 0 Then
