@@ -110,6 +110,7 @@ Public Class frmInCardVoucherRedeemMultiple
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+        If GridView1.GetFocusedRow() Is Nothing Then Exit Sub
         Dim sCardNo As String = GridView1.GetFocusedRowCellValue("CardNo").ToString
         Dim sItemNo As String = GridView1.GetFocusedRowCellValue("ItemNo").ToString
 
@@ -131,6 +132,7 @@ Public Class frmInCardVoucherRedeemMultiple
     End Sub
 
     Private Sub btnDelCoupon_Click(sender As Object, e As EventArgs) Handles btnDelCoupon.Click
+        If gvCoupon.GetFocusedRow() Is Nothing Then Exit Sub
         Dim PromotionBatchID As String = gvCoupon.GetFocusedRowCellValue("PromotionBatchID").ToString
         Dim VoucherItemNo As String = gvCoupon.GetFocusedRowCellValue("VoucherItemNo").ToString
 
@@ -151,10 +153,12 @@ Public Class frmInCardVoucherRedeemMultiple
                 End If
             Next
 
-            ' Any row in the payment form's coupon grid that is the same object as this grid's
-            ' focused row is selected, so DeleteSelectedRows removes it there as well.
+            ' Any row in the payment form's coupon grid with the same PromotionBatchID and
+            ' VoucherItemNo as this grid's focused row is selected, so DeleteSelectedRows removes
+            ' it there as well.
+            frmPayment.gvCoupon.ClearSelection()
             For iRowHandle As Integer = 0 To frmPayment.gvCoupon.DataRowCount - 1
-                If gvCoupon.GetFocusedRow() Is frmPayment.gvCoupon.GetDataRow(iRowHandle) Then
+                If Convert.ToString(frmPayment.gvCoupon.GetRowCellValue(iRowHandle, "PromotionBatchID")) = PromotionBatchID AndAlso Convert.ToString(frmPayment.gvCoupon.GetRowCellValue(iRowHandle, "VoucherItemNo")) = VoucherItemNo Then
                     frmPayment.gvCoupon.SelectRow(iRowHandle)
                 End If
             Next
