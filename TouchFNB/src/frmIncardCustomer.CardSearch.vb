@@ -237,6 +237,7 @@ Partial Public Class frmIncardCustomer
 
                                 If memberList.CardMember(0).PreActiveCard = "0" Then
                                     ShowWaitDialog("This Card Is Not Active", True, "")
+                                    Me.Cursor = Cursors.Default
                                     Return
                                 End If
 
@@ -302,6 +303,7 @@ Partial Public Class frmIncardCustomer
                                         btnCardRenew.PerformClick()
                                         Exit Sub
                                     Else
+                                        Me.Cursor = Cursors.Default
                                         Exit Sub
                                     End If
                                 End If
