@@ -114,6 +114,7 @@ Public Class frmIncardStampRedeem
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -121,6 +122,9 @@ Public Class frmIncardStampRedeem
         Static cx As Integer
 
         ' Buttons from the previously chosen stamp are removed first.
+        For i As Integer = pnlStampType.Controls.Count - 1 To 0 Step -1
+            pnlStampType.Controls(i).Dispose()
+        Next
         pnlStampType.Controls.Clear()
 
         If BSAcINCardStamp.Count = 0 Then
@@ -192,7 +196,7 @@ Public Class frmIncardStampRedeem
         Dim clickedButton As StampTypeButton = CType(sender, StampTypeButton)
 
         ' The limit is checked before the confirm prompt, so a blocked gift never asks.
-        If CheckIsRedeemLimit(clickedButton.StampID, GiftRedeemLimit) = True Then
+        If CheckIsRedeemLimit(clickedButton.StampID, GiftRedeemLimit - clickedButton.StampRedeemValue + 1) = True Then
             Exit Sub
         End If
 
@@ -215,15 +219,16 @@ Public Class frmIncardStampRedeem
     End Sub
 
     ''' <summary>
-    ''' Returns True and shows a message when the Qty already picked for this StampID reaches Limit.
-    ''' For example, with Limit 2 and two rows of Qty 1, a third pick is blocked. Rows of other
+    ''' Returns True and shows a message when the Qty times redeem value already picked for this
+    ''' StampID reaches Limit.
+    ''' For example, with Limit 2 and two rows of Qty 1 at redeem value 1, a third pick is blocked. Rows of other
     ''' stamps are not counted.
     ''' </summary>
     Public Function CheckIsRedeemLimit(ByVal StampID As String, ByVal Limit As Integer) As Boolean
         Dim nCount As Integer = 0
         For Each DR As DataRow In Me.LookUpDataSet.StampRedeemList.Rows
             If DR("StampID") = StampID Then
-                nCount += CInt(DR.Item("Qty"))
+                nCount += CInt(DR.Item("Qty")) * CInt(DR.Item("StampRedeemValue"))
             End If
         Next
         If nCount >= Limit Then
@@ -245,9 +250,9 @@ Public Class frmIncardStampRedeem
 
         Dim nTotalWidth As Integer = pnlStampListItem.Width
 
-        ' Dividing with / rounds to Integer. For example, 528 / 260 gives 2 cards per row. The
-        ' panel must be at least 130 px wide, because a count of zero makes the Mod below throw.
-        Dim nItemCountWidth As Integer = nTotalWidth / (nWidth + 10)
+        ' Dividing with \ drops the remainder. For example, 528 \ 260 gives 2 cards per row. At
+        ' least one card is placed per row, because a count of zero makes the Mod below throw.
+        Dim nItemCountWidth As Integer = Math.Max(1, nTotalWidth \ (nWidth + 10))
 
         Dim nCountWidth As Integer = 1
         Dim nCountHeight As Integer = 1
@@ -256,7 +261,7 @@ Public Class frmIncardStampRedeem
             DR = DRV
             If Not DR.RowState = DataRowState.Deleted Then
                 cy += 1
-                ReDim StampItemListButton(cy)
+                ReDim Preserve StampItemListButton(cy)
 
                 StampItemListButton(cy - 1) = New XtraStampListItem
 
@@ -418,8 +423,8 @@ Public Class frmIncardStampRedeem
                             frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                             frmPayment.txtPaymentAmount.Text = "0"
                             frmPayment.btnAdd.PerformClick()
-                        Catch
-
+                        Catch exPay As Exception
+                            CatchError(60002, "Stamp Redemption Error.", exPay.Message)
                         Finally
                             frmMain.IsStampRedeem = False
                             frmPayment.Close()
