@@ -214,6 +214,7 @@ Public Class frmKiosk
             ' method-2 amount below is not applied.
             If isWeightItem And dtTable.Rows.Count = 0 Then
                 isWeightItem = False
+                iWeighingType = 0
                 ' Fill appends to the table, so the old rows are cleared first.
                 dtTable.Clear()
                 sSQL = "Select a.Code,a.Barcode,a.Description,a.Description1,a.PosPrice,a.PromoPrice, a.PromoStaTime,a.PromoEndTime,a.POSIsFreeOne,a.FreeStaDate,a.FreeEndDate,a.DiscQty,a.Discount, a.Pwp,a.PwpDate,a.PosPwpAmount,a.PosPwpPrice,a.PwpEndDate,a.MixId,a.MixStaDate,a.MixEndDate,a.MixNoOfItem, a.MixDiscount,a.Grp,a.PosPoints, b.Points as GrpPoints,b.PointAmount as GrpPointAmount, a.Notes, a.PicturePath,a.Price2,a.Price3,a.Price4,a.Price5,a.Cost,c.ImageDisplay,a.AcGstTaxCodeSupply,a.sIsGSTCom ,d.GstTax" & _
@@ -497,9 +498,9 @@ Public Class frmKiosk
             ElseIf txtBarcode.Text = DefaultSetting.sKioskExit Then
                 Dispose()
                 frmLogin.btnShutDown_Click(Nothing, Nothing)
+            Else
+                GetItem(txtBarcode.Text)
             End If
-
-            GetItem(txtBarcode.Text)
         End If
     End Sub
 
@@ -534,8 +535,9 @@ Public Class frmKiosk
                 Dispose()
             ElseIf txtMemberNo.Text = DefaultSetting.sKioskExit Then
                 frmLogin.btnShutDown_Click(frmLogin, e)
+            Else
+                GetMember(txtMemberNo.Text)
             End If
-            GetMember(txtMemberNo.Text)
         End If
     End Sub
 
