@@ -370,8 +370,9 @@ Partial Public Class frmKiosk2
                 frmLogin.Show() : Me.Dispose()
             ElseIf txtBarcode.Text = DefaultSetting.sKioskExit Then
                 Me.Dispose() : frmLogin.btnShutDown_Click(Nothing, Nothing)
+            Else
+                GetItem(txtBarcode.Text)
             End If
-            GetItem(txtBarcode.Text)
         End If
     End Sub
 
@@ -409,8 +410,9 @@ Partial Public Class frmKiosk2
                 frmLogin.Show() : Me.Dispose()
             ElseIf txtMemberNo.Text = DefaultSetting.sKioskExit Then
                 frmLogin.btnShutDown_Click(frmLogin, e)
+            Else
+                GetMember(txtMemberNo.Text)
             End If
-            GetMember(txtMemberNo.Text)
         End If
     End Sub
 
