@@ -51,8 +51,8 @@ Partial Public Class frmKiosk2
                     ' characters.
                     sTempBarcode = Mid(sWeighingCode, DefaultSetting.iWeightBarcodeFrom, DefaultSetting.iWeightBarcodeTo - DefaultSetting.iWeightBarcodeFrom + 1)
                     sTempAmount = Mid(sWeighingCode, DefaultSetting.iWeightQtyAmtFrom, DefaultSetting.iWeightQtyAmtTo - DefaultSetting.iWeightQtyAmtFrom + 1)
-                    ' CType throws on non-numeric text. The catch then zeroes the type, but
-                    ' IsWeighingItem has already been set True and sBarcode is not assigned.
+                    ' CType throws on non-numeric text. The catch then zeroes the type and
+                    ' clears IsWeighingItem; sBarcode is not assigned.
                     iWeightQtyAmt = CType(sTempAmount, Double)
                 Else
                     iWeighingType = 0
@@ -97,6 +97,8 @@ Partial Public Class frmKiosk2
         Catch ex As Exception
             iWeighingType = 0
             iWeighingM2Type = 0
+            isWeightItem = False
+            IsWeighingItem = False
         End Try
     End Function
 
@@ -522,14 +524,16 @@ Partial Public Class frmKiosk2
     End Sub
 
     Private Sub btnMemberCheck_Click(sender As Object, e As EventArgs) Handles btnMemberCheck.Click
-        ' Staff codes are checked before the member lookup. GetMember still runs after either
-        ' branch.
+        ' Staff codes are checked before the member lookup. GetMember runs only when neither
+        ' matches.
         If txtMemberNo.Text = DefaultSetting.sKioskMain Then
             frmLogin.Show()
             ' This kiosk form is disposed once the login form is shown.
             Me.Dispose()
+            Exit Sub
         ElseIf txtMemberNo.Text = DefaultSetting.sKioskExit Then
             frmLogin.btnShutDown_Click(frmLogin, e)
+            Exit Sub
         End If
         GetMember(txtMemberNo.Text)
     End Sub
