@@ -237,8 +237,10 @@ Public Class frmLalamoveDeliveryOrder
             btnAutoRefresh.Text = "Refresh In " & fTimeLeft.ToString
 
         Else
+            TimerRefresh.Stop()
             LoadFromLalamoveServiceGetAllDeliveryOrder()
             SetTimerSetting()
+            TimerRefresh.Start()
 
             'Timer will be disposed once the form close event is trigger
         End If
@@ -391,6 +393,8 @@ Public Class frmLalamoveDeliveryOrder
 
         Next
 
+        FuncLib.CloseWaitDialog(Me)
+
         ShowMemoTrxDialogForWebException(docNo_WebExceptionDic)
 
         ReloadDataFromDatabase()
@@ -481,13 +485,12 @@ Public Class frmLalamoveDeliveryOrder
         End If
         Dim LalamoveOrderRef = GetFocusRow_OrderRefNo()
 
+        Dim CurrentStatus As String = GetFocusRow_Status()
 
         Dim orderDetail = UpdateFocusRowFromLalamove_OrderRefNo(LalamoveOrderRef)
         If orderDetail Is Nothing Then
             Return
         End If
-
-        Dim CurrentStatus As String = GetFocusRow_Status()
 
         Dim autoPrintHelper = New LalamoveAutoPrintSlipHelper()
 
