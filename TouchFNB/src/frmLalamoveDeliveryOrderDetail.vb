@@ -140,12 +140,21 @@ Public Class frmLalamoveDeliveryOrderDetail
 
         Dim orderId As String = txt_LalamoveID.Text.Trim
         Dim driverId As String = txt_DriverID.Text.Trim
-        ' The popup is modal, so the refresh below runs only after it closes. The refresh has no
-        ' Try here, so its exceptions reach the click handler.
+        ' The popup is modal, so the refresh below runs only after it closes. Exceptions from the
+        ' refresh are reported here.
         ChangeDriver_ShowForm(orderId, driverId)
 
         '<<< Force to refresh latest order detail
-        DoUpdateDeliveryOrder()
+        Try
+            DoUpdateDeliveryOrder()
+
+        Catch ex As AggregateException
+            LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to update order detail.")
+
+        Catch ex As Exception
+            CatchError(97200, ex.Message, ex.ToString)
+
+        End Try
     End Sub
 
     Private Sub ChangeDriver_ShowForm(orderId As String, driverId As String)
@@ -206,9 +215,8 @@ Public Class frmLalamoveDeliveryOrderDetail
                 ' Only the first row is used; the GUID is expected to select a single master
                 ' record.
                 dr_order = DirectCast(Me.LalamoveDS.AcvwLalmoveDeliveryOrderM.Rows(0), LalamoveDataSet.AcvwLalmoveDeliveryOrderMRow)
-                ' The typed DriverId property throws if the column is DBNull. The Catch below
-                ' reports it.
-                Dim driverId As String = dr_order.DriverId
+                ' A DBNull DriverId (no driver assigned yet) reads as an empty string.
+                Dim driverId As String = dr_order("DriverId").ToString()
                 ' BS_Driver binds to this filtered table, so the driver fields show the first
                 ' driver matching the order's DriverId.
                 Me.AcLalamoveDriverTableAdapter.FillByDriverID(Me.LalamoveDS.AcLalamoveDriver, driverId)
@@ -218,6 +226,8 @@ Public Class frmLalamoveDeliveryOrderDetail
             InitializeServiceType_SpecialRequest_V3()
 
             ConvertOrderDeliveryStatusToDescription()
+
+            Initialized_IsEnableButtons()
 
         Catch ex As Exception
             CatchError(97200, ex.Message, ex.ToString)
@@ -444,11 +454,20 @@ Public Class frmLalamoveDeliveryOrderDetail
 
         End Try
 
-        ' The refresh runs only when DoCancel returned True. Exceptions from it are not caught
+        ' The refresh runs only when DoCancel returned True. Exceptions from it are reported
         ' here.
         If IsCancelSuccess Then
             ShowWaitDialog("Order Successfully Cancel.", True, "")
-            DoUpdateDeliveryOrder()
+            Try
+                DoUpdateDeliveryOrder()
+
+            Catch ex As AggregateException
+                LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to update order detail.")
+
+            Catch ex As Exception
+                CatchError(97200, ex.Message, ex.ToString)
+
+            End Try
 
             LoadData()
         End If
