@@ -57,14 +57,17 @@ Partial Public Class frmLalamoveNewDeliveryOrder
         Me.New()
 
         FuncLib.ShowWaitDialog("Preparing delivery ordering page...", False, "")
-        Me._lalamoveGUID_current = lalamoveGUID
+        Try
+            Me._lalamoveGUID_current = lalamoveGUID
 
-        Dim quotationRecord = LalamoveDBRepo.GetLalamoveQuotationRecordByGuid(lalamoveGUID)
+            Dim quotationRecord = LalamoveDBRepo.GetLalamoveQuotationRecordByGuid(lalamoveGUID)
 
-        Dim initializerV3 As New InitializationWithGuidControllerV3(Me)
-        initializerV3.InitializedValueByGuid(lalamoveGUID)
+            Dim initializerV3 As New InitializationWithGuidControllerV3(Me)
+            initializerV3.InitializedValueByGuid(lalamoveGUID)
 
-        FuncLib.CloseWaitDialog(Me)
+        Finally
+            FuncLib.CloseWaitDialog(Me)
+        End Try
         If DefaultSetting.sSysTheme <> "Default" Then
             LoadCustomTheme()
         End If
@@ -158,15 +161,16 @@ Partial Public Class frmLalamoveNewDeliveryOrder
 
         Dim intCurrentStopCount = CountStopInControl()
         ' The count includes the pickup stop, so at most nine destinations can exist. The new
-        ' stop's title and index come from the current count: with pickup (0) and Destination#1
+        ' stop's title and index follow the highest index held: with pickup (0) and Destination#1
         ' (1) present, the new one becomes "Destination#2" with index 2.
         If intCurrentStopCount = 10 Then
             MessageBox.Show("Maximum of 10 stops (including pick up) limited reach! Can not add another stop.")
             Exit Sub
         End If
 
-        Dim strStopTitle = String.Format("Destination#{0}", intCurrentStopCount.ToString)
-        Dim stopControl As New SmartucLalamoveStop(strStopTitle, False, intCurrentStopCount, AddressOf RemoveDestinationAction, AddressOf DoRaiseEventAfterSmartucLalamoveStopPopUp)
+        Dim intNewStopIndex As Integer = GetSmartucLalamoveStopControls().Max(Function(s) s.StopIndex) + 1
+        Dim strStopTitle = String.Format("Destination#{0}", intNewStopIndex.ToString)
+        Dim stopControl As New SmartucLalamoveStop(strStopTitle, False, intNewStopIndex, AddressOf RemoveDestinationAction, AddressOf DoRaiseEventAfterSmartucLalamoveStopPopUp)
 
         AddActionHandlerToUCStop(stopControl)
 
@@ -559,7 +563,8 @@ Partial Public Class frmLalamoveNewDeliveryOrder
         For Each controlStop As SmartucLalamoveStop In stop_controlArray
             If controlStop.SelectedDocNoDropOff IsNot Nothing AndAlso controlStop.SelectedDocNoDropOff.Length > 0 Then
 
-                Dim stopIndex As Integer = controlStop.StopIndex
+                ' The stop's position, which is the index its stop is saved under.
+                Dim stopIndex As Integer = Array.IndexOf(stop_controlArray, controlStop)
 
                 For Each documentNo In controlStop.SelectedDocNoDropOff
                     ' Same rule as the DocumentNo-to-control map: a duplicate DocumentNo across
@@ -615,7 +620,11 @@ Partial Public Class frmLalamoveNewDeliveryOrder
 
         ' Requests from the previous fleet type are removed, so changing the vehicle clears any
         ' checked requests.
+        Dim oldRequestControls = Me.FLP_SpecialRequest.Controls.Cast(Of Control)().ToArray()
         Me.FLP_SpecialRequest.Controls.Clear()
+        For Each oldCtrl In oldRequestControls
+            oldCtrl.Dispose()
+        Next
 
         For Each sr In specialRequests
 
