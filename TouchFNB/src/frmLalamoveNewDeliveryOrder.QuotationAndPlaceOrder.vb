@@ -514,6 +514,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
 
         '=== ConfirmedSelectedDocumentDataRows will be null if user clicked the UC close or cancel button
         _selectedDocumentNoDR = select_form.ConfirmedSelectedDocumentDataRows
+        select_form.Dispose()
 
         SetSelectedDocumentNoToForm(_selectedDocumentNoDR)
 
@@ -579,6 +580,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
         ' replaced.
         If _lalamoveGUID_current <> Guid.Empty Then
             SetQuotationScheduleDateTime()
+            formData_Form.Dispose()
             formData_Form = New frmPopupLalamoveOrderDeliveryOption(_quotationID, Me.GetDocumentOrderSelectedInStopsIndexDictionary, Me, _lalamoveGUID_current)
         End If
 
@@ -593,6 +595,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
             Me.Close()
 
         End If
+        formData_Form.Dispose()
 
     End Sub
 
@@ -707,6 +710,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
             Dim quotationDetailResponse = srv.GetQuotationDetail(_quotationID)
             Dim pricebreadownForm As New frmPopupLalamovePriceBreakdown(quotationDetailResponse.data)
             pricebreadownForm.ShowDialog()
+            pricebreadownForm.Dispose()
 
         Catch ae As AggregateException
             LalamoveV3WebExceptionHandling.HandleAggregateException(ae, "Failed to get quotation detail for price breakdown.")
