@@ -354,7 +354,7 @@ Partial Public Class frmCardFile
             Case Keys.Escape
                 Call btnClose_Click(sender, e)
             Case Keys.F2
-                Call btnNew_Click(sender, e)
+                If btnNew.Enabled Then Call btnNew_Click(sender, e)
             Case Keys.D
                 If Control.ModifierKeys = Keys.Control Then
                     Call btnDelete_Click(sender, e)
