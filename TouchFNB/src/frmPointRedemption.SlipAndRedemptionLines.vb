@@ -134,7 +134,7 @@ Partial Public Class frmPointRedemption
     Private Sub frmPointRedemption_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F2 'New
-                btnNew_Click(sender, e)
+                If btnNew.Visible Then btnNew_Click(sender, e)
             Case Keys.Enter 'Save
                 If btnSave.Enabled = True Then
                     If Control.ModifierKeys = Keys.Control Then
