@@ -155,7 +155,7 @@ Public Class frmSalesPerson
     Private Sub frmSalesPerson_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F2
-                btnNew_Click(sender, e)
+                If btnNew.Enabled Then btnNew_Click(sender, e)
             Case Keys.D
                 ' Ctrl must be the only modifier held.
                 If ModifierKeys = Keys.Control Then
