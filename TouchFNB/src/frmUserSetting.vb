@@ -423,7 +423,7 @@ Public Class frmUserSetting
 
         Select Case e.KeyCode
             Case Keys.F2
-                Call btnNew_Click(sender, e)
+                If btnNewDoc.Enabled Then Call btnNew_Click(sender, e)
 
             Case Keys.D
                 If Control.ModifierKeys = Keys.Control Then
