@@ -740,13 +740,14 @@ Public Class frmDisplay
         End If
 
         If lstAuto.Items.Count > 0 Then
-            lstAuto.SelectedIndex = 0
+            lstAuto.SelectedIndex = -1
         End If
         
         Timer1.Enabled = False
 
-        ' This runs one picture step immediately when the picture timer is stopped.
+        ' This restarts the picture timer and runs one picture step immediately when it is stopped.
         If timerKiosk.Enabled = False Then
+            timerKiosk.Enabled = True
             Timer2_Tick(Nothing, Nothing)
         Else
             timerKiosk.Enabled = True
