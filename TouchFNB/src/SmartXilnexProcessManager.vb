@@ -395,7 +395,14 @@ Public Class SmartXilnexProcessManager
                     Dim SubmitDataTable As DataTable = OpenSql("Select * from AcCSM m left join AcXilnexSalesSubmit axss on m.documentno = axss.documentno where m.documentno =" & stQuotedStr(Documentno))
                     If SubmitDataTable.Rows.Count > 0 Then
                         Dim IsSuccess As Boolean = XilnexUpdateDepositStockList(SubmitDataTable.Rows(0)("ReceiptNo").ToString)
-                        If IsSuccess = False Then
+                        If IsSuccess Then
+                            ' The rebuilt item ids are read again, so the lines carry them.
+                            sqladp = New System.Data.SqlClient.SqlDataAdapter(SQLString, frmLogin.ConnectionString)
+                            ds.Clear()
+                            sqladp.Fill(ds, "Xilnex Cash Sales")
+                            sqladp.Dispose()
+                            DataRow = ds.Tables(0).Rows(0)
+                        Else
                             ' Leaving here keeps the shipment row at its blank SubmitStatus and
                             ' writes no history row, so nothing shows that an attempt was made.
                             Exit Sub
@@ -600,7 +607,14 @@ Public Class SmartXilnexProcessManager
                     Dim SubmitDataTable As DataTable = OpenSql("Select * from AcCSM m left join AcXilnexSalesSubmit axss on m.documentno = axss.documentno where m.documentno =" & stQuotedStr(DataRow("RefundreceiptNo").ToString))
                     If SubmitDataTable.Rows.Count > 0 Then
                         Dim IsSuccess As Boolean = XilnexUpdateDepositStockList(SubmitDataTable.Rows(0)("ReceiptNo").ToString)
-                        If IsSuccess = False Then
+                        If IsSuccess Then
+                            ' The rebuilt item ids are read again, so the lines carry them.
+                            sqladp = New System.Data.SqlClient.SqlDataAdapter(SQLString, frmLogin.ConnectionString)
+                            ds.Clear()
+                            sqladp.Fill(ds, "Xilnex Cash Sales")
+                            sqladp.Dispose()
+                            DataRow = ds.Tables(0).Rows(0)
+                        Else
                             Exit Sub
                         End If
                     Else
@@ -767,10 +781,6 @@ Public Class SmartXilnexProcessManager
                 SmartAPIJSONData.salesOrder.outlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.confirmOutlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.customField3 = DataRow("DocumentNo")
-                ' This assignment replaces the DocumentTime value set above, so the order's
-                ' dateTime comes from DocumentDate. The same pattern appears in the update,
-                ' convert and cancel requests.
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SmartAPIJSONData.salesOrder.salesOrderPerson = DataRow("SalesManCodeName").ToString
                 SmartAPIJSONData.salesOrder.clientId = Clientid
 
@@ -931,7 +941,6 @@ Public Class SmartXilnexProcessManager
                 SmartAPIJSONData.salesOrder.outlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.confirmOutlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.customField3 = DataRow("DocumentNo")
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SmartAPIJSONData.salesOrder.salesOrderPerson = DataRow("SalesManCodeName").ToString
                 SmartAPIJSONData.salesOrder.clientId = Clientid
 
@@ -1100,7 +1109,6 @@ Public Class SmartXilnexProcessManager
                 SmartAPIJSONData.salesOrder.outlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.confirmOutlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.customField3 = DataRow("DocumentNo")
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SmartAPIJSONData.salesOrder.salesOrderPerson = DataRow("SalesManCodeName").ToString
                 SmartAPIJSONData.salesOrder.clientId = Clientid
 
@@ -1242,7 +1250,6 @@ Public Class SmartXilnexProcessManager
                 SmartAPIJSONData.salesOrder.outlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.confirmOutlet = Xilnex_LocationName
                 SmartAPIJSONData.salesOrder.customField3 = DataRow("DocumentNo")
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SmartAPIJSONData.salesOrder.salesOrderPerson = DataRow("SalesManCodeName").ToString
                 SmartAPIJSONData.salesOrder.clientId = Clientid
 
