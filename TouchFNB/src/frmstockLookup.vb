@@ -75,7 +75,7 @@ Public Class frmstockLookup
         ' Runs the handed-over barcode once, then clears it so the next opening starts empty.
         If frmMain.CurrentSearchBarcode <> "" Then
             txtValue.Text = frmMain.CurrentSearchBarcode.Trim
-            btnSearch.PerformClick()
+            btnSearch_Click(btnSearch, EventArgs.Empty)
             frmMain.CurrentSearchBarcode = ""
         End If
 
@@ -283,6 +283,7 @@ Public Class frmstockLookup
 
         If e.KeyCode = Keys.Escape Then
             btnClose_Click(sender, e)
+            Exit Sub
         End If
 
         Select Case e.KeyCode
