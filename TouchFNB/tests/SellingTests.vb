@@ -597,4 +597,17 @@ Public Class SellingTests
         F.txtBarcode.Text = ""
     End Sub
 
+    <Fact>
+    Public Sub NewsBandStaysHiddenWhileNewsIsTurnedOff()
+        S.Execute("Insert Into AcCompanySystemSetting (EnableNews, NewsScrollSpeed, NewsRefreshRate, NewsSeparator) Values ('N', '1', '1', '')")
+        Try
+            Using news As New ScrollingNews()
+                news.GetType().GetMethod("RefreshRate_Tick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(news, {Nothing, EventArgs.Empty})
+                Assert.False(news.Visible)
+            End Using
+        Finally
+            S.Execute("Delete From AcCompanySystemSetting")
+        End Try
+    End Sub
+
 End Class
