@@ -68,7 +68,7 @@ Public Class frmUserFingerPrint
         Dim Code As String = txtCode.Text
         Dim FingerID As Integer
         Dim adpt As New FNBDataSetTableAdapters.AcPersonalFingerPrintTableAdapter
-        Select Case cboFinger.SelectedText
+        Select Case cboFinger.Text
             Case "Left Index Finger"
                 ' If no case matches, FingerID stays 0, the same value as Left Index Finger.
                 FingerID = "0"
