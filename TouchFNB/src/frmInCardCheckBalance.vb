@@ -38,7 +38,7 @@ Public Class frmInCardCheckBalance
                     FullCardNo = txtCardNo.Text
                 End If
                 strResult = NewSmartInCard.CheckBalance(FullCardNo, "", "2", 0)
-                ' An empty result leaves the labels from the last check as they are.
+                ' An empty result clears the labels from the last check.
                 If strResult <> "" Then
                     UserJson = Newtonsoft.Json.JsonConvert.DeserializeObject(strResult)
 
@@ -83,7 +83,12 @@ Public Class frmInCardCheckBalance
                         frmIncardProcess.ProcessJsonResult(strResult)
                         Application.DoEvents()
                     End If
-
+                Else
+                    lblName.Text = ""
+                    lblPoints.Text = ""
+                    lblAmount.Text = ""
+                    lblCredit.Text = ""
+                    Call ResetExpiryPointsLabel()
                 End If
 
             Else
