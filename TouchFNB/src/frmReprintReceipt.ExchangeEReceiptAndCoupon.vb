@@ -290,7 +290,7 @@ Partial Public Class frmReprintReceipt
         Dim dr = CType(bsSearchItem.Current, DataRowView).Row
         ' Only awards not yet COMPLETE are re-awarded. If every award is complete, or none exist,
         ' the user is told there is nothing to award.
-        Dim sql = "Select * from accsmcouponaward where DocumentNo = " & stQuotedStr(dr("ReceiptNo").ToString) & " and AwardStatus != 'COMPLETE'"
+        Dim sql = "Select * from accsmcouponaward where DocumentNo = " & stQuotedStr(dr("ReceiptNo").ToString) & " and (AwardStatus IS NULL OR AwardStatus != 'COMPLETE')"
         Dim dt = OpenSql(sql)
         If dt.Rows.Count > 0 Then
             ' The receipt is reprinted only when the re-award returns True. When it returns False,
