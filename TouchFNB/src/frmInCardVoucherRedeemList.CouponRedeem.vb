@@ -336,7 +336,7 @@ Partial Public Class frmInCardVoucherRedeemList
                             DV.BeginEdit()
                             ' The headroom is the line total less what this voucher has already
                             ' put on the line. A line takes at most that much of the leftover.
-                            Dim NetAmount As Decimal = CDec(DV("ItemTotal")) - DiscountValue
+                            Dim NetAmount As Decimal = Math.Max(CDec(DV("ItemTotal")) - DiscountValue, 0)
                             If VoucherAmount > NetAmount Then
                                 TotalVoucherAVA = TotalVoucherAVA - NetAmount
                                 DV("Z007FixDiscAmt") = CDec(DV("Z007FixDiscAmt")) + NetAmount
