@@ -844,7 +844,7 @@ Public Class frmInCardVoucherRedeemList
                         If row2.RowState <> DataRowState.Deleted Then
                             row2.BeginEdit()
 
-                            Dim dValue As Decimal = CDec(row2("ItemTotal")) - dAmt
+                            Dim dValue As Decimal = Math.Max(CDec(row2("ItemTotal")) - dAmt, 0)
 
                             If dApplied > dValue Then
                                 dDue -= dValue
