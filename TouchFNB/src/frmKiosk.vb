@@ -650,9 +650,10 @@ Public Class frmKiosk
             End If
 
         Catch ex As Exception
-            ' A non-numeric quantity or amount lands here. Only iWeighingType is reset;
-            ' isWeightItem and the return value keep whatever was set before the failure.
+            ' A non-numeric quantity or amount lands here. The code is then not a weighing item.
             iWeighingType = 0
+            isWeightItem = False
+            IsWeighingItem = False
         End Try
     End Function
 
