@@ -51,6 +51,7 @@ Partial Public Class frmKiosk2
             ' override further down from applying to this item.
             If isWeightItem And dt.Rows.Count = 0 Then
                 isWeightItem = False
+                iWeighingType = 0
                 dt.Clear()
                 SqlS = "Select a.Code,a.Barcode,a.Description,a.Description1,a.PosPrice,a.PromoPrice, a.PromoStaTime,a.PromoEndTime,a.POSIsFreeOne,a.FreeStaDate,a.FreeEndDate,a.DiscQty,a.Discount, " _
                   & "a.Pwp,a.PwpDate,a.PosPwpAmount,a.PosPwpPrice,a.PwpEndDate,a.MixId,a.MixStaDate,a.MixEndDate,a.MixNoOfItem, " _
