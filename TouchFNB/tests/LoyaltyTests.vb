@@ -213,6 +213,15 @@ Public Class LoyaltyTests
     End Sub
 
     <Fact>
+    Public Sub EmailAndAddressReachTheCardAsKeyedIn()
+        Dim m = Member("IC7021", 0D)
+        Dim sm = LoggedIn()
+        sm.UpdateEmail("IC7021", "ali+shop@mail.com")
+        sm.UpdateAddress("IC7021", "Address", "No 1 & 2, Jalan Ampang", "", "Kuala Lumpur", "50450", "WP", "MY", "", "", "", "", "", "")
+        Assert.Equal({"ali+shop@mail.com", "No 1 & 2, Jalan Ampang"}, {m.Email, m.Addr1})
+    End Sub
+
+    <Fact>
     Public Sub OnlyTheMemberWhoChoseEReceiptsIsSentOne()
         Member("IC7017", 0D).EReceipt = "1"
         Member("IC7018", 0D)
