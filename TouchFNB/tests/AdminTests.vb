@@ -171,6 +171,34 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub PriceCheckerShowsAnItemWhoseBarcodeLooksLikeAScaleCodeAtItsOwnPrice()
+        FPos.Execute("Insert Into AcStkMultiBarcode (BarCode, StockID, Uom) Values ('2199999025001', 'D002', 'UNIT')")
+        Dim shown = ""
+        FPos.Run(Sub()
+                     Dim main = CType(FPos.DefaultForm("frmMain"), frmMain)
+                     For Each rights In {main.dtUserAccess, main.dtSysModule}
+                         If Not rights.Columns.Contains("TranID") Then rights.Columns.Add("TranID")
+                     Next
+                     ' Scale codes: "21", a 5-digit item code, then the quantity in thousandths.
+                     Dim was = DefaultSetting.sIsWeighing
+                     DefaultSetting.sIsWeighing = "Y" : DefaultSetting.sWeightPrefixQty = "21" : DefaultSetting.iWeightPrefixFrom = 1 : DefaultSetting.iWeightPrefixTo = 2
+                     DefaultSetting.iWeightBarcodeFrom = 3 : DefaultSetting.iWeightBarcodeTo = 7 : DefaultSetting.iWeightQtyAmtFrom = 8 : DefaultSetting.iWeightQtyAmtTo = 12 : DefaultSetting.iWeightQtyDec = 3
+                     Try
+                         Using f As New frmKiosk2
+                             f.Show()
+                             f.txtBarcode.Text = "2199999025001"
+                             f.GetType().GetMethod("txtBarcode_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.txtBarcode, New KeyEventArgs(Keys.Enter)})
+                             shown = f.lblPrice.Text
+                         End Using
+                     Finally
+                         DefaultSetting.sIsWeighing = was
+                     End Try
+                 End Sub)
+        Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+        Assert.Equal("3.50", shown)
+    End Sub
+
+    <Fact>
     Public Sub BackupWritesTheDatabaseAndTheReportLayoutsToTheChosenFolder()
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "AdminBackup" & Guid.NewGuid().ToString("N"))
         Try
