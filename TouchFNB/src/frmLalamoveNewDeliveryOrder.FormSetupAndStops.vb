@@ -332,6 +332,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
                 LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to save quotation Detail.")
             End Try
         End If
+        frmPopupLalamove.Dispose()
 
     End Sub
 
