@@ -160,6 +160,7 @@ Public Class frmLalamoveDeliveryOrderDetail
     Private Sub ChangeDriver_ShowForm(orderId As String, driverId As String)
         Dim popupform As New frmPopUpLalamoveChangeDriver(orderId, driverId)
         popupform.ShowDialog()
+        popupform.Dispose()
     End Sub
 
     Private Sub ShowPriceBreakdownForm(OrderRefNo As String)
@@ -176,6 +177,7 @@ Public Class frmLalamoveDeliveryOrderDetail
                 Dim ODOD_resp = controller.GetOrderDetail(OrderRefNo)
                 Dim popupform As New frmPopupLalamovePriceBreakdown(ODOD_resp.data)
                 popupform.ShowDialog()
+                popupform.Dispose()
 
             Catch ex As AggregateException
                 LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to get quotation detail for price breakdown.")
