@@ -62,11 +62,11 @@ Public Class C208RequeryTransactionECRRequest
 
                 Dim MerchantTrxID As String = String.Empty
                 Dim AppTrxID As String = String.Empty
-                ' The two 16-character IDs at 142 and 158 are optional. Once the reply is longer
-                ' than 158, it must reach 174 characters.
+                ' The two 16-character IDs at 142 and 158 are optional; each is read only when the
+                ' reply holds it.
                 If 158 < sRdData.Length Then
                     MerchantTrxID = sRdData.Substring(142, 16)
-                    AppTrxID = sRdData.Substring(158, 16)
+                    If 174 <= sRdData.Length Then AppTrxID = sRdData.Substring(158, 16)
                 End If
 
                 eResponse = New ECR_RequeryTransaction_Response With {
@@ -103,9 +103,9 @@ Public Class C208RequeryTransactionECRRequest
                 Dim sPartnerTrxID As String = String.Empty
                 Dim sAlipayTrxID As String = String.Empty
                 Dim sCustomerID As String = String.Empty
-                ' An optional 32 + 64 + 26 block starts at 50. Once the reply is longer than 50,
-                ' it must reach 172 characters or Substring throws.
-                If 50 < sRdData.Length Then
+                ' An optional 32 + 64 + 26 block starts at 50, read only when the reply holds all
+                ' of it, ending at 172 characters.
+                If 172 <= sRdData.Length Then
                     sPartnerTrxID = sRdData.Substring(50, 32)
                     sAlipayTrxID = sRdData.Substring(82, 64)
                     sCustomerID = sRdData.Substring(146, 26)
