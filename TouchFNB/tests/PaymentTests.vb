@@ -544,6 +544,22 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
+    Public Sub CardTerminalSaleApprovedWithAShortAppTransactionIdIsSaved()
+        AddPaymentType("PAYSYS", "PAYSYS", 1)
+        NewSale(8D)
+        ' An approved reply that carries the 16-character MAH transaction ID and a 4-character app transaction ID.
+        Dim approved = "R200" & "5123XXXXXXXX1234".PadRight(19) & "2812" & "00" & "AP5678" & "RRN000000002" & "000046" & "000007" & "CP" &
+            "TID00001" & "MID000000000001" & "".PadRight(14) & "".PadRight(16) & "CARD HOLDER".PadRight(26) & "02" & "MAH0000000000001" & "APP1"
+        PayECRx32.ECR.Terminal = Function(command) approved
+        Try
+            Pay(Tender("PAYSYS", ""))
+        Finally
+            PayECRx32.ECR.Terminal = Nothing
+        End Try
+        Assert.Equal("PAYSYS", Saved().Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+    End Sub
+
+    <Fact>
     Public Sub IPay88ScanPaymentIsDeclinedUntilTheGatewayPaysAndTheUnifiedScanRoutesOtherCodesToIt()
         AddPaymentType("IPAY88", "IPAY88", 1)
         AddPaymentType("88ALL", "88UNIFIED", 2)
