@@ -16,7 +16,7 @@ Public Class PineLabsTerminalQRSalesRequest
     Public ReadOnly Property MessaggeDataBody As String
         Get
             Dim sep As String = PineLabsTerminalBaseRequest.FieldSeperator
-            Return String.Join(sep, {TransactionCode, F02_POS_Transaction_ID, F03_Amount_Transaction, F04_ACQUIRER_HOST_ID}) & New String(sep(0), 6)
+            Return String.Join(sep, {TransactionCode, F02_POS_Transaction_ID, F03_Amount_Transaction, F04_ACQUIRER_HOST_ID}) & New String(sep(0), 7)
         End Get
     End Property
 
