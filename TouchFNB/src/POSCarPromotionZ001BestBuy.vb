@@ -67,10 +67,10 @@ Public Class POSCarPromotionZ001BestBuy
 
     ''' <summary>
     ''' Returns the cached promotion rows for the stock and UOM, cheapest first, so index 0 holds
-    ''' the best price. Price-exclusive lines never query the database, but they still get rows that
-    ''' are already cached.
+    ''' the best price. Price-exclusive lines get none.
     ''' </summary>
     Function FindBarcode(ByVal strStockID As String, ByVal strUOMID As String, bIsPrcieBookExclusive As Boolean, fPOSPrice As Decimal) As DataRow()
+        If bIsPrcieBookExclusive Then Return New DataRow() {}
         Dim objRows As DataRow()
         ' Quotes are doubled so an ID containing an apostrophe stays inside the filter literal.
         objRows = FPromotionTableCache.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'", "PromoPrice Asc")
