@@ -63,9 +63,10 @@ Public Class POSCarPromotionZ002DiscountByPercent
 
     ''' <summary>
     ''' Returns the cached rows cheapest first, so index 0 holds the best price. Price-exclusive
-    ''' lines never query the database, but they still get cached rows.
+    ''' lines get none.
     ''' </summary>
     Function FindBarcode(ByVal strStockID As String, ByVal strUOMID As String, bIsPrcieBookExclusive As Boolean, fPOSPrice As Decimal) As DataRow()
+        If bIsPrcieBookExclusive Then Return New DataRow() {}
         Dim objRows As DataRow()
         ' Quotes are doubled so an ID containing an apostrophe stays inside the filter literal.
         objRows = FPromotionTableCache.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'", "PromoPrice Asc")
