@@ -84,10 +84,10 @@ Public Class POSCarPromotionZ004QuantityDiscount
 
     ''' <summary>
     ''' Returns the cached promotion rows for a stock and UOM, cheapest PromoPrice first.
-    ''' Price-exclusive items never cause a database read and only see rows already cached. Any
-    ''' other pair is read at most once per instance.
+    ''' Price-exclusive items get none. Any other pair is read at most once per instance.
     ''' </summary>
     Public Function FindBarcode(ByVal strStockID As String, ByVal strUOMID As String, ByVal bIsPriceBookExclude As Boolean, ByVal fPOSPrice As Decimal) As DataRow()
+        If bIsPriceBookExclude Then Return New DataRow() {}
         Dim drF() As DataRow
         Dim drNew As DataRow
         Dim drCheck() As DataRow
