@@ -80,6 +80,7 @@ Public Class POSCarPromotionZ004TierPricing
     ''' DoCalculation pick the cheapest qualifying tier first.
     ''' </summary>
     Public Function FindBarcode(ByVal strStockID As String, ByVal strUOMID As String, ByVal bIsPriceBookExclude As Boolean, ByVal fPOSPrice As Decimal) As DataRow()
+        If bIsPriceBookExclude Then Return New DataRow() {}
         Dim drF() As DataRow
         Dim drNew As DataRow
         Dim drCheck() As DataRow
