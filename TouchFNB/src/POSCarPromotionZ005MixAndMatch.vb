@@ -85,10 +85,10 @@ Public Class POSCarPromotionZ005MixAndMatch
 
     ''' <summary>
     ''' Returns the cached offer rows whose buy side matches the stock and UOM.
-    ''' Price-book-excluded items are only matched against the cache and never trigger a
-    ''' database lookup.
+    ''' Price-book-excluded items get none.
     ''' </summary>
     Public Function FindBarcode(strStockID As String, strUOMID As String, bIsPriceBookExclude As Boolean) As DataRow()
+        If bIsPriceBookExclude Then Return New DataRow() {}
         ' Single quotes are doubled because DataTable filter expressions delimit strings with
         ' them.
         Dim arr() As DataRow = FPromotionTableCache.Select("BuyStockID='" & strStockID.Replace("'", "''") & "' And BuyUOMID='" & strUOMID.Replace("'", "''") & "'")
