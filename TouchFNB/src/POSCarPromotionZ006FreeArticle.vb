@@ -91,9 +91,10 @@ Public Class POSCarPromotionZ006FreeArticle
     ''' <summary>
     ''' The database is queried at most once per stock/UOM pair. A pair is recorded in the check
     ''' table even when no promotion comes back, so misses are not re-queried. Price-exclusive lines
-    ''' are never looked up.
+    ''' get none.
     ''' </summary>
     Public Function FindBarcode(ByVal strStockID As String, ByVal strUOMID As String, ByVal bIsPriceBookExclude As Boolean) As System.Data.DataRow()
+        If bIsPriceBookExclude Then Return New DataRow() {}
 
         '1. 将新的BarCode 筛选出来
         Dim drBarcode() As DataRow = FPromotionTableCache.Select("BuyStockID='" & strStockID.Replace("'", "''") & "' And BuyUOMID='" & strUOMID.Replace("'", "''") & "'")
