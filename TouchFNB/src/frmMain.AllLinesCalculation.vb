@@ -60,11 +60,11 @@ Partial Public Class frmMain
                                     ' The promo-price saving applies only to units not counted in
                                     ' ItemPromoQty. For example, 3 units with ItemPromoQty 1,
                                     ' default price 10.00 and promo price 8.00 give 2 x 2.00 =
-                                    ' 4.00. Tier discount is per unit across the whole quantity,
+                                    ' 4.00. Tier discount is per unit on the units the tier claimed,
                                     ' and Z006 free units are valued at the default price.
                                     Discount = CDec((drAccsD("UOMQty") - drAccsD("ItemPromoQty")) * (drAccsD("ItemPriceDefault") - drAccsD("PromoPrice")) _
                                     + drAccsD("Z003PromoQty") * (drAccsD("Z003DiscPerQty")) _
-                                    + drAccsD("Z004FixDiscAmt") + drAccsD("Z004TierDiscPerQty") * drAccsD("UOMQty") + drAccsD("Z005PromoQty") * drAccsD("Z005DiscPerQty") _
+                                    + drAccsD("Z004FixDiscAmt") + drAccsD("Z004TierDiscPerQty") * drAccsD("Z004TierPromoQty") + drAccsD("Z005PromoQty") * drAccsD("Z005DiscPerQty") _
                                     + drAccsD("Z006PromoQty") * drAccsD("ItemPriceDefault") _
                                     + drAccsD("Z007FixDiscAmt") + drAccsD("Z007AutoFixDiscAmt") + drAccsD("Z008PromoQty") * drAccsD("Z008DiscPerQty"))
                                 End If
