@@ -64,7 +64,7 @@ Partial Public Class frmMain
                             iDiscount = CDec((rowD("UOMQty") - rowD("ItemPromoQty")) * (rowD("ItemPriceDefault") - rowD("PromoPrice")) +
                                 rowD("Z003PromoQty") * rowD("Z003DiscPerQty") +
                                 rowD("Z004FixDiscAmt") +
-                                rowD("Z004TierDiscPerQty") * rowD("UOMQty") +
+                                rowD("Z004TierDiscPerQty") * rowD("Z004TierPromoQty") +
                                 rowD("Z005PromoQty") * rowD("Z005DiscPerQty") +
                                 rowD("Z006PromoQty") * rowD("ItemPriceDefault") +
                                 rowD("Z007FixDiscAmt") + rowD("Z007AutoFixDiscAmt") +
