@@ -30,7 +30,7 @@ Public Class frmRMSCashInput
         If (txtInput.Text.Contains(".")) And (Asc(e.KeyChar) = 46) Then
             e.Handled = True
         Else
-            If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 58 Then
+            If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 If Asc(e.KeyChar) <> Keys.Back Then
                     ' Digits, backspace and the first decimal point get through. Every other key
                     ' is dropped.
