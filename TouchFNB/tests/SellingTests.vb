@@ -261,6 +261,26 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub MixAndMatchDiscountsAGetItemThatIsAlsoTheBuyItemOfAnotherOffer()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate) Values " &
+                  "('MM1', 'Nasi with Teh half', 'Z005', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "'), " &
+                  "('MM2', 'Teh with Kopi half', 'Z005', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "')")
+        S.Execute("Insert Into AcCARPromoBuyItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity) Values ('MM1', 'NASI', 'UNIT', 1), ('MM2', 'TEH', 'UNIT', 1)")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values " &
+                  "('MM1', 'TEH', 'UNIT', 1, '%', 50), ('MM2', 'KOPI', 'UNIT', 1, '%', 50)")
+        Try
+            Scan("1001")
+            Scan("1002")
+            Assert.Equal(11.25D, CDec(Sale("Amount")))
+            Assert.Equal({"Z005 MM1 2"}, F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1} {2}", p("AcPromotionSettingID"), p("PromotionPlanID"), p("ItemNo"))))
+        Finally
+            S.Execute("Delete From AcCARPromoBuyItems")
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HeldBillIsSavedUnderItsHoldNumberAndRetrievedToTheScreen()
         Scan("1001")
         Scan("1002")
