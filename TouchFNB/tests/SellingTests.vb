@@ -391,6 +391,21 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub DiscountScreenLeftWithNoValueKeepsTheLinePromotion()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate) Values " &
+                  "('BB4', 'Nasi 10% off', 'Z002', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "')")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values ('BB4', 'NASI', 'UNIT', 1, '%', 10)")
+        Try
+            Scan("1001")
+            DiscountLine("")
+            Assert.Equal(9D, CDec(Sale("Amount")))
+        Finally
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DeletedLineLeavesTheBillAndIsAuditedAndUndoAllStartsANewSale()
         DefaultSetting.sAuditTrack = "Y"
         Try
