@@ -281,6 +281,26 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub TierPriceDiscountsOnlyTheUnitsNoOtherPromotionHolds()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate) Values " &
+                  "('FA1', 'Teh buy 1 get 1 free', 'Z006', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "'), " &
+                  "('TP1', 'Teh 3 at 2.00', 'Z004Tier', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "')")
+        S.Execute("Insert Into AcCARPromoBuyItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity) Values ('FA1', 'TEH', 'UNIT', 1)")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values " &
+                  "('FA1', 'TEH', 'UNIT', 1, '%', 100), ('TP1', 'TEH', 'UNIT', 3, 'P', 2)")
+        Try
+            ' Three on one line: one unit bought, one free, the third at the tier price.
+            F.SetItem("1002", 3)
+            Assert.Equal(4.5D, CDec(Sale("Amount")))
+            Assert.Contains("Z004Tier 0.50", F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1:0.00}", p("AcPromotionSettingID"), p("DiscountValue"))))
+        Finally
+            S.Execute("Delete From AcCARPromoBuyItems")
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HeldBillIsSavedUnderItsHoldNumberAndRetrievedToTheScreen()
         Scan("1001")
         Scan("1002")
