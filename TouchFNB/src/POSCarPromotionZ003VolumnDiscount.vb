@@ -459,12 +459,11 @@ Public Class POSCarPromotionZ003VolumnDiscount
                 For i As Integer = 0 To sGroupByColumns.Length - 1
                     sFilter.Append(sGroupByColumns(i))
                     sFilter.Append(" = '")
-                    sFilter.Append(dr(sGroupByColumns(i)))
+                    sFilter.Append(dr(sGroupByColumns(i)).ToString.Replace("'", "''"))
                     sFilter.Append("' ")
                     If i < sGroupByColumns.Length - 1 Then sFilter.Append(" AND ")
                 Next
 
-                ' Filter values are inserted without escaping quotes.
                 dr("Sum") = dtSourceTable.Compute(String.Format("Sum({0})", sAggregateColumn), sFilter.ToString)
                 dr("SumBalance") = dr("Sum")
             Next
