@@ -456,7 +456,7 @@ Public Class POSCarPromotionZ005MixAndMatch
                 For i As Int32 = 0 To sGroupByColumns.Length - 1
                     sFilter.Append(sGroupByColumns(i))
                     sFilter.Append(" = '")
-                    sFilter.Append(dr(sGroupByColumns(i)))
+                    sFilter.Append(dr(sGroupByColumns(i)).ToString.Replace("'", "''"))
                     sFilter.Append("' ")
                     If i < sGroupByColumns.Length - 1 Then sFilter.Append(" AND ")
                 Next
