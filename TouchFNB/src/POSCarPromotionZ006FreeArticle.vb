@@ -464,12 +464,11 @@ Public Class POSCarPromotionZ006FreeArticle
                 For i = 0 To sGroupByColumns.Length - 1
                     sFilter.Append(sGroupByColumns(i))
                     sFilter.Append(" = '")
-                    sFilter.Append(drow(sGroupByColumns(i)))
+                    sFilter.Append(drow(sGroupByColumns(i)).ToString.Replace("'", "''"))
                     sFilter.Append("' ")
                     If i < sGroupByColumns.Length - 1 Then sFilter.Append(" AND ")
                 Next
-                ' Group values go into the filter unescaped, and each group's total is the sum of
-                ' UOMQty over its source lines.
+                ' Each group's total is the sum of UOMQty over its source lines.
                 drow("Sum") = dtSourceTable.Compute(String.Format("Sum({0})", sAggregateColumn), sFilter.ToString)
                 drow("SumBalance") = drow("Sum")
             Next
