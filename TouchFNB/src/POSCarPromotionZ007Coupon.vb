@@ -905,7 +905,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                 For index As Integer = 0 To sGroupByColumns.Length - 1
                     sFilterString.Append(sGroupByColumns(index))
                     sFilterString.Append(" = '")
-                    sFilterString.Append(dr.Item(sGroupByColumns(index)))
+                    sFilterString.Append(dr.Item(sGroupByColumns(index)).ToString.Replace("'", "''"))
                     sFilterString.Append("' ")
                     If index < (sGroupByColumns.Length - 1) Then
                         sFilterString.Append(" AND ")
