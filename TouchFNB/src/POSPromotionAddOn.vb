@@ -530,7 +530,7 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
             For sGColCount As Integer = 0 To sGroupByColumns.Length - 1
                 sbFilter.Append(sGroupByColumns(sGColCount))
                 sbFilter.Append(" = '")
-                sbFilter.Append(dr(sGroupByColumns(sGColCount)))
+                sbFilter.Append(dr(sGroupByColumns(sGColCount)).ToString.Replace("'", "''"))
                 sbFilter.Append("' ")
                 If sGColCount < sGroupByColumns.Length - 1 Then
                     sbFilter.Append(" AND ")
