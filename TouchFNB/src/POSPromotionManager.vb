@@ -546,7 +546,7 @@ Skip_The_Row:
             For j = 0 To sGroupByColumns.Length - 1
                 filter.Append(sGroupByColumns(j))
                 filter.Append(" = '")
-                filter.Append(drow(sGroupByColumns(j)))
+                filter.Append(drow(sGroupByColumns(j)).ToString.Replace("'", "''"))
                 filter.Append("' ")
                 If j < sGroupByColumns.Length - 1 Then
                     filter.Append(" AND ")
