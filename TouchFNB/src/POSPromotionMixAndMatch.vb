@@ -555,7 +555,7 @@ Public Class POSPromotionMixAndMatch : Inherits POSPromotionBase
                     filter.Append(sGroupByColumns(i))
 
                     filter.Append(" = '")
-                    filter.Append(dr(sGroupByColumns(i)))
+                    filter.Append(dr(sGroupByColumns(i)).ToString.Replace("'", "''"))
                     filter.Append("' ")
 
                     If i < sGroupByColumns.Length - 1 Then filter.Append(" AND ")
