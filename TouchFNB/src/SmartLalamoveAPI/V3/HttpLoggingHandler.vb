@@ -17,6 +17,8 @@ Class HttpLoggingHandler
             ' sent below.
             Await request.Content.LoadIntoBufferAsync()
             mLalamoveV3_WebRequestInfo_Container.RequestBody = Await request.Content.ReadAsStringAsync()
+        Else
+            mLalamoveV3_WebRequestInfo_Container.RequestBody = Nothing
         End If
         mLalamoveV3_WebRequestInfo_Container.RequestMessageInfo = request
 
