@@ -1,3 +1,5 @@
+Imports Newtonsoft.Json
+
 ''' <summary>
 ''' Json.NET writes each property under its own name, so renaming one changes the JSON key the
 ''' delivery partner receives.
@@ -15,6 +17,7 @@ End Class
 
 Public Class GivadoUpdateOrderStatusResult
     Public Property success As String
+    <JsonProperty("error")>
     Public Property _error As Object
     Public Property data As Object
     Public Property status As String
@@ -25,6 +28,7 @@ End Class
 ''' </summary>
 Public Class POST_ApiAuthentication_Result
     Public Property success As Integer
+    <JsonProperty("error")>
     Public Property _error As Object
     Public Property data As TokenData
     Public Class TokenData
