@@ -484,8 +484,6 @@ Public Class frmOnlineOrder
 
                         'CheckCard Status
                         If CDec(memberDetail.TotalCard) = 1 Then 'if only 1 card.
-                            ' Active and expiry checks apply only when the member has exactly one
-                            ' card. With more than one card, the first card is stamped unchecked.
                             If memberDetail.CardMember(0).Status <> "Active" Then
                                 ' An inactive card is still accepted when PreActiveCard is
                                 ' anything other than "0".
@@ -504,6 +502,9 @@ Public Class frmOnlineOrder
                                 Exit Sub
                             End If
 
+                        ElseIf CDec(memberDetail.TotalCard) > 1 Then
+                            ShowWaitDialog("More than 1 same email account (" & sEmail & ") exists please verify it.", True, "")
+                            Exit Sub
                         End If
 
                         'Stamp InCard Info
