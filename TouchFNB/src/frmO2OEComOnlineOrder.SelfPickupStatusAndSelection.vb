@@ -384,8 +384,6 @@ Partial Public Class frmO2OEComOnlineOrder
                 If MemberResponse <> "" Then
                     Dim CardMember As SmartIncardManager.INCardMember = JsonConvert.DeserializeObject(Of SmartIncardManager.INCardMember)(MemberResponse)
                     If CardMember.Status = "COMPLETE" Then
-                        ' The active and expiry checks run only when exactly one card is found.
-                        ' With more than one card, the first card is used without these checks.
                         If CDec(CardMember.TotalCard) = 1 Then
                             If CardMember.CardMember(0).Status <> "Active" Then
                                 ' An inactive card is still accepted when PreActiveCard is not
@@ -399,6 +397,9 @@ Partial Public Class frmO2OEComOnlineOrder
                                 ShowWaitDialog("This Card - " & CardMember.CardMember(0).CardNumber & "  Already Expired.", True, "")
                                 Exit Sub
                             End If
+                        ElseIf CDec(CardMember.TotalCard) > 1 Then
+                            ShowWaitDialog("More than 1 same email account (" & sEmail & ") exists please verify it.", True, "")
+                            Exit Sub
                         End If
                         mRow.Item("InCardNo") = CardMember.CardMember(0).CardNumber
                         mRow.Item("InCardName") = CardMember.CardMember(0).Name
