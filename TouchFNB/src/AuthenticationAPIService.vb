@@ -36,7 +36,7 @@ Public Class AuthenticationAPIService
     ''' trailing slash, or its last segment is replaced.
     ''' </summary>
     Private Function DoAuthenticationRequest(baseApiUrl As String) As String
-        Dim LWebClient As New System.Net.WebClient
+        Using LWebClient As New System.Net.WebClient
         LWebClient.BaseAddress = baseApiUrl
 
         Dim LApiUrl As String = "oauth2/token/client_credentials"
@@ -55,6 +55,7 @@ Public Class AuthenticationAPIService
         Dim LRunMethod As String = LWebClient.UploadString(LApiUrl, LapiPostData)
 
         Return LRunMethod
+        End Using
 
     End Function
 
