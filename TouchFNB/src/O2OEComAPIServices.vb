@@ -40,7 +40,7 @@ Public Class O2OEComAPIServices
     ''' non-success status raises WebException.
     ''' </summary>
     Private Function O2OEComAPIRequest(jsonDataBody As String, RequestAPIUrl As String) As String
-        Dim webClient As New WebClient()
+        Using webClient As New WebClient()
 
         Dim method As String = "PUT"
         webClient.Headers.Add(HttpRequestHeader.ContentType, "application/json")
@@ -49,5 +49,6 @@ Public Class O2OEComAPIServices
         Dim response As String = webClient.UploadString(RequestAPIUrl, method, jsonDataBody)
 
         Return response
+        End Using
     End Function
 End Class
