@@ -107,6 +107,22 @@ Public Class SmartGrabMartPOSManagerTests
     End Function
 
     <Fact>
+    Public Async Function SendsGregorianDatesUnderAThaiCulture() As Task
+        Await api.AcceptRejectOrder("GM-1001", AcceptanceOrderEnum.Accepted)
+        Await api.MarkOrderForDelivery("GM-1001")
+        Dim readyAt As New Date(2026, 12, 14, 10, 40, 0, DateTimeKind.Utc)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+        ' Each request is built before its first await, so on this thread and in its culture.
+        Dim listed = api.ListOrder("MEX-1", New Date(2026, 12, 14), 1, Nothing)
+        Dim moved = api.SetNewOrderReadyTime("GM-1001", readyAt)
+        Threading.Thread.CurrentThread.CurrentCulture = culture
+        Assert.Equal(2, (Await listed).orders.Length)
+        Assert.True(Await moved)
+        Assert.Equal(readyAt, (Await GetOrder("GM-1001")).orderReadyEstimation.newOrderReadyTime.ToUniversalTime())
+    End Function
+
+    <Fact>
     Public Async Function CancelsEligibleOrderOnly() As Task
         Dim check = Await api.CheckCancellationEligibility("MEX-1", "GM-1001")
         Assert.True(check.cancelAble)
