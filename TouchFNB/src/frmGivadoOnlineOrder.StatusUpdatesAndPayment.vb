@@ -91,7 +91,7 @@ Partial Public Class frmGivadoOnlineOrder
         End If
 
         bIsUserActionInProgress = False
-        TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
 
     Private Sub myfrmGivadoOnlineOrderDeliveryStatusPopup_ButtonClick() Handles myfrmGivadoOnlineOrderDeliveryStatusPopup.ButtonClick
