@@ -113,7 +113,7 @@ Public Class SmartXilnexProcessManager
                 ' The "T" and "Z" in the format string are literal characters. The local
                 ' DocumentTime is written as-is with a Z suffix and is not converted to UTC. Every
                 ' timestamp in this file uses the same pattern.
-                SmartAPIJSONData.sale.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.sale.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 SmartAPIJSONData.sale.cashier = DataRow("Cashier").ToString
                 If PaymentRow Is Nothing Or PaymentRow.Length = 0 Then
                     SmartAPIJSONData.sale.status = "Completed"
@@ -123,7 +123,7 @@ Public Class SmartXilnexProcessManager
 
                 SmartAPIJSONData.sale.confirmOutlet = Xilnex_LocationName
                 SmartAPIJSONData.sale.customFieldValueThree = DataRow("DocumentNo")
-                SmartAPIJSONData.sale.businessDateTime = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.sale.businessDateTime = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 SmartAPIJSONData.sale.salesPerson = DataRow("SalesManCodeName").ToString
                 SmartAPIJSONData.sale.clientId = Clientid
                 Dim SmartAPIDataClient As New SmartXilnexStore_SalesAPI_CreateSalesInvoice_Data_Client
@@ -140,8 +140,8 @@ Public Class SmartXilnexProcessManager
                     ' by zero.
                     SmartAPIDataItem.discountPercentage = If(Row("ItemAmount") = 0, 0, Row("Discount") / If(Row("ItemAmount") < 0, Row("ItemAmount") * -1, Row("ItemAmount")) * 100)
                     SmartAPIDataItem.enterPrice = Row("Price").ToString
-                    SmartAPIDataItem.salesDate = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
-                    SmartAPIDataItem.businessDateTime = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    SmartAPIDataItem.salesDate = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
+                    SmartAPIDataItem.businessDateTime = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     ' The remark "DocumentNo,ItemNo" is echoed back in the response and split
                     ' after a successful call to link each returned item ID to its local line.
                     ' This only works while DocumentNo contains no comma.
@@ -167,12 +167,12 @@ Public Class SmartXilnexProcessManager
                         smartdataCollection_xcard.cardPin = Row2("ApprovalCode").ToString
                         smartdataCollection.xCard = smartdataCollection_xcard
 
-                        smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                        smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                         smartdataCollection.tenderAmount = Row2("Amount").ToString
                         If Row2("DepositNo").ToString <> "" Then
                             smartdataCollection.isDeposit = "true"
                         End If
-                        smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                        smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                         smartdataCollection.receivedByCashierName = DataRow("Cashier").ToString
                         smartdataCollection.reference = Row2("AcPaymentDesc").ToString
                         SmartAPIJSONData.sale.collections.Add(smartdataCollection)
@@ -415,7 +415,7 @@ Public Class SmartXilnexProcessManager
                 End If
 
                 Dim SmartAPIJSONData As New SmartXilnexStore_ShipmentAPI_Shipment()
-                SmartAPIJSONData.shipment.shippingDateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.shipment.shippingDateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 ' The shipment references the sale by CurrentXilnexDocumentNo and each line by
                 ' CurrentXilnexOrderItemID, both taken from the procedure result.
                 SmartAPIJSONData.shipment.documentId = DataRow("CurrentXilnexDocumentNo").ToString
@@ -516,9 +516,9 @@ Public Class SmartXilnexProcessManager
                     smartdataCollection.method = Row2("acXilnexPaymentMethodID").ToString
                     smartdataCollection.reference = Row2("AcPaymentDesc").ToString
                     smartdataCollection.outlet = Xilnex_LocationName
-                    smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     smartdataCollection.tenderAmount = Math.Abs(Row2("Amount"))
-                    smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     smartdataCollection.receivedByCashierName = DataRow("Cashier").ToString
                     SmartAPIJSONData.collections.Add(smartdataCollection)
                 Next
@@ -642,7 +642,7 @@ Public Class SmartXilnexProcessManager
                 ' The return targets the existing remote sale through the header's
                 ' XilnexDocumentNo. It does not create a new document.
                 SmartAPIJSONData.sale.id = DataRow("XilnexDocumentNo").ToString
-                SmartAPIJSONData.sale.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.sale.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 SmartAPIJSONData.sale.cashier = DataRow("Cashier").ToString
                 SmartAPIJSONData.sale.status = "Confirmed"
                 SmartAPIJSONData.sale.outlet = Xilnex_LocationName
@@ -684,9 +684,9 @@ Public Class SmartXilnexProcessManager
                     smartdataCollection_xcard.cardPin = Row2("ApprovalCode").ToString
                     smartdataCollection.xCard = smartdataCollection_xcard
 
-                    smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     smartdataCollection.tenderAmount = Row2("Amount").ToString
-                    smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     smartdataCollection.receivedByCashierName = DataRow("Cashier").ToString
                     SmartAPIJSONData.sale.collections.Add(smartdataCollection)
                 Next
@@ -773,7 +773,7 @@ Public Class SmartXilnexProcessManager
 
                 Dim SmartAPIJSONData As New SmartXilnexStore_SalesOrderAPI_CreateSalesOrder()
 
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 SmartAPIJSONData.salesOrder.cashier = DataRow("Cashier").ToString
                 ' New deposit orders start as Open. XilnexSalesOrderUpdate later moves them to
                 ' Confirmed, and the conversion request sends COMPLETED.
@@ -792,7 +792,7 @@ Public Class SmartXilnexProcessManager
                     SmartAPIDataItem.quantity = Row("UOMQty").ToString
                     SmartAPIDataItem.discountPercentage = If(Row("ItemAmount") = 0, 0, Row("Discount") / If(Row("ItemAmount") < 0, Row("ItemAmount") * -1, Row("ItemAmount")) * 100)
                     SmartAPIDataItem.enterPrice = Row("Price").ToString
-                    SmartAPIDataItem.date = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    SmartAPIDataItem.date = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     SmartAPIDataItem.remark = Row("DocumentNo").ToString & "," & Row("ItemNo").ToString
                     SmartAPIJSONData.salesOrder.salesOrderItems.Add(SmartAPIDataItem)
                 Next
@@ -817,12 +817,12 @@ Public Class SmartXilnexProcessManager
                         ' The remark "DocumentNo,ItemNo" is split after a successful call to store
                         ' the returned payment ID against the local payment line.
                         smartdataCollection.remark = Row2("DocumentNo").ToString & "," & Row2("ItemNo").ToString
-                        smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                        smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                         smartdataCollection.tenderAmount = Row2("Amount").ToString
                         If Row2("DepositNo").ToString <> "" Then
                             smartdataCollection.isDeposit = "true"
                         End If
-                        smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                        smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                         smartdataCollection.receivedByCashierName = DataRow("Cashier").ToString
                         smartdataCollection.reference = Row2("AcPaymentDesc").ToString
                         SmartAPIJSONData.salesOrder.collections.Add(smartdataCollection)
@@ -935,7 +935,7 @@ Public Class SmartXilnexProcessManager
 
 
                 Dim SmartAPIJSONData As New SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID()
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 SmartAPIJSONData.salesOrder.cashier = DataRow("Cashier").ToString
                 SmartAPIJSONData.salesOrder.status = "Confirmed"
                 SmartAPIJSONData.salesOrder.outlet = Xilnex_LocationName
@@ -952,7 +952,7 @@ Public Class SmartXilnexProcessManager
                     SmartAPIDataItem.quantity = Row("UOMQty").ToString
                     SmartAPIDataItem.discountPercentage = If(Row("ItemAmount") = 0, 0, Row("Discount") / If(Row("ItemAmount") < 0, Row("ItemAmount") * -1, Row("ItemAmount")) * 100)
                     SmartAPIDataItem.enterPrice = Row("Price").ToString
-                    SmartAPIDataItem.date = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    SmartAPIDataItem.date = Convert.ToDateTime(Row("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     SmartAPIDataItem.remark = Row("DocumentNo").ToString & "," & Row("ItemNo").ToString
                     SmartAPIJSONData.salesOrder.salesOrderItems.Add(SmartAPIDataItem)
                 Next
@@ -974,14 +974,14 @@ Public Class SmartXilnexProcessManager
                         smartdataCollection_xcard.cardPin = Row2("ApprovalCode").ToString
                         smartdataCollection.xCard = smartdataCollection_xcard
 
-                        smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                        smartdataCollection.paymentDate = Convert.ToDateTime(Row2("DepositTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                         smartdataCollection.tenderAmount = Row2("Amount").ToString
                         If Row2("DepositNo").ToString <> "" Then
                             smartdataCollection.isDeposit = "true"
                             ' A blank XilnexPaymentID is sent as 0.
                             smartdataCollection.id = If(Row2("XilnexPaymentID").ToString = "", 0, Row2("XilnexPaymentID"))
                         End If
-                        smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                        smartdataCollection.businessDate = Convert.ToDateTime(DataRow("DocumentDate")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                         smartdataCollection.receivedByCashierName = DataRow("Cashier").ToString
                         smartdataCollection.reference = Row2("AcPaymentDesc").ToString
                         SmartAPIJSONData.salesOrder.collections.Add(smartdataCollection)
@@ -1103,7 +1103,7 @@ Public Class SmartXilnexProcessManager
 
                 Dim SmartAPIJSONData As New SmartXilnexStore_SalesOrderAPI_PostSalesOrdertoInvoice()
                 SmartAPIJSONData.salesOrder.id = DataRow("CurrentXilnexDepositDocumentNo").ToString
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 SmartAPIJSONData.salesOrder.cashier = DataRow("Cashier").ToString
                 SmartAPIJSONData.salesOrder.status = "COMPLETED"
                 SmartAPIJSONData.salesOrder.outlet = Xilnex_LocationName
@@ -1121,7 +1121,7 @@ Public Class SmartXilnexProcessManager
                     SmartAPIDataItem.quantity = Row2("UOMQty").ToString
                     SmartAPIDataItem.discountPercentage = If(Row2("ItemAmount") = 0, 0, Row2("Discount") / If(Row2("ItemAmount") < 0, Row2("ItemAmount") * -1, Row2("ItemAmount")) * 100)
                     SmartAPIDataItem.enterPrice = Row2("Price").ToString
-                    SmartAPIDataItem.date = Convert.ToDateTime(Row2("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                    SmartAPIDataItem.date = Convert.ToDateTime(Row2("CreateDate").ToString).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                     SmartAPIDataItem.remark = Row2("DocumentNo").ToString & "," & Row2("ItemNo").ToString
                     SmartAPIJSONData.salesOrder.salesItems.Add(SmartAPIDataItem)
                 Next
@@ -1244,7 +1244,7 @@ Public Class SmartXilnexProcessManager
 
                 Dim SmartAPIJSONData As New SmartXilnexStore_SalesOrderAPI_CancelSalesOrder()
                 SmartAPIJSONData.salesOrder.id = DataRow("CurrentXilnexDepositDocumentNo").ToString
-                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
+                SmartAPIJSONData.salesOrder.dateTime = Convert.ToDateTime(DataRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ", Globalization.CultureInfo.InvariantCulture)
                 SmartAPIJSONData.salesOrder.cashier = DataRow("Cashier").ToString
                 SmartAPIJSONData.salesOrder.status = "COMPLETED"
                 SmartAPIJSONData.salesOrder.outlet = Xilnex_LocationName
