@@ -201,7 +201,7 @@ Public Class SmartRMSManager
         ' sent as 00:00Z.
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False)
         ' The log is written after the request finishes, whether it succeeded or failed. It
         ' records the body that was sent, not the reply.
         InsertTouchNGoTerminalLog("SEND", RefereceID, FSmartRMS.RMSCommandText, "RMS_PINREQ_VERIFY")
@@ -215,7 +215,7 @@ Public Class SmartRMSManager
         Dim RMSWebURL As String = GetRMSURL(RMSModule.ConfStockReq)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False)
         InsertTouchNGoTerminalLog("SEND", RefereceID, FSmartRMS.RMSCommandText, "RMS_PINREQ_CONFIRM")
         Return sReturn
     End Function
@@ -230,7 +230,7 @@ Public Class SmartRMSManager
         Dim RMSWebURL As String = GetRMSURL(RMSModule.InqStockReq)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False)
         Return sReturn
     End Function
 
@@ -241,7 +241,7 @@ Public Class SmartRMSManager
         Dim RMSWebURL As String = GetRMSURL(RMSModule.InitPayBill)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False)
         InsertTouchNGoTerminalLog("SEND", RefereceID, FSmartRMS.RMSCommandText, "RMS_BILL_VERIFY")
 
         Return sReturn
@@ -250,12 +250,12 @@ Public Class SmartRMSManager
     Public Function DoConfirmPayBill(ByVal RefereceID As String, ByVal AuthToken As String, ByVal TrxDate As Date) As String
         Dim sReturn As String
         ' The body date is local time with no zone suffix, while the header timestamp is UTC.
-        FSmartRMS.BuildCommandConfPayBill(AuthToken, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss"))
+        FSmartRMS.BuildCommandConfPayBill(AuthToken, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture))
         Dim PostData As String = FSmartRMS.RMSCommandText
         Dim RMSWebURL As String = GetRMSURL(RMSModule.ConfPayBill)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False)
         InsertTouchNGoTerminalLog("SEND", RefereceID, FSmartRMS.RMSCommandText, "RMS_BILL_CONFIRM")
         Return sReturn
     End Function
@@ -269,7 +269,7 @@ Public Class SmartRMSManager
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
         ' The final True switches signing to the TNG terminal id and secret key.
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False, True)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False, True)
         ' Each TNG step logs under its own code, TA100 to TA600, all with event TNG_CARD_RELOAD.
         InsertTouchNGoTerminalLog("TA100", RefID, FSmartRMS.RMSCommandText, "TNG_CARD_RELOAD")
         Return sReturn
@@ -283,36 +283,36 @@ Public Class SmartRMSManager
         ' "F" uses the culture's default number of decimal digits. With 2 digits, "12.5" becomes
         ' "12.50".
         Dim TngBalance As String = sBalance.ToString("F")
-        FSmartRMS.BuildCommandInitTNGHostAuth(MsgCode, RefID, AuthCode, TngBalance, sRandom, sCryptogram, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss"))
+        FSmartRMS.BuildCommandInitTNGHostAuth(MsgCode, RefID, AuthCode, TngBalance, sRandom, sCryptogram, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture))
         Dim PostData As String = FSmartRMS.RMSCommandText
         Dim RMSWebURL As String = GetRMSURL(RMSModule.InitTNGHostAuth)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False, True)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False, True)
         InsertTouchNGoTerminalLog("TA200", RefID, FSmartRMS.RMSCommandText, "TNG_CARD_RELOAD")
         Return sReturn
     End Function
     Public Function DoInitTNGOnlineCardValidation(ByVal MsgCode As String, ByVal RefID As String, ByVal sCardNo As String, ByVal sCardMFGNo As String, ByVal sCardBal As String, ByVal sReqAmount As String,
                                                   ByVal sIssuerID As String, ByVal sCardIssuertMachineCode As String, ByVal sCardTransNumber As String, ByVal slastRefillMachineCode As String, ByVal smachineCode As String, ByVal stransType As String, ByVal TrxDate As Date) As String
         Dim sReturn As String
-        FSmartRMS.BuildCommandInitTNGOnlineCardValidation(MsgCode, RefID, sCardNo, sCardMFGNo, sCardBal, sReqAmount, sIssuerID, sCardIssuertMachineCode, sCardTransNumber, slastRefillMachineCode, smachineCode, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss"))
+        FSmartRMS.BuildCommandInitTNGOnlineCardValidation(MsgCode, RefID, sCardNo, sCardMFGNo, sCardBal, sReqAmount, sIssuerID, sCardIssuertMachineCode, sCardTransNumber, slastRefillMachineCode, smachineCode, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture))
         Dim PostData As String = FSmartRMS.RMSCommandText
         Dim RMSWebURL As String = GetRMSURL(RMSModule.InitTNGOnlineCardValidation)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False, True)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False, True)
         InsertTouchNGoTerminalLog("TA300", RefID, FSmartRMS.RMSCommandText, "TNG_CARD_RELOAD")
         Return sReturn
     End Function
     Public Function DoInitTNGReloadFundRequest(ByVal MsgCode As String, ByVal RefID As String, ByVal sCardNo As String, ByVal sCardMFGNo As String, ByVal sCardBal As String, ByVal sReqAmount As String,
                                                ByVal sIssuerID As String, ByVal sCardIssuertMachineCode As String, ByVal sCardTransNumber As String, ByVal slastRefillMachineCode As String, ByVal smachineCode As String, ByVal stransType As String, ByVal TrxDate As Date, ByVal scryptogram As String) As String
         Dim sReturn As String
-        FSmartRMS.BuildCommandInitTNGReloadFundRequest(MsgCode, RefID, sCardNo, sCardMFGNo, sCardBal, sReqAmount, sIssuerID, sCardIssuertMachineCode, sCardTransNumber, slastRefillMachineCode, smachineCode, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss"), scryptogram)
+        FSmartRMS.BuildCommandInitTNGReloadFundRequest(MsgCode, RefID, sCardNo, sCardMFGNo, sCardBal, sReqAmount, sIssuerID, sCardIssuertMachineCode, sCardTransNumber, slastRefillMachineCode, smachineCode, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture), scryptogram)
         Dim PostData As String = FSmartRMS.RMSCommandText
         Dim RMSWebURL As String = GetRMSURL(RMSModule.InitTNGReloadFundReq)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False, True)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False, True)
         InsertTouchNGoTerminalLog("TA400", RefID, FSmartRMS.RMSCommandText, "TNG_CARD_RELOAD")
         Return sReturn
     End Function
@@ -322,24 +322,24 @@ Public Class SmartRMSManager
                                        ByVal obuNumber As String, ByVal batchRandom As String, ByVal stransType As String, ByVal TrxDate As Date, ByVal scryptogram As String) As String
         Dim sReturn As String
         FSmartRMS.BuildCommandUploadTNGCardTrx(MsgCode, RefID, sCardNo, sCardMFGNo, sCardBal, sReqAmount, sIssuerID, sCardIssuertMachineCode, sCardTransNumber, slastRefillMachineCode, smachineCode,
-                                               scardTransactionStatus, CardTransactionStatusMsg, cscCardType, userCategory, obuNumber, batchRandom, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss"), scryptogram)
+                                               scardTransactionStatus, CardTransactionStatusMsg, cscCardType, userCategory, obuNumber, batchRandom, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture), scryptogram)
         Dim PostData As String = FSmartRMS.RMSCommandText
         Dim RMSWebURL As String = GetRMSURL(RMSModule.UploadTNGTrx)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False, True)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False, True)
         InsertTouchNGoTerminalLog("TA500", RefID, FSmartRMS.RMSCommandText, "TNG_CARD_RELOAD")
         Return sReturn
     End Function
     Public Function DoUploadTNGBlackList(ByVal MsgCode As String, ByVal RefID As String, ByVal sCardNo As String, ByVal sCardMFGNo As String, ByVal sCardBal As String, ByVal sReqAmount As String,
                                          ByVal sIssuerID As String, ByVal sCardIssuertMachineCode As String, ByVal sCardTransNumber As String, ByVal slastRefillMachineCode As String, ByVal smachineCode As String, ByVal sBlacklistCode As String, ByVal stransType As String, ByVal TrxDate As Date) As String
         Dim sReturn As String
-        FSmartRMS.BuildCommandUploadTNGBlackList(MsgCode, RefID, sCardNo, sCardMFGNo, sCardBal, sReqAmount, sIssuerID, sCardIssuertMachineCode, sCardTransNumber, slastRefillMachineCode, smachineCode, sBlacklistCode, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss"))
+        FSmartRMS.BuildCommandUploadTNGBlackList(MsgCode, RefID, sCardNo, sCardMFGNo, sCardBal, sReqAmount, sIssuerID, sCardIssuertMachineCode, sCardTransNumber, slastRefillMachineCode, smachineCode, sBlacklistCode, stransType, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture))
         Dim PostData As String = FSmartRMS.RMSCommandText
         Dim RMSWebURL As String = GetRMSURL(RMSModule.UploadTNGBlackListCard)
         Dim TrxDatetime = DateTime.Now
         TrxDatetime = TrxDatetime.ToUniversalTime()
-        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ"), False, True)
+        sReturn = RazerMerchantServiceRequest(PostData, RMSWebURL, TrxDatetime.ToString("yyyy-MM-ddTHH:mm:ssZ", System.Globalization.CultureInfo.InvariantCulture), False, True)
         InsertTouchNGoTerminalLog("TA600", RefID, FSmartRMS.RMSCommandText, "TNG_CARD_RELOAD")
         Return sReturn
     End Function
