@@ -552,12 +552,11 @@ Public Class SmartRMS
         ' applies the same encoding.
         c.cashierId = HttpUtility.UrlEncode(frmLogin.sCashier)
         ' T is not a format specifier and is copied literally. HH is the 24-hour clock, and no
-        ' time zone offset is written. In custom formats the colon is the culture's time
-        ' separator, so the current culture decides that character.
-        c.transactionDateTime = TrxDate.ToString("yyyy-MM-ddTHH:mm:ss")
+        ' time zone offset is written.
+        c.transactionDateTime = TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
         ' Here the business date comes from TrxDate. The other confirmation builders take it from
         ' the local clock at build time.
-        c.businessDate = TrxDate.ToString("yyyy-MM-dd")
+        c.businessDate = TrxDate.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
 
         Dim sJSON As String
         sJSON = Newtonsoft.Json.JsonConvert.SerializeObject(c)
@@ -612,7 +611,7 @@ Public Class SmartRMS
         c.transactionDateTime = TrxDate
         ' Business date is the local clock at the moment of building, independent of TrxDate. A
         ' build just after midnight gets the new day.
-        c.businessDate = Date.Now.ToString("yyyy-MM-dd")
+        c.businessDate = Date.Now.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
 
         Dim sJSON As String
         sJSON = Newtonsoft.Json.JsonConvert.SerializeObject(c)
@@ -640,7 +639,7 @@ Public Class SmartRMS
         c.authorizationToken = AuthToken
         c.cashierId = HttpUtility.UrlEncode(frmLogin.sCashier)
         c.transactionDateTime = TrxDate
-        c.businessDate = Date.Now.ToString("yyyy-MM-dd")
+        c.businessDate = Date.Now.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
 
         Dim sJSON As String
         sJSON = Newtonsoft.Json.JsonConvert.SerializeObject(c)
@@ -670,7 +669,7 @@ Public Class SmartRMS
         c.receiptNo = ReceiptNO
         c.cashierId = HttpUtility.UrlEncode(frmLogin.sCashier)
         c.transactionDateTime = TrxDate
-        c.businessDate = Date.Now.ToString("yyyy-MM-dd")
+        c.businessDate = Date.Now.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
 
         Dim sJSON As String
         sJSON = Newtonsoft.Json.JsonConvert.SerializeObject(c)
@@ -767,7 +766,7 @@ Public Class SmartRMS
         c.cashierId = HttpUtility.UrlEncode(frmLogin.sCashier)
         c.productCode = ProductCode
         c.transactionDateTime = TrxDate
-        c.businessDate = Date.Now.ToString("yyyy-MM-dd")
+        c.businessDate = Date.Now.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
 
         Dim sJSON As String
         sJSON = Newtonsoft.Json.JsonConvert.SerializeObject(c)
@@ -780,7 +779,7 @@ Public Class SmartRMS
         c.cashierId = HttpUtility.UrlEncode(frmLogin.sCashier)
         c.productCode = ProductCode
         c.transactionDateTime = TrxDate
-        c.businessDate = Date.Now.ToString("yyyy-MM-dd")
+        c.businessDate = Date.Now.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
         c.countryCode = sCountryCode
         c.mobileNumber = sMobileNo
 
