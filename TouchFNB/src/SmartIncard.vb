@@ -874,7 +874,7 @@ Public Class SmartIncard
         sb.Append(String.Format("&Remarks={0}", UrlEncode(sRemarks)))
         ' A DateTime never formats to empty text, so DOB is always sent. An unset date goes out as
         ' 0001-01-01.
-        If Not dDOB.ToString = "" Then sb.Append(String.Format("&DOB={0}", dDOB.ToString("yyyy-MM-dd")))
+        If Not dDOB.ToString = "" Then sb.Append(String.Format("&DOB={0}", dDOB.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)))
         If Not sMobileNo = "" Then sb.Append(String.Format("&MobileNo={0}", UrlEncode(sMobileNo)))
         If Not sGender = "" Then sb.Append(String.Format("&Gender={0}", sGender))
         If Not sRace = "" Then sb.Append(String.Format("&Race={0}", UrlEncode(sRace)))
@@ -1059,7 +1059,7 @@ Public Class SmartIncard
         ' 2:05 pm on the 3rd of March goes out as 2021-03-03 14:05:00. Unlike BuildCommandSales,
         ' this variant sends dAmount and dPointCollect with their sign kept and has no prepaid
         ' top-up or renewal switch.
-        sb.Append(String.Format("&trxDateTime={0}", paramDocumentTime.ToString("yyyy-MM-dd HH:mm:ss"))) '20220210
+        sb.Append(String.Format("&trxDateTime={0}", paramDocumentTime.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture))) '20220210
         sb.Append(String.Format("&cardType={0}", InputCardType))
         sb.Append(String.Format("&retry={0}", iRetry))
         Me.IncardCommandText = sb.ToString
@@ -1152,7 +1152,7 @@ Public Class SmartIncard
         sb.Append(String.Format("&ppoints={0}", dpoint.ToString))
         ' trxDateTime is the terminal's local clock at build time. The amount is fixed at 0, so
         ' only ppoints is redeemed.
-        sb.Append(String.Format("&trxDateTime={0}", Date.Now.ToString("yyyy-MM-dd HH:mm:ss")))
+        sb.Append(String.Format("&trxDateTime={0}", Date.Now.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)))
         sb.Append(String.Format("&xml1json0={0}", 0))
         Me.IncardCommandText = sb.ToString
     End Sub
@@ -1355,7 +1355,7 @@ Public Class SmartIncard
         sb.Append(String.Format("&ScrhName={0}", UrlEncode(sName)))
         sb.Append(String.Format("&ScrhIDNo={0}", sICNo))
         ' Only the date part of the document date is sent, in year-month-day order.
-        sb.Append(String.Format("&CheckDate={0}", dDocumentDate.ToString("yyyy-MM-dd")))
+        sb.Append(String.Format("&CheckDate={0}", dDocumentDate.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)))
         ' For any XMLJson other than 0, the xml1json0 field is left out entirely.
         If XMLJson = 0 Then sb.Append(String.Format("&xml1json0={0}", 0))
         Me.IncardCommandText = sb.ToString
@@ -2049,7 +2049,7 @@ Public Class SmartIncard
         sb.Append(String.Format("&product={0}", sProductList))
         sb.Append(String.Format("&xmultiplier={0}", sXMultiplier))
         sb.Append(String.Format("&xml1json0={0}", 0))
-        sb.Append(String.Format("&trxDateTime={0}", paramDocumentTime.ToString("yyyy-MM-dd HH:mm:ss"))) '20220210
+        sb.Append(String.Format("&trxDateTime={0}", paramDocumentTime.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture))) '20220210
         sb.Append(String.Format("&retry={0}", iRetry))
         Me.IncardCommandText = sb.ToString
     End Sub
