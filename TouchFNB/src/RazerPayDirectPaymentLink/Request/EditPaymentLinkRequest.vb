@@ -24,7 +24,7 @@ Namespace RazerPayDirectPaymentLink.Request
         ''' </summary>
         Public ReadOnly Property expire_date As String
             Get
-                Return _expire_date.ToString("yyyy-MM-dd HH:mm:ss")
+                Return _expire_date.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
             End Get
         End Property
 
@@ -35,7 +35,7 @@ Namespace RazerPayDirectPaymentLink.Request
 
             _expire_date = expireDate
 
-            Return _expire_date.ToString("yyyy-MM-dd HH:mm:ss")
+            Return _expire_date.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
 
         End Function
 
