@@ -18,7 +18,7 @@ Public Class CreatePaymentRequest_RequestData
     ''' </summary>
     Public Sub SetExpire_date(ByVal expireDate As DateTime)
         If (expireDate > Date.MinValue AndAlso expireDate < Date.MaxValue) Then
-            _expire_date = expireDate.ToString("yyyy-MM-dd HH:mm:ss")
+            _expire_date = expireDate.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
         Else
             _expire_date = Nothing
         End If
