@@ -131,7 +131,7 @@ Namespace Global.SmartEInvoiceRestClient.SmartEInvoiceRestClient
 
             Dim invoice As New JObject(
                 New JProperty("ID", Text(mtm.EInvoiceDocumentNumber)),
-                New JProperty("IssueDate", Text(issued.ToString("yyyy-MM-dd"))),
+                New JProperty("IssueDate", Text(issued.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture))),
                 New JProperty("IssueTime", Text(issued.ToString("HH:mm:ss") & "Z")),
                 New JProperty("InvoiceTypeCode", Values(New JObject(New JProperty("_", typeCode), New JProperty("listVersionID", version)))),
                 New JProperty("DocumentCurrencyCode", Text(Currency)),
