@@ -19,7 +19,7 @@ Public Class TouchNGoManager
         Dim DataToSend As String
         Dim sDateTime As String
         ' Fourteen digits in 24-hour form, e.g. 2:05:09 PM becomes ...140509.
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
 
         ' The PC name is the store ID with the TID appended directly after it.
         sPCName = SGReq.TNGStoreID + TID
@@ -43,7 +43,7 @@ Public Class TouchNGoManager
         Dim MessageTypeIdentifier As String = "T500"
         Dim DataToSend As String
         Dim sDateTime As String
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
         DataToSend = sDateTime + SGReq.TNGStoreID
         Return TNGLIB.GenerateMessageString(MessageTypeIdentifier, DataToSend)
 
@@ -54,7 +54,7 @@ Public Class TouchNGoManager
         Dim MessageTypeIdentifier As String = "T510"
         Dim DataToSend As String
         Dim sDateTime As String
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
         DataToSend = sDateTime + SGReq.TNGStoreID
         ' Challenge goes before cryptogram, and both are passed to the hex section together.
         Return TNGLIB.GenerateStringWithManualHex(MessageTypeIdentifier, DataToSend, sHostChallenge + sHostCrptogram, 16)
@@ -67,7 +67,7 @@ Public Class TouchNGoManager
         Dim MessageTypeID As String = "T100"
         Dim DataToSend As String
         Dim sDateTime As String
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
         DataToSend = sDateTime + SGReq.TNGStoreID
         Return TNGLIB.GenerateMessageString(MessageTypeID, DataToSend)
     End Function
@@ -78,7 +78,7 @@ Public Class TouchNGoManager
         Dim MessageTypeIdentifier As String = "T600"
         Dim DataToSend As String
         Dim sDateTime As String
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
 
         Dim cReloadAmount As Decimal
         cReloadAmount = Convert.ToDecimal(ReloadAmount)
@@ -96,7 +96,7 @@ Public Class TouchNGoManager
         Dim MessageTypeIdentifier As String = "T200"
         Dim DataToSend As String
         Dim sDateTime As String
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
 
         Dim cReloadAmount As Decimal
         cReloadAmount = Convert.ToDecimal(ReloadAmount)
@@ -112,7 +112,7 @@ Public Class TouchNGoManager
         Dim MessageTypeIdentifier As String = "T300"
         Dim DataToSend As String
         Dim sDateTime As String
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
 
         Dim cReloadAmount As Decimal
         cReloadAmount = Convert.ToDecimal(ReloadAmount)
@@ -131,7 +131,7 @@ Public Class TouchNGoManager
         Dim DataReceive As String
 
         Dim sDateTime As String
-        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss")
+        sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
         DataReceive = sDateTime + SGReq.TNGStoreID + sResponseCode
 
         Dim sCBLHex As String
@@ -142,7 +142,7 @@ Public Class TouchNGoManager
         Dim sMachineCodeEffectiveDate As String
         ' Two yyyyMMdd dates give 16 characters, which are hex-encoded and placed after the flag
         ' digits. CDate throws on an unparsable date.
-        sMachineCodeEffectiveDate = CDate(sRefillMachineCodeEffectiveDate).ToString("yyyyMMdd") + CDate(sIssuringMachineCodeEffectiveDate).ToString("yyyyMMdd")
+        sMachineCodeEffectiveDate = CDate(sRefillMachineCodeEffectiveDate).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + CDate(sIssuringMachineCodeEffectiveDate).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture)
 
         Return TNGLIB.GenerateStringWithManualHex(MessageTypeIdentifier, DataReceive, sCBLHex + TNGLIB.StringToHexString(sMachineCodeEffectiveDate), 20)
 
