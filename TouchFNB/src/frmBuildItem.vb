@@ -111,7 +111,7 @@ Public Class frmBuildItem
         ' This converts to UTC because the format writes a literal Z.
         dDateTime = dDateTime.ToUniversalTime()
 
-        DoInquiryStockRequest = Submitrequest(strRequest, strurl, dDateTime.ToString("yyyy-MM-ddTHH:mm:ssZ"), True, False)
+        DoInquiryStockRequest = Submitrequest(strRequest, strurl, dDateTime.ToString("yyyy-MM-ddTHH:mm:ssZ", Globalization.CultureInfo.InvariantCulture), True, False)
 
         Return DoInquiryStockRequest
     End Function
