@@ -606,7 +606,7 @@ Public Class frmMifareThemePark
         End If
 
         If GetAuthenticate("8", "FF", "FF", "FF", "FF", "FF", "FF") = True Then
-            If WriteCardInfo(8, 16, Date.Now.ToString("ddMMyyyy") & frmMain.iMifareThemeParkActivationDay.ToString.PadLeft(2, "0"c) & "00") = True Then
+            If WriteCardInfo(8, 16, Date.Now.ToString("ddMMyyyy", Globalization.CultureInfo.InvariantCulture) & frmMain.iMifareThemeParkActivationDay.ToString.PadLeft(2, "0"c) & "00") = True Then
 
                 If WriteCardInfo(10, 16, CStr(mRow("DocumentNo"))) = True Then
                     'Save CSD Mifare
@@ -824,7 +824,7 @@ Public Class frmMifareThemePark
         If GetAuthenticate("9", "FF", "FF", "FF", "FF", "FF", "FF") = True Then
             If WriteCardInfo(9, 16, 0) = True Then
                 If GetAuthenticate("8", "FF", "FF", "FF", "FF", "FF", "FF") = True Then 'Reset Activate Date
-                    If WriteCardInfo(8, 16, CDate("1900-01-01").ToString("ddMMyyyy") & "0000") = True Then
+                    If WriteCardInfo(8, 16, CDate("1900-01-01").ToString("ddMMyyyy", Globalization.CultureInfo.InvariantCulture) & "0000") = True Then
                         If GetAuthenticate("10", "FF", "FF", "FF", "FF", "FF", "FF") = True Then 'Reset Cash Sales No
                             If WriteCardInfo(10, 16, "") = True Then
                                 bIsExecuted = True
