@@ -18,9 +18,7 @@ Public Class GrabAPIHttpClientHelper
                 ' Every request passes through the logging handler, which records it in the
                 ' WebRequestInfo container.
                 _Handler = New HttpLoggingHandler(New HttpClientHandler())
-                _HttpClient = New HttpClient(_Handler, False)
-                _HttpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
-                _HttpClient.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
+                _HttpClient = NewClient()
             End If
         End SyncLock
 
@@ -28,25 +26,20 @@ Public Class GrabAPIHttpClientHelper
     End Function
 
     Friend Shared Function GetHttpClientInstance(ByVal schema As String, ByVal authenticationValue As String) As HttpClient
-        SyncLock _Lock
-            If (_HttpClient Is Nothing) Then
-                _Handler = New HttpLoggingHandler(New HttpClientHandler())
-                _HttpClient = New HttpClient(_Handler, False)
-                _HttpClient.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
-                _HttpClient.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
-            End If
-        End SyncLock
+        GetHttpClientInstance()
 
         ' Authorization is a default header on a client made for this call over the shared
         ' handler, so each caller's token applies only to its own requests.
+        Dim client As HttpClient = NewClient()
+        client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(schema, authenticationValue)
+
+        Return client
+    End Function
+
+    Private Shared Function NewClient() As HttpClient
         Dim client As New HttpClient(_Handler, False)
         client.DefaultRequestHeaders.Accept.Add(New MediaTypeWithQualityHeaderValue("*/*"))
         client.Timeout = New TimeSpan(0, 2, 0) 'default to 2 mins.
-        If (client.DefaultRequestHeaders.Contains("Authorization")) Then
-            client.DefaultRequestHeaders.Remove("Authorization")
-        End If
-        client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(schema, authenticationValue)
-
         Return client
     End Function
 
