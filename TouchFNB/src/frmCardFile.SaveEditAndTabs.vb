@@ -67,10 +67,8 @@ Partial Public Class frmCardFile
         End If
 
         Dim sSQLCmd As String = "Select * from AcCard Where Code<>" & stQuotedStr(txtCode.Text) & " and MemberNo=" & stQuotedStr(txtMemberno.Text) & ""
-        Dim sSQLCmd2 As String = "Select * from AcCard Where Code=" & stQuotedStr(txtCode.Text) & " and MemberNo=" & stQuotedStr(txtMemberno.Text) & ""
 
         Dim dt As DataTable = ExecuteSQLCommand(sSQLCmd)
-        Dim dt2 As DataTable = ExecuteSQLCommand(sSQLCmd2)
         ' A row that already exists in the table means an update, so CreateBy and CreateDate
         ' are left as they are. A new row gets the create fields stamped as well.
         If (dt.Rows.Count = 0 OrElse txtMemberno.Text = "") AndAlso newRow.RowState <> DataRowState.Detached Then
