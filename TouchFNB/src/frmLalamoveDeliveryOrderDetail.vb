@@ -76,18 +76,7 @@ Public Class frmLalamoveDeliveryOrderDetail
     Private Sub btnUpdateOrderDetail_Click(sender As Object, e As EventArgs) Handles btnUpdateOrderDetail.Click
         ShowWaitDialog("Getting latest detail...", False, "")
 
-        Try
-            DoUpdateDeliveryOrder()
-
-        Catch ex As AggregateException
-            ' AggregateException must be caught before Exception, or the general handler would
-            ' take it.
-            LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to update order detail.")
-
-        Catch ex As Exception
-            CatchError(97200, ex.Message, ex.ToString)
-
-        End Try
+        UpdateDeliveryOrderReportingErrors()
 
         ' This runs even if the refresh failed, so the screen shows whatever the database holds.
         ' On success DoUpdateDeliveryOrder has already called LoadData once.
@@ -145,16 +134,7 @@ Public Class frmLalamoveDeliveryOrderDetail
         ChangeDriver_ShowForm(orderId, driverId)
 
         '<<< Force to refresh latest order detail
-        Try
-            DoUpdateDeliveryOrder()
-
-        Catch ex As AggregateException
-            LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to update order detail.")
-
-        Catch ex As Exception
-            CatchError(97200, ex.Message, ex.ToString)
-
-        End Try
+        UpdateDeliveryOrderReportingErrors()
     End Sub
 
     Private Sub ChangeDriver_ShowForm(orderId As String, driverId As String)
@@ -370,6 +350,24 @@ Public Class frmLalamoveDeliveryOrderDetail
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Refreshes the order detail and reports what fails.
+    ''' </summary>
+    Private Sub UpdateDeliveryOrderReportingErrors()
+        Try
+            DoUpdateDeliveryOrder()
+
+        Catch ex As AggregateException
+            ' AggregateException must be caught before Exception, or the general handler would
+            ' take it.
+            LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to update order detail.")
+
+        Catch ex As Exception
+            CatchError(97200, ex.Message, ex.ToString)
+
+        End Try
+    End Sub
+
     Private Sub DoUpdateDeliveryOrder()
         Dim strOrderRef As String = txt_LalamoveID.Text.ToString()
         Dim controller_GetDetail = New LalamoveV3GetDetailController()
@@ -460,16 +458,7 @@ Public Class frmLalamoveDeliveryOrderDetail
         ' here.
         If IsCancelSuccess Then
             ShowWaitDialog("Order Successfully Cancel.", True, "")
-            Try
-                DoUpdateDeliveryOrder()
-
-            Catch ex As AggregateException
-                LalamoveV3WebExceptionHandling.HandleAggregateException(ex, "Failed to update order detail.")
-
-            Catch ex As Exception
-                CatchError(97200, ex.Message, ex.ToString)
-
-            End Try
+            UpdateDeliveryOrderReportingErrors()
 
             LoadData()
         End If
