@@ -337,7 +337,9 @@ Public Class frmLogin
 
         Try
 
-            Dim prevUserConnString = "User ID=sa;Password=<DB_PASSWORD>;Initial Catalog=Master;Data Source=localhost\Smart;"
+            Dim masterConnBuilder As New SqlConnectionStringBuilder(ConnectionString)
+            masterConnBuilder.InitialCatalog = "master"
+            Dim prevUserConnString = masterConnBuilder.ConnectionString
 
             objConnection.ConnectionString = prevUserConnString
 
@@ -760,7 +762,7 @@ Public Class frmLogin
         lblDateTime.Visible = True
 
         '12 MID NITE-  TIME OUT SCREEN -- HIDE ALL ITEM
-        If DateTime.Now.ToString("hh:mm:ss") = "00:00:00" Then
+        If DateTime.Now.ToString("HH:mm:ss") = "00:00:00" Then
             btnShutDown1.PerformClick()
         End If
     End Sub
