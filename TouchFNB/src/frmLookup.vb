@@ -123,9 +123,9 @@ Public Class frmLookup
             Case Keys.Escape
                 btnClose_Click(sender, e)
             Case Keys.Down
-                BindingSource1.MoveNext()
+                If Not grdLookup.ContainsFocus Then BindingSource1.MoveNext()
             Case Keys.Up
-                BindingSource1.MovePrevious()
+                If Not grdLookup.ContainsFocus Then BindingSource1.MovePrevious()
             Case Keys.Enter
                 btnOk_Click(sender, e)
         End Select
@@ -188,8 +188,8 @@ Public Class frmLookup
         Dim canDescription As Boolean = False
 
         ' The DataColumnCollection indexer returns Nothing when there is no Description column. In
-        ' that case only a prefix of the first grid column is matched.
-        If LookupDataset.Tables.Item("Lookup").Columns.Item("Description") IsNot Nothing AndAlso grdLookup.Rows.Count > 0 Then
+        ' that case, or when Load removed the grid column, only a prefix of the first grid column is matched.
+        If LookupDataset.Tables.Item("Lookup").Columns.Item("Description") IsNot Nothing AndAlso grdLookup.Columns.Contains("Description") AndAlso grdLookup.Rows.Count > 0 Then
             col = grdLookup.Item("Description", 0).ColumnIndex
             canDescription = True
         End If
