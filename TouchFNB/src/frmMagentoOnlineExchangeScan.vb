@@ -146,7 +146,7 @@ Public Class frmMagentoOnlineExchangeScan
             sLastName = DataTbl.Rows(0)("LastName").ToString()
             sIncardNo = DataTbl.Rows(0)("IncardNo").ToString()
             sMobileNo = DataTbl.Rows(0)("ShipTel1").ToString()
-            sMGOrderID = DataTbl.Rows(0)("ShipTel1").ToString()
+            sMGOrderID = DataTbl.Rows(0)("OnlineInvoiceNo").ToString()
             lblCollectionLocation.Text = DataTbl.Rows(0)("StoreName").ToString() & "(" & DataTbl.Rows(0)("AcLocationID").ToString() & ")"
             GridControl1.DataSource = DataTbl
             ' The order box is emptied for the next scan, while the loaded order stays on screen.
@@ -234,6 +234,8 @@ Public Class frmMagentoOnlineExchangeScan
                             sbCmd_DM.AppendLine("Update AcMagentoOrderD Set POS_Refunded_Qty=POS_Refunded_Qty+" + GridView1.GetFocusedRowCellValue("QtyToRefund").ToString() + " Where AcMagentoOrderDID=" + stQuotedStr(GridView1.GetFocusedRowCellValue("AcMagentoOrderDID").ToString()) + " And AcMagentoOrderMID=" + stQuotedStr(GridView1.GetFocusedRowCellValue("AcMagentoOrderMID").ToString()))
                         End If
                     Catch ex As Exception
+                        frmMain.bIsSkipZeroPriceItem = True
+                        CatchError(30001, "Fail to get Online Sales info.", "CheckSaveItem() - " & ex.ToString)
                     End Try
                 Else
                     ' The loop carries on after this, so other rows are still added. This row gets
@@ -277,7 +279,7 @@ Public Class frmMagentoOnlineExchangeScan
     End Sub
 
     Private Sub btnKeyboard_Click(sender As Object, e As EventArgs) Handles btnKeyboard.Click
-        txtInvoiceNo.Select()
+        txtOrderNumber.Select()
         ShowKeyboard("Online Order Exchange", False)
     End Sub
     Private Sub GridView1_ShownEditor(sender As Object, e As EventArgs) Handles GridView1.ShownEditor
