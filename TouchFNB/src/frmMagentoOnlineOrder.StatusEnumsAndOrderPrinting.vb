@@ -70,8 +70,7 @@ Partial Public Class frmMagentoOnlineOrder
         Dim strMagento_Increment_ID = String.Empty
         ' Any tab other than store pickup reads from the delivery grid.
         If xtcMain.SelectedTabPage Is xtpS2S Then
-            ' With an empty grid the increment ID stays empty, yet the report and the print log
-            ' update still run with it.
+            ' With an empty grid the increment ID stays empty, and print or preview stops below.
             If gvAcMagentoOrderMS2S.RowCount <> 0 Then
                 nOrderID = gvAcMagentoOrderMS2S.GetFocusedRowCellValue("AcMagentoOrderMID").ToString
                 strMagento_Increment_ID = gvAcMagentoOrderMS2S.GetFocusedRowCellValue("MG_Increment_ID").ToString
@@ -83,6 +82,7 @@ Partial Public Class frmMagentoOnlineOrder
             End If
         End If
 
+        If strPrintType <> "1" AndAlso If(xtcMain.SelectedTabPage Is xtpS2S, gvAcMagentoOrderMS2S, gvAcMagentoOrderMW2S).RowCount = 0 Then Exit Sub
         Dim stb As New Text.StringBuilder
         stb.AppendFormat("Exec pfRpMagentoOrder {0}", FuncLib.stQuotedStr(strMagento_Increment_ID))
         FuncLib.GenerateReport(stb.ToString, "MagentoOrder", "MagentoOrder.mrt", CInt(strPrintType), "")
