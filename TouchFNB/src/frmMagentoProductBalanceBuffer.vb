@@ -200,7 +200,7 @@ Public Class frmMagentoProductBalanceBuffer
 
             ' Online check balance stock, On all counter, just need to connect to backend
             If DefaultSetting.sBackEndIntegrationType = "GALSARO" Then
-                SmartIMSConnectionLib.SmartIMSSocket.Instance.InitSocketInstance(String.Format("{0}:  {1}/bin", DefaultSetting.sDownHost, DefaultSetting.sDownPort))
+                SmartIMSConnectionLib.SmartIMSSocket.Instance.InitSocketInstance(String.Format("{0}:{1}/bin", DefaultSetting.sDownHost, DefaultSetting.sDownPort))
                 SmartIMSConnectionLib.SmartIMSSocket.Instance.LoginWithEncryptPassword(DefaultSetting.sDownUserName, DefaultSetting.sDownPassword, DefaultSetting.sDownDBName)
 
                 Dim rt As New SmartIMSConnectionLib.SmartAccErrMsgList
