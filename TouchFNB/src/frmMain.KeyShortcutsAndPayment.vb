@@ -34,6 +34,7 @@ Partial Public Class frmMain
                 If btnCustomer.Enabled = False Or btnCustomer.Visible = False Then
                     Exit Sub
                 End If
+                btnCustomer_Click(sender, e)
             Case Keys.F4
                 If btnSalesPerson.Enabled = False Or btnSalesPerson.Visible = False Then
                     Exit Sub
