@@ -66,19 +66,18 @@ Partial Public Class frmMain
                     drc = FNBDataSet.Tables("AcCSD").Select("RecNo ='' And Barcode <> '' And PositionNo =" & dr1.Item("PositionNo").ToString)
                     For iCounter = 0 To drc.Length - 1
                         drc(iCounter).BeginEdit()
-                        drc(iCounter).Item("UomQty") = CInt(drc(iCounter).Item("UomQty")) * (-1)
+                        drc(iCounter).Item("UomQty") = CDbl(drc(iCounter).Item("UomQty")) * (-1)
                         If drc(iCounter).Item("IsDiscPrice").ToString = "Y" Then
                             If CDec(drc(iCounter).Item("ItemDiscValue")) > 0 Then
                                 drc(iCounter).Item("DiscountUser") = CDec(drc(iCounter).Item("ItemDiscValue"))
                             End If
                         Else
-                            ' This is a percentage discount, and its sign is kept opposite to the
-                            ' quantity. For example, a quantity of -2 at a price of 5.00 with 10
-                            ' gives round(-2 * 5.00 * 10 / 100, 2) = -1.00, which becomes a
-                            ' DiscountUser of 1.00.
+                            ' This is a percentage discount, kept positive whatever the sign of
+                            ' the quantity. For example, a quantity of -2 or 2 at a price of 5.00
+                            ' with 10 gives a DiscountUser of 1.00.
                             drc(iCounter).Item("DiscountUser") = FuncLib.stRound((CDec(drc(iCounter).Item("UomQty")) * CDec(drc(iCounter).Item("Price")) * CDec(drc(iCounter).Item("ItemDiscValue"))) / 100, 2) * (-1)
                             If CDec(drc(iCounter).Item("DiscountUser")) < 0 Then
-                                drc(iCounter).Item("DiscountUser") = CDec(drc(iCounter).Item("DiscountUser"))
+                                drc(iCounter).Item("DiscountUser") = CDec(drc(iCounter).Item("DiscountUser")) * (-1)
                             End If
                         End If
                         drc(iCounter).Item("Discount") = CDec(drc(iCounter).Item("DiscountUser"))
@@ -256,9 +255,9 @@ Partial Public Class frmMain
             If FuncLib.ShowConfirmDialog("Confirm to Set the Item to Add On Item?") = Windows.Forms.DialogResult.Yes Then
                 Dim drcurrent As DataRow
                 Dim dr As DataRow
-                ' This pair of moves reads the row above the current one and then returns. On the
-                ' first row MovePrevious stays in place, so MoveNext lands on the second row, and
-                ' that row is attached to the first.
+                ' This pair of moves reads the row above the current one and then returns. The
+                ' first row has no row above it, so it is not attached.
+                If BSAccsD.Position = 0 Then Exit Sub
                 BSAccsD.MovePrevious()
                 drcurrent = CType(BSAccsD.Current, DataRowView).Row
                 BSAccsD.MoveNext()
