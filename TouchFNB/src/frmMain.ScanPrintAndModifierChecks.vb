@@ -11,6 +11,8 @@ Imports Stimulsoft.Report.Export
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
+    Private bScanPrintCurrentRow As Boolean = False
+
     Sub ScanPrintBody()
         Try
             Dim dsReport As New DataSet
@@ -20,7 +22,10 @@ Partial Public Class frmMain
             ' Exactly one unprinted line means the newest row is printed, otherwise the row before
             ' it. For example, with 5 rows and 4 printed, row index 4 is printed; with 5 rows and
             ' 3 printed, row index 3 is printed.
-            If BSAccsD.Count - iPrintCount = 1 Then
+            ' When a whole order is reprinted, the current line of BSAccsD is printed instead.
+            If bScanPrintCurrentRow Then
+                dr = CType(BSAccsD.Current, DataRowView).Row
+            ElseIf BSAccsD.Count - iPrintCount = 1 Then
                 dr = FnBDataSet.AcCSD.Rows(FnBDataSet.AcCSD.Count - 1)
             Else
                 dr = FnBDataSet.AcCSD.Rows(FnBDataSet.AcCSD.Count - 2)
@@ -75,11 +80,13 @@ Partial Public Class frmMain
         Dim x As Integer
         If BSAccsD.Count > 0 Then
             BSAccsD.MoveFirst()
+            bScanPrintCurrentRow = True
             ' The loop runs Count - 1 times, so 4 order lines give 3 body prints after the header.
             For x = 0 To BSAccsD.Count - 2
                 ScanPrintBody()
                 BSAccsD.MoveNext()
             Next
+            bScanPrintCurrentRow = False
         End If
     End Sub
     Sub GetScanBodyData()
