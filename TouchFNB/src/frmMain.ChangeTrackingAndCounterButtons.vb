@@ -314,9 +314,10 @@ Partial Public Class frmMain
     Private Sub WriteToTextFile(ByVal sData As String, ByVal sPath As String)
         Dim bSuccess As Boolean = False
         Try
-            Dim sw As New IO.StreamWriter(sPath)
-            sw.Write(sData)
-            sw.Close()
+            Using sw As New IO.StreamWriter(sPath)
+                sw.Write(sData)
+                sw.Close()
+            End Using
             bSuccess = True
         Catch ex As Exception
         End Try
@@ -521,6 +522,10 @@ Partial Public Class frmMain
                     ' frmCloseCounterOption is the default form instance, so the visibility,
                     ' enablement and text set here stay in place for later showings.
                     frmCloseCounterOption.btnOptional.Visible = False
+                    frmCloseCounterOption.btnOpenBill.Visible = True
+                    frmCloseCounterOption.btnClockOut.Visible = True
+                    frmCloseCounterOption.btnOpenBill.Enabled = True
+                    frmCloseCounterOption.btnClockOut.Enabled = True
                     frmCloseCounterOption.LabelMessage.Text = "Cannot Close Counter!"
 
                     ' A False result from ExecuteSQLNonQuery blocks closing. When only one
