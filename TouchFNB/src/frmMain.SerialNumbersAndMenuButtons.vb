@@ -305,9 +305,11 @@ Partial Public Class frmMain
                 ' DisplayButtonImage must hold image bytes. Visible is already True at this point,
                 ' so a failure from here on leaves the button shown without the settings and the
                 ' handler below.
-                Dim stream As New MemoryStream(DirectCast(dt.Rows(0)("DisplayButtonImage"), Byte()))
-                Dim PictureX As Image = System.Drawing.Image.FromStream(stream)
-                Me.btnMall.Image = New Bitmap(PictureX, New Size(40, 40))
+                Using stream As New MemoryStream(DirectCast(dt.Rows(0)("DisplayButtonImage"), Byte()))
+                    Using PictureX As Image = System.Drawing.Image.FromStream(stream)
+                        Me.btnMall.Image = New Bitmap(PictureX, New Size(40, 40))
+                    End Using
+                End Using
                 Me.btnMall.Text = (dt.Rows(0)("DisplayButtonText")).ToString
                 Me.btnMall.ToolTip = (dt.Rows(0)("AcPOSMallMemberDesc")).ToString
                 ' The colour is stored as a signed ARGB integer in text form.
@@ -508,8 +510,9 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        Dim oForm As New frmPopUpHomeDeliveryServiceSelection
-        oForm.ShowDialog()
+        Using oForm As New frmPopUpHomeDeliveryServiceSelection
+            oForm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnTouchNGO_Click(sender As Object, e As EventArgs) Handles btnTouchNGO.Click
