@@ -50,14 +50,17 @@ Partial Public Class frmMain
                                 ' If the barcode has no stock record, the line keeps its old tax
                                 ' code and rate.
                                 If dtGst.Rows.Count > 0 Then
-                                    .Item("AcGSTTaxCode") = dtGst.Rows(0).Item("AcTaxIDSupplySST")
                                     ' The rate comes from the effective-dated entry that covers
                                     ' today and falls back to the base GstTax of the code. If the
-                                    ' code has no AcGSTTax row, Rows(0) throws, and the Catch
-                                    ' below ends the loop for the remaining lines.
-                                    .Item("fGstRate") = CDec(OpenSql("Select IsNull(z.TaxPercent,c.GstTax) as GstTax From AcGSTTax c left outer join AcTaxEffectiveAs z on z.AcTaxID = " & stQuotedStr(CStr(.Item("AcGSTTaxCode"))) & " and  z.EffectiveFrom<= " & stSqlDateTime(Now.Date) & " and z.EffectiveTo >= " & stSqlDateTime(Now.Date) & " where c.AcGSTTaxCode = " & stQuotedStr(CStr(.Item("AcGSTTaxCode")))).Rows(0).Item("GSTTax"))
-                                    CalDetail()
-                                    SSTMalaysia.UpdateGSTAcCSD(rowDetail)
+                                    ' code has no AcGSTTax row, the line keeps its old tax code
+                                    ' and rate and the loop goes on with the remaining lines.
+                                    Dim dtRate As DataTable = OpenSql("Select IsNull(z.TaxPercent,c.GstTax) as GstTax From AcGSTTax c left outer join AcTaxEffectiveAs z on z.AcTaxID = " & stQuotedStr(dtGst.Rows(0).Item("AcTaxIDSupplySST").ToString) & " and  z.EffectiveFrom<= " & stSqlDateTime(Now.Date) & " and z.EffectiveTo >= " & stSqlDateTime(Now.Date) & " where c.AcGSTTaxCode = " & stQuotedStr(dtGst.Rows(0).Item("AcTaxIDSupplySST").ToString))
+                                    If dtRate.Rows.Count > 0 Then
+                                        .Item("AcGSTTaxCode") = dtGst.Rows(0).Item("AcTaxIDSupplySST")
+                                        .Item("fGstRate") = CDec(dtRate.Rows(0).Item("GSTTax"))
+                                        CalDetail()
+                                        SSTMalaysia.UpdateGSTAcCSD(rowDetail)
+                                    End If
                                 End If
                             End If
                         End With
