@@ -245,6 +245,7 @@ Partial Public Class frmMain
             End If
         Else
             For Each row As DataRow In Me.FNBDataSet.AcCSD.Rows
+                If row.RowState = DataRowState.Deleted Then Continue For
                 Dim dt As DataTable = OpenSql("Exec dbo.pfGetItemExemptPoint " & stSqlDateTime(dNow) & "," & stQuotedStr(row("StockID")) & "," & stQuotedStr(row("Uom")))
                 If dt.Rows.Count > 0 Then
                     Dim dr1() As DataRow = Me.FNBDataSet.AcCSDItemBonusPointPlan.Select("ItemNoD=" & row("ItemNo"))
