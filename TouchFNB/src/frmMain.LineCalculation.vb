@@ -121,6 +121,7 @@ Partial Public Class frmMain
                     End If
 
                     If rowD("IsManualDiscount").ToString = "N" Then
+                        rowD("PromotionType") = ""
 
                         Dim sPT As String
                         ' Apostrophes are doubled so the item number stays inside the Select
@@ -273,6 +274,9 @@ Partial Public Class frmMain
                 rowM("Amount") = 0
                 rowM("TotalQty") = 0
                 rowM("NetAmount") = 0
+                rowM("Tax") = 0
+                rowM("Tax1") = 0
+                rowM("fGSTAmt") = 0
             End If
 
 
@@ -295,6 +299,10 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             ' Logs the line's inputs, then deletes the line so the cashier must rescan it.
+            If BSAccsD.Current Is Nothing Then
+                CatchError(50005, "Error Calculate the Item Amount", "CalDetail - " & ex.Message)
+                Exit Sub
+            End If
             Dim rowD As DataRow
             rowD = CType(BSAccsD.Current, DataRowView).Row
 
