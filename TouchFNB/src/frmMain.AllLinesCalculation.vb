@@ -157,7 +157,7 @@ Partial Public Class frmMain
                                 ' With a manual discount, only coupon entries (Z007 and Z007Auto)
                                 ' add text to the receipt tag.
                                 For Each dr As DataRow In drPromotionType
-                                    If drAccsD("PromotionType").ToString <> String.Empty Then
+                                    If drAccsD("PromotionType").ToString <> String.Empty And (dr("AcPromotionSettingID").ToString = "Z007" Or dr("AcPromotionSettingID").ToString = "Z007Auto") Then
                                         drAccsD("PromotionType") = drAccsD("PromotionType").ToString + "+"
                                     End If
                                     If dr("AcPromotionSettingID").ToString = "Z007" Then
@@ -263,9 +263,10 @@ Partial Public Class frmMain
                     GstMalaysia.UpdateGSTAcCSM(drAccsM, Me.FNBDataSet.AcCSD)
                 End If
             Else
-                ' For an empty sale only the amounts are zeroed. Tax and fGSTAmt keep their
-                ' earlier values and are still shown in the label below.
+                ' For an empty sale the amounts and fGSTAmt are zeroed. Tax keeps its
+                ' earlier value.
                 drAccsM("Amount") = 0
+                drAccsM("fGSTAmt") = 0
                 drAccsM("TotalQty") = 0
                 drAccsM("NetAmount") = 0
                 CustomerDisplay("", "Total: " & FormatNumber(drAccsM("NetAmount"), -1, , , ))
