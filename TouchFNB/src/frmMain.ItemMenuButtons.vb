@@ -26,6 +26,7 @@ Partial Public Class frmMain
             ' square, for example 200 x 100, is stretched rather than letterboxed.
             Dim imgWidth As Integer = 48
             Dim imgHeight As Integer = 48
+            Dim oldImage As Image
 
             ' Single quotes in the menu and category names are doubled so the DataTable.Select
             ' filter expression still parses. For example, Chef's becomes 'Chef''s'. Page is an
@@ -35,76 +36,76 @@ Partial Public Class frmMain
             ' up with no text, an empty Tag, no image, no out-of-stock panel and Enabled set to
             ' True. Without this, items from the previous page or category would remain on screen.
             btnItem1.Text = "" : btnItem1.Tag = ""
-            btnItem1.Image = Nothing
+            oldImage = btnItem1.Image : btnItem1.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS1.Visible = False : btnItem1.Enabled = True
             btnItem2.Text = "" : btnItem2.Tag = ""
-            btnItem2.Image = Nothing
+            oldImage = btnItem2.Image : btnItem2.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS2.Visible = False : btnItem2.Enabled = True
             btnItem3.Text = "" : btnItem3.Tag = ""
-            btnItem3.Image = Nothing
+            oldImage = btnItem3.Image : btnItem3.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS3.Visible = False : btnItem3.Enabled = True
             btnItem4.Text = "" : btnItem4.Tag = ""
-            btnItem4.Image = Nothing
+            oldImage = btnItem4.Image : btnItem4.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS4.Visible = False : btnItem4.Enabled = True
             btnItem5.Text = "" : btnItem5.Tag = ""
-            btnItem5.Image = Nothing
+            oldImage = btnItem5.Image : btnItem5.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS5.Visible = False : btnItem5.Enabled = True
             btnItem6.Text = "" : btnItem6.Tag = ""
-            btnItem6.Image = Nothing
+            oldImage = btnItem6.Image : btnItem6.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS6.Visible = False : btnItem6.Enabled = True
             btnItem7.Text = "" : btnItem7.Tag = ""
-            btnItem7.Image = Nothing
+            oldImage = btnItem7.Image : btnItem7.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS7.Visible = False : btnItem7.Enabled = True
             btnItem8.Text = "" : btnItem8.Tag = ""
-            btnItem8.Image = Nothing
+            oldImage = btnItem8.Image : btnItem8.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS8.Visible = False : btnItem8.Enabled = True
             btnItem9.Text = "" : btnItem9.Tag = ""
-            btnItem9.Image = Nothing
+            oldImage = btnItem9.Image : btnItem9.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS9.Visible = False : btnItem9.Enabled = True
             btnItem10.Text = "" : btnItem10.Tag = ""
-            btnItem10.Image = Nothing
+            oldImage = btnItem10.Image : btnItem10.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS10.Visible = False : btnItem10.Enabled = True
             btnItem11.Text = "" : btnItem11.Tag = ""
-            btnItem11.Image = Nothing
+            oldImage = btnItem11.Image : btnItem11.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS11.Visible = False : btnItem11.Enabled = True
             btnItem12.Text = "" : btnItem12.Tag = ""
-            btnItem12.Image = Nothing
+            oldImage = btnItem12.Image : btnItem12.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS12.Visible = False : btnItem12.Enabled = True
             btnItem13.Text = "" : btnItem13.Tag = ""
-            btnItem13.Image = Nothing
+            oldImage = btnItem13.Image : btnItem13.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS13.Visible = False : btnItem13.Enabled = True
             btnItem14.Text = "" : btnItem14.Tag = ""
-            btnItem14.Image = Nothing
+            oldImage = btnItem14.Image : btnItem14.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS14.Visible = False : btnItem14.Enabled = True
             btnItem15.Text = "" : btnItem15.Tag = ""
-            btnItem15.Image = Nothing
+            oldImage = btnItem15.Image : btnItem15.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS15.Visible = False : btnItem15.Enabled = True
             btnItem16.Text = "" : btnItem16.Tag = ""
-            btnItem16.Image = Nothing
+            oldImage = btnItem16.Image : btnItem16.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS16.Visible = False : btnItem16.Enabled = True
             btnItem17.Text = "" : btnItem17.Tag = ""
-            btnItem17.Image = Nothing
+            oldImage = btnItem17.Image : btnItem17.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS17.Visible = False : btnItem17.Enabled = True
             btnItem18.Text = "" : btnItem18.Tag = ""
-            btnItem18.Image = Nothing
+            oldImage = btnItem18.Image : btnItem18.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS18.Visible = False : btnItem18.Enabled = True
             btnItem19.Text = "" : btnItem19.Tag = ""
-            btnItem19.Image = Nothing
+            oldImage = btnItem19.Image : btnItem19.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS19.Visible = False : btnItem19.Enabled = True
             btnItem20.Text = "" : btnItem20.Tag = ""
-            btnItem20.Image = Nothing
+            oldImage = btnItem20.Image : btnItem20.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS20.Visible = False : btnItem20.Enabled = True
             btnItem21.Text = "" : btnItem21.Tag = ""
-            btnItem21.Image = Nothing
+            oldImage = btnItem21.Image : btnItem21.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS21.Visible = False : btnItem21.Enabled = True
             btnItem22.Text = "" : btnItem22.Tag = ""
-            btnItem22.Image = Nothing
+            oldImage = btnItem22.Image : btnItem22.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS22.Visible = False : btnItem22.Enabled = True
             btnItem23.Text = "" : btnItem23.Tag = ""
-            btnItem23.Image = Nothing
+            oldImage = btnItem23.Image : btnItem23.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS23.Visible = False : btnItem23.Enabled = True
             btnItem24.Text = "" : btnItem24.Tag = ""
-            btnItem24.Image = Nothing
+            oldImage = btnItem24.Image : btnItem24.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
             pnlOOS24.Visible = False : btnItem24.Enabled = True
 
             ' This runs after the reset and before the loop, so the Silver fore colour applied to
@@ -149,7 +150,7 @@ Partial Public Class frmMain
                                 ' An empty or null ImageDisplay leaves the image cleared by the
                                 ' reset, so no conversion is attempted.
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem1.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem1.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             ' The raw Barcode item is passed, not its ToString. When this returns
@@ -170,7 +171,7 @@ Partial Public Class frmMain
                             btnItem2.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem2.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem2.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -182,7 +183,7 @@ Partial Public Class frmMain
                             btnItem3.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem3.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem3.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -194,7 +195,7 @@ Partial Public Class frmMain
                             btnItem4.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem4.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem4.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -206,7 +207,7 @@ Partial Public Class frmMain
                             btnItem5.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem5.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem5.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -218,7 +219,7 @@ Partial Public Class frmMain
                             btnItem6.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem6.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem6.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -230,7 +231,7 @@ Partial Public Class frmMain
                             btnItem7.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem7.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem7.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -242,7 +243,7 @@ Partial Public Class frmMain
                             btnItem8.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem8.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem8.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -254,7 +255,7 @@ Partial Public Class frmMain
                             btnItem9.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem9.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem9.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -266,7 +267,7 @@ Partial Public Class frmMain
                             btnItem10.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem10.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem10.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -278,7 +279,7 @@ Partial Public Class frmMain
                             btnItem11.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem11.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem11.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -290,7 +291,7 @@ Partial Public Class frmMain
                             btnItem12.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem12.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem12.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -302,7 +303,7 @@ Partial Public Class frmMain
                             btnItem13.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem13.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem13.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -314,7 +315,7 @@ Partial Public Class frmMain
                             btnItem14.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem14.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem14.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -326,7 +327,7 @@ Partial Public Class frmMain
                             btnItem15.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem15.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem15.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -338,7 +339,7 @@ Partial Public Class frmMain
                             btnItem16.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem16.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem16.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -350,7 +351,7 @@ Partial Public Class frmMain
                             btnItem17.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem17.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem17.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -362,7 +363,7 @@ Partial Public Class frmMain
                             btnItem18.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem18.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem18.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -374,7 +375,7 @@ Partial Public Class frmMain
                             btnItem19.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem19.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem19.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -386,7 +387,7 @@ Partial Public Class frmMain
                             btnItem20.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem20.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem20.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -398,7 +399,7 @@ Partial Public Class frmMain
                             btnItem21.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem21.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem21.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -410,7 +411,7 @@ Partial Public Class frmMain
                             btnItem22.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem22.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem22.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -422,7 +423,7 @@ Partial Public Class frmMain
                             btnItem23.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem23.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem23.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -434,7 +435,7 @@ Partial Public Class frmMain
                             btnItem24.Tag = rowX("Barcode").ToString
                             Try
                                 If rowX("ImageDisplay").ToString <> "" Then
-                                    btnItem24.Image = ConvertImage(rowX, "ImageDisplay").GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+                                    btnItem24.Image = GetItemThumbnail(rowX, imgWidth, imgHeight)
                                 End If
                             Catch : End Try
                             If stIsCodeValid("AcOutOfStock", "BarCode", rowX.Item("Barcode")) = True Then
@@ -450,5 +451,12 @@ Partial Public Class frmMain
             CatchError(50016, "Error Setting Item Menu", ex.Message)
         End Try
     End Sub
+
+    Private Function GetItemThumbnail(ByVal rowX As DataRow, ByVal imgWidth As Integer, ByVal imgHeight As Integer) As Image
+        ' The full-size picture is only needed to build the thumbnail, so it is released here.
+        Using fullImage As Image = ConvertImage(rowX, "ImageDisplay")
+            Return fullImage.GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
+        End Using
+    End Function
 
 End Class
