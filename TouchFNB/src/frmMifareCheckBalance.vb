@@ -9,6 +9,7 @@ Public Class frmMifareCheckBalance
     ''' A successful read hides lblError, but a failed read here leaves its visibility unchanged.
     ''' </summary>
     Private Sub btnCheckNow_Click(sender As Object, e As EventArgs) Handles btnCheckNow.Click
+        Try
         Dim mifareCard As New MifareManager
         MifareManager.Instance.InitMifare()
 
@@ -27,6 +28,9 @@ Public Class frmMifareCheckBalance
             Me.lblCardNo.Text = MifareManager.Instance.MifareCardNo
 
         End If
+        Catch ex As Exception
+            CatchError(10231, "Kindly Contact Vendor for the Right Dll Version", ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
