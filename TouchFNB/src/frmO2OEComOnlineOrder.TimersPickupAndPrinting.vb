@@ -94,7 +94,7 @@ Partial Public Class frmO2OEComOnlineOrder
         Try
             ' With an empty URL no request is made. The buttons below are still disabled, but no
             ' message is shown.
-            If Not String.IsNullOrEmpty(baseApiUrl) And Not String.IsNullOrEmpty(baseApiUrl) Then
+            If Not String.IsNullOrEmpty(baseApiUrl) And Not String.IsNullOrEmpty(sAPIKey) Then
                 getResult = givadoAPIManager.GetAPIAuthentication(sAPIKey)
             End If
 
@@ -154,8 +154,8 @@ Partial Public Class frmO2OEComOnlineOrder
         Dim sbSql As New Text.StringBuilder
 
         ' The flag keeps TimerCheckSelectedRow from restarting the refresh while the pickup
-        ' dialogs and payment run. The Finally block clears it and restarts TimerRefresh on every
-        ' Exit Sub below as well.
+        ' dialogs and payment run. The Finally block clears it and restarts TimerRefresh, when auto
+        ' refresh is "Y", on every Exit Sub below as well.
         bIsUserActionInProgress = True
         TimerRefresh.Stop()
 
@@ -276,7 +276,7 @@ Partial Public Class frmO2OEComOnlineOrder
 
         Finally
             bIsUserActionInProgress = False
-            TimerRefresh.Start()
+            If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
         End Try
     End Sub
 
@@ -291,7 +291,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "ORDERLIST"
         S2GoOrder(sReportType, PrintType.Design)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
@@ -301,7 +301,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "ORDERLIST"
         S2GoOrder(sReportType, PrintType.Preview)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
@@ -311,7 +311,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "ORDERLIST"
         S2GoOrder(sReportType, PrintType.Print)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
     End Sub
 
     Private Sub btnPickingList_Design_Click(sender As Object, e As EventArgs) Handles btnPickingList_Design.Click
@@ -320,7 +320,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLIST"
         S2GoOrder(sReportType, PrintType.Design)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
@@ -330,7 +330,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLIST"
         S2GoOrder(sReportType, PrintType.Preview)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLIST"
         S2GoOrder(sReportType, PrintType.Print)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
@@ -350,7 +350,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLISTSUMM"
         S2GoOrder(sReportType, PrintType.Design)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
@@ -360,7 +360,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLISTSUMM"
         S2GoOrder(sReportType, PrintType.Preview)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
@@ -370,7 +370,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLISTSUMM"
         S2GoOrder(sReportType, PrintType.Print)
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
 
     End Sub
 
