@@ -1,6 +1,7 @@
 Public Class frmOnlineOrder
 
     Dim FTableMaster As String = "dtOnlineOrder"
+    Dim fSalesLoaded As Boolean = False
     Private WithEvents formOnlineOrderPopup As New frmOnlineOrderPopup
     Private WithEvents formOnlineOrderPinPopup As New frmOnlineOrderPopupPin
 
@@ -217,7 +218,9 @@ Public Class frmOnlineOrder
 
                             GoToSales()
                             'Make Payment
-                            frmMain.btnPayment_Click(sender, e)
+                            If fSalesLoaded Then
+                                frmMain.btnPayment_Click(sender, e)
+                            End If
                         Else
 
                             MessageBox.Show(tmpResult, "Validate Pin Number", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -242,10 +245,12 @@ Public Class frmOnlineOrder
 
     Private Sub GoToSales()
 
+        fSalesLoaded = False
+
         If (Me.SmartOnlineOrderList.bsMaster.Count > 0) Then
 
             ' The method returns without loading the order if the user lacks this access right,
-            ' and the caller still goes on to payment.
+            ' and the caller then does not go on to payment.
             If FuncLib.CheckUserAccess("10075") = False Then Exit Sub
 
             Try
@@ -291,6 +296,7 @@ Public Class frmOnlineOrder
 
                 ' Resets the detail grid to its first item.
                 frmMain.BSAccsD.MoveFirst() 'release the datalock on the grid, set grid to the first item
+                fSalesLoaded = True
 
             Catch ex As Exception
 
@@ -425,16 +431,18 @@ Public Class frmOnlineOrder
             Next
         Next
 
-        ' sOrderStatus holds the value left by the last selected row. When it is COLLECTED, the
-        ' check above has already limited the selection to one row.
-        If Me.SmartOnlineOrderList.bsMaster.Count > 0 And sOrderStatus = SmartOnlineOrderList.OrderStatusList.COLLECTED.ToString Then
+        ' sOrderStatus holds the value left by the last selected row. Payment opens only when the
+        ' target is COLLECTED, for which the check above has already limited the selection to one row.
+        If Me.SmartOnlineOrderList.bsMaster.Count > 0 And sOrderStatus = SmartOnlineOrderList.OrderStatusList.COLLECTED.ToString And destinateStatus = SmartOnlineOrderList.OrderStatusList.COLLECTED.ToString Then
 
             frmPayment.sOrderID = Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(Me.SmartOnlineOrderList.gvMaster.FocusedRowHandle, "SolvaDexOrderID").ToString
             frmPayment.sOrderStatus = Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(Me.SmartOnlineOrderList.gvMaster.FocusedRowHandle, "OrderStatus").ToString
             DefaultSetting.sGoToSalesType = "PAYMENT"
 
             GoToSales()
-            frmMain.btnPayment.PerformClick()
+            If fSalesLoaded Then
+                frmMain.btnPayment.PerformClick()
+            End If
 
         End If
 
