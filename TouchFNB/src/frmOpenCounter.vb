@@ -59,7 +59,7 @@ Public Class frmOpenCounter
     End Sub
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
-        Me.Dispose()
+        txtInput.Text = ""
     End Sub
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
@@ -159,8 +159,8 @@ Public Class frmOpenCounter
             Exit Sub
         End If
 
-        ' Keys outside '0'..':' are dropped unless they are backspace or a dot.
-        If Asc(e.KeyChar) < Asc("0") Or Asc(e.KeyChar) > Asc(":") Then
+        ' Keys outside '0'..'9' are dropped unless they are backspace or a dot.
+        If Asc(e.KeyChar) < Asc("0") Or Asc(e.KeyChar) > Asc("9") Then
             If Not Asc(e.KeyChar) = 8 Then '8 is letter Back
                 If Not Asc(e.KeyChar) = 46 Then '46 Is fully stop
                     e.Handled = True
