@@ -10,7 +10,19 @@ Partial Public Class frmPayment
         Dim Row As Integer = 1
         Dim Col As Integer = 1
         ' Clearing first lets a new filter rebuild the panel from scratch.
+        Dim oldBtns(pnlPaymentTypeDeposit.Controls.Count - 1) As Control
+        pnlPaymentTypeDeposit.Controls.CopyTo(oldBtns, 0)
         pnlPaymentTypeDeposit.Controls.Clear()
+        For Each oldBtn As Control In oldBtns
+            If TypeOf oldBtn Is PaymentTypeButton Then
+                RemoveHandler DirectCast(oldBtn, PaymentTypeButton).Click, AddressOf PaymentTypeButtonClick
+                Dim oldImage As Image = oldBtn.BackgroundImage
+                Dim oldFont As Font = oldBtn.Font
+                oldBtn.Dispose()
+                If oldImage IsNot Nothing Then oldImage.Dispose()
+                If oldFont IsNot Nothing Then oldFont.Dispose()
+            End If
+        Next
         Dim dtPayment As New DataTable
 
         'PaymentType
@@ -23,7 +35,7 @@ Partial Public Class frmPayment
 
         If dtPayment.Rows.Count = 0 Then
             ' With no cash methods, the cash separator is hidden.
-            scPayment.Visible = False
+            scPaymentDeposit.Visible = False
         Else
             For Each dr As DataRow In dtPayment.Rows
                 ' Rows marked deleted are skipped and take no grid slot.
@@ -112,10 +124,16 @@ Partial Public Class frmPayment
             Next
         End If
 
+        ' A partly filled cash row is closed so later content starts on the next row.
+        If Col <> 1 Then
+            Col = 1
+            Row += 1
+        End If
+
         ' The separator is only added when there is no filter.
         If sFilter = "" Then
             pnlPaymentTypeDeposit.Controls.AddRange(New Control() {scPaymentDeposit})
-            scPaymentDeposit.Visible = True
+            scPaymentDeposit.Visible = dtPayment.Rows.Count > 0
             ' 65 is the row pitch used by the cash buttons, so the separator top follows the last
             ' cash row reached.
             scPaymentDeposit.Top = ((Row - 1) * (65)) + 10
@@ -185,6 +203,9 @@ Partial Public Class frmPayment
                         "Payment Value: " & dr("PaymentValue") & vbNewLine & _
                         "Shortcut Key: " & dr("POSShortCutKey").ToString
                     If .PaymentValue < Math.Abs(CDec(lblTotal.Text)) And .PaymentValue <> 0 And .PaymentType = "CASH" Then .Enabled = False
+                    If frmMain.bIsRefundDeposit Then
+                        If .PaymentValue <> 0 Then .Enabled = False
+                    End If
                 End With
 
 
