@@ -145,7 +145,17 @@ Partial Public Class frmPayment
                 ' service as 30.
                 Dim dRefundAmount As String = lblTotal.Text * -1
                 '-------------Credit Top Up Refund-------------
-                IncardResult = SmartInCardMngr.TopUpCredit(frmMain.NewSmartInCard, drAccsm.Item("DocumentNo"), dRefundAmount, "2", "")
+                If LoadSuccessResult(drAccsm.Item("DocumentNo"), "RefundAsIncardTopUpCredit") <> "NotFound" Then
+                    Dim scCheck As New SmartPOSCommand("Select 1 from AcCSMInCardPrePaidTrx where DocumentNo = @DocumentNo#s")
+                    scCheck.SetParameter("DocumentNo", drAccsm.Item("DocumentNo").ToString)
+                    If scCheck.ExecuteDataTable.Rows.Count <= 0 Then
+                        IncardResult = LoadSuccessResult(drAccsm.Item("DocumentNo"), "RefundAsIncardTopUpCredit")
+                    Else
+                        Return True
+                    End If
+                Else
+                    IncardResult = SmartInCardMngr.TopUpCredit(frmMain.NewSmartInCard, drAccsm.Item("DocumentNo"), dRefundAmount, "2", "")
+                End If
                 ' An empty reply reaches no Return, so the function yields False, the Boolean
                 ' default.
                 If IncardResult <> "" Then
@@ -155,8 +165,11 @@ Partial Public Class frmPayment
                     dataSet.ReadXml(fileStream)
 
                     If dataSet.Tables(0).Rows(0).Item("Status") <> "FAIL" Then
+                        StoreSuccessResult(drAccsm.Item("DocumentNo"), IncardResult, "RefundAsIncardTopUpCredit")
                         Dim dtPayment As DataTable = OpenSql("Select top 1 * from AcPayment where PaymentType = 'INCARDCR' and  Active = 'Y'")
 
+                        ' A line kept from an earlier attempt (the screen's lines hold the saved ones) is not added again.
+                        If FNBDataSet.AcCSMPayment.Select("PaymentType = 'INCARDCR' and ApprovalCode = " & stQuotedStr(dataSet.Tables(0).Rows(0).Item("ApprovalNo").ToString)).Length = 0 Then
                         Dim drPayment As DataRow
                         drPayment = FNBDataSet.AcCSMPayment.NewRow
                         drPayment.BeginEdit()
@@ -178,6 +191,7 @@ Partial Public Class frmPayment
                         ' Saved immediately, since the card service has already approved the
                         ' credit by this point.
                         AcCSMPaymentTableAdapter.Update(FNBDataSet.AcCSMPayment)
+                        End If
 
                         BSAcCSMPayment.Position = BSAcCSMPayment.Count - 1
                         CalAcCSMPaymentAmount()
@@ -363,8 +377,8 @@ Partial Public Class frmPayment
     ''' </summary>
     Private Function IncardPrepaidTopUpVoid(ByVal sRefundReceipt As String) As Boolean
         Try
-            ' The cursor is reset on every exit, including the exception path, which returns False
-            ' without reporting the error.
+            ' The cursor is reset on every exit, including the exception path, which reports the
+            ' error and returns False.
             Cursor = Cursors.WaitCursor
             Dim SmartInCardMngr As New SmartIncardManager
             Dim drAccsm As DataRow
@@ -452,6 +466,7 @@ Partial Public Class frmPayment
             End If
         Catch ex As Exception
             Cursor = Cursors.Default
+            CatchError(99004, "Member Process Error", "IncardPrepaidTopUpVoid() - " + ex.Message)
             Return False
         End Try
     End Function
