@@ -145,6 +145,7 @@ Partial Public Class frmPayment
                     dvMain.RowFilter = "AcPromotionSettingID='Z007' And VoucherRedeemAtSales<>'Y'"
                     Dim dt As DataTable = dvMain.ToTable(True, "PromotionPlanID", "PromotionBatchID", "VoucherItemNo")
                     If dt.Rows.Count = 0 Then bExit = True
+                    Dim bAllRedeemed As Boolean = True
                     Dim total_redeemvalue As Decimal
                     total_redeemvalue = 0
                     ' This select has no VoucherRedeemAtSales filter, so every Z007 discount
@@ -193,7 +194,7 @@ Partial Public Class frmPayment
                             End If
                             If bExit = False Then
                                 ' retryno runs 0 to 3, so each coupon gets at most four attempts.
-                                ' bExit then holds only the last coupon's outcome.
+                                ' A coupon that fails them all fails the whole redemption.
                                 If retryno = 3 Then
                                     CloseWaitDialog(Nothing)
                                     Loopflag = False
@@ -205,9 +206,10 @@ Partial Public Class frmPayment
                             End If
                             retryno = retryno + 1
                         Loop
+                        If bExit = False Then bAllRedeemed = False
 
                     Next
-                    Return bExit
+                    Return bAllRedeemed
                 End Using
             End If
         Catch ex As Exception
