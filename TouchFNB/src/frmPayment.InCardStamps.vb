@@ -71,7 +71,7 @@ Partial Class frmPayment
             ' stamps for that id. Otherwise it is dropped. A net zero total is sent nowhere.
             If iVar < 0 Then
                 Dim Old = frmMain.NewSmartInCard.INcardMemberStampInfo.Rows.Find(drGroup("StampId"))
-                If Old("TotalStamp") > 0 Then
+                If Old IsNot Nothing AndAlso Old("TotalStamp") > 0 Then
                     dtIssue.Rows.Add(drGroup("StampId"), iVar)
                 End If
             Else
@@ -301,7 +301,7 @@ Partial Class frmPayment
                 ' card number are used for the whole refund.
                 Dim dr As DataTable = OpenSql("Select top 1 DocumentNo, InCardNo, InCardStamp , InCardStampApprovalNo ,AcIncardStampId from AcCSMInCardStampTrx where Documentno = " & stQuotedStr(sRefundReceipt))
                 If dr.Rows.Count > 0 Then
-                    sApproval = dr.Rows(0)("InCardStampApprovalNo")
+                    sApproval = dr.Rows(0)("InCardStampApprovalNo").ToString
                     ' The card is switched to the one used on the original receipt. If that
                     ' receipt has no rows, sApproval stays unset and the current card number
                     ' is kept.
@@ -338,10 +338,10 @@ Partial Class frmPayment
                                 newDr("AcIncardStampID") = DataRow("StampID")
                                 newDr("InCardTrxType") = "GET VOID"
                                 newDr("InCardNo") = frmMain.NewSmartInCard.CardNo
-                                newDr("InCardOpenStamp") = result("StampOpening")
+                                If result IsNot Nothing Then newDr("InCardOpenStamp") = result("StampOpening")
                                 newDr("InCardStamp") = DataRow("Count")
-                                newDr("InCardStampBalance") = result("StampBalance")
-                                newDr("InCardStampApprovalNo") = result("ApprovalNo")
+                                If result IsNot Nothing Then newDr("InCardStampBalance") = result("StampBalance")
+                                If result IsNot Nothing Then newDr("InCardStampApprovalNo") = result("ApprovalNo")
                                 newDr.EndEdit()
                                 FNBDataSet.AcCSMINCardStampTrx.Rows.Add(newDr)
                             End If
