@@ -287,7 +287,7 @@ Partial Public Class frmPayment
         If frmMain.bRefund = True Then
             TouchNGORefundPayment(Math.Abs(REfundAmount), RefundTransactionNumber)
         Else
-            TouchNGOPayment(lblTotal.Text)
+            TouchNGOPayment(CDec(txtPaymentAmount.Text))
         End If
     End Sub
 
@@ -423,6 +423,7 @@ Partial Public Class frmPayment
     End Sub
 
     Private Sub SerialPort1_DataReceived(Sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
+        Dim bFrameDone As Boolean = False
         Try
 
             Dim preceive As Integer
@@ -440,6 +441,7 @@ Partial Public Class frmPayment
                     ' bytes 40 to 43. A frame shorter than four bytes makes Substring throw into
                     ' the catch.
                     If preceive = &H3 Then
+                        bFrameDone = True
                         mRespBuffer(mRespLength) = 0
                         Dim RespBufferAsString As String
                         RespBufferAsString = System.Text.Encoding.ASCII.GetString(mRespBuffer)
@@ -475,11 +477,12 @@ Partial Public Class frmPayment
 
         Catch ex As Exception
             CatchError(61003, "Error Receiving TouchNGO Respon Packet.", ex.Message)
+            bFrameDone = True
         End Try
 
-        ' The port is closed at the end of every DataReceived call. ProcessTouchNGO reopens it for
-        ' each request.
-        If SerialPort1.IsOpen Then SerialPort1.Close()
+        ' The port is closed once a frame has ended or receiving failed. ProcessTouchNGO reopens it
+        ' for each request.
+        If bFrameDone AndAlso SerialPort1.IsOpen Then SerialPort1.Close()
     End Sub
 
     ''' <summary>
