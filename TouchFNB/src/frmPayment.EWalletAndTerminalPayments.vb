@@ -80,16 +80,17 @@ Partial Public Class frmPayment
     End Sub
     Private Sub RevenueTerminalPayment(ByVal sPaymentCode As String, ByVal sTransactionCode As String)
         Dim row As DataRow = CType(frmMain.BSAccsm.Current, DataRowView).Row
-        Dim FRM As New frmRevenueTerminal
-        With FRM
-            .COMPort = DefaultSetting.sRevenueTerminalComPort
-            .bIsVoidSales = False
-            .POSPaymentCode = sPaymentCode
-            .TransactionCode = sTransactionCode
-            .AmountTransaction = Convert.ToDecimal(txtPaymentAmount.Text.Trim)
-            .TransactionID = CType(row("DocumentNo"), String)
-            .ShowDialog()
-        End With
+        Using FRM As New frmRevenueTerminal
+            With FRM
+                .COMPort = DefaultSetting.sRevenueTerminalComPort
+                .bIsVoidSales = False
+                .POSPaymentCode = sPaymentCode
+                .TransactionCode = sTransactionCode
+                .AmountTransaction = Convert.ToDecimal(txtPaymentAmount.Text.Trim)
+                .TransactionID = CType(row("DocumentNo"), String)
+                .ShowDialog()
+            End With
+        End Using
 
         ' The flag is cleared before btnAdd is clicked, so a later terminal request never sees a
         ' stale True.
@@ -106,17 +107,18 @@ Partial Public Class frmPayment
         Dim row As DataRow = CType(frmMain.BSAccsm.Current, DataRowView).Row
         txtPaymentAmount.Text = frmMain.RevenuePaymentAmount
 
-        Dim FRM As New frmRevenueTerminal
-        With FRM
-            .COMPort = DefaultSetting.sRevenueTerminalComPort
-            .bIsVoidSales = True
-            .POSPaymentCode = sPaymentCode
-            .TransactionCode = sTransactionCode
-            .AmountTransaction = Convert.ToDecimal(txtPaymentAmount.Text.Trim)
-            .TransactionID = CType(row("DocumentNo"), String)
-            .STAN = sSTAN
-            .ShowDialog()
-        End With
+        Using FRM As New frmRevenueTerminal
+            With FRM
+                .COMPort = DefaultSetting.sRevenueTerminalComPort
+                .bIsVoidSales = True
+                .POSPaymentCode = sPaymentCode
+                .TransactionCode = sTransactionCode
+                .AmountTransaction = Convert.ToDecimal(txtPaymentAmount.Text.Trim)
+                .TransactionID = CType(row("DocumentNo"), String)
+                .STAN = sSTAN
+                .ShowDialog()
+            End With
+        End Using
 
         If bIsRevenueRequestSuccess = True Then
             bIsRevenueRequestSuccess = False
