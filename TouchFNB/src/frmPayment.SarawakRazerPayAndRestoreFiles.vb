@@ -171,6 +171,9 @@ Partial Public Class frmPayment
     ''' other lines, and any vouchers they hold, can be removed.
     ''' </summary>
     Private Sub btnDelete_ButtonClick(sender As Object, e As EventArgs) Handles btnDelete.ButtonClick, btnDelete.Click
+        If BSAcCSMPayment.Current Is Nothing Then
+            Exit Sub
+        End If
         Dim Row As DataRow = CType(BSAcCSMPayment.Current, DataRowView).Row
 
         If Row("DepositNo").ToString <> "" Then
