@@ -90,13 +90,22 @@ Partial Public Class frmPayment
     End Sub
 
     Private Sub btnDelCoupon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelCoupon.Click
+        If gvCoupon.GetFocusedRowCellValue("PromotionBatchID") Is Nothing Then
+            Exit Sub
+        End If
         Dim PromotionBatchID As String = gvCoupon.GetFocusedRowCellValue("PromotionBatchID").ToString
         Dim VoucherItemNo As String = gvCoupon.GetFocusedRowCellValue("VoucherItemNo").ToString
         Dim drr As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionBatchID=" & stQuotedStr(PromotionBatchID) &
                                                                             " And VoucherItemNo=" & stQuotedStr(VoucherItemNo))
-        ' Deletes every row of the focused coupon. The first confirmed row (VoucherRedeemAtSales =
-        ' "Y") stops the removal with a message and skips the recalculation below.
+        ' Deletes every row of the focused coupon. Any confirmed row (VoucherRedeemAtSales =
+        ' "Y") stops the removal with a message before any row is deleted.
         If drr.Length > 0 Then
+            For Each dr As DataRow In drr
+                If dr.RowState <> DataRowState.Deleted AndAlso dr("VoucherRedeemAtSales").ToString = "Y" Then
+                    ShowWaitDialog("Confirmed Coupon cannot be Removed!", True, "")
+                    Exit Sub
+                End If
+            Next
             For Each dr As DataRow In drr
 
                 If dr.RowState <> DataRowState.Deleted Then
@@ -237,6 +246,7 @@ Partial Public Class frmPayment
             fAccServer.ShowDialog()
             If fAccServer.DialogResult = Windows.Forms.DialogResult.Cancel Then
                 rdPayment.PerformClick()
+                Exit Sub
             End If
             tbPaymentType.SelectedTabPageIndex = 1
             rdDeposit.ForeColor = Color.Black
