@@ -105,6 +105,7 @@ Partial Public Class frmPayment
             ' Unrounded example: a charge of 1.50 with mNetAmount 20.00 gives 21.50.
             _NetAmount = CDec(txtBankCharges.Text) + mNetAmount
         End If
+        mNetAmount = _NetAmount
         ' The handler is called directly with Nothing for sender and event args, so it must not
         ' depend on either.
         txtCash_TextChanged(Nothing, Nothing)
