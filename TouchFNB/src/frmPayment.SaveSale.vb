@@ -9,6 +9,9 @@ Imports TouchFNB.FNBDataSetTableAdapters
 Partial Public Class frmPayment
     Inherits System.Windows.Forms.Form
 
+    Private bIncardSalesSubmitted As Boolean
+    Private bIncardVoucherRedeemed As Boolean
+
     Private Sub Payment()
         FuncLib.WriteLog("+++++++++++++++Payment()+++++++++++++++++ ")
         Me.Validate()
@@ -29,7 +32,7 @@ Partial Public Class frmPayment
             ' sStartDocNo keeps the number from before SetDocumentNo renumbers the sale. Settle
             ' rows and the restore file are still keyed by it, and both are moved or removed near
             ' the end.
-            sStartDocNo = Row!DocumentNo.ToString
+            If String.IsNullOrEmpty(sStartDocNo) Then sStartDocNo = Row!DocumentNo.ToString
             PaymentOptions(sStartDocNo, 0, 0)
             PaymentOptions(sStartDocNo, 0, 1)
 
@@ -240,7 +243,8 @@ Partial Public Class frmPayment
                 End If
                 ' Member sales are always submitted. Non-member sales are submitted only when the
                 ' setting is on and the sale is not a refund.
-                If sIncardNo <> "" Then
+                If bIncardSalesSubmitted Then
+                ElseIf sIncardNo <> "" Then
                     If sRelDoc = "" Then
                         IncardSales()
                     Else
@@ -253,6 +257,7 @@ Partial Public Class frmPayment
                         End If
                     End If
                 End If
+                bIncardSalesSubmitted = True
 
                 SmartCCTVPrint.Instance.PrintHeaderInfoWithCompleteSales(Row)
 
@@ -291,7 +296,7 @@ Partial Public Class frmPayment
                 End If
 
                 If bINCardVoucherVerify Then
-                    If Not IncardVoucherRedeem() Then
+                    If Not bIncardVoucherRedeemed AndAlso Not IncardVoucherRedeem() Then
                         FuncLib.ShowWaitDialog("Voucher Redeem Failed, Please Try Again.", True, "")
                         SetEnable()
                         txtPaymentAmount.Focus()
@@ -300,6 +305,7 @@ Partial Public Class frmPayment
                         Row.EndEdit()
                         Exit Sub
                     End If
+                    bIncardVoucherRedeemed = True
                     If Not IncardCouponRedeem() Then
                         FuncLib.ShowWaitDialog("Coupon Redeem Failed, Please Try Again.", True, "")
                         SetEnable()
