@@ -301,6 +301,7 @@ Partial Public Class frmPayment
                         Close()
                         frmMain.UndoNewSales()
                         frmRefund.isINCardStampRedeemRefund = False
+                        Exit Sub
                     Else
 
                         Try
@@ -327,6 +328,7 @@ Partial Public Class frmPayment
                         FuncLib.ShowWaitDialog("Error For Stamp Redemption, Process Abort!", True, "")
                         Close()
                         frmMain.UndoNewSales()
+                        Exit Sub
                     Else
 
                         Try
