@@ -169,6 +169,7 @@ Partial Public Class frmPayment
                     frmMain.CalAllDetail()
                     RefreshDisplay()
                 End If
+                Exit For
             End If
             gvCoupon.MoveNext()
         Next
