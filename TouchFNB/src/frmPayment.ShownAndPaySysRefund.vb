@@ -358,7 +358,7 @@ Partial Public Class frmPayment
             voidCardName = rowCardNoAndCardName("CardName").ToString()
             CardName = voidCardName
 
-            voidMID = rowCardNoAndCardName("MID")
+            voidMID = rowCardNoAndCardName("MID").ToString()
             MerchantID = rowCardNoAndCardName("MerchantID").ToString()
             voidTID = rowCardNoAndCardName("TID").ToString()
         End If
