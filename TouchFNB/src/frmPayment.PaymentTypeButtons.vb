@@ -47,6 +47,15 @@ Partial Public Class frmPayment
         Dim ic As Integer = 1
         ' Earlier buttons are removed before rebuilding, so repeated filtering does not stack
         ' them.
+        For Each ctl As Control In pnlPaymentType.Controls.Cast(Of Control)().ToArray()
+            If TypeOf ctl Is PaymentTypeButton Then
+                Dim f As Font = ctl.Font
+                Dim bg As Image = ctl.BackgroundImage
+                ctl.Dispose()
+                f.Dispose()
+                If bg IsNot Nothing Then bg.Dispose()
+            End If
+        Next
         pnlPaymentType.Controls.Clear()
         Dim rs As New DataTable
 
@@ -148,8 +157,12 @@ Partial Public Class frmPayment
         If sFilter = "" Then
             pnlPaymentType.Controls.AddRange(New Control() {scPayment})
             scPayment.Visible = True
-            ' The separator is placed using the row counter as the cash loop left it, with the
-            ' same 65 px row pitch as the buttons.
+            ' A partly filled last cash row is closed first, so the separator sits on the row
+            ' after it, with the same 65 px row pitch as the buttons.
+            If ic > 1 Then
+                ic = 1
+                ir = ir + 1
+            End If
             scPayment.Top = (ir - 1) * 65 + 10
         End If
         If sFilter = "" Then
@@ -197,9 +210,9 @@ Partial Public Class frmPayment
                         .BackColor = Color.FromArgb(dr("DisplayButtonBgColor"))
                         .Font = New System.Drawing.Font("Arial", 11, FontStyle.Bold)
                         .ForeColor = Color.Black
-                        ' ic and ir are not reset after the cash loop, so non-cash buttons
-                        ' continue the same grid. The +35 instead of +10 pushes them 25 px lower
-                        ' to make room for the separator.
+                        ' ic and ir carry on from the cash loop (the unfiltered list closes its
+                        ' partly filled last row above), so non-cash buttons continue the same grid.
+                        ' The +35 instead of +10 pushes them 25 px lower to make room for the separator.
                         .Location = New System.Drawing.Point((ic - 1) * (.Width + 16) + If(ic - 1 = 0, 19, 16), (ir - 1) * (.Height + 10) + 35)
                         .ShortCutKey = dr("POSShortCutKey").ToString
                         .ToolTipIconType = ToolTipIconType.Hand
