@@ -432,6 +432,7 @@ Public Class frmPineLabsTerminal
     ''' </summary>
     Private Async Function SubmitTerminalRequest(dataHexString As String, bIsCancel As Boolean) As Task(Of String)
         Dim sDataHexString As String = dataHexString
+        Dim tcpClient As New TcpClient()
 
         Try
             ' A new source replaces the previous one on every call, and FormClosed cancels
@@ -440,7 +441,6 @@ Public Class frmPineLabsTerminal
 
             Dim URL As String = "127.0.0.1" 'hostname
             Dim PortNumber As Integer = "8082"
-            Dim tcpClient As New TcpClient()
             tcpClient.ReceiveTimeout = 60000
 
             Await tcpClient.ConnectAsync(URL, PortNumber)
@@ -485,6 +485,7 @@ Public Class frmPineLabsTerminal
             tcpClient.Close()
             Return j4
         Catch ex As Exception
+            tcpClient.Close()
             ' On any failure, the countdown stops and Cancel is shown, because the empty return
             ' makes callers skip parsing and nothing else closes the dialog.
             TimerCountDown.Enabled = False
