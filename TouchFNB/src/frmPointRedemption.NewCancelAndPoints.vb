@@ -11,6 +11,8 @@ Partial Public Class frmPointRedemption
         Me.AcSmTableAdapter.Fill(Me.LookUpDataSet.AcSm)
         Me.MemberTableAdapter.Fill(Me.LookUpDataSet.Member)
         cboRecord.SelectedIndex = 0
+        ' The stock lookup lists the redeemable stock that Get Point fills.
+        cboStockCode.DataSource = dtRedeemStock
         bnHistory.BindingSource = bsHistory
 
         ' The handler is attached once per Load, so detail deletions reach Row_Deleted.
@@ -175,7 +177,7 @@ Partial Public Class frmPointRedemption
                     sCMD.SetParameter("Today", Now)
                     sCMD.SetParameter("AcLocationID", DefaultSetting.sUpCounter)
                     dtRedeemStock.Rows.Clear()
-                    dtRedeemStock = sCMD.ExecuteDataTable(smartMsgList)
+                    dtRedeemStock.Merge(sCMD.ExecuteDataTable(smartMsgList))
                     ' The member result is no longer needed once the balance is on the label.
                     dt.Reset()
                     If dtRedeemStock.Rows.Count = 0 Then
@@ -238,7 +240,7 @@ Partial Public Class frmPointRedemption
             Dim dr As DataRow = CType(Me.AcMemberPointRedemptionDBindingSource.Current, DataRowView).Row
             ' If no row matches the picked value, drSelect is Nothing and the reads below raise
             ' into the Catch.
-            Dim drSelect As DataRow = dtRedeemStock.Rows.Find(e.Value) 'find the selected value 
+            Dim drSelect As DataRow = dtRedeemStock.Select("Barcode = " & stQuotedStr(e.Value.ToString)).FirstOrDefault() 'find the selected value 
             dr.BeginEdit()
             ' The line links to the header through the GUID made in New. Each pick gets a fresh
             ' detail ID, even when it overwrites the same row.
@@ -263,9 +265,11 @@ Partial Public Class frmPointRedemption
                 dr("Price") = drSelect("UomPrice")
                 dr("Cost") = drSelect("Cost")
             End If
-            ' The line number is one past the grid's data row count, so with two rows counted this
-            ' line gets 3.
-            dr("ItemNo") = gvRedemption.DataRowCount + 1
+            ' A new line's number is one past the grid's data row count, so with two rows counted
+            ' this line gets 3.
+            If dr.RowState = DataRowState.Detached OrElse IsDBNull(dr("ItemNo")) Then
+                dr("ItemNo") = gvRedemption.DataRowCount + 1
+            End If
             dr.EndEdit()
 
             gvRedemption.UpdateCurrentRow()
