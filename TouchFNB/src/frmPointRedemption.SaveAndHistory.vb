@@ -24,7 +24,7 @@ Partial Public Class frmPointRedemption
             ' Stops when the document is already on the server, so saving again does not duplicate
             ' it.
             Dim smc As SmartCommand = New SmartIMSConnectionLib.SmartCommand("Select 1 As rCount From AcMemberPointRedemptionM Where AcMemberPointRedemptionMID=@AcMemberPointRedemptionMID#s")
-            smc.SetParameter("AcMemberPointRedemptionMID", drv("AcMemberPointRedemptionMID").ToString)
+            smc.SetParameter("AcMemberPointRedemptionMID", drv("AcMemberPointRedemptionMDocNo").ToString)
             Dim dt As DataTable = smc.ExecuteDataTable(errmsglist)
 
             If errmsglist.Count > 0 Then
@@ -168,8 +168,12 @@ Partial Public Class frmPointRedemption
                 strSql.AppendLine(smc_Master.GenerateScript(smc_Master.SQL))
                 Dim smc_Exec1 As New SmartCommand(strSql.ToString)
                 smc_Exec1.ExecuteNonQueryCommand(errmsglist)
+                If errmsglist.Count > 0 Then
+                    ShowWaitDialog("Query-Error" + vbNewLine + errmsglist.Text, True)
+                    Exit Sub
+                End If
                 ' The serial balance updates run only after the header insert succeeded and
-                ' posting was sent, and go through a SmartPOSCommand. The string is empty when no
+                ' posting succeeded, and go through a SmartPOSCommand. The string is empty when no
                 ' serial rows are present.
                 If strSqlSerial.ToString <> String.Empty Then
                     Dim smc_ExecSerial As New SmartPOSCommand(strSqlSerial.ToString)
