@@ -185,7 +185,7 @@ Public Class frmPopUpAddressInfo
             'Close waiting dialog.
             FuncLib.CloseWaitDialog(Me)
 
-            Dim newfrm = New frmPopupConfirmGeocode(geocodeResponse)
+            Using newfrm As New frmPopupConfirmGeocode(geocodeResponse)
             newfrm.ShowDialog()
             ' Nothing means no result was picked, so the existing coordinates stay unchanged.
             If (newfrm.GeocodeSelectedResult IsNot Nothing) Then
@@ -195,6 +195,7 @@ Public Class frmPopUpAddressInfo
                 tb_Latitude.Text = lat.ToString()
                 tb_Longitude.Text = [long].ToString()
             End If
+            End Using
 
         Catch ex As WebException
             LalamoveWebExceptionHandling.HandleLalamoveWebException(ex)
@@ -472,9 +473,9 @@ Public Class frmPopUpAddressInfo
             Dim ces = _mainFrm.GetCheckEditItemInFlowLayoutPanel_DocumentNo
             For Each ce As CheckEdit In ces
                 Dim valueCed As String = CStr(ce.Properties.ValueChecked)
-                ' This is a substring test. A box is locked whenever its document number appears
-                ' anywhere in the key string held by another stop.
-                If docNoString.Contains(valueCed) Then
+                ' This is an exact test. A box is locked whenever its document number equals
+                ' the key string held by another stop.
+                If docNoString.Equals(valueCed) Then
                     ce.ReadOnly = True
                     ce.Enabled = False
 
