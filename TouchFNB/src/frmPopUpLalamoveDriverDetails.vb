@@ -95,9 +95,9 @@ Public Class frmPopUpLalamoveDriverDetails
                 Dim driverID = dr.Item(da.DriverIDColumn).ToString
                 Dim driverName = dr.Item(da.DriverNameColumn).ToString
                 Dim driverPhone = dr.Item(da.DriverPhoneColumn).ToString
-                ' A null photo column fails this cast before any field is set, so the catch runs
-                ' and the form stays blank.
-                Dim driverPhotoBin = CType(dr.Item(da.DriverPhotoBinaryColumn), Byte())
+                ' A null photo column leaves the picture empty while the other fields are still
+                ' shown.
+                Dim driverPhotoBin = If(dr.IsNull(da.DriverPhotoBinaryColumn), Nothing, CType(dr.Item(da.DriverPhotoBinaryColumn), Byte()))
                 Dim vehiclePlateNo = dr.Item(da.VehiclePlateNoColumn).ToString
 
                 txt_DriverID.Text = _driverID
@@ -140,12 +140,13 @@ Public Class frmPopUpLalamoveDriverDetails
         txt_VehiclePlateNo.Text = data.plateNumber
         If String.IsNullOrWhiteSpace(data.photo) Then
             ShowWaitDialog("Invalid Image url. Unable to show driver's image.", True, "")
+        Else
+
+
+            ' The database path sets ByteArray mode, so it is reset here before loading from a URL.
+            pic_DriverImage.Properties.PictureStoreMode = PictureStoreMode.Default
+            pic_DriverImage.LoadAsync(data.photo)
         End If
-
-
-        ' The database path sets ByteArray mode, so it is reset here before loading from a URL.
-        pic_DriverImage.Properties.PictureStoreMode = PictureStoreMode.Default
-        pic_DriverImage.LoadAsync(data.photo)
 
     End Sub
 
