@@ -133,12 +133,12 @@ Partial Class frmPopupConfirmGeocode
         'DataColumn1
         '
         Me.DataColumn1.ColumnName = "Latitude"
-        Me.DataColumn1.DataType = GetType(Single)
+        Me.DataColumn1.DataType = GetType(Double)
         '
         'DataColumn2
         '
         Me.DataColumn2.ColumnName = "Longitude"
-        Me.DataColumn2.DataType = GetType(Single)
+        Me.DataColumn2.DataType = GetType(Double)
         '
         'DataColumn3
         '
@@ -311,7 +311,7 @@ Partial Class frmPopupConfirmGeocode
         Me.LayoutControlItem3.AppearanceItemCaption.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.LayoutControlItem3.AppearanceItemCaption.Options.UseFont = True
         Me.LayoutControlItem3.Control = Me.TextEdit2
-        Me.LayoutControlItem3.CustomizationFormText = "Latitude:"
+        Me.LayoutControlItem3.CustomizationFormText = "Longitude:"
         Me.LayoutControlItem3.Location = New System.Drawing.Point(0, 350)
         Me.LayoutControlItem3.Name = "LayoutControlItem3"
         Me.LayoutControlItem3.Padding = New DevExpress.XtraLayout.Utils.Padding(10, 10, 10, 10)
