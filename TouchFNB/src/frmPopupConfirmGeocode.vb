@@ -71,7 +71,7 @@ Public Class frmPopupConfirmGeocode
     Private Sub OpenGoogleMap(lat As Single, lng As Single)
         ' %2C is an encoded comma joining latitude and longitude into one query value.
         Dim queryformat = "https://www.google.com/maps/search/?api=1&query={0}%2C{1}"
-        Dim url = String.Format(queryformat, lat.ToString, lng.ToString)
+        Dim url = String.Format(queryformat, lat.ToString(System.Globalization.CultureInfo.InvariantCulture), lng.ToString(System.Globalization.CultureInfo.InvariantCulture))
 
         Process.Start(url)
 
