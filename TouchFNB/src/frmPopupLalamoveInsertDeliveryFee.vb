@@ -62,11 +62,14 @@ Public Class frmPopupLalamoveInsertDeliveryFee
 			acCSDTable.CopyToDataTable(Me.LalamoveDS.AcCSD, LoadOption.OverwriteChanges)
 
 
-			' Every bill starts with the whole marked-up total, not a share of it. With three
-			' bills and a marked-up total of 25, the starting total shown is 75. The list must get
+			' Every bill starts with an even share of the marked-up total, rounded to the cent,
+			' and the last bill takes the remainder so the starting total matches. The list must get
 			' exactly one entry per AcCSM row copied, in the same order, or fees land on the wrong
 			' bill.
-			unboundDeliveryFeeArrayList.Add(_markupRoundedUpCost)
+			Dim billCount As Integer = documentNoDataRows.Length
+			Dim feeShare As Decimal = Math.Round(_markupRoundedUpCost / billCount, 2)
+			If unboundDeliveryFeeArrayList.Count = billCount - 1 Then feeShare = _markupRoundedUpCost - feeShare * (billCount - 1)
+			unboundDeliveryFeeArrayList.Add(feeShare)
 		Next
 	End Sub
 #Region "Events"
