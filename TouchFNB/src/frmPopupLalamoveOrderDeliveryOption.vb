@@ -151,11 +151,11 @@ Public Class frmPopupLalamoveOrderDeliveryOption
 
         FuncLib.ShowWaitDialog("Getting delivery order detail from server...", False, "")
 
-        'Get Order ID
-        Dim lalamoveOrderDetailController = New LalamoveV3GetDetailController
-        Dim orderDetailResponse = lalamoveOrderDetailController.GetOrderDetail(customerOrderId)
-
         Try
+
+            'Get Order ID
+            Dim lalamoveOrderDetailController = New LalamoveV3GetDetailController
+            Dim orderDetailResponse = lalamoveOrderDetailController.GetOrderDetail(customerOrderId)
 
             'Insert Record And Save Result
             FuncLib.ShowWaitDialog("Saving detail into Database...", False, "")
