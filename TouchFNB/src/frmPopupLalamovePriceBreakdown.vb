@@ -28,7 +28,9 @@ Public Class frmPopupLalamovePriceBreakdown
     Private Sub form_Shown() Handles Me.Shown
 
         ' The form stays open with only the message; the user closes it.
-        If _priceBreakdown Is Nothing Then
+        If Not String.IsNullOrEmpty(_quotationID) Then
+            GetQuotationByID(_quotationID)
+        ElseIf _priceBreakdown Is Nothing Then
             FuncLib.ShowWaitDialog("No price breakdown information. Unable to proceed.", True, "")
         Else
             PopulateDataIntoForm(_priceBreakdown.PriceBreakdown)
