@@ -147,6 +147,7 @@ Public Class frmPositionTable
                 ' Clearing the label makes the following SetTableMenu match no section, so no
                 ' tables are shown.
                 lblSection.Text = ""
+                sSectionPosition = ""
             End If
         Catch ex As Exception
             CatchError(50048, "Error Remove Section Record.", ex.Message)
@@ -161,6 +162,8 @@ Public Class frmPositionTable
         ' The Tag holds the button's position, from 1 to 10, which matches the Position column.
         sSectionPosition = Btn.Tag.ToString
         sSection = Btn.Text
+        sTablePosition = ""
+        sTable = ""
         SetTableMenu()
     End Sub
 
@@ -440,7 +443,7 @@ Public Class frmPositionTable
         ' Confirmation is asked before the access check.
         If ShowConfirmDialog("Are you sure to delete this Record?") = DialogResult.Yes Then
             If Not CheckUserAccess("10037") Then Exit Sub
-            DeleteTablerecord(False, sTablePosition)
+            If sTablePosition <> "" Then DeleteTablerecord(False, sTablePosition)
             SetTableMenu()
         End If
         txtTable.Focus()
