@@ -16,6 +16,7 @@ Partial Public Class frmPreviewReport
             ' The local terminal fills ConDT first, and each remote terminal is merged into it
             ' afterwards. The local result is the base set of tables.
             CrossGenReport(sDocNo, PrintType, ConDT, frmLogin.ConnectionString, DefaultSetting.sTerminal)
+            If ConDT.Tables.Count = 0 Then Exit Sub
 
             For Each drloop As DataRow In drConnectionSuccessList
                 ConString = String.Format("Data Source={0};Initial Catalog={1};Persist Security Info=True;User ID={2};Password={3};",
@@ -267,8 +268,8 @@ Partial Public Class frmPreviewReport
                 ' pass.
                 stmp = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", stmp, " 200", "")
                 ' An empty lookup result ends the method early. The company profile and Parameter
-                ' tables are then never filled for this terminal, and the caller still merges and
-                ' renders.
+                ' tables are then never filled for this terminal. If this happens on the local
+                ' terminal, the caller renders nothing.
                 If stmp = "" Then Exit Sub
                 sSQL = "Exec pfRpPosKitchen @p0,0"
                 Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp)
