@@ -47,7 +47,7 @@ Public Class frmPrice
         Dim decPrice As Decimal
         Dim decMapPrice As Decimal
         ' This rejects input with more than two decimal places, such as 12.345.
-        If txtInput.Text <> CDbl(stRound(txtInput.Text, 2)) Then
+        If Not IsNumeric(txtInput.Text) OrElse txtInput.Text <> CDbl(stRound(txtInput.Text, 2)) Then
             ShowWaitDialog("Invalid Price. Only Allow Price with 2 Decimal Place.", True)
             txtInput.Focus()
             Exit Sub
@@ -57,12 +57,11 @@ Public Class frmPrice
             txtInput.Focus()
             Exit Sub
         End If
-        dRow = frmMain.BSAccsD.Current.Row
         Dim mRow As DataRow
         mRow = frmMain.BSAccsm.Current.Row
         Try
             If frmMain.BSAccsD.Count > 0 Then
-                dRow.BeginEdit()
+                dRow = frmMain.BSAccsD.Current.Row
                 decPrice = CDec(txtInput.Text)
                 Dim decItemPriceDefault As Decimal
                 decItemPriceDefault = dRow("ItemPriceDefault")
@@ -79,6 +78,7 @@ Public Class frmPrice
                     End If
                 End If
 
+                dRow.BeginEdit()
                 dRow("IsManualChangePrice") = "Y"
                 dRow("IsManualDiscount") = "Y"
                 ' A price above the default is stored as the new input price with no discount. A
@@ -101,7 +101,7 @@ Public Class frmPrice
                 ' A tax-inclusive price is reduced to its net value. For example, 10.60 with
                 ' TaxPerc 6 gives 10.60 / 1.06 = 10.00.
                 If sItemIncludeTax = "Y" And CDec(dRow("TaxPerc")) <> 0 Then
-                    dRow("Price") = stRound(decPrice / ((100 + CDec(dRow("TaxPerc"))) / 100), 2)
+                    dRow("Price") = stRound(CDec(dRow("PriceInput")) / ((100 + CDec(dRow("TaxPerc"))) / 100), 2)
                 Else
                     dRow("Price") = dRow("PriceInput")
                 End If
@@ -118,6 +118,7 @@ Public Class frmPrice
                 Me.Dispose()
             End If
         Catch ex As Exception
+            If dRow IsNot Nothing Then dRow.CancelEdit()
             CatchError(50083, "Error Setting Price.", ex.Message)
         End Try
     End Sub
