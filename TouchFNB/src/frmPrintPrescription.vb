@@ -274,7 +274,7 @@ Public Class frmPrintPrescription
     ''' Text fields are upper-cased, but stock id, UOM and UOM quantity are stored as given.
     ''' PrintQTY always starts at 1 and Indication always starts empty.
     ''' </summary>
-    Public Sub AddNewRecord(ByVal paramName As String, ByVal paramDescription As String, ByVal paramStockid As String, ByVal paramPoisonCategory As String, ByVal paramPoisonCategoryDescription As String, ByVal paramIntakeInstruction As String, ByVal paramIntakeMethod As String, ByVal paramSpecialInstruction As String, ByVal paramDose As Integer, ByVal paramDoseForm As String, ByVal paramFrequency As String, ByVal paramRoute As String, paramDistributionDate As Date, ByVal paramUOM As String, ByVal paramUOMQTY As String, ByVal paramDefaultPrint As Boolean)
+    Public Sub AddNewRecord(ByVal paramName As String, ByVal paramDescription As String, ByVal paramStockid As String, ByVal paramPoisonCategory As String, ByVal paramPoisonCategoryDescription As String, ByVal paramIntakeInstruction As String, ByVal paramIntakeMethod As String, ByVal paramSpecialInstruction As String, ByVal paramDose As Decimal, ByVal paramDoseForm As String, ByVal paramFrequency As String, ByVal paramRoute As String, paramDistributionDate As Date, ByVal paramUOM As String, ByVal paramUOMQTY As String, ByVal paramDefaultPrint As Boolean)
 
         Dim dRow As DataRow = dtPrescription.NewRow
         dRow("IsPrint") = paramDefaultPrint
