@@ -54,8 +54,8 @@ Public Class frmQty
     End Sub
 
     ''' <summary>
-    ''' Empty input closes without touching the row. Non-numeric text makes CDec throw here, outside
-    ''' the Try.
+    ''' Empty input closes without touching the row. Text that is no number, such as a lone minus
+    ''' sign, is refused.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
@@ -64,6 +64,10 @@ Public Class frmQty
             Me.Close()
             ' Asc 46 is "." so the keypad never appends a decimal point. Asc 45 is "-", accepted
             ' only as the first character and only once.
+            Exit Sub
+        ElseIf Not IsNumeric(txtInput.Text) Then
+            ShowWaitDialog("Invalid Quantity.", True, "")
+            txtInput.Focus()
             Exit Sub
         ElseIf CDec(txtInput.Text) = 0 Then
             ShowWaitDialog("Not Allow Zero Quantity", True, "")
@@ -222,7 +226,7 @@ Public Class frmQty
 
             ' A trade-in needs a negative quantity. An empty or non-negative entry becomes -1,
             ' while an existing negative entry is kept.
-            If txtInput.Text <> "" Then
+            If txtInput.Text <> "" AndAlso txtInput.Text <> "-" Then
                 If CDec(txtInput.Text) >= 0 Then
                     txtInput.Text = "-1"
                 End If
