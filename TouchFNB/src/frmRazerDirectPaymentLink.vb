@@ -294,7 +294,9 @@ Public Class frmRazerDirectPaymentLink
                 If Date.Now > PaymentLinkExpiredDateTime Then
                     Dim result2 As DialogResult =
                         FuncLib.ShowConfirmDialog("Payment link expired, do you wish to generate a new payment link?")
-                    GenerateNewRazerPaymentLink()
+                    If result2 = DialogResult.Yes Then
+                        GenerateNewRazerPaymentLink()
+                    End If
                 Else
                     Form_SetDirectPaymentLinkInfo(rzrPaymentLink.PaymentLink,
                                                   rzrPaymentLink.PaymentStatus,
@@ -343,14 +345,13 @@ Public Class frmRazerDirectPaymentLink
                 Clipboard.SetText(strToSet)
                 'Verify string inside clipboard.
                 CopySuccess = True
-                FuncLib.ShowWaitDialog("Link copied to clipboard.", True, "")
                 Dim strFromClipBoard As String = Clipboard.GetText 'This line can cause cannot open clipboard error.
                 ' The copy is verified by reading the clipboard back and checking for the expected
                 ' payment host.
                 If Not strFromClipBoard.Contains("onlinepayment.com.my") Then
                     CopySuccess = False
-                    retryCount += 1
                 Else
+                    FuncLib.ShowWaitDialog("Link copied to clipboard.", True, "")
                     Exit While
                 End If
             Catch ex As Runtime.InteropServices.ExternalException
@@ -597,9 +598,8 @@ Public Class frmRazerDirectPaymentLink
                 frmMain.IsCalculatePromotion = True
                 RazerDirectPaymentLinkContainer_frmPayment.GetInstance.IsCheckRazerDirectPaymentLink = True
                 frmMain.btnPayment_Click(Me, Nothing)
-            Catch ex As Exception
-                FuncLib.CatchError(98000, "Error Retrieve Hold Sale", ex.ToString)
             Finally
+                frmMain.IsCalculatePromotion = True
                 ' The container is reset and UndoNewSales runs even on success, after
                 ' btnPayment_Click returns.
                 RazerDirectPaymentLinkContainer_frmPayment.GetInstance.Reset()
