@@ -104,7 +104,7 @@ Public Class frmRazerEditPaymentLinkPopup
             FuncLib.CatchError(98000, "Failed to edit payment link.", errorDetailMsg)
         Else
             Dim EditPaymentLinkRes = editPaymentRes?.results?.response
-            If EditPaymentLinkRes.ToUpper().Contains("SUCCESS") Then
+            If EditPaymentLinkRes IsNot Nothing AndAlso EditPaymentLinkRes.ToUpper().Contains("SUCCESS") Then
                 ' Set before closing so the caller can read it once the dialog returns.
                 IsPaymentLinkEdited = True
 
