@@ -192,7 +192,7 @@ Public Class frmRazerPay
             ' Six ticks at the 10000 ms interval give about one minute of polling. The inquiry
             ' above runs first, so an approval that arrives on the sixth tick is still settled
             ' rather than reversed.
-            If iTimerActiveCount = 6 Then 'attempt inquiry for 1 min ( 10 sec interval )
+            If iTimerActiveCount >= 6 Then 'attempt inquiry for 1 min ( 10 sec interval )
                 frmRazerPayProgressPanel.Dispose()
                 timer_PendingPay.Enabled = False
 
