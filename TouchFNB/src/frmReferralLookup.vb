@@ -251,7 +251,7 @@ Public Class frmReferralLookup
         ' example, iMemberTime = 10 prompts at about 9 seconds, and then the box is cleared and
         ' the counter reset.
         If iMemberTime - 1 = iLoginTime Then
-            ShowWaitDialog("Please Input Your Referral Code Within " & iUserTime.ToString & " Seconds", True, "")
+            ShowWaitDialog("Please Input Your Referral Code Within " & iMemberTime.ToString & " Seconds", True, "")
             TimerLogin.Enabled = False
             iLoginTime = 0
             txtValue.Text = ""
