@@ -221,11 +221,12 @@ Partial Public Class frmRefund
         End If
 
         ' sMsg is shared by the three SmartPOSCommand reads above, so an error in any of them
-        ' closes the form. Close does not leave this method, so the payment checks below still
+        ' closes the form. The method then exits, so the payment checks below do not
         ' run.
         If sMsg <> String.Empty Then
             FuncLib.ShowWaitDialog("Error retrieving item detail. Please try again.", True, "")
             Me.Close()
+            Exit Sub
         End If
 
         ' These checks look up the bill by lblCSNo.Text, not the bound row, so the label must
@@ -272,7 +273,7 @@ Partial Public Class frmRefund
 
                 For Each dr1 As DataRow In dt1.Rows
                     For Each drAcCSD As DataRow In FNBDataSet.AcCSD.Rows
-                        If dr1("ItemNo") = drAcCSD("ItemNo") Then
+                        If drAcCSD.RowState <> DataRowState.Deleted AndAlso dr1("ItemNo") = drAcCSD("ItemNo") Then
                             drAcCSD.BeginEdit()
                             ' Adds the server's refunded quantity to the local one for the
                             ' matching ItemNo. For example, a local 1 plus a server 2 gives 3.
@@ -323,6 +324,10 @@ Partial Public Class frmRefund
         End If
 
         SetQty()
+
+        If dgDetail.CurrentCell.Style.BackColor = Color.AliceBlue Or CDec(dgDetail.CurrentRow.Cells("UomQty").Value) < 0 Or CDec(dgDetail.CurrentRow.Cells("UomQty").Value) < CDec(txtQty.Text) Then
+            Exit Sub
+        End If
 
         ' Rows that share a PositionNo are refunded together at their full UomQty. The partial
         ' quantity is replaced, and the message is shown first.
