@@ -6,7 +6,7 @@ Partial Public Class frmRefund
 
     Private Sub AddNew()
         Dim sDocNo As String
-        Dim dTmp As DataRow, dCS As DataRow
+        Dim dTmp As DataRow = Nothing, dCS As DataRow
 
         ' With no detail rows on the main form, the header is left untouched.
         If frmMain.BSAccsD.Count = 0 Then Exit Sub
@@ -130,6 +130,7 @@ Partial Public Class frmRefund
             End If
 
         Catch ex As Exception
+            If dTmp IsNot Nothing AndAlso dTmp.HasVersion(DataRowVersion.Proposed) Then dTmp.CancelEdit()
             CatchError(50007, "Error Adding New Record", ex.Message)
         End Try
 
