@@ -105,7 +105,7 @@ Partial Public Class frmRefund
 
         drItem("GSTComAmt") = -stRound(drAcCSD("GSTComAmt"), 2)
         drItem("sIsGSTCom") = drAcCSD("sIsGSTCom").ToString
-        If String.IsNullOrEmpty(drItem("fGSTAmt").ToString) Then
+        If String.IsNullOrEmpty(drAcCSD("fGSTAmt").ToString) Then
             drItem("fGSTAmt") = 0
         Else
             drItem("fGSTAmt") = drAcCSD("fGSTAmt") * -1
@@ -307,6 +307,7 @@ Partial Public Class frmRefund
         Dim drAcCSD As DataRow
         Dim bSave As Boolean = False
         ' Each pass moves BSAcCSD forward, so afterwards Current is left on the last row.
+        Me.BSAcCSD.MoveFirst()
         For i As Integer = 0 To Me.BSAcCSD.Count - 1
             drAcCSD = CType(Me.BSAcCSD.Current, DataRowView).Row
             ' A row counts as picked when RefundQty is non-empty and non-zero, and the grid's
