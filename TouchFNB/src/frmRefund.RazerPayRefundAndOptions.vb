@@ -39,11 +39,11 @@ Partial Public Class frmRefund
             Else
                 ' DepositDate must parse as a date. An empty value makes Convert.ToDateTime throw
                 ' before any check runs.
-                If DateDiff(DateInterval.Day, Now.Date, Convert.ToDateTime(dt.Rows(0).Item("DepositDate").ToString())) >= 30 And dt.Rows(0).Item("CardNo").ToString() = "TouchNGo" Then
+                If DateDiff(DateInterval.Day, Convert.ToDateTime(dt.Rows(0).Item("DepositDate").ToString()), Now.Date) >= 30 And dt.Rows(0).Item("CardNo").ToString() = "TouchNGo" Then
                     FuncLib.ShowWaitDialog("TouchNGO Transaction older than 30 days Cannot be Refund." + vbLf + " Refund Abort.", True, "")
                     frmMain.UndoNewSales()
                     Return False
-                ElseIf DateDiff(DateInterval.Day, Now.Date, Convert.ToDateTime(dt.Rows(0).Item("DepositDate").ToString())) >= 90 Then
+                ElseIf DateDiff(DateInterval.Day, Convert.ToDateTime(dt.Rows(0).Item("DepositDate").ToString()), Now.Date) >= 90 Then
                     FuncLib.ShowWaitDialog("E-wallet Transaction older than 90 days Cannot be Refund." + vbLf + " Refund Abort.", True, "")
                     frmMain.UndoNewSales()
                     Return False
@@ -79,9 +79,9 @@ Partial Public Class frmRefund
 
                 Dim RefundID = lblCSNo.Text
                 frmMain.EwalletCardNo = dt.Rows(0).Item("CardNo")
-                ' A positive day count from today to DepositDate selects the refund call. Zero or
+                ' A positive day count from DepositDate to today selects the refund call. Zero or
                 ' a negative count selects the reversal.
-                If DateDiff(DateInterval.Day, Now.Date, Convert.ToDateTime(dt.Rows(0).Item("DepositDate").ToString())) > 0 Then
+                If DateDiff(DateInterval.Day, Convert.ToDateTime(dt.Rows(0).Item("DepositDate").ToString()), Now.Date) > 0 Then
                     ' "F" gives two decimal places. For example, 12.5 is passed as "12.50".
                     IsSuccess = frmPayment.DoRazerPayRefund(dt.Rows(0).Item("ApprovalCode").Trim, refundAmt.ToString("F"), dt.Rows(0).Item("DepositDate").ToString()) 'inherit frmpayment processing function
                 Else
