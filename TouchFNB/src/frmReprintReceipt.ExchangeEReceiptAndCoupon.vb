@@ -228,7 +228,10 @@ Partial Public Class frmReprintReceipt
     End Sub
 
     Private Sub SendEReceiptMail(inCardNo As String, documentNo As String)
-        If CheckUserAccess("10253") = False Then Exit Sub
+        If CheckUserAccess("10253") = False Then
+            CloseWaitDialog(Me)
+            Exit Sub
+        End If
         Dim ctlr As New frmPayment_eReceiptMailController
 
         ' memberData starts as Nothing and is read below only once the member is confirmed as
