@@ -6,12 +6,15 @@ Imports DevExpress.Utils
 Partial Public Class frmRetrieve
     Inherits System.Windows.Forms.Form
 
+    Private bRetrieveCompleted As Boolean = False
+
     ''' <summary>
     ''' Checks run in a fixed order: voided deposit, access right 10075, member daily limit, then
     ''' cross-terminal permission. An Exit Sub inside the Try leaves this form open, but the Finally
     ''' still sets IsCalculatePromotion back to True.
     ''' </summary>
     Private Sub btnGoToSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoToSales.Click
+        bRetrieveCompleted = False
         If GridMainView1.RowCount > 0 Then
             If CheckIsVoidDeposit Then
                 ShowWaitDialog("This Deposit Transaction Already Voided. Process Abort.", True)
@@ -214,6 +217,7 @@ Partial Public Class frmRetrieve
 
                 'Bonus Point
                 frmMain.GetItemBonusPoint(True)
+                bRetrieveCompleted = True
 
             Catch ex As Exception
                 ' After an error is logged, execution continues to Me.Close below.
@@ -266,6 +270,11 @@ Partial Public Class frmRetrieve
 
                         If IsPaymentLinkOrLalamoveAttached(dr("DocumentNo").ToString) Then Return
 
+                        If drAccsm("DocumentNO").ToString = dr("DocumentNo").ToString Then
+                            ShowWaitDialog("Please Clear the Item in Ordering Screen Before Delete This Record.", True)
+                            Exit Sub
+                        End If
+
                         sSQL = "Select * From AcAuditTrailM"
                         sSQL &= " Where DocumentNo = " & stQuotedStr(dr("DocumentNo").ToString)
 
@@ -295,8 +304,8 @@ Partial Public Class frmRetrieve
                             ExecSQL("Update a Set a.CreditUsage = a.CreditUsage - IsNull((Select Amount From AcCSM Where DocumentNo=" & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & "),0) From AcCreditController a Where a.Code=" & FuncLib.stQuotedStr(dr("CreateBy").ToString))
                         End If
 
-                        ' A bill currently loaded in the ordering screen is not deleted. The audit
-                        ' rows and credit update above have already run by this point.
+                        ' A bill currently loaded in the ordering screen is not deleted. That case
+                        ' is refused before the audit rows and credit update above run.
                         If drAccsm("DocumentNO").ToString = dr("DocumentNo").ToString Then
                             ShowWaitDialog("Please Clear the Item in Ordering Screen Before Delete This Record.", True)
                         Else
@@ -365,7 +374,7 @@ Partial Public Class frmRetrieve
 
             frmMain.IsCalculatePromotion = True
             ' Restore transactions are reopened without starting payment.
-            If IsRestoreTransaction = False Then
+            If bRetrieveCompleted AndAlso IsRestoreTransaction = False Then
                 IsRestoreTransaction = False
                 frmMain.btnPayment_Click(sender, e)
             End If
