@@ -162,7 +162,7 @@ Public Class frmRevenueTerminal
             .TransactionCode = StringToHexString(FTransactionCode)
             ' The amount is sent as digits with the decimal point removed, left-padded to 12. For
             ' example, 12.50 becomes "1250", then "000000001250", then 24 hex chars.
-            .F40_Amount_Transaction = StringToHexString(FAmountTransaction.ToString.Replace(".", "").PadLeft(12, "0"c))
+            .F40_Amount_Transaction = StringToHexString(FAmountTransaction.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture).Replace(".", "").PadLeft(12, "0"c))
             ' The POS ID is space-padded to a fixed 50 characters (100 hex chars).
             .F77_POS_Transation_ID = StringToHexString(TransactionID.PadRight(50, " "c))
         End With
@@ -176,7 +176,7 @@ Public Class frmRevenueTerminal
             .ResponseCode = StringToHexString("00")
             .MoreIndicator = StringToHexString("0")
             .TransactionCode = StringToHexString("96")
-            .F40_Amount_Transaction = StringToHexString(FAmountTransaction.ToString.Replace(".", "").PadLeft(12, "0"c))
+            .F40_Amount_Transaction = StringToHexString(FAmountTransaction.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture).Replace(".", "").PadLeft(12, "0"c))
             .F77_POS_Transation_ID = StringToHexString(FTransactionID.PadRight(50, " "c))
             ' The cancel flag is set before sending, so a reply arriving straight after the write
             ' is already treated as a cancel answer.
@@ -278,8 +278,8 @@ Public Class frmRevenueTerminal
         Try
 
             ' ReadExisting returns only what has arrived so far. One event can hold part of a
-            ' frame or several frames. Each event replaces sMessageReceived rather than appending
-            ' to it.
+            ' frame or several frames. Each piece is passed on and joined to any unfinished
+            ' frame kept in sMessageReadBuffer.
             Dim data As String = _SerialPort1.ReadExisting()
             Dim HexText As String = ""
             For Each s As Char In data
@@ -287,10 +287,9 @@ Public Class frmRevenueTerminal
                 ' received byte only while that encoding is single-byte.
                 HexText = HexText & AsciiCharToHexSring(s)
             Next
-            sMessageReceived = HexText
             ' DataReceived runs on a worker thread. Parsing, port writes and form changes must
             ' stay on the UI thread, hence BeginInvoke.
-            Me.BeginInvoke(New EventHandler(AddressOf SetResponseTextEvent))
+            Me.BeginInvoke(New EventHandler(AddressOf SetResponseTextEvent), HexText, EventArgs.Empty)
         Catch
 
         End Try
@@ -311,10 +310,17 @@ Public Class frmRevenueTerminal
         If frmPayment.bIsRevenueRequestSuccess Then
             Exit Sub
         End If
+        sMessageReceived = sMessageReadBuffer & CStr(sender)
+        sMessageReadBuffer = String.Empty
         Try
 
             Dim newA920SalesResponse As New RevenueTerminalSalesResponse
             If sMessageReceived.Length > 0 And Not String.IsNullOrEmpty(sMessageReceived.ToString) Then
+                If sMessageReceived.Substring(0, 2) = "02" AndAlso (Len(sMessageReceived) < 6 OrElse (IsNumeric(sMessageReceived.Substring(2, 4)) AndAlso Convert.ToInt32(sMessageReceived.Substring(2, 4)) > Len(sMessageReceived) / 2 - 5)) Then
+                    'Incomplete frame, wait for the rest
+                    sMessageReadBuffer = sMessageReceived
+                    Exit Sub
+                End If
                 InsertCreditCardTerminalLog("REVENUE", FDocumentNo, sMessageReceived.ToString, "R")
                 If sMessageReceived.Substring(0, 2) = "02" Then
                     ' The length bytes are expected to show as decimal digits in hex. If they do
@@ -485,14 +491,14 @@ Public Class frmRevenueTerminal
 
             ' "R_00".Substring(2, 2) gives "00". Every response-code test below uses the same
             ' 2-char suffix rule.
-            If newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_00.ToString.Substring(2, 2) Then
+            If newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_00.ToString.Substring(2, 2) OrElse newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_Y1.ToString.Substring(2, 2) OrElse newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_Y3.ToString.Substring(2, 2) Then
                 ' A settled row is matched on vendor REVENUE and the STAN returned by the
                 ' terminal.
                 Dim Dtb As DataTable = OpenSql("select * from AcCSMPaymentSettle where PaymentVendor=" & stQuotedStr("REVENUE") & " and TRACENO=" & stQuotedStr(newA920SalesResponse.FD9_STAN))
-                ' F40 is in cents. "000000001250" / 100 = 12.50 must equal the requested amount. A
+                ' F40, when numeric, is in cents. "000000001250" / 100 = 12.50 must equal the requested amount. A
                 ' trace number already present in AcCSMPaymentSettle also rejects the reply, so
                 ' one STAN is never settled twice.
-                If (CDec(newA920SalesResponse.F40_AmountTransaction) / 100 <> FAmountTransaction) Or Dtb.Rows.Count > 0 Then
+                If (IsNumeric(newA920SalesResponse.F40_AmountTransaction) AndAlso CDec(newA920SalesResponse.F40_AmountTransaction) / 100 <> FAmountTransaction) Or Dtb.Rows.Count > 0 Then
                     CatchWarning(30022, "Request Failed!", "InCorrect Transaction Amount or duplicated Trace No " & newA920SalesResponse.F40_AmountTransaction.ToString & " received from Revenue Terminal. Please check Terminal status and Try Again!")
                     Me.Close()
                     Exit Sub
@@ -628,8 +634,7 @@ Public Class frmRevenueTerminal
                     sResponseText = "Communication Error"
 
                 ElseIf newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_Y1.ToString.Substring(2, 2) Then
-                    ' Offline approvals also go through this failure branch, so no settlement row
-                    ' is written for them.
+                    ' Offline approvals are settled above and do not reach this branch.
                     sResponseText = "Approved Offline. Transaction completed successfully"
                 ElseIf newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_Y3.ToString.Substring(2, 2) Then
                     sResponseText = "Approved Offline. Transaction completed successfully"
