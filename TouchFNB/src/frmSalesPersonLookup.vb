@@ -57,8 +57,9 @@ Public Class frmSalesPersonLookup
 
     Private Sub txtValue_TextChanged(sender As Object, e As EventArgs) Handles txtValue.TextChanged
         Dim str As String
-        ' Doubling single quotes keeps typed text from breaking the filter expression.
-        str = txtValue.Text.Replace("'", "''")
+        ' Doubling single quotes and bracketing wildcard and bracket characters keeps typed text
+        ' from breaking the filter expression.
+        str = System.Text.RegularExpressions.Regex.Replace(txtValue.Text, "[\[\]*%]", "[$0]").Replace("'", "''")
         BSAcSm.Filter = String.Format("Code LIKE '{0}%' OR SMName LIKE '{0}%'", str)
     End Sub
 
