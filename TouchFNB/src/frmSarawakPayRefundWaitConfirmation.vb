@@ -82,7 +82,7 @@ Public Class frmSarawakPayRefundWaitConfirmation
                                    ' orderStatus is 1. Any other pair triggers another query.
                                    If resQuery.ResStatus = 0 And resQuery.orderStatus = 1 Then
                                        'SUCCESS 
-                                       lbl_Message.Text = "Transaction have been refund. Processing transaction..."
+                                       Me.Invoke(New MethodInvoker(Sub() lbl_Message.Text = "Transaction have been refund. Processing transaction..."))
                                        Threading.Thread.Sleep(1500)
 
                                        ProcessQueryResponse(resQuery)
@@ -90,15 +90,15 @@ Public Class frmSarawakPayRefundWaitConfirmation
                                        ' caller that sees True also finds the response.
                                        IsTransactionSuccess = True
 
-                                       Me.Close()
+                                       Me.Invoke(New MethodInvoker(Sub() Me.Close()))
                                    Else
                                        ' failed. Try Again.
-                                       lbl_Message.Text = "Failed to verify transaction. Retrying transaction..."
+                                       Me.Invoke(New MethodInvoker(Sub() lbl_Message.Text = "Failed to verify transaction. Retrying transaction..."))
                                        Threading.Thread.Sleep(1000)
-                                       lbl_Message.Text = "Waiting for server's confirmation..."
+                                       Me.Invoke(New MethodInvoker(Sub() lbl_Message.Text = "Waiting for server's confirmation..."))
 
                                        ' Start Query Timer
-                                       _Querytimer.StartTimer()
+                                       Me.Invoke(New MethodInvoker(Sub() _Querytimer.StartTimer()))
                                        IsTransactionSuccess = False
                                    End If
                                End Sub,
@@ -113,7 +113,7 @@ Public Class frmSarawakPayRefundWaitConfirmation
 
                                    Me.Close()
                                End Sub,
-            TaskContinuationOptions.OnlyOnFaulted)
+            Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext())
 
         queryTask.Start()
     End Sub
@@ -154,10 +154,14 @@ Public Class frmSarawakPayRefundWaitConfirmation
         Try
             Dim cancelTask = New Task(Of SarawakPayAPI.POCO.BarCodePaymentAction_CloseOrder_Response)(Function() DoCancel(sPayOrderNo))
             cancelTask.ContinueWith(Sub(t)
-                                        ProcessCancelResponse(t.Result)
+                                        If t.IsFaulted Then
+                                            CatchError(97100, "Error in SarawakPay Cancel refund transaction.", t.Exception.ToString())
+                                        Else
+                                            ProcessCancelResponse(t.Result)
+                                        End If
                                         Me.Close()
                                     End Sub,
-                TaskContinuationOptions.ExecuteSynchronously)
+                Threading.CancellationToken.None, TaskContinuationOptions.None, TaskScheduler.FromCurrentSynchronizationContext())
 
             cancelTask.Start()
         Catch ex As Exception
