@@ -42,15 +42,19 @@ Public Class frmScanCard
                 If reader.selectCard(reportStr) Then
                     If reader.LoginCard(10) Then
                         If reader.readCard(41, miFareCardNo) Then
-                            chkScan.Checked = True
                             Dim sqlString As String = "Select * from Vloy_mt_Member where NonActive='False' and CardNo=" & stQuotedStr(miFareCardNo)
 
                             Dim dtb As DataTable = OpenSql(sqlString)
                             If dtb.Rows.Count = 0 Then
-                                If ShowConfirmDialog("The MiFare card is inactive or do not exist at all.") = Windows.Forms.DialogResult.Yes Then
+                                repeatTimer.Enabled = False
+                                Time.Enabled = False
+                                Dim answer As Windows.Forms.DialogResult = ShowConfirmDialog("The MiFare card is inactive or do not exist at all.")
+                                Time.Enabled = True
+                                If answer = Windows.Forms.DialogResult.Yes Then
 
                                     Return
                                 End If
+                                Return
                             End If
                             If reader.LoginCard(9) Then
 
@@ -62,6 +66,7 @@ Public Class frmScanCard
 
 
                                     frmPayment.txtPaymentAmount.Text = Convert.ToDouble(frmPayment.disPec / 100) * frmPayment.lblTotal.Text
+                                    chkScan.Checked = True
 
                                 Else
                                     If ShowConfirmDialog("The MiFare card is failed to read") = Windows.Forms.DialogResult.Yes Then
