@@ -326,6 +326,9 @@ Public Class frmSerialNumberInput
                 ' This suspends grid refresh during the loop. The Finally always resumes it, even
                 ' after an exception.
                 gvSerial.BeginDataUpdate()
+                ' Input is blocked while DoEvents runs, so clicks and keys cannot start a second run
+                ' or close the form mid-loop.
+                Me.Enabled = False
                 Dim bCheckNumberOK As Boolean = True
                 ' The first pass checks every serial before any are added, so a range is
                 ' all-or-nothing. It stops at the first failure. A serial that is unavailable
@@ -358,6 +361,7 @@ Public Class frmSerialNumberInput
                 ' This fills the bar even when the first pass stopped early.
                 pbarMaster.Position = pbarMaster.Properties.Maximum
             Finally
+                Me.Enabled = True
                 gvSerial.EndDataUpdate()
             End Try
         Catch ex As Exception
