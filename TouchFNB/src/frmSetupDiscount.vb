@@ -26,9 +26,14 @@ Public Class frmSetupDiscount
         If ShowConfirmDialog("Are you sure to delete this Record?") = Windows.Forms.DialogResult.Yes Then
             'master
             If bsMaster.Count > 0 Then
-                bsMaster.RemoveCurrent()
-                ' The delete reaches the database at once, with no separate Save step.
-                AcDiscountTableAdapter.Update(FNBDataSet.AcDiscount)
+                Try
+                    bsMaster.RemoveCurrent()
+                    ' The delete reaches the database at once, with no separate Save step.
+                    AcDiscountTableAdapter.Update(FNBDataSet.AcDiscount)
+                Catch ex As Exception
+                    FNBDataSet.AcDiscount.RejectChanges()
+                    MessageBox.Show(ex.Message, "Error Deleting Record")
+                End Try
             End If
         End If
     End Sub
@@ -41,9 +46,11 @@ Public Class frmSetupDiscount
 
         Try
             datRow.BeginEdit()
-            datRow("CreateBy") = frmLogin.sCashier
+            If datRow.RowState = DataRowState.Detached OrElse datRow.RowState = DataRowState.Added Then
+                datRow("CreateBy") = frmLogin.sCashier
+                datRow("CreateDate") = Now
+            End If
             datRow("EditBy") = frmLogin.sCashier
-            datRow("CreateDate") = Now
             datRow("Editdate") = Now
 
             datRow("AcDiscountDesc") = txtAcDiscountDesc.Text.Trim
@@ -194,7 +201,7 @@ Public Class frmSetupDiscount
                 End If
 
             Case (Keys.Enter) 'save
-                If Control.ModifierKeys = Keys.Control Then
+                If Control.ModifierKeys = Keys.Control AndAlso btnSave.Enabled Then
                     btnSave_Click(sender, e)
                 End If
 
@@ -222,12 +229,12 @@ Public Class frmSetupDiscount
             Case (Keys.F10)
 
             Case (Keys.PageUp) 'first
-                If Control.ModifierKeys = Keys.Control Then
+                If Control.ModifierKeys = Keys.Control AndAlso btnFirst.Enabled Then
                     btnFirst_Click(sender, e)
                 End If
 
             Case (Keys.PageDown) 'last
-                If Control.ModifierKeys = Keys.Control Then
+                If Control.ModifierKeys = Keys.Control AndAlso btnLast.Enabled Then
                     btnLast_Click(sender, e)
                 End If
 
@@ -252,10 +259,12 @@ Public Class frmSetupDiscount
 
         ' The colour field holds a signed ARGB integer as text. For example, opaque red is -65536
         ' (0xFFFF0000), and the default "0" gives fully transparent black.
-        ColorDialog1.Color = Color.FromArgb(CInt(Me.txtDisplayButtonBgColor.Text))
+        Dim argb As Integer = 0
+        Integer.TryParse(Me.txtDisplayButtonBgColor.Text, argb)
+        ColorDialog1.Color = Color.FromArgb(argb)
         If ColorDialog1.ShowDialog = DialogResult.OK Then
             ' ToArgb returns an Integer, which is written back as its decimal text so it
-            ' round-trips through CInt above.
+            ' round-trips through the parse above.
             Me.txtDisplayButtonBgColor.Text = ColorDialog1.Color.ToArgb
         End If
     End Sub
