@@ -146,9 +146,9 @@ Partial Public Class frmSetupWizard
             End If
         End If
 
-        ' FindString matches a prefix and ignores case. A terminal "T1" is not added if "T10" is
-        ' already listed.
-        If cboSolvaDexTerminal.FindString(txtTerminal.Text) < 0 Then cboSolvaDexTerminal.Items.Add(txtTerminal.Text)
+        ' FindStringExact matches the whole name and ignores case. A terminal "T1" is still added
+        ' if "T10" is already listed.
+        If cboSolvaDexTerminal.FindStringExact(txtTerminal.Text) < 0 Then cboSolvaDexTerminal.Items.Add(txtTerminal.Text)
     End Sub
 
 End Class
