@@ -692,6 +692,15 @@ Partial Public Class frmSetupWizard
             ' The terminal row is taken as the first row for the name in txtTerminal. txtTerminal
             ' must hold this terminal's name before LoadSetting runs, and every drTerminalSetting
             ' read below uses this one row.
+            If dtTerminalSetting.Rows.Count = 0 Then
+                ' A terminal without a row yet (the wizard's save adds it) reads as a new row: empty
+                ' text, zero amounts, no dates and no cash limit.
+                dtTerminalSetting.Rows.Add(dtTerminalSetting.NewRow())
+                For Each dc As DataColumn In dtTerminalSetting.Columns
+                    If dc.DataType Is GetType(String) Then dtTerminalSetting.Rows(0)(dc) = "" Else If dc.DataType IsNot GetType(Date) Then dtTerminalSetting.Rows(0)(dc) = 0
+                Next
+                dtTerminalSetting.Rows(0)("TerminalCashLimitAlert") = "0"
+            End If
             drTerminalSetting = dtTerminalSetting.Rows(0)
             If dtTerminalSetting.Rows.Count > 0 Then
                 ' Only these two flags sit inside the row-count check.
