@@ -97,16 +97,16 @@ Partial Public Class frmSetupWizard
         If CheckCreditCardInfo(tbCreditCardInput.Text, cboCreditCardStart.Text, cboCreditCardEnd.Text, cboCardNumChar.Text, cboCardNameChar.Text) Then
             Dim sTempCard As String() = FilterCreditCardInfo(tbCreditCardInput.Text, cboCreditCardStart.Text, cboCreditCardEnd.Text, cboCardNumChar.Text, cboCardNameChar.Text, chkMaskCardNum.Checked)
             If sTempCard(0) <> String.Empty And chkMaskCardNum.Checked = False Then
-                If sTempCard(0).Length >= 16 Then
+                If sTempCard(0).Length >= 17 Then
                     txtcardNum.Text = sTempCard(0).Substring(1, 16)
                 Else
-                    txtcardNum.Text = sTempCard(0).Substring(1, 15)
+                    txtcardNum.Text = sTempCard(0).Substring(1)
                 End If
             ElseIf sTempCard(0) <> String.Empty And chkMaskCardNum.Checked = True Then
-                If sTempCard(0).Length >= 16 Then
+                If sTempCard(0).Length >= 17 Then
                     txtcardNum.Text = "************" + sTempCard(0).Substring(13, 4)
                 Else
-                    txtcardNum.Text = "************" + sTempCard(0).Substring(13, 3)
+                    txtcardNum.Text = "************" + sTempCard(0).Substring(Math.Max(1, sTempCard(0).Length - 3))
                 End If
             End If
             Dim sCardName As String = String.Empty
