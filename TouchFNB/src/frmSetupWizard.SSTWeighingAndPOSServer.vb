@@ -159,7 +159,7 @@ Partial Public Class frmSetupWizard
             Else
                 ' Positions are 1-based and inclusive. For example, From 3 and To 7 gives
                 ' Substring(2, 5), which is characters 3 to 7 of the reading.
-                lblWeighingQtyResult.Text = sWeighingReadBuffer.Substring(CInt(txtWeighingQtyPositionFrom.Value) - 1, (CInt(txtWeighingQtyPositionTo.Value) - CInt(txtWeighingQtyPositionFrom.Value)) + 1)
+                lblWeighingQtyResult.Text = txtWeighingDisplayResult.Text.Substring(CInt(txtWeighingQtyPositionFrom.Value) - 1, (CInt(txtWeighingQtyPositionTo.Value) - CInt(txtWeighingQtyPositionFrom.Value)) + 1)
                 If Not IsNumeric(lblWeighingQtyResult.Text) Then ShowWaitDialog("Please set the correct position to avoid any unnecessary issue happen.", True, "")
             End If
         End If
