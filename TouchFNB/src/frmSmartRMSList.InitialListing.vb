@@ -32,10 +32,10 @@ Partial Public Class frmSmartRMSList
         If dt.Rows.Count > 0 Then
             Dim mButtonWidth As Integer = 100
             Dim mButtonContainerWidth As Integer = pnlButtonListing.Width
-            ' "/" is floating division, and assigning it to Integer rounds rather than truncates.
-            ' For example, a 340-wide panel gives 330 / 110 = 3 columns. The panel must be wide
-            ' enough to give at least 1 here, because the Mod below divides by this value.
-            Dim mButtonCountVert As Integer = (mButtonContainerWidth - 10) / (mButtonWidth + 10)
+            ' "\" is integer division, so the count truncates to the columns that fit whole.
+            ' For example, a 340-wide panel gives 330 \ 110 = 3 columns. A panel under 120 wide,
+            ' as the designer's 119 is, still gets 1, because the Mod below divides by this value.
+            Dim mButtonCountVert As Integer = Math.Max(1, (mButtonContainerWidth - 10) \ (mButtonWidth + 10))
 
             Dim mNewVertRowCount As Integer = 1
             Dim mNewHorizColumnCount As Integer = 1
