@@ -332,9 +332,8 @@ Partial Public Class frmSmartRMSList
         ' Only TA500 rows still marked Pending are sent. Rows set to Success or Submitted below
         ' are never sent again.
         DTPending = OpenSql("Select * from AcRazerRMSUploadTNGTrxRecords where SubmitStatus = 'Pending' and MessageCode = 'TA500'")
-        Try
-
-            For Each dr As DataRow In DTPending.Rows
+        For Each dr As DataRow In DTPending.Rows
+            Try
                 Dim sResult As String
                 sResult = SRMSMngr.DoUploadTNGCardTrx("TA500",
                                                       dr.Item("RefereceID"),
@@ -378,10 +377,10 @@ Partial Public Class frmSmartRMSList
 
                     End If
                 End If
-            Next
-        Catch ex As Exception
-
-        End Try
+            Catch ex As Exception
+                FuncLib.InsertError(70100, "RMS Error", "UpdatePendingRecords() - " & ex.Message)
+            End Try
+        Next
 
     End Sub
 
