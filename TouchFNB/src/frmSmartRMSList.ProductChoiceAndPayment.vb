@@ -65,7 +65,7 @@ Partial Public Class frmSmartRMSList
             TriggerStockReqVerify(mButton.CodeValue)
         ElseIf mButton.TriggerAPI = "TNGReload" Then
             objSmartRMS = New SmartRMS
-            If objSmartRMS.TNGMerchantTerminalId = "" And objSmartRMS.TNGMerchantSecretKey = "" Then
+            If objSmartRMS.TNGMerchantTerminalId = "" Or objSmartRMS.TNGMerchantSecretKey = "" Then
                 FuncLib.ShowWaitDialog("TouchNGo Reload Setting not configured! Please Contact Administrator for more info.", True, "")
                 Exit Sub
             End If
