@@ -94,6 +94,7 @@ Partial Public Class frmSmartRMSList
                         frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                         frmPayment.btnAdd.PerformClick()
                     Catch
+                        Throw
                     Finally
                         frmMain.IsRMSTrx = False
                         frmPayment.Close()
