@@ -97,6 +97,14 @@ Partial Public Class frmSmartRMSList
                             ' TA301 branch. The call is not awaited and returns at its first
                             ' Await.
                             ProcessTNGReload()
+                        Else
+                            FuncLib.CloseWaitDialog()
+                            Me.Enabled = True
+                            TouchNGoReloadResponse = ""
+                            frmSmartRMSProcess.Show()
+                            frmSmartRMSProcess.lblfunction.Text = "Razer Merchant Service "
+                            frmSmartRMSProcess.ProcessJsonResult(strResponse, 1, result("respCode"))
+                            Application.DoEvents()
                         End If
                     End If
                 Else
@@ -109,6 +117,8 @@ Partial Public Class frmSmartRMSList
                     Application.DoEvents()
                 End If
             Else
+                FuncLib.CloseWaitDialog()
+                Me.Enabled = True
                 FuncLib.ShowWaitDialog("Failed to Verify online, Please try again.", True)
                 TouchNGoReloadResponse = ""
                 Exit Sub
@@ -284,6 +294,7 @@ Partial Public Class frmSmartRMSList
 
                 ' Finally always clears IsRMSTrx and closes frmPayment, even when adding the
                 ' payment throws.
+                Dim isPaymentAdded As Boolean = False
                 Try
                     'Call frmMain to simulate the POS fucntion.
                     frmMain.IsRMSTrx = True
@@ -291,18 +302,22 @@ Partial Public Class frmSmartRMSList
                     frmPayment.cboPaymentType.SelectedIndex = 0
                     frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                     frmPayment.btnAdd.PerformClick()
-                Catch
+                    isPaymentAdded = True
+                Catch ex As Exception
+                    FuncLib.ShowWaitDialog("Adding Payment Failed, " + ex.Message, True)
                 Finally
                     frmMain.IsRMSTrx = False
                     frmPayment.Close()
                 End Try
 
-                frmMain.lblTotal.Text = "Change: "
-                frmMain.lblAmount.Text = FormatNumber(CDec(txtChange.Text), 2)
+                If isPaymentAdded Then
+                    frmMain.lblTotal.Text = "Change: "
+                    frmMain.lblAmount.Text = FormatNumber(CDec(txtChange.Text), 2)
 
-                ' FormatNumber with -1 uses the regional default for the number of decimal places.
-                FuncLib.CustomerDisplay("Pay: " + FormatNumber(CDec(txtCash.Text), -1), "Change: " + FormatNumber(CDec(txtChange.Text), -1))
-                frmMain.EnableDisplay(True)
+                    ' FormatNumber with -1 uses the regional default for the number of decimal places.
+                    FuncLib.CustomerDisplay("Pay: " + FormatNumber(CDec(txtCash.Text), -1), "Change: " + FormatNumber(CDec(txtChange.Text), -1))
+                    frmMain.EnableDisplay(True)
+                End If
                 btnPayment.Enabled = False
                 TNGLIB.UpdateLastTransactionDate(TrxDatetime)
                 FuncLib.CloseWaitDialog()
