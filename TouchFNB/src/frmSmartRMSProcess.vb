@@ -23,7 +23,7 @@ Public Class frmSmartRMSProcess
             ' A "00" code leaves the title and message blank.
             If sResult <> "00" Then
                 lblfunction.Text = "Error"
-                rtbMessage.Text = SmartRMS.GetErrorCodeInfo(Json("respCode").ToString())
+                rtbMessage.Text = SmartRMS.GetErrorCodeInfo(If(sResult, ""))
             End If
 
         ElseIf ProcessType = 1 Then
