@@ -57,9 +57,9 @@ Public Class frmSmartXilnexUploadSale
         Next
         FuncLib.CloseWaitDialog(Me)
         GrdXilnexPending.DataSource = Nothing
-        ' The inner join to history means a document with no recorded attempt is not listed here.
-        ' This query applies no IsDepositTransaction filter.
-        dtSale = OpenSql("Select axss.DocumentNo, axss.LastSubmitedTime, axssh.ErrorMessage  from AcXilnexSalesSubmit axss join (select DocumentNo,ErrorMessage from AcXilnexSalesSubmitHist a where a.AttemptDate = (Select max(b.AttemptDate) from AcXilnexSalesSubmitHist b where b.DocumentNo  = a.DocumentNo ) ) axssh on axss.DocumentNo = axssh.DocumentNo  where IsNull(XilnexDocumentNo,'') = '' and IsNull(ResponseStatus,'') = ''")
+        ' The left join to history keeps never-attempted sales, with an empty error.
+        ' This query lists only sales whose m.IsDepositTransaction is 'N', as on Load.
+        dtSale = OpenSql("Select axss.DocumentNo, axss.LastSubmitedTime, axssh.ErrorMessage  from AcXilnexSalesSubmit axss left join (select DocumentNo,ErrorMessage from AcXilnexSalesSubmitHist a where a.AttemptDate = (Select max(b.AttemptDate) from AcXilnexSalesSubmitHist b where b.DocumentNo  = a.DocumentNo ) ) axssh on axss.DocumentNo = axssh.DocumentNo left join Accsm m on axss.Documentno = m.Documentno  where IsNull(XilnexDocumentNo,'') = '' and IsNull(ResponseStatus,'') = '' and m.IsDepositTransaction = 'N'")
         GrdXilnexPending.DataSource = dtSale
 
         iCount = dtVoucher.Rows.Count
