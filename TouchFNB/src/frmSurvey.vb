@@ -232,6 +232,10 @@ Public Class frmSurvey
             ' If results already exist for the current document, the survey is treated as done and
             ' nothing is saved again.
             If dt.Rows.Count > 0 Then
+                If frmMain.FNBDataSet.AcCSMSurveyResult.GetChanges() IsNot Nothing Then
+                    Dim daPending As New AcCSMSurveyResultTableAdapter
+                    daPending.Update(frmMain.FNBDataSet.AcCSMSurveyResult)
+                End If
                 frmMain.IsDoneSurvey = True
                 Me.Dispose()
                 Exit Sub
@@ -275,7 +279,12 @@ Public Class frmSurvey
                         drSurveyResult("AcSurveyQuestionID") = SAB.QuestionID
                         drSurveyResult("AcSurveyAnswerID") = SAB.AnswerID
                         drSurveyResult("SurveyQuestion") = SAB.QuestionText
-                        drSurveyResult("SurveyAnswer") = SAB.Text
+                        Dim iIndex As Integer = IndexedAnswerRadioButton.IndexOf(SAB)
+                        If iIndex >= 0 And iIndex <= MaxIndexSize - 1 Then
+                            drSurveyResult("SurveyAnswer") = SAB.Text.Substring(((iIndex + 1) & ". ").Length)
+                        Else
+                            drSurveyResult("SurveyAnswer") = SAB.Text
+                        End If
                         ' Times are stored as DateTime.ToString text, so the format follows the
                         ' current culture.
                         drSurveyResult("SurveyStartDate") = StartingTime.ToString
@@ -284,10 +293,10 @@ Public Class frmSurvey
                         frmMain.FNBDataSet.AcCSMSurveyResult.Rows.Add(drSurveyResult)
                     End If
                 Next
-                ' Update runs once per question. Rows saved by an earlier call are no longer
-                ' pending, so each call sends only the newly added rows.
-                daSurveyResult.Update(frmMain.FNBDataSet.AcCSMSurveyResult)
             Next
+            ' Update runs once, after every question's row has been added. Rows saved by an
+            ' earlier call are no longer pending, so a later call sends only the unsaved rows.
+            daSurveyResult.Update(frmMain.FNBDataSet.AcCSMSurveyResult)
 
             frmMain.IsDoneSurvey = True
             Me.Dispose()
@@ -341,8 +350,8 @@ Public Class frmSurvey
                     ' example, with two questions of four answers, the second question's buttons
                     ' are numbered 5–8.
                     If iDisplayNumber >= 0 And iDisplayNumber <= MaxIndexSize - 1 Then
-                        ' The prefix becomes part of Text, so the SurveyAnswer saved at submit
-                        ' includes it, for example "1. ".
+                        ' The prefix becomes part of Text, for example "1. "; submit removes it
+                        ' before saving SurveyAnswer.
                         SAB.Text = (iDisplayNumber + 1) & ". " & SAB.Text
                         iDisplayNumber = iDisplayNumber + 1
                     End If

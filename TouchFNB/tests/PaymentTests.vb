@@ -343,7 +343,7 @@ Public Class PaymentTests
             Exec("DELETE FROM AcSurveyCampaign")
         End Try
         Dim answers = Query("SELECT ItemNo, AcSurveyQuestionID, SurveyAnswer FROM AcCSMSurveyResult ORDER BY ItemNo").Rows.Cast(Of DataRow)
-        Assert.Equal({"1 Q1 1. Good", "2 Q2 2. Yes"}, answers.Select(Function(r) String.Join(" ", r.ItemArray)).ToArray())
+        Assert.Equal({"1 Q1 Good", "2 Q2 Yes"}, answers.Select(Function(r) String.Join(" ", r.ItemArray)).ToArray())
         Assert.Equal("C", Saved().Sale.Rows.Cast(Of DataRow).Single()("Status"))
     End Sub
 
