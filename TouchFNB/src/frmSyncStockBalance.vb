@@ -53,12 +53,12 @@ Public Class frmSyncStockBalance
             FinTb = acCmd.ExecuteDataTable(msg)
             If FinTb.Rows.Count > 0 Then
                 For i As Integer = 0 To FinTb.Rows.Count - 1
-                    ProgressPanel.Description = "Synchronize Stock balance Record " & i.ToString & " of " & FinTb.Rows.Count.ToString
+                    ProgressPanel.Description = "Synchronize Stock balance Record " & (i + 1).ToString & " of " & FinTb.Rows.Count.ToString
 
                     ' Delete then insert replaces the row for each returned stock; rows for stocks
                     ' not returned are left as they were.
                     OpenSql("Delete From AcStkBalanceSync where StockId = " & stQuotedStr(FinTb.Rows(i)("AcStockId")))
-                    OpenSql("Insert Into AcStkBalanceSync (StockId,Balance,SyncDate) values(" & stQuotedStr(FinTb.Rows(i)("AcStockId")) & "," & FinTb.Rows(i)("TotalQty") & ",Getdate())")
+                    OpenSql("Insert Into AcStkBalanceSync (StockId,Balance,SyncDate) values(" & stQuotedStr(FinTb.Rows(i)("AcStockId")) & "," & If(IsDBNull(FinTb.Rows(i)("TotalQty")), "NULL", Convert.ToString(FinTb.Rows(i)("TotalQty"), System.Globalization.CultureInfo.InvariantCulture)) & ",Getdate())")
 
                     Application.DoEvents()
                 Next
