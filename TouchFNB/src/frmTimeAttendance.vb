@@ -213,8 +213,11 @@ Public Class frmTimeAttendance
                     frmLogin.conn.Open()
                 End If
 
-                cmd.ExecuteNonQuery()
-                frmLogin.conn.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    frmLogin.conn.Close()
+                End Try
 
                 lblCurrentType.Text = sCurrentSwapType
 
@@ -347,7 +350,10 @@ Public Class frmTimeAttendance
                     cmd.Parameters.Add("@Code", SqlDbType.VarChar, 20).Value = dtPersonal.Rows(0)("Code")
                     cmd.Parameters.Add("@LastSwapDate", SqlDbType.DateTime, 4).Value = dCurrentDate
                     cmd.Parameters.Add("@IsForceOut", SqlDbType.VarChar, 1).Value = "N"
-                    cmd.Connection.Open()
+                    If cmd.Connection.State = ConnectionState.Closed Then
+                        cmd.Connection.Open()
+                    End If
+                    Try
                     ' The labels and the input block update only when exactly one row was
                     ' inserted.
                     If cmd.ExecuteNonQuery = 1 Then
@@ -360,7 +366,9 @@ Public Class frmTimeAttendance
                         canLogIn = False
                         SwipeCacheTime.Enabled = True
                     End If
-                    cmd.Connection.Close()
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
                 Else
                     ' A status check for someone with no history only shows who they are. Nothing
                     ' is written.
