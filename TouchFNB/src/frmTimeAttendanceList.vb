@@ -116,6 +116,14 @@ Public Class frmTimeAttendanceList
                                 "  FROM AcTimeAttend " & _
                                 " WHERE (SwapTimeOut Is NULL) AND FORCEOUTBY IS NULL AND FORCEOUTDATE IS NULL"
         temTable = ExecuteSQLCommand(SQLstr)
+        For i As Integer = temTable.Rows.Count - 1 To 0 Step -1
+            For Each moved As DataRow In currTable.Rows
+                If moved.Item("Name").ToString() = temTable.Rows(i).Item("NAME").ToString() Then
+                    temTable.Rows.RemoveAt(i)
+                    Exit For
+                End If
+            Next
+        Next
 
         dgSearch.DataBindings.Clear()
         ' The right-hand list is not reloaded, so staff already moved there stay selected.
@@ -146,7 +154,7 @@ Public Class frmTimeAttendanceList
         If dgSearch.SelectedRows.Count > 0 Then
             ' The index changes only on a mouse click. After each move it returns to 0, so the
             ' next move takes the first row unless another row is clicked.
-            index = dgSearch.SelectedRows(0).Index
+            index = temTable.Rows.IndexOf(CType(dgSearch.SelectedRows(0).DataBoundItem, DataRowView).Row)
         End If
     End Sub
 
@@ -172,7 +180,7 @@ Public Class frmTimeAttendanceList
 
     Private Sub dgClockOutList_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgClockOutList.MouseClick
         If dgClockOutList.SelectedRows.Count > 0 Then
-            backIndex = dgClockOutList.SelectedRows(0).Index
+            backIndex = currTable.Rows.IndexOf(CType(dgClockOutList.SelectedRows(0).DataBoundItem, DataRowView).Row)
         End If
     End Sub
 
@@ -221,7 +229,6 @@ Public Class frmTimeAttendanceList
             If dgClockOutList.Rows.Count = 0 Then Return
             dgSearch.DataBindings.Clear()
             dgClockOutList.DataBindings.Clear()
-            temTable.Clear()
             For i As Integer = 0 To currTable.Rows.Count - 1
                 temTable.ImportRow(currTable.Rows(i))
             Next
