@@ -120,6 +120,12 @@ Public Class frmTotalDiscount
             Me.txtInput.Text = "0"
         End If
 
+        If Not IsNumeric(Me.txtInput.Text) Then
+            FuncLib.ShowWaitDialog("Invalid Discount Amount.", True, "")
+            Me.txtInput.Focus()
+            Exit Sub
+        End If
+
         ' Rejects more than two decimals. For example, 1.234 rounds to 1.23, which differs, so it
         ' is refused.
         If CDbl(Me.txtInput.Text) <> FuncLib.stRound(CDbl(Me.txtInput.Text), 2) Then
@@ -145,6 +151,11 @@ Public Class frmTotalDiscount
             AcCSPAmount += BDr.Item("ItemAmount")
             frmMain.BSAccsD.MoveNext()
         Next
+
+        If AcCSPAmount = 0 Then
+            FuncLib.ShowWaitDialog("No Amount to Discount.", True, "")
+            Exit Sub
+        End If
 
         Dim DrAccsM As DataRow
         DrAccsM = CType(frmMain.BSAccsm.Current, DataRowView).Row
