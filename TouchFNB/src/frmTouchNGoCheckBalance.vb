@@ -51,10 +51,10 @@ Public Class frmTouchNGoCheckBalance
         mRespLength = 0
         mRespState = 0
         Control.CheckForIllegalCrossThreadCalls = False
-        ' If either credential is blank, the form is disposed during Load and never used.
+        ' If either credential is blank, the form is closed during Load and never used.
         If sTouchNGOAccessID = "" Or sTouchNGOTerminalID = "" Then
             ShowWaitDialog("TouchNGo TerminalID or Access Code is Blank." & vbLf & "TouchNGO Check Balance Failed.", True, "")
-            Call Me.Dispose()
+            Call Me.Close()
         End If
     End Sub
 
@@ -185,8 +185,8 @@ Public Class frmTouchNGoCheckBalance
         End Try
     End Sub
     ''' <summary>
-    ''' Runs on a serial-port worker thread, not the UI thread. Setting labels from here relies on
-    ''' CheckForIllegalCrossThreadCalls being turned off in the Load handler.
+    ''' Runs on a serial-port worker thread, not the UI thread. Reply handling that touches the
+    ''' form is passed to the UI thread with BeginInvoke.
     ''' </summary>
     Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Dim readBuffer As Integer
@@ -227,12 +227,13 @@ Public Class frmTouchNGoCheckBalance
                     strCRC = NewTouchNGO.StringToByteArray(rcvStr.Substring(mRespLength - 4, 4), 4)
 
                     If [String].Format("{0:X4}", temp) = rcvStr.Substring(mRespLength - 4, 4) Then
-                        ProcessTouchNGOResponse(rcvStr)
+                        Me.BeginInvoke(New Action(Of String)(AddressOf ProcessTouchNGOResponse), rcvStr)
                     Else
                         errStr = "CRC error! - Expecting "
                         errStr += [String].Format("0x{0:X4}", temp)
                         errStr += ", received 0x" + rcvStr.Substring(mRespLength - 4, 4)
-                        CatchError(29999, "TouchNGO CRC Error", errStr)
+                        Dim crcMsg As String = errStr
+                        Me.BeginInvoke(New Action(Sub() CatchError(29999, "TouchNGO CRC Error", crcMsg)))
 
                     End If
 
@@ -252,9 +253,9 @@ Public Class frmTouchNGoCheckBalance
             MessageBox.Show(ex.ToString(), "Exception")
         End Try
 
-        ' The port is closed after every read burst, so btnCheckNow_Click reopens it for each
+        ' The port is closed once no frame is in progress, so btnCheckNow_Click reopens it for each
         ' check.
-        If SerialPort1.IsOpen Then
+        If mRespState = 0 AndAlso SerialPort1.IsOpen Then
             SerialPort1.Close()
         End If
     End Sub
