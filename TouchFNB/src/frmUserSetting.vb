@@ -134,6 +134,7 @@ Public Class frmUserSetting
     End Sub
 
     Private Sub btnNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNewDoc.Click, btnNew.Click
+        sValue = ""
         OnNewEdit()
         BSAcPersonal.AddNew()
         ' Mono's BindingSource stays on the old row after AddNew: the new row, added last, is made current.
@@ -149,7 +150,7 @@ Public Class frmUserSetting
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEdit.Click
-        OnNewEdit()
+        Call btnEditDoc_Click(sender, e)
     End Sub
 
     Private Sub OnShow()
@@ -243,9 +244,11 @@ Public Class frmUserSetting
                 dt = OpenSql("Select dbo.fn_Encriptar(" & stQuotedStr(txtPassword.Text) & ") as FNBPassword")
                 .Item("FNBPassword") = dt.Rows(0).Item("FNBPassword").ToString
 
-                .Item("CreateBy") = frmLogin.sCashier
+                If .RowState = DataRowState.Detached Or .RowState = DataRowState.Added Then
+                    .Item("CreateBy") = frmLogin.sCashier
+                    .Item("CreateDate") = Now
+                End If
                 .Item("EditBy") = frmLogin.sCashier
-                .Item("CreateDate") = Now
                 .Item("Editdate") = Now
                 .Item("IsNew") = "Y"
                 .Item("AcPOSSysModuleButtonVisibilityTemplateMID") = beTempID.Text
@@ -318,6 +321,10 @@ Public Class frmUserSetting
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click, btnDeleteDoc.Click
+        If dgBrowse.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
+
         If stCanDelete("Accsm", "Cashier", dgBrowse.CurrentRow.Cells("Code").Value.ToString) = True Then
             Exit Sub
         End If
@@ -486,6 +493,7 @@ Public Class frmUserSetting
             beTempID.Text = dt.Rows(0).Item("AcPOSSysModuleButtonVisibilityTemplateMID").ToString
         End If
         sTempID = beTempID.Text
+        sValue = beTempID.Text
         OnNewEdit()
 
         Dim p As New DataTable
@@ -511,7 +519,10 @@ Public Class frmUserSetting
     Private Sub txtPassword_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles txtPassword.Leave
         If plview.Enabled = True Then
             If txtCode.Enabled = True Then
-                If stIsCodeExist("AcPersonal", "FNBPassword", txtPassword.Text) = True Then
+                Dim cmdPassword As New SmartPOSCommand("Select Code From AcPersonal Where FnBPassword = dbo.fn_Encriptar(@Password#s)")
+                cmdPassword.SetParameter("Password", txtPassword.Text)
+                If cmdPassword.ExecuteDataTable().Rows.Count > 0 Then
+                    ShowWaitDialog("Password Already Exists.", True, "")
                     txtPassword.Text = ""
                     txtPassword.Focus()
                 End If
@@ -576,7 +587,7 @@ Public Class frmUserSetting
     End Sub
 
     Private Sub tcbrowse_SelectedTabChanged(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.TabStripTabChangedEventArgs) Handles tcbrowse.SelectedTabChanged
-        If tcbrowse.SelectedTabIndex = 1 Then
+        If tcbrowse.SelectedTabIndex = 1 AndAlso BSAcPersonal.Current IsNot Nothing Then
             With CType(BSAcPersonal.Current, DataRowView).Row
                 If .Item("PicturePath").ToString <> "" Then
                     Try
