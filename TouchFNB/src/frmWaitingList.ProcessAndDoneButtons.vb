@@ -39,8 +39,8 @@ Partial Public Class frmWaitingList
                     dNewQty = 1
                 End If
             End If
-        ElseIf CDec(dr("UomQty")) = 1 Then
-            dNewQty = 1
+        ElseIf CDec(dr("UomQty")) > 0 Then
+            dNewQty = CDec(dr("UomQty"))
             sSendAll = "Y"
         End If
 
@@ -311,6 +311,7 @@ Partial Public Class frmWaitingList
             Dim StockCode As String = dr("StockID").ToString
             If IsWaitLstGroup = "N" Then
                 btnProcess_Click_1(sender, e)
+                Exit Sub
             Else
                 BSSearchWaitList.Filter = "StockID = '" & StockCode & "'"
                 BSSearchWaitList.MoveFirst()
