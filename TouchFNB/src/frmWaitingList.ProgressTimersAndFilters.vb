@@ -16,9 +16,12 @@ Partial Public Class frmWaitingList
         ' A Nothing printer is sent as an empty string so the parameter always has a value.
         cmd2.Parameters.AddWithValue("@Printer", If(sPrinter, ""))
 
-        If frmLogin.conn.State = ConnectionState.Closed Then frmLogin.conn.Open()
-        cmd2.ExecuteNonQuery()
-        frmLogin.conn.Close()
+        Try
+            If frmLogin.conn.State = ConnectionState.Closed Then frmLogin.conn.Open()
+            cmd2.ExecuteNonQuery()
+        Finally
+            frmLogin.conn.Close()
+        End Try
 
         BSSearchProgressList.MoveFirst()
 
@@ -159,6 +162,10 @@ Partial Public Class frmWaitingList
         If Not FuncLib.CheckUserAccess("10057") Then Exit Sub
 
         ' Stopping the countdown here means a manual refresh ends a filter hold early.
+        If TimerPrg.Enabled Then
+            TimerCallProgressList.Enabled = True
+            TimerChkProgressStatus.Enabled = True
+        End If
         TimerPrg.Enabled = False
         btnPrgRefresh.Text = "Refresh"
 
