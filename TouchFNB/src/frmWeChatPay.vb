@@ -84,8 +84,8 @@ Public Class frmWeChatPay
             End If
 
             ' Converts ringgit to cents. For example, 12.50 becomes 1250. Fractions of a cent are
-            ' dropped.
-            Dim amountMsg As Integer = Math.Floor(amount * 100)
+            ' rounded.
+            Dim amountMsg As Integer = Math.Round(amount * 100)
 
             ' 10 cents is RM0.10, the smallest amount accepted.
             If (amountMsg < 10) Then
@@ -204,7 +204,8 @@ Public Class frmWeChatPay
             Return bStatus
 
         Catch ex As Exception
-            ' Any other failure reports the payment as not reversed and shows nothing.
+            ' Any other failure reports the payment as not reversed and shows the error.
+            ShowWaitDialog("Payment Reversal Error. " & Environment.NewLine & ex.Message, True, "")
             Return False
         End Try
 
@@ -304,7 +305,7 @@ Public Class frmWeChatPay
     Private Sub txtBarcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtBarcode.KeyPress
         ' Enter sends the scan through the same checks as Pay Now, because barcode scanners
         ' usually end their input with Enter.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) AndAlso btnCheckNow.Enabled Then
             'Press enter is equal to btnCheckNow Click
             btnCheckNow_Click(btnCheckNow, New EventArgs)
 
@@ -345,16 +346,21 @@ Public Class frmWeChatPay
                 ProcessPayment_UIEnableSwitch(False)
 
                 ' The reversal is sent before the pending request's token is cancelled.
-                ReversePayment(_OrderId)
+                If Not ReversePayment(_OrderId) AndAlso MsgBox("Payment was not reversed. Close this payment as unpaid?", vbYesNo).Equals(MsgBoxResult.No) Then
+                    ProcessPayment_UIEnableSwitch(True)
+                    Exit Sub
+                End If
                 CancellationSource.Cancel()
 
+            Else
+                Exit Sub
             End If
 
 
         End If
 
         TransactionSuccess = False
-        ' The window closes as unpaid whether or not the cashier confirmed the reversal.
+        ' The window closes as unpaid once the cashier confirms the cancellation.
         Me.Close()
 
 
@@ -466,23 +472,22 @@ Public Class frmWeChatPay
 
             Dim strMsg As String = ReturnCodeMessage(statusCodeId)
 
-            ' Only statuses known to ReturnCodeMessage (401, 403 and 422) produce text. Any other
-            ' status that comes with a response returns an empty string.
+            ' Only statuses known to ReturnCodeMessage (401, 403 and 422) add cashier instructions.
+            finalErrorMsg += String.Format("Status Code : {0}", statusCodeId) & Environment.NewLine
+
+            finalErrorMsg += String.Format("Status Description : {0}", CType(webEx.Response, HttpWebResponse).StatusDescription) & Environment.NewLine
+
+            Dim serverResponse As String = ""
+            Using readStream = New System.IO.StreamReader(webEx.Response.GetResponseStream(), System.Text.Encoding.UTF8)
+                serverResponse += readStream.ReadToEnd()
+            End Using
+
+            Dim objResponse = CType(JsonConvert.DeserializeObject(serverResponse, GetType(ErrorMessageAPI)), ErrorMessageAPI)
+            If objResponse IsNot Nothing Then
+                finalErrorMsg += "Error Code : " & objResponse.Error.message & Environment.NewLine
+                finalErrorMsg += "Error Description : " & objResponse.Error.message & Environment.NewLine
+            End If
             If strMsg.Length > 0 Then
-                finalErrorMsg += String.Format("Status Code : {0}", statusCodeId) & Environment.NewLine
-
-                finalErrorMsg += String.Format("Status Description : {0}", CType(webEx.Response, HttpWebResponse).StatusDescription) & Environment.NewLine
-
-                Dim serverResponse As String = ""
-                Using readStream = New System.IO.StreamReader(webEx.Response.GetResponseStream(), System.Text.Encoding.UTF8)
-                    serverResponse += readStream.ReadToEnd()
-                End Using
-
-                Dim objResponse = CType(JsonConvert.DeserializeObject(serverResponse, GetType(ErrorMessageAPI)), ErrorMessageAPI)
-                If objResponse IsNot Nothing Then
-                    finalErrorMsg += "Error Code : " & objResponse.Error.message & Environment.NewLine
-                    finalErrorMsg += "Error Description : " & objResponse.Error.message & Environment.NewLine
-                End If
                 finalErrorMsg += Environment.NewLine & strMsg & Environment.NewLine & Environment.NewLine
             End If
         Else
@@ -535,14 +540,14 @@ Public Class frmWeChatPay
 
     ''' <summary>
     ''' The length check is fixed at 20 whatever lengthToSub is. For a 25-character input with
-    ''' lengthToSub 20, it takes 20 characters starting at index 4.
+    ''' lengthToSub 20, it takes 20 characters starting at index 5.
     ''' </summary>
     Public Shared Function SubStringFromEndString(stringToSub As String, lengthToSub As Integer) As String
 
         Dim StringLength As Integer = stringToSub.Length
         Dim temp As String = stringToSub
         If StringLength > 20 Then
-            temp = stringToSub.Substring(StringLength - 1 - lengthToSub, lengthToSub)
+            temp = stringToSub.Substring(StringLength - lengthToSub, lengthToSub)
         End If
 
         Return temp
