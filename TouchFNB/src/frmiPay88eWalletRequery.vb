@@ -56,6 +56,8 @@ Public Class frmiPay88eWalletRequery
 
             End Select
 
+        Finally
+            SwitchProcessRequeryUI(False)
         End Try
 
         ' Only a non-Nothing result closes the dialog; after a handled exception the form stays
