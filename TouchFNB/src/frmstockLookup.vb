@@ -544,6 +544,7 @@ Public Class frmstockLookup
         ' Re-read at click time, unlike the field. This call uses DocumentDate, while the search
         ' uses DocumentTime.
         Dim mrow As DataRow = CType(frmMain.BSAccsm.Current, DataRowView).Row
+        If GridMainView1.RowCount = 0 Then Exit Sub
         Dim sPosPrice As Decimal = GridMainView1.GetFocusedRowCellValue("PosPrice").ToString()
         Dim StockID As String = GridMainView1.GetFocusedRowCellValue("Code").ToString
         Dim StockUOM As String = GridMainView1.GetFocusedRowCellValue("Uom").ToString
