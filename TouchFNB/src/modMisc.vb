@@ -44,8 +44,11 @@ Module modMisc
         Str2 = HexStrFromByteArray(Arr2)
 
         ' Each byte is exactly two hex characters, so a match at an even character position
-        ' straddles two bytes and is rejected. Only the first match is tested.
+        ' straddles two bytes and is skipped. The first byte-aligned match is used.
         F = InStr(1, Str1, Str2, vbTextCompare)
+        Do While F > 0 And F Mod 2 = 0
+            F = InStr(F + 1, Str1, Str2, vbTextCompare)
+        Loop
 
         If F = 0 Or F Mod 2 = 0 Then Return -1
 
@@ -65,9 +68,12 @@ Module modMisc
         Str2 = HexStrFromByteArray(Arr2)
 
         ' The search restarts from the start after each removal, so bytes that join into a new
-        ' occurrence are also removed. The loop stops at the first match that is not byte-aligned.
+        ' occurrence are also removed. The loop stops when no byte-aligned match remains.
         Do While True
             F = InStr(1, Str1, Str2, vbTextCompare)
+            Do While F > 0 And F Mod 2 = 0
+                F = InStr(F + 1, Str1, Str2, vbTextCompare)
+            Loop
             If F Mod 2 = 1 And F > 0 Then
                 ' Keeps the F - 1 characters before the match and everything after it.
                 Str1 = Left(Str1, F - 1) & Right(Str1, Len(Str1) - (F + Len(Str2) - 1))
