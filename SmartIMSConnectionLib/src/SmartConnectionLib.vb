@@ -442,6 +442,9 @@ Public Class SmartConnectionLib
             FInstance = New SmartConnectionLib(sTargetURL, sServiceName)
         Else
             FSmartClientChannel.TargetURL = sTargetURL
+            FInstance.ServerURL = sTargetURL
+            FInstance.ServiceName = sServiceName
+            FInstance.SmartRemoteService.ServiceName = sServiceName
         End If
         Return FInstance
     End Function
