@@ -12,9 +12,11 @@ Public Class SmartSQLClient
     End Function
 
     Public Shared Sub ReInitInstance(ByVal strConnectionString As String)
+        If FInstance IsNot Nothing AndAlso FInstance.FSmartSQLClientConnection IsNot Nothing Then FInstance.FSmartSQLClientConnection.Dispose()
         FInstance = New SmartSQLClient(strConnectionString)
     End Sub
     Public Shared Sub ReInitInstance()
+        If FInstance IsNot Nothing AndAlso FInstance.FSmartSQLClientConnection IsNot Nothing Then FInstance.FSmartSQLClientConnection.Dispose()
         FInstance = New SmartSQLClient(SmartClientEmbeddedDB.Instance.retrievePOSConnectionString)
     End Sub
 
