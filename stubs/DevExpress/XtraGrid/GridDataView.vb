@@ -21,6 +21,16 @@ Namespace DevExpress.XtraGrid.Views.Base
             If Not args.Handled Then MyBase.OnMouseDown(args)
         End Sub
 
+        ''' <summary>Mono's grid reads the clicked cell again after its CellMouseClick; a click whose handler
+        ''' removed that row (the sale's delete button on its last line) ends with the handler.</summary>
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            Dim row = HitTest(e.X, e.Y).RowIndex
+            Try
+                MyBase.OnMouseClick(e)
+            Catch ex As ArgumentOutOfRangeException When row >= Rows.Count
+            End Try
+        End Sub
+
         Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
             If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode Then Return True
             Return MyBase.IsInputKey(keyData)
