@@ -74,7 +74,7 @@ Partial Public Class frmO2OEComOnlineOrder
 
             ' Both run after ShowDialog returns, however the popup was closed.
             Me.bIsUserActionInProgress = False
-            Me.TimerRefresh.Start()
+            If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then Me.TimerRefresh.Start()
         Else
             ShowTrxDialog("No document is selected to proceed update order status.", True)
         End If
@@ -101,9 +101,9 @@ Partial Public Class frmO2OEComOnlineOrder
             myfrmO2OEComOnlineOrderSelfPickupStatusPopup.Close()
         End If
 
-        ' The timer restarts here even when the user declines the cancel and the popup stays open.
+        ' With auto refresh "Y", the timer restarts even when the user declines the cancel and the popup stays open.
         bIsUserActionInProgress = False
-        TimerRefresh.Start()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
     End Sub
 
 
