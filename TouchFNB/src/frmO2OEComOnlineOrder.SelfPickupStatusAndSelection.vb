@@ -62,7 +62,7 @@ Partial Public Class frmO2OEComOnlineOrder
                         ' branches below so later sales are not treated as online orders.
                         frmPayment.bIsOnlineOrderDocument = True
                         GoToSales(SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(iRow, "DocumentNo").ToString())
-                        frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
+                        If bIsSalesLoaded Then frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
 
                         If frmMain.bIsOnlineOrderPaymentComplete Then
                             frmPayment.bIsOnlineOrderDocument = False

@@ -13,6 +13,7 @@ Partial Public Class frmO2OEComOnlineOrder
     Private WithEvents formOnlineOrderPinPopup As New frmOnlineOrderPopupPin
 
     Dim bIsUserActionInProgress As Boolean = False
+    Dim bIsSalesLoaded As Boolean = False
 
     Dim WebAPIAccessToken As String = ""
     Dim bIsAuthenticationSuccess As Boolean = False
@@ -117,6 +118,7 @@ Partial Public Class frmO2OEComOnlineOrder
         Dim SalesPerson As String
         Dim FAcCsMRow As DataRow
 
+        bIsSalesLoaded = False
         If Me.SmartO2OEComOnlineOrderList.bsMaster.Count > 0 Then
             If CheckUserAccess("10075") = False Then Exit Sub
             Try
@@ -153,6 +155,7 @@ Partial Public Class frmO2OEComOnlineOrder
 
                 frmMain.ChangeGridRowColor()
                 frmMain.BSAccsD.MoveFirst()
+                bIsSalesLoaded = True
 
             Catch ex As Exception
                 CatchError(50054, "Error Retrieve Online Order", ex.Message)

@@ -230,7 +230,7 @@ Partial Public Class frmO2OEComOnlineOrder
                         GoToSales(sDocumentNo)
                         ' Payment runs through the main form's button. The outcome is read from
                         ' frmMain.bIsOnlineOrderPaymentComplete once the handler returns.
-                        My.Forms.frmMain.btnPayment_Click(My.Forms.frmMain.btnPayment, EventArgs.Empty)
+                        If bIsSalesLoaded Then My.Forms.frmMain.btnPayment_Click(My.Forms.frmMain.btnPayment, EventArgs.Empty)
 
                         If My.Forms.frmMain.bIsOnlineOrderPaymentComplete = True Then
                             My.Forms.frmPayment.bIsOnlineOrderDocument = False
