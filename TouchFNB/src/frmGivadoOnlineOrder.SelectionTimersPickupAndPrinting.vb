@@ -485,7 +485,7 @@ Partial Public Class frmGivadoOnlineOrder
                     'Process Payment
                     frmPayment.bIsOnlineOrderDocument = True
                     GoToSales(sDocumentNo)
-                    frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
+                    If bIsSalesLoaded Then frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
 
                     'After completed payment updateonline order status
                     If frmMain.bIsOnlineOrderPaymentComplete = True Then

@@ -99,7 +99,7 @@ Partial Public Class frmGivadoOnlineOrder
                     ' on this order.
                     GoToSales(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(iRowIndex, "DocumentNo").ToString)
 
-                    frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
+                    If bIsSalesLoaded Then frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
                     ' The completion flag lives on frmMain. It is reset on both branches so a
                     ' stale True cannot release the next order.
                     If frmMain.bIsOnlineOrderPaymentComplete Then

@@ -48,6 +48,7 @@ Partial Public Class frmGivadoOnlineOrder
     Private WithEvents myfrmGivadoOnlineOrderSelfPickupStatusPopup As New frmGivadoOnlineOrderSelfPickupStatusPopup
     Private WithEvents formOnlineOrderPinPopup As New frmOnlineOrderPopupPin
     Private bIsUserActionInProgress As Boolean = False
+    Private bIsSalesLoaded As Boolean = False
 
     'SolvaDex
     Private GivadoAPIUserName As String = DefaultSetting.sSolvaDexUserID
@@ -158,6 +159,7 @@ Partial Public Class frmGivadoOnlineOrder
     ''' empty.
     ''' </summary>
     Private Sub GoToSales(ByVal frmMainDocumentNo As String)
+        bIsSalesLoaded = False
         If SmartGivadoOnlineOrderList.bsMaster.Count > 0 Then
             If Not CheckUserAccess("10075") Then
                 Exit Sub
@@ -216,6 +218,7 @@ Partial Public Class frmGivadoOnlineOrder
                     frmMain.NewSmartInCard.CardType = 0
                 End If
                 dtIncardCard.Dispose()
+                bIsSalesLoaded = True
             Catch ex As Exception
                 CatchError(50054, "Error Retrieve Online Order", ex.Message)
             End Try
