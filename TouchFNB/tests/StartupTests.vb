@@ -73,6 +73,23 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub ClearOnTheOpeningAmountEmptiesItAndTheCounterOpensWithWhatIsKeyedNext()
+        Using pos As New PosProgram()
+            pos.Run(Sub()
+                        Using counter As New frmOpenCounter
+                            counter.Show()
+                            counter.txtInput.Text = "100"
+                            counter.btnClear.PerformClick()
+                            counter.txtInput.Text &= "50"
+                            counter.btnOK.PerformClick()
+                        End Using
+                    End Sub)
+            Dim terminal = pos.Query("Select sCounterStatus, OpeningAmt From SysTerminalSetting").Rows(0)
+            Assert.Equal({"O", "50"}, {terminal("sCounterStatus").ToString, CDec(terminal("OpeningAmt")).ToString("0.##")})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordIsRefused()
         Using pos As New PosProgram()
             LogIn(pos, "9999")
