@@ -180,7 +180,7 @@ Partial Public Class frmMain
                             Dim sPT As String
                             Dim rowsAcCSDPromotion() As DataRow = FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & rowD("ItemNo").ToString.Replace("'", "''") & "'")
                             For Each row As DataRow In rowsAcCSDPromotion
-                                If rowD("PromotionType").ToString <> String.Empty Then
+                                If rowD("PromotionType").ToString <> String.Empty And (row("AcPromotionSettingID").ToString = "Z007" Or row("AcPromotionSettingID").ToString = "Z007Auto") Then
                                     rowD("PromotionType") = rowD("PromotionType").ToString + "+"
                                 End If
 
