@@ -475,6 +475,17 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub AddOnPressedOnTheFirstLineJoinsNoLineToIt()
+        Scan("1001")
+        Scan("1002")
+        F.BSAccsD.Position = 0
+        S.Answers(GetType(frmConfirmDialog)) = Sub(frm) frm.DialogResult = DialogResult.Yes
+        Raise("btnAddOn_Click", F.btnAddon, EventArgs.Empty)
+        Assert.Equal({"1001 Nasi Lemak", "1002 Teh Tarik"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) String.Format("{0} {1}", d("BarCode"), d("Notes"))))
+        Assert.Equal(2, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("PositionNo")).Distinct().Count())
+    End Sub
+
+    <Fact>
     Public Sub NegativeTurnsTheLineIntoAReturn()
         Scan("1001")
         Scan("1002")
@@ -516,6 +527,32 @@ Public Class SellingTests
         Raise("btnSalesPerson_Click", F.btnSalesPerson, EventArgs.Empty)
         Assert.Equal({"S01", "S01"}, {Sale("SalesPerson"), CType(F.BSAccsD.Current, DataRowView).Row("SMCode")})
         Assert.Empty(S.Dialogs.Where(Function(d) d.Contains("Transaction ID")))
+        S.Screen.SetMember("CASH")
+    End Sub
+
+    <Fact>
+    Public Sub CustomerShortcutKeyPutsTheCustomerPickedInTheLookupOnTheBill()
+        S.Execute("Delete From AcCard Where Code = 'M001'")
+        S.Execute("Insert Into AcCard (Code, Name, MemberNo, IsMember, Active, IsAllowCreditSalesForPOS, IsINCard, CustomerDiscount1) Values ('M001', 'Ali', 'M001', 'Y', 'Y', 'N', 'N', 0)")
+        Scan("1001")
+        S.Answers(GetType(frmCustomerLookup)) = Sub(frm)
+                                                    Dim c = CType(frm, frmCustomerLookup)
+                                                    c.txtValue.Text = "M001"
+                                                    Raise(c, "btnSearch_Click", c.btnSearch, EventArgs.Empty)
+                                                End Sub
+        ' F3 answers while the customer button is shown, as in the lookup test above.
+        Dim shown = GetType(Control).GetField("is_visible", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        shown.SetValue(F, True)
+        F.AllVisibleButton()
+        DefaultSetting.sMManualReadFr = "0"
+        DefaultSetting.sMManualReadTo = "0"
+        Try
+            Raise("frmMain_KeyDown", F, New KeyEventArgs(Keys.F3))
+        Finally
+            F.btnCustomer.Visible = False
+            shown.SetValue(F, False)
+        End Try
+        Assert.Equal({"M001", "Ali"}, {Sale("CardID"), Sale("CustomerName")})
         S.Screen.SetMember("CASH")
     End Sub
 
