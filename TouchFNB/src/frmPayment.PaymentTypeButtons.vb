@@ -153,10 +153,10 @@ Partial Public Class frmPayment
             Next
         End If
         ' The separator is added only to the unfiltered list. With a filter it is never re-added,
-        ' and it is hidden only when no cash row matches.
+        ' and it is hidden when no cash row matches.
         If sFilter = "" Then
             pnlPaymentType.Controls.AddRange(New Control() {scPayment})
-            scPayment.Visible = True
+            scPayment.Visible = rs.Rows.Count > 0
             ' A partly filled last cash row is closed first, so the separator sits on the row
             ' after it, with the same 65 px row pitch as the buttons.
             If ic > 1 Then
