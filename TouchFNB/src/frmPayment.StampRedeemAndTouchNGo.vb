@@ -169,10 +169,10 @@ Partial Public Class frmPayment
                                     RefundStampRow("AcIncardStampID") = DTR("AcIncardStampId")
                                     RefundStampRow("InCardTrxType") = "REDEEM REFUND"
                                     RefundStampRow("InCardNo") = frmMain.NewSmartInCard.CardNo
-                                    RefundStampRow("InCardOpenStamp") = drResultRow("StampOpening")
+                                    If drResultRow IsNot Nothing Then RefundStampRow("InCardOpenStamp") = drResultRow("StampOpening")
                                     RefundStampRow("InCardStamp") = DTR("InCardStamp")
-                                    RefundStampRow("InCardStampBalance") = drResultRow("StampBalance")
-                                    RefundStampRow("InCardStampApprovalNo") = drResultRow("ApprovalNo")
+                                    If drResultRow IsNot Nothing Then RefundStampRow("InCardStampBalance") = drResultRow("StampBalance")
+                                    If drResultRow IsNot Nothing Then RefundStampRow("InCardStampApprovalNo") = drResultRow("ApprovalNo")
                                     RefundStampRow.EndEdit()
                                     FNBDataSet.AcCSMINCardStampTrx.Rows.Add(RefundStampRow)
                                 End If
