@@ -380,6 +380,26 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
+    Public Sub CashButtonsOfAPartRowAreKeptApartFromTheOtherTypesByTheSeparator()
+        AddPaymentType("CASH", "CASH", 1)
+        AddPaymentType("CASH10", "CASH", 2)
+        AddPaymentType("CASH50", "CASH", 3)
+        AddPaymentType("VISA", "CARD", 4)
+        NewSale(10D)
+        Dim cashBottom = -1, visaTop = -1, separator As Drawing.Rectangle, shown = False
+        Pay(Sub(screen)
+                Dim buttons = screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)()
+                cashBottom = buttons.Where(Function(b) b.PaymentType = "CASH").Max(Function(b) b.Bottom)
+                visaTop = buttons.Single(Function(b) b.PaymentCode = "VISA").Top
+                separator = screen.scPayment.Bounds
+                shown = screen.scPayment.Visible
+            End Sub)
+        Assert.True(shown)
+        Assert.InRange(separator.Top, cashBottom, Integer.MaxValue)
+        Assert.InRange(visaTop, separator.Bottom, Integer.MaxValue)
+    End Sub
+
+    <Fact>
     Public Sub VoucherIsRecordedAsUsedAndRefusedTheSecondTime()
         AddPaymentType("VOUCHER", "VOUCHER", 1)
         Exec("UPDATE AcPayment SET IsForceCardNo = 'Y', IsForceCheckUniqueCardNo = 'Y'; DELETE FROM AcVoucherTrx; DELETE FROM AcVoucherD; INSERT INTO AcVoucherD (VoucherNo, VoucherUsedCount) VALUES ('V100', 0)")
