@@ -88,7 +88,7 @@ Public Class frmRMSCashInput
 
         ' Rejects more than two decimal places by comparing the value with itself rounded to two,
         ' so 12.345 fails against 12.35 while 12.3 passes.
-        If CDbl(txtInput.Text) <> CDbl(FuncLib.stRound(CDec(txtInput.Text), 2)) Then
+        If Not IsNumeric(txtInput.Text) OrElse CDbl(txtInput.Text) <> CDbl(FuncLib.stRound(CDec(txtInput.Text), 2)) Then
             ShowWaitDialog("Invalid Price. Only Allow Price with 2 Decimal Place.", True, "")
             txtInput.Focus()
             Exit Sub
