@@ -55,8 +55,8 @@ Public Class frmPopupConfirmGeocode
     Private Sub btn_Yes_Click(sender As Object, e As EventArgs) Handles btn_Yes.Click
         ' The grid, the text boxes and this read share one binding source, so Current is the row
         ' selected in the grid.
-        Dim latitude As Single = CSng(BS_GeocodeResponse.Current("Latitude"))
-        Dim longitude As Single = CSng(BS_GeocodeResponse.Current("Longitude"))
+        Dim latitude As Double = CDbl(BS_GeocodeResponse.Current("Latitude"))
+        Dim longitude As Double = CDbl(BS_GeocodeResponse.Current("Longitude"))
         Dim result As New GeocodeResult(latitude, longitude)
         GeocodeSelectedResult = result
         Me.Close()
@@ -65,10 +65,10 @@ Public Class frmPopupConfirmGeocode
     Private Sub btn_OpenGoogleMap_Click(sender As Object, e As EventArgs) Handles btn_OpenGoogleMap.Click
         Dim latitude As String = BS_GeocodeResponse.Current("Latitude").ToString
         Dim longitude As String = BS_GeocodeResponse.Current("Longitude").ToString
-        OpenGoogleMap(CSng(latitude), CSng(longitude))
+        OpenGoogleMap(CDbl(latitude), CDbl(longitude))
 
     End Sub
-    Private Sub OpenGoogleMap(lat As Single, lng As Single)
+    Private Sub OpenGoogleMap(lat As Double, lng As Double)
         ' %2C is an encoded comma joining latitude and longitude into one query value.
         Dim queryformat = "https://www.google.com/maps/search/?api=1&query={0}%2C{1}"
         Dim url = String.Format(queryformat, lat.ToString(System.Globalization.CultureInfo.InvariantCulture), lng.ToString(System.Globalization.CultureInfo.InvariantCulture))
@@ -78,10 +78,10 @@ Public Class frmPopupConfirmGeocode
     End Sub
 
     Public Class GeocodeResult
-        Public Property Latitude As Single
-        Public Property Longitude As Single
+        Public Property Latitude As Double
+        Public Property Longitude As Double
 
-        Public Sub New(lat As Single, lng As Single)
+        Public Sub New(lat As Double, lng As Double)
             Me.Latitude = lat
             Me.Longitude = lng
         End Sub
