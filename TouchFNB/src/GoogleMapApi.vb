@@ -73,8 +73,8 @@ Public Class GoogleAPIGeoCodeResponse
     End Class
 
     Public Class Location
-        Public Property lat As Single
-        Public Property lng As Single
+        Public Property lat As Double
+        Public Property lng As Double
     End Class
 
     Public Class Viewport
