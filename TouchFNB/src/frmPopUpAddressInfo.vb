@@ -192,8 +192,8 @@ Public Class frmPopUpAddressInfo
                 Dim selectResult = newfrm.GeocodeSelectedResult
                 Dim lat = selectResult.Latitude
                 Dim [long] = selectResult.Longitude
-                tb_Latitude.Text = lat.ToString()
-                tb_Longitude.Text = [long].ToString()
+                tb_Latitude.Text = lat.ToString(System.Globalization.CultureInfo.InvariantCulture)
+                tb_Longitude.Text = [long].ToString(System.Globalization.CultureInfo.InvariantCulture)
             End If
             End Using
 
