@@ -41,11 +41,11 @@ Public Class LalamoveSetting
             ' Nothing.
             Dim _temp_LatVal As Decimal = 0
             Decimal.TryParse(_lalaAPIRow(Lalamove_AcLalamoveAPISetting.POSLatitudeColumn).ToString, _temp_LatVal)
-            Me.POSLatitude = If(_temp_LatVal = 0, Nothing, _temp_LatVal.ToString)
+            Me.POSLatitude = If(_temp_LatVal = 0, Nothing, _temp_LatVal.ToString(System.Globalization.CultureInfo.InvariantCulture))
 
             Dim _temp_LongVal As Decimal = 0
             Decimal.TryParse(_lalaAPIRow(Lalamove_AcLalamoveAPISetting.POSLongitudeColumn).ToString, _temp_LongVal)
-            Me.POSLongitude = If(_temp_LongVal = 0, Nothing, _temp_LongVal.ToString)
+            Me.POSLongitude = If(_temp_LongVal = 0, Nothing, _temp_LongVal.ToString(System.Globalization.CultureInfo.InvariantCulture))
 
             Me.TradeName = _lalaAPIRow(Lalamove_AcLalamoveAPISetting.TradeNameColumn).ToString()
         Else
