@@ -220,7 +220,7 @@ Public Class frmCustomerLookup
         ' With a 1000 ms interval and iMemberTime = 10, this fires on the ninth tick, about 9
         ' seconds after typing starts.
         If iMemberTime - 1 = iLoginTime Then
-            ShowWaitDialog("Please Input Your Custmer/Member Code Within " + iUserTime.ToString + " Seconds", True, "")
+            ShowWaitDialog("Please Input Your Custmer/Member Code Within " + iMemberTime.ToString + " Seconds", True, "")
             TimerLogin.Enabled = False
             iLoginTime = 0
             txtValue.Text = ""
