@@ -356,10 +356,10 @@ Partial Public Class frmRetrieve
                 ShowWaitDialog("There are more than one e-wallet Transaction record." + vbLf + " Refund Abort.", True, "")
                 Return False
             Else
-                If DateDiff(DateInterval.Day, Now.Date, Convert.ToDateTime(DtRazer.Rows(0)("DepositDate").ToString())) >= 30 And DtRazer.Rows(0)("CardNo").ToString = "TouchNGo" Then
+                If DateDiff(DateInterval.Day, Convert.ToDateTime(DtRazer.Rows(0)("DepositDate").ToString()), Now.Date) >= 30 And DtRazer.Rows(0)("CardNo").ToString = "TouchNGo" Then
                     ShowWaitDialog("TouchNGO Transaction older than 30 days Cannot be Refund." + vbLf + " Refund Abort.", True, "")
                     Return False
-                ElseIf DateDiff(DateInterval.Day, Now.Date, Convert.ToDateTime(DtRazer.Rows(0)("DepositDate").ToString())) >= 90 Then
+                ElseIf DateDiff(DateInterval.Day, Convert.ToDateTime(DtRazer.Rows(0)("DepositDate").ToString()), Now.Date) >= 90 Then
                     ShowWaitDialog("E-wallet Transaction older than 90 days Cannot be Refund." + vbLf + " Refund Abort.", True, "")
                     Return False
                 Else
@@ -383,7 +383,7 @@ Partial Public Class frmRetrieve
                     Dim TargetDocumentNo As String = DocNo
                     frmMain.EwalletCardNo = DtRazer.Rows(0)("CardNo")
 
-                    If DateDiff(DateInterval.Day, Now.Date, Convert.ToDateTime(DtRazer.Rows(0)("DepositDate").ToString())) > 0 Then
+                    If DateDiff(DateInterval.Day, Convert.ToDateTime(DtRazer.Rows(0)("DepositDate").ToString()), Now.Date) > 0 Then
                         ' ToString("F") gives two decimals, for example 12.5 becomes "12.50",
                         ' using the current culture's separator.
                         IsPaymentSuccess = frmPayment.DoRazerPayRefund(DtRazer.Rows(0)("ApprovalCode").Trim(), _TmpAmount.ToString("F"), DtRazer.Rows(0)("DepositDate").ToString())
