@@ -9,6 +9,7 @@ Public Class frmSalesPerson
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
 
         ' A True result from stCanDelete ends the delete before the confirm prompt.
+        If dgSearch.CurrentRow Is Nothing Then Exit Sub
         If FuncLib.stCanDelete("AcCSM", "SalesPerson", dgSearch.CurrentRow.Cells("Code").Value.ToString) = True Then Exit Sub
 
         If FuncLib.ShowConfirmDialog("Are you sure to delete this Record?") = DialogResult.Yes Then
@@ -122,9 +123,11 @@ Public Class frmSalesPerson
 
         Try
             row.BeginEdit()
-            row("CreateBy") = frmLogin.sCashier
+            If Me.txtCode.Enabled = True Then
+                row("CreateBy") = frmLogin.sCashier
+                row("CreateDate") = Now
+            End If
             row("EditBy") = frmLogin.sCashier
-            row("CreateDate") = Now
             row("Editdate") = Now
             row("IsNew") = "Y"
             row("Name") = Me.txtName.Text.Trim
@@ -158,7 +161,7 @@ Public Class frmSalesPerson
                 If btnNew.Enabled Then btnNew_Click(sender, e)
             Case Keys.D
                 ' Ctrl must be the only modifier held.
-                If ModifierKeys = Keys.Control Then
+                If ModifierKeys = Keys.Control AndAlso btnDelete.Enabled Then
                     btnDelete_Click(sender, e)
                 End If
             Case Keys.E
