@@ -177,7 +177,7 @@ Public Class frmSalesPerson
                     btnKeyboard_Click(sender, e)
                 End If
             Case Keys.Return
-                If ModifierKeys = Keys.Control Then
+                If ModifierKeys = Keys.Control AndAlso btnSave.Enabled Then
                     btnSave_Click(sender, e)
                 End If
                 ' Enter on a TextBox or ComboBox moves focus to the next control. This also runs
@@ -189,11 +189,11 @@ Public Class frmSalesPerson
             Case Keys.Escape
                 btnClose_Click(sender, e)
             Case Keys.PageUp
-                If ModifierKeys = Keys.Control Then
+                If ModifierKeys = Keys.Control AndAlso btnFirst.Enabled Then
                     btnFirst_Click(sender, e)
                 End If
             Case Keys.PageDown
-                If ModifierKeys = Keys.Control Then
+                If ModifierKeys = Keys.Control AndAlso btnLast.Enabled Then
                     btnLast_Click(sender, e)
                 End If
         End Select
