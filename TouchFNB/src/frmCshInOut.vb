@@ -317,11 +317,11 @@ Public Class frmCshInOut
                 btnGenerate_Click(sender, e)
 
             Case Keys.PageUp
-                If ModifierKeys = Keys.Control Then
+                If ModifierKeys = Keys.Control AndAlso btnFirst.Enabled Then
                     btnFirst_Click(sender, e)
                 End If
             Case Keys.PageDown
-                If ModifierKeys = Keys.Control Then
+                If ModifierKeys = Keys.Control AndAlso btnLast.Enabled Then
                     btnLast_Click(sender, e)
                 End If
         End Select
