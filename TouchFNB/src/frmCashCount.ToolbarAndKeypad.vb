@@ -307,7 +307,7 @@ Partial Public Class frmCashCount
             Case Keys.Enter
                 ' ModifierKeys must equal Control alone; Ctrl+Shift+Enter does not save.
                 ' Ctrl+Enter still falls through to the focus check below.
-                If Control.ModifierKeys = Keys.Control Then
+                If Control.ModifierKeys = Keys.Control AndAlso btnSave.Enabled Then
                     btnSave_Click(sender, e)
                 End If
                 ' Type names are compared exactly, so controls derived from TextBox or ComboBox do
@@ -335,11 +335,11 @@ Partial Public Class frmCashCount
             Case Keys.F10
                 btnGenerate_Click(sender, e)
             Case Keys.PageUp
-                If Control.ModifierKeys = Keys.Control Then
+                If Control.ModifierKeys = Keys.Control AndAlso btnFirst.Enabled Then
                     btnFirst_Click(sender, e)
                 End If
             Case Keys.PageDown
-                If Control.ModifierKeys = Keys.Control Then
+                If Control.ModifierKeys = Keys.Control AndAlso btnLast.Enabled Then
                     btnLast_Click(sender, e)
                 End If
             Case Keys.F4
