@@ -186,11 +186,11 @@ Public Class frmSetupDiscount
     Private Sub frmSetupDiscount_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case (Keys.F2) 'New
-                btnNew_Click(sender, e)
+                If btnNew.Enabled Then btnNew_Click(sender, e)
 
             Case (Keys.D) 'Delete
                 ' ModifierKeys must equal Ctrl alone, so Ctrl+Shift+D does not match.
-                If Control.ModifierKeys = Keys.Control Then
+                If Control.ModifierKeys = Keys.Control AndAlso btnDelete.Enabled Then
                     btnDelete_Click(sender, e)
                 End If
 
