@@ -702,4 +702,16 @@ Public Class SellingTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LoneMinusKeyedAsTheQuantityIsRefusedAndTheLineKeepsItsQuantity()
+        Scan("1001")
+        Using q As New frmQty
+            q.Show()
+            q.txtInput.Text = "-"
+            Raise(q, "btnOK_Click", q.btnOK, EventArgs.Empty)
+        End Using
+        Assert.Contains(S.Dialogs, Function(d) d.Contains("Invalid Quantity."))
+        Assert.Equal(1D, CDec(CType(F.BSAccsD.Current, DataRowView).Row("UomQty")))
+    End Sub
+
 End Class
