@@ -15,6 +15,7 @@ Public Class frmUserFingerPrint
         If FingerPrint.FingerPrintDeviceInitialise() Then
             If Not FingerPrint.OpenReader() Then
                 Me.Close()
+                Exit Sub
             End If
 
             ' If the reader cannot be opened or capture cannot start, the whole form closes.
@@ -46,8 +47,8 @@ Public Class frmUserFingerPrint
 
             ' Check that the conversion was successful
             If resultConversion.ResultCode <> Constants.ResultCode.DP_SUCCESS Then
-                ' This throw only ends the handler early. The empty Catch swallows it, so FMDXML
-                ' keeps its previous value.
+                ' This throw ends the handler early. The Catch clears FMDXML and reports the
+                ' error.
                 FingerPrint.[Reset] = True
                 Throw New Exception("" & resultConversion.ResultCode.ToString & "")
             End If
@@ -60,6 +61,8 @@ Public Class frmUserFingerPrint
             Dim Fmd As Fmd = resultConversion.Data
             FMDXML = Fmd.SerializeXml(Fmd)
         Catch ex As Exception
+            FMDXML = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -109,6 +112,10 @@ Public Class frmUserFingerPrint
 
         FuncLib.ShowWaitDialog("FingerPrint Added", True, "")
 
+        FingerPrint.CancelCaptureAndCloseReader(AddressOf Me.OnCaptured)
+        pbFingerPrint.Image = Nothing
+        FMDXML = ""
+
         btnSaveDoc.Enabled = False
         btnCancelDoc.Enabled = False
         btnNewDoc.Enabled = True
@@ -126,6 +133,10 @@ Public Class frmUserFingerPrint
         btnDeleteDoc.Enabled = True
     End Sub
 
+    Private Sub frmUserFingerPrint_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        FingerPrint.CancelCaptureAndCloseReader(AddressOf Me.OnCaptured)
+    End Sub
+
     Private Sub btnCloseDoc_Click(sender As Object, e As EventArgs) Handles btnCloseDoc.Click
         FingerPrint.CancelCaptureAndCloseReader(AddressOf Me.OnCaptured)
         Me.Close()
@@ -133,6 +144,7 @@ Public Class frmUserFingerPrint
 
     Private Sub btnDeleteDoc_Click(sender As Object, e As EventArgs) Handles btnDeleteDoc.Click
         If FuncLib.ShowConfirmDialog("Are you sure to Delete the selected fingerprint?") = DialogResult.Yes Then
+            If AcPersonalFingerPrintBindingSource.Current Is Nothing Then Exit Sub
             Dim DR As DataRow = CType(AcPersonalFingerPrintBindingSource.Current, DataRowView).Row
             FuncLib.ExecSQL("Delete From AcPersonalFingerPrint Where code = " & FuncLib.stQuotedStr(DR.Item("code").ToString) & " and FingerID = " & FuncLib.stQuotedStr(DR.Item("FingerID").ToString))
             ' The SQL delete already removed the row from the database. RemoveCurrent only updates
