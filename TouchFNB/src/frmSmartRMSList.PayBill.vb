@@ -85,14 +85,15 @@ Partial Public Class frmSmartRMSList
 
                     Try
                         ' IsRMSTrx is True only while Add runs. Finally clears it and closes
-                        ' frmPayment even if Add fails, and the empty Catch lets the change still
-                        ' be shown.
+                        ' frmPayment even if Add fails, and the Catch passes the failure on to the
+                        ' outer Catch, so no change is shown.
                         frmMain.IsRMSTrx = True
                         frmPayment.txtPaymentAmount.Text = txtCash.Text
                         frmPayment.cboPaymentType.SelectedIndex = 0
                         frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                         frmPayment.btnAdd.PerformClick()
                     Catch
+                        Throw
                     Finally
                         frmMain.IsRMSTrx = False
                         frmPayment.Close()
@@ -139,6 +140,7 @@ Partial Public Class frmSmartRMSList
                         frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                         frmPayment.btnAdd.PerformClick()
                     Catch
+                        Throw
                     Finally
                         frmMain.IsRMSTrx = False
                         frmPayment.Close()
@@ -184,6 +186,7 @@ Partial Public Class frmSmartRMSList
                     frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                     frmPayment.btnAdd.PerformClick()
                 Catch
+                    Throw
                 Finally
                     frmMain.IsRMSTrx = False
                     frmPayment.Close()
