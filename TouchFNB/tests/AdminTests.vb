@@ -67,6 +67,31 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub ForceOutListSortedByNameForcesOutTheStaffPicked()
+        FPos.Execute("Delete From AcTimeAttend; Insert Into AcTimeAttend (Code, SwapDate, SwapTimeIn, SwapType, IsForceOut) Values ('STAFFA', GetDate(), GetDate(), 'IN', 'N'), ('STAFFB', GetDate(), GetDate(), 'IN', 'N')")
+        FPos.Run(Sub()
+                     ' The list reads the force-out right from the sales screen's user rights.
+                     Dim main = CType(FPos.DefaultForm("frmMain"), frmMain)
+                     For Each rights In {main.dtUserAccess, main.dtSysModule}
+                         If Not rights.Columns.Contains("TranID") Then rights.Columns.Add("TranID")
+                     Next
+                     Using f As New frmTimeAttendanceList
+                         f.Show()
+                         ' Sorted by its Name header, Z to A: STAFFB is the first row shown.
+                         f.dgSearch.Sort(f.dgSearch.Columns("NAME"), System.ComponentModel.ListSortDirection.Descending)
+                         f.dgSearch.CurrentCell = f.dgSearch.Rows(0).Cells("NAME")
+                         f.dgSearch.Rows(0).Selected = True
+                         f.GetType().GetMethod("dgSearch_MouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.dgSearch, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                         Click(f, "btnTo_Click")
+                         Click(f, "btnClockOut_Click")
+                     End Using
+                 End Sub)
+        Assert.Equal({"frmConfirmDialog: All selected users will be force clocked out?"}, FPos.Messages)
+        Dim forced = FPos.Query("Select Code From AcTimeAttend Where IsForceOut = 'Y'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString())
+        Assert.Equal({"STAFFB"}, forced)
+    End Sub
+
+    <Fact>
     Public Sub SetupWizardSavesShopAndTerminalSettingsThatTheProgramReadsBack()
         Dim roundCent = DefaultSetting.IsRoundCent
         Dim payClose = FPos.Query("Select IsPayClose From SysTerminalSetting Where Terminal = HOST_NAME()").Rows(0)(0).ToString()
