@@ -6,7 +6,7 @@ Imports Xunit
 ''' <summary>
 ''' The administration jobs through their screens' own code on the TouchPOS database (PosProgram):
 ''' users and their rights, the setup wizard, backup, barcode labels, the price checker, bank-in
-''' reconciliation and the customer display.
+''' reconciliation, the customer display, the staff force-out list and the Touch 'n Go balance check.
 ''' </summary>
 Public Class AdminTests
     Implements IClassFixture(Of PosProgram)
@@ -89,6 +89,29 @@ Public Class AdminTests
         Assert.Equal({"frmConfirmDialog: All selected users will be force clocked out?"}, FPos.Messages)
         Dim forced = FPos.Query("Select Code From AcTimeAttend Where IsForceOut = 'Y'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString())
         Assert.Equal({"STAFFB"}, forced)
+    End Sub
+
+    <Fact>
+    Public Sub TouchNGoBalanceCheckWithoutItsTerminalSettingsSaysSoAndReturns()
+        ' Left to itself, the screen ends its own dialog.
+        FPos.OnScreen("frmTouchNGoCheckBalance") = Sub(f)
+                                                  End Sub
+        Try
+            FPos.Run(Sub()
+                         ' As on a first start: no Touch 'n Go terminal or access code is set.
+                         Dim was = {DefaultSetting.sTouchNGOTerminalID, DefaultSetting.sTouchNGOAccessID}
+                         DefaultSetting.sTouchNGOTerminalID = "" : DefaultSetting.sTouchNGOAccessID = ""
+                         Try
+                             Dim main = FPos.DefaultForm("frmMain")
+                             main.GetType().GetMethod("btnTouchNGO_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, {Nothing, EventArgs.Empty})
+                         Finally
+                             DefaultSetting.sTouchNGOTerminalID = was(0) : DefaultSetting.sTouchNGOAccessID = was(1)
+                         End Try
+                     End Sub)
+        Finally
+            FPos.OnScreen.Remove("frmTouchNGoCheckBalance")
+        End Try
+        Assert.Contains("frmDialog: TouchNGo TerminalID or Access Code is Blank." & vbLf & "TouchNGO Check Balance Failed.", FPos.Messages)
     End Sub
 
     <Fact>
