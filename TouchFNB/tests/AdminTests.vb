@@ -400,4 +400,28 @@ Public Class AdminTests
         Assert.Equal({"10021", "10025"}, rights("CLONE2"))
         Assert.Equal({"10001"}, rights("CLONE1"))
     End Sub
+    <Fact>
+    Public Sub SetupWizardForATerminalWithoutItsRowLoadsTheShopSettingsAndSavesTheRow()
+        Dim tradeIn = FPos.Query("Select IsAllowTradeIn From SysSetting").Rows(0)(0).ToString()
+        FPos.Execute("Update SysSetting Set IsAllowTradeIn = 'Y'")
+        Dim terminal = DefaultSetting.sTerminal
+        Try
+            FPos.Run(Sub()
+                         DefaultSetting.sTerminal = "NEWTILL"
+                         Using f As New frmSetupWizard
+                             f.Show()
+                             Assert.True(f.chkAllowTradeIn.Checked)
+                             Click(f, "btnSave_Click", f.btnSave)
+                         End Using
+                     End Sub)
+            Assert.True(FPos.Messages.Count = 0, String.Join(" / ", FPos.Messages))
+            Assert.Equal(1, FPos.Query("Select Terminal From SysTerminalSetting Where Terminal = 'NEWTILL'").Rows.Count)
+        Finally
+            FPos.Run(Sub() DefaultSetting.sTerminal = terminal)
+            FPos.Execute("Delete From SysTerminalSetting Where Terminal = 'NEWTILL'")
+            FPos.Execute("Update SysSetting Set IsAllowTradeIn = '" & tradeIn & "'")
+            FPos.Run(Sub() DefaultSetting.DefaultValue())
+        End Try
+    End Sub
+
 End Class
