@@ -26,7 +26,6 @@ Partial Public Class frmMain
             ' square, for example 200 x 100, is stretched rather than letterboxed.
             Dim imgWidth As Integer = 48
             Dim imgHeight As Integer = 48
-            Dim oldImage As Image
 
             ' Single quotes in the menu and category names are doubled so the DataTable.Select
             ' filter expression still parses. For example, Chef's becomes 'Chef''s'. Page is an
@@ -36,76 +35,76 @@ Partial Public Class frmMain
             ' up with no text, an empty Tag, no image, no out-of-stock panel and Enabled set to
             ' True. Without this, items from the previous page or category would remain on screen.
             btnItem1.Text = "" : btnItem1.Tag = ""
-            oldImage = btnItem1.Image : btnItem1.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem1)
             pnlOOS1.Visible = False : btnItem1.Enabled = True
             btnItem2.Text = "" : btnItem2.Tag = ""
-            oldImage = btnItem2.Image : btnItem2.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem2)
             pnlOOS2.Visible = False : btnItem2.Enabled = True
             btnItem3.Text = "" : btnItem3.Tag = ""
-            oldImage = btnItem3.Image : btnItem3.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem3)
             pnlOOS3.Visible = False : btnItem3.Enabled = True
             btnItem4.Text = "" : btnItem4.Tag = ""
-            oldImage = btnItem4.Image : btnItem4.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem4)
             pnlOOS4.Visible = False : btnItem4.Enabled = True
             btnItem5.Text = "" : btnItem5.Tag = ""
-            oldImage = btnItem5.Image : btnItem5.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem5)
             pnlOOS5.Visible = False : btnItem5.Enabled = True
             btnItem6.Text = "" : btnItem6.Tag = ""
-            oldImage = btnItem6.Image : btnItem6.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem6)
             pnlOOS6.Visible = False : btnItem6.Enabled = True
             btnItem7.Text = "" : btnItem7.Tag = ""
-            oldImage = btnItem7.Image : btnItem7.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem7)
             pnlOOS7.Visible = False : btnItem7.Enabled = True
             btnItem8.Text = "" : btnItem8.Tag = ""
-            oldImage = btnItem8.Image : btnItem8.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem8)
             pnlOOS8.Visible = False : btnItem8.Enabled = True
             btnItem9.Text = "" : btnItem9.Tag = ""
-            oldImage = btnItem9.Image : btnItem9.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem9)
             pnlOOS9.Visible = False : btnItem9.Enabled = True
             btnItem10.Text = "" : btnItem10.Tag = ""
-            oldImage = btnItem10.Image : btnItem10.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem10)
             pnlOOS10.Visible = False : btnItem10.Enabled = True
             btnItem11.Text = "" : btnItem11.Tag = ""
-            oldImage = btnItem11.Image : btnItem11.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem11)
             pnlOOS11.Visible = False : btnItem11.Enabled = True
             btnItem12.Text = "" : btnItem12.Tag = ""
-            oldImage = btnItem12.Image : btnItem12.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem12)
             pnlOOS12.Visible = False : btnItem12.Enabled = True
             btnItem13.Text = "" : btnItem13.Tag = ""
-            oldImage = btnItem13.Image : btnItem13.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem13)
             pnlOOS13.Visible = False : btnItem13.Enabled = True
             btnItem14.Text = "" : btnItem14.Tag = ""
-            oldImage = btnItem14.Image : btnItem14.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem14)
             pnlOOS14.Visible = False : btnItem14.Enabled = True
             btnItem15.Text = "" : btnItem15.Tag = ""
-            oldImage = btnItem15.Image : btnItem15.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem15)
             pnlOOS15.Visible = False : btnItem15.Enabled = True
             btnItem16.Text = "" : btnItem16.Tag = ""
-            oldImage = btnItem16.Image : btnItem16.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem16)
             pnlOOS16.Visible = False : btnItem16.Enabled = True
             btnItem17.Text = "" : btnItem17.Tag = ""
-            oldImage = btnItem17.Image : btnItem17.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem17)
             pnlOOS17.Visible = False : btnItem17.Enabled = True
             btnItem18.Text = "" : btnItem18.Tag = ""
-            oldImage = btnItem18.Image : btnItem18.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem18)
             pnlOOS18.Visible = False : btnItem18.Enabled = True
             btnItem19.Text = "" : btnItem19.Tag = ""
-            oldImage = btnItem19.Image : btnItem19.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem19)
             pnlOOS19.Visible = False : btnItem19.Enabled = True
             btnItem20.Text = "" : btnItem20.Tag = ""
-            oldImage = btnItem20.Image : btnItem20.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem20)
             pnlOOS20.Visible = False : btnItem20.Enabled = True
             btnItem21.Text = "" : btnItem21.Tag = ""
-            oldImage = btnItem21.Image : btnItem21.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem21)
             pnlOOS21.Visible = False : btnItem21.Enabled = True
             btnItem22.Text = "" : btnItem22.Tag = ""
-            oldImage = btnItem22.Image : btnItem22.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem22)
             pnlOOS22.Visible = False : btnItem22.Enabled = True
             btnItem23.Text = "" : btnItem23.Tag = ""
-            oldImage = btnItem23.Image : btnItem23.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem23)
             pnlOOS23.Visible = False : btnItem23.Enabled = True
             btnItem24.Text = "" : btnItem24.Tag = ""
-            oldImage = btnItem24.Image : btnItem24.Image = Nothing : If oldImage IsNot Nothing Then oldImage.Dispose()
+            ClearItemImage(btnItem24)
             pnlOOS24.Visible = False : btnItem24.Enabled = True
 
             ' This runs after the reset and before the loop, so the Silver fore colour applied to
@@ -450,6 +449,13 @@ Partial Public Class frmMain
             ' before the failure keep their values, so the grid can be left partly filled.
             CatchError(50016, "Error Setting Item Menu", ex.Message)
         End Try
+    End Sub
+
+    Private Sub ClearItemImage(ByVal btn As DevExpress.XtraEditors.SimpleButton)
+        ' The button's thumbnail is its own copy, so it is released when the slot is reset.
+        Dim oldImage As Image = btn.Image
+        btn.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Function GetItemThumbnail(ByVal rowX As DataRow, ByVal imgWidth As Integer, ByVal imgHeight As Integer) As Image
