@@ -304,19 +304,13 @@ Partial Public Class frmRetrieve
                             ExecSQL("Update a Set a.CreditUsage = a.CreditUsage - IsNull((Select Amount From AcCSM Where DocumentNo=" & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & "),0) From AcCreditController a Where a.Code=" & FuncLib.stQuotedStr(dr("CreateBy").ToString))
                         End If
 
-                        ' A bill currently loaded in the ordering screen is not deleted. That case
-                        ' is refused before the audit rows and credit update above run.
-                        If drAccsm("DocumentNO").ToString = dr("DocumentNo").ToString Then
-                            ShowWaitDialog("Please Clear the Item in Ordering Screen Before Delete This Record.", True)
-                        Else
-                            '20160310
-                            ExecSQL("Delete From Accsm Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
-                                    " Delete From Accsd Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
-                                    " Delete From AccsdStockRemark Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
-                                    " Delete From AccsdSerial Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
-                                    " Delete From AccsdPromotionType Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString))
-                            BSOpenSales.RemoveCurrent()
-                        End If
+                        '20160310
+                        ExecSQL("Delete From Accsm Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
+                                " Delete From Accsd Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
+                                " Delete From AccsdStockRemark Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
+                                " Delete From AccsdSerial Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
+                                " Delete From AccsdPromotionType Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString))
+                        BSOpenSales.RemoveCurrent()
                     Catch ex As Exception
                         CatchError(50055, "Error Delete Hold Sale", ex.Message)
                     End Try
