@@ -323,11 +323,7 @@ Partial Public Class frmRefund
             Call DoSerialNumber(False)
         End If
 
-        SetQty()
-
-        If dgDetail.CurrentCell.Style.BackColor = Color.AliceBlue Or CDec(dgDetail.CurrentRow.Cells("UomQty").Value) < 0 Or CDec(dgDetail.CurrentRow.Cells("UomQty").Value) < CDec(txtQty.Text) Then
-            Exit Sub
-        End If
+        If Not SetQty() Then Exit Sub
 
         ' Rows that share a PositionNo are refunded together at their full UomQty. The partial
         ' quantity is replaced, and the message is shown first.
@@ -350,21 +346,21 @@ Partial Public Class frmRefund
     End Sub
 
     ''' <summary>
-    ''' Writes txtQty into RefundQty of the current row. txtQty must hold a number, because CDec
-    ''' throws on empty or non-numeric text.
+    ''' Writes txtQty into RefundQty of the current row and tells whether it did. txtQty must hold
+    ''' a number, because CDec throws on empty or non-numeric text.
     ''' </summary>
-    Private Sub SetQty()
+    Private Function SetQty() As Boolean
         ' An AliceBlue cell or a negative purchase quantity marks a line already refunded.
         If dgDetail.CurrentCell.Style.BackColor = Color.AliceBlue Or CDec(dgDetail.CurrentRow.Cells("UomQty").Value) < 0 Then
             FuncLib.ShowWaitDialog("This Item Already Refunded", True, "")
-            Exit Sub
+            Return False
         End If
 
         ' The refund may equal but not exceed the purchased quantity. For example, with UomQty 3 a
         ' value of 3 is accepted and 4 is rejected.
         If CDec(dgDetail.CurrentRow.Cells("UomQty").Value) < CDec(txtQty.Text) Then
             FuncLib.ShowWaitDialog("Refund Quantity More Than Purchase Quantity", True, "")
-            Exit Sub
+            Return False
         End If
 
 
@@ -378,6 +374,7 @@ Partial Public Class frmRefund
         dr.EndEdit()
 
 
-    End Sub
+        Return True
+    End Function
 
 End Class
