@@ -633,12 +633,6 @@ Public Class frmRevenueTerminal
                 ElseIf newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_CE.ToString.Substring(2, 2) Then
                     sResponseText = "Communication Error"
 
-                ElseIf newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_Y1.ToString.Substring(2, 2) Then
-                    ' Offline approvals are settled above and do not reach this branch.
-                    sResponseText = "Approved Offline. Transaction completed successfully"
-                ElseIf newA920SalesResponse.ResponseCode = RevenueTerminalSalesResponse.ResponseCodeList.R_Y3.ToString.Substring(2, 2) Then
-                    sResponseText = "Approved Offline. Transaction completed successfully"
-
                 Else
                     sResponseText = "Unknown Response Code"
                 End If

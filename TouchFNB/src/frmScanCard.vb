@@ -48,12 +48,8 @@ Public Class frmScanCard
                             If dtb.Rows.Count = 0 Then
                                 repeatTimer.Enabled = False
                                 Time.Enabled = False
-                                Dim answer As Windows.Forms.DialogResult = ShowConfirmDialog("The MiFare card is inactive or do not exist at all.")
+                                ShowConfirmDialog("The MiFare card is inactive or do not exist at all.")
                                 Time.Enabled = True
-                                If answer = Windows.Forms.DialogResult.Yes Then
-
-                                    Return
-                                End If
                                 Return
                             End If
                             If reader.LoginCard(9) Then

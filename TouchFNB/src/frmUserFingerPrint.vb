@@ -62,7 +62,7 @@ Public Class frmUserFingerPrint
             FMDXML = Fmd.SerializeXml(Fmd)
         Catch ex As Exception
             FMDXML = ""
-            MessageBox.Show(ex.Message)
+            CatchError(30100, ex.Message, "Finger Print Error")
         End Try
     End Sub
 

@@ -65,7 +65,6 @@ Public Class frmiPay88eWalletRequery
         If ResEWalletRequeryResult IsNot Nothing Then
             Me.Close()
         End If
-        SwitchProcessRequeryUI(False)
 
 
     End Sub
