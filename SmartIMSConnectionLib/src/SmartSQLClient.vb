@@ -16,8 +16,7 @@ Public Class SmartSQLClient
         FInstance = New SmartSQLClient(strConnectionString)
     End Sub
     Public Shared Sub ReInitInstance()
-        If FInstance IsNot Nothing AndAlso FInstance.FSmartSQLClientConnection IsNot Nothing Then FInstance.FSmartSQLClientConnection.Dispose()
-        FInstance = New SmartSQLClient(SmartClientEmbeddedDB.Instance.retrievePOSConnectionString)
+        ReInitInstance(SmartClientEmbeddedDB.Instance.retrievePOSConnectionString)
     End Sub
 
 #Region "Property Methods"

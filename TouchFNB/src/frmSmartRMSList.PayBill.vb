@@ -85,15 +85,13 @@ Partial Public Class frmSmartRMSList
 
                     Try
                         ' IsRMSTrx is True only while Add runs. Finally clears it and closes
-                        ' frmPayment even if Add fails, and the Catch passes the failure on to the
-                        ' outer Catch, so no change is shown.
+                        ' frmPayment even if Add fails; a failure goes on to the outer Catch, so no
+                        ' change is shown.
                         frmMain.IsRMSTrx = True
                         frmPayment.txtPaymentAmount.Text = txtCash.Text
                         frmPayment.cboPaymentType.SelectedIndex = 0
                         frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                         frmPayment.btnAdd.PerformClick()
-                    Catch
-                        Throw
                     Finally
                         frmMain.IsRMSTrx = False
                         frmPayment.Close()
@@ -139,8 +137,6 @@ Partial Public Class frmSmartRMSList
                         frmPayment.cboPaymentType.SelectedIndex = 0
                         frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                         frmPayment.btnAdd.PerformClick()
-                    Catch
-                        Throw
                     Finally
                         frmMain.IsRMSTrx = False
                         frmPayment.Close()
@@ -185,8 +181,6 @@ Partial Public Class frmSmartRMSList
                     frmPayment.cboPaymentType.SelectedIndex = 0
                     frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                     frmPayment.btnAdd.PerformClick()
-                Catch
-                    Throw
                 Finally
                     frmMain.IsRMSTrx = False
                     frmPayment.Close()

@@ -93,8 +93,6 @@ Partial Public Class frmSmartRMSList
                         frmPayment.cboPaymentType.SelectedIndex = 0
                         frmPayment.lblPaymentType.Text = frmPayment.cboPaymentType.Text
                         frmPayment.btnAdd.PerformClick()
-                    Catch
-                        Throw
                     Finally
                         frmMain.IsRMSTrx = False
                         frmPayment.Close()
