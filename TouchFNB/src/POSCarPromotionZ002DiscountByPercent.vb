@@ -70,7 +70,7 @@ Public Class POSCarPromotionZ002DiscountByPercent
         Dim objRows As DataRow()
         ' Quotes are doubled so an ID containing an apostrophe stays inside the filter literal.
         objRows = FPromotionTableCache.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'", "PromoPrice Asc")
-        If objRows.Length = 0 And bIsPrcieBookExclusive = False Then
+        If objRows.Length = 0 Then
             Dim StockCheckRows As DataRow()
             'Check if this item is being searched before?
             StockCheckRows = FStockCheckTable.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'")

@@ -95,7 +95,7 @@ Public Class POSCarPromotionZ003VolumnDiscount
         ' Quotes are doubled so the DataTable filter expression stays well-formed.
         Dim drResult() As DataRow = Me.FPromotionTableCache.Select("BuyStockID='" & strStockID.Replace("'", "''") _
                                                                    & "' And BuyUOMID='" & strUOMID.Replace("'", "''") & "'")
-        If drResult.Length = 0 And Not bIsPriceBookExclude Then
+        If drResult.Length = 0 Then
             Dim drCheck() As DataRow = Me.FStockCheckTable.Select("AcStockID='" & strStockID.Replace("'", "''") _
                                                                  & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'")
             If drCheck.Length = 0 Then

@@ -88,7 +88,7 @@ Public Class POSCarPromotionZ004TierPricing
         drF = FPromotionTableCache.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'", "PromoPrice ASC")
 
         'Not in CacheTable.. Get From DB, insert to Cache Table
-        If drF.Length = 0 And bIsPriceBookExclude = False Then
+        If drF.Length = 0 Then
             'No Cache
             drCheck = FStockCheckTable.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'")
             If drCheck.Length = 0 Then

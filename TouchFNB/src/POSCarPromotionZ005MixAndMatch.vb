@@ -93,7 +93,7 @@ Public Class POSCarPromotionZ005MixAndMatch
         ' them.
         Dim arr() As DataRow = FPromotionTableCache.Select("BuyStockID='" & strStockID.Replace("'", "''") & "' And BuyUOMID='" & strUOMID.Replace("'", "''") & "'")
 
-        If arr.Length = 0 And Not bIsPriceBookExclude Then
+        If arr.Length = 0 Then
             Dim stockCheck() As DataRow = FStockCheckTable.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'")
 
             ' The marker row is added before the query, so a pair with no offers is not

@@ -98,7 +98,7 @@ Public Class POSCarPromotionZ006FreeArticle
 
         '1. 将新的BarCode 筛选出来
         Dim drBarcode() As DataRow = FPromotionTableCache.Select("BuyStockID='" & strStockID.Replace("'", "''") & "' And BuyUOMID='" & strUOMID.Replace("'", "''") & "'")
-        If drBarcode.Length = 0 And Not bIsPriceBookExclude Then
+        If drBarcode.Length = 0 Then
 
             '2. 判断Barcode 是否重复
             Dim drcheck() As DataRow = FStockCheckTable.Select("AcStockID='" & strStockID.Replace("'", "''") & "' And AcStockUOMID='" & strUOMID.Replace("'", "''") & "'")
