@@ -12,7 +12,7 @@ Public Class ECRResponseData
         Dim readData As String = Me.ReadData
         If String.IsNullOrEmpty(readData) Then Return String.Empty
 
-        Dim cardno As String = readData.Substring(Math.Min(4, readData.Length), Math.Max(0, Math.Min(19, readData.Length - 4)))
+        Dim cardno As String = If(readData.Length > 4, readData.Substring(4, Math.Min(19, readData.Length - 4)), String.Empty)
         Dim totalCharCount As Integer = cardno.Length
         ' Pads the 13-character tag to the card field's length, giving
         ' "CARDNOREMOVEDXXXXXX" for a full 19-character field.
