@@ -75,7 +75,7 @@ Partial Public Class frmO2OEComOnlineOrder
 
             ' Both run after ShowDialog returns, however the popup was closed.
             Me.bIsUserActionInProgress = False
-            If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then Me.TimerRefresh.Start()
+            ResumeTimerRefresh()
         Else
             ShowTrxDialog("No document is selected to proceed update order status.", True)
         End If
@@ -104,7 +104,7 @@ Partial Public Class frmO2OEComOnlineOrder
 
         ' With auto refresh "Y", the timer restarts even when the user declines the cancel and the popup stays open.
         bIsUserActionInProgress = False
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
 
 

@@ -25,6 +25,12 @@ Partial Public Class frmO2OEComOnlineOrder
     Inherits System.Windows.Forms.Form
 
 #Region "Timer settings"
+    Private Sub ResumeTimerRefresh()
+        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then
+            Me.TimerRefresh.Start()
+        End If
+    End Sub
+
     Private Sub SetTimerStart()
         ' Only "Y" turns auto refresh on. Any other value, including empty, stops the timer and
         ' shows the wait button.
@@ -276,7 +282,7 @@ Partial Public Class frmO2OEComOnlineOrder
 
         Finally
             bIsUserActionInProgress = False
-            If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+            ResumeTimerRefresh()
         End Try
     End Sub
 
@@ -291,7 +297,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "ORDERLIST"
         S2GoOrder(sReportType, PrintType.Design)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
@@ -301,7 +307,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "ORDERLIST"
         S2GoOrder(sReportType, PrintType.Preview)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
@@ -311,7 +317,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "ORDERLIST"
         S2GoOrder(sReportType, PrintType.Print)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
     End Sub
 
     Private Sub btnPickingList_Design_Click(sender As Object, e As EventArgs) Handles btnPickingList_Design.Click
@@ -320,7 +326,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLIST"
         S2GoOrder(sReportType, PrintType.Design)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
@@ -330,7 +336,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLIST"
         S2GoOrder(sReportType, PrintType.Preview)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
@@ -340,7 +346,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLIST"
         S2GoOrder(sReportType, PrintType.Print)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
@@ -350,7 +356,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLISTSUMM"
         S2GoOrder(sReportType, PrintType.Design)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
@@ -360,7 +366,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLISTSUMM"
         S2GoOrder(sReportType, PrintType.Preview)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
@@ -370,7 +376,7 @@ Partial Public Class frmO2OEComOnlineOrder
         TimerRefresh.Stop()
         sReportType = "PICKLISTSUMM"
         S2GoOrder(sReportType, PrintType.Print)
-        If DefaultSetting.sSolvaDexIsAutoRefresh = "Y" Then TimerRefresh.Start()
+        ResumeTimerRefresh()
 
     End Sub
 
