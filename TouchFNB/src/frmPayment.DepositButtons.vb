@@ -10,19 +10,7 @@ Partial Public Class frmPayment
         Dim Row As Integer = 1
         Dim Col As Integer = 1
         ' Clearing first lets a new filter rebuild the panel from scratch.
-        Dim oldBtns(pnlPaymentTypeDeposit.Controls.Count - 1) As Control
-        pnlPaymentTypeDeposit.Controls.CopyTo(oldBtns, 0)
-        pnlPaymentTypeDeposit.Controls.Clear()
-        For Each oldBtn As Control In oldBtns
-            If TypeOf oldBtn Is PaymentTypeButton Then
-                RemoveHandler DirectCast(oldBtn, PaymentTypeButton).Click, AddressOf PaymentTypeButtonClick
-                Dim oldImage As Image = oldBtn.BackgroundImage
-                Dim oldFont As Font = oldBtn.Font
-                oldBtn.Dispose()
-                If oldImage IsNot Nothing Then oldImage.Dispose()
-                If oldFont IsNot Nothing Then oldFont.Dispose()
-            End If
-        Next
+        ClearPaymentTypeButtons(pnlPaymentTypeDeposit)
         Dim dtPayment As New DataTable
 
         'PaymentType

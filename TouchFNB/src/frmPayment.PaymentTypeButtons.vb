@@ -41,22 +41,30 @@ Partial Public Class frmPayment
 
     Dim cr As Integer
 
+    ''' <summary>
+    ''' Removes a panel's payment buttons and releases each one's own font and picture.
+    ''' </summary>
+    Private Sub ClearPaymentTypeButtons(ByVal pnl As Control)
+        For Each ctl As Control In pnl.Controls.Cast(Of Control)().ToArray()
+            If TypeOf ctl Is PaymentTypeButton Then
+                RemoveHandler DirectCast(ctl, PaymentTypeButton).Click, AddressOf PaymentTypeButtonClick
+                Dim f As Font = ctl.Font
+                Dim bg As Image = ctl.BackgroundImage
+                ctl.Dispose()
+                If f IsNot Nothing Then f.Dispose()
+                If bg IsNot Nothing Then bg.Dispose()
+            End If
+        Next
+        pnl.Controls.Clear()
+    End Sub
+
     Private Sub LoadPaymentTypeButton(ByVal sFilter As String)
         Dim iButPerRow As Integer = 4
         Dim ir As Integer = 1
         Dim ic As Integer = 1
         ' Earlier buttons are removed before rebuilding, so repeated filtering does not stack
         ' them.
-        For Each ctl As Control In pnlPaymentType.Controls.Cast(Of Control)().ToArray()
-            If TypeOf ctl Is PaymentTypeButton Then
-                Dim f As Font = ctl.Font
-                Dim bg As Image = ctl.BackgroundImage
-                ctl.Dispose()
-                f.Dispose()
-                If bg IsNot Nothing Then bg.Dispose()
-            End If
-        Next
-        pnlPaymentType.Controls.Clear()
+        ClearPaymentTypeButtons(pnlPaymentType)
         Dim rs As New DataTable
 
         If sFilter = "" Then
