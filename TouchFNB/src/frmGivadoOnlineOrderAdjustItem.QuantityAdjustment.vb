@@ -209,16 +209,10 @@ Partial Public Class frmGivadoOnlineOrderAdjustItem
 
                 ' Rows with a positive RefundQty are the ones marked in this session. Earlier
                 ' adjustments hold negative values, so they are not picked again.
-                If tDr("RefundQty") > 0 Then
-                    For Each tRow As DataRow In tDt.Rows
-                        If tRow.RowState <> DataRowState.Deleted Then
-                            ' Copies only the marked row itself. Existing negative adjustment
-                            ' lines are left out.
-                            If tRow Is tDr And CInt(tRow("UomQty")) >= 0 Then
-                                tDtItem.Rows.Add(tRow.ItemArray)
-                            End If
-                        End If
-                    Next
+                ' Only the marked row itself is copied. Existing negative adjustment lines are left
+                ' out.
+                If tDr("RefundQty") > 0 AndAlso CInt(tDr("UomQty")) >= 0 Then
+                    tDtItem.Rows.Add(tDr.ItemArray)
                 End If
             Next
 

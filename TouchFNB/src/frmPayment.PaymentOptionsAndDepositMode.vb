@@ -109,15 +109,9 @@ Partial Public Class frmPayment
             For Each dr As DataRow In drr
 
                 If dr.RowState <> DataRowState.Deleted Then
-                    If dr("VoucherRedeemAtSales").ToString <> "Y" Then 'check is voucher pin verify, then cannot remove coupon
-                        dr.BeginEdit()
-                        dr.Delete()
-                        dr.EndEdit()
-                    Else
-                        ShowWaitDialog("Confirmed Coupon cannot be Removed!", True, "")
-                        Exit Sub
-                    End If
-
+                    dr.BeginEdit()
+                    dr.Delete()
+                    dr.EndEdit()
                 End If
             Next
 
