@@ -215,16 +215,12 @@ Public Class SSTMalaysia
                     SSTIsPriceExclusive = dt.Rows(0).Item("IsPriceSSTExclusive")
                 End If
 
-                ' Each tax is checked on its own. A disabled tax that has a registration
-                ' number takes an empty branch and shows no warning.
-                If SSTSVTEnable = "N" And dt.Rows(0).Item("CompanySVTRegCode") <> "" Then
-
-                ElseIf SSTSVTEnable = "Y" And dt.Rows(0).Item("CompanySVTRegCode") = "" Then
+                ' Each tax is checked on its own: an enabled tax with no registration number
+                ' warns.
+                If SSTSVTEnable = "Y" And dt.Rows(0).Item("CompanySVTRegCode") = "" Then
                     ShowWaitDialog("SST Setting Enabled but Company Service Tax Registration Code Not Found. Please Check the Setting or Contact Vendor", True)
                 End If
-                If SSTSLTEnable = "N" And dt.Rows(0).Item("CompanySLTRegCode") <> "" Then
-
-                ElseIf SSTSLTEnable = "Y" And dt.Rows(0).Item("CompanySLTRegCode") = "" Then
+                If SSTSLTEnable = "Y" And dt.Rows(0).Item("CompanySLTRegCode") = "" Then
                     ShowWaitDialog("SST Setting Enabled but Company Sales Tax Registration Code Not Found. Please Check the Setting or Contact Vendor", True)
                 End If
             Else

@@ -576,19 +576,9 @@ Public Class SmartRMS
         c.referenceId = If(sReferenceID, "")
         c.billerCode = If(sBillerCode, "")
         c.billReferenceNo1 = If(billreferenceNo1, "")
-        c.billReferenceNo2 = ""
-        c.billReferenceNo3 = ""
-        c.billReferenceNo4 = ""
-        ' Empty references keep the empty string set above and serialize as empty strings.
-        If billreferenceNo2 <> "" Then
-            c.billReferenceNo2 = billreferenceNo2
-        End If
-        If billreferenceNo3 <> "" Then
-            c.billReferenceNo3 = billreferenceNo3
-        End If
-        If billreferenceNo4 <> "" Then
-            c.billReferenceNo4 = billreferenceNo4
-        End If
+        c.billReferenceNo2 = If(billreferenceNo2, "")
+        c.billReferenceNo3 = If(billreferenceNo3, "")
+        c.billReferenceNo4 = If(billreferenceNo4, "")
         c.amount = dAmount
         Dim sJSON As String
         sJSON = Newtonsoft.Json.JsonConvert.SerializeObject(c)
