@@ -503,7 +503,6 @@ Public Class SmartIncardManager
 
             Using newStream As Stream = strRequest.GetRequestStream()
                 newStream.Write(bys, 0, bys.Length)
-                newStream.Close()
             End Using
 
             '发送请求并获取服务器返回值
@@ -514,9 +513,6 @@ Public Class SmartIncardManager
                         Dim _Responser As String = _WebStreamReader.ReadToEnd()
 
                         strResponse = _Responser
-                        _WebStreamReader.Close()
-                        _WebStream.Close()
-                        _WebResponse.Close()
                     End Using
                 End Using
             End Using
@@ -1166,7 +1162,6 @@ Public Class SmartIncardManager
                 If frmMain.NewSmartInCard.SesCode = "" Then
                     NewSmartInCardMgr.DoLogin(frmMain.NewSmartInCard)
                 End If
-                If frmMain.NewSmartInCard.SesCode = "" Then DoINCardCouponAward = False
 
                 If frmMain.NewSmartInCard.SesCode <> "" Then
                     ' This overwrites the card number on the shared frmMain.NewSmartInCard. After
@@ -1269,6 +1264,8 @@ Public Class SmartIncardManager
                     End With
                     sqlUpdate.ExecuteNonQuery()
 
+                Else
+                    DoINCardCouponAward = False
                 End If
 
             Next
