@@ -278,16 +278,14 @@ Public Class SmartUpdaterInfo
                 If script.ToString <> String.Empty Then
                     Try
                         err &= ExecSQLCmd(script)
-
-                        If err <> String.Empty Then
-                            MessageBox.Show(err, "Database Default Script", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-                            Exit For
-                        End If
                     Catch ex As Exception
                         err &= ex.ToString
+                    End Try
+
+                    If err <> String.Empty Then
                         MessageBox.Show(err, "Database Default Script", MessageBoxButtons.OK, MessageBoxIcon.Hand)
                         Exit For
-                    End Try
+                    End If
                 End If
             Next
         Else

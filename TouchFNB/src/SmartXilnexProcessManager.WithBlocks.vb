@@ -896,7 +896,6 @@ Public Class SmartXilnexProcessManager
                 SubmitOrder.salesOrder.outlet = OutletID
                 SubmitOrder.salesOrder.confirmOutlet = OutletID
                 SubmitOrder.salesOrder.customField3 = CSMRow("DocumentNo")
-                SubmitOrder.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SubmitOrder.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 SubmitOrder.salesOrder.clientId = ClientID
 
@@ -1080,7 +1079,6 @@ Public Class SmartXilnexProcessManager
                 UpdateSalesOrder.salesOrder.outlet = OutletID
                 UpdateSalesOrder.salesOrder.confirmOutlet = OutletID
                 UpdateSalesOrder.salesOrder.customField3 = CSMRow("DocumentNo")
-                UpdateSalesOrder.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 UpdateSalesOrder.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 UpdateSalesOrder.salesOrder.clientId = ClientID
 
@@ -1267,7 +1265,6 @@ Public Class SmartXilnexProcessManager
                 SubmitSales.salesOrder.outlet = OutletID
                 SubmitSales.salesOrder.confirmOutlet = OutletID
                 SubmitSales.salesOrder.customField3 = CSMRow("DocumentNo")
-                SubmitSales.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SubmitSales.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 SubmitSales.salesOrder.clientId = ClientID
 
@@ -1432,7 +1429,6 @@ Public Class SmartXilnexProcessManager
                 SubmitCancel.salesOrder.outlet = OutletID
                 SubmitCancel.salesOrder.confirmOutlet = OutletID
                 SubmitCancel.salesOrder.customField3 = CSMRow("DocumentNo")
-                SubmitCancel.salesOrder.dateTime = Convert.ToDateTime(CSMRow("DocumentTime")).ToString("yyyy-MM-ddTHH:mm:ss.fffZ")
                 SubmitCancel.salesOrder.salesOrderPerson = CSMRow("SalesManCodeName").ToString
                 SubmitCancel.salesOrder.clientId = ClientID
 

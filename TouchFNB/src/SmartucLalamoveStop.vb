@@ -112,10 +112,9 @@ Public Class SmartucLalamoveStop
         Dim LalamoveSetting As LalamoveSetting
         LalamoveSetting = New LalamoveSetting
         LalamoveSetting = LalamoveSetting.GetSettingFromDatabase()
-        Dim POS_Location As String = If(LalamoveSetting Is Nothing, String.Empty, $"{LalamoveSetting.TradeName} {LalamoveSetting.POSAddress}")
         ' The settings address is used only when no address is set yet. Trade name "A" with POS
         ' address "B" gives "A B".
-        If LalamoveSetting IsNot Nothing AndAlso Not isSet_Address Then Call Me.SetAddress(POS_Location, LalamoveSetting.POSLongitude, LalamoveSetting.POSLatitude)
+        If LalamoveSetting IsNot Nothing AndAlso Not isSet_Address Then Call Me.SetAddress($"{LalamoveSetting.TradeName} {LalamoveSetting.POSAddress}", LalamoveSetting.POSLongitude, LalamoveSetting.POSLatitude)
 
         ' Copies the defaults into the dialog so that it opens prefilled.
         SetPropertiesIntoPopUpAddressInfo()

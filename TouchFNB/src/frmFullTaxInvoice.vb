@@ -213,7 +213,6 @@ Public Class frmFullTaxInvoice
                 mySqlClientConnection.Open()
             End If
             mySqlClientCommand.ExecuteNonQuery()
-            mySqlClientConnection.Close()
         Catch ex As Exception
             CatchError(52000, "Error Update Full Tax Invoice Last Print Info", ex.Message)
         Finally
@@ -242,7 +241,6 @@ Public Class frmFullTaxInvoice
                 mySqlClientConnection.Open()
             End If
             mySqlClientCommand.ExecuteNonQuery()
-            mySqlClientConnection.Close()
         Catch ex As Exception
             CatchError(52000, "Error Update Full Tax Invoice Last Print Info", ex.Message)
         Finally
@@ -275,7 +273,6 @@ Public Class frmFullTaxInvoice
                 mySqlClientConnection.Open()
             End If
             mySqlClientCommand.ExecuteNonQuery()
-            mySqlClientConnection.Close()
         Catch ex As Exception
             CatchError(52000, "Error Update Full Tax Invoice Last Print Info", ex.Message)
         Finally

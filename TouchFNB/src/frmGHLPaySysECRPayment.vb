@@ -379,7 +379,7 @@ Public Class frmGHLPaySysECRPayment
 			_frm.btnClose.Visible = True
 			_frm._IsTransactionSuccess = SalesSuccessful
 			If SalesSuccessful Then
-				Task.Factory.StartNew(Sub() Thread.Sleep(2000)).ContinueWith(Sub(t) _frm.Close(), TaskScheduler.FromCurrentSynchronizationContext())
+				Task.Delay(2000).ContinueWith(Sub(t) _frm.Close(), TaskScheduler.FromCurrentSynchronizationContext())
 			End If
 		End Sub
 
