@@ -1,6 +1,6 @@
 ' Stand-in for the delivery platform's partner API (OAuth2 token endpoint and the partner order endpoints that
 ' SmartGrabMartPOSAPI calls). An HTTP server on 127.0.0.1 that issues bearer tokens, holds orders in memory and
-' applies each call to them. Orders, states and rules are this stand-in's own, written from the library's callers.
+' applies each call to them. Orders, states and rules are this stand-in's own.
 Imports System.IO
 Imports System.Net
 Imports System.Text

@@ -1,5 +1,5 @@
-' Stand-in for the PaySys ECR card-terminal link (PayECRx32.ECR), written from TouchFNB's calls; it is not the vendor's
-' library. It sits in TouchFNB's namespace because the callers name it TouchFNB.PayECRx32.ECR.
+' Stand-in for the PaySys ECR card-terminal link (PayECRx32.ECR). It holds only what TouchFNB uses; it is not the
+' vendor's library. It sits in TouchFNB's namespace because the callers name it TouchFNB.PayECRx32.ECR.
 Namespace TouchFNB.PayECRx32
     ''' <summary>
     ''' The terminal link. No terminal is driven here: every command
