@@ -23,8 +23,7 @@ Public Class CancelOrderRequest
 
     Private Function GetFullURL() As String
         ' The middle segment is chosen by isSandBox, and the endpoint path always comes last.
-        Dim fullUrl = UrlHelper.JoinUriSegments(BaseUrl, UrlHelper.GetModuleUrl(isSandBox), API_ENDPOINT)
-        Return fullUrl
+        Return UrlHelper.JoinUriSegments(BaseUrl, UrlHelper.GetModuleUrl(isSandBox), API_ENDPOINT)
     End Function
 
     Public Async Function DoRequest(requestBody As POCO.CancelOrderRequestBody, Optional cashier As String = "", Optional connectionString As String = "") As Task(Of POCO.CancelOrderResponse)
@@ -86,8 +85,7 @@ Public Class CheckCancellationEligibilityRequest
         Dim fullUrl = UrlHelper.JoinUriSegments(BaseUrl, UrlHelper.GetModuleUrl(isSandBox), API_ENDPOINT)
         ' For merchantId M1 and orderId O2, this ends in
         ' /partner/v1/order/cancelable?merchantId=M1&orderId=O2.
-        Dim fullReqUrl = $"{fullUrl}?merchantId={merchantId}&orderId={orderId}"
-        Return fullReqUrl
+        Return $"{fullUrl}?merchantId={merchantId}&orderId={orderId}"
     End Function
 
     Public Async Function DoRequest(merchantId As String, orderId As String, Optional cashier As String = "", Optional connectionString As String = "") As Task(Of POCO.CheckCancellationEligibilityResponse)
