@@ -123,21 +123,17 @@ Public Class SmartSQLClient
 
     Public Function GetPOSCounterDownload() As String
         Using SqlCommand As New SqlClient.SqlCommand
-            Dim POSCounter As String
             SqlCommand.Connection = Me.SmartSQLClientConnection
             SqlCommand.CommandText = "Select DownCounter From SysSetting NOLOCK"
-            POSCounter = SqlCommand.ExecuteScalar()
-            Return POSCounter
+            Return SqlCommand.ExecuteScalar()
         End Using
     End Function
 
     Public Function GetPOSCounterUpload() As String
         Using SqlCommand As New SqlClient.SqlCommand
-            Dim POSCounter As String
             SqlCommand.Connection = Me.SmartSQLClientConnection
             SqlCommand.CommandText = "Select UpCounter From SysSetting WITH (NOLOCK)"
-            POSCounter = SqlCommand.ExecuteScalar()
-            Return POSCounter
+            Return SqlCommand.ExecuteScalar()
         End Using
     End Function
 
