@@ -84,8 +84,7 @@ Public Class SmartGrabMartPOSManager
         ' The token request gets only BaseUrl, not BearerToken or isSandBox. That lets it run
         ' before a token exists.
         Dim getOAuth2TokenRequest As New GetOAuth2TokenHttpRequest(Me.BaseUrl)
-        Dim result As GetOAuth2TokenResponse = Await getOAuth2TokenRequest.DoRequest(clientId, clientSecret, cashier, connectionString)
-        Return result
+        Return Await getOAuth2TokenRequest.DoRequest(clientId, clientSecret, cashier, connectionString)
     End Function
 
 
@@ -96,8 +95,7 @@ Public Class SmartGrabMartPOSManager
         ' Each call builds a new request from the current BaseUrl, BearerToken and isSandBox.
         ' Changing these properties affects only calls started afterwards.
         Dim acceptRejectOrderRequest As New AcceptRejectOrderRequest(Me.BaseUrl, Me.BearerToken, Me.isSandBox)
-        Dim result As Boolean = Await acceptRejectOrderRequest.DoRequest(orderId, acceptance, cashier, connectionString)
-        Return result
+        Return Await acceptRejectOrderRequest.DoRequest(orderId, acceptance, cashier, connectionString)
     End Function
 
     ''' <summary>
@@ -105,8 +103,7 @@ Public Class SmartGrabMartPOSManager
     ''' </summary>
     Public Async Function ReportDelivery(ByVal orderId As String, fromState As DeliveryStateEnum, toState As DeliveryStateEnum, Optional ByVal cashier As String = "", Optional ByVal connectionString As String = "") As Task(Of Boolean)
         Dim req As New ReportDeliveryRequest(Me.BaseUrl, Me.BearerToken, Me.isSandBox)
-        Dim result As Boolean = Await req.DoRequest(orderId, fromState, toState, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(orderId, fromState, toState, cashier, connectionString)
     End Function
 
     ''' <summary>
@@ -115,8 +112,7 @@ Public Class SmartGrabMartPOSManager
     ''' <returns></returns>
     Public Async Function ListOrder(merchantId As String, orderDate As Date, page As Integer, orderIds As List(Of String), Optional ByVal cashier As String = "", Optional ByVal connectionString As String = "") As Task(Of ListOrderResponse)
         Dim req As New ListOrderRequest(Me.BaseUrl, BearerToken, isSandBox)
-        Dim result As ListOrderResponse = Await req.DoRequest(merchantId, orderDate, page, orderIds, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(merchantId, orderDate, page, orderIds, cashier, connectionString)
     End Function
 
 
@@ -131,8 +127,7 @@ Public Class SmartGrabMartPOSManager
            .items = itemsToEdit,
            .onlyRecalculate = isOnlyRecalculate
         }
-        Dim result As Boolean = Await req.DoRequest(body, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(body, cashier, connectionString)
     End Function
 
     ''' <summary>
@@ -145,8 +140,7 @@ Public Class SmartGrabMartPOSManager
             .orderId = orderId,
             .markStatus = MarkStatusEnum.Coming_soon
         }
-        Dim result As Boolean = Await req.DoRequest(body, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(body, cashier, connectionString)
     End Function
 
     ''' <summary>
@@ -158,8 +152,7 @@ Public Class SmartGrabMartPOSManager
         ' The body is built with its constructor, unlike the other bodies, which use object
         ' initializers.
         Dim body As New NewOrderReadyTimeRequestBody(orderId, newOrderReadyTime)
-        Dim result As Boolean = Await req.DoRequest(body, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(body, cashier, connectionString)
     End Function
 
 
@@ -168,8 +161,7 @@ Public Class SmartGrabMartPOSManager
     ''' </summary>
     Public Async Function CheckCancellationEligibility(merchantId As String, orderId As String, Optional ByVal cashier As String = "", Optional ByVal connectionString As String = "") As Task(Of CheckCancellationEligibilityResponse)
         Dim req As New CheckCancellationEligibilityRequest(Me.BaseUrl, Me.BearerToken, Me.isSandBox)
-        Dim result As CheckCancellationEligibilityResponse = Await req.DoRequest(merchantId, orderId, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(merchantId, orderId, cashier, connectionString)
     End Function
     ''' <summary>
     ''' Cancel the order
@@ -181,8 +173,7 @@ Public Class SmartGrabMartPOSManager
             .orderID = orderId,
             .cancelCode = CInt(cancelCode)
         }
-        Dim result As CancelOrderResponse = Await req.DoRequest(body, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(body, cashier, connectionString)
     End Function
 
     ''' <summary>
@@ -195,8 +186,7 @@ Public Class SmartGrabMartPOSManager
             .isPause = isPause,
             .duration = duration
         }
-        Dim result As Boolean = Await req.DoRequest(body, cashier, connectionString)
-        Return result
+        Return Await req.DoRequest(body, cashier, connectionString)
     End Function
 
 End Class
