@@ -45,25 +45,23 @@ Public Class MarkOrderRequest
 
         Dim response = Await client.SendAsync(request)
 
-        Dim httpResp As HttpResponseMessage = response
-
-        If Not httpResp Is Nothing AndAlso Not httpResp.IsSuccessStatusCode Then
-            Dim msg As String = $"Failed to sent mark order for delivery to GrabMart. {CInt(httpResp.StatusCode)} {httpResp.ReasonPhrase}"
+        If Not response Is Nothing AndAlso Not response.IsSuccessStatusCode Then
+            Dim msg As String = $"Failed to sent mark order for delivery to GrabMart. {CInt(response.StatusCode)} {response.ReasonPhrase}"
             If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
                 ' This is logged before the throw so the failed attempt is recorded even though
                 ' the caller only sees the exception.
-                InsertGrabMartAPILog(connectionString, cashier, requestBody.orderId, "MarkOrderReady", fullUrl, httpResp.StatusCode, JsonConvert.SerializeObject(requestBody), "", msg)
+                InsertGrabMartAPILog(connectionString, cashier, requestBody.orderId, "MarkOrderReady", fullUrl, response.StatusCode, JsonConvert.SerializeObject(requestBody), "", msg)
             End If
             ' The response travels with the exception so callers can read its status and body.
-            Throw New SmartGrabMart_POSAPI_WebException(msg, httpResp)
+            Throw New SmartGrabMart_POSAPI_WebException(msg, response)
         End If
 
         ' Failed statuses threw above, so this entry has an empty message.
         If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-            InsertGrabMartAPILog(connectionString, cashier, requestBody.orderId, "MarkOrderReady", fullUrl, httpResp.StatusCode, JsonConvert.SerializeObject(requestBody), "", "")
+            InsertGrabMartAPILog(connectionString, cashier, requestBody.orderId, "MarkOrderReady", fullUrl, response.StatusCode, JsonConvert.SerializeObject(requestBody), "", "")
         End If
 
-        Return httpResp.IsSuccessStatusCode
+        Return response.IsSuccessStatusCode
     End Function
 
 End Class
