@@ -84,9 +84,9 @@ namespace TELNOTIX
         public string WriteCardDetails(string amount)
         {
             string IDNo = "";
-            string amount1 = "";
+            string paddedAmount = "";
             string site = "";
-            string SMS = "";
+            string written = "";
             Openport();
             display = "";
             comport.Write("\x1B" + "01A04005F$");
@@ -101,20 +101,20 @@ namespace TELNOTIX
                         // The card number is characters 22-31 of the same reply and the site is 38-43.
                         IDNo = ReadMesage.Substring(22, 10);
                         site = ReadMesage.Substring(38, 6);
-                        amount1 = caljobamt(amount);
-                        display = ChecksunFunc("\x1B" + "01A060800" + amount1) + "$";
+                        paddedAmount = caljobamt(amount);
+                        display = ChecksunFunc("\x1B" + "01A060800" + paddedAmount) + "$";
                         comport.Write(display);
                         Thread.Sleep(120);
                         ReadMesage = comport.ReadExisting();
                         if (ReadMesage.Substring(1, 9) == "01A060200")
                         {
-                            // Only a reply that starts with the write acknowledgement fills SMS with
+                            // Only a reply that starts with the write acknowledgement fills "written" with
                             // the 10-character card number, the 6-character site and the padded
                             // amount. Otherwise an empty string is returned.
-                            SMS = IDNo + site + amount1;
+                            written = IDNo + site + paddedAmount;
                         }
                         Close();
-                        return SMS;
+                        return written;
                     }
                     else
                     {
@@ -141,66 +141,66 @@ namespace TELNOTIX
         public string caljobamt(string amount)
         {
             string jobAmount = "";
-            string jobAmount1 = "";
-            string jobAmount2 = "";
+            string character = "";
+            string padded = "";
             string jobAmt = amount;
             int i = 0;
             int j = 0;
-            int Calflg = 0;
+            int pointFound = 0;
             try
             {
                 for (int k = 1; k <= jobAmt.Length; k++)
                 {
-                    jobAmount1 = jobAmt.Substring(i, 1);
+                    character = jobAmt.Substring(i, 1);
 
-                    if (jobAmount1 == ".")
+                    if (character == ".")
                     {
                         // k is the 1-based position of the point, so k from 2 to 5 means one to
                         // four whole digits come before it.
                         switch (k)
                         {
                             case 2:
-                                jobAmount2 = "000" + jobAmount2 + ".";
+                                padded = "000" + padded + ".";
                                 break;
                             case 3:
-                                jobAmount2 = "00" + jobAmount2 + ".";
+                                padded = "00" + padded + ".";
                                 break;
                             case 4:
-                                jobAmount2 = "0" + jobAmount2 + ".";
+                                padded = "0" + padded + ".";
                                 break;
                             case 5:
-                                jobAmount2 = jobAmount2 + ".";
+                                padded = padded + ".";
                                 break;
 
                         }
-                        Calflg = 1;
+                        pointFound = 1;
                     }
                     else
                     {
-                        jobAmount2 = jobAmount2 + jobAmount1;
+                        padded = padded + character;
                     }
                     i++;
-                    j = jobAmount2.Length;
+                    j = padded.Length;
                 }
                 // Without a point only one to four digits are padded. Any other length leaves the
                 // input as it was, with no point, so the result is empty. Empty input also gives
                 // an empty string.
-                if (Calflg == 0)
+                if (pointFound == 0)
                 {
 
                     switch (j)
                     {
                         case 4:
-                            jobAmt = jobAmount2 + ".00";
+                            jobAmt = padded + ".00";
                             break;
                         case 3:
-                            jobAmt = "0" + jobAmount2 + ".00";
+                            jobAmt = "0" + padded + ".00";
                             break;
                         case 2:
-                            jobAmt = "00" + jobAmount2 + ".00";
+                            jobAmt = "00" + padded + ".00";
                             break;
                         case 1:
-                            jobAmt = "000" + jobAmount2 + ".00";
+                            jobAmt = "000" + padded + ".00";
                             break;
                     }
                 }
@@ -208,13 +208,13 @@ namespace TELNOTIX
                 {
                     if (j == 6)
                     {
-                        jobAmt = jobAmount2 + "0";
+                        jobAmt = padded + "0";
                     }
                     else
                     {
                         if (j == 7)
                         {
-                            jobAmt = jobAmount2;
+                            jobAmt = padded;
                         }
                         else
                         {
