@@ -7,7 +7,7 @@ namespace TELNOTIX
     public class PR500
     {
         SerialPort comport = new SerialPort();
-        byte Check_Sun = 0;
+        byte checksum = 0;
         string display = "";
         int com = 0;
         public PR500(int comports)
@@ -102,7 +102,7 @@ namespace TELNOTIX
                         IDNo = ReadMesage.Substring(22, 10);
                         site = ReadMesage.Substring(38, 6);
                         paddedAmount = caljobamt(amount);
-                        display = ChecksunFunc("\x1B" + "01A060800" + paddedAmount) + "$";
+                        display = AppendChecksum("\x1B" + "01A060800" + paddedAmount) + "$";
                         comport.Write(display);
                         Thread.Sleep(120);
                         ReadMesage = comport.ReadExisting();
@@ -232,18 +232,18 @@ namespace TELNOTIX
             return jobAmount;
         }
 
-        private string ChecksunFunc(string SENDSTR)
+        private string AppendChecksum(string SENDSTR)
         {
             // The field keeps its value between calls, so it is cleared before each XOR run.
-            Check_Sun = 0;
+            checksum = 0;
             for (int i = 0; i <= SENDSTR.Length - 1; i++)
             {
                 // A character above 255 makes ToByte throw an OverflowException.
                 byte b = System.Convert.ToByte(SENDSTR[i]);
-                Check_Sun ^= b;
+                checksum ^= b;
             }
             // "X2" writes a leading zero, so the checksum always adds two hex characters.
-            SENDSTR = SENDSTR + Check_Sun.ToString("X2");
+            SENDSTR = SENDSTR + checksum.ToString("X2");
             return SENDSTR;
         }
 
