@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: bar items and popup menus, shown with a ContextMenuStrip.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports System.Collections.ObjectModel
 
 Namespace DevExpress.XtraBars

@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: the tile bar. Each group shows its caption and a button for
-' each visible item; a button click raises the item's ItemClick. Written from TouchFNB's calls; it is not the
+' each visible item; a button click raises the item's ItemClick. It holds only what TouchFNB calls; it is not the
 ' vendor's code.
 Imports System.Collections.ObjectModel
 Imports DevExpress.XtraEditors

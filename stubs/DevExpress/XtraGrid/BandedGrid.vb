@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: banded grid views. The grid shows a band's columns side by
-' side, band after band. Written from TouchFNB's calls; it is not the vendor's code.
+' side, band after band. It holds only what TouchFNB calls; it is not the vendor's code.
 Imports System.Collections.ObjectModel
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Grid

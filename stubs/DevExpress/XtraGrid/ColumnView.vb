@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress WinForms library: the grid's views. A view shows its rows in a Windows Forms
 ' DataGridView and works on the data through the list's CurrencyManager, so row handles are list positions.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports System.IO
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns

@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: the grid views' event arguments and handlers.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 

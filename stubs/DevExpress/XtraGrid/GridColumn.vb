@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: grid columns, their options, sort and summary items.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports System.Collections.ObjectModel
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Views.Base

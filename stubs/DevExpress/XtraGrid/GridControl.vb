@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress WinForms library: the grid control. It hosts its main view's DataGridView,
 ' a footer for column summaries, a detail pane for an expanded master row and the embedded navigator.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports System.Collections.ObjectModel
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid

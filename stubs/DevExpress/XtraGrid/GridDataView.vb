@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: the DataGridView that shows a view's rows.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 
 Namespace DevExpress.XtraGrid.Views.Base
 

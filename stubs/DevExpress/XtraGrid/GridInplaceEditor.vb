@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: in-place editors of grid cells whose column editor is a spin,
-' look-up, combo box or date editor. Written from TouchFNB's calls; it is not the vendor's code.
+' look-up, combo box or date editor. It holds only what TouchFNB calls; it is not the vendor's code.
 Imports System.Reflection
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Repository

@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: the grid's embedded record navigator, a strip of buttons
-' below the rows. Written from TouchFNB's calls; it is not the vendor's code.
+' below the rows. It holds only what TouchFNB calls; it is not the vendor's code.
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Base
 

@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: the grid view, its options, appearances and hit test.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base

@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress WinForms library: the layout control. It places each item's control at the
 ' item's place (or, for items added in code, one under the other) and paints the item's caption beside or above it.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports System.Collections.ObjectModel
 Imports DevExpress.Utils
 Imports DevExpress.XtraLayout.Utils

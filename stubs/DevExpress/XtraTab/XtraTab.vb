@@ -1,5 +1,5 @@
 ' Stand-in for the DevExpress WinForms library: the tab control, built on the Windows Forms TabControl.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 Imports DevExpress.Utils
 
 Namespace DevExpress.XtraTab

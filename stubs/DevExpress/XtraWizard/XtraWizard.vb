@@ -1,6 +1,6 @@
 ' Stand-in for the DevExpress WinForms library: the wizard, a panel that shows one of its pages at a time, under its
 ' title, with Back, Next, Finish and Cancel buttons.
-' Written from TouchFNB's calls; it is not the vendor's code.
+' It holds only what TouchFNB calls; it is not the vendor's code.
 
 Namespace DevExpress.XtraWizard
 
