@@ -641,15 +641,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim e As New ValidateRowEventArgs(rowHandle, GetRow(rowHandle))
             RaiseEvent ValidateRow(Me, e)
             If e.Valid Then Return True
-            Dim ex As New InvalidRowExceptionEventArgs(rowHandle, If(String.IsNullOrEmpty(e.ErrorText), "Invalid row.", e.ErrorText), e.Row)
-            RaiseEvent InvalidRowException(Me, ex)
-            Select Case ex.ExceptionMode
+            Dim invalidRow As New InvalidRowExceptionEventArgs(rowHandle, If(String.IsNullOrEmpty(e.ErrorText), "Invalid row.", e.ErrorText), e.Row)
+            RaiseEvent InvalidRowException(Me, invalidRow)
+            Select Case invalidRow.ExceptionMode
                 Case DevExpress.XtraEditors.Controls.ExceptionMode.Ignore
                     Return True
                 Case DevExpress.XtraEditors.Controls.ExceptionMode.ThrowException
-                    Throw New Exception(ex.ErrorText)
+                    Throw New Exception(invalidRow.ErrorText)
                 Case DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError
-                    MessageBox.Show(ex.ErrorText, ex.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show(invalidRow.ErrorText, invalidRow.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Select
             Return False
         End Function

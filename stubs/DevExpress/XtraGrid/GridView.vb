@@ -345,13 +345,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Protected Overrides Sub OnCellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 Then Return
             Dim at = Grid.PointToClient(Control.MousePosition)
-            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, at.X, at.Y, e.Delta)
+            Dim mouse As New MouseEventArgs(e.Button, e.Clicks, at.X, at.Y, e.Delta)
             Dim c = If(e.ColumnIndex >= 0, TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn), Nothing)
             If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso ClickCellButton(e, c) Then Return
             If c IsNot Nothing Then
-                RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
+                RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(mouse, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
             End If
-            RaiseEvent RowClick(Me, New RowClickEventArgs(me2, e.RowIndex))
+            RaiseEvent RowClick(Me, New RowClickEventArgs(mouse, e.RowIndex))
             If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso Not Grid.ReadOnly AndAlso Not Grid.Columns(e.ColumnIndex).ReadOnly AndAlso
                 GridInplaceEditor.Serves(GetRowCellEditor(e.RowIndex, c)) AndAlso AllowEditor() Then
                 OpensInplaceEditor(e.RowIndex, e.ColumnIndex)
