@@ -355,7 +355,7 @@ Public Module TSql
         Return s
     End Function
 
-    ''' <summary>Translates T-SQL tokens into SQLite text. funcs: the database's own scalar functions.</summary>
+    ''' <summary>Translates T-SQL tokens into SQLite text; the database's own scalar functions are expanded in place.</summary>
     Public Function Translate(src As List(Of Tok), db As Database, vars As Dictionary(Of String, Object)) As String
         Dim funcs = db.Funcs
         Dim t = StripPrefixes(RewriteForXml(RewriteCasts(src)), funcs)
