@@ -540,7 +540,7 @@ Public Class TsqlFunction
         If isNull(0) Then Return DBNull.Value
         Select Case CStr(args(0))
             Case "basename" : Return CStr(a(0)).Split("."c).Last().Trim("["c, "]"c)
-            Case "objid" : Return CLng(CStr(a(0)).ToLowerInvariant().Aggregate(17L, Function(h, ch) (h * 31 + AscW(ch)) Mod 1000000007L))
+            Case "objid" : Return CStr(a(0)).ToLowerInvariant().Aggregate(17L, Function(h, ch) (h * 31 + AscW(ch)) Mod 1000000007L)
             Case "len" : Return CStr(a(0)).TrimEnd(" "c).Length
             Case "datalength" : Return If(TypeOf a(0) Is Byte(), DirectCast(a(0), Byte()).Length, CStr(a(0)).Length * 2)
             Case "charindex"
