@@ -519,12 +519,12 @@ Partial Public Class frmMain
                 da.Fill(dt)
             End Using
             If dt.Rows.Count = 0 Then Continue For
-            Dim s As DataRow = dt.Rows(0)
+            Dim priceRow As DataRow = dt.Rows(0)
             drD.BeginEdit()
-            If iPriceCode >= 2 And iPriceCode <= 5 And s("IsBaseUom").ToString = "Y" Then
-                drD("PriceInput") = s("Price" & iPriceCode.ToString)
+            If iPriceCode >= 2 And iPriceCode <= 5 And priceRow("IsBaseUom").ToString = "Y" Then
+                drD("PriceInput") = priceRow("Price" & iPriceCode.ToString)
             Else
-                drD("PriceInput") = s("POSPrice")
+                drD("PriceInput") = priceRow("POSPrice")
             End If
             drD.EndEdit()
         Next

@@ -19,7 +19,7 @@ Partial Public Class frmPayment
 
             Dim MyclsIncard As New SmartIncardManager
             Dim MyIncard As New SmartIncard
-            Dim s1 As String
+            Dim sRedeemResult As String
 
             Dim drMain As DataRow
             drMain = DirectCast(frmMain.BSAccsm.Current, DataRowView).Row
@@ -51,7 +51,7 @@ Partial Public Class frmPayment
                             ' twice.
                             If LoadSuccessResult(drMain!documentNO, "IncardVoucherRedeem-" & dr("CardNo").ToString) <> "NotFound" Then
                                 If drMain!ApprovalCode = "" Then
-                                    s1 = LoadSuccessResult(drMain!documentNO, "IncardVoucherRedeem-" & dr("CardNo").ToString)
+                                    sRedeemResult = LoadSuccessResult(drMain!documentNO, "IncardVoucherRedeem-" & dr("CardNo").ToString)
                                 Else
                                     CloseWaitDialog(Nothing)
                                     bINCardVoucherVerify = False
@@ -60,16 +60,16 @@ Partial Public Class frmPayment
                                     Exit Do
                                 End If
                             Else
-                                s1 = MyclsIncard.RedeemVoucher(frmMain.NewSmartInCard, dr("CardNo"), drMain!DocumentNo, (drMain!NetAmount + drMain!CentBalance), sInCardPassword)
+                                sRedeemResult = MyclsIncard.RedeemVoucher(frmMain.NewSmartInCard, dr("CardNo"), drMain!DocumentNo, (drMain!NetAmount + drMain!CentBalance), sInCardPassword)
                             End If
-                            If s1 <> "" Then
+                            If sRedeemResult <> "" Then
                                 Dim jObject As Object
-                                jObject = JsonConvert.DeserializeObject(s1)
+                                jObject = JsonConvert.DeserializeObject(sRedeemResult)
                                 If jObject("Status") = "BALANCE" Or jObject("Status") = "COMPLETE" Then
                                     ' The success is stored before the row is updated, so a later
                                     ' run finds it through LoadSuccessResult even if the steps
                                     ' below fail.
-                                    StoreSuccessResult(drMain!documentNO, s1, "IncardVoucherRedeem-" & dr("CardNo").ToString)
+                                    StoreSuccessResult(drMain!documentNO, sRedeemResult, "IncardVoucherRedeem-" & dr("CardNo").ToString)
                                     CloseWaitDialog(Nothing)
                                     dr.BeginEdit()
                                     dr("ApprovalCode") = jObject("approvalNo")
@@ -90,7 +90,7 @@ Partial Public Class frmPayment
                                     ' leaves.
                                     frmIncardProcess.Show()
                                     frmIncardProcess.lblfunction.Text = "Member Redeem Voucher"
-                                    frmIncardProcess.ProcessJsonResult(s1)
+                                    frmIncardProcess.ProcessJsonResult(sRedeemResult)
                                     Application.DoEvents()
                                     bExit = False
                                     Exit For
@@ -124,7 +124,7 @@ Partial Public Class frmPayment
         End Try
     End Function
     Private Function IncardCouponRedeem() As Boolean
-        Dim s1 As String
+        Dim sRedeemResult As String
         Try
             Dim MyclsIncard As New SmartIncardManager
             Dim MyIncard As New SmartIncard
@@ -170,11 +170,11 @@ Partial Public Class frmPayment
                         Dim Loopflag As Boolean = True
                         Dim retryno As Integer = 0
                         Do While Loopflag
-                            s1 = MyclsIncard.RedeemVoucher(frmMain.NewSmartInCard, dr("PromotionBatchID"), drMain!DocumentNo, (CDec(drMain!NetAmount) + total_redeemvalue + CDec(drMain!CentBalance)), sInCardPassword)
+                            sRedeemResult = MyclsIncard.RedeemVoucher(frmMain.NewSmartInCard, dr("PromotionBatchID"), drMain!DocumentNo, (CDec(drMain!NetAmount) + total_redeemvalue + CDec(drMain!CentBalance)), sInCardPassword)
 
-                            If s1 <> "" Then
+                            If sRedeemResult <> "" Then
                                 Dim jObject As Object
-                                jObject = JsonConvert.DeserializeObject(s1)
+                                jObject = JsonConvert.DeserializeObject(sRedeemResult)
                                 If jObject("Status") = "BALANCE" Or jObject("Status") = "COMPLETE" Then
                                     CloseWaitDialog(Nothing)
                                     bINCardVoucherVerify = False
@@ -183,7 +183,7 @@ Partial Public Class frmPayment
                                 Else
                                     frmIncardProcess.Show()
                                     frmIncardProcess.lblfunction.Text = "Member Redeem Coupon"
-                                    frmIncardProcess.ProcessJsonResult(s1)
+                                    frmIncardProcess.ProcessJsonResult(sRedeemResult)
 
                                     Application.DoEvents()
 

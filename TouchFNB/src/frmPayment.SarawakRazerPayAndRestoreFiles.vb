@@ -395,13 +395,13 @@ Partial Public Class frmPayment
         Dim dr As DataRow = CType(frmMain.BSAccsm.Current, DataRowView).Row
         Dim resMerchantID As String = response.ResMerchantID
         Dim Docno As String = dr("DocumentNo")
-        Dim refundAmountString As Decimal = 0D
-        Dim ret As Boolean = Decimal.TryParse(response.ResRefundAmount, refundAmountString)
+        Dim parsedRefundAmount As Decimal = 0D
+        Dim ret As Boolean = Decimal.TryParse(response.ResRefundAmount, parsedRefundAmount)
         Dim refundAmount As Decimal = 0D
         If ret Then
             ' The amount is always stored as negative, whatever sign the gateway sends. Example:
             ' "12.50" and "-12.50" both give -12.50. Text that cannot be parsed gives 0.
-            refundAmount = Decimal.Multiply(Math.Abs(refundAmountString), -1) 'make it negative
+            refundAmount = Decimal.Multiply(Math.Abs(parsedRefundAmount), -1) 'make it negative
         End If
 
         Dim TransactionNumber As String = response.ResTranFlowNo

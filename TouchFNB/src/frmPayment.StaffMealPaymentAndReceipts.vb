@@ -34,27 +34,27 @@ Partial Public Class frmPayment
         Return True
     End Function
     ''' <summary>
-    ''' tmp refers to the same row, so the passed row is changed in place and returned. "BOOST" is
+    ''' paymentRow refers to the same row, so the passed row is changed in place and returned. "BOOST" is
     ''' stored as is. A type equal to the names text for All copies CardNo; anything else clears the
     ''' field.
     ''' </summary>
     Private Function SetEWalletPaymentType(ByVal currRow As DataRow) As DataRow
-        Dim tmp As Object = currRow
+        Dim paymentRow As Object = currRow
 
         Dim paymentTypeNames As String = iPay88API.PaymentType.GetPaymentTypeNames(iPay88API.PaymentType.PaymentTypesEnum.All)
         Dim currPaymentTypeStr = currRow("PaymentType").ToString.ToUpper
 
         Select Case currPaymentTypeStr
             Case "BOOST"
-                tmp.Item("EWalletPaymentType") = "BOOST"
+                paymentRow.Item("EWalletPaymentType") = "BOOST"
 
             Case paymentTypeNames
-                tmp.Item("EWalletPaymentType") = tmp.Item("CardNo")
+                paymentRow.Item("EWalletPaymentType") = paymentRow.Item("CardNo")
             Case Else
-                tmp.Item("EWalletPaymentType") = String.Empty
+                paymentRow.Item("EWalletPaymentType") = String.Empty
         End Select
 
-        Return tmp
+        Return paymentRow
     End Function
 
     Private Sub Payment(ByVal paymentButton As PaymentTypeButton)
