@@ -208,7 +208,7 @@ Partial Public Class frmPayment
         ElseIf txtPaymentAmount.SelectionStart <> 0 And Asc(e.KeyChar) = 45 Then
             e.Handled = True
         ElseIf Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 58 Then
-            If Asc(e.KeyChar) <> 8 Then
+            If Asc(e.KeyChar) <> Keys.Back Then
                 If Asc(e.KeyChar) <> 45 Then
                     If Asc(e.KeyChar) <> 46 Then
                         e.Handled = True
