@@ -309,7 +309,7 @@ Partial Public Class frmMain
         If NewSmartInCard.FIsUsePOSPointCalc = "Y" Then
             '20210120
             Dim row As DataRow = DirectCast(BSAccsm.Current, DataRowView).Row
-            Dim CalPoint As Decimal = CDec(0)
+            Dim CalPoint As Decimal = 0D
             If row("AllowPoint").ToString = "Y" Then
                 CalPoint = CalMemberPoint(CInt(row("PointMethod")), row("PointExcludeDiscount").ToString, CDec(row("Points")), CDec(row("PointAmount")), CDec(row("Amount")) - CDec(row("Discount")))
                 Return True

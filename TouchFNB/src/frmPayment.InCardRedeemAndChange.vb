@@ -279,7 +279,7 @@ Partial Public Class frmPayment
         Dim decChange As Decimal
         Dim drMain As DataRow
         drMain = DirectCast(frmMain.BSAccsm.Current, DataRowView).Row
-        Dim deout As Decimal = CType(0.0, Decimal)
+        Dim deout As Decimal = 0D
         ' If the total label is not a number, the function returns 0 and leaves the labels
         ' unchanged.
         Dim res As Boolean = Decimal.TryParse(lblTotal.Text, deout)
