@@ -36,7 +36,6 @@ Partial Public Class frmMain
         Dim sAfterTableNo As String = ""
         Dim sBarcode As String = ""
         Dim iItemNo As Integer = 0
-        Dim sAccessGrantedBy As String = ""
 
         ' Requires a current header row. This read is outside the Try, so an empty binding
         ' source raises to the caller instead of going to CatchError.
@@ -312,13 +311,11 @@ Partial Public Class frmMain
     ''' reported to the caller.
     ''' </summary>
     Private Sub WriteToTextFile(ByVal sData As String, ByVal sPath As String)
-        Dim bSuccess As Boolean = False
         Try
             Using sw As New IO.StreamWriter(sPath)
                 sw.Write(sData)
                 sw.Close()
             End Using
-            bSuccess = True
         Catch ex As Exception
         End Try
     End Sub

@@ -525,7 +525,6 @@ Partial Public Class frmMain
             ShowWaitDialog("This is an Member Transaction. Please Clear Member to Continue", True, "")
             Exit Sub
         End If
-        Dim smember As String = ""
         Dim Previous As String = txtMemberNo.Text
         ' Reset before the lookup; the expiry check below runs only if it reads "Y" afterwards.
         sIsMember = "N"

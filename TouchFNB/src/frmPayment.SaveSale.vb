@@ -18,7 +18,6 @@ Partial Public Class frmPayment
         Dim PaymentChange As Decimal
         Dim dRealPay As Decimal
         Dim sRelDoc As String = ""
-        Dim sPayAccReceiptNo As String = ""
         Dim sIncardNo As String
         Dim dCashAmt As Decimal
         Dim dCardAmt As Decimal

@@ -60,7 +60,6 @@ Partial Public Class frmPayment
     Private Sub Payment(ByVal paymentButton As PaymentTypeButton)
         ' Commits the focused editor's pending value before the text boxes are read.
         Me.Validate()
-        Dim currApprovalCode As String = ""
         Dim decChange, decTotal As Decimal
         Try
             bPayment = True
