@@ -490,7 +490,7 @@ Partial Public Class frmMain
                 ' Blocking bills are open, are not quotations, have a zero deposit and have an
                 ' empty RetrieveByTerminal.
                 Dim msql As String = "SELECT DOCUMENTNO,STATUS FROM ACCSM WHERE STATUS='O' AND IsNull(IsQuotation,'')<>'Y' and Deposit = '0.00' AND Isnull(RetrieveByTerminal,'') = ''  "
-                Dim sIsActive As Boolean = True
+                Dim bIsActive As Boolean = True
                 Dim sTimeAttendQuery As String = String.Empty
 
                 ' Type "N" looks for staff with an IN or OUT swap and no time-out. Other types
@@ -502,10 +502,10 @@ Partial Public Class frmMain
                     sTimeAttendQuery = "SELECT a.* FROM AcTimeAttend a JOIN (SELECT x.Code, MAX(x.SwapTimeIn) AS LastSwapTimeIn FROM AcTimeAttend x WHERE x.SwapType NOT IN ('IN','OUT') GROUP BY x.Code) b ON b.Code = a.Code AND b.LastSwapTimeIn = a.SwapTimeIn WHERE a.IsForceOut <> 'Y' AND a.SwapType <> 'WORKOUT'"
                 End If
 
-                Dim sIsActiveTimeAttend As Boolean = True
+                Dim bIsActiveTimeAttend As Boolean = True
                 ' The clock-out check runs only when sIsCheckClockOut is "Y" and the
                 ' time-attend type is "N".
-                Dim sIsEnableTimeAttend As Boolean = DefaultSetting.sIsCheckClockOut = "Y" And DefaultSetting.sTimeAttendType = "N"
+                Dim bIsEnableTimeAttend As Boolean = DefaultSetting.sIsCheckClockOut = "Y" And DefaultSetting.sTimeAttendType = "N"
 
                 If DefaultSetting.sIsCheckHoldSale = "Y" Then
                     ' The payment link check runs before the bill and clock-out checks, and it
@@ -513,9 +513,9 @@ Partial Public Class frmMain
                     If CloseCounter_CheckRazerPaymentLink_IsNotProcess() Then Exit Sub
                 End If
 
-                If sIsEnableTimeAttend And DefaultSetting.sIsCheckHoldSale = "Y" Then
-                    sIsActive = ExecuteSQLNonQuery(msql)
-                    sIsActiveTimeAttend = ExecuteSQLNonQuery(sTimeAttendQuery)
+                If bIsEnableTimeAttend And DefaultSetting.sIsCheckHoldSale = "Y" Then
+                    bIsActive = ExecuteSQLNonQuery(msql)
+                    bIsActiveTimeAttend = ExecuteSQLNonQuery(sTimeAttendQuery)
                     ' frmCloseCounterOption is the default form instance, so the visibility,
                     ' enablement and text set here stay in place for later showings.
                     frmCloseCounterOption.btnOptional.Visible = False
@@ -527,21 +527,21 @@ Partial Public Class frmMain
 
                     ' A False result from ExecuteSQLNonQuery blocks closing. When only one
                     ' check fails, the button for the check that passed is disabled.
-                    If Not sIsActive And Not sIsActiveTimeAttend Then
+                    If Not bIsActive And Not bIsActiveTimeAttend Then
                         ShowDialogWithSplash(Me, frmCloseCounterOption)
                         Exit Sub
-                    ElseIf Not sIsActive And sIsActiveTimeAttend Then
+                    ElseIf Not bIsActive And bIsActiveTimeAttend Then
                         frmCloseCounterOption.btnClockOut.Enabled = False
                         ShowDialogWithSplash(Me, frmCloseCounterOption)
                         Exit Sub
-                    ElseIf sIsActive And Not sIsActiveTimeAttend Then
+                    ElseIf bIsActive And Not bIsActiveTimeAttend Then
                         frmCloseCounterOption.btnOpenBill.Enabled = False
                         ShowDialogWithSplash(Me, frmCloseCounterOption)
                         Exit Sub
                     End If
 
-                ElseIf sIsEnableTimeAttend And DefaultSetting.sIsCheckHoldSale = "N" Then
-                    sIsActiveTimeAttend = ExecuteSQLNonQuery(sTimeAttendQuery)
+                ElseIf bIsEnableTimeAttend And DefaultSetting.sIsCheckHoldSale = "N" Then
+                    bIsActiveTimeAttend = ExecuteSQLNonQuery(sTimeAttendQuery)
 
                     frmCloseCounterOption.btnOptional.Visible = True
                     frmCloseCounterOption.btnOpenBill.Visible = False
@@ -549,20 +549,20 @@ Partial Public Class frmMain
                     frmCloseCounterOption.btnOptional.Text = "Invalid Clock Out"
                     frmCloseCounterOption.LabelMessage.Text = "Cannot Close Counter!"
 
-                    If Not sIsActiveTimeAttend Then
+                    If Not bIsActiveTimeAttend Then
                         ShowDialogWithSplash(Me, frmCloseCounterOption)
                         Exit Sub
                     End If
 
                 ElseIf DefaultSetting.sIsCheckHoldSale = "Y" Then
-                    sIsActive = ExecuteSQLNonQuery(msql)
+                    bIsActive = ExecuteSQLNonQuery(msql)
 
                     frmCloseCounterOption.btnOptional.Visible = True
                     frmCloseCounterOption.btnOpenBill.Visible = False
                     frmCloseCounterOption.btnClockOut.Visible = False
                     frmCloseCounterOption.btnOptional.Text = "Incomplete Bill"
 
-                    If Not sIsActive Then
+                    If Not bIsActive Then
                         ShowDialogWithSplash(Me, frmCloseCounterOption)
                         Exit Sub
                     End If

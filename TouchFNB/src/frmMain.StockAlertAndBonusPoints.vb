@@ -147,7 +147,7 @@ Partial Public Class frmMain
     ''' runs afterwards.
     ''' </summary>
     Sub GetItemBonusPoint(bIsCalculateAll As Boolean, Optional sStockID As String = "", Optional sUom As String = "")
-        Dim bPoint As Decimal = 0
+        Dim dPointMultiplier As Decimal = 0
         Dim iMaxItemNo As Integer = 0
         Dim cur As DataRow = CType(BSAccsm.Current, DataRowView).Row
         Dim dNow As Date = cur("DocumentDate")
@@ -178,8 +178,8 @@ Partial Public Class frmMain
                     rNewD.EndEdit()
                     Me.FNBDataSet.AcCSDItemBonusPointPlan.Rows.Add(rNewD)
                 Next
-                bPoint = Me.FNBDataSet.AcCSDItemBonusPointPlan.Compute("Sum(ItemBonusPointMultiplier)", " ItemNoD=" & drDetail.Item("ItemNo").ToString)
-                drDetail.Item("ItemBonusPointMultiplier") = bPoint
+                dPointMultiplier = Me.FNBDataSet.AcCSDItemBonusPointPlan.Compute("Sum(ItemBonusPointMultiplier)", " ItemNoD=" & drDetail.Item("ItemNo").ToString)
+                drDetail.Item("ItemBonusPointMultiplier") = dPointMultiplier
             Else
                 ' A line with no plan on the document date gets 0.
                 drDetail.Item("ItemBonusPointMultiplier") = 0
@@ -207,8 +207,8 @@ Partial Public Class frmMain
                             rNewD.EndEdit()
                             Me.FNBDataSet.AcCSDItemBonusPointPlan.Rows.Add(rNewD)
                         Next
-                        bPoint = Me.FNBDataSet.AcCSDItemBonusPointPlan.Compute("Sum(ItemBonusPointMultiplier)", " ItemNoD=" & row.Item("ItemNo").ToString)
-                        row.Item("ItemBonusPointMultiplier") = bPoint
+                        dPointMultiplier = Me.FNBDataSet.AcCSDItemBonusPointPlan.Compute("Sum(ItemBonusPointMultiplier)", " ItemNoD=" & row.Item("ItemNo").ToString)
+                        row.Item("ItemBonusPointMultiplier") = dPointMultiplier
                     Else
                         row.Item("ItemBonusPointMultiplier") = 0
                     End If

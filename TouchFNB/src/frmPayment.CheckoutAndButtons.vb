@@ -157,10 +157,10 @@ Partial Public Class frmPayment
                         ' The online check runs only when SesCode is set. Without one, payment
                         ' goes ahead with no PIN check.
                         If frmMain.NewSmartInCard.SesCode <> "" Then
-                            Dim bInCardOnline As String = smInCard.CheckBalance(drAcp("InCardNo").ToString, sInCardPassword, "2", 0)
+                            Dim sInCardBalance As String = smInCard.CheckBalance(drAcp("InCardNo").ToString, sInCardPassword, "2", 0)
                             ' An empty reply is treated as the workstation being offline.
-                            If bInCardOnline <> "" Then
-                                Dim jsonData As Object = JsonConvert.DeserializeObject(bInCardOnline)
+                            If sInCardBalance <> "" Then
+                                Dim jsonData As Object = JsonConvert.DeserializeObject(sInCardBalance)
                                 ' Only a BALANCE or COMPLETE status passes, and only if
                                 ' CardPinVerified is not "0". Each failure clears the PIN, so the
                                 ' next attempt asks for it again.

@@ -143,7 +143,7 @@ Partial Public Class frmPayment
                 Dim IncardResult As String = ""
                 ' Flips the sign of the total. For example, a total of -30 is sent to the card
                 ' service as 30.
-                Dim dRefundAmount As String = lblTotal.Text * -1
+                Dim sRefundAmount As String = lblTotal.Text * -1
                 '-------------Credit Top Up Refund-------------
                 If LoadSuccessResult(drAccsm.Item("DocumentNo"), "RefundAsIncardTopUpCredit") <> "NotFound" Then
                     Dim scCheck As New SmartPOSCommand("Select 1 from AcCSMInCardPrePaidTrx where DocumentNo = @DocumentNo#s")
@@ -154,7 +154,7 @@ Partial Public Class frmPayment
                         Return True
                     End If
                 Else
-                    IncardResult = SmartInCardMngr.TopUpCredit(frmMain.NewSmartInCard, drAccsm.Item("DocumentNo"), dRefundAmount, "2", "")
+                    IncardResult = SmartInCardMngr.TopUpCredit(frmMain.NewSmartInCard, drAccsm.Item("DocumentNo"), sRefundAmount, "2", "")
                 End If
                 ' An empty reply reaches no Return, so the function yields False, the Boolean
                 ' default.

@@ -153,17 +153,17 @@ Partial Public Class frmPayment
         ShowWaitDialog("Member Pin Expired, Please key in again", True, "")
         tmIncardPassword.Enabled = False
         sInCardPassword = ""
-        Dim sInCardPINCont As Boolean = True
+        Dim bInCardPINCont As Boolean = True
 
         ' Repeats until the PIN verifies or the user answers No.
-        While sInCardPINCont = True
+        While bInCardPINCont = True
             If VerifyCardPin() = False Then
                 If ShowConfirmDialog("PIN verification Failed, Try again? (Coupon/s will be Remove if 'NO')") = Windows.Forms.DialogResult.Yes Then
                 Else
                     ' On No, unconfirmed Z007 coupons are deleted. Confirmed ones
                     ' (VoucherRedeemAtSales = "Y") stay and are the only ones counted into
                     ' Z007FixDiscAmt below.
-                    sInCardPINCont = False
+                    bInCardPINCont = False
                     Dim drr As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007'")
                     If drr.Length > 0 Then
                         For Each dr As DataRow In drr
@@ -200,7 +200,7 @@ Partial Public Class frmPayment
                 End If
             Else
                 bINCardVoucherVerify = True
-                sInCardPINCont = False
+                bInCardPINCont = False
                 tmIncardPassword.Enabled = True
             End If
 

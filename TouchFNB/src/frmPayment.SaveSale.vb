@@ -572,25 +572,25 @@ Partial Public Class frmPayment
             ' update is sent to the down host. Any exception there is discarded, and the local
             ' rows stay written.
             For rw = 0 To dtVoucher.Rows.Count - 1
-                Dim dtRow As DataRow = dtVoucher.Rows(rw)
+                Dim drVoucher As DataRow = dtVoucher.Rows(rw)
                 sSqlInsertVoucher = "Insert Into AcVoucherTrx(Terminal,ReceiptNo, ReceiptDocDate, DocumentNo, VoucherNo, CreateBy, CreateDate, " &
                     "ApprovalBy,IsSync) " &
                     "VALUES(" &
                     FuncLib.stQuotedStr(DefaultSetting.sTerminal) & ", " &
                     FuncLib.stQuotedStr(sdocumentNo) & ", " &
                     FuncLib.stSqlDateTime(dtPayment) & ", " &
-                    FuncLib.stQuotedStr(dtRow!DocumentNo.ToString) & ", " &
-                    FuncLib.stQuotedStr(dtRow!VoucherNo.ToString) & ", " &
-                    FuncLib.stQuotedStr(dtRow!CreateBy.ToString) & ", " &
+                    FuncLib.stQuotedStr(drVoucher!DocumentNo.ToString) & ", " &
+                    FuncLib.stQuotedStr(drVoucher!VoucherNo.ToString) & ", " &
+                    FuncLib.stQuotedStr(drVoucher!CreateBy.ToString) & ", " &
                     FuncLib.stSqlDateTime(Date.Now) & ", " &
-                    FuncLib.stQuotedStr(dtRow!ApprovalBy.ToString) & ",'N')"
+                    FuncLib.stQuotedStr(drVoucher!ApprovalBy.ToString) & ",'N')"
                 FuncLib.ExecSQL(sSqlInsertVoucher)
-                FuncLib.ExecSQL("Update AcVoucherD Set VoucherUsedCount=VoucherUsedCount+1 Where VoucherNo=" & FuncLib.stQuotedStr(dtRow!VoucherNo.ToString))
+                FuncLib.ExecSQL("Update AcVoucherD Set VoucherUsedCount=VoucherUsedCount+1 Where VoucherNo=" & FuncLib.stQuotedStr(drVoucher!VoucherNo.ToString))
                 Try
                     SmartIMSConnectionLib.SmartIMSSocket.Instance.InitSocketInstance(String.Format("{0}:{1}/bin", DefaultSetting.sDownHost, DefaultSetting.sDownPort))
                     SmartIMSConnectionLib.SmartIMSSocket.Instance.LoginWithEncryptPassword(DefaultSetting.sDownUserName, DefaultSetting.sDownPassword, DefaultSetting.sDownDBName)
 
-                    Dim smtCMD As New SmartIMSConnectionLib.SmartCommand("Update AcVoucherD Set VoucherUsedCount=VoucherUsedCount+1,EditDate=GetDate(),Stamp=Stamp+1 Where VoucherNo=" & FuncLib.stQuotedStr(dtRow!VoucherNo.ToString))
+                    Dim smtCMD As New SmartIMSConnectionLib.SmartCommand("Update AcVoucherD Set VoucherUsedCount=VoucherUsedCount+1,EditDate=GetDate(),Stamp=Stamp+1 Where VoucherNo=" & FuncLib.stQuotedStr(drVoucher!VoucherNo.ToString))
                     Dim eResult = New SmartIMSConnectionLib.SmartAccErrMsgList
                     Application.DoEvents()
                     smtCMD.ExecuteNonQueryCommand(eResult)

@@ -99,8 +99,8 @@ Partial Public Class frmPayment
             Dim sStampApproval As String
             Dim PaymentSource As DataTable
             Dim StampSource As DataTable
-            Dim sIncardPayment As Boolean = False
-            Dim sVoid As Boolean = False
+            Dim bIncardPayment As Boolean = False
+            Dim bVoid As Boolean = False
             If frmMain.NewSmartInCard.SesCode = "" Then
                 frmMain.dtStampTerminalInfo.Clear()
                 frmMain.dtStampTerminalInfo = SmartIncardManager.DoLogin(frmMain.NewSmartInCard)
@@ -135,15 +135,15 @@ Partial Public Class frmPayment
                 ' INCARDSTP payment row already exist. Otherwise the stored response is replayed.
                 If LoadSuccessResult(SalesData("documentNO"), "IncardStampRedeemRefund") <> "NotFound" Then
                     If FuncLib.OpenSql("Select 1 from AcCSMINCardStampTrx where documentno = " & FuncLib.stQuotedStr(SalesData("documentNO"))).Rows.Count > 0 Then
-                        sVoid = True
+                        bVoid = True
                     End If
                     PaymentSource = FNBDataSet.AcCSMPayment
                     ' This looks in the in-memory payment table, not the database.
                     Dim SelectedPaymentRow() As DataRow = PaymentSource.Select("DocumentNo =  " & FuncLib.stQuotedStr(SalesData("documentNO")) & " and ACPaymentCode = " & "'INCARDSTP'" & " and PaymentType = " & "'INCARD'")
                     If SelectedPaymentRow.Length > 0 Then
-                        sIncardPayment = True
+                        bIncardPayment = True
                     End If
-                    If Not sIncardPayment Or Not sVoid Then
+                    If Not bIncardPayment Or Not bVoid Then
                         sr = LoadSuccessResult(SalesData("documentNO"), "IncardStampRedeemRefund")
                     Else
                         Return True
@@ -159,7 +159,7 @@ Partial Public Class frmPayment
                     If dtReturnAPIResult.Rows(0)("Status") <> "FAIL" Then
                         StoreSuccessResult(SalesData("documentNO"), sr, "IncardStampRedeemRefund")
                         ' When refund stamp rows are already saved they are not added again.
-                        If sVoid = False Then
+                        If bVoid = False Then
                             For Each DTR As DataRow In StampSource.Rows
                                 If DTR.RowState <> DataRowState.Deleted Then
                                     Dim drResultRow As DataRow = dtReturnAPIResult.Rows.Find(DTR("AcIncardStampId"))
@@ -180,7 +180,7 @@ Partial Public Class frmPayment
                             incardStampTRX.Update(FNBDataSet.AcCSMINCardStampTrx)
                         End If
 
-                        If sIncardPayment = False Then
+                        If bIncardPayment = False Then
                             Dim PaymentRow As DataRow = FNBDataSet.AcCSMPayment.NewRow
                             PaymentRow.BeginEdit()
                             PaymentRow("DocumentNo") = SalesData("DocumentNo")
