@@ -500,8 +500,7 @@ Partial Public Class frmPayment
         ' A NULL INCardStampEnable reads as 0, and a card code with no Accard row also returns 0.
         Dim dtMemberType As DataTable = OpenSql("Select IsNUll(INCardStampEnable,0) as INCardStampEnable from Accard where Code =  " + stQuotedStr(dr("IncardNo").ToString))
         If dtMemberType.Rows.Count > 0 Then
-            Dim _bIsStampEnable As Integer = dtMemberType.Rows(0)("INCardStampEnable").ToString
-            Return _bIsStampEnable
+            Return dtMemberType.Rows(0)("INCardStampEnable").ToString
         End If
         Return 0
     End Function

@@ -716,8 +716,7 @@ Partial Public Class frmPayment
         Dim FileFolderPath As String = RestoreFolderPath & "\" & DocumentNo & "\"
         Dim FileName As String = FileFolderPath & FunctionName & ".txt"
         Try
-            Dim s As String = System.IO.File.ReadAllText(FileName)
-            Return s
+            Return System.IO.File.ReadAllText(FileName)
         Catch ex As Exception
             Return "NotFound"
         End Try
