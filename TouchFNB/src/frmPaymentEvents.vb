@@ -61,7 +61,7 @@ Partial Public Class frmPayment
             Case PaymentType.GetPaymentTypeNames().ToUpper
                 DoiPay88MerchantScanPayment(PaymentType.PaymentTypesEnum.All)
             Case "TOUCHNGO"
-                ' The reply timer takes the device's answer, as for a refund (frmPayment.8).
+                ' The reply timer takes the device's answer, as for a refund (frmPayment_Shown).
                 WaitReplyTimer.Enabled = True
                 ProcessTouchNGO(drAcsm("DocumentNo").ToString, btn.PaymentCode, 0, "", "SALES")
             Case "FASSPAY"
