@@ -41,7 +41,7 @@ Partial Public Class frmPayment
 
             ' When no line has a negative ItemTotal, Compute returns DBNull, whose ToString is
             ' empty, so the void amount stays 0.
-            If amount.ToString <> String.Empty Then 'cr1
+            If amount.ToString <> String.Empty Then
                 ' Negative item totals are turned positive so the voided value adds back to the
                 ' amount sent for verification.
                 dmVoidDiscValueForIncardVoucher = CDec(amount) * -1
@@ -190,7 +190,7 @@ Partial Public Class frmPayment
 
             Dim iSmartIncardManager As New SmartIncardManager
             Dim iSmartIncardManagerDone As New SmartIncard
-            If frmMain.NewSmartInCard.SesCode <> "" Then 'cr1.1 If CardPin button is enable & need to key in card pin
+            If frmMain.NewSmartInCard.SesCode <> "" Then ' If CardPin button is enable & need to key in card pin
                 If sInCardPassword = "" Then
                     sInCardPassword = ""
                     Return False
@@ -206,11 +206,11 @@ Partial Public Class frmPayment
                     Else
                         FuncLib.ShowWaitDialog("Pin verification Failed, Voucher could not be redeemed.")
                         ' Cleared so the next attempt opens the password form again.
-                        sInCardPassword = "" 'cr1.1
+                        sInCardPassword = ""
                         Return False
                     End If
                 Else
-                    sInCardPassword = "" 'cr1.1
+                    sInCardPassword = ""
                     Return False
                 End If
             Else
