@@ -337,7 +337,7 @@ Partial Public Class frmMain
                 ' This resets the counter and the header flag, so the next sale on the scan
                 ' printer starts with a new header.
                 iPrintCount = 0
-                bIsPrintHeader = "Y"
+                sIsPrintHeader = "Y"
                 If DefaultSetting.sIsScanPrintCut = "Y" Then
                     RawPrinter.FeedPaper()
                     RawPrinter.CutPaper()

@@ -143,7 +143,7 @@ Partial Public Class frmMain
 
             If DefaultSetting.iReceiptPrinting = 2 Then
                 _frm.iPrintCount = 0
-                _frm.bIsPrintHeader = "Y"
+                _frm.sIsPrintHeader = "Y"
 
                 If DefaultSetting.sIsScanPrintCut = "Y" Then
                     RawPrinter.FeedPaper()

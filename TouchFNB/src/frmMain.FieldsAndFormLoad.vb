@@ -311,7 +311,7 @@ Partial Public Class frmMain
 
             iPrintCount = 0
 
-            bIsPrintHeader = "Y"
+            sIsPrintHeader = "Y"
             iPrint = "N"
 
             iScanPrintNo = 0

@@ -76,7 +76,7 @@ Partial Public Class frmMain
         ScanPrintHeader(2)
         ' The header has already been printed at this point, so the flag is set to "N" for the
         ' body prints that follow.
-        bIsPrintHeader = "N"
+        sIsPrintHeader = "N"
         Dim x As Integer
         If BSAccsD.Count > 0 Then
             BSAccsD.MoveFirst()

@@ -64,7 +64,7 @@ Partial Public Class frmMain
 #Region "Print Normal Customer Bill THEN Switch Order Item Printer"
 
     'Print Order
-    Public bIsPrintHeader As String
+    Public sIsPrintHeader As String
     Public iPrintCount As Integer
     Dim sSQLBody As String
     Dim sSQLBody1 As String

@@ -328,15 +328,15 @@ Partial Public Class frmMain
                 FSmartPOSLib = New SmartPOSLib
                 FPOSPromotionManager = New POSPromotionManager(Convert.ToDateTime(lblBusinessDate.Text), sIsMember.Equals("Y"), sCardGroup)
                 'Print Header Info
-                If bIsPrintHeader = "Y" Then
+                If sIsPrintHeader = "Y" Then
                     SmartCCTVPrint.Instance().PrintHeaderInfo(drow)
                 End If
-                ' In receipt mode 2, the header prints on a thread once per sale; bIsPrintHeader
+                ' In receipt mode 2, the header prints on a thread once per sale; sIsPrintHeader
                 ' is then set to "N".
-                If bIsPrintHeader = "Y" And DefaultSetting.iReceiptPrinting = 2 Then
+                If sIsPrintHeader = "Y" And DefaultSetting.iReceiptPrinting = 2 Then
                     Dim t As New System.Threading.Thread(AddressOf ScanPrintHeaderThread)
                     t.Start()
-                    bIsPrintHeader = "N"
+                    sIsPrintHeader = "N"
                     iPrint = "Y"
                 End If
 

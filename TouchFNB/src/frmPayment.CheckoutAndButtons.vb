@@ -232,7 +232,7 @@ Partial Public Class frmPayment
 
             Payment()
         End If
-        frmMain.bIsPrintHeader = "Y"
+        frmMain.sIsPrintHeader = "Y"
         frmMain.dDisplayValue = 0
         If DefaultSetting.sIsLinkScreenDisplay = "Y" Then
             If DefaultSetting.sIsUseNewScreenDisplay = "Y" Then
