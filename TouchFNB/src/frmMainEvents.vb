@@ -931,7 +931,7 @@ Partial Public Class frmMain
                 End If
             Else
                 'Purpose : Cater Search Items that has multiinbarcodes.
-                Dim StrMultiBarcode As String = " Like " & stQuotedStr("%" & txtBarcode.Text.ToString & "%") & " "
+                Dim StrMultiBarcode As String = " Like " & stQuotedStr("%" & txtBarcode.Text & "%") & " "
                 Dim SQLSearch As String = "Select Barcode from AcStkAll " & _
                         "where Active ='Y' " & _
                         "and IsEnablePOSScan = 'Y' " & _
