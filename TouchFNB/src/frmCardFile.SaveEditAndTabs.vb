@@ -311,14 +311,14 @@ Partial Public Class frmCardFile
     ''' Both buttons get the inactive colour first, then the caller turns the checked one black.
     ''' </summary>
     Private Sub ResetRBFontColor()
-        rdBrowse.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        rdView.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
+        rdBrowse.ForeColor = Color.FromArgb(188, 195, 213)
+        rdView.ForeColor = Color.FromArgb(188, 195, 213)
 
     End Sub
 
     Private Sub ResetRBFontColorInfo()
-        rdContact.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        rdOther.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
+        rdContact.ForeColor = Color.FromArgb(188, 195, 213)
+        rdOther.ForeColor = Color.FromArgb(188, 195, 213)
     End Sub
 
     Private Sub rdContact_CheckedChanged(sender As Object, e As EventArgs) Handles rdOther.CheckedChanged, rdContact.CheckedChanged

@@ -336,11 +336,11 @@ Public Class frmCshInOut
             If dr("CshInOut").ToString = "O" Then
                 rbCashOut.Checked = True
                 rbCashOut.ForeColor = Color.White
-                rbCashIn.ForeColor = Color.FromArgb(CType(CType(144, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(182, Byte), Integer))
+                rbCashIn.ForeColor = Color.FromArgb(144, 156, 182)
             Else
                 rbCashIn.Checked = True
                 rbCashIn.ForeColor = Color.White
-                rbCashOut.ForeColor = Color.FromArgb(CType(CType(144, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(182, Byte), Integer))
+                rbCashOut.ForeColor = Color.FromArgb(144, 156, 182)
             End If
         End If
     End Sub
@@ -428,17 +428,17 @@ Public Class frmCshInOut
     End Sub
 
     Private Sub ResetRBFontColor()
-        rdView.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        rdHistory.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
+        rdView.ForeColor = Color.FromArgb(188, 195, 213)
+        rdHistory.ForeColor = Color.FromArgb(188, 195, 213)
     End Sub
 
     Private Sub rbCashIn_CheckedChanged(sender As Object, e As EventArgs) Handles rbCashIn.CheckedChanged, rbCashOut.CheckedChanged
         If rbCashOut.Checked Then
             rbCashOut.ForeColor = Color.White
-            rbCashIn.ForeColor = Color.FromArgb(CType(CType(144, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(182, Byte), Integer))
+            rbCashIn.ForeColor = Color.FromArgb(144, 156, 182)
         Else
             rbCashIn.ForeColor = Color.White
-            rbCashOut.ForeColor = Color.FromArgb(CType(CType(144, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(182, Byte), Integer))
+            rbCashOut.ForeColor = Color.FromArgb(144, 156, 182)
         End If
     End Sub
 

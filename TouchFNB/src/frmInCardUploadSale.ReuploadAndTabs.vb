@@ -147,10 +147,10 @@ Partial Public Class frmInCardUploadSale
     End Sub
 
     Private Sub ResetRBFontColor()
-        rdSummary.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
-        rdUpload.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
-        rdFailed.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
-        rdComplete.ForeColor = Color.FromArgb(CType(188, Byte), CType(195, Byte), CType(213, Byte))
+        rdSummary.ForeColor = Color.FromArgb(188, 195, 213)
+        rdUpload.ForeColor = Color.FromArgb(188, 195, 213)
+        rdFailed.ForeColor = Color.FromArgb(188, 195, 213)
+        rdComplete.ForeColor = Color.FromArgb(188, 195, 213)
     End Sub
 
     Private Sub ResetSubmitButton()
