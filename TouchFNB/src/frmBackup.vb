@@ -209,7 +209,7 @@ Public Class frmBackup
             Exit Sub
         End If
 
-        Dim selectedDate As New Date(cbYear.Text.ToString, cbMonth.Text.ToString, 1)
+        Dim selectedDate As New Date(cbYear.Text, cbMonth.Text, 1)
 
         ' 131400 minutes is 91.25 days, so the first day of the chosen month must be at least that
         ' far back; a future month gives a negative span and is rejected too.
@@ -303,7 +303,7 @@ Public Class frmBackup
             Exit Sub
         End If
 
-        Dim selectedDate As New Date(cbYear1.Text.ToString, cbMonth1.Text.ToString, 1)
+        Dim selectedDate As New Date(cbYear1.Text, cbMonth1.Text, 1)
 
         If Now.Subtract(selectedDate).TotalMinutes < 131400 Then
             FuncLib.ShowWaitDialog("Selected date is less than 3 months/ Invalid Date Selected. Please try again.", True, "")

@@ -155,9 +155,9 @@ Partial Public Class frmBarcodeLabelMulti
             ' Prefix mode turns "ABC" into "ABC%"; contains mode gives "%ABC%". Any % or _ typed
             ' by the user still acts as a wildcard. Empty text gives "%", which matches every row
             ' whose search column is not NULL.
-            pattern = txtValue.Text.ToString & "%"
+            pattern = txtValue.Text & "%"
         Else
-            pattern = "%" & txtValue.Text.ToString & "%"
+            pattern = "%" & txtValue.Text & "%"
         End If
         val = " Like @SearchValue "
 

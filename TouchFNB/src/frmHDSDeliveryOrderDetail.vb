@@ -147,7 +147,7 @@ Public Class frmHDSDeliveryOrderDetail
     Private Sub TSbtn_CancelOrder_Click(sender As Object, e As EventArgs) Handles btn_CancelOrder.Click
 
         Dim sMainMsg As String = "Do you really want to cancel order({0})?"
-        Dim sMsg As String = String.Format(sMainMsg, txt_LalamoveID.Text.ToString())
+        Dim sMsg As String = String.Format(sMainMsg, txt_LalamoveID.Text)
 
 
         If ShowConfirmDialog(sMsg) = DialogResult.Yes Then

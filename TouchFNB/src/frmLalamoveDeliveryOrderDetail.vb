@@ -99,7 +99,7 @@ Public Class frmLalamoveDeliveryOrderDetail
     Private Sub btn_Pricebreakdown_Click(sender As Object, e As EventArgs) Handles btn_Pricebreakdown.Click
         ' txt_LalamoveID is bound to AcLalamoveDeliveryOrderMID, and that value is sent as the
         ' order reference.
-        Dim OrderRefNo As String = txt_LalamoveID.Text.ToString()
+        Dim OrderRefNo As String = txt_LalamoveID.Text
 
         ShowPriceBreakdownForm(OrderRefNo)
     End Sub
@@ -369,7 +369,7 @@ Public Class frmLalamoveDeliveryOrderDetail
     End Sub
 
     Private Sub DoUpdateDeliveryOrder()
-        Dim strOrderRef As String = txt_LalamoveID.Text.ToString()
+        Dim strOrderRef As String = txt_LalamoveID.Text
         Dim controller_GetDetail = New LalamoveV3GetDetailController()
         Dim responseDetail = controller_GetDetail.GetOrderDetail(strOrderRef)
 
@@ -426,12 +426,12 @@ Public Class frmLalamoveDeliveryOrderDetail
         End If
 
         Dim msgFormat_ConfirmCancel As String = "Do you really want to cancel order({0})?"
-        Dim str_ConfirmCancel As String = String.Format(msgFormat_ConfirmCancel, txt_LalamoveID.Text.ToString())
+        Dim str_ConfirmCancel As String = String.Format(msgFormat_ConfirmCancel, txt_LalamoveID.Text)
 
         Dim dlgResult As DialogResult = ShowConfirmDialog(str_ConfirmCancel)
 
         If dlgResult = Windows.Forms.DialogResult.Yes Then
-            DoCancelOrder(txt_LalamoveID.Text.ToString())
+            DoCancelOrder(txt_LalamoveID.Text)
         End If
     End Sub
 
