@@ -49,7 +49,7 @@ Public Class frmGHLPaySysECRPayment
 		InitializeComponent()
 
 		' Add any initialization after the InitializeComponent() call.
-		Dim ecr32 As ECR = CType(PaysysECRFactory.GetInstance().CreateDefaultECR(), ECR)
+		Dim ecr32 As ECR = PaysysECRFactory.GetInstance().CreateDefaultECR()
 		' Created after InitializeComponent because the theme and image code below touch controls.
 		_paySysERCManager = New SmartPaySysManager(ecr32)
 		If DefaultSetting.sSysTheme <> "Default" Then

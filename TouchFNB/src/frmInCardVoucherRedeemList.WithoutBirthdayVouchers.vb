@@ -691,7 +691,7 @@ Public Class frmInCardVoucherRedeemList
                 dQuota = zQuotaLimit
             End If
 
-            Using dvApplied As New DataView(CType(frmMain.FNBDataSet.AcCSDPromotionType, DataTable))
+            Using dvApplied As New DataView(frmMain.FNBDataSet.AcCSDPromotionType)
                 ' Coupons of this plan already on the bill use up quota. Each distinct
                 ' PromotionPlanID and VoucherItemNo pair counts as one redemption. Refund lines
                 ' that carry any Z007 row are given back. Example: quota 2, two pairs applied, one
