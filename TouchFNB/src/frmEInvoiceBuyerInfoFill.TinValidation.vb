@@ -122,9 +122,9 @@ Partial Public Class frmEInvoiceBuyerInfoFill
 
                             ' Statuses other than 400 and 404 leave the message empty but still
                             ' count as an error, so the border turns red.
-                            If myAPIClientResponse.StatusCode = 400 Then
+                            If myAPIClientResponse.StatusCode = System.Net.HttpStatusCode.BadRequest Then
                                 strMyInvoisResponseBody = $"Error: badargument - the tin or input parameters are invalid.{myAPIClientResponse.ErrorResponse}"
-                            ElseIf myAPIClientResponse.StatusCode = 404 Then
+                            ElseIf myAPIClientResponse.StatusCode = System.Net.HttpStatusCode.NotFound Then
                                 strMyInvoisResponseBody = $"Error: notfound - The TIN and id combination cannot be found or is considered invalid."
                             End If
 
