@@ -49,10 +49,10 @@ Public Class frmBuildItem
 
             request.Method = strMethod
             Dim postData As String = strPostData
-            Dim bb As Byte() = System.Text.Encoding.UTF8.GetBytes(postData)
+            Dim postDataBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(postData)
             ' The terminal id must be chosen by the same flag as in the signed text below, or the
             ' server's check fails.
-            Dim kk As Byte() = System.Text.Encoding.UTF8.GetBytes(If(IsTouchNGOTransaction, FSmartRMS.TNGMerchantTerminalId, "<merchant-terminal-id>"))
+            Dim terminalIdBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(If(IsTouchNGOTransaction, FSmartRMS.TNGMerchantTerminalId, "<merchant-terminal-id>"))
 
             ' The signed text is method, URL, body, date-time and terminal id joined in that
             ' order; the server must rebuild it identically.
@@ -62,7 +62,7 @@ Public Class frmBuildItem
             request.ContentType = strContentType
 
             ' The HMAC string's UTF-8 bytes are Base64-encoded again here, not the raw digest.
-            request.Headers.Add("authorization", "mol-req-sign " + Convert.ToBase64String(kk) + ":" + Convert.ToBase64String(HMACbb))
+            request.Headers.Add("authorization", "mol-req-sign " + Convert.ToBase64String(terminalIdBytes) + ":" + Convert.ToBase64String(HMACbb))
             ' This must be the same date-time value that went into the signature.
             request.Headers.Add("x-mol-date-time", TrxDatetime)
             request.Timeout = 30000

@@ -487,7 +487,7 @@ Partial Public Class frmEInvoiceBuyerInfoFill
             myEInvoiceApiManager.CalculateEinvoiceSubmissionDate(myEInvoiceSubmissionDateInfoprop)
 
             If myEInvoiceSubmissionDateInfoprop.bIsdateChanged Then
-                Dim sp_socket As New SmartAccErrMsgList
+                Dim aSmartErrMsgList As New SmartAccErrMsgList
                 SmartIMSSocket.Instance().InitSocketInstance(String.Format("{0}:{1}/bin", DefaultSetting.sDownHost, DefaultSetting.sDownPort))
                 SmartIMSSocket.Instance.LoginWithEncryptPassword(DefaultSetting.sDownUserName, DefaultSetting.sDownPassword, DefaultSetting.sDownDBName)
 
@@ -499,13 +499,13 @@ Partial Public Class frmEInvoiceBuyerInfoFill
                 sDwnCmdAccsm.SetParameter("EinvoiceDate", myEInvoiceSubmissionDateInfoprop.dProposedEInvoiceDocumentDate.Date)
                 sDwnCmdAccsm.SetParameter("EInvoiceDateTime", myEInvoiceSubmissionDateInfoprop.dProposedEInvoiceDocumentDate)
                 sDwnCmdAccsm.SetParameter("DocumentNo", sDocumentno)
-                sDwnCmdAccsm.ExecuteNonQueryCommand(sp_socket)
+                sDwnCmdAccsm.ExecuteNonQueryCommand(aSmartErrMsgList)
 
                 Dim sDwnCmdAcEInvoiceTransactionM As New SmartCommand("Update AcEInvoiceTransactionM set EinvoiceDate= @EinvoiceDate#D , EInvoiceDateTime= @EInvoiceDateTime#T Where DocumentNumber=@DocumentNumber#s")
                 sDwnCmdAcEInvoiceTransactionM.SetParameter("EinvoiceDate", myEInvoiceSubmissionDateInfoprop.dProposedEInvoiceDocumentDate.Date)
                 sDwnCmdAcEInvoiceTransactionM.SetParameter("EInvoiceDateTime", myEInvoiceSubmissionDateInfoprop.dProposedEInvoiceDocumentDate)
                 sDwnCmdAcEInvoiceTransactionM.SetParameter("DocumentNumber", sDocumentno)
-                sDwnCmdAcEInvoiceTransactionM.ExecuteNonQueryCommand(sp_socket)
+                sDwnCmdAcEInvoiceTransactionM.ExecuteNonQueryCommand(aSmartErrMsgList)
 
 
                 Dim sUpCmdAccsm As New SmartPOSCommand("Update Accsm set EinvoiceDate= @EinvoiceDate#D , EInvoiceDateTime= @EInvoiceDateTime#T Where DocumentNo=@DocumentNo#s")

@@ -81,8 +81,8 @@ Public Class frmInCardRenew
     Private Sub LoadINCardButton()
 
         Dim MaxCols As Integer = 6
-        Dim wCols As Integer = 1
-        Dim tmpCol As Integer = 1
+        Dim buttonRow As Integer = 1
+        Dim buttonCol As Integer = 1
         Dim dt As New DataTable
 
         dt = FuncLib.OpenSQL("SELECT a.Barcode,a.Description,b.RenewalYear,b.POSDisplaySeq,a.PosPrice From AcStkAll a, AcINCardStockas b where a.Code = b.AcStockID and a.Uom = b.AcStockUOMID and a.Active = 'Y' and b.Active= 'Y' order by b.PosDisplaySeq")
@@ -104,7 +104,7 @@ Public Class frmInCardRenew
                 .Font = New Font("Microsoft Sans Serif", 11, FontStyle.Bold)
                 ' Buttons are 150x100 with a 5-pixel gap and margin. For example, the 7th button
                 ' wraps to row 2, column 1, at (5, 110); the 3rd sits at (315, 5).
-                .Location = New Point((tmpCol - 1) * (.Width + 5) + If(tmpCol - 1 = 0, 5, 5), ((wCols - 1) * (.Height + 5) + If(wCols = 0, 5, 5)))
+                .Location = New Point((buttonCol - 1) * (.Width + 5) + If(buttonCol - 1 = 0, 5, 5), ((buttonRow - 1) * (.Height + 5) + If(buttonRow = 0, 5, 5)))
                 .ForeColor = System.Drawing.Color.FromArgb(88, 92, 101)
                 .Appearance.BorderColor = System.Drawing.Color.FromArgb(206, 210, 219)
                 .LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -115,11 +115,11 @@ Public Class frmInCardRenew
             AddHandler InCardRenewBtn(cw - 1).Click, AddressOf InCardRenewBtnClick
             pnlInCardButton.Controls.AddRange(New Control() {InCardRenewBtn(cw - 1)})
             ' This wraps to a new row after every 6 buttons.
-            If tmpCol Mod MaxCols = 0 Then
-                tmpCol = 1
-                wCols += 1
+            If buttonCol Mod MaxCols = 0 Then
+                buttonCol = 1
+                buttonRow += 1
             Else
-                tmpCol += 1
+                buttonCol += 1
             End If
         Next
 

@@ -234,8 +234,8 @@ Public Class frmInCardVoucherRedeem
                             frmPayment.bIsByPassIncardPin = False
                             IsSkipCardPin = False
                             If frmPayment.tmIncardPassword.Enabled = False Then
-                                Dim varible As Boolean = VerifyCardPin()
-                                If varible = False Then
+                                Dim isPinVerified As Boolean = VerifyCardPin()
+                                If isPinVerified = False Then
                                     Exit Sub
                                 End If
                                 frmPayment.sInCardPassword = sInCardPassword

@@ -243,24 +243,24 @@ Partial Public Class frmInCardVoucherRedeemList
                     ' voucher. In this branch a row is written even when the share is zero.
                     DV("Z007FixDiscAmt") = CDec(DV("Z007FixDiscAmt")) + TDisAmount
 
-                    Dim NewRow5 As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
-                    NewRow5("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
-                    NewRow5("DocumentNo") = DV("DocumentNo").ToString
-                    NewRow5("ItemNo") = DV("ItemNo").ToString
-                    NewRow5("DiscountValue") = TDisAmount
-                    NewRow5("AcPromotionSettingID") = "Z007"
-                    NewRow5("PromotionPlanID") = BonusBuyNumber
-                    NewRow5("PromotionSchID") = BonusBuyDescription
-                    NewRow5("PromotionBatchID") = VoucherNo
-                    NewRow5("AcStockIDVoucher") = AcStockID
-                    NewRow5("AcStockUOMIDVoucher") = AcStockUOMID
-                    NewRow5("VoucherValue") = VoucherValue
-                    NewRow5("VoucherNonCoExists") = IsNonCoExist
-                    NewRow5("VType") = Vtype
-                    NewRow5("BatchID") = BatchID
-                    NewRow5("VoucherRedeemAtSales") = "N"
-                    NewRow5("VoucherItemNo") = VoucherItemNo
-                    frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(NewRow5)
+                    Dim promotionTypeRow As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
+                    promotionTypeRow("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
+                    promotionTypeRow("DocumentNo") = DV("DocumentNo").ToString
+                    promotionTypeRow("ItemNo") = DV("ItemNo").ToString
+                    promotionTypeRow("DiscountValue") = TDisAmount
+                    promotionTypeRow("AcPromotionSettingID") = "Z007"
+                    promotionTypeRow("PromotionPlanID") = BonusBuyNumber
+                    promotionTypeRow("PromotionSchID") = BonusBuyDescription
+                    promotionTypeRow("PromotionBatchID") = VoucherNo
+                    promotionTypeRow("AcStockIDVoucher") = AcStockID
+                    promotionTypeRow("AcStockUOMIDVoucher") = AcStockUOMID
+                    promotionTypeRow("VoucherValue") = VoucherValue
+                    promotionTypeRow("VoucherNonCoExists") = IsNonCoExist
+                    promotionTypeRow("VType") = Vtype
+                    promotionTypeRow("BatchID") = BatchID
+                    promotionTypeRow("VoucherRedeemAtSales") = "N"
+                    promotionTypeRow("VoucherItemNo") = VoucherItemNo
+                    frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(promotionTypeRow)
                 Next
             Else
                 For Each DV As DataRow In DRs
@@ -288,24 +288,24 @@ Partial Public Class frmInCardVoucherRedeemList
                             TotalVoucherAVA = TotalVoucherAVA - VoucherAmount
                             DV("Z007FixDiscAmt") = CDec(DV("Z007FixDiscAmt")) + VoucherAmount
 
-                            Dim NewRow5 As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
-                            NewRow5("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
-                            NewRow5("DocumentNo") = DV("DocumentNo").ToString
-                            NewRow5("ItemNo") = DV("ItemNo").ToString
-                            NewRow5("DiscountValue") = VoucherAmount
-                            NewRow5("AcPromotionSettingID") = "Z007"
-                            NewRow5("PromotionPlanID") = BonusBuyNumber
-                            NewRow5("PromotionSchID") = BonusBuyDescription
-                            NewRow5("PromotionBatchID") = VoucherNo
-                            NewRow5("AcStockIDVoucher") = AcStockID
-                            NewRow5("AcStockUOMIDVoucher") = AcStockUOMID
-                            NewRow5("VoucherValue") = VoucherValue
-                            NewRow5("VoucherNonCoExists") = IsNonCoExist
-                            NewRow5("VType") = Vtype
-                            NewRow5("BatchID") = BatchID
-                            NewRow5("VoucherRedeemAtSales") = "N"
-                            NewRow5("VoucherItemNo") = VoucherItemNo
-                            frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(NewRow5)
+                            Dim promotionTypeRow As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
+                            promotionTypeRow("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
+                            promotionTypeRow("DocumentNo") = DV("DocumentNo").ToString
+                            promotionTypeRow("ItemNo") = DV("ItemNo").ToString
+                            promotionTypeRow("DiscountValue") = VoucherAmount
+                            promotionTypeRow("AcPromotionSettingID") = "Z007"
+                            promotionTypeRow("PromotionPlanID") = BonusBuyNumber
+                            promotionTypeRow("PromotionSchID") = BonusBuyDescription
+                            promotionTypeRow("PromotionBatchID") = VoucherNo
+                            promotionTypeRow("AcStockIDVoucher") = AcStockID
+                            promotionTypeRow("AcStockUOMIDVoucher") = AcStockUOMID
+                            promotionTypeRow("VoucherValue") = VoucherValue
+                            promotionTypeRow("VoucherNonCoExists") = IsNonCoExist
+                            promotionTypeRow("VType") = Vtype
+                            promotionTypeRow("BatchID") = BatchID
+                            promotionTypeRow("VoucherRedeemAtSales") = "N"
+                            promotionTypeRow("VoucherItemNo") = VoucherItemNo
+                            frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(promotionTypeRow)
                         End If
                         DV.EndEdit()
                     End If
@@ -348,24 +348,24 @@ Partial Public Class frmInCardVoucherRedeemList
                                         Exit For
                                     Next
                                 Else
-                                    Dim NewRow5 As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
-                                    NewRow5("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
-                                    NewRow5("DocumentNo") = DV("DocumentNo").ToString
-                                    NewRow5("ItemNo") = DV("ItemNo").ToString
-                                    NewRow5("DiscountValue") = NetAmount
-                                    NewRow5("AcPromotionSettingID") = "Z007"
-                                    NewRow5("PromotionPlanID") = BonusBuyNumber
-                                    NewRow5("PromotionSchID") = BonusBuyDescription
-                                    NewRow5("PromotionBatchID") = VoucherNo
-                                    NewRow5("AcStockIDVoucher") = AcStockID
-                                    NewRow5("AcStockUOMIDVoucher") = AcStockUOMID
-                                    NewRow5("VoucherValue") = VoucherValue
-                                    NewRow5("VoucherNonCoExists") = IsNonCoExist
-                                    NewRow5("VType") = Vtype
-                                    NewRow5("BatchID") = BatchID
-                                    NewRow5("VoucherRedeemAtSales") = "N"
-                                    NewRow5("VoucherItemNo") = VoucherItemNo
-                                    frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(NewRow5)
+                                    Dim promotionTypeRow As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
+                                    promotionTypeRow("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
+                                    promotionTypeRow("DocumentNo") = DV("DocumentNo").ToString
+                                    promotionTypeRow("ItemNo") = DV("ItemNo").ToString
+                                    promotionTypeRow("DiscountValue") = NetAmount
+                                    promotionTypeRow("AcPromotionSettingID") = "Z007"
+                                    promotionTypeRow("PromotionPlanID") = BonusBuyNumber
+                                    promotionTypeRow("PromotionSchID") = BonusBuyDescription
+                                    promotionTypeRow("PromotionBatchID") = VoucherNo
+                                    promotionTypeRow("AcStockIDVoucher") = AcStockID
+                                    promotionTypeRow("AcStockUOMIDVoucher") = AcStockUOMID
+                                    promotionTypeRow("VoucherValue") = VoucherValue
+                                    promotionTypeRow("VoucherNonCoExists") = IsNonCoExist
+                                    promotionTypeRow("VType") = Vtype
+                                    promotionTypeRow("BatchID") = BatchID
+                                    promotionTypeRow("VoucherRedeemAtSales") = "N"
+                                    promotionTypeRow("VoucherItemNo") = VoucherItemNo
+                                    frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(promotionTypeRow)
                                 End If
                             Else
                                 TotalVoucherAVA = TotalVoucherAVA - VoucherAmount
@@ -378,24 +378,24 @@ Partial Public Class frmInCardVoucherRedeemList
                                         Exit For
                                     Next
                                 Else
-                                    Dim NewRow5 As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
-                                    NewRow5("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
-                                    NewRow5("DocumentNo") = DV("DocumentNo").ToString
-                                    NewRow5("ItemNo") = DV("ItemNo").ToString
-                                    NewRow5("DiscountValue") = VoucherAmount
-                                    NewRow5("AcPromotionSettingID") = "Z007"
-                                    NewRow5("PromotionPlanID") = BonusBuyNumber
-                                    NewRow5("PromotionSchID") = BonusBuyDescription
-                                    NewRow5("PromotionBatchID") = VoucherNo
-                                    NewRow5("AcStockIDVoucher") = AcStockID
-                                    NewRow5("AcStockUOMIDVoucher") = AcStockUOMID
-                                    NewRow5("VoucherValue") = VoucherValue
-                                    NewRow5("VoucherNonCoExists") = IsNonCoExist
-                                    NewRow5("VType") = Vtype
-                                    NewRow5("BatchID") = BatchID
-                                    NewRow5("VoucherRedeemAtSales") = "N"
-                                    NewRow5("VoucherItemNo") = VoucherItemNo
-                                    frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(NewRow5)
+                                    Dim promotionTypeRow As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.NewRow
+                                    promotionTypeRow("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
+                                    promotionTypeRow("DocumentNo") = DV("DocumentNo").ToString
+                                    promotionTypeRow("ItemNo") = DV("ItemNo").ToString
+                                    promotionTypeRow("DiscountValue") = VoucherAmount
+                                    promotionTypeRow("AcPromotionSettingID") = "Z007"
+                                    promotionTypeRow("PromotionPlanID") = BonusBuyNumber
+                                    promotionTypeRow("PromotionSchID") = BonusBuyDescription
+                                    promotionTypeRow("PromotionBatchID") = VoucherNo
+                                    promotionTypeRow("AcStockIDVoucher") = AcStockID
+                                    promotionTypeRow("AcStockUOMIDVoucher") = AcStockUOMID
+                                    promotionTypeRow("VoucherValue") = VoucherValue
+                                    promotionTypeRow("VoucherNonCoExists") = IsNonCoExist
+                                    promotionTypeRow("VType") = Vtype
+                                    promotionTypeRow("BatchID") = BatchID
+                                    promotionTypeRow("VoucherRedeemAtSales") = "N"
+                                    promotionTypeRow("VoucherItemNo") = VoucherItemNo
+                                    frmMain.FNBDataSet.AcCSDPromotionType.Rows.Add(promotionTypeRow)
                                 End If
                             End If
                             DV.EndEdit()
