@@ -209,8 +209,7 @@ Public Class frmHomeDeliveryServiceOrder
             Return Nothing
         End If
         ' The key column must hold a Guid; DirectCast throws on any other type, including DBNull.
-        Dim MasterGuid As Guid = DirectCast(row(DELIVERYORDER_M_PK), Guid)
-        Return MasterGuid
+        Return DirectCast(row(DELIVERYORDER_M_PK), Guid)
 
     End Function
     Private Function GetFocusRow_Status() As String
@@ -219,8 +218,7 @@ Public Class frmHomeDeliveryServiceOrder
             Return String.Empty
         End If
 
-        Dim status As String = CStr(row(DELIVERYORDER_M_DELIVERYSTATUS))
-        Return status
+        Return CStr(row(DELIVERYORDER_M_DELIVERYSTATUS))
     End Function
     Private Sub btnCheckOrderDetail_Click(sender As Object, e As EventArgs) Handles btnCheckOrderDetail.Click
         OpenFrmDeliveryOrderDetail()

@@ -20,8 +20,7 @@ Public Class frmIPay88PaymentConfirm
     Private Function ShowDialog_DataLostWarning(actionContext As String) As DialogResult
         Dim message = "Are you sure {0}? Last payment transaction data will gone and will not longer able to retrieve the transaction."
         message = String.Format(message, actionContext)
-        Dim result As DialogResult = FuncLib.ShowConfirmDialog(message)
-        Return result
+        Return FuncLib.ShowConfirmDialog(message)
     End Function
 
 End Class

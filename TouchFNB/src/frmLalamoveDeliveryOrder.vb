@@ -558,8 +558,7 @@ Public Class frmLalamoveDeliveryOrder
             Return Nothing
         End If
 
-        Dim PK As Guid = CType(SelectedDataRow(DELIVERYORDER_M_PK), Guid)
-        Return PK
+        Return CType(SelectedDataRow(DELIVERYORDER_M_PK), Guid)
     End Function
     ''' <summary>
     ''' Return String represent Delivery Status

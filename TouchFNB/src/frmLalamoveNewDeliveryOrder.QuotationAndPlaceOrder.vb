@@ -669,8 +669,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
         If chk_IsDeliveryNow.Checked Then
             Return Nothing
         Else
-            Dim date_ = dateEdit_ScheduleDeliveryDate.DateTime
-            Return date_
+            Return dateEdit_ScheduleDeliveryDate.DateTime
         End If
 
 

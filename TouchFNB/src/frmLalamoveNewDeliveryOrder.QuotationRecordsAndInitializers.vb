@@ -403,8 +403,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
 
             ' When a number matches several rows, only the first is used.
             If dt.Rows.Count > 0 Then
-                Dim dr As LalamoveDataSet.AcCSMRow = CType(dt.Rows(0), LalamoveDataSet.AcCSMRow)
-                Return dr
+                Return CType(dt.Rows(0), LalamoveDataSet.AcCSMRow)
             End If
 
             Return Nothing
