@@ -19,7 +19,7 @@ Public Class frmCustomerEnq
 #End Region
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Dim sSearchOp As String, sSearchOrder As String
-        Dim sSearchValue As String, sSearchColumn As String
+        Dim sSearchColumn As String
         Dim dtSearch As New DataTable
 
         Try

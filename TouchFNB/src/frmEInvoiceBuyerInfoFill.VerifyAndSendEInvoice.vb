@@ -296,7 +296,6 @@ Partial Public Class frmEInvoiceBuyerInfoFill
         Dim sCardID As String = drAccsm("CardID").ToString.Trim
 
         Dim myEReceipt As New EReceiptController
-        Dim bIsValid As Boolean = True
         '#######################################
         'Start Query
         Dim myEReceiptCon As New EReceiptController
@@ -371,7 +370,6 @@ Partial Public Class frmEInvoiceBuyerInfoFill
     ''' under IS it shows a message.
     ''' </summary>
     Private Function DoExtractSoftCertFile(ByVal myEInvoiceApiManager As EInvoiceManager) As Boolean
-        Dim bIsSuccess As Boolean
         '{ Performing Functions 
         Dim bSoftCertExtracted As Boolean = False
         If myEInvoiceApiManager.ClientLoginOptionEnum = EInvoiceManager.ClientLoginOptions.TPS Then

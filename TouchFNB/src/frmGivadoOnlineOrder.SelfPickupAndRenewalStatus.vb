@@ -25,7 +25,6 @@ Partial Public Class frmGivadoOnlineOrder
     ' ### BEGIN ###   Update Order Status - Self-Pickup  ###
 
     Private Sub UpdateOrderStatus_SelfPickup(destinateStatus As String)
-        Dim sVerificationCode As String = String.Empty
         Dim bIsCollectFullPayment As Boolean
         Dim sRefundFromReceiptNo As String = String.Empty
 

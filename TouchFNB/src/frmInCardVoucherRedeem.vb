@@ -585,7 +585,6 @@ Public Class frmInCardVoucherRedeem
             End If
 
             Dim dCalItem As Decimal = 0
-            Dim dRemainderDisc As Decimal = 0
             Dim dVoucherVal As Decimal = VoucherValue
 
             Dim drAcCSD() As DataRow = frmMain.FNBDataSet.AcCSD.Select("Z007='Y'")

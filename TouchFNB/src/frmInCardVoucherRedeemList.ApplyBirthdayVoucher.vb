@@ -28,7 +28,6 @@ Partial Public Class frmInCardVoucherRedeemList
                     Dim VouArray(gvAvailable_bdc.SelectedRowsCount - 1)
 
                     Dim intCount As Integer = 0
-                    Dim intVoucherValue As Integer = 0
                     Dim HasMinSpendError As New ArrayList
                     Dim totalDisc As Decimal = 0.0
                     For Each intSelectRow As Integer In intRow

@@ -20,7 +20,6 @@ Partial Public Class frmInCardVoucherRedeemList
                 Try
                     Dim validVoucher(gvAvailable.SelectedRowsCount - 1)
                     Dim count As Integer = 0
-                    Dim id As Integer = 0
                     Dim statusMsg As New ArrayList
                     Dim totalDisAmount As Decimal = 0
 

@@ -207,7 +207,6 @@ Partial Public Class frmInCardVoucherRedeemList
             End If
 
             Dim VoucherAmount As Decimal = 0
-            Dim MaximumAmount As Decimal = 0
             Dim TotalVoucherAVA As Decimal = VoucherValue
             Dim DRs() As DataRow = frmMain.FNBDataSet.AcCSD.Select("Z007='Y'")
             If oPromoTb.Rows(0)("DiscountType").ToString() = "%" Then

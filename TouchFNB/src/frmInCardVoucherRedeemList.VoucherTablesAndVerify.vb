@@ -64,7 +64,6 @@ Partial Public Class frmInCardVoucherRedeemList
                         Dim usedTable As New IncardVoucherListDataTable
                         Dim expTable As New IncardVoucherListDataTable
                         Dim dr As DataRow
-                        Dim tbCount As Integer = 0
 
                         avaTable.Clear()
                         ' A missing list makes For Each throw, which ends in the message box
@@ -155,7 +154,6 @@ Partial Public Class frmInCardVoucherRedeemList
                             Dim expTable_bdc As New IncardVoucherListDataTable
                             Dim fullyredeemTable_bdc As New IncardVoucherListDataTable
                             Dim dr_bdc As DataRow
-                            Dim tbCount_bdc As Integer = 0
 
                             avaTable_bdc.Clear()
                             For Each _tbCode In vouClass_bdc.voucher
@@ -314,7 +312,6 @@ Partial Public Class frmInCardVoucherRedeemList
                 ' line of -5 send 95.
                 Dim tmpRws() As DataRow
                 Dim tmpR As DataRow
-                Dim lostValue As Decimal = 0
                 ' Every Z007 discount row on the bill is added to the amount sent.
                 tmpRws = frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007'")
 

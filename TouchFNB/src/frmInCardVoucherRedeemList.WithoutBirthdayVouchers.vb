@@ -117,7 +117,6 @@ Public Class frmInCardVoucherRedeemList
 
                         Dim dtCampaignFree2 As DataTable
                         Dim dtCampaignFree3 As DataTable
-                        Dim idx As Integer = 0
                         dtCampaignFree = New LookUpDataSet.IncardVoucherListDataTable
                         dtCampaignFree2 = New LookUpDataSet.IncardVoucherListDataTable
                         dtCampaignFree3 = New LookUpDataSet.IncardVoucherListDataTable
@@ -331,9 +330,7 @@ Public Class frmInCardVoucherRedeemList
 
             Dim dVal() As Object = New Object(gvAvailable.SelectedRowsCount - 1) {}
             Dim i As Integer = 0
-            Dim v As Integer = 0
             Dim sNotSuff As New ArrayList
-            Dim Dzz As Decimal = 0
             Dim TotalAmt As Decimal = 0
             For Each selectedRowHandle As Integer In selectedRowHandles
                 voucherno = gvAvailable.GetRowCellValue(selectedRowHandle, "VoucherNo").ToString
@@ -562,7 +559,6 @@ Public Class frmInCardVoucherRedeemList
 
 
             Dim zPromotionPlanID As String
-            Dim zSchemeNo As String = String.Empty
             Dim zNon As String = "N"
             Dim ApplyPromotion As Boolean = False
             Dim zQuotaLimit As Decimal = 0
@@ -740,7 +736,6 @@ Public Class frmInCardVoucherRedeemList
             End If
 
             Dim dApplied As Decimal = 0
-            Dim dBalance As Decimal = 0
             Dim dDue As Decimal = VoucherValue
 
             Dim drCSDItem() As DataRow = frmMain.FNBDataSet.AcCSD.Select("Z007='Y'")
@@ -829,7 +824,6 @@ Public Class frmInCardVoucherRedeemList
                 ' 3.33 each, so 0.01 is left and lands on the first line, making its row 3.34.
                 If dDue > 0 Then
                     dApplied = dDue
-                    Dim dtemp As Decimal = 0
                     For Each row2 As DataRow In drCSDItem
                         If dDue <= 0 Then
                             Exit For

@@ -259,7 +259,6 @@ Public Class frmKiosk
                     ' Reset so that the next scan starts without a weighing type.
                     iWeighingType = 0
                 ElseIf DefaultSetting.sIsWeighingMethod2 = "Y" Then
-                    Dim newQuantity As Double = 0
                     If isWeightItem Then
                         Dim itemAmount As Double = 0
                         ' Method 2 takes the amount from the barcode instead of POSPrice. Example:

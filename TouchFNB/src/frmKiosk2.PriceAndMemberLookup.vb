@@ -107,7 +107,6 @@ Partial Public Class frmKiosk2
                     iWeighingType = 0
                 ElseIf DefaultSetting.sIsWeighingMethod2 = "Y" Then
                     'weighing by Method2
-                    Dim iAmount As Double = 0
                     If isWeightItem Then
                         Dim Price As Double = 0
                         ' Method2 shows the amount carried in the barcode as the price. For
