@@ -70,12 +70,12 @@ Public Class frmBackup
     Private Sub frmBackup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Filling AcDatabase gives both path boxes their saved BackupPath.
         Me.AcDatabaseTableAdapter.Fill(Me.FNBDataSet.AcDatabase)
-        Dim sComputerName As DataTable
-        sComputerName = FuncLib.OpenSql("Select Host_Name() as Computer_Name")
+        Dim dtComputerName As DataTable
+        dtComputerName = FuncLib.OpenSql("Select Host_Name() as Computer_Name")
         ' BACKUP DATABASE TO DISK writes on the SQL Server machine's disk, so database backup and
         ' data cleaning are enabled only when this machine's name matches Host_Name() from the
         ' server.
-        If Environment.MachineName.ToString <> sComputerName.Rows(0)("Computer_Name").ToString = True Then
+        If Environment.MachineName.ToString <> dtComputerName.Rows(0)("Computer_Name").ToString = True Then
             chkBackupDB.Checked = False
             chkBackupDB.Enabled = False
             lblWarning.Visible = True
@@ -87,7 +87,7 @@ Public Class frmBackup
             btnRemove.Enabled = True
             lblWarning2.Visible = False
         End If
-        sComputerName.Dispose()
+        dtComputerName.Dispose()
         chkBackupReport.Checked = True
 
         'set DB

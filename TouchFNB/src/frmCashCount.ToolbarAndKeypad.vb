@@ -389,14 +389,14 @@ Partial Public Class frmCashCount
 
     Private Function CalCulateDepositDocumentPaid() As Decimal
 
-        Dim iDepositPaid As Decimal
+        Dim dDepositPaid As Decimal
         If Me.BSAcCshCnt.Count > 0 Then
 
             Dim dr As DataRow = CType(BSAcCshCnt.Current, DataRowView).Row
 
             Dim dt As DataTable
 
-            iDepositPaid = 0.0
+            dDepositPaid = 0.0
 
             Dim sSql As String = "Select IsNull(Sum(b.Amount),0) as DepositTotalPaidAmount from AcCSM a , AcCSMPayment b " & vbCrLf &
             "Where a.Documentno = b.Documentno and a.Status = 'C' " & vbCrLf &
@@ -420,12 +420,12 @@ Partial Public Class frmCashCount
             dt = OpenSql(sSql)
 
             If dt.Rows.Count > 0 Then
-                iDepositPaid = CDec(dt.Rows(0).Item("DepositTotalPaidAmount"))
+                dDepositPaid = CDec(dt.Rows(0).Item("DepositTotalPaidAmount"))
             End If
-            Return iDepositPaid
+            Return dDepositPaid
         Else
             ' No current row gives 0.
-            Return iDepositPaid
+            Return dDepositPaid
         End If
 
     End Function

@@ -33,14 +33,14 @@ Partial Public Class frmGivadoOnlineOrder
                     RefundByItem()
                 Else
                     If SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(i, "DeliveryType").ToString.ToUpper = TouchFNB.SmartGivadoOnlineOrderList.OrderTypeOption.ExpressDelivery.ToString.ToUpper Then
-                        Dim ds1 As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(i, "CardID").ToString))
+                        Dim dtInCard As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(i, "CardID").ToString))
 
-                        If ds1.Rows.Count > 0 Then
+                        If dtInCard.Rows.Count > 0 Then
                             RefundByItem()
                         Else
                             ShowTrxDialog("Not Allow Proceed Refund By Item. This is Not INCard member.", True)
                         End If
-                        ds1.Dispose()
+                        dtInCard.Dispose()
                     Else
                         RefundByItem()
                     End If
@@ -103,13 +103,13 @@ Partial Public Class frmGivadoOnlineOrder
         ' An empty ReceiptNo ends here without any message.
         If sDocNo <> "" Then
 
-            Dim ds1 As DataTable = OpenSql("Select RefundReceiptNo from ACCSm Where DocumentNo = " & stQuotedStr(sDocNo))
+            Dim dtRefundReceipt As DataTable = OpenSql("Select RefundReceiptNo from ACCSm Where DocumentNo = " & stQuotedStr(sDocNo))
 
-            If ds1.Rows.Count > 0 Then
+            If dtRefundReceipt.Rows.Count > 0 Then
                 ' An empty or "0" RefundReceiptNo marks an original bill; any other value means
                 ' this bill is itself a refund and is blocked. If no row is found, the refund goes
                 ' ahead.
-                If ds1.Rows(0).Item("RefundReceiptNo").ToString = "" Or ds1.Rows(0).Item("RefundReceiptNo").ToString = "0" Then
+                If dtRefundReceipt.Rows(0).Item("RefundReceiptNo").ToString = "" Or dtRefundReceipt.Rows(0).Item("RefundReceiptNo").ToString = "0" Then
                     'CONTINUE WITH NORMAL PROCESS
                 Else
                     ShowWaitDialog("This is a REFUND Bill, You cannot Refund/ Void this Bill", True, "")
@@ -118,20 +118,20 @@ Partial Public Class frmGivadoOnlineOrder
 
             End If
 
-            Dim ds3 As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "CardID").ToString))
+            Dim dtInCard As DataTable = OpenSql("Select Code,IsINCard,INCardCardType,[Name] from AcCard Where IsINCard='Y' and Code=" & stQuotedStr(SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(intHandle, "CardID").ToString))
 
             ' Without a matching IsINCard='Y' card the InCard state is cleared, so a card from an
             ' earlier refund is not carried into this one.
-            If ds3.Rows.Count > 0 Then
-                frmMain.NewSmartInCard.CardNo = ds3.Rows(0).Item("Code").ToString
+            If dtInCard.Rows.Count > 0 Then
+                frmMain.NewSmartInCard.CardNo = dtInCard.Rows(0).Item("Code").ToString
                 ' CInt throws if INCardCardType is not numeric.
-                frmMain.NewSmartInCard.CardType = CInt(ds3.Rows(0).Item("INCardCardType").ToString)
+                frmMain.NewSmartInCard.CardType = CInt(dtInCard.Rows(0).Item("INCardCardType").ToString)
             Else
                 frmMain.NewSmartInCard.CardNo = ""
                 frmMain.NewSmartInCard.CardType = 0
             End If
 
-            ds3.Dispose()
+            dtInCard.Dispose()
 
             'Set Global Flag
 

@@ -18,13 +18,13 @@ Partial Public Class frmGivadoOnlineOrder
     Private Sub S2GoOrder(ByVal sReportType As String, ByVal PrintType As String)
         If sReportType = "PICKLISTSUMM" Then
             Dim sOrderList As String = String.Empty
-            Dim sCheck As Boolean = True
+            Dim isFirstOrder As Boolean = True
             For Each RowIndex As Integer In SmartGivadoOnlineOrderList.gvMaster.GetSelectedRows
                 ' The first selected order starts the list without a comma, so orders A, B and C
                 ' give "A,B,C".
-                If sCheck = True Then
+                If isFirstOrder = True Then
                     sOrderList = SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo")
-                    sCheck = False
+                    isFirstOrder = False
                 Else
                     sOrderList = sOrderList + "," + SmartGivadoOnlineOrderList.gvMaster.GetRowCellValue(RowIndex, "DocumentNo")
                 End If

@@ -1,20 +1,20 @@
 Public Class frmInCardVerifyMember
     Dim TimerCount As Integer
-    Dim sFromAction As Integer
+    Dim iFromAction As Integer
     Dim OTPRequestCount As Integer = 0
     Public MemberName As String = ""
     Public Sub New(CurrentAction As String)
 
         ' This call is required by the designer.
-        'sFromAction = 0 = register in Incard
-        'sFromAction = 1 = Check PIN / Member Details / Existing member details
-        'sFromAction =2 =Member Redeem
+        'iFromAction = 0 = register in Incard
+        'iFromAction = 1 = Check PIN / Member Details / Existing member details
+        'iFromAction =2 =Member Redeem
         If CurrentAction = "Register" Then
-            sFromAction = 0
+            iFromAction = 0
         ElseIf CurrentAction = "Redeem" Then
-            sFromAction = 2
+            iFromAction = 2
         Else
-            sFromAction = 1
+            iFromAction = 1
         End If
 
         InitializeComponent()
@@ -31,10 +31,10 @@ Public Class frmInCardVerifyMember
 
 
     Private Sub frmInCardVerifyMember_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If sFromAction = 0 Then
+        If iFromAction = 0 Then
             txtMobileNo.Text = frmInCardRegistration.RegisteringNumber
             txtMobileNo.Enabled = False
-        ElseIf sFromAction = 2 Then
+        ElseIf iFromAction = 2 Then
             txtMobileNo.Text = frmMain.NewSmartInCard.PhoneNo
             txtMobileNo.Enabled = False
         End If
@@ -52,7 +52,7 @@ Public Class frmInCardVerifyMember
         Dim lgnInCard As New SmartIncardManager
         ' Redeem mode never calls the server here. The code is passed to the redemption form as
         ' its password and this window closes.
-        If sFromAction = 2 Then
+        If iFromAction = 2 Then
             'incard Redeem
             frmIncardPointRedemption.sInCardPassword = txtOTP.Text
             Me.Close()
@@ -71,7 +71,7 @@ Public Class frmInCardVerifyMember
                     Dim trd = Newtonsoft.Json.JsonConvert.DeserializeObject(sValue)
                     If trd("Status") = "COMPLETE" Then
                         ShowWaitDialog("Member " & txtMobileNo.Text & " is Verified.")
-                        If sFromAction = 0 Then
+                        If iFromAction = 0 Then
                             frmInCardRegistration.OTPVerified = True
                         End If
                         Me.Close()

@@ -613,12 +613,12 @@ Partial Public Class frmLalamoveNewDeliveryOrder
     Private Function CheckHasHoldBillInSelectedDocumentNo() As Boolean
         Dim hasHoldBill As Boolean = False
         For Each dr In _selectedDocumentNoDR
-            Dim dStat As String = dr("Status").ToString()
-            If dStat.Length < 1 Then
+            Dim sStatus As String = dr("Status").ToString()
+            If sStatus.Length < 1 Then
                 Continue For
             End If
 
-            Dim stat As Char = dStat.ToUpper()(0)
+            Dim stat As Char = sStatus.ToUpper()(0)
 
             If stat.Equals("O"c) Then
                 hasHoldBill = True
