@@ -75,7 +75,7 @@ Public Class frmBackup
         ' BACKUP DATABASE TO DISK writes on the SQL Server machine's disk, so database backup and
         ' data cleaning are enabled only when this machine's name matches Host_Name() from the
         ' server.
-        If Environment.MachineName.ToString <> dtComputerName.Rows(0)("Computer_Name").ToString = True Then
+        If Environment.MachineName <> dtComputerName.Rows(0)("Computer_Name").ToString = True Then
             chkBackupDB.Checked = False
             chkBackupDB.Enabled = False
             lblWarning.Visible = True
