@@ -330,9 +330,9 @@ Partial Public Class frmInCardVoucherRedeemList
                     ' Compute returns DBNull when no line has ItemTotal below zero, and its
                     ' ToString is empty, so totalValue stays 0. For example, lines of -5 and -3
                     ' sum to -8, giving totalValue 8.
-                    Dim sumVa As Object = (frmMain.FNBDataSet.AcCSD.Compute("Sum(ItemTotal)", "ItemTotal<0"))
-                    If Not sumVa.ToString = String.Empty Then
-                        totalValue = CDec(sumVa) * -1
+                    Dim negativeItemTotal As Object = (frmMain.FNBDataSet.AcCSD.Compute("Sum(ItemTotal)", "ItemTotal<0"))
+                    If Not negativeItemTotal.ToString = String.Empty Then
+                        totalValue = CDec(negativeItemTotal) * -1
                     End If
                 End If
 

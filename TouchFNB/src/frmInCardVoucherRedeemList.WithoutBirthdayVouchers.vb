@@ -286,9 +286,9 @@ Public Class frmInCardVoucherRedeemList
                 If (frmMain.FNBDataSet.AcCSD.Rows.Count > 0) Then
                     ' Compute returns DBNull when no line is negative, whose text is empty, so
                     ' dDues stays 0.
-                    Dim obj2 As Object = frmMain.FNBDataSet.AcCSD.Compute("Sum(ItemTotal)", "ItemTotal<0")
-                    If obj2.ToString <> String.Empty Then
-                        dDues = CDec(obj2) * -1
+                    Dim negativeItemTotal As Object = frmMain.FNBDataSet.AcCSD.Compute("Sum(ItemTotal)", "ItemTotal<0")
+                    If negativeItemTotal.ToString <> String.Empty Then
+                        dDues = CDec(negativeItemTotal) * -1
                     End If
                 End If
 
@@ -375,9 +375,9 @@ Public Class frmInCardVoucherRedeemList
 
 
                         If (frmMain.FNBDataSet.AcCSD.Rows.Count > 0) Then
-                            Dim obj2 As Object = frmMain.FNBDataSet.AcCSD.Compute("Sum(ItemTotal)", "ItemTotal<0")
-                            If obj2.ToString <> String.Empty Then
-                                dDues = CDec(obj2) * -1
+                            Dim negativeItemTotal As Object = frmMain.FNBDataSet.AcCSD.Compute("Sum(ItemTotal)", "ItemTotal<0")
+                            If negativeItemTotal.ToString <> String.Empty Then
+                                dDues = CDec(negativeItemTotal) * -1
                             End If
                         End If
 
