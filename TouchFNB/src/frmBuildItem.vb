@@ -71,8 +71,7 @@ Public Class frmBuildItem
             Dim response As WebResponse = request.GetResponse()
             dataStream = response.GetResponseStream()
             Dim reader As New StreamReader(dataStream)
-            Dim responseFromServer As String = reader.ReadToEnd()
-            strResponse = responseFromServer
+            strResponse = reader.ReadToEnd()
             reader.Close()
             dataStream.Close()
             response.Close()

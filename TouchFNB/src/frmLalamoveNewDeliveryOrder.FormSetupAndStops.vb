@@ -133,8 +133,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
             For Each ctrl As DevExpress.XtraEditors.CheckEdit In .Controls
                 If ctrl.Checked = True AndAlso Not String.IsNullOrWhiteSpace(ctrl.EditValue) Then
 
-                    Dim strAddtoArray As String = ctrl.EditValue?.ToString
-                    resultString.Add(strAddtoArray)
+                    resultString.Add(ctrl.EditValue?.ToString)
 
                 End If
             Next
@@ -697,8 +696,7 @@ Partial Public Class frmLalamoveNewDeliveryOrder
             SetServiceTypeValue(latestSetServiceType)
 
 
-            Dim dateObj = latestRows.DefaultDeliveryScheduleTime
-            Dim datetimeDefaultDeliveryTime = dateObj
+            Dim datetimeDefaultDeliveryTime = latestRows.DefaultDeliveryScheduleTime
             ' A stored schedule time is applied only if it is still in the future, which matches
             ' the editor's MinValue.
             If datetimeDefaultDeliveryTime > Date.Now Then
