@@ -315,13 +315,13 @@ Public Class frmRevenueTerminal
         Try
 
             Dim newA920SalesResponse As New RevenueTerminalSalesResponse
-            If sMessageReceived.Length > 0 And Not String.IsNullOrEmpty(sMessageReceived.ToString) Then
+            If sMessageReceived.Length > 0 And Not String.IsNullOrEmpty(sMessageReceived) Then
                 If sMessageReceived.Substring(0, 2) = "02" AndAlso (Len(sMessageReceived) < 6 OrElse (IsNumeric(sMessageReceived.Substring(2, 4)) AndAlso Convert.ToInt32(sMessageReceived.Substring(2, 4)) > Len(sMessageReceived) / 2 - 5)) Then
                     'Incomplete frame, wait for the rest
                     sMessageReadBuffer = sMessageReceived
                     Exit Sub
                 End If
-                InsertCreditCardTerminalLog("REVENUE", FDocumentNo, sMessageReceived.ToString, "R")
+                InsertCreditCardTerminalLog("REVENUE", FDocumentNo, sMessageReceived, "R")
                 If sMessageReceived.Substring(0, 2) = "02" Then
                     ' The length bytes are expected to show as decimal digits in hex. If they do
                     ' not, the text cannot be measured, so it is acknowledged and parsed as it
@@ -329,7 +329,7 @@ Public Class frmRevenueTerminal
                     If Not IsNumeric(sMessageReceived.Substring(2, 4)) Then
                         'Not Complete Data, Request More Response Data
                         SubmitTerminalACK("06")
-                        ParseResponseText(sMessageReceived.ToString)
+                        ParseResponseText(sMessageReceived)
                     Else
                         ' The frame check compares the 4-digit length field, read as decimal
                         ' digits, with the total byte count minus 5 framing bytes. For example,
@@ -338,15 +338,15 @@ Public Class frmRevenueTerminal
                         If Convert.ToInt32(sMessageReceived.Substring(2, 4)) = Len(sMessageReceived) / 2 - 5 Then
                             'Complete Data
                             SubmitTerminalACK("06")
-                            ParseResponseText(sMessageReceived.ToString)
+                            ParseResponseText(sMessageReceived)
                         Else
                             'Handling Next Response Data
                             Dim sSubMessageReceived As String = sMessageReceived.Substring(0, ((Convert.ToInt32(sMessageReceived.Substring(2, 4))) * 2) + 10)
-                            InsertCreditCardTerminalLog("REVENUE", FDocumentNo, sSubMessageReceived.ToString, "R")
+                            InsertCreditCardTerminalLog("REVENUE", FDocumentNo, sSubMessageReceived, "R")
                             If Convert.ToInt32(sSubMessageReceived.Substring(2, 4)) = Len(sSubMessageReceived) / 2 - 5 Then
                                 'Complete Data
                                 SubmitTerminalACK("06")
-                                ParseResponseText(sSubMessageReceived.ToString)
+                                ParseResponseText(sSubMessageReceived)
                             Else
                                 'Incomplete Data
                                 ShowWaitDialog("InComplete Response Message from Terminal !", True, "")
@@ -369,7 +369,7 @@ Public Class frmRevenueTerminal
             End If
         Catch ex As Exception
             ' The raw hex is kept with the error so a failed frame can be examined later.
-            InsertError(92010, "", "SetResponseTextEvent - " & ex.Message & vbNewLine & " Message:" & sMessageReceived.ToString)
+            InsertError(92010, "", "SetResponseTextEvent - " & ex.Message & vbNewLine & " Message:" & sMessageReceived)
             MessageBox.Show("errror SetResponseTextEvent" & vbNewLine & ex.Message)
         End Try
     End Sub
@@ -485,7 +485,7 @@ Public Class frmRevenueTerminal
             Next
 
             ' Both the raw hex and the decoded field list are logged, whatever the outcome below.
-            InsertRevenueTerminalFieldDataLog("REVENUE", FDocumentNo, sResponseHexText.ToString, oLogMessage.ToString)
+            InsertRevenueTerminalFieldDataLog("REVENUE", FDocumentNo, sResponseHexText, oLogMessage.ToString)
 
             Dim sResponseText As String = String.Empty
 
@@ -645,7 +645,7 @@ Public Class frmRevenueTerminal
             End If
 
         Catch ex As Exception
-            InsertError(92010, "", "ParseResponseText - " & ex.Message & vbNewLine & " Message:" & sResponseHexText.ToString)
+            InsertError(92010, "", "ParseResponseText - " & ex.Message & vbNewLine & " Message:" & sResponseHexText)
             MessageBox.Show("errror ParseResponseText." & vbNewLine & ex.Message)
         End Try
     End Sub

@@ -91,7 +91,7 @@ Public Class frmTimeAttendanceList
 
         SQLstr = "SELECT Code AS NAME, SwapTimeIn AS SWIPEIN, SwapType AS SWIPETYPE, SwapTimeOut AS SWIPEOUT, LastSwapDate AS LASTSWIPE " & _
                  " FROM AcTimeAttend " & _
-                 " WHERE (SwapTimeOut Is NULL) AND FORCEOUTBY IS NULL AND FORCEOUTDATE IS NULL AND CODE LIKE '%'+ " & stQuotedStr(txtValue.Text.ToString) & "+'%'" & _
+                 " WHERE (SwapTimeOut Is NULL) AND FORCEOUTBY IS NULL AND FORCEOUTDATE IS NULL AND CODE LIKE '%'+ " & stQuotedStr(txtValue.Text) & "+'%'" & _
                  " ORDER BY " & orderBy
 
         temTable = ExecuteSQLCommand(SQLstr)

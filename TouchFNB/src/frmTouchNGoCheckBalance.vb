@@ -83,7 +83,7 @@ Public Class frmTouchNGoCheckBalance
             mesgLength += 8
 
             Dim sOperator As String = frmLogin.sCashier
-            Array.Copy(Encoding.ASCII.GetBytes(sOperator.ToString.PadRight(8)), 0, buffer, mesgLength, 8) 'Operator ID
+            Array.Copy(Encoding.ASCII.GetBytes(sOperator.PadRight(8)), 0, buffer, mesgLength, 8) 'Operator ID
             mesgLength += 8
 
             Array.Copy(Encoding.ASCII.GetBytes("000"), 0, buffer, mesgLength, 3) 'Pump Number
@@ -160,7 +160,7 @@ Public Class frmTouchNGoCheckBalance
             mesgLength += 8
 
             Dim sOperator As String = frmLogin.sCashier
-            Array.Copy(Encoding.ASCII.GetBytes(sOperator.ToString.PadRight(8)), 0, buffer, mesgLength, 8) 'Operator ID
+            Array.Copy(Encoding.ASCII.GetBytes(sOperator.PadRight(8)), 0, buffer, mesgLength, 8) 'Operator ID
             mesgLength += 8
 
             Array.Copy(Encoding.ASCII.GetBytes("000"), 0, buffer, mesgLength, 3) 'Pump Number

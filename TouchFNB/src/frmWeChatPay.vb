@@ -181,11 +181,11 @@ Public Class frmWeChatPay
             Dim postReverseResult = New APIPostReverseResult()
             Dim errMsg As String = ""
 
-            Dim rmobj As New RMManager(CBool(sand))
+            Dim rmobj As New RMManager(sand)
             Dim bStatus As Boolean = False
             Try
                 bStatus = rmobj.DoPostReverse(
-                    CStr(tokenId), CStr(clientId), CStr(secret), CStr(privateKey), CStr(refundKID), postReverseResult, errMsg)
+                    tokenId, clientId, secret, privateKey, refundKID, postReverseResult, errMsg)
             Catch ex As Exception
                 Call CatchError(97100, "Transaction Reverse Error. See error detail for more info.", ex.Message)
 
@@ -225,11 +225,11 @@ Public Class frmWeChatPay
             Dim postQuickPayResult = New APIPostQuickPayResult()
             Dim errMsg As Object = ""
 
-            Dim rmobj As New RMManager(CBool(sand))
+            Dim rmobj As New RMManager(sand)
             Dim bStatus As Boolean = False
             Try
                 bStatus = rmobj.DoPostQuickPay(
-                   CStr(tokenId), CStr(clientId), CStr(secret), CStr(privateKey), CType(postData, PostQuickPayData), postQuickPayResult, errMsg)
+                   tokenId, clientId, secret, privateKey, postData, postQuickPayResult, errMsg)
             Catch ex As Exception
                 Call CatchError(97100, "Payment Error. See error detail for more info.", ex.Message)
             End Try
@@ -391,16 +391,16 @@ Public Class frmWeChatPay
         CancellationSource = New CancellationTokenSource
 
 
-        Dim rmobj As New RMManager(CBool(sand))
+        Dim rmobj As New RMManager(sand)
         Try
 
             rmobj.DoPostQuickPayAsync(
-                CStr(tokenId), CStr(clientId), CStr(secret), CStr(privateKey), CType(quickPayData, PostQuickPayData), CancellationSource.Token, AddressOf QuickPay_UploadStringCompletedEventHandler)
+                tokenId, clientId, secret, privateKey, quickPayData, CancellationSource.Token, AddressOf QuickPay_UploadStringCompletedEventHandler)
 
         Catch ex As ArgumentNullException
             ' An ArgumentNullException from the SDK is reported as a missing private RSA key.
             errMsg = "Client Private RSA key is not set. Please ensure RSA key is set in respective Database."
-            errMsg = errMsg + Environment.NewLine & Environment.NewLine + CType(ex, ArgumentException).Message
+            errMsg = errMsg + Environment.NewLine & Environment.NewLine + ex.Message
             Call CatchError(97100, "Payment Error. See error detail for more info.", errMsg)
             ProcessPayment_UIEnableSwitch(False)
         Catch ix As Exception

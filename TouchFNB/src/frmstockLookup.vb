@@ -168,7 +168,7 @@ Public Class frmstockLookup
         Dim dsbiSearch As New SqlClient.SqlDataAdapter(mysql, frmLogin.ConnectionString)
         ' The key is wrapped in % at both ends, so "123" also matches "A1234". Any % or _ typed by
         ' the user acts as a wildcard.
-        dsbiSearch.SelectCommand.Parameters.AddWithValue("@SearchKey", "%" & txtValue.Text.ToString.Trim & "%")
+        dsbiSearch.SelectCommand.Parameters.AddWithValue("@SearchKey", "%" & txtValue.Text.Trim & "%")
 
         dsSearch.Clear()
         dsbiSearch.Fill(dsSearch, "SearchItem")
