@@ -1219,8 +1219,7 @@ Public Class frmMifareThemePark
                 arrData(i) = RecvBuff(i)
             Next
 
-            Dim sDataToConver As String = ascii.GetString(arrData)
-            Return sDataToConver
+            Return ascii.GetString(arrData)
 
         Else
             MsgBox("Read Record Fail")

@@ -285,10 +285,7 @@ Public Class frmPopUpAddressInfo
         Me_GeneratedRemark.Text = GenerateLalamoveRemarkFromUserRemark(remarkInput, selectedDocNos)
     End Sub
     Private Function GenerateLalamoveRemarkFromUserRemark(userRemarkInput As String, DocumentNoSelectedArray As String()) As String
-        Dim remarkText = userRemarkInput
-
-        Dim GeneratedRemark = remarkText
-        Return GeneratedRemark
+        Return userRemarkInput
     End Function
     Private Function GetSelectedDocumentNo() As String()
         Dim list As New List(Of String)
@@ -441,8 +438,7 @@ Public Class frmPopUpAddressInfo
                 ' blank.
                 Dim shippingTelNo = If(String.IsNullOrWhiteSpace(telNo1), telNo2, telNo1)
 
-                Dim shippingInfo = New AcCSMShippingInfo(shippingAddress, contactName, shippingTelNo)
-                Return shippingInfo
+                Return New AcCSMShippingInfo(shippingAddress, contactName, shippingTelNo)
             End If
             Return Nothing
         End Function

@@ -177,8 +177,7 @@ Public Class frmPopUpLalamoveDriverDetails
 
     Private Function AdjustTimeFromISO8601_To_LocalTime(ByVal timeUpdateStr As String) As DateTime
         Dim utcTime = DateTime.Parse(timeUpdateStr, Nothing, System.Globalization.DateTimeStyles.AdjustToUniversal)
-        Dim localTime = utcTime.ToLocalTime
-        Return localTime
+        Return utcTime.ToLocalTime
     End Function
 
     Private Sub ChangeDriverLalamoveAPI(ByVal reason As ChangeDriverReasonEnum)

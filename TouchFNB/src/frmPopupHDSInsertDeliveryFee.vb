@@ -87,8 +87,7 @@ Public Class frmPopupHDSInsertDeliveryFee
         ' Every element must be a boxed Decimal, or the typed ToArray throws; fees of 5.50, 0 and
         ' 3.20 sum to 8.70 and show as "RM 8.70".
         Dim numericList() As Decimal = unboundDeliveryFeeArrayList.ToArray(GetType(Decimal))
-        Dim TotalDeliveryFee As Decimal = numericList.Sum()
-        Return TotalDeliveryFee
+        Return numericList.Sum()
     End Function
 
     Private Sub GV_AcCSM_ShowingEditor(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles GV_AcCSM.ShowingEditor

@@ -148,8 +148,7 @@ Public Class frmPopupLalamoveInsertDeliveryFee
 	Private Function CalculateTotalDeliveryFee() As Decimal
 		' The cast holds because every entry is added as a Decimal or passed through CDec.
 		Dim Decimals As Decimal() = DirectCast(unboundDeliveryFeeArrayList.ToArray(GetType(Decimal)), Decimal())
-		Dim sum = Decimals.Sum()
-		Return sum
+		Return Decimals.Sum()
 	End Function
 
 	Private Sub SaveRecordIntoAcCSD()
@@ -329,8 +328,7 @@ Public Class frmPopupLalamoveInsertDeliveryFee
 			' 25. Rounding goes up to a whole ringgit, not to a cent.
 			Dim markUpDecimal As Decimal = markUpPercent / 100
 			Dim markupCost As Decimal = originalCost * (1 + markUpDecimal)
-			Dim RoundedUp = Math.Ceiling(markupCost)
-			Return RoundedUp
+			Return Math.Ceiling(markupCost)
 		End Function
 	End Class
 

@@ -157,8 +157,7 @@ Public Class frmRazerEditPaymentLinkPopup
             Dim svcReqObj As EditPaymentLinkRequest_RequestData
             svcReqObj = GenerateRequestParam(invoiceid, dpl.MsgID, expiryDate)
 
-            Dim res As EditPaymentLinkRequest_ResponseData = razerSvc.EditPaymentLink(svcReqObj)
-            Return res
+            Return razerSvc.EditPaymentLink(svcReqObj)
         End Function
 
         Private Function GenerateRequestParam(invoiceId As String, msgID As String, expiryDate As Date) As EditPaymentLinkRequest_RequestData

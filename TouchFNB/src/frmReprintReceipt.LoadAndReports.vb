@@ -49,9 +49,7 @@ Partial Public Class frmReprintReceipt
         ' terminal are listed.
         sSQL.AppendLine("Select Top 10 DocumentNo as ReceiptNo, DocumentDate as Date,DocumentTime,CardId,CustomerName,(NetAmount+CentBalance)as Total, Deposit, Remark,ReceiptNo as HoldReceipt,RefundReceiptNo,TableNo,CreateBy,SalesPerson,IsNull(InCardNo,'') as InCardNo,IsNull(InCardSaleApprovalNo,'') as InCardSaleApprovalNo, (cash-change) as Cash, Card,Other , IncardRemark1,IncardRemark2,SolvaDexOrderID,ShipTel1 from AcCSM Where Status = 'C' and IsDepositVoid = 'N' and Terminal = " & stQuotedStr(DefaultSetting.sTerminal) & " order by documentTime Desc")
 
-        Dim _sSQL As String = sSQL.ToString()
-
-        Dim da As New SqlDataAdapter(_sSQL, frmLogin.ConnectionString)
+        Dim da As New SqlDataAdapter(sSQL.ToString(), frmLogin.ConnectionString)
         ' The group starts blank, which the handlers treat as a cash-sales receipt.
         DDReceiptGroup.Text = ""
         dsSearchItem.Clear()

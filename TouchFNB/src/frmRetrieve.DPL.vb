@@ -162,8 +162,7 @@ Public Class frmRetrieve_DirectPaymentLinkHelper
     Private Shared Function GetCsmDplRecords(ByVal DocNoArray() As String) As AcCSMRazerDirectPaymentLink()
         Dim csmRepo As New AcCSMRazerDirectPaymentLinkRepo(frmLogin.ConnectionString)
 
-        Dim AcCSMRazerDPL() As AcCSMRazerDirectPaymentLink = csmRepo.GetLatestRecordsByDocumentNoArray(DocNoArray)
-        Return AcCSMRazerDPL
+        Return csmRepo.GetLatestRecordsByDocumentNoArray(DocNoArray)
     End Function
 
     Private Shared Function GetDocumentNos(currentOpenSalesDT As LookUpDataSet.OpenSalesDataTable) As String()
