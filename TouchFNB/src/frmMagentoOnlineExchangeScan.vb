@@ -201,9 +201,7 @@ Public Class frmMagentoOnlineExchangeScan
     Private Sub CheckSaveItem()
         Dim iSubCurrent As Integer
         Dim datarow As DataRow = CType(frmMain.BSAccsm.Current, DataRowView).Row
-        Dim sDiscMgr As String = "N"
         GridView1.MoveFirst()
-        Dim iFocusRow As Object = 0
         ' A loyalty card number puts the customer name and card on the sale header. The card
         ' customer search is then run through that form's search button.
         If sIncardNo <> "" Then

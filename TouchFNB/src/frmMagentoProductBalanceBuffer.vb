@@ -120,8 +120,6 @@ Public Class frmMagentoProductBalanceBuffer
             Dim rsAcMagentoProductBalanceLocation As New SmartIMSConnectionLib.SmartCommand(sb.ToString)
             dtAcMagentoProductBalanceLocation = rsAcMagentoProductBalanceLocation.ExecuteDataTable(rtAcMagentoProductBalanceLocation)
 
-            Dim ds As New DataSet
-            Dim sExclude As String = ""
             dgSearch1.DataSource = dtAcMagentoProductBalanceLocation
 
             ' The layout key is shared with Save Layout and Restore Default Layout. With no saved

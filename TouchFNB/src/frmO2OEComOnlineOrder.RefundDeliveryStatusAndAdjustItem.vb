@@ -250,7 +250,6 @@ Partial Public Class frmO2OEComOnlineOrder
             udtResult = ws.GetOrderStatusMaster
 
             If udtResult.Success.ToUpper = "TRUE" Then
-                Dim strOrderResult As New System.Text.StringBuilder
 
                 For Each item As O2OEComGetOrderStatusMasterResult.O2OEComOrderStatus In udtResult.Data
 

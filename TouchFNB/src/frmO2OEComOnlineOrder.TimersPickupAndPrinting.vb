@@ -95,7 +95,6 @@ Partial Public Class frmO2OEComOnlineOrder
 
         Dim givadoAPIManager As New GivadoAPIManager(baseApiUrl)
         Dim getResult As POST_ApiAuthentication_Result = Nothing
-        Dim errMsg As String = ""
 
         Try
             ' With an empty URL no request is made. The buttons below are still disabled, but no

@@ -339,7 +339,6 @@ Public Class frmOnlineOrder
         Dim tmpResult As String = ""
         Dim sOrderStatus As String = ""
         Dim sCollectPinNo As String = ""
-        Dim sCancelRemark As String = ""
         Dim cnt As Integer = 0
 
         ' COLLECTED, REJECTED and NOTCOLLECT each act on a single order, so they need exactly one

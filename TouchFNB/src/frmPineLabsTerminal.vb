@@ -267,8 +267,6 @@ Public Class frmPineLabsTerminal
             End If
 
             'Normal Card/QR Sales - CSV Data
-            Dim sbCSVData As StringBuilder = New StringBuilder()
-            Dim iSep As Integer = 0
 
             Dim delimiter As String = PineLabsTerminalBaseRequest.FieldSeperator
             Dim fields_Renamed As List(Of String) = New List(Of String)

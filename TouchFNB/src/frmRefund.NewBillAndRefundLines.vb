@@ -139,7 +139,6 @@ Partial Public Class frmRefund
     Private Sub CheckSaveItem()
         Dim i, PosNo As Integer
         Dim I2 As Object
-        Dim Type As String = "N"
 
         ' The loop walks the rows with MoveNext, so it must start from the first row.
         Me.BSAcCSD.MoveFirst()

@@ -21,7 +21,6 @@ Partial Public Class frmRefund
         bret = True
         ' bret is always True at this point, so only the confirmation decides this branch.
         If bret AndAlso FuncLib.ShowConfirmDialog("This Transaction Paid Via e-wallet, do you want Refund?") = Windows.Forms.DialogResult.Yes Then
-            Dim TransNo As String = ""
             ' Only RAZEREWALL payments for this sale are read. Exactly one matching row is
             ' accepted below.
             Dim dt As DataTable = FuncLib.OpenSql("Select a.TransactionNumber,a.Amount, a.ApprovalCode, a.AcPaymentCode, a.CardNo,a.CardName,a.PaymentVendorType, a.Status, b.DepositNo, b.DepositDate " _
@@ -77,7 +76,6 @@ Partial Public Class frmRefund
                 Dim refundAmt As Double = dt.Rows(0).Item("Amount")
                 Dim IsSuccess As Boolean = False
 
-                Dim RefundID = lblCSNo.Text
                 frmMain.EwalletCardNo = dt.Rows(0).Item("CardNo")
                 ' A positive day count from DepositDate to today selects the refund call. Zero or
                 ' a negative count selects the reversal.

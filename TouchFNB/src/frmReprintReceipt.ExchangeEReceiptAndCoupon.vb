@@ -29,7 +29,6 @@ Partial Public Class frmReprintReceipt
 
                         Dim strSqlCmdCSM As New StringBuilder
                         Dim strSqlCmdCSD As New StringBuilder
-                        Dim strSqlCmdSelIncard As New StringBuilder
                         Dim strSqlCmdCSDPromotionType As New StringBuilder
 
                         ' Every column is aliased to the local AcCSM column name because ImportRow

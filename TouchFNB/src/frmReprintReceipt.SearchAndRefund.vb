@@ -224,7 +224,6 @@ Partial Public Class frmReprintReceipt
                     SmartIMSConnectionLib.SmartIMSSocket.Instance().InitSocketInstance(String.Format("{0}:{1}/bin", DefaultSetting.sDownHost, DefaultSetting.sDownPort))
                     SmartIMSConnectionLib.SmartIMSSocket.Instance().LoginWithEncryptPassword(DefaultSetting.sDownUserName, DefaultSetting.sDownPassword, DefaultSetting.sDownDBName)
                     Dim moError As New SmartIMSConnectionLib.SmartAccErrMsgList
-                    Dim SQL1 As New Text.StringBuilder
                     Dim SQL2 As New Text.StringBuilder
                     Dim SQL3 As New Text.StringBuilder
                     Dim SQL4 As New Text.StringBuilder

@@ -418,7 +418,6 @@ Partial Public Class frmReprintReceipt
 
         Dim drAC As DataRow
         Dim drCIM As DataRow
-        Dim cAmount As Decimal = 0
 
         If frmMain.BSAccsD.Count = 0 Then
 

@@ -122,8 +122,6 @@ Public Class frmRetrieve_DirectPaymentLinkHelper
         Dim AcCSMDPLDocNoList() As String = (From dpl In AcCSMRazerDPL
                                              Select dpl.invoiceId).ToArray '.ToArray() to change IEnumerable to Array
 
-        Dim GalsaroDPLRecords() As AcRazerDirectPaymentLinkCallback = _GalsaroDPLRecords
-
         'Initialize Values to Empty String
         For Each currentDataRow As LookUpDataSet.OpenSalesRow In currentDT.Rows
             ' Rows without a local payment-link record keep an empty status.

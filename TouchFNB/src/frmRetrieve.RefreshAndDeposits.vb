@@ -345,7 +345,6 @@ Partial Public Class frmRetrieve
     Private Function DoRazerPayRefund(ByVal DocNo As String) As Boolean
         'Razer Refund
         If ShowConfirmDialog("This Transaction Paid Via e-wallet, do you want Refund?") = Windows.Forms.DialogResult.Yes Then
-            Dim _TmpAcPaymentCode As String = ""
             Dim DtRazer As DataTable = OpenSql("Select a.TransactionNumber,a.Amount, a.ApprovalCode, a.AcPaymentCode, a.CardNo,a.CardName,a.PaymentVendorType, a.Status, b.DepositNo, b.DepositDate  From AcCSMPaymentSettle a join accsmpayment b on a.DocumentNo = b.DocumentNo   where b.PaymentType = 'RAZEREWALL' and a.DocumentNo = " + stQuotedStr(DocNo))
             ' Exactly one joined settlement/payment row is required. Several payment or settlement
             ' rows for the document multiply through the join and abort the refund.
@@ -380,7 +379,6 @@ Partial Public Class frmRetrieve
                     Dim _TmpAmount As Double = DtRazer.Rows(0)("Amount")
                     Dim IsPaymentSuccess As Boolean = False
 
-                    Dim TargetDocumentNo As String = DocNo
                     frmMain.EwalletCardNo = DtRazer.Rows(0)("CardNo")
 
                     If DateDiff(DateInterval.Day, Convert.ToDateTime(DtRazer.Rows(0)("DepositDate").ToString()), Now.Date) > 0 Then

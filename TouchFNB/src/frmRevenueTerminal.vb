@@ -377,7 +377,6 @@ Public Class frmRevenueTerminal
     Private Sub ParseResponseText(sResponseHexText As String)
         Try
             Dim oLogMessage As New System.Text.StringBuilder
-            Dim startIndex As Integer = 0
             Dim sDataFieldsList() As String
             Dim sPosition As Integer
             Dim sSubData As String = String.Empty
@@ -399,7 +398,6 @@ Public Class frmRevenueTerminal
             For Each sDataFields In sDataFieldsList
                 Dim sField As String = String.Empty
                 Dim sFieldName As String = String.Empty
-                Dim sFieldValue As String = String.Empty
                 Dim sFieldHexValue As String = String.Empty
                 Dim sFieldStringValue As String = String.Empty
                 ' A fragment under 4 hex chars cannot hold a tag. It is only logged and never

@@ -25,7 +25,6 @@ Partial Public Class frmSmartRMSList
                 Exit Sub
             End If
         Loop
-        Dim iMod As Integer = 0
 
         If commandNumber.Substring(0, 2) = "06" And commandNumber.Length > 2 Then
             commandNumber = commandNumber.Remove(0, 2)

@@ -340,7 +340,6 @@ Public Class frmSurvey
     End Sub
     Sub IndexingAnswerSelection()
         Try
-            Dim iNumber As Integer = 0
             Dim iDisplayNumber As Integer = 0
             Dim CurrentPanel As Panel
             For i = 0 To TotalQuestion - 1

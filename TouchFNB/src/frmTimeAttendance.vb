@@ -86,7 +86,6 @@ Public Class frmTimeAttendance
         Dim cmd As SqlCommand = Nothing
         Dim sLastSwapType As String
         Dim sCurrentSwapType As String
-        Dim sReturnSwapType As String = String.Empty
         Dim dSwapTime As DateTime
         Dim dLastSwapDate As Date
         Dim dtActimeAttend As New DataTable
