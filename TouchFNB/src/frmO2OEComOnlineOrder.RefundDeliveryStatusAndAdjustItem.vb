@@ -24,7 +24,7 @@ Partial Public Class frmO2OEComOnlineOrder
         iRow = SmartO2OEComOnlineOrderList.gvMaster.GetSelectedRows()(0)
         strReceiptNo = SmartO2OEComOnlineOrderList.gvMaster.GetRowCellValue(iRow, "ReceiptNo").ToString
 
-        ' 2020-08-13, Purchase Google Play Gift Card from InCard Terminal, refund require InCard Approval Code to Refund back InCard.
+        ' Purchase Google Play Gift Card from InCard Terminal, refund require InCard Approval Code to Refund back InCard.
         If Not FuncLib.CheckUserAccess("10060") Then Exit Sub
         If frmMain.FNBDataSet.AcCSD.Count > 0 Then
             FuncLib.ShowWaitDialog("Please Hold or Undo the Current Transaction before Refund Sale.", True, "")
@@ -48,7 +48,7 @@ Partial Public Class frmO2OEComOnlineOrder
         End If
 
         If strReceiptNo <> "" Then
-            '2020-12-30 Add Checking for This Bill cannot be Refund, because this is Refund Bill
+            ' A refund bill cannot itself be refunded.
             Dim dtRefund As DataTable = FuncLib.OpenSql("Select RefundReceiptNo from ACCSm Where DocumentNo = " & FuncLib.stQuotedStr(strReceiptNo))
             ' When no AcCSm row exists for the receipt, this check is skipped and the refund goes
             ' ahead.

@@ -187,7 +187,7 @@ Partial Public Class frmPreviewReport
                 Ada.Fill(dt, "SalesByHourDetail")
                 Ada.Dispose()
                 rptCashSales.Load(Application.StartupPath & "\Report\SalesByHourDetail.mrt")
-            ElseIf rbTopAnalQty.Checked And rdDetail.Checked = True Then ''New tgl 20100215 utk top 10 analysis
+            ElseIf rbTopAnalQty.Checked And rdDetail.Checked = True Then ' Top 10 analysis
                 ' 'Y' selects the quantity analysis and 'N' the sales analysis. Both fill the same
                 ' table name and differ only in the template loaded.
                 sSQL = "exec pfRpPOSDailyTopAnalysisDetail " & sFilter & ",'Y'"
@@ -196,7 +196,7 @@ Partial Public Class frmPreviewReport
                 Ada.Fill(dt, "DailyTopAnalysisDetail")
                 Ada.Dispose()
                 rptCashSales.Load(Application.StartupPath & "\Report\DailyTopQtyAnalysis.mrt")
-            ElseIf rbTopAnalSales.Checked And rdDetail.Checked = True Then ''New tgl 20100215 utk top 10 analysis    
+            ElseIf rbTopAnalSales.Checked And rdDetail.Checked = True Then ' Top 10 analysis
                 sSQL = "exec pfRpPOSDailyTopAnalysisDetail " & sFilter & ",'N'"
                 Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, FilterValues)
                 dt.Clear()

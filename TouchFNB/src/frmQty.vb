@@ -16,7 +16,7 @@ Public Class frmQty
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        If DefaultSetting.sSysTheme <> "Default" Then LoadCustomTheme() 'S210128-01
+        If DefaultSetting.sSysTheme <> "Default" Then LoadCustomTheme()
 
     End Sub
 
@@ -129,7 +129,7 @@ Public Class frmQty
                 ' The dialog closes before the incomplete-sale table update runs.
                 Call Me.Close()
 
-                If DefaultSetting.sKeepIncompleteSales = "Y" Then 'S200630-01
+                If DefaultSetting.sKeepIncompleteSales = "Y" Then
                     frmMain.UpdateAcCSDCheckTable()
                 End If
             End If
@@ -165,9 +165,9 @@ Public Class frmQty
             e.Handled = True
         ElseIf txtInput.Text.Contains("-") And Asc(e.KeyChar) = 45 Then
             e.Handled = True
-        ElseIf txtInput.SelectionStart <> 0 And Asc(e.KeyChar) = 45 Then  'S200206-01
+        ElseIf txtInput.SelectionStart <> 0 And Asc(e.KeyChar) = 45 Then
             e.Handled = True
-        ElseIf Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then 'S200206-01
+        ElseIf Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
 
             If Asc(e.KeyChar) <> 8 Then 'allow backspace
                 If Asc(e.KeyChar) <> 45 Then '-

@@ -304,7 +304,6 @@ Partial Public Class frmRetrieve
                             ExecSQL("Update a Set a.CreditUsage = a.CreditUsage - IsNull((Select Amount From AcCSM Where DocumentNo=" & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & "),0) From AcCreditController a Where a.Code=" & FuncLib.stQuotedStr(dr("CreateBy").ToString))
                         End If
 
-                        '20160310
                         ExecSQL("Delete From Accsm Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
                                 " Delete From Accsd Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
                                 " Delete From AccsdStockRemark Where documentno = " & FuncLib.stQuotedStr(dr("DocumentNo").ToString) & _
@@ -531,7 +530,6 @@ Partial Public Class frmRetrieve
         End Select
     End Sub
 
-    '20160310
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' The form is disposed rather than only closed.
         Me.Close()
