@@ -53,7 +53,7 @@ Public Class frmNumPad
         If txtInput.Text.Contains(".") = True And Asc(e.KeyChar) = 46 Then
             e.Handled = True
         ElseIf ((Asc(e.KeyChar) < 48) Or (Asc(e.KeyChar) > 57)) And _
-        (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 46) Then
+        (Asc(e.KeyChar) <> Keys.Back) And (Asc(e.KeyChar) <> 46) Then
 
             e.Handled = True
         End If

@@ -161,7 +161,7 @@ Public Class frmOpenCounter
 
         ' Keys outside '0'..'9' are dropped unless they are backspace or a dot.
         If Asc(e.KeyChar) < Asc("0") Or Asc(e.KeyChar) > Asc("9") Then
-            If Not Asc(e.KeyChar) = 8 Then '8 is letter Back
+            If Not Asc(e.KeyChar) = Keys.Back Then
                 If Not Asc(e.KeyChar) = 46 Then '46 Is fully stop
                     e.Handled = True
                 End If

@@ -133,7 +133,7 @@ Public Class frmPrice
         If txtInput.Text.Contains(".") And Asc(e.KeyChar) = 46 Then
             e.Handled = True
         ElseIf Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
-            If Asc(e.KeyChar) <> 8 Then
+            If Asc(e.KeyChar) <> Keys.Back Then
                 If Asc(e.KeyChar) <> 46 Then
                     e.Handled = True
                 End If

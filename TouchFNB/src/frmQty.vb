@@ -169,7 +169,7 @@ Public Class frmQty
             e.Handled = True
         ElseIf Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
 
-            If Asc(e.KeyChar) <> 8 Then 'allow backspace
+            If Asc(e.KeyChar) <> Keys.Back Then 'allow backspace
                 If Asc(e.KeyChar) <> 45 Then '-
                     If Asc(e.KeyChar) <> 46 Then '.
                         e.Handled = True

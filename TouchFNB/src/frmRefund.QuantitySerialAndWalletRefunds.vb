@@ -475,7 +475,7 @@ Partial Public Class frmRefund
         End If
         'only accepts 0-9 and backspace or "."
         If (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
-            If (Asc(e.KeyChar) <> 8) Then
+            If (Asc(e.KeyChar) <> Keys.Back) Then
                 If Asc(e.KeyChar) <> 46 Then
                     e.Handled = True
                 End If
