@@ -20,12 +20,12 @@ Partial Public Class frmO2OEComOnlineOrder
 
         ' Delivered and Cancelled need a PIN check, payment or refund for one order, so they allow
         ' only one selected row. Other statuses can be applied to several rows at once.
-        If CType(SmartO2OEComOnlineOrderList.gvMaster, ColumnView).SelectedRowsCount > 1 And destinateStatus = SmartO2OEComOnlineOrderList.TileBarItemOption_SelfPickup.Delivered.ToString Then
+        If SmartO2OEComOnlineOrderList.gvMaster.SelectedRowsCount > 1 And destinateStatus = SmartO2OEComOnlineOrderList.TileBarItemOption_SelfPickup.Delivered.ToString Then
             ShowTrxDialog("Please select one document only to proceed payment or collection.", True)
             Return
         End If
 
-        If CType(SmartO2OEComOnlineOrderList.gvMaster, ColumnView).SelectedRowsCount > 1 And destinateStatus = SmartO2OEComOnlineOrderList.TileBarItemOption_SelfPickup.Cancelled.ToString Then
+        If SmartO2OEComOnlineOrderList.gvMaster.SelectedRowsCount > 1 And destinateStatus = SmartO2OEComOnlineOrderList.TileBarItemOption_SelfPickup.Cancelled.ToString Then
             ShowTrxDialog("Please select one document only to proceed Cancel Order.", True)
             Return
         End If
@@ -302,7 +302,7 @@ Partial Public Class frmO2OEComOnlineOrder
     ''' </summary>
     Private Sub SelectedItemChanged() Handles SmartO2OEComOnlineOrderList.SelectedItemChanged
 
-        CType(SmartO2OEComOnlineOrderList.gvMaster, ColumnView).ClearSelection()
+        SmartO2OEComOnlineOrderList.gvMaster.ClearSelection()
 
         If SmartO2OEComOnlineOrderList.OrderStatus = SmartO2OEComOnlineOrderList.TileBarItemOption_SelfPickup.Processing.ToString Then
 

@@ -434,13 +434,13 @@ Partial Public Class frmPreviewReport
     ''' selected one to black.
     ''' </summary>
     Private Sub ResetRBFontColor()
-        Me.rdSummary.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.rdDetail.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.rdSystem.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.rdMisc.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.rdOpenCounter.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.rdCrossTerm.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.rdbOnlineReport.ForeColor = Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(195, Byte), Integer), CType(CType(213, Byte), Integer))
+        Me.rdSummary.ForeColor = Color.FromArgb(188, 195, 213)
+        Me.rdDetail.ForeColor = Color.FromArgb(188, 195, 213)
+        Me.rdSystem.ForeColor = Color.FromArgb(188, 195, 213)
+        Me.rdMisc.ForeColor = Color.FromArgb(188, 195, 213)
+        Me.rdOpenCounter.ForeColor = Color.FromArgb(188, 195, 213)
+        Me.rdCrossTerm.ForeColor = Color.FromArgb(188, 195, 213)
+        Me.rdbOnlineReport.ForeColor = Color.FromArgb(188, 195, 213)
     End Sub
 
     Private Sub btnShowAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowAll.Click
