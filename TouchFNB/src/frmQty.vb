@@ -315,10 +315,10 @@ Public Class frmQty
         ' Each reading opens, reads and closes the connection at a fixed 9600 baud.
         Dim rtn As Boolean = ACLASDLL.__Open(DefaultSetting.sWeighingComPortName, iBaud) 'Connect to Aclas Machine
         Dim sWeight As New StringBuilder(256)
-        Dim intWeight As Boolean = ACLASDLL.__GetWeightEx(sWeight) 'Get Item Weight
+        Dim bWeightRead As Boolean = ACLASDLL.__GetWeightEx(sWeight) 'Get Item Weight
         ACLASDLL.__Close() 'Close After Get Weight
 
-        If intWeight = True And sWeight.ToString <> "" Then
+        If bWeightRead = True And sWeight.ToString <> "" Then
             Dim dQty As Decimal = ACLASDLL.ParseQty(sWeight.ToString) 'Get Item Weight By Valid Digit
             ' A zero weight asks for a retry, and each retry reconnects by recursion. Answering No
             ' cancels the dialog.

@@ -151,20 +151,20 @@ Partial Public Class frmRefund
             ' meaning before the first refund line. An unknown card falls back to non-member with
             ' group "NA".
             If frmMain.FNBDataSet.AcCSD.Rows.Count = 0 Then
-                Dim bIsMember As String, sCardGroup As String
+                Dim sIsMember As String, sCardGroup As String
                 Dim dtTmp As DataTable = OpenSql("select IsMember,IsNull(CardGroup,'NA') as CardGroup from AcCard where Code = " & FuncLib.stQuotedStr(dRow("CardID").ToString))
                 If dtTmp.Rows.Count > 0 Then
-                    bIsMember = dtTmp.Rows(0).Item("IsMember")
+                    sIsMember = dtTmp.Rows(0).Item("IsMember")
                     sCardGroup = dtTmp.Rows(0).Item("CardGroup")
                 Else
-                    bIsMember = "N"
+                    sIsMember = "N"
                     sCardGroup = "NA"
                 End If
 
                 Me.FNBDataSet.AcCSDPromotionType.Clear()
 
                 frmMain.FSmartPOSLib = New SmartPOSLib()
-                frmMain.FPOSPromotionManager = New POSPromotionManager(Convert.ToDateTime(frmMain.lblBusinessDate.Text), bIsMember.Equals("Y"), sCardGroup)
+                frmMain.FPOSPromotionManager = New POSPromotionManager(Convert.ToDateTime(frmMain.lblBusinessDate.Text), sIsMember.Equals("Y"), sCardGroup)
 
             End If
 

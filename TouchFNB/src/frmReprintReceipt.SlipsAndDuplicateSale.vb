@@ -66,12 +66,12 @@ Partial Public Class frmReprintReceipt
                 If oRow("ReceiptNo").ToString <> "" Then
                     Dim sDocNo As String
                     sDocNo = oRow("ReceiptNo").ToString
-                    Dim dDate As String
+                    Dim sDocumentDate As String
                     ' The date is passed as a short date string in the current culture's format.
-                    dDate = CDate(oRow("Date")).ToShortDateString
+                    sDocumentDate = CDate(oRow("Date")).ToShortDateString
                     Dim iTotal As Decimal
                     iTotal = CDec(oRow("Total"))
-                    Dim frmView As New frmFullTaxInvoice(sDocNo, dDate, iTotal, CashSalesTerminalConnectionStr)
+                    Dim frmView As New frmFullTaxInvoice(sDocNo, sDocumentDate, iTotal, CashSalesTerminalConnectionStr)
                     frmView.ShowDialog()
                 End If
 

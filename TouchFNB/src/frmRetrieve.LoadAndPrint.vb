@@ -90,11 +90,11 @@ Partial Public Class frmRetrieve
             Me.btnRefundDeposit.Visible = False
         End If
 
-        Dim tmpCheck As New FNBDataSetTableAdapters.AcFormSettingTableAdapter
+        Dim formSettingAdapter As New FNBDataSetTableAdapters.AcFormSettingTableAdapter
         Try
             ' The saved layout is keyed by the form name plus the grid name; with no saved row the
             ' columns are best-fitted instead.
-            Call tmpCheck.FillByObjectId(Me.FNBDataSet.AcFormSetting, Me.Name + ".GridMainView1")
+            Call formSettingAdapter.FillByObjectId(Me.FNBDataSet.AcFormSetting, Me.Name + ".GridMainView1")
             If Me.FNBDataSet.AcFormSetting.Rows.Count = 0 Then
                 Me.GridMainView1.BestFitColumns()
             Else
@@ -102,7 +102,7 @@ Partial Public Class frmRetrieve
             End If
         Finally
             ' Disposed in Finally so the adapter is released even if the fill throws.
-            tmpCheck.Dispose()
+            formSettingAdapter.Dispose()
         End Try
         ' Runs the refresh handler so the grid is loaded as soon as the form opens.
         Me.btnRefresh.PerformClick()

@@ -378,7 +378,7 @@ Public Class frmRevenueTerminal
         Try
             Dim oLogMessage As New System.Text.StringBuilder
             Dim sDataFieldsList() As String
-            Dim sPosition As Integer
+            Dim iPosition As Integer
             Dim sSubData As String = String.Empty
             ' This local shadows the public field of the same name. Only this instance is filled
             ' and checked.
@@ -391,8 +391,8 @@ Public Class frmRevenueTerminal
             newA920SalesResponse.ResponseCode = HexStringToString(sResponseHexText.Substring(34, 4))  'F62
             ' Fields start at the first field separator. The text before it is header and is never
             ' split.
-            sPosition = sResponseHexText.IndexOf(RevenueTerminalBaseRequest.FieldSeperator)
-            sSubData = sResponseHexText.Substring(sPosition, Len(sResponseHexText) - sPosition)
+            iPosition = sResponseHexText.IndexOf(RevenueTerminalBaseRequest.FieldSeperator)
+            sSubData = sResponseHexText.Substring(iPosition, Len(sResponseHexText) - iPosition)
             sDataFieldsList = sSubData.Split(New String() {RevenueTerminalBaseRequest.FieldSeperator}, StringSplitOptions.RemoveEmptyEntries)
 
             For Each sDataFields In sDataFieldsList

@@ -109,7 +109,7 @@ Public Class frmRptPurchaseHistoryReport
   End Sub
 
   Private Sub GenReport(ByVal sDocNo As String, ByVal PrintType As Integer)
-    Dim tmpTA As New DataTable
+    Dim dtPurchaseHistory As New DataTable
     Dim DS As New DataSet
 
     Try
@@ -138,9 +138,9 @@ Public Class frmRptPurchaseHistoryReport
 
         ' Lets the wait cursor paint before the blocking server call.
         Application.DoEvents()
-        tmpTA.Reset()
+        dtPurchaseHistory.Reset()
 
-        tmpTA = command.ExecuteDataTable(lstErrMsg)
+        dtPurchaseHistory = command.ExecuteDataTable(lstErrMsg)
 
         If lstErrMsg.Count > 0 Then
           FuncLib.CatchError(99000, "Query-Error", lstErrMsg.Text, "")
@@ -150,16 +150,16 @@ Public Class frmRptPurchaseHistoryReport
 
         ' RegData exposes tables by name, so PurchaseHistory, SysCompanyProfile and Parameter are
         ' the names the report template binds to.
-        tmpTA.TableName = "PurchaseHistory"
-        DS.Tables.Add(tmpTA)
+        dtPurchaseHistory.TableName = "PurchaseHistory"
+        DS.Tables.Add(dtPurchaseHistory)
         lblStatus.Text = "Online"
         lblStatus.ForeColor = Color.Green
         Me.Cursor = Cursors.Default
       Catch
-        tmpTA.Reset()
-        tmpTA = FuncLib.OpenSql(SQlStr.ToString)
-        tmpTA.TableName = "PurchaseHistory"
-        DS.Tables.Add(tmpTA)
+        dtPurchaseHistory.Reset()
+        dtPurchaseHistory = FuncLib.OpenSql(SQlStr.ToString)
+        dtPurchaseHistory.TableName = "PurchaseHistory"
+        DS.Tables.Add(dtPurchaseHistory)
         lblStatus.Text = "Offline"
         lblStatus.ForeColor = Color.Red
         Me.Cursor = Cursors.Default

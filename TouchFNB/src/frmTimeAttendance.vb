@@ -691,8 +691,8 @@ Public Class frmTimeAttendance
 
             If identified <> "" Then
                 ' A matched print still needs CanFingerPrint = 'Y' before it may post.
-                Dim drPersonnel As DataTable = OpenSql("select 1 from Acpersonal where Code = " & stQuotedStr(identified) & " and CanFingerPrint = 'Y'")
-                If drPersonnel.Rows.Count > 0 Then
+                Dim dtPersonnel As DataTable = OpenSql("select 1 from Acpersonal where Code = " & stQuotedStr(identified) & " and CanFingerPrint = 'Y'")
+                If dtPersonnel.Rows.Count > 0 Then
                     ProcessLoginViaFingerPrint(identified)
                 Else
                     ShowWaitDialog("You are not allow to login with FingerPrint.", True, "")

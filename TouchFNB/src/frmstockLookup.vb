@@ -545,7 +545,7 @@ Public Class frmstockLookup
         ' uses DocumentTime.
         Dim mrow As DataRow = CType(frmMain.BSAccsm.Current, DataRowView).Row
         If GridMainView1.RowCount = 0 Then Exit Sub
-        Dim sPosPrice As Decimal = GridMainView1.GetFocusedRowCellValue("PosPrice").ToString()
+        Dim dPosPrice As Decimal = GridMainView1.GetFocusedRowCellValue("PosPrice").ToString()
         Dim StockID As String = GridMainView1.GetFocusedRowCellValue("Code").ToString
         Dim StockUOM As String = GridMainView1.GetFocusedRowCellValue("Uom").ToString
         Dim sslcomm As New SmartPOSCommand("Exec pfPOSCarPromotionAvailable @AcLocationID#s," &
@@ -561,7 +561,7 @@ Public Class frmstockLookup
         sslcomm.SetParameter("AcStockID", StockID, True)
         sslcomm.SetParameter("AcStockUOMID", StockUOM, True)
         sslcomm.SetParameter("TargetDate", CDate(mrow("DocumentDate")))
-        sslcomm.SetParameter("POSPrice", sPosPrice)
+        sslcomm.SetParameter("POSPrice", dPosPrice)
 
         Dim dt As DataTable = sslcomm.ExecuteDataTable
 
