@@ -476,7 +476,6 @@ Public Class frmPineLabsTerminal
 
             Dim r6 As String = BitConverter.ToString(r3)
             Dim j4 As String = Encoding.UTF8.GetString(r4)
-            Dim e As String = r5.ToString("X2")
 
             FuncLib.InsertCreditCardTerminalLog("PINELABS", FDocumentNo, j4, "R")
             networkStream.Close()

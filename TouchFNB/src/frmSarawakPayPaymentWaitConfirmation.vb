@@ -212,9 +212,7 @@ Public Class frmSarawakPayPaymentWaitConfirmation
             baseApiUrl = _settingPOCO.BaseApiUrl,
             paymentService = New SarawakPayPaymentService(merchantId, merchantPrivateKey, sarawakPayPublicKey, baseApiUrl)
 
-        Dim res = paymentService.DoCancel(sPayOrderNo)
-
-        Return res
+        Return paymentService.DoCancel(sPayOrderNo)
 
     End Function
 

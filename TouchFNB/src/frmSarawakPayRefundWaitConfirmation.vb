@@ -174,9 +174,7 @@ Public Class frmSarawakPayRefundWaitConfirmation
     Private Function DoCancel(sPayOrderNo As String) As SarawakPayAPI.POCO.BarCodePaymentAction_CloseOrder_Response
         Dim paymentService = New SarawakPayPaymentService(_settingPOCO.MerchantID, _settingPOCO.MerchantRSAPrivateKey, _settingPOCO.SarawakPayRSAPublicKey, _settingPOCO.BaseApiUrl)
 
-        Dim cancelRes = paymentService.DoCancel(sPayOrderNo)
-
-        Return cancelRes
+        Return paymentService.DoCancel(sPayOrderNo)
     End Function
 
     Private Sub ProcessCancelResponse(cancelResponse As SarawakPayAPI.POCO.BarCodePaymentAction_CloseOrder_Response)

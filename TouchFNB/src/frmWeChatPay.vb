@@ -174,7 +174,6 @@ Public Class frmWeChatPay
             Dim tokenId = clientSetting.AccessToken
             Dim secret = clientSetting.ClientSecret
             Dim privateKey = clientSetting.PrivateRSAKey
-            Dim storeid = clientSetting.StoreID
             Dim sand = clientSetting.SandBoxMode
 
             Dim refundKID = CStr(orderId)
