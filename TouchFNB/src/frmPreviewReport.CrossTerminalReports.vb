@@ -302,7 +302,7 @@ Partial Public Class frmPreviewReport
 
                 sSQL = "Exec pfRpKitchenWaitLstPrt @p0,'0',1,1"
 
-                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp.ToString)
+                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp)
                 dt.Clear()
                 Ada.Fill(dt, "WLProgressList")
                 Ada.Dispose()
@@ -315,7 +315,7 @@ Partial Public Class frmPreviewReport
 
                 sSQL = "Exec pfRpKitchenWaitLstPrt @p0,'0',1,1"
 
-                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp.ToString)
+                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp)
                 dt.Clear()
                 Ada.Fill(dt, "WLProgressList")
                 Ada.Dispose()

@@ -232,7 +232,7 @@ Partial Public Class frmPreviewReport
                 If sDocI = "" Then Exit Sub
                 ' Both wait-list options run the same procedure and fill the same table name. Only
                 ' the layout file differs.
-                sSQL = "Exec pfRpKitchenWaitLstPrt" + stQuotedStr(sDocI.ToString) + ",'0',1,1"
+                sSQL = "Exec pfRpKitchenWaitLstPrt" + stQuotedStr(sDocI) + ",'0',1,1"
                 adp = New SqlDataAdapter(sSQL, frmLogin.ConnectionString)
                 dsTemp.Clear()
                 adp.Fill(dsTemp, "WLProgressList")
@@ -243,7 +243,7 @@ Partial Public Class frmPreviewReport
                 sDocI = ""
                 sDocI = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime) & "", "Cash Sales Document No.", "DocumentNo", sDocI, " 200", "")
                 If sDocI = "" Then Exit Sub
-                sSQL = "Exec pfRpKitchenWaitLstPrt" + stQuotedStr(sDocI.ToString) + ",'0',1,1"
+                sSQL = "Exec pfRpKitchenWaitLstPrt" + stQuotedStr(sDocI) + ",'0',1,1"
                 adp = New SqlDataAdapter(sSQL, frmLogin.ConnectionString)
                 dsTemp.Clear()
                 adp.Fill(dsTemp, "WLProgressList")
