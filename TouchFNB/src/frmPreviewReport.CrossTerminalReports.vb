@@ -80,7 +80,7 @@ Partial Public Class frmPreviewReport
     Private Sub CrossGenReport(ByVal sDocNo As String, ByVal PrintType As Integer, ByRef dt As DataSet, ByVal ConnectionString As String, ByVal sInputTerminal As String)
         Dim sSQL As String
         Dim sFilter As String
-        Dim stmp As String
+        Dim sSelectedDocNo As String
         Dim myAdapter As SqlDataAdapter
         Dim ParamAdapter As SqlDataAdapter
 
@@ -263,26 +263,26 @@ Partial Public Class frmPreviewReport
                 Ada.Dispose()
                 rptCashSales.Load(Application.StartupPath & "\Report\UserCreditControlLst.mrt")
             ElseIf rdKitchen.Checked And rdMisc.Checked = True Then
-                stmp = ""
+                sSelectedDocNo = ""
                 ' This method runs once per terminal, so the lookup is called on every terminal
                 ' pass.
-                stmp = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", stmp, " 200", "")
+                sSelectedDocNo = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", sSelectedDocNo, " 200", "")
                 ' An empty lookup result ends the method early. The company profile and Parameter
                 ' tables are then never filled for this terminal. If this happens on the local
                 ' terminal, the caller renders nothing.
-                If stmp = "" Then Exit Sub
+                If sSelectedDocNo = "" Then Exit Sub
                 sSQL = "Exec pfRpPosKitchen @p0,0"
-                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp)
+                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, sSelectedDocNo)
                 dt.Clear()
                 Ada.Fill(dt, "Kitchen")
                 Ada.Dispose()
                 rptCashSales.Load(Application.StartupPath & "\Report\Kitchen.mrt")
             ElseIf rdHoldKitchen.Checked And rdMisc.Checked = True Then
-                stmp = ""
-                stmp = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", stmp, " 200", "")
-                If stmp = "" Then Exit Sub
+                sSelectedDocNo = ""
+                sSelectedDocNo = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", sSelectedDocNo, " 200", "")
+                If sSelectedDocNo = "" Then Exit Sub
                 sSQL = "Exec pfRpPosKitchen @p0,0"
-                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp)
+                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, sSelectedDocNo)
                 dt.Clear()
                 Ada.Fill(dt, "HoldKitchen")
                 Ada.Dispose()
@@ -296,26 +296,26 @@ Partial Public Class frmPreviewReport
                 rptCashSales.Load(Application.StartupPath & "\Report\TransferTable.mrt")
             ElseIf rdMisc.Checked And rdWLPrgLst.Checked = True Then
 
-                stmp = ""
-                stmp = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", stmp, " 200", "")
-                If stmp = "" Then Exit Sub
+                sSelectedDocNo = ""
+                sSelectedDocNo = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", sSelectedDocNo, " 200", "")
+                If sSelectedDocNo = "" Then Exit Sub
 
                 sSQL = "Exec pfRpKitchenWaitLstPrt @p0,'0',1,1"
 
-                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp)
+                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, sSelectedDocNo)
                 dt.Clear()
                 Ada.Fill(dt, "WLProgressList")
                 Ada.Dispose()
                 rptCashSales.Load(Application.StartupPath & "\Report\KitchenWaitLst.mrt")
             ElseIf rdMisc.Checked And rdWLDoneLst.Checked = True Then
 
-                stmp = ""
-                stmp = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", stmp, " 200", "")
-                If stmp = "" Then Exit Sub
+                sSelectedDocNo = ""
+                sSelectedDocNo = frmLookup.ExecLookup("Select DocumentNo From AcCSM Where DocumentDate Between " & stSqlDateTime(dtpStaTime.DateTime) & " And " & stSqlDateTime(dtpEndTime.DateTime), "Cash Sales Document No.", "DocumentNo", sSelectedDocNo, " 200", "")
+                If sSelectedDocNo = "" Then Exit Sub
 
                 sSQL = "Exec pfRpKitchenWaitLstPrt @p0,'0',1,1"
 
-                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, stmp)
+                Dim Ada As SqlDataAdapter = CreateReportAdapter(sSQL, ConnectionString, sSelectedDocNo)
                 dt.Clear()
                 Ada.Fill(dt, "WLProgressList")
                 Ada.Dispose()
