@@ -108,7 +108,7 @@ Public Class frmOnlineOrder
 
         Try
             Dim cnt As Integer = 0
-            Dim tmpResult As String = ""
+            Dim sErrorMessage As String = ""
             Dim sDocNo As String = ""
             Dim sSolvadexID As String = ""
             Dim sOrderStatus As String = ""
@@ -174,10 +174,10 @@ Public Class frmOnlineOrder
                 ' sent here; it goes to the payment screen with the PIN.
                 For i = 1 To cnt
 
-                    If Me.SmartOnlineOrderList.DoUpdateOrderStatus(tmpResult, sSolvadexID, sOrderStatus, sDocNo, sDocNo, sPinNumber) = False Then
+                    If Me.SmartOnlineOrderList.DoUpdateOrderStatus(sErrorMessage, sSolvadexID, sOrderStatus, sDocNo, sDocNo, sPinNumber) = False Then
 
-                        If String.IsNullOrEmpty(tmpResult) = False Then
-                            MessageBox.Show(tmpResult, "Payment", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        If String.IsNullOrEmpty(sErrorMessage) = False Then
+                            MessageBox.Show(sErrorMessage, "Payment", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End If
                         Exit Sub
                     End If
@@ -207,7 +207,7 @@ Public Class frmOnlineOrder
 
                         ' The PIN is checked with the platform before anything is loaded into the
                         ' sales screen. A failed check shows the platform's message.
-                        If Me.SmartOnlineOrderList.DoPreValidatePinNo(tmpResult, sSolvadexID, sPinNumber) Then
+                        If Me.SmartOnlineOrderList.DoPreValidatePinNo(sErrorMessage, sSolvadexID, sPinNumber) Then
 
                             ' These values are placed on the payment form before GoToSales, which
                             ' is where the payment screen reads them.
@@ -223,7 +223,7 @@ Public Class frmOnlineOrder
                             End If
                         Else
 
-                            MessageBox.Show(tmpResult, "Validate Pin Number", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show(sErrorMessage, "Validate Pin Number", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
                     End If
 
@@ -336,7 +336,7 @@ Public Class frmOnlineOrder
 
     Private Sub UpdateOrderStatus(destinateStatus As String)
 
-        Dim tmpResult As String = ""
+        Dim sErrorMessage As String = ""
         Dim sOrderStatus As String = ""
         Dim sCollectPinNo As String = ""
         Dim cnt As Integer = 0
@@ -396,11 +396,11 @@ Public Class frmOnlineOrder
                     Exit For
                 End If
 
-                If Me.SmartOnlineOrderList.DoUpdateOrderStatus(tmpResult, Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(vSelectRowIndex, "SolvaDexOrderID").ToString, sOrderStatus, Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(vSelectRowIndex, "DocumentNo").ToString, Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(vSelectRowIndex, "DocumentNo").ToString, sCollectPinNo) = False Then
+                If Me.SmartOnlineOrderList.DoUpdateOrderStatus(sErrorMessage, Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(vSelectRowIndex, "SolvaDexOrderID").ToString, sOrderStatus, Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(vSelectRowIndex, "DocumentNo").ToString, Me.SmartOnlineOrderList.gvMaster.GetRowCellValue(vSelectRowIndex, "DocumentNo").ToString, sCollectPinNo) = False Then
 
-                    If String.IsNullOrEmpty(tmpResult.ToString) = False Then
+                    If String.IsNullOrEmpty(sErrorMessage.ToString) = False Then
 
-                        MessageBox.Show("Below document is fail to update status. " & vbCrLf & tmpResult.ToString, "Update Order Status", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show("Below document is fail to update status. " & vbCrLf & sErrorMessage.ToString, "Update Order Status", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     Else
                         MessageBox.Show("Order Status update successful.", "Update Order Status", MessageBoxButtons.OK, MessageBoxIcon.Information)

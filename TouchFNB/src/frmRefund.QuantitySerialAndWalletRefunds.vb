@@ -193,12 +193,12 @@ Partial Public Class frmRefund
     ''' </summary>
     Private Sub ChangeGridColor()
         Dim i As Integer
-        Dim x As String
+        Dim sRefundQty As String
         For i = 0 To BSAcCSD.Count - 1
             For Each c As DataGridViewCell In dgDetail.Rows(i).Cells
-                x = dgDetail.Rows(i).Cells("RefundQty").Value.ToString
-                If x <> "" Then
-                    If CInt(x) <> 0 Then
+                sRefundQty = dgDetail.Rows(i).Cells("RefundQty").Value.ToString
+                If sRefundQty <> "" Then
+                    If CInt(sRefundQty) <> 0 Then
                         c.Style.BackColor = Color.AliceBlue
                         rbVoid.Enabled = False
                     End If
