@@ -311,7 +311,7 @@ Public Class frmQty
 
     Private Sub OpenAclasModel()
 
-        Dim iBaud As Integer = Convert.ToInt32(9600)
+        Dim iBaud As Integer = 9600
         ' Each reading opens, reads and closes the connection at a fixed 9600 baud.
         Dim rtn As Boolean = ACLASDLL.__Open(DefaultSetting.sWeighingComPortName, iBaud) 'Connect to Aclas Machine
         Dim sWeight As New StringBuilder(256)
