@@ -474,9 +474,7 @@ Public Class SmartIncardManager
             ElseIf FSmartInCard.InCardServerTLS = "1.2" Then
                 System.Net.ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             ElseIf FSmartInCard.InCardServerTLS = "1.3" Then
-                ' .NET Framework 4.6 has no named SecurityProtocolType member for TLS 1.3, so the
-                ' value is cast from an integer.
-                System.Net.ServicePointManager.SecurityProtocol = CType(12288, SecurityProtocolType)
+                System.Net.ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls13
             End If
             Dim strRequest As WebRequest = WebRequest.Create(strUrl)
             strRequest.Method = "POST"
