@@ -58,8 +58,7 @@ Public Class SarawakPaySetting
     ''' in the key.
     ''' </summary>
     Private Function removeNewLine(ByVal key As String) As String
-        Dim NewKey As String = key.Replace(vbCrLf, "")
-        Return NewKey
+        Return key.Replace(vbCrLf, "")
     End Function
 
     Public Sub SaveRecord(ByVal paymentSetting As SarawakPayPaymentSettingPOCO)

@@ -501,8 +501,7 @@ Public Class SmartLalamoveOnlineOrderList
             Return Nothing
         Else
             Dim focusedRowHandle As Integer = detailView.FocusedRowHandle
-            Dim dataRow As DataRow = detailView.GetDataRow(focusedRowHandle)
-            Return dataRow
+            Return detailView.GetDataRow(focusedRowHandle)
         End If
     End Function
 

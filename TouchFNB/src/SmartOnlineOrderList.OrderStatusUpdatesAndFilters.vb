@@ -125,8 +125,7 @@ Partial Public Class SmartOnlineOrderList
             Dim objJson1 As String = JsonConvert.SerializeObject(objUpdate, Formatting.Indented, jsonSettings)
             Using wc = New WebClient()
                 wc.Headers("Content-type") = "application/json"
-                Dim input As String = objJson1
-                Dim binaryData As Byte() = Encoding.Default.GetBytes(input)
+                Dim binaryData As Byte() = Encoding.Default.GetBytes(objJson1)
                 Dim response As Byte() = wc.UploadData(strSolvaDexURL, "POST", binaryData)
                 Dim responseText As String = Encoding.Default.GetString(response)
                 Dim sSettings = New JsonSerializerSettings()
@@ -227,8 +226,7 @@ Partial Public Class SmartOnlineOrderList
             Dim objJson1 As String = JsonConvert.SerializeObject(objUpdate, Formatting.Indented, jsonSettings)
             Using wc = New WebClient()
                 wc.Headers("Content-type") = "application/json"
-                Dim input As String = objJson1
-                Dim binaryData As Byte() = Encoding.Default.GetBytes(input)
+                Dim binaryData As Byte() = Encoding.Default.GetBytes(objJson1)
                 Dim response As Byte() = wc.UploadData(strSolvaDexURL, "POST", binaryData)
                 Dim responseText As String = Encoding.Default.GetString(response)
                 Dim sSettings = New JsonSerializerSettings()

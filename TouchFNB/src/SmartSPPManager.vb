@@ -253,8 +253,7 @@ Public Class SmartSPPManager
             ' Add headers
             httpClient.DefaultRequestHeaders.Add("Authorization", "Bearer " & token)
             Dim response As HttpResponseMessage = httpClient.GetAsync(url).Result
-            Dim responseBody As String = response.Content.ReadAsStringAsync().Result
-            Return responseBody
+            Return response.Content.ReadAsStringAsync().Result
         Catch ex As Exception
             Return "Error: " & ex.Message
         End Try

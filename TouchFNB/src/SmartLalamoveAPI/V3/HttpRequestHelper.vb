@@ -58,8 +58,7 @@ Namespace SmartLalamoveAPI.V3
 				' One timestamp feeds both the signature and the header. Reading the clock twice
 				' could make them differ.
 				Dim signature = authHelper.GetSignature($"{timestamp}", httpVerb, path, jsonBody, apiSecret)
-				Dim authHeaderString As String = authHelper.GetAuthenticationHeaderString(apiKey, $"{timestamp}", signature)
-				Return authHeaderString
+				Return authHelper.GetAuthenticationHeaderString(apiKey, $"{timestamp}", signature)
 
 			End Function
 
