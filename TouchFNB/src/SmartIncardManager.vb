@@ -596,7 +596,7 @@ Public Class SmartIncardManager
     ''' gives a table with no rows, even when the reply contains a member.
     ''' </summary>
     Public Function ReadMemberSearchJson(ByVal sJsonResult As String, ByVal dtStamp As DataTable) As DataTable
-        Dim dtStamp2 As DataTable
+        Dim stampTypes As DataTable
 
         dtStamp.Clear()
         Dim outputResult As Object
@@ -620,9 +620,9 @@ Public Class SmartIncardManager
             dtStamp.PrimaryKey = New DataColumn() {dtStamp.Columns("StampID")}
         End If
 
-        dtStamp2 = FuncLib.OpenSql("SElect AcIncardStampId from AcIncardStamp")
-        Dim temp As Integer
-        For Each dr2 As DataRow In dtStamp2.Rows
+        stampTypes = FuncLib.OpenSql("SElect AcIncardStampId from AcIncardStamp")
+        Dim stampId As Integer
+        For Each dr2 As DataRow In stampTypes.Rows
 
             Dim dr1 As DataRow = dtStamp.NewRow
             dr1.BeginEdit()
@@ -642,11 +642,11 @@ Public Class SmartIncardManager
             dr1("StampID") = dr2("AcIncardStampId")
             ' AcInCardStampId must be numeric. It is turned back into text to index Stamp2Bal,
             ' whose keys are the stamp ids as strings.
-            temp = dr2("AcInCardStampId")
+            stampId = dr2("AcInCardStampId")
             Try
-                dr1("StampBalance") = outputResult("CardMember")(0)("Stamp2Bal")(temp & "")("SB")
-                dr1("NewGiftBalance") = outputResult("CardMember")(0)("Stamp2Bal")(temp & "")("NG")
-                dr1("TotalStamp") = outputResult("CardMember")(0)("Stamp2Bal")(temp & "")("TS")
+                dr1("StampBalance") = outputResult("CardMember")(0)("Stamp2Bal")(stampId & "")("SB")
+                dr1("NewGiftBalance") = outputResult("CardMember")(0)("Stamp2Bal")(stampId & "")("NG")
+                dr1("TotalStamp") = outputResult("CardMember")(0)("Stamp2Bal")(stampId & "")("TS")
                 dr1.EndEdit()
                 dtStamp.Rows.Add(dr1)
             Catch ex As Exception
@@ -666,7 +666,7 @@ Public Class SmartIncardManager
     ''' the id in StampID; when it is True they carry it in AcIncardStampId.
     ''' </summary>
     Public Function ReadGetStampJson(ByVal sJsonResult As String, ByVal dtStampGet As DataTable, Optional ByVal refund As Boolean = False) As DataTable
-        Dim temp As String
+        Dim stampId As String
         Dim dtStampGetResult As New DataTable
 
         Dim outputResult As Object = Newtonsoft.Json.JsonConvert.DeserializeObject(sJsonResult)
@@ -686,25 +686,25 @@ Public Class SmartIncardManager
             Dim dr1 As DataRow
 
             If Not refund Then
-                temp = dr("StampID")
+                stampId = dr("StampID")
             Else
-                temp = dr("AcIncardStampId")
+                stampId = dr("AcIncardStampId")
             End If
             dr1 = dtStampGetResult.NewRow
             dr1.BeginEdit()
             dr1("Status") = outputResult("Status")
             dr1("statusMsg") = outputResult("statusMsg")
             dr1("CardNumber") = outputResult("CardNumber")
-            dr1("StampID") = temp
+            dr1("StampID") = stampId
             dr1("ApprovalNo") = outputResult("approvalNo")
             Try
                 ' On "FAIL" the row is still added with status, message and approval number, but
                 ' its balance columns stay DBNull.
                 If outputResult("Status") <> "FAIL" Then
-                    dr1("StampOpening") = outputResult("stampOpening")(temp & "")("SB")
-                    dr1("StampBalance") = outputResult("stampBalance")(temp & "")("SB")
-                    dr1("NewGiftOpening") = outputResult("stampOpening")(temp & "")("NG")
-                    dr1("NewGiftBalance") = outputResult("stampBalance")(temp & "")("NG")
+                    dr1("StampOpening") = outputResult("stampOpening")(stampId & "")("SB")
+                    dr1("StampBalance") = outputResult("stampBalance")(stampId & "")("SB")
+                    dr1("NewGiftOpening") = outputResult("stampOpening")(stampId & "")("NG")
+                    dr1("NewGiftBalance") = outputResult("stampBalance")(stampId & "")("NG")
                 End If
                 dr1.EndEdit()
                 dtStampGetResult.Rows.Add(dr1)
@@ -727,7 +727,7 @@ Public Class SmartIncardManager
 
         Dim outputResult As Object = Newtonsoft.Json.JsonConvert.DeserializeObject(sJsonResult)
         Dim dr As DataRow
-        Dim dtStamp2 As DataTable
+        Dim stampTypes As DataTable
 
         dtDoLoginResult.Columns.Add("Status", GetType(String))
         dtDoLoginResult.Columns.Add("SessionCode", GetType(String))
@@ -737,9 +737,9 @@ Public Class SmartIncardManager
         dtDoLoginResult.Columns.Add("StampRedeemDescription", GetType(String))
         dtDoLoginResult.Columns.Add("StampConversionRate", GetType(Integer))
         dtDoLoginResult.PrimaryKey = New DataColumn() {dtDoLoginResult.Columns("StampID")}
-        dtStamp2 = FuncLib.OpenSql("SElect AcIncardStampId from AcIncardStamp")
-        If dtStamp2.Rows.Count > 0 Then
-            For Each dr2 As DataRow In dtStamp2.Rows
+        stampTypes = FuncLib.OpenSql("SElect AcIncardStampId from AcIncardStamp")
+        If stampTypes.Rows.Count > 0 Then
+            For Each dr2 As DataRow In stampTypes.Rows
                 dr = dtDoLoginResult.NewRow
                 dr.BeginEdit()
                 dr("Status") = outputResult("Status")

@@ -476,8 +476,8 @@ Public Class SmartLalamoveOnlineOrderList
 
         ' Upper-cased, so "c" also counts as completed.
         If status.ToUpper()(0).ToString().Equals(COMPLETE_STATUS) Then
-            Dim exStr As String = $"DocumentNo({docNo}) sales already completed."
-            FuncLib.ShowWaitDialog(exStr, True, "")
+            Dim completedMessage As String = $"DocumentNo({docNo}) sales already completed."
+            FuncLib.ShowWaitDialog(completedMessage, True, "")
         Else
             Dim holdBill_GoSales_Controller As New SmartLalamoveOnlineOrderList_HoldBillGoSalesController
             holdBill_GoSales_Controller.DoHoldSalesToPaymentScreen(docNo)
@@ -731,15 +731,15 @@ Public Class SmartLalamoveOnlineOrderList
         Dim docNo As String = dataRow("DocumentNo").ToString()
         ' First character, upper-cased. An empty status opens the payment link dialog.
         If Not String.IsNullOrEmpty(status) AndAlso status.Length > 0 AndAlso status.ToUpper()(0).ToString().Equals(COMPLETE_STATUS) Then
-            Dim exStr As String = $"DocumentNo({docNo}) sales already completed."
-            FuncLib.ShowWaitDialog(exStr, True, "")
+            Dim completedMessage As String = $"DocumentNo({docNo}) sales already completed."
+            FuncLib.ShowWaitDialog(completedMessage, True, "")
         Else 'Open Razer Direct Payment Link
             Dim razerDPL As New frmRazerDirectPaymentLink(docNo)
             razerDPL.ShowDialog()
             ' Being paid only adds a message. The quote check and reload run either way.
             If razerDPL.IsPaymentLinkPaid Then
-                Dim paidExStr As String = $"Document({docNo}) Payment Link successfully paid."
-                FuncLib.ShowWaitDialog(paidExStr, True, "")
+                Dim paidMessage As String = $"Document({docNo}) Payment Link successfully paid."
+                FuncLib.ShowWaitDialog(paidMessage, True, "")
             End If
 
             CheckQuotedIsCompletedAndProcess()

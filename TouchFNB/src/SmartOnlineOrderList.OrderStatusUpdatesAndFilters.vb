@@ -122,10 +122,10 @@ Partial Public Class SmartOnlineOrderList
                 .posreceipt = POSReceipt
                 .pin = PinNumber
             End With
-            Dim objJson1 As String = JsonConvert.SerializeObject(objUpdate, Formatting.Indented, jsonSettings)
+            Dim requestJson As String = JsonConvert.SerializeObject(objUpdate, Formatting.Indented, jsonSettings)
             Using wc = New WebClient()
                 wc.Headers("Content-type") = "application/json"
-                Dim binaryData As Byte() = Encoding.Default.GetBytes(objJson1)
+                Dim binaryData As Byte() = Encoding.Default.GetBytes(requestJson)
                 Dim response As Byte() = wc.UploadData(strSolvaDexURL, "POST", binaryData)
                 Dim responseText As String = Encoding.Default.GetString(response)
                 Dim sSettings = New JsonSerializerSettings()
@@ -223,10 +223,10 @@ Partial Public Class SmartOnlineOrderList
                 .orderid = OrderID
                 .pin = PinNumber
             End With
-            Dim objJson1 As String = JsonConvert.SerializeObject(objUpdate, Formatting.Indented, jsonSettings)
+            Dim requestJson As String = JsonConvert.SerializeObject(objUpdate, Formatting.Indented, jsonSettings)
             Using wc = New WebClient()
                 wc.Headers("Content-type") = "application/json"
-                Dim binaryData As Byte() = Encoding.Default.GetBytes(objJson1)
+                Dim binaryData As Byte() = Encoding.Default.GetBytes(requestJson)
                 Dim response As Byte() = wc.UploadData(strSolvaDexURL, "POST", binaryData)
                 Dim responseText As String = Encoding.Default.GetString(response)
                 Dim sSettings = New JsonSerializerSettings()

@@ -72,11 +72,11 @@ Public Class SmartUpdaterInfo
 
 #Region "Open Smart Updater"
     Shared Sub KillSmartUpdater()
-        Dim SmartUpdater() As Process = Process.GetProcessesByName("SmartUpdater")
-        Dim open As Process = New Process()
-        For Each open In SmartUpdater
-            open.Kill()
-            open.WaitForExit()
+        Dim updaterProcesses() As Process = Process.GetProcessesByName("SmartUpdater")
+        Dim updaterProcess As Process = New Process()
+        For Each updaterProcess In updaterProcesses
+            updaterProcess.Kill()
+            updaterProcess.WaitForExit()
         Next
     End Sub
 

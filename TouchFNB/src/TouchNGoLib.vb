@@ -578,7 +578,7 @@ Public Class TouchNGoLib
         Dim YYYYMMDD As String
         Dim value As Object
         Dim sizeOfValue As Object
-        Dim value2 As String
+        Dim valueBits As String
         Dim YYYYBin As String
         Dim MMBin As String
         Dim DDBin As String
@@ -587,14 +587,14 @@ Public Class TouchNGoLib
         ' day. For example, "3E21" is 0011111 0001 00001, which gives "20210101".
         value = Convert.ToInt16(HexString.Replace(" ", ""), 16)
         sizeOfValue = Runtime.InteropServices.Marshal.SizeOf(value) * 8
-        value2 = Convert.ToString(value, 2).PadLeft(sizeOfValue, "0")
+        valueBits = Convert.ToString(value, 2).PadLeft(sizeOfValue, "0")
 
-        If value2.Length <> 16 Then
+        If valueBits.Length <> 16 Then
             Return CardExpiryDate
         End If
-        YYYYBin = value2.Substring(0, 7)
-        MMBin = value2.Substring(7, 4)
-        DDBin = value2.Substring(11, 5)
+        YYYYBin = valueBits.Substring(0, 7)
+        MMBin = valueBits.Substring(7, 4)
+        DDBin = valueBits.Substring(11, 5)
 
         ' String + Integer converts "1990" to a number and adds, so the year runs from 1990 to
         ' 2117. & then concatenates the month and day, each padded to two digits. Month and day
