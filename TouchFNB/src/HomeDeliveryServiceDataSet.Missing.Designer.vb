@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'Typed DataSet members that no other part of HomeDeliveryServiceDataSet holds, written in the pattern of the generated parts.
+'Further tables, rows and members of the typed DataSet HomeDeliveryServiceDataSet.
 Partial Public Class HomeDeliveryServiceDataSet
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     

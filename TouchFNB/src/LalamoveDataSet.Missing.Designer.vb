@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'Typed DataSet members that no other part of LalamoveDataSet holds, written in the pattern of the generated parts.
+'Further tables, rows and members of the typed DataSet LalamoveDataSet.
 Partial Public Class LalamoveDataSet
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'Typed DataSet members that no other part of LookUpDataSet holds, written in the pattern of the generated parts.
+'Further tables, rows and members of the typed DataSet LookUpDataSet.
 Partial Public Class LookUpDataSet
     Private tableAcGroup As AcGroupDataTable
     

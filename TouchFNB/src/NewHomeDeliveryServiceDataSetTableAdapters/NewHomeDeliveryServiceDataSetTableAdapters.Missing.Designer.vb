@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'TableAdapters and queries of NewHomeDeliveryServiceDataSet that no other part holds, written in the pattern of the generated adapters.
+'Further TableAdapters and queries of NewHomeDeliveryServiceDataSet.
 Namespace NewHomeDeliveryServiceDataSetTableAdapters
     
     '''<summary>
