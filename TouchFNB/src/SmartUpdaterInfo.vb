@@ -239,7 +239,7 @@ Public Class SmartUpdaterInfo
                 Dim scripts = r.Split(IO.File.ReadAllText(sScriptFileName))
                 Dim err As String = String.Empty
                 For Each script As String In scripts
-                    If script.ToString <> String.Empty Then
+                    If script <> String.Empty Then
                         Try
                             err &= ExecSQLCmd(script)
 
@@ -257,7 +257,7 @@ Public Class SmartUpdaterInfo
                     ExecSQLCmd("UPDATE AcSmartUpdater SET IsScriptRun='Y',ScriptRunCount=ScriptRunCount+1,IsScriptRunHasError='N',ScriptRunDate=GetDate(),ErrorLog='' " &
                                "WHERE ProductName='" & rsnScript.Item("ProductName").ToString.Replace("'", "''") & "' AND ProductVersion='" & rsnScript.Item("ProductVersion").ToString.Replace("'", "''") & "' AND ProductBuild='" & rsnScript.Item("ProductBuild").ToString.Replace("'", "''") & "' AND ScriptSeq='" & rsnScript.Item("ScriptSeq").ToString.Replace("'", "''") & "'", 0)
                 Else
-                    ExecSQLCmd("UPDATE AcSmartUpdater SET ScriptRunCount=ScriptRunCount+1,IsScriptRunHasError='Y',ScriptRunDate=GetDate(),ErrorLog='" & err.ToString.Replace("'", "''") & "' " &
+                    ExecSQLCmd("UPDATE AcSmartUpdater SET ScriptRunCount=ScriptRunCount+1,IsScriptRunHasError='Y',ScriptRunDate=GetDate(),ErrorLog='" & err.Replace("'", "''") & "' " &
                                "WHERE ProductName='" & rsnScript.Item("ProductName").ToString.Replace("'", "''") & "' AND ProductVersion='" & rsnScript.Item("ProductVersion").ToString.Replace("'", "''") & "' AND ProductBuild='" & rsnScript.Item("ProductBuild").ToString.Replace("'", "''") & "' AND ScriptSeq='" & rsnScript.Item("ScriptSeq").ToString.Replace("'", "''") & "'", 0)
                 End If
 
