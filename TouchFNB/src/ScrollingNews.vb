@@ -176,7 +176,6 @@ Private Sub RefreshRate_Tick(sender As Object, e As EventArgs) Handles RefreshRa
             ' midnight, oldest first.
             Dim streditnews As String = "Select * From AcTNPNews Where  AcTNPNewsDate <= DATEADD(DAY,0,DATEDIFF(DAY,0,GETDATE()))  and AcTNPNewsExpiryDate > DATEADD(DAY,0,DATEDIFF(DAY,0,GETDATE())) order by AcTNPNewsDate"
             Dim dtnews As DataTable = FuncLib.OpenSql(streditnews)
-            Dim ShowNewsPrefix As String = ""
             If TalentNewsSeparator = "" Then
                 TalentNewsSeparator = "          "
             End If

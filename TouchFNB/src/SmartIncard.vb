@@ -2299,10 +2299,6 @@ Public Class SmartIncard
                             For Each member As SmartIncardManager.INCardMemberList In ResultIncard.CardMember
                                 '20200624 only member Acumulated today able to get Incard_OXP
                                 '20211111 Add Point Calculate Method for incard 3.5
-                                Dim CalccheckPoint As Decimal = 0
-
-                                Dim vresultString As New System.Text.StringBuilder
-
                                 Dim iMXP = member.MXP 'member xtra point that gain from member
                                 Dim iOXP = member.OXP 'outlets xtra point that gain from outlets
                                 Dim iBXP = member.BXP 'bonus xtra point gained by bonus campaign

@@ -51,7 +51,6 @@ Public Class SmartUISwitchHelper
     Public Function FindVersionPath() As String
         Dim FoundVersionPath As String
         Dim vStoreDirectory As String = String.Empty
-        Dim isVersionFound As Boolean = False
 
         vStoreDirectory = "/VersionUpgrade/TouchPOS"
 
@@ -63,7 +62,6 @@ Public Class SmartUISwitchHelper
 
                 If vAppVersion = Convert.ToDecimal("2025.1") Then
                     Dim vBuildID As Integer = 0
-                    Dim isBuildFound As Boolean = False
 
                     For Each fileInfo2 As Atp.Net.FtpFileInfo In client.ListDirectory(fileInfo.FullName)
                         Dim vVersionFullName As String = fileInfo2.FullName

@@ -34,7 +34,6 @@ Public Class UpdateOrderStatusAPIService
         webClient.BaseAddress = _baseApiUrl
 
         Dim REQUEST_URL As String = GivadoApiUrl.UPDATE_ORDERSTATUS_REQUEST_URL
-        Dim REQUEST_METHOD As String = "POST"
         Dim jsonBody As String = JsonConvert.SerializeObject(UpdateOrderStatusAPI)
 
         'Adding Web Client Header
