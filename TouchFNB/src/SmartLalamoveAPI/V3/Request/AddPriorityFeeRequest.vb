@@ -30,8 +30,8 @@ Namespace SmartLalamoveAPI.V3.Request
             Dim httpRequestUri As Uri = New Uri(requestFullPath)
             Dim helper As New HttpRequestHelper
             ' The signed path must name the same order as the URL actually sent.
-            Dim REQUEST_URL_PATH As String = Me.REQUEST_URL_PATH.Replace(orderId_PARAM, orderId) 'Note: REQUEST_URL_PATH Change into real OrderId value
-            Dim pathForSignature As String = Me.GetRequestUrlPathForSignature(REQUEST_URL_PATH)
+            Dim requestQuerypath As String = Me.REQUEST_URL_PATH.Replace(orderId_PARAM, orderId)
+            Dim pathForSignature As String = Me.GetRequestUrlPathForSignature(requestQuerypath)
             Dim OrderRequestBodyJsonString As String = JsonSerializationHelper.SerializeJsonObject(addPriorityFee)
             Dim httpRequestMsg As System.Net.Http.HttpRequestMessage = helper.GetLalamoveRequestHttpRequestMessage(Net.Http.HttpMethod.Post, pathForSignature, _country_UN_Locode, _apiKey, _apiSecret, OrderRequestBodyJsonString)
             ' Overrides whatever URI the helper set, so the request goes to the full URL while the
