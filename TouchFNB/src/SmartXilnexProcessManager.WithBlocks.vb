@@ -99,7 +99,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_CreateSalesParams As New SmartXilnexStore_SalesAPI_CreateSalesInvoice_Params
                 Dim Api_CreateSalesResponse As SmartXilnexStore_SalesAPI_CreateSalesInvoice_Response = Nothing
 
-                Dim Api_CreateSalesParams_JsonString As String = ""
+                Dim Api_CreateSalesErrorMessage As String = ""
                 Dim Api_CreateSalesResponse_JsonString As String = ""
 
                 Dim PaymentSelection As DataRow() = DS.Tables(2).Select("AcPaymentcode = 'P00018'")
@@ -207,7 +207,7 @@ Public Class SmartXilnexProcessManager
                 ' A false result updates only LastSubmitedTime. XilnexDocumentNo and
                 ' ResponseStatus keep their earlier values, and the history row below is written
                 ' either way, with ResStatus left empty on failure.
-                If Manager.DoSalesAPI_CreateSalesInvoice(OutletID, param_json, Api_CreateSalesParams, Api_CreateSalesResponse, Api_CreateSalesResponse_JsonString, Api_CreateSalesParams_JsonString) Then
+                If Manager.DoSalesAPI_CreateSalesInvoice(OutletID, param_json, Api_CreateSalesParams, Api_CreateSalesResponse, Api_CreateSalesResponse_JsonString, Api_CreateSalesErrorMessage) Then
                     ResStatus = Api_CreateSalesResponse.status
                     Dim SubmitSalesUpdate As New SmartPOSCommand("Update AcXilnexSalesSubmit Set XilnexDocumentNo = @XilnexDocumentNo#s, ResponseStatus = @ResponseStatus#s, LastSubmitedTime = @LastSubmitedTime#t where DocumentNo = @DocumentNo#s")
                     With SubmitSalesUpdate
@@ -296,7 +296,7 @@ Public Class SmartXilnexProcessManager
                     .SetParameter("ResponseJSONString", Api_CreateSalesResponse_JsonString, True)
                     .SetParameter("SubmitURL", Manager.URL(Api_CreateSalesParams.APIEndPoint, OutletID), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_CreateSalesParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_CreateSalesErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitSalesHistory.ExecuteNonQueryCommand()
@@ -330,7 +330,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_CreateVoucherParams As New SmartXilnexStore_VoucherAPI_Redeem_Params
                 Dim Api_CreateVoucherResponse As SmartXilnexStore_VoucherAPI_Redeem_Response = Nothing
 
-                Dim Api_CreateVoucherParams_JsonString As String = ""
+                Dim Api_CreateVoucherErrorMessage As String = ""
                 Dim Api_CreateVoucherResponse_JsonString As String = ""
 
                 'Get Data
@@ -367,7 +367,7 @@ Public Class SmartXilnexProcessManager
                 Dim acc As New SmartIMSConnectionLib.SmartAccErrMsgList
                 Dim ResStatus As String = String.Empty
 
-                If Manager.DoVoucherAPI_Redeem(ParamJson, Api_CreateVoucherParams, Api_CreateVoucherResponse, Api_CreateVoucherResponse_JsonString, Api_CreateVoucherParams_JsonString) Then
+                If Manager.DoVoucherAPI_Redeem(ParamJson, Api_CreateVoucherParams, Api_CreateVoucherResponse, Api_CreateVoucherResponse_JsonString, Api_CreateVoucherErrorMessage) Then
                     ResStatus = Api_CreateVoucherResponse.status
                     ' The update matches on DocumentNo only, so every voucher row inserted for
                     ' this document gets the same status.
@@ -398,7 +398,7 @@ Public Class SmartXilnexProcessManager
                     ' manager call.
                     .SetParameter("SubmitURL", Manager.URL(Api_CreateVoucherParams.APIEndPoint, ""), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_CreateVoucherParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_CreateVoucherErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitVoucherHistory.ExecuteNonQueryCommand()
@@ -432,7 +432,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_CreateShipmentParams As New SmartXilnexStore_ShipmentAPI_Shipment_Params
                 Dim Api_CreateShipmentResponse As SmartXilnexStore_ShipmentAPI_Shipment_Response = Nothing
 
-                Dim Api_CreateShipmentParams_JsonString As String = ""
+                Dim Api_CreateShipmentErrorMessage As String = ""
                 Dim Api_CreateShipmentResponse_JsonString As String = ""
 
                 'Get Data
@@ -494,7 +494,7 @@ Public Class SmartXilnexProcessManager
                 Dim acc As New SmartIMSConnectionLib.SmartAccErrMsgList
                 Dim ResStatus As String = String.Empty
 
-                If Manager.DoShipmentAPI_Shipment(param_json, Api_CreateShipmentParams, Api_CreateShipmentResponse, Api_CreateShipmentResponse_JsonString, Api_CreateShipmentParams_JsonString) Then
+                If Manager.DoShipmentAPI_Shipment(param_json, Api_CreateShipmentParams, Api_CreateShipmentResponse, Api_CreateShipmentResponse_JsonString, Api_CreateShipmentErrorMessage) Then
                     ResStatus = Api_CreateShipmentResponse.status
                     Dim SubmitShipmentUpdate As New SmartPOSCommand("Update AcXilnexShipmentSubmit Set SubmitStatus = @SubmitStatus#s, LastSubmittedDate = @LastSubmitedTime#t where DocumentNo = @DocumentNo#s")
                     With SubmitShipmentUpdate
@@ -520,7 +520,7 @@ Public Class SmartXilnexProcessManager
                     .SetParameter("ResponseJSONString", Api_CreateShipmentResponse_JsonString, True)
                     .SetParameter("SubmitURL", Manager.URL(Api_CreateShipmentParams.APIEndPoint, ""), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_CreateShipmentParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_CreateShipmentErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitShipmentHistory.ExecuteNonQueryCommand()
@@ -560,7 +560,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_AddPaymentParams As New SmartXilnexStore_SalesAPI_AddPayment_Params
                 Dim Api_AddPaymentResponse As SmartXilnexStore_SalesAPI_AddPayment_Response = Nothing
 
-                Dim Api_AddPaymentParams_JsonString As String = ""
+                Dim Api_AddPaymentErrorMessage As String = ""
                 Dim Api_AddPaymentResponse_JsonString As String = ""
 
                 'Get Data
@@ -610,7 +610,7 @@ Public Class SmartXilnexProcessManager
                 Dim ReturnStatus As Boolean = False
 
 
-                If Manager.DoSalesAPI_SalesAddPayment(param_json, Api_AddPaymentParams, Api_AddPaymentResponse, Api_AddPaymentResponse_JsonString, Api_AddPaymentParams_JsonString) Then
+                If Manager.DoSalesAPI_SalesAddPayment(param_json, Api_AddPaymentParams, Api_AddPaymentResponse, Api_AddPaymentResponse_JsonString, Api_AddPaymentErrorMessage) Then
                     ResStatus = Api_AddPaymentResponse.status
 
 
@@ -642,7 +642,7 @@ Public Class SmartXilnexProcessManager
                     .SetParameter("ResponseJSONString", Api_AddPaymentResponse_JsonString, True)
                     .SetParameter("SubmitURL", Manager.URL(Api_AddPaymentParams.APIEndPoint, ""), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_AddPaymentParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_AddPaymentErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitSalesHistory.ExecuteNonQueryCommand()
@@ -686,7 +686,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_CreateSalesReturnParams As New SmartXilnexStore_SalesAPI_SalesReturn_Params
                 Dim Api_CreateSalesReturnResponse As SmartXilnexStore_SalesAPI_SalesReturn_Response = Nothing
 
-                Dim Api_CreateSalesReturnParams_JsonString As String = ""
+                Dim Api_CreateSalesReturnErrorMessage As String = ""
                 Dim Api_CreateSalesReturnResponse_JsonString As String = ""
 
                 'Get Data
@@ -797,7 +797,7 @@ Public Class SmartXilnexProcessManager
                 Dim acc As New SmartIMSConnectionLib.SmartAccErrMsgList
                 Dim ResStatus As String = String.Empty
 
-                If Manager.DoSalesAPI_SalesReturn(param_json, Api_CreateSalesReturnParams, Api_CreateSalesReturnResponse, Api_CreateSalesReturnResponse_JsonString, Api_CreateSalesReturnParams_JsonString) Then
+                If Manager.DoSalesAPI_SalesReturn(param_json, Api_CreateSalesReturnParams, Api_CreateSalesReturnResponse, Api_CreateSalesReturnResponse_JsonString, Api_CreateSalesReturnErrorMessage) Then
                     ResStatus = Api_CreateSalesReturnResponse.status
                     Dim SubmitSalesUpdate As New SmartPOSCommand("Update AcXilnexSalesSubmit Set XilnexDocumentNo = @XilnexDocumentNo#s, ResponseStatus = @ResponseStatus#s, LastSubmitedTime = @LastSubmitedTime#t where DocumentNo = @DocumentNo#s")
                     With SubmitSalesUpdate
@@ -824,7 +824,7 @@ Public Class SmartXilnexProcessManager
                     .SetParameter("ResponseJSONString", Api_CreateSalesReturnResponse_JsonString, True)
                     .SetParameter("SubmitURL", Manager.URL(Api_CreateSalesReturnParams.APIEndPoint, ""), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_CreateSalesReturnParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_CreateSalesReturnErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitSalesHistory.ExecuteNonQueryCommand()
@@ -858,7 +858,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_CreateDepositOrderParams As New SmartXilnexStore_SalesOrderAPI_CreateSalesOrder_Params
                 Dim Api_CreateDepositOrderResponse As SmartXilnexStore_SalesOrderAPI_CreateSalesOrder_Response = Nothing
 
-                Dim Api_CreateDepositOrderParams_JsonString As String = ""
+                Dim Api_CreateDepositOrderErrorMessage As String = ""
                 Dim Api_CreateDepositOrderResponse_JsonString As String = ""
 
                 'Get Data
@@ -947,7 +947,7 @@ Public Class SmartXilnexProcessManager
                 Dim acc As New SmartIMSConnectionLib.SmartAccErrMsgList
                 Dim ResStatus As String = String.Empty
 
-                If Manager.DoSalesOrderAPI_CreateSalesOrder(OutletID, param_json, Api_CreateDepositOrderParams, Api_CreateDepositOrderResponse, Api_CreateDepositOrderResponse_JsonString, Api_CreateDepositOrderParams_JsonString) Then
+                If Manager.DoSalesOrderAPI_CreateSalesOrder(OutletID, param_json, Api_CreateDepositOrderParams, Api_CreateDepositOrderResponse, Api_CreateDepositOrderResponse_JsonString, Api_CreateDepositOrderErrorMessage) Then
                     ResStatus = Api_CreateDepositOrderResponse.status
                     ' The platform order id is what XilnexSalesOrderUpdate,
                     ' XilnexSalesOrdertoSalesInvoice and XilnexSalesOrderCancel later send, read
@@ -1007,7 +1007,7 @@ Public Class SmartXilnexProcessManager
                     .SetParameter("ResponseJSONString", Api_CreateDepositOrderResponse_JsonString, True)
                     .SetParameter("SubmitURL", Manager.URL(Api_CreateDepositOrderParams.APIEndPoint, ""), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_CreateDepositOrderParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_CreateDepositOrderErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitOrderHistory.ExecuteNonQueryCommand()
@@ -1052,7 +1052,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_UpdateDepositOrderParams As New SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID_Params
                 Dim Api_UpdateDepositOrderResponse As SmartXilnexStore_SalesOrderAPI_UpdateSalesOrderByID_Response = Nothing
 
-                Dim Api_UpdateDepositOrderParams_JsonString As String = ""
+                Dim Api_UpdateDepositOrderErrorMessage As String = ""
                 Dim Api_UpdateDepositOrderResponse_JsonString As String = ""
 
                 'Get Data
@@ -1128,7 +1128,7 @@ Public Class SmartXilnexProcessManager
                 Dim acc As New SmartIMSConnectionLib.SmartAccErrMsgList
                 Dim ResStatus As String = String.Empty
 
-                If Manager.DoSalesOrderAPI_UpdateSalesOrder(OutletID, param_json, Api_UpdateDepositOrderParams, Api_UpdateDepositOrderResponse, Api_UpdateDepositOrderResponse_JsonString, Api_UpdateDepositOrderParams_JsonString) Then
+                If Manager.DoSalesOrderAPI_UpdateSalesOrder(OutletID, param_json, Api_UpdateDepositOrderParams, Api_UpdateDepositOrderResponse, Api_UpdateDepositOrderResponse_JsonString, Api_UpdateDepositOrderErrorMessage) Then
                     ResStatus = Api_UpdateDepositOrderResponse.status
                     Dim SubmitOrderUpdate As New SmartPOSCommand("Update AcXilnexDepositSalesSubmit Set IsSubmitUpdate = @IsSubmitUpdate#s, LastSubmittedDate = @LastSubmittedDate#t where DocumentNo = @DocumentNo#s")
                     With SubmitOrderUpdate
@@ -1169,7 +1169,7 @@ Public Class SmartXilnexProcessManager
                         .SetParameter("ResponseJSONString", Api_UpdateDepositOrderResponse_JsonString, True)
                         .SetParameter("SubmitURL", Manager.URL(Api_UpdateDepositOrderParams.APIEndPoint, ""), True)
                         .SetParameter("ResponseStatus", ResStatus, True)
-                        .SetParameter("ErrorMessage", Api_UpdateDepositOrderParams_JsonString.ToString, True)
+                        .SetParameter("ErrorMessage", Api_UpdateDepositOrderErrorMessage.ToString, True)
                         .SetParameter("AttemptDate", Date.Now)
                     End With
                     SubmitSalesHistory.ExecuteNonQueryCommand()
@@ -1198,7 +1198,7 @@ Public Class SmartXilnexProcessManager
                     .SetParameter("ResponseJSONString", Api_UpdateDepositOrderResponse_JsonString, True)
                     .SetParameter("SubmitURL", Manager.URL(Api_UpdateDepositOrderParams.APIEndPoint, ""), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_UpdateDepositOrderParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_UpdateDepositOrderErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitSalesHistoryFail.ExecuteNonQueryCommand()
@@ -1400,7 +1400,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_CancelSalesOrderParams As New SmartXilnexStore_SalesOrderAPI_CancelSalesOrder_Params
                 Dim Api_CancelSalesOrderResponse As SmartXilnexStore_SalesOrderAPI_CancelSalesOrder_Response = Nothing
 
-                Dim Api_CancelSalesOrderParams_JsonString As String = ""
+                Dim Api_CancelSalesOrderErrorMessage As String = ""
                 Dim Api_CancelSalesOrderResponse_JsonString As String = ""
 
                 'Get Data
@@ -1447,7 +1447,7 @@ Public Class SmartXilnexProcessManager
                 ' Cancelling the order marks the deposit for refund and records the refund receipt
                 ' number. The receipt is the DocumentNo of the loaded data, which may differ from
                 ' the Documentno passed in.
-                If Manager.DoSalesOrderAPI_CancelSalesOrder(OutletID, param_json, Api_CancelSalesOrderParams, Api_CancelSalesOrderResponse, Api_CancelSalesOrderResponse_JsonString, Api_CancelSalesOrderParams_JsonString) Then
+                If Manager.DoSalesOrderAPI_CancelSalesOrder(OutletID, param_json, Api_CancelSalesOrderParams, Api_CancelSalesOrderResponse, Api_CancelSalesOrderResponse_JsonString, Api_CancelSalesOrderErrorMessage) Then
                     ResStatus = Api_CancelSalesOrderResponse.status
                     Dim SubmitSalesUpdate As New SmartPOSCommand("Update AcXilnexDepositSalesSubmit Set IsToRefundDeposit = @IsToRefundDeposit#s,RefundReceiptNo = @RefundReceiptNo#s, LastSubmittedDate = @LastSubmittedDate#t where DocumentNo = @DocumentNo#s")
                     With SubmitSalesUpdate
@@ -1475,7 +1475,7 @@ Public Class SmartXilnexProcessManager
                     .SetParameter("ResponseJSONString", Api_CancelSalesOrderResponse_JsonString, True)
                     .SetParameter("SubmitURL", Manager.URL(Api_CancelSalesOrderParams.APIEndPoint, ""), True)
                     .SetParameter("ResponseStatus", ResStatus, True)
-                    .SetParameter("ErrorMessage", Api_CancelSalesOrderParams_JsonString.ToString, True)
+                    .SetParameter("ErrorMessage", Api_CancelSalesOrderErrorMessage.ToString, True)
                     .SetParameter("AttemptDate", Date.Now)
                 End With
                 SubmitCancelHistory.ExecuteNonQueryCommand()
@@ -1510,7 +1510,7 @@ Public Class SmartXilnexProcessManager
                 Dim Api_GetSalesParams As New SmartXilnexStore_SalesAPI_GetSalesByID_Params
                 Dim Api_GetSalesResponse As SmartXilnexStore_SalesAPI_GetSalesByID_Response = Nothing
 
-                Dim Api_GetSalesParams_JsonString As String = ""
+                Dim Api_GetSalesErrorMessage As String = ""
                 Dim Api_GetSalesResponse_JsonString As String = ""
 
                 'Get Data
@@ -1536,7 +1536,7 @@ Public Class SmartXilnexProcessManager
                 Dim acc As New SmartIMSConnectionLib.SmartAccErrMsgList
                 Dim ResStatus As String = String.Empty
 
-                If Manager.DoSalesAPI_GetSalesByID(Api_GetSalesParams, Api_GetSalesResponse, Api_GetSalesResponse_JsonString, Api_GetSalesParams_JsonString) Then
+                If Manager.DoSalesAPI_GetSalesByID(Api_GetSalesParams, Api_GetSalesResponse, Api_GetSalesResponse_JsonString, Api_GetSalesErrorMessage) Then
                     ResStatus = Api_GetSalesResponse.status
                     Dim StockList As List(Of SmartXilnexStore_SalesAPI_GetSalesByID_Response_Data_Item) = Api_GetSalesResponse.data.sale.items
                     ' Deposit stock list rows are matched by the sales order id and sales order
@@ -1576,7 +1576,7 @@ Public Class SmartXilnexProcessManager
                         .SetParameter("ResponseJSONString", Api_GetSalesResponse_JsonString, True)
                         .SetParameter("SubmitURL", Manager.URL(Api_GetSalesParams.APIEndPoint, ""), True)
                         .SetParameter("ResponseStatus", ResStatus, True)
-                        .SetParameter("ErrorMessage", Api_GetSalesParams_JsonString.ToString, True)
+                        .SetParameter("ErrorMessage", Api_GetSalesErrorMessage.ToString, True)
                         .SetParameter("AttemptDate", Date.Now)
                     End With
                     SubmitSalesHistory.ExecuteNonQueryCommand()
@@ -1599,7 +1599,7 @@ Public Class SmartXilnexProcessManager
                         .SetParameter("ResponseJSONString", Api_GetSalesResponse_JsonString, True)
                         .SetParameter("SubmitURL", Manager.URL(Api_GetSalesParams.APIEndPoint, ""), True)
                         .SetParameter("ResponseStatus", ResStatus, True)
-                        .SetParameter("ErrorMessage", Api_GetSalesParams_JsonString.ToString, True)
+                        .SetParameter("ErrorMessage", Api_GetSalesErrorMessage.ToString, True)
                         .SetParameter("AttemptDate", Date.Now)
                     End With
                     SubmitSalesHistory.ExecuteNonQueryCommand()
