@@ -128,11 +128,11 @@ Public Class TouchNGoManager
         ' Local instance that hides the class field.
         Dim TNGLIB As New TouchNGoLib
         Dim MessageTypeIdentifier As String = "T400"
-        Dim DataReceive As String
+        Dim DataToSend As String
 
         Dim sDateTime As String
         sDateTime = TrxDatetime.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
-        DataReceive = sDateTime + SGReq.TNGStoreID + sResponseCode
+        DataToSend = sDateTime + SGReq.TNGStoreID + sResponseCode
 
         Dim sCBLHex As String
         ' Each flag becomes exactly two decimal digits, e.g. "1" becomes "01". CInt throws on
@@ -144,7 +144,7 @@ Public Class TouchNGoManager
         ' digits. CDate throws on an unparsable date.
         sMachineCodeEffectiveDate = CDate(sRefillMachineCodeEffectiveDate).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + CDate(sIssuringMachineCodeEffectiveDate).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture)
 
-        Return TNGLIB.GenerateStringWithManualHex(MessageTypeIdentifier, DataReceive, sCBLHex + TNGLIB.StringToHexString(sMachineCodeEffectiveDate), 20)
+        Return TNGLIB.GenerateStringWithManualHex(MessageTypeIdentifier, DataToSend, sCBLHex + TNGLIB.StringToHexString(sMachineCodeEffectiveDate), 20)
 
 
     End Function
