@@ -98,12 +98,12 @@ Public Class SmartDiscountCalculator
 
             Dim myDiscount As Decimal = 0.0
 
-            For Each myString As String In myDiscountSource
+            For Each myDiscountPart As String In myDiscountSource
 
-                If myString.Contains("%") Then
-                    myDiscount = (FAmountOutput * CDec(myString.Replace("%", ""))) / 100
+                If myDiscountPart.Contains("%") Then
+                    myDiscount = (FAmountOutput * CDec(myDiscountPart.Replace("%", ""))) / 100
                 Else
-                    myDiscount = CDec(myString)
+                    myDiscount = CDec(myDiscountPart)
                 End If
 
                 FAmountDiscount += myDiscount
