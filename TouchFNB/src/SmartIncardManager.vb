@@ -508,9 +508,7 @@ Public Class SmartIncardManager
                 Using _WebStream As Stream = _WebResponse.GetResponseStream()
                     Using _WebStreamReader As StreamReader = New StreamReader(_WebStream)
 
-                        Dim _Responser As String = _WebStreamReader.ReadToEnd()
-
-                        strResponse = _Responser
+                        strResponse = _WebStreamReader.ReadToEnd()
                     End Using
                 End Using
             End Using

@@ -29,9 +29,7 @@ Namespace SmartLalamoveAPI.V3
 				' The HMAC covers the timestamp, verb, path, a blank line and the body, joined
 				' with Environment.NewLine (CRLF on Windows). The server must rebuild the same
 				' text, so any change to order or line breaks breaks the match.
-				Dim token = tokenProvider.CreateToken(rawSignature, secret)
-
-				Return (token)
+				Return tokenProvider.CreateToken(rawSignature, secret)
 
 			End Function
 

@@ -80,10 +80,8 @@ Namespace SmartLalamoveAPI.V3
 			End If
 
 			' Deserialize the error content to POJO
-			Dim poco As LalamoveAPIErrorResponse = JsonConvert.DeserializeObject(Of LalamoveAPIErrorResponse)(errorString)
-
-			' Malformed JSON makes the deserialize call above throw instead of returning Nothing.
-			Return poco
+			' Malformed JSON makes this call throw instead of returning Nothing.
+			Return JsonConvert.DeserializeObject(Of LalamoveAPIErrorResponse)(errorString)
 
 		End Function
 
