@@ -1636,7 +1636,6 @@ Public Class SmartIncard
 
     'Methods
     Private Function getMacAddress() As String
-        Dim sMAC As String = String.Empty
         Try
             Dim nic As Net.NetworkInformation.NetworkInterface = Nothing
             Dim fnic As Boolean = True
