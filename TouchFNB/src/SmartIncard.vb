@@ -1004,7 +1004,7 @@ Public Class SmartIncard
         sb.Append(String.Format("&staffID={0}", System.Web.HttpUtility.UrlEncode(frmLogin.sCashier)))
         ' For a prepaid top-up or a renewal, the absolute point figure is sent as the amount
         ' instead of the sale total.
-        If frmMain.isInCardPrepaidTopup Or frmMain.sIsSmartInCardRenew Then
+        If frmMain.isInCardPrepaidTopup Or frmMain.bIsSmartInCardRenew Then
             sb.Append(String.Format("&amount={0}", Math.Abs(dPointCollect).ToString))
         Else
             sb.Append(String.Format("&amount={0}", Math.Abs(dAmount).ToString))
@@ -2000,7 +2000,7 @@ Public Class SmartIncard
         sb.Append(String.Format("&staffID={0}", System.Web.HttpUtility.UrlEncode(frmLogin.sCashier)))
         ' For a prepaid top-up refund or a renewal refund, the absolute point figure is sent as
         ' the amount instead of the refund total.
-        If frmMain.isInCardPrepaidTopupRefund Or frmMain.sIsSmartInCardRenewRefund Then
+        If frmMain.isInCardPrepaidTopupRefund Or frmMain.bIsSmartInCardRenewRefund Then
             sb.Append(String.Format("&amount={0}", Math.Abs(dPointCollect).ToString))
         Else
             sb.Append(String.Format("&amount={0}", Math.Abs(dAmount).ToString))
@@ -2210,8 +2210,8 @@ Public Class SmartIncard
                     ' 10 give 100 + 100 × 0.7 + 10 = 180.
                     dNewPoint = TotalItemBasePoint + (TotalItemBasePoint * (iMXP + iOXP + iBXP)) + TotalItemBonusPoint
                     'set total point of the transaction
-                    If frmMain.sIsSmartInCardRenew And frmMain.dSmartInCardItemPrice <> 0 Then dNewPoint -= frmMain.dSmartInCardItemPrice
-                    If frmMain.sIsSmartInCardRenewRefund And frmMain.dSmartInCardItemPrice <> 0 Then dNewPoint += frmMain.dSmartInCardItemPrice
+                    If frmMain.bIsSmartInCardRenew And frmMain.dSmartInCardItemPrice <> 0 Then dNewPoint -= frmMain.dSmartInCardItemPrice
+                    If frmMain.bIsSmartInCardRenewRefund And frmMain.dSmartInCardItemPrice <> 0 Then dNewPoint += frmMain.dSmartInCardItemPrice
 
 
                     ' Prepaid top-up and renewal item prices come off the point total on a sale

@@ -177,20 +177,20 @@ Public Class frmInCardRenew
                     If ShowConfirmDialog("Are You Sure to Renew the INCard?") <> Windows.Forms.DialogResult.Yes Then Me.Cursor = Cursors.Default : Exit Sub
                     ' The flag stays set only while payment runs. Both the normal path and the
                     ' Catch reset it, so a later sale is not marked as a renewal.
-                    frmMain.sIsSmartInCardRenew = True
+                    frmMain.bIsSmartInCardRenew = True
 
                     frmMain.SetItem(FSelectedInCardRenewCode, 1)
                     ' The form is hidden rather than disposed so the lines after payment can still
                     ' run.
                     Me.Hide()
                     frmMain.btnPayment_Click(frmMain.btnPayment, EventArgs.Empty)
-                    frmMain.sIsSmartInCardRenew = False
+                    frmMain.bIsSmartInCardRenew = False
                     Me.Cursor = Cursors.Default
                     MyBase.Dispose()
                 End If
             End If
         Catch ex As Exception
-            frmMain.sIsSmartInCardRenew = False
+            frmMain.bIsSmartInCardRenew = False
             Me.Cursor = Cursors.Default
             CatchError(99010, "INCard Process Error.", ex.Message)
             MyBase.Dispose()

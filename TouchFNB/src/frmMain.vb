@@ -118,8 +118,8 @@ Partial Public Class frmMain
 #End Region
 
 #Region "SmartIncard for Renew"
-    Public sIsSmartInCardRenew As Boolean
-    Public sIsSmartInCardRenewRefund As Boolean
+    Public bIsSmartInCardRenew As Boolean
+    Public bIsSmartInCardRenewRefund As Boolean
     Public isMifareTopup As Boolean
     Public dMifareTopupValue As Decimal
     Public isInCardPrepaidTopup As Boolean

@@ -49,7 +49,7 @@ Partial Public Class frmMain
             ' can be scanned only on this path. The tax rate comes from the AcTaxEffectiveAs row
             ' effective on the business cut-off date, falling back to AcGstTax. PriceBookPrice is
             ' null when the selected price book has no row for this stock and UOM.
-            If sIsSmartInCardRenew Then
+            If bIsSmartInCardRenew Then
                 SQL = "Select a.Code,a.Barcode,a.Description,a.Description1,a.IsBaseUom,a.Cost,a.Uom,a.MinimumPrice, " & _
                     "a.Price2,a.Price3,a.Price4,a.Price5,a.PosPrice,a.PromoPrice,a.PriceGlobal,a.PromoStaTime,a.PromoEndTime, " & _
                     "a.POSIsFreeOne,a.FreeStaDate,a.FreeEndDate,a.DiscQty,a.Discount,a.DiscQtyIsValue,a.Pwp,a.PwpDate, " & _
@@ -691,7 +691,7 @@ Partial Public Class frmMain
                             'If scan item with 0.00 price when process INCARD renew, PREPAID TOP UP 
                             'And in incard trx type mapping on VOUCHER, SMART INCARD VOUCHER ISSUED, 
                             'SMART INCARD VOUCHER REDEEMED (by-pass not allow sale item with 0.00 price)
-                            If Not sIsSmartInCardRenew And Not IsStampRedeem And Not sIsLalamoveSetItem And Not IsRMSTrx Then
+                            If Not bIsSmartInCardRenew And Not IsStampRedeem And Not sIsLalamoveSetItem And Not IsRMSTrx Then
                                 ShowTrxDialog("Item Price is 0", True)
                             End If
                         End If

@@ -275,7 +275,7 @@ Partial Public Class frmPayment
         If CheckPayTypeExist() = True Then
             ShowWaitDialog("Points/Credits or Other Payment Confirmed, Not Allow to Cancel Payment", True, "")
         Else
-            If frmMain.sIsSmartInCardRenew = True Then
+            If frmMain.bIsSmartInCardRenew = True Then
                 If ShowConfirmDialog("Are You Sure to Cancel INCard Renewal?") = Windows.Forms.DialogResult.No Then Exit Sub
             End If
 
@@ -322,7 +322,7 @@ Partial Public Class frmPayment
             If frmMain.bRefund Then
                 frmMain.UndoNewSales()
             End If
-            If frmMain.sIsSmartInCardRenew Then
+            If frmMain.bIsSmartInCardRenew Then
                 frmMain.UndoNewSales()
             End If
             If frmMain.isMifareTopup Then

@@ -36,7 +36,7 @@ Partial Public Class frmPayment
             Else
                 ' Eight fields, read back by position 0 to 7. Position 6 is read back into
                 ' frmMain.sInDocRecovery.
-                dataline = frmMain.sIsSmartInCardRenew & "," & frmMain.sIsSmartInCardRenewRefund & "," & frmRefund.isINCardStampRedeemRefund & "," &
+                dataline = frmMain.bIsSmartInCardRenew & "," & frmMain.bIsSmartInCardRenewRefund & "," & frmRefund.isINCardStampRedeemRefund & "," &
                     frmMain.IsStampRedeem & "," & frmRefund.isINCardPointRedeemRefund & "," & frmRefund.isINCardCreditRedeemRefund & "," &
                     frmMain.sInDoc & "," & frmMain.bRefund
 
@@ -62,8 +62,8 @@ Partial Public Class frmPayment
                 Else
                     Dim xFile As String = File.ReadAllText(ExportFile & "PaymentOptions_OnLoad.txt")
                     Dim xfileStr As Array = xFile.Split(","c)
-                    frmMain.sIsSmartInCardRenew = xfileStr(0)
-                    frmMain.sIsSmartInCardRenewRefund = xfileStr(1)
+                    frmMain.bIsSmartInCardRenew = xfileStr(0)
+                    frmMain.bIsSmartInCardRenewRefund = xfileStr(1)
                     frmRefund.isINCardStampRedeemRefund = xfileStr(2)
                     frmMain.IsStampRedeem = xfileStr(3)
                     frmRefund.isINCardPointRedeemRefund = xfileStr(4)

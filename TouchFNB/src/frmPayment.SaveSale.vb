@@ -167,7 +167,7 @@ Partial Public Class frmPayment
                     Row!IsExchangeTransaction = "Y"
                 End If
 
-                If frmMain.sIsSmartInCardRenew Then
+                If frmMain.bIsSmartInCardRenew Then
                     Dim bResult As Boolean = InCardRenewal()
                     If Not bResult Then
                         FuncLib.ShowWaitDialog("Incard Renewal Failed, Please Try Again.", True, "")
@@ -184,7 +184,7 @@ Partial Public Class frmPayment
                         ' Clearing the flag on success stops a retry, after a later step fails,
                         ' from repeating this renewal. The refund, top-up and renewal-void flags
                         ' below follow the same rule.
-                        frmMain.sIsSmartInCardRenew = False
+                        frmMain.bIsSmartInCardRenew = False
                         frmMain.dSmartInCardItemPrice = 0
                     End If
                 End If
@@ -316,7 +316,7 @@ Partial Public Class frmPayment
                     End If
                 End If
 
-                If frmMain.sIsSmartInCardRenewRefund Then
+                If frmMain.bIsSmartInCardRenewRefund Then
                     Dim bResult As Boolean = InCardRenewalVoid(sRelDoc)
                     If Not bResult Then
                         FuncLib.ShowWaitDialog("Incard Renewal Failed, Please Try Again.", True, "")
@@ -327,7 +327,7 @@ Partial Public Class frmPayment
                         Row.EndEdit()
                         Exit Sub
                     Else
-                        frmMain.sIsSmartInCardRenewRefund = False
+                        frmMain.bIsSmartInCardRenewRefund = False
                         frmMain.dSmartInCardItemPrice = 0
                     End If
                 End If

@@ -153,9 +153,9 @@ Partial Public Class frmPayment
                     dt = FuncLib.OpenSql("Select top 1 * from AcINCardStockAs a left join AcStkAll b on a.AcStockID = b.Code where a.Active = 'Y' and a.AcStockID = " + FuncLib.stQuotedStr(dr!StockID))
                     If dt.Rows.Count > 0 Then
                         If (Row("RefundReceiptNo").ToString() = "") Then
-                            frmMain.sIsSmartInCardRenew = True
+                            frmMain.bIsSmartInCardRenew = True
                         Else
-                            frmMain.sIsSmartInCardRenewRefund = True
+                            frmMain.bIsSmartInCardRenewRefund = True
                         End If
                         Exit For
                     End If

@@ -56,7 +56,7 @@ Partial Public Class frmPayment
             Dim r As DataRow = dtRenew.Rows(0)
             Dim dr As DataRow = ReadInCardResult(mngr.RenewCardVoid(frmMain.NewSmartInCard, r("CardNo").ToString, sdocumentNo, r("ApprovalNo").ToString, CInt(r("RenewalYear"))))
             If Not IsInCardApproved(dr) Then Return False
-            frmMain.sIsSmartInCardRenewRefund = False
+            frmMain.bIsSmartInCardRenewRefund = False
             Return True
         Catch ex As Exception
             CatchError(99004, "Member Process Error", "InCardRenewalVoid() - " & ex.Message)

@@ -51,10 +51,10 @@ Partial Public Class frmRefund
         If dtSmartInCard.Rows.Count > 0 Then
             ' As with the top-up flags, each call overwrites this, so it reflects the last
             ' item processed.
-            frmMain.sIsSmartInCardRenewRefund = True
+            frmMain.bIsSmartInCardRenewRefund = True
             frmMain.dSmartInCardItemPrice = dtSmartInCard.Rows(0)("PosPrice")
         Else
-            frmMain.sIsSmartInCardRenewRefund = False
+            frmMain.bIsSmartInCardRenewRefund = False
             frmMain.dSmartInCardItemPrice = 0
         End If
         drItem("StockId") = drAcCSD("StockId")

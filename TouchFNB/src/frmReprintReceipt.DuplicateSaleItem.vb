@@ -38,10 +38,10 @@ Partial Public Class frmReprintReceipt
         ' item never carries over. A match also requires the stock's own Uom to equal the line's
         ' UOM.
         If dtCardInfo.Rows.Count > 0 Then
-            frmMain.sIsSmartInCardRenew = True
+            frmMain.bIsSmartInCardRenew = True
             frmMain.dSmartInCardItemPrice = CDec(dtCardInfo.Rows(0)("PosPrice"))
         Else
-            frmMain.sIsSmartInCardRenew = False
+            frmMain.bIsSmartInCardRenew = False
             frmMain.dSmartInCardItemPrice = 0
         End If
 
