@@ -58,7 +58,7 @@ Public Class SmartIncard
         RefundCredit
     End Enum
     Private FIncardCommand As String
-    Private FMercharntID As String
+    Private FMerchantID As String
     Private FTerminalID As String
     Private FSecureCode As String
     Private FInCardServer As String
@@ -146,12 +146,12 @@ Public Class SmartIncard
         End Set
     End Property
 
-    Public Property MercharntID() As String
+    Public Property MerchantID() As String
         Get
-            Return FMercharntID
+            Return FMerchantID
         End Get
         Set(value As String)
-            FMercharntID = value
+            FMerchantID = value
         End Set
     End Property
 
@@ -786,7 +786,7 @@ Public Class SmartIncard
     Public Sub BuildCommandLogin(ByVal enumIncardCommandName As IncardCommandName, ByVal PosVersion As String)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Login)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -800,7 +800,7 @@ Public Class SmartIncard
     Public Sub BuildCommandLogOut(ByVal enumIncardCommandName As IncardCommandName)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Logout)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -824,7 +824,7 @@ Public Class SmartIncard
     Public Sub BuildCommandCheckBalance(ByVal sInCardNo As String, ByVal sInCardPassword As String, ByVal InputCardType As String, ByVal XMLJson As Integer)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.CheckBalance)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -855,7 +855,7 @@ Public Class SmartIncard
         ' always included.
         If sGender = "FEMALE" Then sGender = "F" Else sGender = "M"
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Card_Register)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -897,7 +897,7 @@ Public Class SmartIncard
     Public Sub BuildCommandVerifyRegistration(ByVal MobileNo As String, ByVal sPin As String, ByVal Usercode As String, ByVal SendType As String) '2000813
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.VerifyMember)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -917,7 +917,7 @@ Public Class SmartIncard
     Public Sub BuildCommandRequestCardPinSMS(ByVal MobileNo As String, ByVal SendType As String) '20210201
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.RequestCardPinSMS)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -935,7 +935,7 @@ Public Class SmartIncard
         '20200724
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Card_Renew)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -956,7 +956,7 @@ Public Class SmartIncard
         '20200724
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Card_Renew_Void)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -992,7 +992,7 @@ Public Class SmartIncard
         End If
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Sales)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1040,7 +1040,7 @@ Public Class SmartIncard
         End If
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Sales)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1086,7 +1086,7 @@ Public Class SmartIncard
         End If
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Sales)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1118,7 +1118,7 @@ Public Class SmartIncard
     Public Sub BuildCommandRedeem(ByVal NewSmartInCard As SmartIncard, ByVal sInvoiceNo As String, ByVal sCardPin As String, ByVal dAmount As [Double], ByVal InputCardType As String)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Redeem)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1137,7 +1137,7 @@ Public Class SmartIncard
     Public Sub BuildCommandRedeemPoint(ByVal NewSmartInCard As SmartIncard, ByVal sInvoiceNo As String, ByVal sCardPin As String, ByVal dpoint As Decimal)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Redeem)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1160,7 +1160,7 @@ Public Class SmartIncard
     Public Sub BuildCommandRedeemPointVoid(ByVal NewSmartInCard As SmartIncard, ByVal sCardNo As String, ByVal sInvoiceNo As String, ByVal sApprovalNo As String, ByVal dAmount As Decimal)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Redeem_Void)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1187,7 +1187,7 @@ Public Class SmartIncard
         End If
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Sales_Void)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1205,7 +1205,7 @@ Public Class SmartIncard
     Public Sub BuildCommandPartialVoidSales(ByVal NewSmartInCard As SmartIncard, ByVal sCardNo As String, ByVal sInvoiceNo As String, ByVal sApprovalNo As String, ByVal dAmount As Decimal, ByVal dVAmount As Decimal, ByVal dPointCollect As Decimal)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.PartialSales_Void)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1230,7 +1230,7 @@ Public Class SmartIncard
     Public Sub BuildCommandUpdateEmail(ByVal sInCardNo As String, ByVal sEmail As String)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.UpdateEmail)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1249,7 +1249,7 @@ Public Class SmartIncard
     Public Sub BuildCommandUpdateName(ByVal sInCardNo As String, ByVal sName As String, ByVal sPassword As String)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.UpdateMemberProfile)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1268,7 +1268,7 @@ Public Class SmartIncard
     Public Sub BuildCommandUpdateMobileNo(ByVal sInCardNo As String, ByVal sMobileNo As String, ByVal sPassword As String)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.UpdateMemberProfile)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1287,7 +1287,7 @@ Public Class SmartIncard
         '20200720
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.UpdateMemberProfile)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1324,7 +1324,7 @@ Public Class SmartIncard
     Public Sub BuildCommandUpdateCardInfo(ByVal sInCardNo As String, ByVal sRemark As String, ByVal sRemark1 As String)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.UpdateCardInfo)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1343,7 +1343,7 @@ Public Class SmartIncard
     Public Sub BuildCommandMemberSearch(ByVal sInCardNo As String, ByVal sICNo As String, ByVal sName As String, ByVal XMLJson As Integer, ByVal dDocumentDate As DateTime)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.MemberSearch)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1364,7 +1364,7 @@ Public Class SmartIncard
     Public Sub BuildCommandTopUpCredit(ByVal NewSmartInCard As SmartIncard, ByVal sInvoiceNo As String, ByVal dAmount As [Double], ByVal InputCardType As String, ByVal sBarCode As String) '30/07/2020
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.TopUpCredit)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1385,7 +1385,7 @@ Public Class SmartIncard
     Public Sub BuildCommandTopUpCredit_void(ByVal NewSmartInCard As SmartIncard, ByVal sCardNo As String, ByVal sInvoiceNo As String, ByVal sApprovalNo As String, ByVal dAmount As Decimal) '30/07/2020
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.TopUpCredit_Void)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1403,7 +1403,7 @@ Public Class SmartIncard
     Public Sub BuildCommandRefundCredit(ByVal NewSmartInCard As SmartIncard, ByVal sCardNo As String, ByVal sInvoiceNo As String, ByVal sProductList As String, ByVal dAmount As Decimal)
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.RefundCredit)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1423,7 +1423,7 @@ Public Class SmartIncard
     Public Sub BuildCommandTopDownCredit(ByVal NewSmartInCard As SmartIncard, ByVal sInvoiceNo As String, ByVal dAmount As [Double], ByVal InputCardType As String, ByVal sCardPin As String)
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.TopDownCredit)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1443,7 +1443,7 @@ Public Class SmartIncard
     Public Sub BuildCommandTopDownCredit_void(ByVal NewSmartInCard As SmartIncard, ByVal sCardNo As String, ByVal sInvoiceNo As String, ByVal sApprovalNo As String, ByVal dAmount As Decimal)
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.TopDownCredit_Void)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1461,7 +1461,7 @@ Public Class SmartIncard
     Public Sub BuildCommandGetStamp(ByVal NewSmartInCard As SmartIncard, ByVal sInvoiceNo As String, ByVal dAmount As [Double], ByVal sStamp As String) '20200723
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.GetStamp)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1481,7 +1481,7 @@ Public Class SmartIncard
     Public Sub BuildCommandGetStampVoid(ByVal NewSmartInCard As SmartIncard, ByVal sCardNo As String, ByVal sInvoiceNo As String, ByVal dAmount As [Double], ByVal sApprovalNo As String, ByVal sStamp As String) '20200723
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.GetStampVoid)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1505,7 +1505,7 @@ Public Class SmartIncard
         'verifyonly parameter mean True for void and false for refund
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.StampRefund)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1528,7 +1528,7 @@ Public Class SmartIncard
         '20200723
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.RedeemStamp)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1549,7 +1549,7 @@ Public Class SmartIncard
         '20200723
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.RedeemStampVoid)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1569,7 +1569,7 @@ Public Class SmartIncard
     Public Sub BuildCommandSearchNewCard()
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.SearchNewCard)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1584,7 +1584,7 @@ Public Class SmartIncard
     Public Sub BuildCommandMemberLevelChange(ByVal NewSmartInCard As SmartIncard, ByVal sInvoiceNo As String, ByVal sCardPackage As String)
         Dim sb As New System.Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.MemberLevelChange)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1606,7 +1606,7 @@ Public Class SmartIncard
     Public Sub BuildCommandGetMemberTransactionHistory(ByVal NewSmartInCard As SmartIncard, ByVal sOption As String, Optional ipage As Short = 1, Optional ilimit As Short = 20)
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.MemberTransactionHistory)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -1716,7 +1716,7 @@ Public Class SmartIncard
         ' When no terminal row matches sTerminal, the merchant, terminal, secure code and URL
         ' fields keep their earlier values.
         If dt.Rows.Count > 0 Then
-            FMercharntID = dt.Rows(0)("InCardMechantID").ToString
+            FMerchantID = dt.Rows(0)("InCardMechantID").ToString
             FTerminalID = dt.Rows(0)("InCardTerminalId").ToString
             ' The secure code is decrypted inside the query by dbo.fn_DesEncriptar, so this field
             ' holds the plain value that is sent as secureCode.
@@ -1890,7 +1890,7 @@ Public Class SmartIncard
             vCardNo = NewSmartInCard.CardNo
         End If
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.VerifyVoucher)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", Me.PosType))
         sb.Append(String.Format("&PosCode={0}", Me.PosCode))
@@ -1908,7 +1908,7 @@ Public Class SmartIncard
     Public Sub BuildCommandFindNewVoucher(ByVal NewSmartInCard As SmartIncard, ByVal CouponBatchID As String, ByVal Quantity As Integer)
         Dim sb As New Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.FindNewMultiVoucher)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", Me.PosType))
         sb.Append(String.Format("&PosCode={0}", Me.PosCode))
@@ -1924,7 +1924,7 @@ Public Class SmartIncard
     Public Sub BuildCommandAwardVoucher(ByVal NewSmartInCard As SmartIncard, ByVal CouponBatchID As String, ByVal CouponBookingID As String, ByVal Quantity As Integer, ByVal dAmount As Decimal, ByVal sInvoiceNo As String)
         Dim sb As New Text.StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.AwardMultiVoucher)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", Me.PosType))
         sb.Append(String.Format("&PosCode={0}", Me.PosCode))
@@ -1955,7 +1955,7 @@ Public Class SmartIncard
             vCardPin = sIncardPin
         End If
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.RedeemVoucher)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", Me.PosType))
         sb.Append(String.Format("&PosCode={0}", Me.PosCode))
@@ -1988,7 +1988,7 @@ Public Class SmartIncard
         End If
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Refunds)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))
@@ -2031,7 +2031,7 @@ Public Class SmartIncard
         End If
         Dim sb As New StringBuilder
         sb.Append(String.Format("command={0}", GetIncardCommandName(IncardCommandName.Refunds)))
-        sb.Append(String.Format("&merchantID={0}", Me.MercharntID))
+        sb.Append(String.Format("&merchantID={0}", Me.MerchantID))
         sb.Append(String.Format("&terminalID={0}", Me.TerminalID))
         sb.Append(String.Format("&PosType={0}", PosType))
         sb.Append(String.Format("&PosCode={0}", PosCode))

@@ -113,7 +113,7 @@ Partial Class frmPayment
     Public sPineLabsCardType As String
     Public bIsPineLabsRequestSuccess As Boolean = False
     ''' <summary>The DuitNow QR (Base64 image) of the payment that frmSppQRPay shows.</summary>
-    Public tPaymentAmount As String
+    Public sQRImageBase64 As String
     Public SRazerPayChannelID As String
     Public SRazerPayCardName As String
 

@@ -23,7 +23,7 @@ Public Class frmSppQRPay
         If SearchMode = 1 Then
             LoadQRCode()
         ElseIf SearchMode = 2 Then
-            Base64String = frmPayment.tPaymentAmount
+            Base64String = frmPayment.sQRImageBase64
             lblTotal.Text = frmPayment.txtPaymentAmount.Text
             LoadQRCode()
         End If
