@@ -59,25 +59,25 @@ Class ACLASDLL
     ''' 1.25. If the reply has fewer than three commas, the result stays 0.
     ''' </summary>
     Shared Function ParseQty(ByVal sResult As String) As Decimal
-        Dim sRev As Decimal
-        Dim flag As Integer = 0
-        Dim tmp As String = ""
+        Dim dQty As Decimal
+        Dim iCommaCount As Integer = 0
+        Dim sQtyField As String = ""
         For i As Integer = 0 To sResult.Length - 1
             If sResult(i) = "," Then
-                flag = flag + 1
+                iCommaCount = iCommaCount + 1
             End If
             ' Characters are collected only while exactly two commas have been seen, and the
             ' commas themselves are left out.
-            If flag = 2 And sResult(i) <> "," Then
-                tmp = tmp + sResult(i)
+            If iCommaCount = 2 And sResult(i) <> "," Then
+                sQtyField = sQtyField + sResult(i)
             End If
-            If flag = 3 Then
+            If iCommaCount = 3 Then
                 ' The collected text is converted to Decimal only when the third comma is reached,
                 ' so a trailing field with no closing comma is never read.
-                sRev = tmp
+                dQty = sQtyField
                 Exit For
             End If
         Next
-        ParseQty = sRev
+        ParseQty = dQty
     End Function
 End Class

@@ -337,21 +337,21 @@ Public Class ECR_Refund_Response_Factory
         Dim listTLV As New List(Of Tuple(Of String, Integer, String))
         Dim lenTag As Integer = 4
         Dim lenLen As Integer = 2
-        Dim strTmp As String
+        Dim strRemaining As String
         Dim tag As String
         Dim len As Integer
         Dim val As String
-        strTmp = strData
+        strRemaining = strData
         ' The loop counts the declared total down, and each entry uses 6 characters plus its
         ' value. Characters past the declared total are never read.
         While (lenAdditional > 0)
-            tag = strTmp.Substring(0, lenTag)
+            tag = strRemaining.Substring(0, lenTag)
             ' The length has two digits, so one value holds at most 99 characters. Non-numeric
             ' length text makes CInt throw.
-            len = CInt(strTmp.Substring(0 + lenTag, lenLen))
-            val = strTmp.Substring(0 + lenTag + lenLen, len)
+            len = CInt(strRemaining.Substring(0 + lenTag, lenLen))
+            val = strRemaining.Substring(0 + lenTag + lenLen, len)
             lenAdditional = lenAdditional - lenTag - lenLen - val.Length
-            strTmp = strTmp.Substring(0 + lenTag + lenLen + val.Length)
+            strRemaining = strRemaining.Substring(0 + lenTag + lenLen + val.Length)
             listTLV.Add(New Tuple(Of String, Integer, String)(tag, len, val))
         End While
         Return listTLV

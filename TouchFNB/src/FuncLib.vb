@@ -1686,11 +1686,11 @@ terr:
                 If Not oText.IsStartElement() Then
                     Exit While
                 End If
-                Dim xreading As Object = oText.GetAttribute(sElement)
+                Dim attributeValue As Object = oText.GetAttribute(sElement)
                 oText.Read()
 
                 ' Display the value
-                MsgBox(xreading)
+                MsgBox(attributeValue)
                 MsgBox(oText.Name)
                 MsgBox(oText.Value)
             End While
@@ -2321,9 +2321,9 @@ terr:
     Public Function EclipseShape(ByVal dWidth As Double, ByVal dHeight As Double) As Drawing2D.GraphicsPath
         ' An ellipse inset 2 pixels and 5 smaller overall: 100 x 40 gives a 95 x 35 box at (2,2).
         Dim r As Rectangle = New Rectangle(2, 2, CInt(dWidth - 5), CInt(dHeight - 5))
-        Dim x As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath()
-        x.AddEllipse(r)
-        Return x
+        Dim ellipsePath As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath()
+        ellipsePath.AddEllipse(r)
+        Return ellipsePath
     End Function
 #End Region
 
@@ -2814,15 +2814,15 @@ terr:
     End Function
 
     Public Function ConvertImage(ByVal dRow As DataRow, ByVal sColname As String) As Image
-        Dim i As Bitmap
-        Dim Fli As Byte() = DirectCast(dRow(sColname), Byte())
+        Dim bmp As Bitmap
+        Dim imageBytes As Byte() = DirectCast(dRow(sColname), Byte())
         ' The stream is left open because a Bitmap created from a stream needs that stream for the
         ' bitmap's lifetime.
-        Dim ms As New System.IO.MemoryStream(Fli, 0, Fli.Length)
+        Dim ms As New System.IO.MemoryStream(imageBytes, 0, imageBytes.Length)
 
-        i = New Bitmap(ms)
+        bmp = New Bitmap(ms)
 
-        Return i
+        Return bmp
     End Function
 
 

@@ -23,13 +23,13 @@ Public Class LalamoveV3_GetCityInfo_Controller
         ' This uses Country_UN_LOCODE_Enum, not the V3 enum. The MY fallback in LalamoveServiceV3
         ' does not apply here.
         Dim _country_UN_LOCODE_Enum As LalamoveEnum.Country_UN_LOCODE_Enum = LalamoveEnum.Country_UN_LOCODE_EnumHelper.ParseStringToEnum(_unLocode)
-        Dim pr As String = LalamoveEnum.Country_UN_LOCODE_EnumHelper.GetCityLocode(_country_UN_LOCODE_Enum)
+        Dim cityLocode As String = LalamoveEnum.Country_UN_LOCODE_EnumHelper.GetCityLocode(_country_UN_LOCODE_Enum)
 
         ' The match is exact and case-sensitive. This returns Nothing when no city matches. A
         ' Nothing data array or locode throws.
         Dim _cityDataResponse As SmartLalamoveAPI.V3.POCO.GetCityInfo_Response.DataResponse =
             (From data1 As SmartLalamoveAPI.V3.POCO.GetCityInfo_Response.DataResponse In data
-             Where data1.locode.Equals(pr)
+             Where data1.locode.Equals(cityLocode)
              Select data1).FirstOrDefault()
 
         Return _cityDataResponse

@@ -272,7 +272,7 @@ Module MifareThemeParkLib
         Dim pioSendRequest As SCARD_IO_REQUEST
         Dim pioRecvRequest As SCARD_IO_REQUEST
         Dim i As Integer
-        Dim tmpStr As String
+        Dim sApduHex As String
 
         pioSendRequest.dwProtocol = Aprotocol
         pioSendRequest.cbPciLength = Len(pioSendRequest)
@@ -286,14 +286,14 @@ Module MifareThemeParkLib
             Return
         End If
 
-        tmpStr = ""
+        sApduHex = ""
         For i = 0 To SendLength - 1
-            tmpStr = tmpStr + " " + String.Format("{0:X2}", SendBuff(i))
+            sApduHex = sApduHex + " " + String.Format("{0:X2}", SendBuff(i))
         Next
 
-        tmpStr = ""
+        sApduHex = ""
         For i = 0 To RecvBuffLen - 1
-            tmpStr = tmpStr + " " + String.Format("{0:X2}", RecvBuff(i))
+            sApduHex = sApduHex + " " + String.Format("{0:X2}", RecvBuff(i))
         Next
 
     End Sub
