@@ -485,11 +485,11 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                     aryRow.BeginEdit()
                                     dActualDivDiscountFixPrice = dActualDiscountFixPrice
                                     'check the left over discount value can pass to the current item
-                                    Dim dtmpIteOriDis As Decimal = CDec(aryRow("ItemTotal")) - CDec(aryRow("Z007AutoFixDiscAmt")) - CDec(aryRow("Z007FixDiscAmt"))
-                                    If dActualDivDiscountFixPrice > dtmpIteOriDis Then
-                                        dActualDiscountFixPrice = dActualDiscountFixPrice - dtmpIteOriDis
+                                    Dim dItemNetAfterDisc As Decimal = CDec(aryRow("ItemTotal")) - CDec(aryRow("Z007AutoFixDiscAmt")) - CDec(aryRow("Z007FixDiscAmt"))
+                                    If dActualDivDiscountFixPrice > dItemNetAfterDisc Then
+                                        dActualDiscountFixPrice = dActualDiscountFixPrice - dItemNetAfterDisc
                                         'update this row fix discount value base on real addOn discount
-                                        aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dtmpIteOriDis
+                                        aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dItemNetAfterDisc
 
                                         'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                         'insert the promotion setting for this row
@@ -498,7 +498,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                             Dim xxx As DataRow() = Myromintion
                                             For Each row As DataRow In xxx
                                                 row.BeginEdit()
-                                                row("DiscountValue") = CDec(row("DiscountValue")) + dtmpIteOriDis
+                                                row("DiscountValue") = CDec(row("DiscountValue")) + dItemNetAfterDisc
                                                 row.EndEdit()
                                                 Exit For
                                             Next
@@ -507,7 +507,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                             dtrAcPromoDet("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
                                             dtrAcPromoDet("DocumentNo") = aryRow("DocumentNo").ToString
                                             dtrAcPromoDet("ItemNo") = aryRow("ItemNo").ToString
-                                            dtrAcPromoDet("DiscountValue") = dtmpIteOriDis
+                                            dtrAcPromoDet("DiscountValue") = dItemNetAfterDisc
                                             dtrAcPromoDet("AcPromotionSettingID") = "Z007Auto"
                                             dtrAcPromoDet("PromotionPlanID") = strPromotionID
                                             dtrAcPromoDet("PromotionSchID") = strBonusBuyDescription
@@ -788,14 +788,14 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                 aryRow.BeginEdit()
                                 dDivSWDiscount = dActualDiscountFixPriceSW
                                 'check the left discount for this row can pass to this item or not
-                                Dim dtmpIteOriDis As Decimal = CDec(aryRow("ItemTotal")) - CDec(aryRow("Z007AutoFixDiscAmt")) - CDec(aryRow("Z007FixDiscAmt"))
+                                Dim dItemNetAfterDisc As Decimal = CDec(aryRow("ItemTotal")) - CDec(aryRow("Z007AutoFixDiscAmt")) - CDec(aryRow("Z007FixDiscAmt"))
                                 ' When the line's open value is smaller than the leftover, the
                                 ' line takes only its open value and the rest passes on to the
                                 ' next line.
-                                If dDivSWDiscount > dtmpIteOriDis Then
-                                    dActualDiscountFixPriceSW = dActualDiscountFixPriceSW - dtmpIteOriDis
+                                If dDivSWDiscount > dItemNetAfterDisc Then
+                                    dActualDiscountFixPriceSW = dActualDiscountFixPriceSW - dItemNetAfterDisc
                                     'update this row fix discount value base on real addOn discount
-                                    aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dtmpIteOriDis
+                                    aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dItemNetAfterDisc
                                     'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                     'insert the promotion setting for this row
                                     Dim Myswromintion As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strSWPromotionID & "'")
@@ -805,7 +805,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                         Dim xxx As DataRow() = Myswromintion
                                         For Each row As DataRow In xxx
                                             row.BeginEdit()
-                                            row("DiscountValue") = CDec(row("DiscountValue")) + dtmpIteOriDis
+                                            row("DiscountValue") = CDec(row("DiscountValue")) + dItemNetAfterDisc
                                             row.EndEdit()
                                             Exit For
                                         Next
@@ -814,7 +814,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                         dtrAcPromoDet("AcCSDPromotionTypeID") = Guid.NewGuid.ToString
                                         dtrAcPromoDet("DocumentNo") = aryRow("DocumentNo").ToString
                                         dtrAcPromoDet("ItemNo") = aryRow("ItemNo").ToString
-                                        dtrAcPromoDet("DiscountValue") = dtmpIteOriDis
+                                        dtrAcPromoDet("DiscountValue") = dItemNetAfterDisc
                                         dtrAcPromoDet("AcPromotionSettingID") = "Z007Auto"
                                         dtrAcPromoDet("PromotionPlanID") = strSWPromotionID
                                         dtrAcPromoDet("PromotionSchID") = strSWBonusBuyDescription

@@ -180,7 +180,7 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                     ' remainQty carries over across promotion rows, so the main units are shared
                     ' among promotions until used up.
                     Dim remainQty As Decimal = sourceQty
-                    Dim tatgetRemainQty As Decimal = 0
+                    Dim targetRemainQty As Decimal = 0
                     Dim drFindPromotion() As DataRow = FindBarcode(drQty("Barcode").ToString)
                     For Each dr As DataRow In drFindPromotion
                         Dim itemBarcodeText As String = dr("StockBarcode").ToString 'get original barcode
@@ -193,7 +193,7 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                         '----------------------------------------------
                         If itemBarcodeText.ToUpper <> itemBarcodeAdd.ToUpper Then
                             ' With both factors 1 this is Floor(remainQty), so 2.5 main units
-                            ' allow 2 add-on units. It is capped by tatgetRemainQty below, and the
+                            ' allow 2 add-on units. It is capped by targetRemainQty below, and the
                             ' line walk caps it by each line's free units.
                             itemBarcodeQty = Math.Floor(remainQty / baseValue) * addOnValue
                         Else
@@ -208,22 +208,22 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                         ' If the add-on barcode is not in the sale, nothing is skipped here. The
                         ' line lookup below then finds no lines, so nothing is discounted.
                         If drTarList.Length > 0 Then
-                            tatgetRemainQty = drTarList(0)("Sum")
-                            If tatgetRemainQty <= 0 Then
+                            targetRemainQty = drTarList(0)("Sum")
+                            If targetRemainQty <= 0 Then
                                 Continue For
                             Else
                                 Dim drAddOn As DataRow() = dtFreeStock.Select("StockBarcode='" & itemBarcodeAdd & "'")
                                 If drAddOn.Length > 0 Then
                                     For Each dritem As DataRow In drAddOn
-                                        tatgetRemainQty = tatgetRemainQty - CDec(dritem("UseQuantity"))
+                                        targetRemainQty = targetRemainQty - CDec(dritem("UseQuantity"))
                                     Next
                                 End If
 
-                                If tatgetRemainQty <= 0 Then
+                                If targetRemainQty <= 0 Then
                                     Continue For
                                 End If
-                                If itemBarcodeQty > tatgetRemainQty Then
-                                    itemBarcodeQty = tatgetRemainQty
+                                If itemBarcodeQty > targetRemainQty Then
+                                    itemBarcodeQty = targetRemainQty
                                 End If
                             End If
                         End If
@@ -238,12 +238,12 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                                 ' StkDiscQty counts units on the line already discounted, so this
                                 ' is what is still free. It is never cleared in this class, so
                                 ' units marked before this call stay unavailable.
-                                Dim tmpValue As Decimal = CDec(drStock("UOMQty")) - CDec(drStock("StkDiscQty"))
+                                Dim availableQty As Decimal = CDec(drStock("UOMQty")) - CDec(drStock("StkDiscQty"))
                                 '-- when current line available qty > addon promo qty
                                 '-- abstract the discount qty in current line
                                 '-- and mark remain qty as 0 for next loop
                                 '------------------------------------------------
-                                If tmpValue >= itemBarcodeQty Then
+                                If availableQty >= itemBarcodeQty Then
                                     Dim drFree As DataRow = dtFreeStock.NewRow
                                     drFree("StockBarcode") = itemBarcodeAdd
                                     drFree("UseQuantity") = itemBarcodeQty
@@ -390,8 +390,8 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                             For Each drStock As DataRow In stockinfo
                                 drStock.BeginEdit()
                                 If itemBarcodeQty > 0 Then
-                                    Dim tmpValue As Decimal = CDec(drStock("UOMQty")) - CDec(drStock("StkDiscQty"))
-                                    If tmpValue >= itemBarcodeQty Then
+                                    Dim availableQty As Decimal = CDec(drStock("UOMQty")) - CDec(drStock("StkDiscQty"))
+                                    If availableQty >= itemBarcodeQty Then
                                         ' Both ledger rows carry this barcode. A later item using
                                         ' it as an add-on therefore sees 2 + 2 = 4 of 5 units
                                         ' used.

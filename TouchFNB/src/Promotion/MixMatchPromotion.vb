@@ -83,19 +83,19 @@ Public Class MixMatchPromotion
                             ' Units that can be discounted are sets × MixMatchQty, for example 2 ×
                             ' 3 = 6. They are spread over lines cheapest first, and later lines
                             ' get a discount of 0.
-                            Dim bopGetOnlyMinimumFreeItem As Integer = (QtyMatch * QtypromoMM)
+                            Dim remainingFreeQty As Integer = (QtyMatch * QtypromoMM)
                             For Each dr1 As DataRow In drAcCsd
                                 If MMDiscType = "P" Then
                                     NewDiscount = Math.Round((dr1("Price") * MMDiscValue) / 100, 2)
                                 Else
                                     NewDiscount = MMDiscValue
                                 End If
-                                If dr1("UomQty") <= bopGetOnlyMinimumFreeItem Then
-                                    bopGetOnlyMinimumFreeItem = bopGetOnlyMinimumFreeItem - dr1("UomQty")
+                                If dr1("UomQty") <= remainingFreeQty Then
+                                    remainingFreeQty = remainingFreeQty - dr1("UomQty")
                                     NewDiscount = NewDiscount * dr1("UomQty")
                                 Else
-                                    NewDiscount = NewDiscount * bopGetOnlyMinimumFreeItem
-                                    bopGetOnlyMinimumFreeItem = 0
+                                    NewDiscount = NewDiscount * remainingFreeQty
+                                    remainingFreeQty = 0
                                 End If
                                 dr1.BeginEdit()
                                 dr1("DiscountMixMatch") = NewDiscount
@@ -155,18 +155,18 @@ Public Class MixMatchPromotion
                             ' doAmount is the regular value of the discounted units, cheapest
                             ' first. A partly covered line counts only its remaining units at
                             ' Price.
-                            Dim bopGetOnlyMinimumFreeItem As Integer = (QtyMatch * QtypromoMM)
+                            Dim remainingFreeQty As Integer = (QtyMatch * QtypromoMM)
                             Dim newDiscount As Double
                             For Each dr1 As DataRow In drAcCsd 'loop dalam data untuk promo tersebut
-                                If dr1("UomQty") <= bopGetOnlyMinimumFreeItem Then
+                                If dr1("UomQty") <= remainingFreeQty Then
                                     doAmount += dr1("ItemAmount")
-                                    bopGetOnlyMinimumFreeItem = bopGetOnlyMinimumFreeItem - dr1("UomQty")
+                                    remainingFreeQty = remainingFreeQty - dr1("UomQty")
                                     totalDiscount += dr1("DiscountMixMatch")
                                     dr1("DiscountPromo") = 0
                                     dr1("CardGroupDiscount") = 0
                                 Else
-                                    doAmount += Math.Round((bopGetOnlyMinimumFreeItem) * dr1("Price"), 2)
-                                    bopGetOnlyMinimumFreeItem = 0
+                                    doAmount += Math.Round((remainingFreeQty) * dr1("Price"), 2)
+                                    remainingFreeQty = 0
                                 End If
                             Next
                             ' The discount is regular value minus fixed price per set. For
