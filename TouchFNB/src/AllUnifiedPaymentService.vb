@@ -50,20 +50,17 @@ Public Class AllUnifiedPaymentService
     Private Function DoiPay88Payment(ByVal iPay88PostData As iPay88PostDataPOCO) As IeWalletResult
         Dim iPay88 As IPay88PaymentService = Me._iPay88PaymentService
         Dim PaymentResultResult As iPay88PaymentResult = iPay88.DoPaymentResult(iPay88PostData)
-        Dim result As IeWalletResult = iPay88.ProcessIpay88Result(PaymentResultResult, iPay88PostData.TerminalId)
-        Return result
+        Return iPay88.ProcessIpay88Result(PaymentResultResult, iPay88PostData.TerminalId)
     End Function
     Private Function DoiPay88Payment(ByVal amountDouble As Double, ByVal CustomerToken As String, ByVal InvoiceNumber As String, ByVal TerminalId As String, ByVal remark As String) As IeWalletResult
         Dim iPay88 As IPay88PaymentService = Me._iPay88PaymentService
         ' DirectCast throws InvalidCastException if the iPay88 service returns any other
         ' IeWalletResult type.
-        Dim result As iPay88EwalletResult = DirectCast(iPay88.DoPayment(CustomerToken, amountDouble, InvoiceNumber, TerminalId, remark), iPay88EwalletResult)
-        Return result
+        Return DirectCast(iPay88.DoPayment(CustomerToken, amountDouble, InvoiceNumber, TerminalId, remark), iPay88EwalletResult)
     End Function
     Private Function DoBoostPayment(ByVal amountDouble As Double, ByVal CustomerToken As String, ByVal InvoiceNumber As String, ByVal TerminalId As String, ByVal remark As String) As IeWalletResult
         Dim boost As BoostPaymentService = Me._BoostPaymentService
-        Dim paymentResult As IeWalletResult = boost.DoPayment(CustomerToken, amountDouble, InvoiceNumber, TerminalId, remark)
-        Return paymentResult
+        Return boost.DoPayment(CustomerToken, amountDouble, InvoiceNumber, TerminalId, remark)
     End Function
 
     ''' <summary>

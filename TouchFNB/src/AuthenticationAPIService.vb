@@ -26,9 +26,7 @@ Public Class AuthenticationAPIService
     'Call functions
     Public Function DoAPIRequest() As POST_ApiAuthentication_Result
         Dim LResult As String = DoAuthenticationRequest(ApiUrl)
-        Dim LObject As POST_ApiAuthentication_Result = Newtonsoft.Json.JsonConvert.DeserializeObject(Of POST_ApiAuthentication_Result)(LResult)
-
-        Return LObject
+        Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of POST_ApiAuthentication_Result)(LResult)
     End Function
 
     ''' <summary>
@@ -52,9 +50,7 @@ Public Class AuthenticationAPIService
 
 
         ' Posts an empty body. WebClient throws WebException on an error status.
-        Dim LRunMethod As String = LWebClient.UploadString(LApiUrl, LapiPostData)
-
-        Return LRunMethod
+        Return LWebClient.UploadString(LApiUrl, LapiPostData)
         End Using
 
     End Function
@@ -67,8 +63,7 @@ Public Class AuthenticationAPIService
 
         ' For example, "id:secret" becomes "aWQ6c2VjcmV0".
         Dim LByteStream As Byte() = Text.Encoding.UTF8.GetBytes(LApiKey)
-        Dim LBase64Key As String = Convert.ToBase64String(LByteStream) 'The key we need to pass for authentication.
-        Return LBase64Key
+        Return Convert.ToBase64String(LByteStream) 'The key we need to pass for authentication.
     End Function
 
 End Class

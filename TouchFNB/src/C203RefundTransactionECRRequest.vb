@@ -24,8 +24,7 @@ Public Class C203RefundTransactionECRRequest
 
     Private Function ProcessRefundECRResponse(ecrResponse As ECRResponseData) As ECR_RefundTransaction_Response
         Dim RefundFactory = ECR_Refund_Response_Factory.GetInstance()
-        Dim refundResponse = RefundFactory.CreateRefundResponseByECRResponseData(ecrResponse)
-        Return refundResponse
+        Return RefundFactory.CreateRefundResponseByECRResponseData(ecrResponse)
     End Function
 
     ''' <summary>

@@ -27,21 +27,18 @@ Public Class PaymentServiceFactory
     End Function
 
     Public Function MakeBoostPaymentService(ByVal boostSetting As IBoostClientSetting, ByVal boostManager As BoostAPIManager) As BoostPaymentService
-        Dim boostPaymentService As BoostPaymentService = New BoostPaymentService(boostSetting, boostManager)
-        Return boostPaymentService
+        Return New BoostPaymentService(boostSetting, boostManager)
     End Function
 
     Public Function MakeIpay88PaymentService(ByVal iPay88Setting As IiPay88Setting, ByVal iPay88Manager As iPay88Manager, ByVal webRequest As WebRequest) As IPay88PaymentService
         If webRequest Is Nothing Then
             webRequest = WebRequest.Create(iPay88API.ApiUrl.GatewayService_URL)
         End If
-        Dim iPay88PaymentService As IPay88PaymentService = New IPay88PaymentService(iPay88Setting, iPay88Manager, webRequest)
-        Return iPay88PaymentService
+        Return New IPay88PaymentService(iPay88Setting, iPay88Manager, webRequest)
     End Function
 
     Public Function MakeUnifiedPaymentService(ByVal boostPaymentService As BoostPaymentService, ByVal iPay88PaymentService As IPay88PaymentService) As AllUnifiedPaymentService
-        Dim unifiedPaymentService As AllUnifiedPaymentService = New AllUnifiedPaymentService(boostPaymentService, iPay88PaymentService)
-        Return unifiedPaymentService
+        Return New AllUnifiedPaymentService(boostPaymentService, iPay88PaymentService)
     End Function
 
     ''' <summary>
@@ -62,8 +59,7 @@ Public Class PaymentServiceFactory
             Case PaymentServiceFactoryEnum.iPay88
                 ' The iPay88 vendor name comes from PaymentType rather than a fixed string like
                 ' Boost's.
-                Dim paymentCode As String = PaymentType.GetPaymentTypeNames()
-                Return paymentCode
+                Return PaymentType.GetPaymentTypeNames()
             Case Else
                 ' Reached for none and for any value outside the enum.
                 Throw New ArgumentException("PaymentServiceEnum value's is invalid Unable to fetch. PaymentVendorName.")

@@ -80,8 +80,7 @@ Public Class GKashPaymentService
         _paymentData = New GKashEWalletAPI.GKashPaymentRequestInfo With {.v_amount = CDec(v_amount), .CID = _GKashSettingPOCO.MerchantId,
             .qrcode = qrcode, .v_currency = v_currency, .paymentid = paymentid, .v_cartid = v_cartid, .terminalID = terminalID}
         Dim GKashResult As GKashEwalletResult = New GKashEwalletResult
-        Dim PaymentDoPayment = DoPaymentResult(_paymentData)
-        Return PaymentDoPayment
+        Return DoPaymentResult(_paymentData)
     End Function
 
     Public Function DoPaymentResult(GKashPostData As GKashEWalletAPI.GKashPaymentRequestInfo) As GKashPaymentResult
@@ -132,8 +131,7 @@ Public Class GKashPaymentService
         _RequeryData = New GKashEWalletAPI.RequeryPaymentRequestInfo With {.amount = CDec(v_amount), .CID = _GKashSettingPOCO.MerchantId,
             .currency = v_currency, .cartid = v_cartid}
         Dim GKashResult As GKashEwalletResult = New GKashEwalletResult
-        Dim RequeryResult As GKashPaymentResult = DoRequeryResult(_RequeryData, isRefund)
-        Return RequeryResult
+        Return DoRequeryResult(_RequeryData, isRefund)
     End Function
 
     Public Function DoRequeryResult(GKashPostData As GKashEWalletAPI.RequeryPaymentRequestInfo, isRefund As Boolean) As GKashPaymentResult
@@ -184,8 +182,7 @@ Public Class GKashPaymentService
         _VoidData = New GKashEWalletAPI.GKashVoidRequestInfo With {.amount = CDec(v_amount), .CID = _GKashSettingPOCO.MerchantId,
             .currency = v_currency, .cartid = v_cartid}
         Dim GKashResult As GKashEwalletResult = New GKashEwalletResult
-        Dim GKashDoVoid = DoVoidResult(_VoidData)
-        Return GKashDoVoid
+        Return DoVoidResult(_VoidData)
     End Function
 
     Public Function DoVoidResult(GKashPostData As GKashEWalletAPI.GKashVoidRequestInfo) As GKashPaymentResult

@@ -20,8 +20,7 @@ Public Class QueryStatusRequest_RequestData
     ''' the field names in the payload.
     ''' </summary>
     Function ToJson(formatting As Formatting) As String
-        Dim json As String = JsonConvert.SerializeObject(Me, formatting)
-        Return json
+        Return JsonConvert.SerializeObject(Me, formatting)
     End Function
 
 End Class

@@ -6,9 +6,7 @@ Public Module RazerApiUrl
     ''' True selects the sandbox host and False the production host. Both use the same path.
     ''' </summary>
     Public Function GetInvoiceApiUrl(IsSandBox As Boolean) As String
-        Dim url As String = If(IsSandBox, INVOICE_SANDBOX_API_URL, INVOICE_PRODUCTION_API_URL)
-
-        Return url
+        Return If(IsSandBox, INVOICE_SANDBOX_API_URL, INVOICE_PRODUCTION_API_URL)
     End Function
 
 End Module

@@ -45,8 +45,7 @@ Public Module RazerCryptoHelper
 	Public Function GetCheckSum(bodyJson As String, verifyKey As String)
 		Dim i As String = GetMD5HashData(verifyKey)
 		Dim _sha1inp As String = bodyJson + GetSHA1HashData(i)
-		Dim _final = GetMD5HashData(_sha1inp)
-		Return _final
+		Return GetMD5HashData(_sha1inp)
 	End Function
 
 End Module

@@ -39,8 +39,7 @@ Public Class RazerDirectPaymentLinkContainer_frmPayment
         Dim Tbl As DataTable = FuncLib.OpenSql(SQLQuery)
         ' Empty string when no active RAZERINV payment exists; otherwise the first row wins.
         If Tbl.Rows.Count < 1 Then Return ""
-        Dim sCode As String = Tbl.Rows(0)("code").ToString
-        Return sCode
+        Return Tbl.Rows(0)("code").ToString
 
 
     End Function

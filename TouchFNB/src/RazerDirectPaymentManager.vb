@@ -245,9 +245,7 @@ Public Class RazerDirectPaymentAPIManager
 
         ' Blocks on the task. The content comes from an in-memory dictionary, so no network wait
         ' is involved.
-        Dim formUrlContent As String = httpContent.ReadAsStringAsync().Result
-
-        Return formUrlContent
+        Return httpContent.ReadAsStringAsync().Result
     End Function
 
 End Class

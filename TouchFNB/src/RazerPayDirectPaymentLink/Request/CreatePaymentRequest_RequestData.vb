@@ -31,8 +31,7 @@ Public Class CreatePaymentRequest_RequestData
     Public ReadOnly Property MsgID() As String
         Get
             Dim TxnId As String = RazerCryptoHelper.GetSHA256HashData(Me.orderid)
-            Dim MessageID As String = TxnId.Substring(0, 32)
-            Return MessageID
+            Return TxnId.Substring(0, 32)
         End Get
     End Property
     Public Property mobile_number As String

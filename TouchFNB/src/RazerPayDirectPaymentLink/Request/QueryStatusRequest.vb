@@ -29,9 +29,7 @@ Namespace RazerPayDirectPaymentLink.Request
         ''' </summary>
         Public Function ToJson(formatting As Formatting) As String
 
-            Dim jsonData = Newtonsoft.Json.JsonConvert.SerializeObject(Me, formatting)
-
-            Return jsonData
+            Return Newtonsoft.Json.JsonConvert.SerializeObject(Me, formatting)
 
         End Function
 
