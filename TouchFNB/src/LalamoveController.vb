@@ -10,8 +10,7 @@ Public Class LalamoveGetDetailController
         obj.GetSettingFromDatabase()
 
         Dim LalamoveAPI As New LalamoveService(obj.baseUrl, obj.apiVersion, obj.apiKey, obj.secret, obj.UN_Locode)
-        Dim response = LalamoveAPI.GetOrderDetail(orderRefNo)
-        Return response
+        Return LalamoveAPI.GetOrderDetail(orderRefNo)
 
     End Function
 End Class
@@ -28,8 +27,7 @@ Public Class LalamoveDriverController
         obj.GetSettingFromDatabase()
 
         Dim LalamoveAPI As New LalamoveService(obj.baseUrl, obj.apiVersion, obj.apiKey, obj.secret, obj.UN_Locode)
-        Dim response = LalamoveAPI.GetDriverDetail(orderRef, driverID)
-        Return response
+        Return LalamoveAPI.GetDriverDetail(orderRef, driverID)
     End Function
 
     Public Function DoGetDriverLocation(orderRef As String, driverID As String) As GetDriverLocationResponse
@@ -37,8 +35,7 @@ Public Class LalamoveDriverController
         obj.GetSettingFromDatabase()
 
         Dim LalamoveAPI As New LalamoveService(obj.baseUrl, obj.apiVersion, obj.apiKey, obj.secret, obj.UN_Locode)
-        Dim response = LalamoveAPI.GetDriverLocation(orderRef, driverID)
-        Return response
+        Return LalamoveAPI.GetDriverLocation(orderRef, driverID)
     End Function
 
     Public Sub InsertNewUpdateExistDriverDataIntoDB(driverdetail As GetDriverDetailResponse, driverLocation As GetDriverLocationResponse, driverId As String)

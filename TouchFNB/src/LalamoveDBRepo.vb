@@ -350,9 +350,7 @@ Public Module LalamoveDBRepo
             Throw New System.Data.DataException("No quotation found for this order. GUID: " + LalamoveGuid.ToString)
         End If
 
-        Dim result As GetQuotationParamAndResponse = TransformIntoParamRequest(quotationDT)
-
-        Return result
+        Return TransformIntoParamRequest(quotationDT)
     End Function
 
     ' For API V3

@@ -15,9 +15,7 @@ Public Class LalamoveV3DriverController
 
         Dim service As New LalamoveServiceV3(sett.baseUrl, sett.apiVersion, sett.apiKey, sett.secret, sett.UN_Locode)
 
-        Dim driverDetail As SmartLalamoveAPI.V3.POCO.GetDriverDetail_Response = service.GetDriverDetail(orderRef, driverID)
-
-        Return driverDetail
+        Return service.GetDriverDetail(orderRef, driverID)
     End Function
 
     ''' <summary>

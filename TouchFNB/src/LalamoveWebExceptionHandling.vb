@@ -32,8 +32,7 @@ Public Module LalamoveWebExceptionHandling
 	End Function
 
 	Public Function DeserializedErrorResponse(responseContent As String) As LalamoveErrorResponse
-		Dim errResp As LalamoveErrorResponse = JsonConvert.DeserializeObject(Of LalamoveErrorResponse)(responseContent)
-		Return errResp
+		Return JsonConvert.DeserializeObject(Of LalamoveErrorResponse)(responseContent)
 	End Function
 
 	Public Sub HandleLalamoveWebException(webEx As WebException)

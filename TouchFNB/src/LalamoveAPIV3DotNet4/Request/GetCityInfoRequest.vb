@@ -41,8 +41,7 @@ Public Class GetCityInfoRequest
         Dim responseJson As String = ProcessWebResponseAsString(response)
         ' Newtonsoft returns Nothing for an empty body, so callers must allow for a Nothing
         ' result.
-        Dim responseObj As GetCityInfo_Response = Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetCityInfo_Response)(responseJson)
-        Return responseObj
+        Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetCityInfo_Response)(responseJson)
     End Function
 
 

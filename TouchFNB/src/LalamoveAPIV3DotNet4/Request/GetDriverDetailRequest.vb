@@ -44,8 +44,7 @@ Public Class GetDriverDetailRequest
         Dim response As WebResponse = SendRequest(request, requestJson)
 
         Dim responseJson As String = ProcessWebResponseAsString(response)
-        Dim responseObj As GetDriverDetail_Response = Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetDriverDetail_Response)(responseJson)
-        Return responseObj
+        Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetDriverDetail_Response)(responseJson)
     End Function
 
     ''' <summary>

@@ -38,8 +38,7 @@ Public Class GetOrderDetailsRequest
         Dim response As WebResponse = SendRequest(request, requestJson)
 
         Dim responseJson As String = ProcessWebResponseAsString(response)
-        Dim responseObj As GetOrderDetail_Response = Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetOrderDetail_Response)(responseJson)
-        Return responseObj
+        Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetOrderDetail_Response)(responseJson)
     End Function
 
     ''' <summary>

@@ -41,8 +41,7 @@ Public Class GetQuotationDetailRequest
 
         Dim response As WebResponse = SendRequest(request, requestJson)
         Dim responseJson As String = ProcessWebResponseAsString(response)
-        Dim responseObj As GetQuotationDetail_Response = Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetQuotationDetail_Response)(responseJson)
-        Return responseObj
+        Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetQuotationDetail_Response)(responseJson)
     End Function
 
     ''' <summary>

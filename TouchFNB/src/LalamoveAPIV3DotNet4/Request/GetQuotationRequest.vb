@@ -52,8 +52,7 @@ Public Class GetQuotationRequest
 
         Dim response As WebResponse = SendRequest(request, requestJson)
         Dim responseJson As String = ProcessWebResponseAsString(response)
-        Dim responseObj As GetQuotation_Response = Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetQuotation_Response)(responseJson)
-        Return responseObj
+        Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of GetQuotation_Response)(responseJson)
     End Function
 
 End Class

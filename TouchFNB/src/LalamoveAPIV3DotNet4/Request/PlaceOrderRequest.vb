@@ -47,8 +47,7 @@ Public Class PlaceOrderRequest
         Dim response As WebResponse = SendRequest(request, requestJson)
         Dim responseJson As String = ProcessWebResponseAsString(response)
         ' An empty reply deserializes to Nothing.
-        Dim responseObj As PlaceOrder_Response = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PlaceOrder_Response)(responseJson)
-        Return responseObj
+        Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of PlaceOrder_Response)(responseJson)
     End Function
 
 End Class
