@@ -38,8 +38,7 @@ Public Class AcPOSEReceiptEmailMessageRepo
     ''' Case-sensitive: only an exact "Y" is true, as in the setting repo.
     ''' </summary>
     Private Function HandleBooleanData(ByVal YN_Char_String As String)
-        Dim result = If(YN_Char_String = "Y", True, False)
-        Return result
+        Return If(YN_Char_String = "Y", True, False)
     End Function
 
 End Class

@@ -1479,9 +1479,7 @@ terr:
     End Function
     Public Function stDataSetExist(ByVal dtTable As DataTable, ByVal scondition As String) As Integer
         Dim dr() As DataRow = dtTable.Select(scondition)
-        Dim imaxrow As Integer = dr.Length
-
-        Return imaxrow
+        Return dr.Length
     End Function
 
     ''' <summary>
@@ -3500,8 +3498,7 @@ terr:
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function ShowProgressPanel(ByVal Currentform As Form) As IOverlaySplashScreenHandle
-        Dim handle As IOverlaySplashScreenHandle = SplashScreenManager.ShowOverlayForm(Currentform, options)
-        Return handle
+        Return SplashScreenManager.ShowOverlayForm(Currentform, options)
     End Function
 
     ''' <summary>

@@ -30,18 +30,14 @@ Public Class GeoCodeRequest
         End Using
 
 
-        Dim jsonResponse As GoogleAPIGeoCodeResponse = JsonConvert.DeserializeObject(Of GoogleAPIGeoCodeResponse)(jsonResult)
-
-        Return jsonResponse
+        Return JsonConvert.DeserializeObject(Of GoogleAPIGeoCodeResponse)(jsonResult)
 
     End Function
 
     Public Function ProcessWebResponse(ByVal apiResponse As WebResponse) As String
         Dim responseStream = apiResponse.GetResponseStream()
         Using responseStr = New System.IO.StreamReader(responseStream)
-            Dim output = responseStr.ReadToEnd()
-
-            Return output
+            Return responseStr.ReadToEnd()
         End Using
     End Function
 End Class
@@ -179,8 +175,6 @@ Public Class GoogleMapApiManager
     ''' </summary>
     Public Overridable Function GetGeoCodeByAddress(ByVal Address As String) As GoogleAPIGeoCodeResponse
         Dim geocodeRequest As New GeoCodeRequest(_apiKey)
-        Dim response As GoogleAPIGeoCodeResponse = geocodeRequest.DoRequest(Address)
-
-        Return response
+        Return geocodeRequest.DoRequest(Address)
     End Function
 End Class

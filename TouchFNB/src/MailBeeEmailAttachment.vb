@@ -18,8 +18,7 @@ Public Class MailBeeEmailAttachment
     ''' </summary>
     Public Function GetEReceiptPOSReport(ByVal documentNo As String) As Byte()
         Dim Report = GenerateReceiptRender("Exec pfRpPosCashSales" & FuncLib.stQuotedStr(documentNo), "CashSales", "CashSalesEReceipt.mrt", 2, "")
-        Dim bytes = ExportReportForMailBee(Report)
-        Return bytes
+        Return ExportReportForMailBee(Report)
     End Function
 
     Public Function ExportReportForMailBee(Report As StiReport) As Byte()

@@ -69,7 +69,6 @@ Public Class MailBeeEmailSettingDBRepo
     ''' Only an exact "Y" is true. "y", "N" and empty all give False.
     ''' </summary>
     Private Function HandleBooleanData(ByVal YN_Char_String As String)
-        Dim result = If(YN_Char_String = "Y", True, False)
-        Return result
+        Return If(YN_Char_String = "Y", True, False)
     End Function
 End Class

@@ -12,8 +12,7 @@ Public Class O2OEComAPIServices
         Dim apiResponse As String = O2OEComAPIRequest(jsonDataBody, RequestAPIUrl)
 
         ' Returns Nothing when the store answers with an empty body.
-        Dim apiResult As O2OEComUpdateOrderStatusResult = JsonConvert.DeserializeObject(Of O2OEComUpdateOrderStatusResult)(apiResponse)
-        Return apiResult
+        Return JsonConvert.DeserializeObject(Of O2OEComUpdateOrderStatusResult)(apiResponse)
     End Function
 
     Public Function BuildUpdateOrderHistory(body As O2OEComUpdateOrderHistory, OrderID As String) As O2OEComUpdateOrderHistoryResult
@@ -21,8 +20,7 @@ Public Class O2OEComAPIServices
         Dim RequestAPIUrl As String = O2OEComApiUrl.O2OECom_BASE_API_URL + "/index.php?route=rest/order_admin/orderhistory&id=" & OrderID
         Dim apiResponse As String = O2OEComAPIRequest(jsonDataBody, RequestAPIUrl)
 
-        Dim apiResult As O2OEComUpdateOrderHistoryResult = JsonConvert.DeserializeObject(Of O2OEComUpdateOrderHistoryResult)(apiResponse)
-        Return apiResult
+        Return JsonConvert.DeserializeObject(Of O2OEComUpdateOrderHistoryResult)(apiResponse)
     End Function
 
     Public Function BuildGetOrderStatusMaster() As O2OEComGetOrderStatusMasterResult
@@ -31,8 +29,7 @@ Public Class O2OEComAPIServices
         ' one request method.
         Dim apiResponse As String = O2OEComAPIRequest("", RequestAPIUrl)
 
-        Dim apiResult As O2OEComGetOrderStatusMasterResult = JsonConvert.DeserializeObject(Of O2OEComGetOrderStatusMasterResult)(apiResponse)
-        Return apiResult
+        Return JsonConvert.DeserializeObject(Of O2OEComGetOrderStatusMasterResult)(apiResponse)
     End Function
 
     ''' <summary>
@@ -46,9 +43,7 @@ Public Class O2OEComAPIServices
         webClient.Headers.Add(HttpRequestHeader.ContentType, "application/json")
         webClient.Headers.Add(HttpRequestHeader.Accept, "application/json")
         webClient.Headers.Add("x-oc-restadmin-id", DefaultSetting.sO2OEcomAPIKey)
-        Dim response As String = webClient.UploadString(RequestAPIUrl, method, jsonDataBody)
-
-        Return response
+        Return webClient.UploadString(RequestAPIUrl, method, jsonDataBody)
         End Using
     End Function
 End Class

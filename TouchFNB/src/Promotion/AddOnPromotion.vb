@@ -1,8 +1,7 @@
 Namespace Promotion
 Public Class AddOnPromotion
     Public Shared Function GetAddOnStockList(ByVal dRow As DataRow) As DataTable
-        Dim dt As DataTable = FuncLib.OpenSql(" pfGetSchAddOnPromotion " & FuncLib.stQuotedStr(dRow("Barcode").ToString))
-        Return dt
+        Return FuncLib.OpenSql(" pfGetSchAddOnPromotion " & FuncLib.stQuotedStr(dRow("Barcode").ToString))
     End Function
     Public Shared Sub GetAddOnPrice(dRow As DataRow, dtAccsd As DataTable, dtAddOn As DataTable)
         Dim Upd As New UpdatePromotionType

@@ -147,11 +147,9 @@ Public Class MemberGroupPromotion
     End Sub
     Public Function GetCashRebatePromotion(ByVal mNetAmount As Decimal) As DataTable
         If frmMain.sIsMember = "Y" Then
-            Dim dt As DataTable = FuncLib.OpenSql("pfGetSchCashRebate " & mNetAmount.ToString & ",'Y'")
-            Return dt
+            Return FuncLib.OpenSql("pfGetSchCashRebate " & mNetAmount.ToString & ",'Y'")
         Else
-            Dim dt As DataTable = FuncLib.OpenSql("pfGetSchCashRebate " & mNetAmount.ToString & ",'N'")
-            Return dt
+            Return FuncLib.OpenSql("pfGetSchCashRebate " & mNetAmount.ToString & ",'N'")
         End If
     End Function
     Public Function CalCulateMultilevelDiscount(ByVal fPrice As Double, ByVal fDiscountLevel1 As Double, ByVal fDiscountLevel2 As Double, ByVal fDiscountLevel3 As Double, ByVal fDiscountLevel4 As Double) As Decimal
