@@ -191,7 +191,7 @@ Public Class ECR_Refund_Response_Factory
             ' This is True only when AID, TC, cardholder name and card type are all blank. Only
             ' then does a 128-character block (32 + 64 + 32) of merchant trx ID, app trx ID and
             ' customer ID follow, which moves the TLV start from 142 to 270.
-            If sAID.ToString.Trim = "" And sTC.ToString.Trim = "" And sCardholderName.ToString.Trim = "" And sCardType.ToString.Trim = "" Then isEMVFieldAvailable = True
+            If sAID.Trim = "" And sTC.Trim = "" And sCardholderName.Trim = "" And sCardType.Trim = "" Then isEMVFieldAvailable = True
 
             Dim startIndex As Integer = 142
             Dim MerchantTrxID As String = String.Empty
@@ -200,7 +200,7 @@ Public Class ECR_Refund_Response_Factory
             Dim listAdditionalData As New List(Of Tuple(Of String, Integer, String))
             ' The optional part is read only on status "00". For any other status these values
             ' stay empty and AdditionalData is an empty list.
-            If sStatusCode.ToString = "00" And ecrResponse.ReadData.Length > 142 Then
+            If sStatusCode = "00" And ecrResponse.ReadData.Length > 142 Then
                 If isEMVFieldAvailable Then
                     MerchantTrxID = sRdData.Substring(142, 32)
                     AppTrxID = sRdData.Substring(174, 64)

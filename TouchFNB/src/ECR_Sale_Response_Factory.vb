@@ -73,7 +73,7 @@ Public Class ECR_Sale_Response_Factory
             ' When all four fields are blank, the reply is read as carrying the three wallet IDs
             ' from character 142.
             Dim bIsClearData As Boolean = False
-            If AID.ToString.Trim = "" And TC.ToString.Trim = "" And cardholderName.ToString.Trim = "" And cardType.ToString.Trim = "" Then
+            If AID.Trim = "" And TC.Trim = "" And cardholderName.Trim = "" And cardType.Trim = "" Then
                 bIsClearData = True
             End If
 
@@ -86,7 +86,7 @@ Public Class ECR_Sale_Response_Factory
 
             ' Extra data is read only for status "00" and only when the reply runs past the 142
             ' fixed characters.
-            If statusCode.ToString = "00" And ecrResponse.ReadData.Length > 142 Then
+            If statusCode = "00" And ecrResponse.ReadData.Length > 142 Then
                 If bIsClearData Then
                     MAHTrxID = ReadData.Substring(142, 32)
                     AppTrxID = ReadData.Substring(174, 64)
