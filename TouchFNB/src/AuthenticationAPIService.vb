@@ -46,7 +46,7 @@ Public Class AuthenticationAPIService
 
         ' ApiKey must already be Base64. With the username/password constructor it is Nothing, and
         ' the header carries the Base64 of Username:Password instead.
-        LWebClient.Headers.Add(HttpRequestHeader.Authorization, "Basic " & If(ApiKey, GetBased64AuthCode()))
+        LWebClient.Headers.Add(HttpRequestHeader.Authorization, "Basic " & If(ApiKey, GetBase64AuthCode()))
 
 
         ' Posts an empty body. WebClient throws WebException on an error status.
@@ -55,7 +55,7 @@ Public Class AuthenticationAPIService
 
     End Function
 
-    Private Function GetBased64AuthCode() As String 'BASE64(CLIENT_ID and CLIENT_SECRET).
+    Private Function GetBase64AuthCode() As String 'BASE64(CLIENT_ID and CLIENT_SECRET).
         Dim LSeparator As String = ":"
         Dim LUsername As String = Username
         Dim LPassword As String = Password

@@ -43,9 +43,9 @@ Public Module RazerCryptoHelper
 	''' characters, and the result is 32.
 	''' </summary>
 	Public Function GetCheckSum(bodyJson As String, verifyKey As String)
-		Dim i As String = GetMD5HashData(verifyKey)
-		Dim _sha1inp As String = bodyJson + GetSHA1HashData(i)
-		Return GetMD5HashData(_sha1inp)
+		Dim keyMd5Hex As String = GetMD5HashData(verifyKey)
+		Dim md5Input As String = bodyJson + GetSHA1HashData(keyMd5Hex)
+		Return GetMD5HashData(md5Input)
 	End Function
 
 End Module
