@@ -129,7 +129,7 @@ Public Class POSCarPromotionZ003VolumnDiscount
         Dim DocTable As DataTable
         Dim nGetPromoQty, nBuyPromoQty, nTotalItemPromoQtyBalance, nTotalGetPromoQty,
             nBuyQty, nGetQty, nCountBuyQty, nLineItemBuyQty, nLineItemBuyQtyAvailable,
-            nLineItemPromoQty, nLiQty, nLineItemGetQtyAvailable, tmpBuyPromoPrice, tmpGetPromoPrice, tmpQty As Decimal
+            nLineItemPromoQty, nLiQty, nLineItemGetQtyAvailable, tmpBuyPromoPrice, tmpGetPromoPrice, tmpZ003PromoPrice As Decimal
         Dim nIndexQty As Integer
 
 
@@ -172,14 +172,14 @@ Public Class POSCarPromotionZ003VolumnDiscount
         nLineItemGetQtyAvailable = 0
         tmpBuyPromoPrice = 0
         tmpGetPromoPrice = 0
-        tmpQty = 0
+        tmpZ003PromoPrice = 0
 
 
         'Loop Promotion Profile
         For Each drcsproProfile As DataRow In Me.PromotionProfile.Rows
             nGetPromoQty = 0
             nCountBuyQty = 0
-            tmpQty = 0
+            tmpZ003PromoPrice = 0
             tmpBuyPromoPrice = 0
             tmpGetPromoPrice = 0
 
@@ -231,16 +231,15 @@ Public Class POSCarPromotionZ003VolumnDiscount
                     foundRow("Z003DiscPerQty") = CDec(foundRow("ItemPriceDefault")) - CDec(foundRow("Z003PromoPrice").ToString)
                     foundRow.EndEdit()
 
-                    ' After the loop these hold the last matched get line's values. tmpQty holds
-                    ' its Z003 promo price, not a quantity.
+                    ' After the loop these hold the last matched get line's values.
                     tmpBuyPromoPrice = foundRow("PromoPrice")
                     tmpGetPromoPrice = foundRow("ItemPriceDefault")
-                    tmpQty = foundRow("Z003PromoPrice")
+                    tmpZ003PromoPrice = foundRow("Z003PromoPrice")
                 Next
             Next
 
             'continue next foreach if Pgrid1 discount > Pgrid2 discount
-            If (tmpGetPromoPrice * nBuyQty) + (tmpQty * nGetQty) > tmpBuyPromoPrice * (nBuyQty + nGetQty) Then
+            If (tmpGetPromoPrice * nBuyQty) + (tmpZ003PromoPrice * nGetQty) > tmpBuyPromoPrice * (nBuyQty + nGetQty) Then
                 Continue For
             End If
 

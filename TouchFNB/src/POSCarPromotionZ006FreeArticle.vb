@@ -314,9 +314,9 @@ Public Class POSCarPromotionZ006FreeArticle
                             drCsdPromoType("AcPromotionSettingID") = "Z006"
                             ' A row always exists here, because the profile row was built from
                             ' this same cache.
-                            Dim drTemp() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
-                            drCsdPromoType("PromotionPlanID") = drTemp(0)("BonusBuyNumber")
-                            drCsdPromoType("PromotionSchID") = drTemp(0)("BonusBuyDescription")
+                            Dim drBonusBuy() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
+                            drCsdPromoType("PromotionPlanID") = drBonusBuy(0)("BonusBuyNumber")
+                            drCsdPromoType("PromotionSchID") = drBonusBuy(0)("BonusBuyDescription")
                             ' This records how many units the discount covers.
                             drCsdPromoType("PromotionBatchID") = decZ006PromoQty.ToString '记录可以使用的Part数  2.0.1.1 Modified
                             AcCsdPromotionType.Rows.Add(drCsdPromoType)
@@ -334,9 +334,9 @@ Public Class POSCarPromotionZ006FreeArticle
                             drCsdPromoType("ItemNo") = drItem("ItemNo").ToString
                             drCsdPromoType("DiscountValue") = Math.Round(CDec(drItem("ItemPriceDefault")) * CDec(drItem("UOMQty")), 2)
                             drCsdPromoType("AcPromotionSettingID") = "Z006"
-                            Dim drTemp() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
-                            drCsdPromoType("PromotionPlanID") = drTemp(0)("BonusBuyNumber")
-                            drCsdPromoType("PromotionSchID") = drTemp(0)("BonusBuyDescription")
+                            Dim drBonusBuy() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
+                            drCsdPromoType("PromotionPlanID") = drBonusBuy(0)("BonusBuyNumber")
+                            drCsdPromoType("PromotionSchID") = drBonusBuy(0)("BonusBuyDescription")
                             drCsdPromoType("PromotionBatchID") = decItemTotalQty.ToString '记录可以使用的Part数   2.0.1.1 Modified
                             AcCsdPromotionType.Rows.Add(drCsdPromoType)
 
@@ -362,9 +362,9 @@ Public Class POSCarPromotionZ006FreeArticle
                         drCsdPromoType("ItemNo") = drItem("ItemNo").ToString
                         drCsdPromoType("DiscountValue") = Math.Round(CDec(drItem("ItemPriceDefault")) * decPromQty, 2)
                         drCsdPromoType("AcPromotionSettingID") = "Z006"
-                        Dim drTemp() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
-                        drCsdPromoType("PromotionPlanID") = drTemp(0)("BonusBuyNumber")
-                        drCsdPromoType("PromotionSchID") = drTemp(0)("BonusBuyDescription")
+                        Dim drBonusBuy() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
+                        drCsdPromoType("PromotionPlanID") = drBonusBuy(0)("BonusBuyNumber")
+                        drCsdPromoType("PromotionSchID") = drBonusBuy(0)("BonusBuyDescription")
                         drCsdPromoType("PromotionBatchID") = decPromQty.ToString  '记录可以使用的Part数    2.0.1.1 Modified
                         AcCsdPromotionType.Rows.Add(drCsdPromoType)
 
@@ -382,9 +382,9 @@ Public Class POSCarPromotionZ006FreeArticle
                         drCsdPromoType("ItemNo") = drItem("ItemNo").ToString
                         drCsdPromoType("DiscountValue") = Math.Round(CDec(drItem("ItemPriceDefault")) * decItemTotalQty, 2)
                         drCsdPromoType("AcPromotionSettingID") = "Z006"
-                        Dim drTemp() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
-                        drCsdPromoType("PromotionPlanID") = drTemp(0)("BonusBuyNumber")
-                        drCsdPromoType("PromotionSchID") = drTemp(0)("BonusBuyDescription")
+                        Dim drBonusBuy() As DataRow = FPromotionTableCache.Select("BonusBuyNumber='" & dr("BonusBuyNumber").ToString.Replace("'", "''") & "'")
+                        drCsdPromoType("PromotionPlanID") = drBonusBuy(0)("BonusBuyNumber")
+                        drCsdPromoType("PromotionSchID") = drBonusBuy(0)("BonusBuyDescription")
                         drCsdPromoType("PromotionBatchID") = decItemTotalQty.ToString   '记录可以使用的Part数    2.0.1.1 Modified
                         AcCsdPromotionType.Rows.Add(drCsdPromoType)
 

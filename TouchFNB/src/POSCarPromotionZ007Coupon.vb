@@ -493,10 +493,9 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
 
                                         'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                         'insert the promotion setting for this row
-                                        Dim Myromintion As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strPromotionID.Replace("'", "''") & "'")
-                                        If Myromintion.Length > 0 Then
-                                            Dim xxx As DataRow() = Myromintion
-                                            For Each row As DataRow In xxx
+                                        Dim autoPromoRows As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strPromotionID.Replace("'", "''") & "'")
+                                        If autoPromoRows.Length > 0 Then
+                                            For Each row As DataRow In autoPromoRows
                                                 row.BeginEdit()
                                                 row("DiscountValue") = CDec(row("DiscountValue")) + dItemNetAfterDisc
                                                 row.EndEdit()
@@ -525,10 +524,9 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
 
                                         'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                         'insert the promotion setting for this row
-                                        Dim Myromintion As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strPromotionID.Replace("'", "''") & "'")
-                                        If Myromintion.Length > 0 Then
-                                            Dim xxx As DataRow() = Myromintion
-                                            For Each row As DataRow In xxx
+                                        Dim autoPromoRows As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strPromotionID.Replace("'", "''") & "'")
+                                        If autoPromoRows.Length > 0 Then
+                                            For Each row As DataRow In autoPromoRows
                                                 row.BeginEdit()
                                                 row("DiscountValue") = CDec(row("DiscountValue")) + dActualDivDiscountFixPrice
                                                 row.EndEdit()
@@ -798,12 +796,11 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                     aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dItemNetAfterDisc
                                     'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                     'insert the promotion setting for this row
-                                    Dim Myswromintion As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strSWPromotionID & "'")
+                                    Dim swAutoPromoRows As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strSWPromotionID & "'")
                                     ' The extra is added to the first existing allocation row for
                                     ' this line and plan instead of adding a second row.
-                                    If Myswromintion.Length > 0 Then
-                                        Dim xxx As DataRow() = Myswromintion
-                                        For Each row As DataRow In xxx
+                                    If swAutoPromoRows.Length > 0 Then
+                                        For Each row As DataRow In swAutoPromoRows
                                             row.BeginEdit()
                                             row("DiscountValue") = CDec(row("DiscountValue")) + dItemNetAfterDisc
                                             row.EndEdit()
@@ -831,10 +828,9 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                     aryRow("Z007AutoFixDiscAmt") = CDec(aryRow("Z007AutoFixDiscAmt")) + dDivSWDiscount
                                     'these no need to change because it is a share mechanism the value already wrong, leave the wrong value inside
                                     'insert the promotion setting for this row
-                                    Dim Myswromintion As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strSWPromotionID & "'")
-                                    If Myswromintion.Length > 0 Then
-                                        Dim xxx As DataRow() = Myswromintion
-                                        For Each row As DataRow In xxx
+                                    Dim swAutoPromoRows As DataRow() = frmMain.FNBDataSet.AcCSDPromotionType.Select("ItemNo='" & aryRow("ItemNo").ToString & "' And AcPromotionSettingID='Z007Auto' And PromotionPlanID='" & strSWPromotionID & "'")
+                                    If swAutoPromoRows.Length > 0 Then
+                                        For Each row As DataRow In swAutoPromoRows
                                             row.BeginEdit()
                                             row("DiscountValue") = CDec(row("DiscountValue")) + dDivSWDiscount
                                             row.EndEdit()
