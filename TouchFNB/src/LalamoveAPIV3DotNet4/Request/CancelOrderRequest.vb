@@ -35,9 +35,7 @@ Public Class CancelOrderRequest
         Dim requestFullPath_ByOrderId As String = _requestFullPath
         requestFullPath_ByOrderId = requestFullPath_ByOrderId.Replace("{id}", orderId)
 
-        Dim endpoint As String = requestFullPath_ByOrderId
-
-        Dim request As WebRequest = WebRequest.Create(endpoint)
+        Dim request As WebRequest = WebRequest.Create(requestFullPath_ByOrderId)
         request.Method = _httpMethod
         Dim requestJson As String = String.Empty
 

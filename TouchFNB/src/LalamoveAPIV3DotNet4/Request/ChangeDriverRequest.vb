@@ -37,9 +37,7 @@ Public Class ChangeDriverRequest
         ' replaced before driverId.
         requestFullPath_ByOrderId = requestFullPath_ByOrderId.Replace("{orderId}", orderId).Replace("{driverId}", driverId)
 
-        Dim endpoint As String = requestFullPath_ByOrderId
-
-        Dim request As WebRequest = WebRequest.Create(endpoint)
+        Dim request As WebRequest = WebRequest.Create(requestFullPath_ByOrderId)
         request.Method = _httpMethod
         Dim jSerializerSetting As Newtonsoft.Json.JsonSerializerSettings = POST_JsonSerializerSettings.GetInstace()
         ' Null properties of the reason body are left out of the JSON, so unset fields are not

@@ -27,12 +27,12 @@ Public Class GetDriverDetailRequest
 
 
     Public Overloads Function DoRequest(ByVal orderId As String, ByVal driverID As String) As GetDriverDetail_Response
-        Dim replaceDriverId As String = _requestFullPath
-        replaceDriverId = replaceDriverId.Replace("{orderId}", orderId)
+        Dim currRequestFullPath As String = _requestFullPath
+        currRequestFullPath = currRequestFullPath.Replace("{orderId}", orderId)
         ' orderId is replaced before driverID. Each Replace changes every occurrence of its
         ' placeholder.
-        replaceDriverId = replaceDriverId.Replace("{driverId}", driverID)
-        Dim request As WebRequest = WebRequest.Create(replaceDriverId)
+        currRequestFullPath = currRequestFullPath.Replace("{driverId}", driverID)
+        Dim request As WebRequest = WebRequest.Create(currRequestFullPath)
         request.Method = _httpMethod
         Dim requestJson As String = String.Empty
 

@@ -30,8 +30,7 @@ Public Class GetQuotationRequest
     ''' All quotations by using our system public API will be charged by transactions, no matter the quotation is accepted or not.
     ''' </summary>
     Public Function DoRequest(ByVal quotationParam As GetQuotation_RequestBody) As GetQuotation_Response
-        Dim currRequestFullPath As String = _requestFullPath
-        Dim request As WebRequest = WebRequest.Create(currRequestFullPath)
+        Dim request As WebRequest = WebRequest.Create(_requestFullPath)
         request.Method = _httpMethod
         Dim jSerializerSetting As Newtonsoft.Json.JsonSerializerSettings = POST_JsonSerializerSettings.GetInstace()
         ' Null properties are dropped and no indentation is added, so the signed string is the

@@ -26,8 +26,7 @@ Public Class PlaceOrderRequest
     End Sub
 
     Public Function DoRequest(ByVal placeOrderBody As PlaceOrder_RequestBody) As PlaceOrder_Response
-        Dim currRequestFullPath As String = _requestFullPath
-        Dim request As WebRequest = WebRequest.Create(currRequestFullPath)
+        Dim request As WebRequest = WebRequest.Create(_requestFullPath)
         request.Method = _httpMethod
         Dim jSerializerSetting As Newtonsoft.Json.JsonSerializerSettings = POST_JsonSerializerSettings.GetInstace()
         ' This JSON is used for both the signature and the body, so it must not change between the
