@@ -79,7 +79,6 @@ Public Class GKashPaymentService
     Public Function DoPayment(v_currency As String, v_amount As String, v_cartid As String, paymentid As String, qrcode As String, terminalID As String) As GKashPaymentResult
         _paymentData = New GKashEWalletAPI.GKashPaymentRequestInfo With {.v_amount = CDec(v_amount), .CID = _GKashSettingPOCO.MerchantId,
             .qrcode = qrcode, .v_currency = v_currency, .paymentid = paymentid, .v_cartid = v_cartid, .terminalID = terminalID}
-        Dim GKashResult As GKashEwalletResult = New GKashEwalletResult
         Return DoPaymentResult(_paymentData)
     End Function
 
@@ -130,7 +129,6 @@ Public Class GKashPaymentService
     Public Function DoRequery(v_currency As String, v_amount As String, v_cartid As String, isRefund As Boolean) As GKashPaymentResult
         _RequeryData = New GKashEWalletAPI.RequeryPaymentRequestInfo With {.amount = CDec(v_amount), .CID = _GKashSettingPOCO.MerchantId,
             .currency = v_currency, .cartid = v_cartid}
-        Dim GKashResult As GKashEwalletResult = New GKashEwalletResult
         Return DoRequeryResult(_RequeryData, isRefund)
     End Function
 
@@ -181,7 +179,6 @@ Public Class GKashPaymentService
     Public Function DoVoid(v_currency As String, v_amount As String, v_cartid As String, isRefund As Boolean) As GKashPaymentResult
         _VoidData = New GKashEWalletAPI.GKashVoidRequestInfo With {.amount = CDec(v_amount), .CID = _GKashSettingPOCO.MerchantId,
             .currency = v_currency, .cartid = v_cartid}
-        Dim GKashResult As GKashEwalletResult = New GKashEwalletResult
         Return DoVoidResult(_VoidData)
     End Function
 
