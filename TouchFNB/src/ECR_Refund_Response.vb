@@ -63,11 +63,11 @@ Public Class ECR_RefundTransaction_Response
 
     Public Function GetLogMessage() As String
         'obscure the data
-        Dim obscure As ECR_RefundTransaction_Response = CType(Me.MemberwiseClone(), ECR_RefundTransaction_Response)
-        obscure.CardNo = "REDACTED"
-        obscure.CardholderName = "REDACTED"
-        obscure.ECRResponseData = Nothing
-        Return Newtonsoft.Json.JsonConvert.SerializeObject(obscure)
+        Dim maskedCopy As ECR_RefundTransaction_Response = CType(Me.MemberwiseClone(), ECR_RefundTransaction_Response)
+        maskedCopy.CardNo = "REDACTED"
+        maskedCopy.CardholderName = "REDACTED"
+        maskedCopy.ECRResponseData = Nothing
+        Return Newtonsoft.Json.JsonConvert.SerializeObject(maskedCopy)
     End Function
 
     ''' <summary>

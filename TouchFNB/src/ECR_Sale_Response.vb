@@ -52,15 +52,15 @@ Public Class ECR_Sale_Response
 	''' </summary>
 	Public Function GetLogMessage() As String
 
-		Dim CloneECRSale_REsponse = CType(Me.MemberwiseClone, ECR_Sale_Response)
+		Dim maskedCopy = CType(Me.MemberwiseClone, ECR_Sale_Response)
 
-		CloneECRSale_REsponse.CardNo = "REDACTED"
-		CloneECRSale_REsponse.ExpiryDate = "REDACTED"
-		CloneECRSale_REsponse.CardholderName = "REDACTED"
+		maskedCopy.CardNo = "REDACTED"
+		maskedCopy.ExpiryDate = "REDACTED"
+		maskedCopy.CardholderName = "REDACTED"
 		' The raw reply is dropped from the log because it holds the unmasked card number and
 		' name.
-		CloneECRSale_REsponse.ECRResponseData = Nothing
+		maskedCopy.ECRResponseData = Nothing
 
-		Return JsonConvert.SerializeObject(CloneECRSale_REsponse)
+		Return JsonConvert.SerializeObject(maskedCopy)
 	End Function
 End Class
