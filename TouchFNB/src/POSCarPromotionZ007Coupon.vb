@@ -287,11 +287,11 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                                 brand = String.Empty
                                 grp = String.Empty
                                 cat = String.Empty
-                                Dim qqq As DataRow() = dtExclusive.Select("BonusBuyNumber='" & strPromotionID.Replace("'", "''") & "'")
+                                Dim exclusionRows As DataRow() = dtExclusive.Select("BonusBuyNumber='" & strPromotionID.Replace("'", "''") & "'")
                                 ' Brand, group and category are looked up only when this promotion
                                 ' has exclusion rows. That costs one AcStkAll query per line for
                                 ' each such promotion.
-                                If qqq.Length > 0 Then
+                                If exclusionRows.Length > 0 Then
 
                                     '-----------------------------------
                                     Dim Scc As SmartPOSCommand
@@ -625,8 +625,8 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                             brand = String.Empty
                             grp = String.Empty
                             cat = String.Empty
-                            Dim qqq As DataRow() = dtExclusive.Select("BonusBuyNumber='" & strSWPromotionID.Replace("'", "''") & "'")
-                            If qqq.Length > 0 Then
+                            Dim exclusionRows As DataRow() = dtExclusive.Select("BonusBuyNumber='" & strSWPromotionID.Replace("'", "''") & "'")
+                            If exclusionRows.Length > 0 Then
 
                                 '-----------------------------------
                                 Dim Scc As SmartPOSCommand
