@@ -12,7 +12,7 @@ Public Class frmDiscount
     ''' Stays True, so AcDiscountCode is written empty, except while a preset button is applied.
     ''' </summary>
     Private FDiscountByInput As Boolean = True
-    Dim ee As Integer
+    Dim iDiscTypeBtnCount As Integer
 
     Public Sub New()
 
@@ -640,11 +640,11 @@ Public Class frmDiscount
         DtData = FuncLib.OpenSql(sql)
 
         For Each dRow As DataRow In DtData.Rows
-            ee = ee + 1
-            ReDim Preserve DiscTypeBtn(ee)
-            DiscTypeBtn(ee - 1) = New DiscountTypeButton
-            With DiscTypeBtn(ee - 1)
-                .Name = "DiscTypeBtn" + CType(ee, String)
+            iDiscTypeBtnCount = iDiscTypeBtnCount + 1
+            ReDim Preserve DiscTypeBtn(iDiscTypeBtnCount)
+            DiscTypeBtn(iDiscTypeBtnCount - 1) = New DiscountTypeButton
+            With DiscTypeBtn(iDiscTypeBtnCount - 1)
+                .Name = "DiscTypeBtn" + CType(iDiscTypeBtnCount, String)
                 .Text = dRow.Item("DisplayButtonText")
                 .DisplayText = dRow.Item("DisplayButtonText")
                 .DiscountType = dRow.Item("DiscountType")
@@ -689,9 +689,9 @@ Public Class frmDiscount
                                       (RowCounter * (.Height + 10) + If(RowCounter = 0, 10, 10)))
             End With
 
-            AddHandler DiscTypeBtn(ee - 1).Click, AddressOf DiscTypeButtonClick
+            AddHandler DiscTypeBtn(iDiscTypeBtnCount - 1).Click, AddressOf DiscTypeButtonClick
 
-            pnlDiscountType.Controls.AddRange(New Control() {DiscTypeBtn(ee - 1)})
+            pnlDiscountType.Controls.AddRange(New Control() {DiscTypeBtn(iDiscTypeBtnCount - 1)})
 
             If ColumnCounter Mod MaxRowsPerColumn = 0 Then
                 ColumnCounter = 1

@@ -29,8 +29,8 @@ Public Class frmHDSNewDeliveryOrder
 
         'Remove the orders whose Status begins with O (Ordered)
         Dim drDeliverOrderArray = LalamoveDS.AcCSM.Where(Function(dr)
-                                                             Dim ss = dr.Item("Status").ToString()
-                                                             Return ss.Length > 0 AndAlso ss(0) = "O"
+                                                             Dim sStatus = dr.Item("Status").ToString()
+                                                             Return sStatus.Length > 0 AndAlso sStatus(0) = "O"
                                                          End Function).ToArray()
 
         For Each drToRemove In drDeliverOrderArray

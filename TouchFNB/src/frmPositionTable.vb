@@ -375,9 +375,9 @@ Public Class frmPositionTable
             ' code, so the add below puts that code on this button. The result is a swap. If the
             ' target was empty, sTable is "" and AddTableRecord adds nothing, so the table simply
             ' moves.
-            Dim dd As DragDropEffects = btn.DoDragDrop(btn.Text, DragDropEffects.Move Or DragDropEffects.Copy)
+            Dim dropEffect As DragDropEffects = btn.DoDragDrop(btn.Text, DragDropEffects.Move Or DragDropEffects.Copy)
 
-            If dd = DragDropEffects.Move Then
+            If dropEffect = DragDropEffects.Move Then
                 Me.DeleteTablerecord(False, btn.Tag.ToString)
                 Me.AddTableRecord(lblSection.Text, CType(btn.Tag.ToString, Integer), sTable)
                 Me.SetTableMenu()
