@@ -724,12 +724,12 @@ Public Class frmDiscount
     End Sub
 
     Private Sub txtInput_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtInput.KeyPress
-        ' Codes 48 to 57, backspace (8) and a single '.' (46) pass. Everything else, including
+        ' Codes 48 to 57, backspace and a single '.' (46) pass. Everything else, including
         ' '-', is dropped.
         If txtInput.Text.Contains(".") And Asc(e.KeyChar) = 46 Then
             e.Handled = True
         ElseIf (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
-            If Asc(e.KeyChar) <> 8 Then ' 8=BackSpace , allow this
+            If Asc(e.KeyChar) <> Keys.Back Then ' allow BackSpace
                 If Asc(e.KeyChar) <> 46 Then
                     e.Handled = True 'do not allow   
                 End If

@@ -76,8 +76,8 @@ Partial Public Class frmGivadoOnlineOrderAdjustItem
         End If
 
         If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
-            ' Backspace (8) and the decimal point (46) stay allowed.
-            If Asc(e.KeyChar) <> 8 Then
+            ' Backspace and the decimal point (46) stay allowed.
+            If Asc(e.KeyChar) <> Keys.Back Then
                 If Asc(e.KeyChar) <> 46 Then
                     e.Handled = True
                 End If
