@@ -352,7 +352,7 @@ Public Class frmIncardStampRedeem
                     sItemString = "[" & sItemString & "]"
 
                     For Each DR As DataRow In Me.LookUpDataSet.StampRedeemList.Rows
-                        frmMain.sIsLalamoveSetItem = True
+                        frmMain.bIsLalamoveSetItem = True
                         ' SetItem must run first, because the lines below read BSAccsD.Current and
                         ' expect it to be the detail line just added.
                         frmMain.SetItem(DR.Item("BarCode"), DR.Item("Qty"))

@@ -27,7 +27,7 @@ Partial Public Class frmMain
     Dim iModGrpQtyZero As Boolean = True
     Dim bModQtyFollowMainQty As Boolean = False
     Dim dCardGroupDiscount As New Decimal(0)
-    Dim sIsCardGrpDisc As Boolean = False
+    Dim bIsCardGrpDisc As Boolean = False
     Dim sCardGroup As String = "'"
     Friend sIsMember As String = "N"
     Friend divertPrintername As String = String.Empty
@@ -61,7 +61,7 @@ Partial Public Class frmMain
     Public bIsOnlineOrderDocument_RefundToUser As Boolean = False
     Public bIsRevenuePaymentRefund As Boolean = False
     Public RevenuePaymentAmount As Decimal = 0
-    Public sIsLalamoveSetItem As Boolean = False
+    Public bIsLalamoveSetItem As Boolean = False
 
     Public bIsSkipZeroPriceItem As Boolean = True
 

@@ -555,7 +555,7 @@ Partial Public Class frmMain
         End If
 
         ' Cleared before reloading. If the card has no row, sCardGroup keeps its previous value.
-        sIsCardGrpDisc = False
+        bIsCardGrpDisc = False
         Dim dtcard As DataTable = OpenSql("Select CardGroupDiscValue,IsCardGroupDisc,CardGroup From AcCard Where Code = " & stQuotedStr(txtMemberNo.Text))
         If dtcard.Rows.Count > 0 Then
             sCardGroup = dtcard.Rows(0).Item("CardGroup").ToString()

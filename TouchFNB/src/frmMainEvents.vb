@@ -22,9 +22,9 @@ Partial Public Class frmMain
             End If
         End If
 
-        ' Coupon and payment-link guards apply only to cashier scans, not to sIsLalamoveSetItem
+        ' Coupon and payment-link guards apply only to cashier scans, not to bIsLalamoveSetItem
         ' scans.
-        If Not sIsLalamoveSetItem Then
+        If Not bIsLalamoveSetItem Then
             If IsCouponApplied() Then
                 Exit Sub
             End If
@@ -686,12 +686,12 @@ Partial Public Class frmMain
                         End If
                     Else
                         ' The zero-price alert is skipped for InCard renew, stamp redeem,
-                        ' sIsLalamoveSetItem and RMS transactions.
+                        ' bIsLalamoveSetItem and RMS transactions.
                         If CDec(NewRow("PriceInput")) = 0 And DefaultSetting.sAlertPrice = "Y" Then
                             'If scan item with 0.00 price when process INCARD renew, PREPAID TOP UP 
                             'And in incard trx type mapping on VOUCHER, SMART INCARD VOUCHER ISSUED, 
                             'SMART INCARD VOUCHER REDEEMED (by-pass not allow sale item with 0.00 price)
-                            If Not bIsSmartInCardRenew And Not IsStampRedeem And Not sIsLalamoveSetItem And Not IsRMSTrx Then
+                            If Not bIsSmartInCardRenew And Not IsStampRedeem And Not bIsLalamoveSetItem And Not IsRMSTrx Then
                                 ShowTrxDialog("Item Price is 0", True)
                             End If
                         End If
@@ -862,9 +862,9 @@ Partial Public Class frmMain
 
                 GetItemBonusPoint(False, NewRow("StockID"), NewRow("Uom"))
                 'To check the POS Trading Mode - If user chooses to enable for Lalamove.
-                If Not sIsLalamoveSetItem Then
+                If Not bIsLalamoveSetItem Then
 
-                    ' sIsLalamoveSetItem lines skip promotions and only recalculate totals.
+                    ' bIsLalamoveSetItem lines skip promotions and only recalculate totals.
                     POSPromotion(True, False)
 
                 Else
@@ -987,8 +987,8 @@ Partial Public Class frmMain
             UndoNewSales()
         Finally
             ' This runs on every exit from Try, including the Exit Sub statements inside it. The
-            ' exits before Try leave sIsLalamoveSetItem set.
-            sIsLalamoveSetItem = False
+            ' exits before Try leave bIsLalamoveSetItem set.
+            bIsLalamoveSetItem = False
         End Try
 
     End Sub

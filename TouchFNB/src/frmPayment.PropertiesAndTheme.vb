@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Partial Public Class frmPayment
     Inherits System.Windows.Forms.Form
 
-    Friend sReprtint As Boolean = False
+    Friend bReprint As Boolean = False
     Dim Report As New Stimulsoft.Report.StiReport
     Dim dtVoucher As DataTable = New DataTable
     Dim IsStaffmeal As Boolean = False

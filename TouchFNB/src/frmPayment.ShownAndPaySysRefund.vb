@@ -412,9 +412,9 @@ Partial Public Class frmPayment
     Private Sub btnReprintReceipt_Click(sender As Object, e As EventArgs) Handles btnReprintReceipt.Click, biReprintReceipt.Click
 
 
-        sReprtint = True
+        bReprint = True
         ' Credit-sales documents are reprinted with the credit-sales procedure and template, and
-        ' all others with the cash-sales ones. sReprtint marks the print as a reprint.
+        ' all others with the cash-sales ones. bReprint marks the print as a reprint.
         If FIsCreditSalesDocument = True Then
             GenCreditSalesReceipt("Exec pfRpPosCreditSales " & FuncLib.stQuotedStr(sdocumentNo), "CashSales", "CreditSales.mrt", 2)
         Else

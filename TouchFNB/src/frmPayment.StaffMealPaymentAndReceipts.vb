@@ -268,7 +268,7 @@ Partial Public Class frmPayment
     End Sub
     ''' <summary>
     ''' PrintType 0 previews, 1 opens the designer, 2 prints. The full layout is used when
-    ''' iReceiptPrinting is 1 or sReprtint is set. Otherwise only footer.mrt goes to the "scanprint"
+    ''' iReceiptPrinting is 1 or bReprint is set. Otherwise only footer.mrt goes to the "scanprint"
     ''' printer.
     ''' </summary>
     Sub GenReceipt(ByVal SqlStr As String, ByVal sDataTableName As String, ByVal sReportName As String, ByVal PrintType As Integer, ByVal CreditCardPayment As String)
@@ -282,7 +282,7 @@ Partial Public Class frmPayment
             DataAdapter.Fill(dsReport, sDataTableName)
             DataAdapter.Dispose()
 
-            If (DefaultSetting.iReceiptPrinting = 1 Or sReprtint) Then
+            If (DefaultSetting.iReceiptPrinting = 1 Or bReprint) Then
                 If DefaultSetting.sReceiptPromptMultiRep = "Y" Then
                     Dim sReportName1 As String = ""
                     sReportName1 = frmMultiReport.ExecMultiReport("CashSales")
@@ -297,8 +297,8 @@ Partial Public Class frmPayment
                 Else
                     Me.Report = StiReport.GetReportFromAssembly(Application.StartupPath & "\Report\CashSales.dll")
                 End If
-                ' sReprtint is one-shot: it is cleared after the full layout is chosen once.
-                sReprtint = False
+                ' bReprint is one-shot: it is cleared after the full layout is chosen once.
+                bReprint = False
             Else
 
                 Me.Report.Load(Application.StartupPath & "\Report\footer.mrt")
@@ -367,7 +367,7 @@ Partial Public Class frmPayment
             DataAdapter.Fill(dsReport, sDataTableName)
             DataAdapter.Dispose()
 
-            If (DefaultSetting.iReceiptPrinting = 1 Or sReprtint) Then
+            If (DefaultSetting.iReceiptPrinting = 1 Or bReprint) Then
                 If DefaultSetting.sReceiptPromptMultiRep = "Y" Then
                     Dim sReportName1 As String = ""
                     sReportName1 = frmMultiReport.ExecMultiReport("CreditSales")
@@ -380,7 +380,7 @@ Partial Public Class frmPayment
                 Else
                     Me.Report.Load(Application.StartupPath & "\Report\CreditSales.mrt")
                 End If
-                sReprtint = False
+                bReprint = False
             Else
                 Me.Report.Load(Application.StartupPath & "\Report\footer.mrt")
                 Me.Report.PrinterSettings.PrinterName = "scanprint"
@@ -429,10 +429,10 @@ Partial Public Class frmPayment
             DataAdapter.Fill(dsReport, sDataTableName)
             DataAdapter.Dispose()
 
-            If (DefaultSetting.iReceiptPrinting = 1 Or sReprtint) Then
+            If (DefaultSetting.iReceiptPrinting = 1 Or bReprint) Then
 
                 Me.Report.Load(Application.StartupPath & "\Report\StaffMeal.mrt")
-                sReprtint = False
+                bReprint = False
             Else
                 Me.Report.Load(Application.StartupPath & "\Report\footer.mrt")
                 Me.Report.PrinterSettings.PrinterName = "scanprint"

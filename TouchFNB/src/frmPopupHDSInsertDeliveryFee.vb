@@ -259,11 +259,11 @@ Public Class frmPopupHDSInsertDeliveryFee
         End Sub
 
         Private Shared Sub frmMainSetItem(lalamoveShippingBarcode As String)
-            frmMain.sIsLalamoveSetItem = True       ' --- IMPORTANT because somehow frmMain.SetItem will check the boolean and set DeliveryFee accordingly to it.
+            frmMain.bIsLalamoveSetItem = True       ' --- IMPORTANT because somehow frmMain.SetItem will check the boolean and set DeliveryFee accordingly to it.
             frmMain.SetItem(lalamoveShippingBarcode, 1D)
             ' Reset straight away so that later SetItem calls elsewhere do not take the
             ' delivery-fee path.
-            frmMain.sIsLalamoveSetItem = False
+            frmMain.bIsLalamoveSetItem = False
         End Sub
 
         Public Sub SaveMainAcCSMCSD_RecordToDatabase()

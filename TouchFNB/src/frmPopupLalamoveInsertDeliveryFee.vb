@@ -246,9 +246,9 @@ Public Class frmPopupLalamoveInsertDeliveryFee
 
 		'If the POS doesn't exist the LalamoveShippingBarcode then the item won't set success.
 		Private Shared Sub frmMainSetItem(ByVal lalamoveShippingBarcode As String)
-			frmMain.sIsLalamoveSetItem = True
+			frmMain.bIsLalamoveSetItem = True
 			frmMain.SetItem(lalamoveShippingBarcode, 1)
-			frmMain.sIsLalamoveSetItem = False
+			frmMain.bIsLalamoveSetItem = False
 		End Sub
 
 		Public Sub SaveMainAcCSMCSD_RecordToDatabase()

@@ -89,7 +89,7 @@ Partial Public Class frmSetupWizard
                 If WeighingMachinePort.IsOpen = False Then
                     lblWeighingText.Text = "Connected..."
                     lblWeighingText.ForeColor = Color.Green
-                    sWeighingComOpen = True
+                    bWeighingComOpen = True
                     WeighingMachinePort.Open()
                 End If
             End If
@@ -104,7 +104,7 @@ Partial Public Class frmSetupWizard
     ''' the test button has opened the port, and stops them once the form has closed.
     ''' </summary>
     Private Sub WeighingMachinePort_DataReceived(sender As Object, e As IO.Ports.SerialDataReceivedEventArgs) Handles WeighingMachinePort.DataReceived
-        If sWeighingComOpen = True And WeighingMachinePort.BytesToRead > 0 Then
+        If bWeighingComOpen = True And WeighingMachinePort.BytesToRead > 0 Then
             Try
                 ' Blocks until the port's NewLine arrives. Only the latest line is kept, without
                 ' its line terminator.
@@ -170,7 +170,7 @@ Partial Public Class frmSetupWizard
     ''' </summary>
     Private Sub frmSetupWizard_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         WeighingMachinePort.Close()
-        sWeighingComOpen = False
+        bWeighingComOpen = False
     End Sub
 
     Private Sub chkIsPOSServer_CheckedChanged(sender As Object, e As EventArgs) Handles chkIsPOSServer.CheckedChanged

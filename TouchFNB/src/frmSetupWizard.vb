@@ -479,7 +479,7 @@ Partial Class frmSetupWizard
     ''' Starts False. It is a separate flag, not read from WeighingMachinePort.IsOpen, so the two
     ''' can disagree if one changes without the other.
     ''' </summary>
-    Dim sWeighingComOpen As Boolean
+    Dim bWeighingComOpen As Boolean
     ''' <summary>
     ''' Starts as Nothing. Appending with &amp; treats Nothing as an empty string, so the first
     ''' append needs no setup, and Len of Nothing is 0. Calling .Length on it directly throws
