@@ -19,9 +19,9 @@ Public Module DefaultSetting
 
     ' SysSetting
     Public bIsUseInCardPackage As Boolean
-    Public bMsgForLessMinPrice As String = ""
+    Public sMsgForLessMinPrice As String = ""
     Public bPrescriptionIsAbleCloseAfterPrint As Boolean
-    Public bUseMinPrice As String = ""
+    Public sUseMinPrice As String = ""
     Public dGSTValue As Decimal
     Public fHomeDeliveryAutoRefreshIn As Decimal
     Public fSolvaDexAutoRefreshIn As Decimal
@@ -323,9 +323,9 @@ Public Module DefaultSetting
 
         Dim r As DataRow = FirstRow("Select Top 1 * From SysSetting")
         bIsUseInCardPackage = Flag(r, "IsUseInCardPackage")
-        bMsgForLessMinPrice = Text(r, "sMsgMemDiscExMinPrice")
+        sMsgForLessMinPrice = Text(r, "sMsgMemDiscExMinPrice")
         bPrescriptionIsAbleCloseAfterPrint = Flag(r, "PrescriptionIsAbleCloseAfterPrint")
-        bUseMinPrice = Text(r, "sUseMinPriceForMemDisc")
+        sUseMinPrice = Text(r, "sUseMinPriceForMemDisc")
         dGSTValue = Amount(r, "dGSTPercent")
         fHomeDeliveryAutoRefreshIn = Amount(r, "HomeDeliveryAutoRefreshIn")
         fSolvaDexAutoRefreshIn = Amount(r, "SolvaDexAutoRefreshIn")

@@ -727,14 +727,14 @@ Partial Public Class frmMain
                     Dim iDiscountAmount As Decimal = CalMultilevelDiscount(NewRow("PriceInput"))
                     If iDiscountAmount > 0 Then
                         ' The discount is checked against PriceInput less the discount. With
-                        ' bUseMinPrice, DiscountUser is capped at PriceInput - MinimumPrice: a
+                        ' sUseMinPrice, DiscountUser is capped at PriceInput - MinimumPrice: a
                         ' price of 10.00, a discount of 3.00 and a minimum of 8.00 give 2.00.
                         ' Otherwise, open-price items get no discount, and other items get the
                         ' full discount only with access 10069.
                         If CDec(SDataTable.Rows(0).Item("MinimumPrice")) > CDec(NewRow("PriceInput")) - iDiscountAmount Then
                             '20170718 Not follow Maximum discount
-                            If bUseMinPrice = "Y" Then
-                                If bMsgForLessMinPrice = "Y" Then ShowTrxDialog("Price Is Less Than Minimum Price.", True)
+                            If sUseMinPrice = "Y" Then
+                                If sMsgForLessMinPrice = "Y" Then ShowTrxDialog("Price Is Less Than Minimum Price.", True)
                                 NewRow("DiscountUser") = CDec(NewRow("PriceInput")) - CDec(SDataTable.Rows(0).Item("MinimumPrice"))
                             Else
                                 If SDataTable.Rows(0).Item("chPriceExc") <> "Y" Then
