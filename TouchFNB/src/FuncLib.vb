@@ -25,7 +25,7 @@ Module FuncLib
     Public iWeighingType As Integer
     Public iWeightQtyAmt As Double
     Public isWeightItem As Boolean
-    Public iWeightInputBarcode As String
+    Public sWeightInputBarcode As String
     Public sReportType, sNewReportName, sReportFormat, sPasswordUser As String
     Private sLastReportName As String
     ''' <summary>
@@ -395,7 +395,7 @@ Module FuncLib
     ''' qty 1.
     ''' </summary>
     Public Function GetWeighingItem(ByVal sWeighingCode As String) As Boolean
-        iWeightInputBarcode = sWeighingCode
+        sWeightInputBarcode = sWeighingCode
         Try
             Dim curVal As [String]
             Dim sWeightPrefix As String
@@ -452,7 +452,7 @@ Module FuncLib
     ''' stand, with no decimal point inserted here.
     ''' </summary>
     Public Sub GetWeighingMethod2Item(ByVal sWeighingCode As String)
-        iWeightInputBarcode = sWeighingCode
+        sWeightInputBarcode = sWeighingCode
 
         Try
             Dim curVal As [String]

@@ -886,14 +886,14 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
     'my own group by multiple dataset 
     Private Function GroupByMultiple(ByVal sGroupByColumns As String(), ByVal sAggregateColumn As String, ByVal dtSourceTable As DataTable) As DataTable
         Using dv As New DataView(dtSourceTable)
-            Dim sGroupByDataTable As DataTable = dv.ToTable(True, sGroupByColumns)
-            sGroupByDataTable.Columns.Add("Sum", GetType(Decimal))
-            sGroupByDataTable.Columns.Add("SumBalance", GetType(Decimal))
+            Dim dtGroupBy As DataTable = dv.ToTable(True, sGroupByColumns)
+            dtGroupBy.Columns.Add("Sum", GetType(Decimal))
+            dtGroupBy.Columns.Add("SumBalance", GetType(Decimal))
 
             Dim sExpression As String
             Dim drDestinationRow As DataRow()
             sExpression = String.Format("{0}<>''", sGroupByColumns)
-            drDestinationRow = sGroupByDataTable.Select(sExpression)
+            drDestinationRow = dtGroupBy.Select(sExpression)
 
             For Each dr As DataRow In drDestinationRow
                 Dim sFilterString As New StringBuilder
@@ -912,7 +912,7 @@ Public Class POSCarPromotionZ007Coupon : Inherits POSPromotionBase
                 dr.Item("Sum") = dtSourceTable.Compute(String.Format("Sum({0})", sAggregateColumn), sFilterString.ToString())
                 dr.Item("SumBalance") = dr.Item("Sum")
             Next
-            Return sGroupByDataTable
+            Return dtGroupBy
         End Using
     End Function
 

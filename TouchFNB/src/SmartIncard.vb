@@ -2090,7 +2090,7 @@ Public Class SmartIncard
                     ' holds encoded text. Double quotes are also removed from Notes before
                     ' encoding.
                     Dim SalesProductList As New SmartIncardManager.SalesProductList
-                    Dim iProductItem As String
+                    Dim sProductItem As String
 
                     With SalesProductList
                         .sk = System.Web.HttpUtility.UrlEncode(drDetail.Item("StockID")) '20210316
@@ -2106,12 +2106,12 @@ Public Class SmartIncard
                         .dc = drDetail.Item("Discount")
                         .rm = ""
                     End With
-                    iProductItem = Newtonsoft.Json.JsonConvert.SerializeObject(SalesProductList)
+                    sProductItem = Newtonsoft.Json.JsonConvert.SerializeObject(SalesProductList)
                     ' vc is set to the text "[]", which serialises as "vc":"[]". This replace
                     ' turns it into a real empty array, "vc":[]. Any other field whose value is
                     ' exactly "[]" would be changed the same way.
-                    iProductItem = Replace(iProductItem, """[]""", "[]")
-                    If vProductList <> "" Then vProductList = vProductList & "," & iProductItem Else vProductList = iProductItem
+                    sProductItem = Replace(sProductItem, """[]""", "[]")
+                    If vProductList <> "" Then vProductList = vProductList & "," & sProductItem Else vProductList = sProductItem
                 End If
             End If
         Next
@@ -2131,7 +2131,7 @@ Public Class SmartIncard
                     ' Only stock ID, price, absolute quantity and an empty remark are sent for
                     ' credit top-ups.
                     Dim CreditTopUpProductList As New SmartIncardManager.CreditTopUpProductList
-                    Dim iProductItem As String
+                    Dim sProductItem As String
 
                     With CreditTopUpProductList
                         .sk = System.Web.HttpUtility.UrlEncode(drDetail.Item("StockID")) '20210316
@@ -2139,9 +2139,9 @@ Public Class SmartIncard
                         .q = Math.Abs(drDetail.Item("UomQty"))
                         .rm = ""
                     End With
-                    iProductItem = Newtonsoft.Json.JsonConvert.SerializeObject(CreditTopUpProductList)
-                    iProductItem = Replace(iProductItem, """[]""", "[]")
-                    If vProductList <> "" Then vProductList = vProductList & "," & iProductItem Else vProductList = iProductItem
+                    sProductItem = Newtonsoft.Json.JsonConvert.SerializeObject(CreditTopUpProductList)
+                    sProductItem = Replace(sProductItem, """[]""", "[]")
+                    If vProductList <> "" Then vProductList = vProductList & "," & sProductItem Else vProductList = sProductItem
                 End If
             End If
         Next

@@ -279,10 +279,10 @@ Public Class SmartRMSManager
         Dim sReturn As String
         ' Convert.ToDecimal uses the current culture. A null string gives 0, but an empty or
         ' non-numeric string throws here, before any request is sent.
-        Dim sBalance As Decimal = Convert.ToDecimal(SAMBalance)
+        Dim dBalance As Decimal = Convert.ToDecimal(SAMBalance)
         ' "F" uses the culture's default number of decimal digits. With 2 digits, "12.5" becomes
         ' "12.50".
-        Dim TngBalance As String = sBalance.ToString("F")
+        Dim TngBalance As String = dBalance.ToString("F")
         FSmartRMS.BuildCommandInitTNGHostAuth(MsgCode, RefID, AuthCode, TngBalance, sRandom, sCryptogram, TrxDate.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture))
         Dim PostData As String = FSmartRMS.RMSCommandText
         Dim RMSWebURL As String = GetRMSURL(RMSModule.InitTNGHostAuth)

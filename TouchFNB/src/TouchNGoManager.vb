@@ -24,11 +24,11 @@ Public Class TouchNGoManager
         ' The PC name is the store ID with the TID appended directly after it.
         sPCName = SGReq.TNGStoreID + TID
 
-        Dim sCapLimit As Decimal
+        Dim dCapLimit As Decimal
         ' Parsing and formatting both follow the current culture, and only "." is stripped below.
-        sCapLimit = Convert.ToDecimal(CapLimit)
+        dCapLimit = Convert.ToDecimal(CapLimit)
 
-        Dim strCapLimit As String = sCapLimit.ToString("F")
+        Dim strCapLimit As String = dCapLimit.ToString("F")
 
         ' In T700 the amount comes last, after timestamp and PC name. Example: "250" becomes
         ' "250.00", then "000000025000".

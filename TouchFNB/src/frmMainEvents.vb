@@ -141,7 +141,7 @@ Partial Public Class frmMain
             ' barcode match.
             If isWeightItem And SDataTable.Rows.Count = 0 Then isWeightItem = False
 
-            ' This looks up iWeightInputBarcode, not sBarCode.
+            ' This looks up sWeightInputBarcode, not sBarCode.
             If SDataTable.Rows.Count = 0 And (DefaultSetting.sIsWeighing = "Y" Or DefaultSetting.sIsWeighingMethod2 = "Y") Then
                 SDataTable.Clear()
                 SQL = "Select a.Code,a.Barcode,a.Description,a.Description1,a.IsBaseUom,a.Cost,a.Uom,a.MinimumPrice, " & _
@@ -170,7 +170,7 @@ Partial Public Class frmMain
                     "and not exists (select AcStockid from AcInCardStockAs Where AcStockID = a.Code and AcStockUOMID = a.UOM) "
 
                 Dim SDA3 As New SqlClient.SqlDataAdapter(SQL, frmLogin.ConnectionString)
-                SDA3.SelectCommand.Parameters.AddWithValue("@BarCode", iWeightInputBarcode)
+                SDA3.SelectCommand.Parameters.AddWithValue("@BarCode", sWeightInputBarcode)
                 SDA3.Fill(SDataTable)
                 SDA3.Dispose()
 
