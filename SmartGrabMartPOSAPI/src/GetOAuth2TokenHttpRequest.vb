@@ -65,6 +65,8 @@ Public Class GetOAuth2TokenHttpRequest
         }
 
         Dim reqBodyText = JsonConvert.SerializeObject(reqBody)
+        ' The log keeps the request without the client secret.
+        Dim logReqBodyText = JsonConvert.SerializeObject(New GetOAuth2TokenRequestBody() With {.client_id = clientId, .grant_type = reqBody.grant_type, .scope = reqBody.scope})
 
         Dim response As HttpResponseMessage = Nothing
         Dim tokenResponse As GetOAuth2TokenResponse
@@ -80,7 +82,7 @@ Public Class GetOAuth2TokenHttpRequest
         If response Is Nothing Then
             Dim errMsg = "Response return is nothing/null. Unable to process web response."
             If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, String.Empty, JsonConvert.SerializeObject(reqBody), "", errMsg)
+                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, String.Empty, logReqBodyText, "", errMsg)
             End If
             Throw New SmartGrabMart_POSAPI_WebException($"Response return is nothing/null. Unable to process web response.", response)
         End If
@@ -89,7 +91,7 @@ Public Class GetOAuth2TokenHttpRequest
         If response IsNot Nothing AndAlso Not response.IsSuccessStatusCode Then
             Dim errMsg = $"Failed to GET OAuth2 Token. {CInt(response.StatusCode)} {response.ReasonPhrase}"
             If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, JsonConvert.SerializeObject(reqBody), "", errMsg)
+                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, logReqBodyText, "", errMsg)
             End If
             Throw New SmartGrabMart_POSAPI_WebException($"Failed to GET OAuth2 Token. {CInt(response.StatusCode)} {response.ReasonPhrase}", response)
         End If
@@ -106,14 +108,15 @@ Public Class GetOAuth2TokenHttpRequest
             ' The inner exception may be absent, so ?. keeps this message from failing.
             Dim exDesc = $"response body is not a valid JSON. See inner exception for detail.{vbCrLf}{ex.Message}{vbCrLf}{ex.InnerException?.Message}"
             If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, JsonConvert.SerializeObject(reqBody), "", exDesc)
+                LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, logReqBodyText, "", exDesc)
             End If
             Throw New SmartGrabMart_POSAPI_WebException($"response body is not a valid JSON. See inner exception for detail.", response, ex)
         End Try
-        ' The success entry logs the re-serialized reply, not the raw text, with an empty error
-        ' field.
+        ' The success entry logs the re-serialized reply without the access token, not the raw text,
+        ' with an empty error field.
         If Not String.IsNullOrEmpty(cashier) And Not String.IsNullOrEmpty(connectionString) Then
-            LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, JsonConvert.SerializeObject(reqBody), JsonConvert.SerializeObject(tokenResponse), "")
+            Dim loggedResponse = If(tokenResponse Is Nothing, Nothing, New GetOAuth2TokenResponse() With {.token_type = tokenResponse.token_type, .expires_in = tokenResponse.expires_in})
+            LogHelper.InsertGrabMartAPILog(connectionString, cashier, String.Empty, "GetOAuth2Token", url, response.StatusCode, logReqBodyText, JsonConvert.SerializeObject(loggedResponse), "")
         End If
 
         Return tokenResponse

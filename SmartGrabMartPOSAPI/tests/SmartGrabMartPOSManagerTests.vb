@@ -50,13 +50,17 @@ Public Class SmartGrabMartPOSManagerTests
     Public Async Function CallsWithACashierAndConnectionAreLoggedInThePosDatabase() As Task
         Dim port = SqlServer.Program.Start(0, Nothing, Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "TouchFNB", "src", "Database")), False)
         Dim cs = $"Data Source=127.0.0.1,{port};Initial Catalog=TouchPOS;User ID=sa;Password=sa"
-        Await api.GetOAuth2Token("client", "secret", "ADMIN", cs)
+        Dim token = (Await api.GetOAuth2Token("client", "secret", "ADMIN", cs)).access_token
         Await api.AcceptRejectOrder("GM-1001", AcceptanceOrderEnum.Accepted, "ADMIN", cs)
         Using cn As New Data.SqlClient.SqlConnection(cs), cmd As New Data.SqlClient.SqlCommand("Select APIName, Cashier, OrderID, StatusCode From SysLogGrabMartAPI", cn)
             cn.Open()
             Dim log As New Data.DataTable
             log.Load(cmd.ExecuteReader())
             Assert.Equal({"GetOAuth2Token ADMIN  200", "AcceptRejectOrder ADMIN GM-1001 200"}, log.Rows.Cast(Of Data.DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+            cmd.CommandText = "Select RequestData + ResponseData From SysLogGrabMartAPI Where APIName = 'GetOAuth2Token'"
+            Dim logged = CStr(cmd.ExecuteScalar())
+            Assert.DoesNotContain("""secret""", logged)
+            Assert.DoesNotContain(token, logged)
         End Using
     End Function
 
