@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Z004 tier pricing. Lines are grouped by stock, UOM, price-exclusive flag and default price. The
-''' cheapest tier whose Quantity the group reaches is applied to each line of that stock and UOM.
+''' cheapest tier whose Quantity the group reaches is applied to each line of that group.
 ''' Units are taken back from Z003 and Z005 where the tier is cheaper.
 ''' </summary>
 Public Class POSCarPromotionZ004TierPricing
@@ -175,7 +175,7 @@ Public Class POSCarPromotionZ004TierPricing
 
                     'Apply AMEND restriction
 
-                    drCheck = TargetStockList.Select("StockID='" & drCall.Item("StockID").ToString.Replace("'", "''") & "' And UOM='" & drCall.Item("UOM").ToString.Replace("'", "''") & "' And UOMQty > 0", "ItemNo DESC")
+                    drCheck = TargetStockList.Select("StockID='" & drCall.Item("StockID").ToString.Replace("'", "''") & "' And UOM='" & drCall.Item("UOM").ToString.Replace("'", "''") & "' And IsPriceExclusive='" & drCall.Item("IsPriceExclusive").ToString.Replace("'", "''") & "' And ItemPriceDefault='" & drCall.Item("ItemPriceDefault").ToString.Replace("'", "''") & "' And IsRefund='N' And UOMQty > 0", "ItemNo DESC")
 
                     ' Lines are taken by ItemNo descending.
                     For Each drEV As DataRow In drCheck

@@ -301,6 +301,23 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub TierPriceLeavesAPriceBookExcludedLineOfTheSameItemAlone()
+        S.Execute("Insert Into AcCarPromoHeader (BonusBuyNumber, BonusBuyDescription, BonusBuyProfile, StartDate, EndDate) Values " &
+                  "('TP2', 'Teh 3 at 2.00', 'Z004Tier', '" & Today.ToString("yyyy-MM-dd") & "', '" & Today.ToString("yyyy-MM-dd") & "')")
+        S.Execute("Insert Into AcCARPromoGetItems (BonusBuyNumber, AcStockID, AcStockUOMID, Quantity, DiscountType, DiscountValue) Values ('TP2', 'TEH', 'UNIT', 3, 'P', 2)")
+        Try
+            ' One Teh under an exclusive price book, then three at the ordinary price.
+            Scan("1002")
+            CType(F.BSAccsD.Current, DataRowView).Row("IsPriceExclusive") = "Y"
+            F.SetItem("1002", 3)
+            Assert.Equal({"Z004Tier 2 1.50"}, F.FNBDataSet.AcCSDPromotionType.Rows.Cast(Of DataRow).Select(Function(p) String.Format("{0} {1} {2:0.00}", p("AcPromotionSettingID"), p("ItemNo"), p("DiscountValue"))))
+        Finally
+            S.Execute("Delete From AcCARPromoGetItems")
+            S.Execute("Delete From AcCarPromoHeader")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HeldBillIsSavedUnderItsHoldNumberAndRetrievedToTheScreen()
         Scan("1001")
         Scan("1002")
