@@ -68,6 +68,11 @@ Public Class frmBuildItem
             request.Timeout = 30000
 
             Dim dataStream As Stream
+            If bSubmitType = 0 Then
+                dataStream = request.GetRequestStream()
+                dataStream.Write(postDataBytes, 0, postDataBytes.Length)
+                dataStream.Close()
+            End If
             Dim response As WebResponse = request.GetResponse()
             dataStream = response.GetResponseStream()
             Dim reader As New StreamReader(dataStream)

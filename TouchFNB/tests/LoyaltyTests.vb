@@ -359,4 +359,14 @@ Public Class LoyaltyTests
 
         Assert.Equal("14", CStr(JObject.Parse(rms.DoInitStockRequest("R-2", "DIGI10", "1"))("respCode")))
     End Sub
+
+    <Fact>
+    Public Sub BuildItemPostSendsTheBodyItSigned()
+        LoyaltyFixture.Sql("Update AcRazerRMSStore Set MerchantTNGTerminalID = 'TNGT1', MerchantTNGSecretKey = @Key", "@Key", FuncLib.EncryptData(LoyaltyFixture.RmsKey))
+        Dim url = FuncLib.OpenSql("Select ServiceUrlSandbox From AcRazerRMSStore").Rows(0)(0).ToString & "/terminal/v1/tngreload/tngprofile"
+        Using f As New frmBuildItem
+            Dim reply = f.Submitrequest("{""referenceId"":""B-1""}", url, Date.UtcNow.ToString("yyyy-MM-ddTHH:mm:ssZ", Globalization.CultureInfo.InvariantCulture), False, True)
+            Assert.Equal("B-1", CStr(JObject.Parse(reply)("referenceId")))
+        End Using
+    End Sub
 End Class
