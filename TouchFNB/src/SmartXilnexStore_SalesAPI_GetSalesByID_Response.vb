@@ -52,7 +52,7 @@ Public Class SmartXilnexStore_SalesAPI_GetSalesByID_Response_Data_Collections
     ''' </summary>
     Public Property paymentDate As String
     Public Property isVoid As Boolean
-    Public Property creditCardRate As Integer
+    Public Property creditCardRate As Double
     Public Property siteId As Integer
     Public Property cardAppCode As String
     Public Property cardType As String

@@ -274,6 +274,23 @@ Public Class LoyaltyTests
     End Sub
 
     <Fact>
+    Public Sub XilnexSaleWhosePaymentHasAFractionalCardRateIsReadBack()
+        Dim server As New Global.XilnexServer("A7", "T7", "U7")
+        Dim port = FreePort()
+        server.Start(port)
+        Try
+            server.Sales("701") = JObject.Parse("{""id"":""701"",""status"":""Completed"",""collections"":[{""id"":""702"",""amount"":10.5,""method"":""VISA"",""creditCardRate"":1.5}]}")
+            Dim store As New SmartXilnexStore With {.XilnexAPIUrl = $"http://127.0.0.1:{port}/logic/v2", .XilnexAPIKeyAppID = "A7", .XilnexAPIKeyToken = "T7", .XilnexAPIKeyAuth = "U7"}
+            Dim reply As SmartXilnexStore_SalesAPI_GetSalesByID_Response = Nothing
+            Dim json = "", err = ""
+            Assert.True(New SmartXilnexManager(store).DoSalesAPI_GetSalesByID(New SmartXilnexStore_SalesAPI_GetSalesByID_Params With {.id = "701"}, reply, json, err), err)
+            Assert.Equal(1.5, reply.data.sale.collections(0).creditCardRate)
+        Finally
+            server.Stop()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RazerProductSetUpInItsTableIsListedUnderItsProviderReservedAndItsReloadPaidAndSaved()
         LoyaltyFixture.Sql("Insert Into AcRazerMerchantService (AcRazerMerchantServiceID, RMSCategory, RMSProvider, RMSProductCode, RMSProductName, TriggerAPI, Price) Values ('RMS-7', 'Reload', 'Digi', 'DIGI5', 'Digi RM5', 'StockReq', 5)")
         LoyaltyFixture.Sql("Insert Into AcStkAll (Code, Barcode, Description, Uom, IsBaseUom, Active, PosPrice, PriceGlobal, Cost, PosCost, MinimumPrice, Tax, IsEnablePOSScan, IsGiftWithPurchaseItem, NotAllowDiscount, StockIsSerialNumber, IsPoisonCCategoryItem) " &
