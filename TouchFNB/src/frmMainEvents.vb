@@ -987,8 +987,9 @@ Partial Public Class frmMain
             UndoNewSales()
         Finally
             ' This runs on every exit from Try, including the Exit Sub statements inside it. The
-            ' exits before Try leave bIsLalamoveSetItem set.
+            ' exits before Try leave bIsLalamoveSetItem and the scanned weighing code set.
             bIsLalamoveSetItem = False
+            sWeightInputBarcode = ""
         End Try
 
     End Sub

@@ -731,4 +731,24 @@ Public Class SellingTests
         Assert.Equal(1D, CDec(CType(F.BSAccsD.Current, DataRowView).Row("UomQty")))
     End Sub
 
+    <Fact>
+    Public Sub MenuButtonOfAnInactiveItemAfterAScanWithWeighingOnAddsNoLine()
+        ' Item 1002 is no longer active but still has its menu button.
+        DefaultSetting.sIsWeighing = "Y"
+        DefaultSetting.iWeightPrefixFrom = 1 : DefaultSetting.iWeightPrefixTo = 2 : DefaultSetting.sWeightPrefixQty = "21" : DefaultSetting.sWeightPrefixAmt = "22"
+        S.Execute("Update AcStkAll Set Active = 'N' Where Barcode = '1002'")
+        Dim tag As Object = F.btnItem1.Tag
+        Try
+            Scan("1001")
+            F.btnItem1.Tag = "1002"
+            Raise("btnItem1_Click", F.btnItem1, EventArgs.Empty)
+            Assert.Equal({"1001"}, F.FNBDataSet.AcCSD.Rows.Cast(Of DataRow).Select(Function(d) d("BarCode").ToString))
+            Assert.Equal(10D, CDec(Sale("Amount")))
+        Finally
+            F.btnItem1.Tag = tag
+            S.Execute("Update AcStkAll Set Active = 'Y' Where Barcode = '1002'")
+            DefaultSetting.sIsWeighing = ""
+        End Try
+    End Sub
+
 End Class
