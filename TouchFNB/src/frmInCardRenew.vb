@@ -187,7 +187,15 @@ Public Class frmInCardRenew
                     frmMain.bIsSmartInCardRenew = False
                     Me.Cursor = Cursors.Default
                     MyBase.Dispose()
+                Else
+                    ShowWaitDialog("Not Able to connect to the server, InCard Renewal Failed.", True, "")
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
                 End If
+            Else
+                ShowWaitDialog("Not Able to connect to the server, InCard Renewal Failed.", True, "")
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End If
         Catch ex As Exception
             frmMain.bIsSmartInCardRenew = False
@@ -195,8 +203,8 @@ Public Class frmInCardRenew
             CatchError(99010, "INCard Process Error.", ex.Message)
             MyBase.Dispose()
         End Try
-        ' This runs on success, after an exception, and when the balance result or session code is
-        ' empty. The card-not-found and declined-confirmation exits return before it.
+        ' This runs on success and after an exception. The card-not-found, declined-confirmation,
+        ' failed-login and empty-balance exits return before it, leaving the renewal form open.
         frmIncardCustomer.Dispose()
     End Sub
 

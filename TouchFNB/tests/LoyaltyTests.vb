@@ -213,6 +213,31 @@ Public Class LoyaltyTests
     End Sub
 
     <Fact>
+    Public Sub RenewalThatCannotReachTheCardServerSaysSoAndLeavesTheMemberScreenOpen()
+        Dim customer = TouchFNB.My.MyProject.Forms.frmIncardCustomer
+        Dim url = FuncLib.OpenSql("Select InCardAPIEndPointUrl From SysSetting").Rows(0)(0).ToString
+        LoyaltyFixture.Sql("Update SysSetting Set InCardAPIEndPointUrl = 'http://127.0.0.1:1/'")
+        Main.NewSmartInCard.SesCode = ""
+        Dim said As New List(Of String)
+        Dim answer As EventHandler = Sub()
+                                         For Each d In Windows.Forms.Application.OpenForms.OfType(Of frmDialog)().Where(Function(x) x.Visible).ToList() : said.Add(d.lblText.Text) : d.DialogResult = Windows.Forms.DialogResult.OK : Next
+                                     End Sub
+        AddHandler Windows.Forms.Application.Idle, answer
+        Try
+            Using f As New frmInCardRenew
+                f.txtIncardNo.Text = "IC7022" : f.edtRenewYear.Text = "1"
+                f.GetType().GetMethod("btnRenewNow_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.btnRenewNow, EventArgs.Empty})
+                Assert.Equal({"Not Able to connect to the server, InCard Renewal Failed."}, said)
+                Assert.Equal(Windows.Forms.Cursors.Default, f.Cursor)
+                Assert.False(customer.IsDisposed)
+            End Using
+        Finally
+            RemoveHandler Windows.Forms.Application.Idle, answer
+            LoyaltyFixture.Sql("Update SysSetting Set InCardAPIEndPointUrl = @Url", "@Url", url)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EmailAndAddressReachTheCardAsKeyedIn()
         Dim m = Member("IC7021", 0D)
         Dim sm = LoggedIn()
