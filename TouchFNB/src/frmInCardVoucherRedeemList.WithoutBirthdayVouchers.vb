@@ -307,8 +307,9 @@ Public Class frmInCardVoucherRedeemList
     ''' <summary>
     ''' Works in two passes. The first pass checks every selected voucher with the card service and
     ''' collects failures. The second pass writes payments or coupon discounts, and it runs only
-    ''' when nothing failed, so a failed check leaves the bill untouched. A limit or repeat check in
-    ''' the second pass exits after earlier vouchers in the pass are already applied.
+    ''' when nothing failed, so a failed check leaves the bill untouched. The batch limit and a
+    ''' repeated serial coupon are checked in the first pass too, so neither leaves a selection half
+    ''' applied.
     ''' </summary>
     Private Sub btnApply_Click(sender As Object, e As EventArgs) Handles btnApply.Click
         'ApplyVoucher
@@ -353,6 +354,11 @@ Public Class frmInCardVoucherRedeemList
                 ' against NetAmount + CentBalance only.
                 If dVal(i)("Status") = "BALANCE" Or dVal(i)("Status") = "COMPLETE" Then
                     If dVal(i)("voucherType").ToString = "COUPON" Then
+                        ' A serial coupon already on the bill is refused before anything is applied.
+                        If dVal(i)("VType").ToString = "SERIAL" AndAlso frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007' And PromotionPlanID='" + dVal(i)("BonusBuyNumber").ToString.Replace("'", "''") + "' And PromotionBatchID='" + dVal(i)("voucherNo").ToString.Replace("'", "''") + "'").Length > 0 Then
+                            FuncLib.ShowWaitDialog("Cannot Redeem Same Coupon Number.", True, "")
+                            Exit Sub
+                        End If
                         Dim dz007perset As Decimal = 0.0
                         Dim drZ007() As DataRow = frmMain.FNBDataSet.AcCSDPromotionType.Select("AcPromotionSettingID='Z007'")
                         For Each drUpdateZ007 As DataRow In drZ007
@@ -389,6 +395,26 @@ Public Class frmInCardVoucherRedeemList
                     Else
                         If dVal(i)("minSpendAmount") > rowProgram("NetAmount") + rowProgram("CentBalance") Then
                             sNotSuff.Add(voucherno)
+                        End If
+
+                        ' The per-transaction batch limit is checked here too, counting existing
+                        ' payment lines and earlier selections, so nothing is applied when exceeded.
+                        If CInt(dVal(i)("RedeemLimitPerTrx")) <> 0 Then
+                            Dim BatchNum As Integer = 0
+                            For Each rowCPayment As DataRow In frmPayment.FNBDataSet.AcCSMPayment.Rows
+                                If rowCPayment.Item("BatchID").ToString() = dVal(i)("BatchID").ToString() Then
+                                    BatchNum = BatchNum + 1
+                                End If
+                            Next
+                            For j As Integer = 0 To i - 1
+                                If (dVal(j)("Status") = "BALANCE" Or dVal(j)("Status") = "COMPLETE") AndAlso dVal(j)("voucherType").ToString() <> "COUPON" AndAlso dVal(j)("BatchID").ToString() = dVal(i)("BatchID").ToString() Then
+                                    BatchNum = BatchNum + 1
+                                End If
+                            Next
+                            If BatchNum >= CInt(dVal(i)("RedeemLimitPerTrx")) Then
+                                FuncLib.ShowWaitDialog("Redeemed Voucher Exceeded Max Redemption Limit.", True, "")
+                                Exit Sub
+                            End If
                         End If
                     End If
 
