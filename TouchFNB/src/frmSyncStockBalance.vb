@@ -23,6 +23,10 @@ Public Class frmSyncStockBalance
         Dim cmd As New SmartIMSConnectionLib.SmartCommand("Select AcCompanyID From AcLocation Where AcLocationID=@AcLocationID#s")
         cmd.SetParameter("AcLocationID", DefaultSetting.sDefaultCounter)
         Dim dt As DataTable = cmd.ExecuteDataTable(msg)
+        If msg.Count > 0 Then
+            CatchError(99000, "Query-Error", msg.Text)
+            Exit Sub
+        End If
         Dim sCompanyID As String
         If dt.Rows.Count > 0 Then
             sCompanyID = dt.Rows(0).Item(0).ToString
@@ -51,6 +55,10 @@ Public Class frmSyncStockBalance
             acCmd.SetParameter("AcLocationID", DefaultSetting.sDefaultCounter)
 
             FinTb = acCmd.ExecuteDataTable(msg)
+            If msg.Count > 0 Then
+                CatchError(99000, "Query-Error", msg.Text)
+                Exit Sub
+            End If
             If FinTb.Rows.Count > 0 Then
                 For i As Integer = 0 To FinTb.Rows.Count - 1
                     ProgressPanel.Description = "Synchronize Stock balance Record " & (i + 1).ToString & " of " & FinTb.Rows.Count.ToString

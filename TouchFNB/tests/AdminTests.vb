@@ -424,4 +424,27 @@ Public Class AdminTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub StockBalanceSyncThatTheBackOfficeCannotAnswerSaysSo()
+        Dim counter = FPos.Query("Select DownCounter From SysSetting").Rows(0)(0).ToString()
+        Using server = StartBackOffice()
+            Try
+                ' The back office's database here holds the counter's location but no stock balances by location (AcStockBalanceLocation), so the balance query fails there.
+                FPos.Execute("Update SysSetting Set DownCounter = 'KL01'; Insert Into AcLocation (AcCompanyID, AcLocationID) Values ('CO1', 'KL01')")
+                FPos.Run(Sub()
+                             DefaultSetting.DefaultValue()
+                             Using f As New frmSyncStockBalance
+                                 f.Show()
+                                 Click(f, "btnSyncNow_Click", f.btnSyncNow)
+                             End Using
+                         End Sub)
+                Assert.Contains(FPos.Messages, Function(m) m.StartsWith("frmErrorDialog") AndAlso m.Contains("Query-Error") AndAlso m.Contains("AcStockBalanceLocation"))
+            Finally
+                FPos.Execute("Delete From AcLocation Where AcLocationID = 'KL01'; Update SysSetting Set DownCounter = '" & counter & "'")
+                FPos.Run(Sub() DefaultSetting.DefaultValue())
+                server.Kill()
+            End Try
+        End Using
+    End Sub
+
 End Class
