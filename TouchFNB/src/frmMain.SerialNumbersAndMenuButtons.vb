@@ -470,8 +470,8 @@ Partial Public Class frmMain
     Private Sub MenuTypeButtonClick(sender As Object, e As System.EventArgs)
         Dim oButton As MenuTypeButton = CType(sender, MenuTypeButton)
 
-        ' The statement has no WHERE clause, so every SysTerminalSetting row gets this menu.
-        ExecSQL("Update SysTerminalSetting Set Menu =" & stQuotedStr(oButton.MenuCode))
+        ' Only this terminal's SysTerminalSetting row gets this menu.
+        ExecSQL("Update SysTerminalSetting Set Menu =" & stQuotedStr(oButton.MenuCode) & " Where Terminal = " & stQuotedStr(DefaultSetting.sTerminal))
         DefaultSetting.sMenu = oButton.MenuCode
         SetCategoryMenu(oButton.MenuCode, btnModifier.Text)
         ' Simulates a click on the first category so that the item grid shows the new menu at

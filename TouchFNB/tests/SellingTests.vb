@@ -751,4 +751,18 @@ Public Class SellingTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MenuButtonPickedOnOneTerminalLeavesAnotherTerminalsMenu()
+        S.Execute("Delete From SysTerminalSetting Where Terminal In ('T1', 'T2')")
+        S.Execute("Insert Into SysTerminalSetting (Terminal, Printer, Menu) Values ('T1', '0', 'MAIN'), ('T2', '0', 'MAIN')")
+        Dim menu = DefaultSetting.sMenu
+        Try
+            Raise("MenuTypeButtonClick", New MenuTypeButton With {.MenuCode = "BAR"}, EventArgs.Empty)
+            Assert.Equal({"T1 BAR", "T2 MAIN"}, S.Query("Select Terminal, Menu From SysTerminalSetting Where Terminal In ('T1', 'T2') Order By Terminal").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString() & " " & r(1).ToString()))
+        Finally
+            DefaultSetting.sMenu = menu
+            S.Execute("Delete From SysTerminalSetting Where Terminal = 'T2'")
+        End Try
+    End Sub
+
 End Class
