@@ -21,9 +21,10 @@ Public Class frmResendKitchen
 
 
     Private Sub btnYes_Click(sender As Object, e As EventArgs) Handles btnYes.Click
-        ' With no printer listed, Current is Nothing and this throws outside the Try.
-        Dim dr As DataRow = CType(BSAcMultiPrinter.Current, DataRowView).Row
+        Dim dr As DataRow
         Try
+            ' With no printer listed, Current is Nothing and the error is shown below.
+            dr = CType(BSAcMultiPrinter.Current, DataRowView).Row
             ' Only this bill's rows for the chosen printer are set back to 'N', so other printers
             ' keep their flag. If PrintMulti throws, the reset to 'Y' is skipped.
             ExecSQL("Update AcCSD Set isPrint = 'N' Where DocumentNo = " & stQuotedStr(lblBillNo.Text) &

@@ -672,6 +672,29 @@ Public Class SellingTests
     End Sub
 
     <Fact>
+    Public Sub ResendKitchenWithNoNamedPrinterSaysSoAndLeavesTheHeldBillsSlipsAlone()
+        S.Execute("Delete From AcMultiPrinter")
+        S.Execute("Insert Into AcMultiPrinter (Code, PrinterDesc, PrinterName) Values ('1', 'Kitchen', '')")
+        Scan("1001")
+        S.Answers(GetType(frmHoldSaleOption)) = Sub(frm) frm.DialogResult = DialogResult.No
+        Raise("btnHold_Click", F.btnHold, EventArgs.Empty)
+        Dim heldNo = F.sHoldDocNo
+        S.Execute("Update AcCSD Set Printer = '1', IsPrint = 'Y' Where DocumentNo = '" & heldNo & "'")
+
+        ' No printer has a name, so the resend screen lists none when Send is pressed.
+        S.Answers(GetType(frmResendKitchen)) = Sub(frm) Raise(frm, "btnYes_Click", Nothing, EventArgs.Empty)
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.BSOpenSales.Position = r.BSOpenSales.Find("DocumentNo", heldNo)
+                                               Raise(r, "btnResendKitchen_Click", r.btnResendKitchen, EventArgs.Empty)
+                                               r.Close()
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Assert.Contains(S.Dialogs, Function(d) d.Contains("Error Resend Order to Kitchen Printers"))
+        Assert.Equal({"Y"}, S.Query("Select IsPrint From AcCSD Where DocumentNo = '" & heldNo & "'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+    End Sub
+
+    <Fact>
     Public Sub ScaleLabelBarcodeSellsItsItemByTheWeightOnTheLabel()
         ' Labels "21" + item barcode + the weight in grams: 21 1001 01250 is 1.25 kg of item 1001.
         DefaultSetting.sIsWeighing = "Y"
