@@ -116,11 +116,14 @@ Public Class frmSarawakPay
             Dim createOrderTask = New Task(Of BarCodePaymentAction_CreateOrder_Response)(Function()
                                                                                              ' Start Create Order Task
 
-                                                                                             lbl_timeOutTimer.Text = TIMEOUT_SECONDS
                                                                                              ' The countdown starts inside the task body, so it
                                                                                              ' only begins once the task actually runs, not when
-                                                                                             ' it is created.
-                                                                                             _CreateOrdertimer.StartTimer()
+                                                                                             ' it is created; the label and timer are set on the
+                                                                                             ' screen's own thread.
+                                                                                             Me.Invoke(New MethodInvoker(Sub()
+                                                                                                                             lbl_timeOutTimer.Text = TIMEOUT_SECONDS
+                                                                                                                             _CreateOrdertimer.StartTimer()
+                                                                                                                         End Sub))
 
                                                                                              Return sPayService.DoPayment(orderNo, ReqTerminalID, customerToken, amountDouble)
                                                                                          End Function, _cancellationToken)

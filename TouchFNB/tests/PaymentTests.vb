@@ -759,4 +759,24 @@ Public Class PaymentTests
         Assert.Equal(0, s.Sale.Rows.Count)
         Assert.Equal(0, s.Lines.Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub SarawakPayCountdownIsShownFromTheScreensOwnThread()
+        AddPaymentType("SARAWAKPAY", "SARAWAKPAY", 1)
+        Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
+        NewSale(8D)
+        ' Controls touched from another thread than their own then fail, as under a debugger.
+        Control.CheckForIllegalCrossThreadCalls = True
+        SarawakPayAPI.SarawakPayManager.Approve = True
+        Try
+            Pay(Tender("SARAWAKPAY", ""))
+        Finally
+            SarawakPayAPI.SarawakPayManager.Approve = False
+            Control.CheckForIllegalCrossThreadCalls = False
+        End Try
+        Assert.DoesNotContain(mDialogs, Function(d) d.Contains("Cross-thread"))
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal("SARAWAKPAY", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+    End Sub
 End Class
