@@ -187,7 +187,7 @@ Public Class frmSarawakPayPaymentWaitConfirmation
 
                                             Me.Close()
 
-                                        End Sub, TaskContinuationOptions.ExecuteSynchronously)
+                                        End Sub, CancellationToken.None, TaskContinuationOptions.ExecuteSynchronously, TaskScheduler.FromCurrentSynchronizationContext)
 
                 taskCancel.Start()
 
