@@ -115,8 +115,8 @@ Public Class frmSarawakPayPaymentWaitConfirmation
                                        _SarawakPayLogger.LogSarawakPayErrorHandling(ex, "SPay Query Failed")
                                        FuncLib.CatchError(97100, "Error in SarawakPay Query transaction.", ex.ToString)
                                        Me.Close()
-                                   End Sub,
-                                       TaskContinuationOptions.OnlyOnFaulted)
+                                   End Sub, CancellationToken.None,
+                                       TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext)
 
             taskQuery.Start()
 
