@@ -366,7 +366,7 @@ Public Class frmSarawakPay
             cancelTask.ContinueWith(Sub(T)
                                         ProcessTimeoutCancelResponse(T.Result)
 
-                                    End Sub, TaskContinuationOptions.OnlyOnRanToCompletion)
+                                    End Sub, Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnRanToCompletion, TaskScheduler.FromCurrentSynchronizationContext)
 
             cancelTask.ContinueWith(Sub(T)
                                         Throw T.Exception
