@@ -142,8 +142,9 @@ Partial Public Class frmPayment
                     'we need to get in here to automatic choose PAYSYS.
                     'On the proper way, user need to choose card type at far beginning, so everything
                     'can work smoothly
-                    Dim psIndex As Integer = BsAcPayment.Find("AcPaymentType", "PAYSYS")
-                    Dim dr As DataRow = CType(BsAcPayment.Item(psIndex), DataRow)
+                    Dim psIndex As Integer = BsAcPayment.Find("PaymentType", "PAYSYS")
+                    Dim dr As DataRow = CType(BsAcPayment.Item(psIndex), DataRowView).Row
+                    cboPaymentType.SelectedIndex = psIndex
                     paymentCode = dr.Item("AcPaymentCode").ToString()
 
                 End If

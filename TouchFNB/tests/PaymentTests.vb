@@ -779,4 +779,24 @@ Public Class PaymentTests
         Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
         Assert.Equal("SARAWAKPAY", s.Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
     End Sub
+
+    <Fact>
+    Public Sub CardTerminalSaleTakenWithNoPaymentTypeChosenIsSettledAndAddedAsPaySys()
+        AddPaymentType("PAYSYS", "PAYSYS", 1)
+        NewSale(25.5D)
+        Dim approved = "R200" & "5123XXXXXXXX1234".PadRight(19) & "2812" & "00" & "AP1234" & "RRN000000001" & "000045" & "000007" & "CP" &
+            "TID00001" & "MID000000000001" & "".PadRight(14) & "".PadRight(16) & "CARD HOLDER".PadRight(26) & "02"
+        PayECRx32.ECR.Terminal = Function(command) approved
+        Try
+            ' The terminal sale is taken before any payment type is chosen on the screen.
+            Pay(Sub(screen)
+                    screen.txtPaymentAmount.Text = "25.50"
+                    screen.GetType().GetMethod("PaySysPayment", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, Nothing)
+                End Sub)
+        Finally
+            PayECRx32.ECR.Terminal = Nothing
+        End Try
+        Assert.Equal("PAYSYS", Saved().Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
+        Assert.Equal("PAYSYS", Query("SELECT AcPaymentCode FROM AcCSMPaymentSettle WHERE ApprovalCode = 'AP1234'").Rows.Cast(Of DataRow).Single()(0))
+    End Sub
 End Class
