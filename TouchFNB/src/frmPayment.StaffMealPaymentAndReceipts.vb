@@ -239,7 +239,8 @@ Partial Public Class frmPayment
             Dim sMemo As New StringBuilder
 
             For Each toolRow As DataRow In FNBDataSet.AcCSMPayment.Rows
-
+                ' A deleted line's values cannot be read; it is left out of the record.
+                If toolRow.RowState = DataRowState.Deleted Then Continue For
                 sMemo.Append("DocumentNo:" & toolRow("DocumentNo").ToString)
                 sMemo.Append(", ItemNo:" & toolRow("ItemNo").ToString)
                 sMemo.Append(", AcPaymentCode:" & toolRow("AcPaymentCode").ToString)

@@ -799,4 +799,20 @@ Public Class PaymentTests
         Assert.Equal("PAYSYS", Saved().Lines.Rows.Cast(Of DataRow).Single()("AcPaymentCode"))
         Assert.Equal("PAYSYS", Query("SELECT AcPaymentCode FROM AcCSMPaymentSettle WHERE ApprovalCode = 'AP1234'").Rows.Cast(Of DataRow).Single()(0))
     End Sub
+
+    <Fact>
+    Public Sub StaffMealPaymentThatFailsAfterASavedLineWasDeletedIsReported()
+        AddPaymentType("CASH", "CASH", 1)
+        NewSale(12.3D)
+        Pay(Tender("CASH", "5"),
+            Sub(screen)
+                ' The line is saved, as an approved member or card line is at once, and then deleted by the cashier.
+                screen.AcCSMPaymentTableAdapter.Update(screen.FNBDataSet.AcCSMPayment)
+                screen.GetType().GetMethod("btnDelete_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {Nothing, EventArgs.Empty})
+                ' The staff meal is paid with a password that no staff holds.
+                screen.txtCardNo2.Text = "0000"
+                screen.GetType().GetMethod("Payment", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(PaymentTypeButton)}, Nothing).Invoke(screen, {Nothing})
+            End Sub)
+        Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment(ByVal payment As PaymentTypeButton) - "))
+    End Sub
 End Class
