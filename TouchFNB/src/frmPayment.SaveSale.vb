@@ -601,6 +601,8 @@ Partial Public Class frmPayment
         Catch ex As Exception
             Dim sErrorPayment As New StringBuilder
             For Each Row1 As DataRow In Me.FNBDataSet.AcCSMPayment.Rows
+                ' A deleted line's values cannot be read; it is left out of the record.
+                If Row1.RowState = DataRowState.Deleted Then Continue For
                 sErrorPayment.Append("DocumentNo:" & Row1!DocumentNo.ToString)
                 sErrorPayment.Append(", ItemNo:" & Row1!ItemNo.ToString)
                 sErrorPayment.Append(", AcPaymentCode:" & Row1!AcPaymentCode.ToString)

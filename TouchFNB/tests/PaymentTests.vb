@@ -815,4 +815,25 @@ Public Class PaymentTests
             End Sub)
         Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment(ByVal payment As PaymentTypeButton) - "))
     End Sub
+
+    <Fact>
+    Public Sub PaymentThatFailsAfterASavedLineWasDeletedIsReported()
+        AddPaymentType("CASH", "CASH", 1)
+        NewSale(12.3D)
+        Pay(Tender("CASH", "5"),
+            Sub(screen)
+                ' The line is saved, as an approved member or card line is at once, and then deleted by the cashier.
+                screen.AcCSMPaymentTableAdapter.Update(screen.FNBDataSet.AcCSMPayment)
+                screen.GetType().GetMethod("btnDelete_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {Nothing, EventArgs.Empty})
+                ' The server cannot be reached when the payment lines are saved.
+                Dim conn = screen.AcCSMPaymentTableAdapter.Connection
+                screen.AcCSMPaymentTableAdapter.Connection = New SqlConnection("Data Source=127.0.0.1," & TouchPosDatabase.FreePort() & ";Initial Catalog=TouchPOS;User ID=sa;Password=sa;Connect Timeout=2")
+                Try
+                    screen.GetType().GetMethod("Payment", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, Type.EmptyTypes, Nothing).Invoke(screen, Nothing)
+                Finally
+                    screen.AcCSMPaymentTableAdapter.Connection = conn
+                End Try
+            End Sub)
+        Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment() - "))
+    End Sub
 End Class
