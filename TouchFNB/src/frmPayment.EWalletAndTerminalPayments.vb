@@ -450,6 +450,8 @@ Partial Public Class frmPayment
         Dim DifferenceAmount As Decimal = 0
         Dim HasAllowExceedPayment As Boolean = False
         For Each rowCSM As DataRow In FNBDataSet.AcCSMPayment.Rows
+            ' A deleted line's values cannot be read; it pays nothing.
+            If rowCSM.RowState = DataRowState.Deleted Then Continue For
             ' And/Or evaluate both sides, so the AcPayment lookup runs for every row even when
             ' DepositNo is empty. Only a row with a DepositNo that is CASH or allow-exceed sets
             ' HasAllowExceedPayment.

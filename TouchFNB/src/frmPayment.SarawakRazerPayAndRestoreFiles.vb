@@ -22,6 +22,8 @@ Partial Public Class frmPayment
         Dim pTotalCashAmt As Decimal = 0
 
         For Each row1 As DataRow In FNBDataSet.AcCSMPayment.Rows
+            ' A deleted line's values cannot be read; it pays nothing.
+            If row1.RowState = DataRowState.Deleted Then Continue For
             If row1("PaymentType").ToString = "CASH" Then
                 pTotalCashAmt += CDec(row1("Amount").ToString)
             ElseIf FuncLib.OpenSql("Select 1 from AcPayment where IsAllowExceedValue='Y' and  AcPaymentCode = " & FuncLib.stQuotedStr(row1("AcPaymentCode")) & " and PaymentType = " & FuncLib.stQuotedStr(row1("PaymentType"))).Rows.Count > 0 Then

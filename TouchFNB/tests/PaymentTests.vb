@@ -803,6 +803,7 @@ Public Class PaymentTests
     <Fact>
     Public Sub StaffMealPaymentThatFailsAfterASavedLineWasDeletedIsReported()
         AddPaymentType("CASH", "CASH", 1)
+        Exec("INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'STF', 'STF', 1)", DefaultSetting.sTerminal)
         NewSale(12.3D)
         Pay(Tender("CASH", "5"),
             Sub(screen)
@@ -835,5 +836,20 @@ Public Class PaymentTests
                 End Try
             End Sub)
         Assert.Contains(mDialogs, Function(d) d.StartsWith("Payment() - "))
+    End Sub
+
+    <Fact>
+    Public Sub SavedLineDeletedOnThePaymentScreenLeavesTheSaleToBePaidInFull()
+        AddPaymentType("CASH", "CASH", 1)
+        NewSale(12.3D)
+        Pay(Tender("CASH", "5"),
+            Sub(screen)
+                screen.AcCSMPaymentTableAdapter.Update(screen.FNBDataSet.AcCSMPayment)
+                screen.GetType().GetMethod("btnDelete_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {Nothing, EventArgs.Empty})
+            End Sub,
+            Tender("CASH", "20"))
+        Dim s = Saved()
+        Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.Equal(20D, CDec(s.Lines.Rows.Cast(Of DataRow).Single()("Amount")))
     End Sub
 End Class
