@@ -177,8 +177,8 @@ Partial Public Class frmO2OEComOnlineOrder
             SmartO2OEComOnlineOrderList.DoCountItem()
 
         Catch ex As Exception
-            ' On failure the timer is stopped and disabled, so automatic refresh ends after the
-            ' error is shown once.
+            ' On failure the timer is stopped and disabled; with auto refresh on, TimerCheckSelectedRow
+            ' starts it again once no row is selected and no action runs, as after a refresh that succeeds.
             TimerRefresh.Stop()
             TimerRefresh.Enabled = False
 
