@@ -89,9 +89,9 @@ Partial Public Class frmPayment
     End Property
     Public IsCardPayment As Boolean = False
     ''' <summary>
-    ''' Adds the bank charge typed on the screen to mNetAmount, then refreshes the cash-dependent
-    ''' display. Both text boxes are read with CDec, so empty or non-numeric text raises an
-    ''' exception instead of counting as zero.
+    ''' Adds the bank charge shown on the screen (txtBankCharges) to mNetAmount, then refreshes the
+    ''' cash-dependent display. Both branches read it with CDec, so empty or non-numeric text raises
+    ''' an exception instead of counting as zero.
     ''' </summary>
     Public Sub CalcAfterBankCharge()
         Dim _NetAmount As Decimal
@@ -100,7 +100,7 @@ Partial Public Class frmPayment
         If DefaultSetting.sIsRoundCent = "Y" Then
             ' The sum is passed to stRoundCent as a string, so the charge plus net amount is
             ' formatted before rounding.
-            _NetAmount = FuncLib.stRoundCent((CDec(txtBankCharges2.Text) + mNetAmount).ToString())
+            _NetAmount = FuncLib.stRoundCent((CDec(txtBankCharges.Text) + mNetAmount).ToString())
         Else
             ' Unrounded example: a charge of 1.50 with mNetAmount 20.00 gives 21.50.
             _NetAmount = CDec(txtBankCharges.Text) + mNetAmount

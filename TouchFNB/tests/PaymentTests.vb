@@ -852,4 +852,22 @@ Public Class PaymentTests
         Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
         Assert.Equal(20D, CDec(s.Lines.Rows.Cast(Of DataRow).Single()("Amount")))
     End Sub
+
+    <Fact>
+    Public Sub RefundOfABillWithABankChargeTakesTheChargeIntoItsNetAmountWithCentRounding()
+        AddPaymentType("CASH", "CASH", 1)
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        Dim sale = NewSale(-20D)
+        sale("RefundReceiptNo") = "CS099" : sale("BankCharges") = -1.5D : sale("BankChargesType") = "Card"
+        DefaultSetting.sIsRoundCent = "Y"
+        main.bRefund = True
+        Dim netAmount = 0D
+        Try
+            Pay(Sub(screen) netAmount = screen.mNetAmount)
+        Finally
+            main.bRefund = False
+            DefaultSetting.DefaultValue()
+        End Try
+        Assert.Equal(-21.5D, netAmount)
+    End Sub
 End Class
