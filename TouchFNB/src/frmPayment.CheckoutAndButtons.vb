@@ -500,10 +500,6 @@ Partial Public Class frmPayment
 
         If iTimer < 0 Then
             btnAutoClose_Click(Nothing, Nothing)
-            frmMain.checkINCard_IsEnableNewTranPromptScanINCardMember()
-            If DefaultSetting.sIsSalesPerson = "Y" Then
-                frmMain.btnSalesPerson.PerformClick()
-            End If
         End If
     End Sub
 
