@@ -531,6 +531,7 @@ Partial Public Class frmPayment
 #End Region
 
     Private Sub btnAutoClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAutoClose.Click
+        TimerClose.Enabled = False
         frmMain.EnableDisplay(False)
         CustomerDisplay(DefaultSetting.sDisplay1, DefaultSetting.sDisplay2)
         MyBase.Dispose()

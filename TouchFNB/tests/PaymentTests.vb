@@ -74,6 +74,8 @@ Public Class PaymentTests
                     Try
                         If mSteps.Count > 0 Then
                             mSteps.Dequeue()(screen)
+                        ElseIf screen.TimerClose.Enabled Then
+                            ' A paid screen that counts down to its close is left to close itself.
                         Else
                             screen.btnCancel.PerformClick()
                             If Not screen.IsDisposed Then screen.Close()
@@ -869,5 +871,26 @@ Public Class PaymentTests
             DefaultSetting.DefaultValue()
         End Try
         Assert.Equal(-21.5D, netAmount)
+    End Sub
+
+    <Fact>
+    Public Sub PaidScreenClosesWhenItsCountdownRunsOutAndStopsCounting()
+        AddPaymentType("CASH", "CASH", 1)
+        DefaultSetting.sIsPayClose = "Y"
+        NewSale(12.3D)
+        Dim paid As frmPayment = Nothing
+        Try
+            ' The paid screen counts down from its last second, and closes on the next tick.
+            Pay(Tender("CASH", "20"), Sub(screen)
+                                          paid = screen
+                                          GetType(frmPayment).GetField("iTimer", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(screen, 0)
+                                      End Sub)
+        Finally
+            DefaultSetting.DefaultValue()
+        End Try
+        Assert.Equal("C", Saved().Sale.Rows.Cast(Of DataRow).Single()("Status"))
+        Assert.True(paid.IsDisposed)
+        Assert.False(paid.TimerClose.Enabled)
+        Assert.True(TouchFNB.My.MyProject.Forms.frmMain.Enabled)
     End Sub
 End Class
