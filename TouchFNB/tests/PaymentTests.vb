@@ -271,6 +271,14 @@ Public Class PaymentTests
                End Sub
     End Function
 
+    ''' <summary>A step: the payment lines are saved, as an approved member or card line is at once, and the current one is deleted by the cashier.</summary>
+    Private Shared Function DeleteSavedLine() As Action(Of frmPayment)
+        Return Sub(screen)
+                   screen.AcCSMPaymentTableAdapter.Update(screen.FNBDataSet.AcCSMPayment)
+                   screen.GetType().GetMethod("btnDelete_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {Nothing, EventArgs.Empty})
+               End Sub
+    End Function
+
     ''' <summary>The saved sale and its payment lines.</summary>
     Private Shared Function Saved() As (Sale As DataTable, Lines As DataTable)
         Return (Query("SELECT DocumentNo, Status, Cash, Card, Other, Change FROM AcCSM"), Query("SELECT AcPaymentCode, PaymentType, Amount FROM AcCSMPayment ORDER BY Amount"))
@@ -808,10 +816,8 @@ Public Class PaymentTests
         Exec("INSERT INTO SysDocNo (Terminal, DocumentGroup, DocumentType, LastNumber) VALUES (@p0, 'STF', 'STF', 1)", DefaultSetting.sTerminal)
         NewSale(12.3D)
         Pay(Tender("CASH", "5"),
+            DeleteSavedLine(),
             Sub(screen)
-                ' The line is saved, as an approved member or card line is at once, and then deleted by the cashier.
-                screen.AcCSMPaymentTableAdapter.Update(screen.FNBDataSet.AcCSMPayment)
-                screen.GetType().GetMethod("btnDelete_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {Nothing, EventArgs.Empty})
                 ' The staff meal is paid with a password that no staff holds.
                 screen.txtCardNo2.Text = "0000"
                 screen.GetType().GetMethod("Payment", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(PaymentTypeButton)}, Nothing).Invoke(screen, {Nothing})
@@ -824,10 +830,8 @@ Public Class PaymentTests
         AddPaymentType("CASH", "CASH", 1)
         NewSale(12.3D)
         Pay(Tender("CASH", "5"),
+            DeleteSavedLine(),
             Sub(screen)
-                ' The line is saved, as an approved member or card line is at once, and then deleted by the cashier.
-                screen.AcCSMPaymentTableAdapter.Update(screen.FNBDataSet.AcCSMPayment)
-                screen.GetType().GetMethod("btnDelete_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {Nothing, EventArgs.Empty})
                 ' The server cannot be reached when the payment lines are saved.
                 Dim conn = screen.AcCSMPaymentTableAdapter.Connection
                 screen.AcCSMPaymentTableAdapter.Connection = New SqlConnection("Data Source=127.0.0.1," & TouchPosDatabase.FreePort() & ";Initial Catalog=TouchPOS;User ID=sa;Password=sa;Connect Timeout=2")
@@ -845,10 +849,7 @@ Public Class PaymentTests
         AddPaymentType("CASH", "CASH", 1)
         NewSale(12.3D)
         Pay(Tender("CASH", "5"),
-            Sub(screen)
-                screen.AcCSMPaymentTableAdapter.Update(screen.FNBDataSet.AcCSMPayment)
-                screen.GetType().GetMethod("btnDelete_ButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen, {Nothing, EventArgs.Empty})
-            End Sub,
+            DeleteSavedLine(),
             Tender("CASH", "20"))
         Dim s = Saved()
         Assert.Equal("C", s.Sale.Rows.Cast(Of DataRow).Single()("Status"))
