@@ -27,7 +27,7 @@ Public Class SmartMagento_ProductAPI_GetBulkProductByUpdatedDate_Product_Extensi
     Public Property item_id As Integer
     Public Property product_id As Integer
     Public Property stock_id As Integer
-    Public Property qty As Integer
+    Public Property qty As Decimal
     Public Property is_in_stock As Boolean
     Public Property is_qty_decimal As Boolean
     Public Property show_default_notification_message As Boolean
