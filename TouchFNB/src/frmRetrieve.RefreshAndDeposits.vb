@@ -171,9 +171,9 @@ Partial Public Class frmRetrieve
         ' Choosing No leaves printed lines flagged, so only unprinted add-ons go out. All lines
         ' are then set to 'Y', so a later No prints only items added after this reprint.
         If CheckUserAccess("10070") = False Then Exit Sub
-        Dim _dr As DataRow = CType(BSOpenSales.Current, DataRowView).Row
         If DefaultSetting.iHoldPrint > 0 Then
             If GridMainView1.RowCount > 0 Then
+                Dim _dr As DataRow = CType(BSOpenSales.Current, DataRowView).Row
                 If ShowConfirmDialog("Reprint All Items?" & Environment.NewLine & "Yes - All Items" & Environment.NewLine & "No - Latest Add On Items") = Windows.Forms.DialogResult.Yes Then
                     ExecSQL("Update AcCSD Set IsPrint='N' Where DocumentNo=" + stQuotedStr(_dr("DocumentNO").ToString))
                 End If

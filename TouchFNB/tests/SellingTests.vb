@@ -788,4 +788,26 @@ Public Class SellingTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ReprintOrderListWithNoBillListedDoesNothing()
+        F.dtUserAccess.Rows.Add(10070, "Reprint Order List")
+        Dim failure As Exception = Nothing
+        ' No quotation is held, so the list shows no bill.
+        S.Answers(GetType(frmRetrieve)) = Sub(frm)
+                                               Dim r = CType(frm, frmRetrieve)
+                                               r.rbQuotation.Checked = True
+                                               Raise(r, "btnRefresh_Click", r.btnRefresh, EventArgs.Empty)
+                                               Try
+                                                   Raise(r, "btnReprintOrderList_Click", r.btnReprintOrderList, EventArgs.Empty)
+                                               Catch ex As Exception
+                                                   failure = ex.InnerException
+                                               End Try
+                                               ' The screen (one for the program) goes back to the held bills.
+                                               r.rbHoldSales.Checked = True
+                                               r.Close()
+                                           End Sub
+        Raise("btnRetrieve_Click", F.btnRetrieve, EventArgs.Empty)
+        Assert.Null(failure)
+    End Sub
+
 End Class
