@@ -105,7 +105,7 @@ Public Class SmartSPPManager
             {"secret", SPPClientSecret}
         }
             ' The token call sends no bearer token, only the "cust1" tenant header.
-            Dim responseBody As String = SendPostRequest(GetTokenEndpoint, requestBody, billNumber, "", "cust1")
+            Dim responseBody As String = SendPostRequest(SPPGetTokenEndPoint, requestBody, billNumber, "", "cust1")
             Dim responseObject As JObject = JObject.Parse(responseBody)
 
             If responseObject.ContainsKey("payload") Then
@@ -135,7 +135,7 @@ Public Class SmartSPPManager
             {"LocationID", DefaultSetting.sUpCounter}
                 }
 
-            Dim responseBody As String = SendPostRequest(QRImageEndpoint, requestBody, billNumber, BearerToken, "cust1")
+            Dim responseBody As String = SendPostRequest(SPPRHBDuitNowQRImageEndPoint, requestBody, billNumber, BearerToken, "cust1")
             Dim responseObject As JObject = JObject.Parse(responseBody)
 
             ' Check if "payload" exists and extract "qrCode"
@@ -168,7 +168,7 @@ Public Class SmartSPPManager
         }
 
             ' Authorization comes from BearerToken, which GetToken sets.
-            Dim responseBody As String = SendPostRequest(QRStatusInquiryEndpoint, requestBody, billNumber, BearerToken, "cust1")
+            Dim responseBody As String = SendPostRequest(SPPRHBDuitNowQRTransactionInquiryEndPoint, requestBody, billNumber, BearerToken, "cust1")
             Dim responseObject As JObject = JObject.Parse(responseBody)
             If responseObject.ContainsKey("payload") Then
                 Dim payload As JToken = responseObject("payload")
@@ -195,7 +195,7 @@ Public Class SmartSPPManager
         Dim APIProvider = "RHBDTNOW API"
         Try
             Dim RequestMethod As String = "POST"
-            Dim apiUrl As String = UATBaseUrl & endPoint
+            Dim apiUrl As String = SPPAPIBaseUrl & endPoint
 
             Using httpClient As New HttpClient() ' Ensure HttpClient is properly initialized
 
@@ -224,7 +224,7 @@ Public Class SmartSPPManager
             End Using
         Catch ex As Exception
             Dim requestJson As String = GetLogJson(requestBody)
-            Dim apiUrl As String = UATBaseUrl & endPoint
+            Dim apiUrl As String = SPPAPIBaseUrl & endPoint
             FuncLib.InsertIntegrationAPILog(APIProvider, billNumber, "POST", requestJson, "", ex.Message, apiUrl, False, "")
             ' This text is not JSON, so JObject.Parse throws in each caller and the failure lands
             ' in that caller's Catch.
@@ -245,9 +245,9 @@ Public Class SmartSPPManager
 
     Private Function SendGetRequest(endpoint As String, queryParams As Dictionary(Of String, String), token As String) As String
         Try
-            ' For example, endpoint "X" with {a:"1", b:"2"} gives UATBaseUrl & "X?a=1&b=2". An
+            ' For example, endpoint "X" with {a:"1", b:"2"} gives SPPAPIBaseUrl & "X?a=1&b=2". An
             ' empty dictionary leaves a trailing "?".
-            Dim url As String = UATBaseUrl & endpoint & "?" & String.Join("&", queryParams.Select(Function(kvp) $"{kvp.Key}={kvp.Value}"))
+            Dim url As String = SPPAPIBaseUrl & endpoint & "?" & String.Join("&", queryParams.Select(Function(kvp) $"{kvp.Key}={kvp.Value}"))
             Dim httpClient As New HttpClient()
             httpClient.DefaultRequestHeaders.Clear()
             ' Add headers
