@@ -138,7 +138,7 @@ Public Class SmartMagento_ProductAPI_AddNewProduct_Product_ExtensionAttributes_C
     Public Property category_id As String
 End Class
 Public Class SmartMagento_ProductAPI_AddNewProduct_Product_ExtensionAttributes_StockItem
-    Public Property qty As Integer
+    Public Property qty As Decimal
     Public Property is_in_stock As Boolean
 
     Public Sub New()

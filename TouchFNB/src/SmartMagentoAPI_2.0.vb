@@ -40,14 +40,14 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order_Items
    Public Property price_incl_tax As Decimal = 0
    Public Property product_id As Integer = 0
    Public Property product_type As String = String.Empty
-   Public Property qty_canceled As Integer = 0
-   Public Property qty_invoiced As Integer = 0
+   Public Property qty_canceled As Decimal = 0
+   Public Property qty_invoiced As Decimal = 0
    ''' <summary>
-   ''' Quantities are Integer properties, so each holds whole numbers only.
+   ''' Quantities are Decimal properties, so a product sold in decimal quantities keeps its fraction.
    ''' </summary>
-   Public Property qty_ordered As Integer = 0
-   Public Property qty_refunded As Integer = 0
-   Public Property qty_shipped As Integer = 0
+   Public Property qty_ordered As Decimal = 0
+   Public Property qty_refunded As Decimal = 0
+   Public Property qty_shipped As Decimal = 0
    Public Property quote_item_id As Integer = 0
    Public Property row_invoiced As Decimal = 0
    Public Property row_total As Decimal = 0

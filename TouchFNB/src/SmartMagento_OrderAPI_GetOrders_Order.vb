@@ -62,7 +62,7 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order
     Public Property tax_amount As Decimal
     Public Property total_due As Decimal
     Public Property total_item_count As Integer
-    Public Property total_qty_ordered As Integer
+    Public Property total_qty_ordered As Decimal
     Public Property updated_at As String
     Public Property weight As Decimal
     ''' <summary>
