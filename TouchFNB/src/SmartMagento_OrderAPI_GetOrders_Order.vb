@@ -84,16 +84,16 @@ Public Class SmartMagento_OrderAPI_GetOrders_Order
     ''' Never created by the constructor, so it is Nothing unless the JSON supplies it.
     ''' </summary>
     Public Property extension_attributes As SmartMagento_OrderAPI_GetOrders_Order_ExtensionAttributes
-    Public Property base_total_invoiced_cost As Integer
-    Public Property base_discount_canceled As Integer
-    Public Property base_shipping_canceled As Integer
+    Public Property base_total_invoiced_cost As Decimal
+    Public Property base_discount_canceled As Decimal
+    Public Property base_shipping_canceled As Decimal
     Public Property base_subtotal_canceled As Decimal
-    Public Property base_tax_canceled As Integer
+    Public Property base_tax_canceled As Decimal
     Public Property base_total_canceled As Decimal
-    Public Property discount_canceled As Integer
-    Public Property shipping_canceled As Integer
+    Public Property discount_canceled As Decimal
+    Public Property shipping_canceled As Decimal
     Public Property subtotal_canceled As Decimal
-    Public Property tax_canceled As Integer
+    Public Property tax_canceled As Decimal
     Public Property total_canceled As Decimal
 
     ''' <summary>
