@@ -277,9 +277,10 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                                     End If
 
                                     Dim aPromotionTypeRow() As DataRow = AcCsdPromotionType.Select("ItemNo='" & drStock("ItemNo").ToString & "' And AcPromotionSettingID='ADD ON'")
-                                    ' Only the first add-on discount per ItemNo is recorded. A
-                                    ' later promotion on the same line leaves the existing row and
-                                    ' its DiscountValue unchanged.
+                                    ' The first add-on discount per ItemNo makes its row. A later
+                                    ' promotion on the same line adds its discount to that row's
+                                    ' DiscountValue, and the line's per-unit discount becomes that
+                                    ' total over the line's discounted units.
                                     If aPromotionTypeRow.Length < 1 Then
                                         Dim drPromo As DataRow = AcCsdPromotionType.NewRow
                                         drPromo("DocumentNo") = drStock("DocumentNo").ToString
@@ -294,6 +295,9 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                                         drPromo("PromotionBatchID") = dr("AcPromotionAddOnPlanSchPromoMBatchID").ToString
                                         AcCsdPromotionType.Rows.Add(drPromo)
 
+                                    Else
+                                        aPromotionTypeRow(0)("DiscountValue") += drStock("DiscountQtyDisc") * itemBarcodeQty
+                                        drStock("DiscountQtyDisc") = aPromotionTypeRow(0)("DiscountValue") / drStock("StkDiscQty")
                                     End If
                                     itemBarcodeQty = 0
                                 Else
@@ -342,6 +346,9 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                                             drPromo("PromotionBatchID") = dr("AcPromotionAddOnPlanSchPromoMBatchID").ToString
                                             AcCsdPromotionType.Rows.Add(drPromo)
 
+                                        Else
+                                            aPromotionTypeRow(0)("DiscountValue") += drStock("DiscountQtyDisc") * (drStock("UOMQty") - drStock("StkDiscQty"))
+                                            drStock("DiscountQtyDisc") = aPromotionTypeRow(0)("DiscountValue") / drStock("UOMQty")
                                         End If
 
                                         ' Must run before StkDiscQty is set to UOMQty on the next
@@ -436,6 +443,9 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                                             drPromo("PromotionBatchID") = dr("AcPromotionAddOnPlanSchPromoMBatchID").ToString
                                             AcCsdPromotionType.Rows.Add(drPromo)
 
+                                        Else
+                                            aPromotionTypeRow(0)("DiscountValue") += drStock("DiscountQtyDisc") * itemBarcodeQty
+                                            drStock("DiscountQtyDisc") = aPromotionTypeRow(0)("DiscountValue") / drStock("StkDiscQty")
                                         End If
                                         itemBarcodeQty = 0
                                     Else
@@ -477,6 +487,9 @@ Public Class POSPromotionAddOn : Inherits POSPromotionBase
                                                 drPromo("PromotionBatchID") = dr("AcPromotionAddOnPlanSchPromoMBatchID").ToString
                                                 AcCsdPromotionType.Rows.Add(drPromo)
 
+                                            Else
+                                                aPromotionTypeRow(0)("DiscountValue") += drStock("DiscountQtyDisc") * (drStock("UOMQty") - drStock("StkDiscQty"))
+                                                drStock("DiscountQtyDisc") = aPromotionTypeRow(0)("DiscountValue") / drStock("UOMQty")
                                             End If
 
                                             ' Same order as above: the remaining need is reduced
