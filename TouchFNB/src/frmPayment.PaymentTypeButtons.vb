@@ -140,8 +140,8 @@ Partial Public Class frmPayment
                         If .PaymentValue < Math.Abs(CDec(lblTotal.Text)) And .PaymentValue <> 0 And .PaymentType = "CASH" Then
                             .Enabled = False
                         End If
-                        ' During a deposit refund, every fixed-value cash method is disabled
-                        ' whatever the total. This check runs only in the cash loop.
+                        ' During a deposit refund, every fixed-value method is disabled
+                        ' whatever the total, cash here and the other types below.
                         If frmMain.bIsRefundDeposit Then
                             If .PaymentValue <> 0 Then
                                 .Enabled = False
@@ -228,6 +228,11 @@ Partial Public Class frmPayment
                         .ToolTip = "Payment Code: " & dr("AcPaymentCode") & vbCrLf & "Payment Type: " & dr("PaymentType") & vbCrLf & "Payment Value: " & dr("PaymentValue") & vbCrLf & "Shortcut Key: " & dr("POSShortCutKey").ToString
                         If .PaymentValue < Math.Abs(CDec(lblTotal.Text)) And .PaymentValue <> 0 And .PaymentType = "CASH" Then
                             .Enabled = False
+                        End If
+                        If frmMain.bIsRefundDeposit Then
+                            If .PaymentValue <> 0 Then
+                                .Enabled = False
+                            End If
                         End If
                     End With
                     AddHandler PaymentTypeBtn(cr - 1).Click, AddressOf PaymentTypeButtonClick

@@ -913,4 +913,20 @@ Public Class PaymentTests
             gateway.Stop()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DepositRefundLeavesAFixedValueVoucherUnclickable()
+        AddPaymentType("VC10", "VOUCHER", 1)
+        Exec("UPDATE AcPayment SET PaymentValue = 10")
+        NewSale(20D)("Deposit") = 5D
+        Dim main = TouchFNB.My.MyProject.Forms.frmMain
+        Dim enabled = True
+        main.bIsRefundDeposit = True
+        Try
+            Pay(Sub(screen) enabled = screen.pnlPaymentType.Controls.OfType(Of PaymentTypeButton)().Single().Enabled)
+        Finally
+            main.bIsRefundDeposit = False
+        End Try
+        Assert.False(enabled)
+    End Sub
 End Class
