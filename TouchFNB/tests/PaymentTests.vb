@@ -901,8 +901,6 @@ Public Class PaymentTests
         Dim gateway = StartGateway("{""payload"":{""jwtAccessToken"":""T1""}}", requests)
         Try
             Exec("DELETE FROM AcSPPStore; INSERT INTO AcSPPStore (IsActive, SPPAPIBaseUrl, SPPGetTokenEndPoint) VALUES ('Y', @p0, 'api/token')", gateway.Prefixes.Single())
-            ' The stand-in's table holds only IsActive; the manager reads the user's other columns too.
-            Exec("DROP TABLE AcSPPRHBDuitNowUser; CREATE TABLE AcSPPRHBDuitNowUser (IsActive nvarchar(1), AcCompanyID nvarchar(20), SPPClientID nvarchar(50), SPPClientSecret nvarchar(200), RHBDuitNowMerchantID nvarchar(50), RHBDuitNowManagerID nvarchar(50), RHBDuitNowOutletID nvarchar(50), RHBDuitNowOutletName nvarchar(50))")
             Exec("INSERT INTO AcSPPRHBDuitNowUser (IsActive, SPPClientID, SPPClientSecret) VALUES ('Y', 'C1', @p0)",
                  New SmartAccLibrary.SmartAcc.Security.SmartAccSecurity(SmartAccLibrary.SmartAccSecureKey.SmartTripleDesKey, SmartAccLibrary.SmartAccSecureKey.SmartTripleDesIV).Encrypt("secret"))
             Dim spp As New SmartSPPManager

@@ -3071,7 +3071,14 @@ CREATE TABLE AcSolvaDexOnlineOrder (
 )
 GO
 CREATE TABLE AcSPPRHBDuitNowUser (
-    IsActive nvarchar(255) NULL
+    IsActive nvarchar(255) NULL,
+    AcCompanyID nvarchar(255) NULL,
+    SPPClientID nvarchar(255) NULL,
+    SPPClientSecret nvarchar(255) NULL,
+    RHBDuitNowMerchantID nvarchar(255) NULL,
+    RHBDuitNowManagerID nvarchar(255) NULL,
+    RHBDuitNowOutletID nvarchar(255) NULL,
+    RHBDuitNowOutletName nvarchar(255) NULL
 )
 GO
 CREATE TABLE AcSPPStore (
