@@ -74,8 +74,8 @@ Partial Public Class frmReprintReceipt
                         strSqlCmdCSDPromotionType.AppendLine("Order By ItemNo")
 
 
-                        ' One error list is shared by all three queries. Only exceptions reach the
-                        ' Catch below.
+                        ' One error list is shared by all three queries. Any error in it is thrown
+                        ' to the Catch below, so nothing is imported.
                         Dim errList As New SmartIMSConnectionLib.SmartAccErrMsgList
                         Dim db As SmartIMSConnectionLib.SmartCommand
                         Dim dtCSM As DataTable
@@ -93,6 +93,7 @@ Partial Public Class frmReprintReceipt
 
                         db2 = New SmartIMSConnectionLib.SmartCommand(strSqlCmdCSDPromotionType.ToString)
                         dtCSDPromotionType = db2.ExecuteDataTable(errList)
+                        If errList.Count > 0 Then Throw New Exception(errList.Text)
 
                         ' With no header row found, nothing is imported, no message is shown and
                         ' the form stays open.
