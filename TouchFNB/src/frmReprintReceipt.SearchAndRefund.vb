@@ -273,6 +273,7 @@ Partial Public Class frmReprintReceipt
                     Dim DT1 As DataTable = moConn1.ExecuteDataTable(moError)
                     Dim moConn2 As New SmartIMSConnectionLib.SmartCommand(SQL4.ToString)
                     Dim DT2 As DataTable = moConn2.ExecuteDataTable(moError)
+                    If moError.Count > 0 Then Throw New Exception(moError.Text)
 
                     ' Nothing is imported or opened when the header is not found. Item and
                     ' promotion rows are never loaded on their own.
@@ -301,7 +302,7 @@ Partial Public Class frmReprintReceipt
 
                     End If
                 Catch ex As Exception
-                    ShowWaitDialog(ex.Message)
+                    ShowWaitDialog(ex.Message, True, "")
                 End Try
             Else
                 If DDReceiptGroup.Text = "StaffMeal" Then
