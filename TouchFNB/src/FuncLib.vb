@@ -2896,7 +2896,7 @@ terr:
     Private Function GetGridViewLayoutData(ByVal grdView As Views.Grid.GridView) As Byte()
         Using s As New System.IO.MemoryStream()
             grdView.SaveLayoutToStream(s)
-            Return s.GetBuffer()
+            Return s.ToArray()
         End Using
     End Function
     ''' <summary>

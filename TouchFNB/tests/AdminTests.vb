@@ -447,4 +447,18 @@ Public Class AdminTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SavedGridLayoutHoldsTheGridsLinesOnly()
+        FPos.Execute("Delete From AcFormSetting Where AcObjectID = 'frmCustomerLookup.GridMainView1'")
+        FPos.Run(Sub()
+                     Using f As New frmCustomerLookup
+                         f.Show()
+                         f.SaveLayoutToolStripMenuItem.PerformClick()
+                     End Using
+                 End Sub)
+        Dim saved = GenericXmlSerializer.DeserializeObject(Of SerializeEnquiryForm)(FPos.Query("Select ObjectProperty From AcFormSetting Where AcObjectID = 'frmCustomerLookup.GridMainView1'").Rows(0)(0).ToString())
+        ' The grid writes its columns as lines of text, which hold no zero byte.
+        Assert.DoesNotContain(CByte(0), saved.GridViewLayout)
+    End Sub
+
 End Class
