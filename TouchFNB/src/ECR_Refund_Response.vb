@@ -237,7 +237,7 @@ Public Class ECR_Refund_Response_Factory
               }
         ElseIf sResponseCode = "G203" Then
             sResponseCode = "GHLREFUND"
-            ' Fields up to customer ID sit at fixed positions and need a reply of at least 153
+            ' Fields up to customer ID sit at fixed positions and need a reply of at least 163
             ' characters.
             Dim sStatusCode As String = sRdData.Substring(4, 2)
             Dim sTransactionTrace As String = sRdData.Substring(6, 6)
@@ -245,16 +245,16 @@ Public Class ECR_Refund_Response_Factory
             Dim sHostNo As String = sRdData.Substring(18, 2)
             Dim sTID As String = sRdData.Substring(20, 8)
             Dim sMID As String = sRdData.Substring(28, 15)
-            Dim sTransNo As String = sRdData.Substring(33, 40)
-            Dim sAppTrxID As String = sRdData.Substring(73, 40)
-            Dim sCustomerID As String = sRdData.Substring(113, 40)
+            Dim sTransNo As String = sRdData.Substring(43, 40)
+            Dim sAppTrxID As String = sRdData.Substring(83, 40)
+            Dim sCustomerID As String = sRdData.Substring(123, 40)
             Dim sTotalRMB As String = String.Empty
             Dim sExhangeRate As String = String.Empty
-            ' Total RMB and exchange rate are optional. Once the reply is longer than 153, it must
-            ' reach 185 characters or Substring throws.
-            If ecrResponse.ReadData.Length > 153 Then
-                sTotalRMB = sRdData.Substring(153, 16)
-                sExhangeRate = sRdData.Substring(169, 16)
+            ' Total RMB and exchange rate are optional. Once the reply is longer than 163, it must
+            ' reach 195 characters or Substring throws.
+            If ecrResponse.ReadData.Length > 163 Then
+                sTotalRMB = sRdData.Substring(163, 16)
+                sExhangeRate = sRdData.Substring(179, 16)
             End If
 
             eResponse = New ECR_RefundTransaction_Response With {

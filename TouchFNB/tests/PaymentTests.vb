@@ -927,4 +927,16 @@ Public Class PaymentTests
         End Try
         Assert.False(enabled)
     End Sub
+
+    <Fact>
+    Public Sub CardTerminalWalletRefundReplyIsReadFieldByField()
+        Dim reply = "G203" & "00" & "000045" & "000007" & "GH" & "TID00001" & "MID000000000001" & "TRX1".PadRight(40) & "APP1".PadRight(40) & "CUST1".PadRight(40)
+        PayECRx32.ECR.Terminal = Function(command) reply
+        Try
+            Dim refund = New C203RefundTransactionECRRequest(New PayECRx32.ECR).DoRequest(12.5D, "GH", "CS100")
+            Assert.Equal({"MID000000000001", "TRX1", "APP1", "CUST1"}, {refund.Mid, refund.MAHTrxID.Trim, refund.AppTrxID.Trim, refund.CustomerID.Trim})
+        Finally
+            PayECRx32.ECR.Terminal = Nothing
+        End Try
+    End Sub
 End Class
