@@ -97,8 +97,8 @@ Public Class frmSarawakPayPaymentWaitConfirmation
                                            lbl_Message.Text = "Waiting for Customer's confirmation..."
 
                                            ' No retry limit: each unconfirmed reply starts another
-                                           ' countdown.
-                                           _Querytimer.StartTimer()
+                                           ' countdown, until the cashier cancels.
+                                           If btn_Cancel.Enabled Then _Querytimer.StartTimer()
 
                                            IsTransactionSuccess = False
 
@@ -163,6 +163,7 @@ Public Class frmSarawakPayPaymentWaitConfirmation
 
             lbl_Message.Text = "Cancelling transaction..."
             btn_Cancel.Enabled = False
+            _Querytimer.StopTimer()
 
             Dim sPayOrder As String = _PaymentOrderNo
 

@@ -939,4 +939,40 @@ Public Class PaymentTests
             PayECRx32.ECR.Terminal = Nothing
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SarawakPayConfirmationCancelledDuringItsCountdownStopsItsQueryCountdown()
+        Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
+        Exec("DELETE FROM SysLogEWalletTrx")
+        ' The cashier presses Cancel on the confirmation screen as soon as it is up.
+        Dim canceller As New Timer With {.Interval = 100}
+        Dim wait As frmSarawakPayPaymentWaitConfirmation = Nothing
+        AddHandler canceller.Tick, Sub()
+                                       wait = Application.OpenForms.OfType(Of frmSarawakPayPaymentWaitConfirmation)().FirstOrDefault()
+                                       If wait IsNot Nothing AndAlso wait.Visible Then
+                                           canceller.Stop()
+                                           wait.btn_Cancel.PerformClick()
+                                       End If
+                                   End Sub
+        SarawakPayAPI.SarawakPayManager.Approve = True
+        Try
+            Using sarawak As New frmSarawakPay With {.ReqTransactionAmount = 5}
+                sarawak.Show()
+                sarawak.txtBarcode.Text = "112233445566"
+                canceller.Start()
+                sarawak.btnPayment.PerformClick()
+                Dim until = Date.Now.AddSeconds(10)
+                While Not sarawak.btnPayment.Enabled AndAlso Date.Now < until
+                    Application.DoEvents()
+                End While
+            End Using
+        Finally
+            canceller.Stop()
+            SarawakPayAPI.SarawakPayManager.Approve = False
+        End Try
+        Assert.Contains("Unable to cancel order: The order is paid.", mDialogs)
+        ' The closed confirmation screen's query countdown no longer runs.
+        Dim countdown = GetType(frmSarawakPayPaymentWaitConfirmation).GetProperty("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(wait)
+        Assert.False(CType(GetType(SarawakPayTimer).GetField("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(countdown), Timers.Timer).Enabled)
+    End Sub
 End Class
