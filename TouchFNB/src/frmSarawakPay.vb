@@ -369,9 +369,10 @@ Public Class frmSarawakPay
                                     End Sub, Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnRanToCompletion, TaskScheduler.FromCurrentSynchronizationContext)
 
             cancelTask.ContinueWith(Sub(T)
-                                        Throw T.Exception
+                                        _sarawakPayLogger.LogSarawakPayErrorHandling(T.Exception, "SPay Payment failed")
+                                        FuncLib.CatchError(97100, "Unable to cancel timeout transaction.", T.Exception.ToString)
 
-                                    End Sub, TaskContinuationOptions.OnlyOnFaulted)
+                                    End Sub, Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext)
             cancelTask.Start()
         Catch ex As Exception
             _sarawakPayLogger.LogSarawakPayErrorHandling(ex, "SPay Payment failed")

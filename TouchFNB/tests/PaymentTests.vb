@@ -975,4 +975,19 @@ Public Class PaymentTests
         Dim countdown = GetType(frmSarawakPayPaymentWaitConfirmation).GetProperty("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(wait)
         Assert.False(CType(GetType(SarawakPayTimer).GetField("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(countdown), Timers.Timer).Enabled)
     End Sub
+
+    <Fact>
+    Public Sub SarawakPayTimeoutCancelThatFailsIsReported()
+        Exec("DELETE FROM AcSarawakPayPaymentSetting")
+        Using sarawak As New frmSarawakPay
+            sarawak.Show()
+            ' The create-order countdown runs out; the cancel it sends cannot load the SarawakPay setting.
+            sarawak.GetType().GetMethod("PaymentCommuniationTimer_Elapsed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sarawak, Nothing)
+            Dim until = Date.Now.AddSeconds(5)
+            While mDialogs.Count = 0 AndAlso Date.Now < until
+                Application.DoEvents()
+            End While
+        End Using
+        Assert.Contains(mDialogs, Function(d) d.Contains("NullReferenceException"))
+    End Sub
 End Class
