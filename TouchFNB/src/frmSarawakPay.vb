@@ -284,8 +284,13 @@ Public Class frmSarawakPay
         Dim sPayOrderNo As String = _transactionMemento.OrderNo
 
         PaymentUISwitch(False)
-        Dim cancelResponse As BarCodePaymentAction_CloseOrder_Response = DoCancel(sPayOrderNo)
-        ProcessCancelResponse(cancelResponse)
+        Try
+            Dim cancelResponse As BarCodePaymentAction_CloseOrder_Response = DoCancel(sPayOrderNo)
+            ProcessCancelResponse(cancelResponse)
+        Catch ex As Exception
+            _sarawakPayLogger.LogSarawakPayErrorHandling(ex, "SPay Cancel Failed.")
+            FuncLib.CatchError(97100, "Error in SarawakPay Cancel transaction.", ex.ToString)
+        End Try
 
         PaymentUISwitch(True)
 

@@ -990,4 +990,23 @@ Public Class PaymentTests
         End Using
         Assert.Contains(mDialogs, Function(d) d.Contains("NullReferenceException"))
     End Sub
+
+    <Fact>
+    Public Sub SarawakPayCancelThatCannotLoadTheSettingIsReportedAndTheScreenTakesInputAgain()
+        Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
+        Using sarawak As New frmSarawakPay With {.ReqTransactionAmount = 5}
+            sarawak.Show()
+            sarawak.txtBarcode.Text = "112233445566"
+            sarawak.btnPayment.PerformClick()
+            Dim until = Date.Now.AddSeconds(10)
+            While Not sarawak.btnPayment.Enabled AndAlso Date.Now < until
+                Application.DoEvents()
+            End While
+            ' The declined order is cancelled once the setting can no longer be read.
+            Exec("DELETE FROM AcSarawakPayPaymentSetting")
+            sarawak.GetType().GetMethod("btn_Cancel_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sarawak, {sarawak.btn_Cancel, EventArgs.Empty})
+            Assert.True(sarawak.btnPayment.Enabled)
+        End Using
+        Assert.Contains(mDialogs, Function(d) d.Contains("NullReferenceException"))
+    End Sub
 End Class
