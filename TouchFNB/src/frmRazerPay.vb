@@ -104,7 +104,7 @@ Public Class frmRazerPay
     Sub ProcessSuccessPay(dsResult As Object, CurrDocNo As String, MerchantOrderNo As String)
         Try
             ' Rows(0) throws when no active RAZEREWALL payment type exists. The Catch then skips
-            ' both the settlement and the payment line.
+            ' the settlement, and the payment line is still added below.
             Dim drowFromAcPayment As DataRow = FuncLib.OpenSql("Select top 1 * from AcPayment where PaymentType = 'RAZEREWALL' and Active = 'Y'").Rows(0)
 
             Dim mID As String = SmartRazerPay.MerChantID
@@ -123,10 +123,14 @@ Public Class frmRazerPay
             Dim insertPaySettleParam As New InsertPaymentSettleParam(mID, CurrDocNo, drowFromAcPayment("AcPaymentCode").ToString, SmartRazerPay.GetPayChannelDescription(dsResult("channelId")), sCardName, sAuthorizationCode,
                                                                      sAmount, sPayerId, sMOLTransactionId, "", sApprovalCode, MerchantOrderNo, sStatusCode, sTerminalID,
                                                                      MerchantOrderNo, "SALES", mID, "N/A", "N/A", "False", "N/A", "", "", "")
-            ' The settlement is written before the payment line is added, so a failed insert
-            ' leaves frmPayment without the line.
+            ' The settlement is written before the payment line is added. The line has its own
+            ' Try, so a failure here still leaves frmPayment with the line for the charge taken.
             FuncLib.InsertPaymentSettle(insertPaySettleParam)
+        Catch ex As Exception
+            FuncLib.CatchError(70001, "E-Wallet Process Error.", ex.Message)
+        End Try
 
+        Try
             'do push to dgv
             frmPayment.txtCardNo2.Text = mRow("InCardNo").ToString 'CardNo
             frmPayment.txtApprovalCode2.Text = dsResult("molTransactionId") 'gettransacationId
