@@ -97,8 +97,8 @@ Public Class frmSarawakPayRefundWaitConfirmation
                                        Threading.Thread.Sleep(1000)
                                        Me.Invoke(New MethodInvoker(Sub() lbl_Message.Text = "Waiting for server's confirmation..."))
 
-                                       ' Start Query Timer
-                                       Me.Invoke(New MethodInvoker(Sub() _Querytimer.StartTimer()))
+                                       ' Start Query Timer, unless the cashier has cancelled
+                                       Me.Invoke(New MethodInvoker(Sub() If btn_Cancel.Enabled Then _Querytimer.StartTimer()))
                                        IsTransactionSuccess = False
                                    End If
                                End Sub,
@@ -146,6 +146,7 @@ Public Class frmSarawakPayRefundWaitConfirmation
         lbl_Message.Text = "Cancelling transaction..."
         ' Disabled so a second click cannot send another cancel request.
         btn_Cancel.Enabled = False
+        _Querytimer.StopTimer()
 
         Dim sPayOrderNo = _PaymentOrderNo
 

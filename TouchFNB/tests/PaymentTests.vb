@@ -1009,4 +1009,22 @@ Public Class PaymentTests
         End Using
         Assert.Contains(mDialogs, Function(d) d.Contains("NullReferenceException"))
     End Sub
+
+    <Fact>
+    Public Sub SarawakPayRefundConfirmationCancelledDuringItsCountdownStopsItsQueryCountdown()
+        Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
+        Using wait As New frmSarawakPayRefundWaitConfirmation("CS100o0001", "FLOW1", New SarawakPaySetting(frmLogin.ConnectionString).GetRecord())
+            ' The cashier presses Cancel as soon as the screen is up.
+            Dim canceller As New Timer With {.Interval = 100}
+            AddHandler canceller.Tick, Sub()
+                                           canceller.Stop()
+                                           wait.btn_Cancel.PerformClick()
+                                       End Sub
+            canceller.Start()
+            wait.ShowDialog()
+            Assert.Contains("Unable to cancel order: No such order.", mDialogs)
+            Dim countdown = GetType(frmSarawakPayRefundWaitConfirmation).GetProperty("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(wait)
+            Assert.False(CType(GetType(SarawakPayTimer).GetField("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(countdown), Timers.Timer).Enabled)
+        End Using
+    End Sub
 End Class
