@@ -10,11 +10,6 @@ Imports Newtonsoft.Json.Linq
 ''' GetToken must succeed before the QR and status calls can send an Authorization header.
 ''' </summary>
 Public Class SmartSPPManager
-    Private Const UATBaseUrl As String = "https://staging-api-pay.paygateway.example/api/v1.0/"
-    Private Const GetTokenEndpoint As String = "Functions/GetRHBReflexToken"
-    Private Const QRImageEndpoint As String = "RHBReflex/GetQRImage"
-    Private Const QRStatusInquiryEndpoint As String = "RHBReflex/GetQRTransactionStatus"
-
     'Properties from AcSPPStore
     Property AcSPPStoreID As String
     Property AcSPPStoreDesc As String
