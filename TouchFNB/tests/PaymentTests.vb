@@ -279,6 +279,13 @@ Public Class PaymentTests
                End Sub
     End Function
 
+    ''' <summary>Whether a SarawakPay confirmation screen's query countdown still runs.</summary>
+    Private Shared Function QueryCountdownRuns(screen As Form) As Boolean
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim countdown = screen.GetType().GetProperty("_Querytimer", flags).GetValue(screen)
+        Return CType(GetType(SarawakPayTimer).GetField("_Querytimer", flags).GetValue(countdown), Timers.Timer).Enabled
+    End Function
+
     ''' <summary>The saved sale and its payment lines.</summary>
     Private Shared Function Saved() As (Sale As DataTable, Lines As DataTable)
         Return (Query("SELECT DocumentNo, Status, Cash, Card, Other, Change FROM AcCSM"), Query("SELECT AcPaymentCode, PaymentType, Amount FROM AcCSMPayment ORDER BY Amount"))
@@ -972,8 +979,7 @@ Public Class PaymentTests
         End Try
         Assert.Contains("Unable to cancel order: The order is paid.", mDialogs)
         ' The closed confirmation screen's query countdown no longer runs.
-        Dim countdown = GetType(frmSarawakPayPaymentWaitConfirmation).GetProperty("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(wait)
-        Assert.False(CType(GetType(SarawakPayTimer).GetField("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(countdown), Timers.Timer).Enabled)
+        Assert.False(QueryCountdownRuns(wait))
     End Sub
 
     <Fact>
@@ -1023,8 +1029,7 @@ Public Class PaymentTests
             canceller.Start()
             wait.ShowDialog()
             Assert.Contains("Unable to cancel order: No such order.", mDialogs)
-            Dim countdown = GetType(frmSarawakPayRefundWaitConfirmation).GetProperty("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(wait)
-            Assert.False(CType(GetType(SarawakPayTimer).GetField("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(countdown), Timers.Timer).Enabled)
+            Assert.False(QueryCountdownRuns(wait))
         End Using
     End Sub
 End Class
