@@ -112,6 +112,8 @@ Public Class frmSarawakPay
             ' cancelled before they run.
             _cancelTokenSource = New Threading.CancellationTokenSource
             _cancellationToken = _cancelTokenSource.Token
+            ' The reply is checked against this order's own token, as a later payment replaces the field.
+            Dim orderCancellationToken As Threading.CancellationToken = _cancellationToken
 
             Dim createOrderTask = New Task(Of BarCodePaymentAction_CreateOrder_Response)(Function()
                                                                                              ' Start Create Order Task
@@ -142,6 +144,8 @@ Public Class frmSarawakPay
             createOrderTask.ContinueWith(onFaultedAction, Threading.CancellationToken.None, TaskContinuationOptions.OnlyOnFaulted, TaskScheduler.FromCurrentSynchronizationContext)
 
             Dim onCompleteAction As Action(Of Task(Of BarCodePaymentAction_CreateOrder_Response)) = Sub(t)
+                                                                                                        ' A reply that comes after the timeout has started cancelling this order goes no further.
+                                                                                                        If orderCancellationToken.IsCancellationRequested Then Exit Sub
                                                                                                         _CreateOrdertimer.StopTimer()
                                                                                                         DoTransactionConfirmation(t, sPaySettingPOCO)
 
@@ -356,9 +360,9 @@ Public Class frmSarawakPay
 
     Private Sub PaymentCommuniationTimer_Elapsed()
 
-        ' Cancelling the token only keeps an order task that has not started from running. The
-        ' token is not passed into sPayService.DoPayment, so a request already in flight is not
-        ' interrupted.
+        ' Cancelling the token keeps an order task that has not started from running. The token is
+        ' not passed into sPayService.DoPayment, so a request already in flight is not interrupted,
+        ' but its late reply goes on to no confirmation.
         _cancelTokenSource.Cancel()
         lbl_ProcessingPayment.Text = "Server no response. Canceling Payment..."
 

@@ -998,6 +998,44 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
+    Public Sub SarawakPayReplyThatComesAfterTheTimeoutGoesToNoConfirmation()
+        Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        ' While the wallet's order book is held, the create-order request stays in flight.
+        Dim orders = GetType(SarawakPayAPI.SarawakPayManager).GetField("Orders", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        SarawakPayAPI.SarawakPayManager.Approve = True
+        Try
+            Using sarawak As New frmSarawakPay With {.ReqTransactionAmount = 5}
+                sarawak.Show()
+                sarawak.txtBarcode.Text = "112233445566"
+                Dim countdown = sarawak.GetType().GetField("_CreateOrdertimer", flags).GetValue(sarawak)
+                Threading.Monitor.Enter(orders)
+                Try
+                    sarawak.btnPayment.PerformClick()
+                    Dim until = Date.Now.AddSeconds(10)
+                    While Not CType(GetType(SarawakPayTimer).GetField("_Querytimer", flags).GetValue(countdown), Timers.Timer).Enabled AndAlso Date.Now < until
+                        Application.DoEvents()
+                    End While
+                    ' The countdown runs out on its next tick.
+                    GetType(SarawakPayTimer).GetField("_timeLeft", flags).SetValue(countdown, 1)
+                    While Not sarawak.btnPayment.Enabled AndAlso Date.Now < until
+                        Application.DoEvents()
+                    End While
+                Finally
+                    Threading.Monitor.Exit(orders)
+                End Try
+                Dim settle = Date.Now.AddSeconds(3)
+                While Date.Now < settle
+                    Application.DoEvents()
+                End While
+                Assert.False(sarawak.IsTransactionSuccess)
+            End Using
+        Finally
+            SarawakPayAPI.SarawakPayManager.Approve = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SarawakPayCancelThatCannotLoadTheSettingIsReportedAndTheScreenTakesInputAgain()
         Exec("DELETE FROM AcSarawakPayPaymentSetting; INSERT INTO AcSarawakPayPaymentSetting VALUES ('SPM01', 'http://127.0.0.1:9', 'Y', 'merchant-key', 'wallet-key')")
         Using sarawak As New frmSarawakPay With {.ReqTransactionAmount = 5}
