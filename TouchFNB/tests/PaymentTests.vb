@@ -281,9 +281,12 @@ Public Class PaymentTests
 
     ''' <summary>Whether a SarawakPay confirmation screen's query countdown still runs.</summary>
     Private Shared Function QueryCountdownRuns(screen As Form) As Boolean
-        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim countdown = screen.GetType().GetProperty("_Querytimer", flags).GetValue(screen)
-        Return CType(GetType(SarawakPayTimer).GetField("_Querytimer", flags).GetValue(countdown), Timers.Timer).Enabled
+        Return CountdownRuns(screen.GetType().GetProperty("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen))
+    End Function
+
+    ''' <summary>Whether a SarawakPay countdown still runs.</summary>
+    Private Shared Function CountdownRuns(countdown As Object) As Boolean
+        Return CType(GetType(SarawakPayTimer).GetField("_Querytimer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(countdown), Timers.Timer).Enabled
     End Function
 
     ''' <summary>The saved sale and its payment lines.</summary>
@@ -1013,7 +1016,7 @@ Public Class PaymentTests
                 Try
                     sarawak.btnPayment.PerformClick()
                     Dim until = Date.Now.AddSeconds(10)
-                    While Not CType(GetType(SarawakPayTimer).GetField("_Querytimer", flags).GetValue(countdown), Timers.Timer).Enabled AndAlso Date.Now < until
+                    While Not CountdownRuns(countdown) AndAlso Date.Now < until
                         Application.DoEvents()
                     End While
                     ' The countdown runs out on its next tick.
